@@ -1,0 +1,292 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmCaptainMaster
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
+        Dim SerializableAppearanceObject1 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
+        Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SeparatorControl2 = New DevExpress.XtraEditors.SeparatorControl()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.txttablename = New DevExpress.XtraEditors.TextEdit()
+        Me.btnSave = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SeparatorControl1 = New DevExpress.XtraEditors.SeparatorControl()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.Captain_MasterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DrateNex_OfficeDataSet = New LanroVel.DrateNex_OfficeDataSet()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colCaptain_ID = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCaptain_Name = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCompany_ID = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.btnDelete = New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit()
+        Me.DxValidationProvider1 = New DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider(Me.components)
+        Me.Captain_MasterTableAdapter = New LanroVel.DrateNex_OfficeDataSetTableAdapters.Captain_MasterTableAdapter()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl2.SuspendLayout()
+        CType(Me.SeparatorControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txttablename.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SeparatorControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Captain_MasterBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DrateNex_OfficeDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnDelete, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DxValidationProvider1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.PanelControl2)
+        Me.PanelControl1.Controls.Add(Me.SimpleButton4)
+        Me.PanelControl1.Controls.Add(Me.SeparatorControl1)
+        Me.PanelControl1.Controls.Add(Me.GridControl1)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(521, 333)
+        Me.PanelControl1.TabIndex = 0
+        '
+        'PanelControl2
+        '
+        Me.PanelControl2.Controls.Add(Me.SimpleButton3)
+        Me.PanelControl2.Controls.Add(Me.SeparatorControl2)
+        Me.PanelControl2.Controls.Add(Me.LabelControl3)
+        Me.PanelControl2.Controls.Add(Me.LabelControl1)
+        Me.PanelControl2.Controls.Add(Me.SimpleButton2)
+        Me.PanelControl2.Controls.Add(Me.txttablename)
+        Me.PanelControl2.Controls.Add(Me.btnSave)
+        Me.PanelControl2.Location = New System.Drawing.Point(14, 18)
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(261, 251)
+        Me.PanelControl2.TabIndex = 0
+        '
+        'SimpleButton3
+        '
+        Me.SimpleButton3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.SimpleButton3.Appearance.Options.UseFont = True
+        Me.SimpleButton3.Image = Global.LanroVel.My.Resources.Resources.Delete
+        Me.SimpleButton3.Location = New System.Drawing.Point(173, 120)
+        Me.SimpleButton3.Name = "SimpleButton3"
+        Me.SimpleButton3.Size = New System.Drawing.Size(73, 28)
+        Me.SimpleButton3.TabIndex = 4
+        Me.SimpleButton3.Text = "Delete"
+        '
+        'SeparatorControl2
+        '
+        Me.SeparatorControl2.Location = New System.Drawing.Point(5, 29)
+        Me.SeparatorControl2.Name = "SeparatorControl2"
+        Me.SeparatorControl2.Size = New System.Drawing.Size(237, 20)
+        Me.SeparatorControl2.TabIndex = 5
+        '
+        'LabelControl3
+        '
+        Me.LabelControl3.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl3.Appearance.Options.UseFont = True
+        Me.LabelControl3.Location = New System.Drawing.Point(8, 6)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(124, 19)
+        Me.LabelControl3.TabIndex = 10
+        Me.LabelControl3.Text = "Captain Master"
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl1.Appearance.Options.UseFont = True
+        Me.LabelControl1.Location = New System.Drawing.Point(5, 53)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(80, 16)
+        Me.LabelControl1.TabIndex = 7
+        Me.LabelControl1.Text = "Captain Name"
+        '
+        'SimpleButton2
+        '
+        Me.SimpleButton2.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SimpleButton2.Appearance.Options.UseFont = True
+        Me.SimpleButton2.Image = Global.LanroVel.My.Resources.Resources.broom
+        Me.SimpleButton2.Location = New System.Drawing.Point(90, 120)
+        Me.SimpleButton2.Name = "SimpleButton2"
+        Me.SimpleButton2.Size = New System.Drawing.Size(76, 28)
+        Me.SimpleButton2.TabIndex = 3
+        Me.SimpleButton2.Text = "Clear"
+        '
+        'txttablename
+        '
+        Me.txttablename.Location = New System.Drawing.Point(93, 49)
+        Me.txttablename.Name = "txttablename"
+        Me.txttablename.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!)
+        Me.txttablename.Properties.Appearance.Options.UseFont = True
+        Me.txttablename.Size = New System.Drawing.Size(156, 24)
+        Me.txttablename.TabIndex = 0
+        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule1.ErrorText = "This value is not valid"
+        Me.DxValidationProvider1.SetValidationRule(Me.txttablename, ConditionValidationRule1)
+        '
+        'btnSave
+        '
+        Me.btnSave.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSave.Appearance.Options.UseFont = True
+        Me.btnSave.Image = Global.LanroVel.My.Resources.Resources.add1
+        Me.btnSave.Location = New System.Drawing.Point(10, 120)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(73, 28)
+        Me.btnSave.TabIndex = 2
+        Me.btnSave.Text = "Add"
+        '
+        'SimpleButton4
+        '
+        Me.SimpleButton4.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.SimpleButton4.Appearance.Options.UseFont = True
+        Me.SimpleButton4.Image = Global.LanroVel.My.Resources.Resources.Delete
+        Me.SimpleButton4.Location = New System.Drawing.Point(434, 293)
+        Me.SimpleButton4.Name = "SimpleButton4"
+        Me.SimpleButton4.Size = New System.Drawing.Size(78, 28)
+        Me.SimpleButton4.TabIndex = 13
+        Me.SimpleButton4.Text = "Close"
+        '
+        'SeparatorControl1
+        '
+        Me.SeparatorControl1.Location = New System.Drawing.Point(14, 274)
+        Me.SeparatorControl1.Name = "SeparatorControl1"
+        Me.SeparatorControl1.Size = New System.Drawing.Size(498, 20)
+        Me.SeparatorControl1.TabIndex = 12
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.Captain_MasterBindingSource
+        Me.GridControl1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridControl1.Location = New System.Drawing.Point(281, 24)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.btnDelete})
+        Me.GridControl1.Size = New System.Drawing.Size(231, 245)
+        Me.GridControl1.TabIndex = 1
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'Captain_MasterBindingSource
+        '
+        Me.Captain_MasterBindingSource.DataMember = "Captain_Master"
+        Me.Captain_MasterBindingSource.DataSource = Me.DrateNex_OfficeDataSet
+        '
+        'DrateNex_OfficeDataSet
+        '
+        Me.DrateNex_OfficeDataSet.DataSetName = "DrateNex_OfficeDataSet"
+        Me.DrateNex_OfficeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridView1.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView1.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridView1.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView1.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridView1.Appearance.Row.Options.UseFont = True
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colCaptain_ID, Me.colCaptain_Name, Me.colCompany_ID})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsView.EnableAppearanceEvenRow = True
+        Me.GridView1.OptionsView.EnableAppearanceOddRow = True
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'colCaptain_ID
+        '
+        Me.colCaptain_ID.FieldName = "Captain_ID"
+        Me.colCaptain_ID.Name = "colCaptain_ID"
+        '
+        'colCaptain_Name
+        '
+        Me.colCaptain_Name.Caption = "Captain Name"
+        Me.colCaptain_Name.FieldName = "Captain_Name"
+        Me.colCaptain_Name.Name = "colCaptain_Name"
+        Me.colCaptain_Name.Visible = True
+        Me.colCaptain_Name.VisibleIndex = 0
+        '
+        'colCompany_ID
+        '
+        Me.colCompany_ID.FieldName = "Company_ID"
+        Me.colCompany_ID.Name = "colCompany_ID"
+        '
+        'btnDelete
+        '
+        Me.btnDelete.AutoHeight = False
+        Me.btnDelete.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, DevExpress.XtraEditors.ImageLocation.MiddleCenter, Global.LanroVel.My.Resources.Resources.Delete, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject1, "", Nothing, Nothing, True)})
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
+        '
+        'Captain_MasterTableAdapter
+        '
+        Me.Captain_MasterTableAdapter.ClearBeforeFill = True
+        '
+        'FrmCaptainMaster
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(521, 333)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.KeyPreview = True
+        Me.Name = "FrmCaptainMaster"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Captain Master"
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
+        Me.PanelControl2.PerformLayout()
+        CType(Me.SeparatorControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txttablename.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SeparatorControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Captain_MasterBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DrateNex_OfficeDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnDelete, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DxValidationProvider1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SeparatorControl2 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txttablename As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SeparatorControl1 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnDelete As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents Captain_MasterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DrateNex_OfficeDataSet As LanroVel.DrateNex_OfficeDataSet
+    Friend WithEvents DxValidationProvider1 As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Captain_MasterTableAdapter As LanroVel.DrateNex_OfficeDataSetTableAdapters.Captain_MasterTableAdapter
+    Friend WithEvents colCaptain_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCaptain_Name As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCompany_ID As DevExpress.XtraGrid.Columns.GridColumn
+End Class

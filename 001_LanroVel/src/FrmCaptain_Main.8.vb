@@ -1,0 +1,110 @@
+Imports System.Drawing.Drawing2D
+Imports System.Drawing.Text
+Imports System.IO
+Imports System.Security.Cryptography
+Imports DevExpress.Data.Filtering
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors
+Imports SuperSocket.ClientEngine
+Partial Public Class FrmCaptain_Main
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Private Sub RepositoryItemButtonEdit4_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit4.ButtonClick
+        ' With an empty invoice code nothing in the database changes, and only the grid row is
+        ' removed.
+        If GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString = "" Then
+
+        Else
+            Dim dc As New DataClasses1DataContext
+
+
+            Dim User = (From cust In dc.Parks Where ((cust.Invoice_ID = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString()) And cust.Company_Code = _CompanyCode)).ToList()(0)
+
+            ' The item is matched by park id, invoice code and KOT number within the company. If
+            ' no row matches, indexing (0) throws.
+            Dim User1 = (From cust In dc.Park_List1s Where CDbl(cust.id) = Val((GetRowValue(Me.GridView5, Me.ColParkId))) And
+                             CDbl(cust.Invoice_Code) = Val((GetRowValue(Me.GridView5, colInvoiceCode))) And
+                             CDbl(cust.Kot_No) = Val((GetRowValue(Me.GridView5, Me.ColKot_No))) And
+                             cust.Company_Code = _CompanyCode).ToList()(0)
+
+
+            ' User2 is the same tracked object as User, so these assignments change the parked
+            ' order that SubmitChanges saves. Setting User2 to Nothing below does not undo them.
+            Dim User2 = User
+            User2.Total_Invoice = User.Total_Invoice - User1.Total_Amt_
+            User2.Total_Discount = User.Total_Discount - User1.Total_Discount
+            User2.Total_Taxable = User.Total_Taxable - User1.Taxable_Values
+
+            ' Total_Tax falls by the sum of the same four amounts taken from the per-tax totals
+            ' below.
+            User2.Total_Tax = (User.Total_Tax - (User1.IGST_Amt_ + User1.CGST_Amt_ + User1.CESS_Amt_ + User1.SGST_Amt_))
+            User2.Total_IGST = (User.Total_IGST - (User1.IGST_Amt_))
+            User2.Total_CGST = (User.Total_CGST - (User1.CGST_Amt_))
+            User2.Total_CESS = (User.Total_CESS - (User1.CESS_Amt_))
+            User2.Total_SGST = (User.Total_SGST - (User1.SGST_Amt_))
+            User2.Grand_Total = (User.Grand_Total - (User1.Total_Amt_))
+
+
+            ' The payment figure drops by the item amount plus all four taxes, while Grand_Total
+            ' drops by the amount alone. For example, Total_Amt_ 100 with CGST 9 and SGST 9 lowers
+            ' POSfinalpayment by 118 and Grand_Total by 100.
+            User2.POSfinalpayment = (User.POSfinalpayment - (User1.IGST_Amt_ + User1.CGST_Amt_ + User1.CESS_Amt_ + User1.SGST_Amt_ + User1.Total_Amt_))
+
+            User2 = Nothing
+            ' If saving the reduced totals fails, the error is ignored and the item is still
+            ' deleted below.
+            Try
+                dc.SubmitChanges()
+            Catch
+            End Try
+            If Not User1 Is Nothing Then
+                dc.Park_List1s.DeleteOnSubmit(User1)
+                dc.SubmitChanges()
+
+            End If
+        End If
+            GridView5.DeleteSelectedRows()
+
+        rr()
+    End Sub
+    Private Sub RepositoryItemButtonEdit5_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit5.ButtonClick
+        EditRecordID = GetRowValue(GridView5, Me.colItem)
+        Dim ctrl As New itemdetails
+        ctrl.TextEdit15.Text = GetRowValue(GridView5, Me.colGSTDiscount)
+        ctrl.TextEdit16.Text = GetRowValue(GridView5, GridColumn2)
+        ctrl.TextEdit17.Text = GetRowValue(GridView5, GridColumn9)
+        ctrl.TextEdit18.Text = GetRowValue(GridView5, colTaxableValues)
+
+        Dim fd As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), ctrl)
+        fd.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+        fd.ShowDialog()
+    End Sub
+
+    Private Sub SimpleButton9_Click(sender As Object, e As EventArgs) Handles SimpleButton9.Click
+        Try
+            ' Clearing the item list keeps the previous sale's lines out of the new invoice.
+            Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
+            SaleInvoiceBindingSource.AddNew()
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", GETCODE())
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice Date]", Now())
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Due Date]", Now())
+            Dim dc As New DataClasses1DataContext
+            Dim irecid As Integer
+            ' FirstOrDefault gives 0 when no Visitor customer exists, and the lookup then keeps
+            ' its current value.
+            irecid = (From i In dc.linqBusinesses Where i.User_Name = "Visitor" And i.Business_Name = "Visitor" And i.Company_Code = _CompanyCode Select i.id).FirstOrDefault
+            If irecid <> 0 Then
+                LookUpEdit1.EditValue = irecid
+            End If
+            Invoice_No1 = ""
+            SimpleButton3.Enabled = True
+        Catch ex As Exception
+            Dim path2 As String
+            path2 = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(path2, Environment.NewLine & "POS SimpleButton9.Click" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+    Private Sub PanelControl4_Paint(sender As Object, e As PaintEventArgs) Handles PanelControl4.Paint
+        ControlPaint.DrawBorder(e.Graphics, PanelControl4.ClientRectangle, Color.Silver, ButtonBorderStyle.Solid)
+    End Sub
+End Class

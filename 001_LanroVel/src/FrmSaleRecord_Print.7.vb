@@ -1,0 +1,285 @@
+Imports System.Data.SqlClient
+Imports System.Drawing.Printing
+Imports System.IO
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraReports.UI
+Imports System.IO.Ports
+Imports DevExpress.XtraPrinting.Drawing
+Imports DevExpress.XtraPrinting
+Imports DevExpress.Utils
+Imports DevExpress.XtraGrid
+Imports System.Drawing.Text
+Imports DevExpress.XtraGrid.Views
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraGrid.Columns
+
+Partial Public Class FrmSaleRecord_Print
+    Inherits XtraForm
+
+#Region "Convert To Wallet Cash"
+    ''' <summary>
+    ''' Switches a single-payment invoice between cash and wallet. It adds a matching staff cash
+    ''' ledger entry, then rewrites the payment option and the last receipt's PaymentMethod.
+    ''' </summary>
+    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
+        Try
+            Dim dbc As New DataClasses1DataContext
+            Dim method As List(Of tblPaymentOption) = (From i In dbc.tblPaymentOptions Where i.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString Select i).ToList
+            Dim arr As New ArrayList
+            For Each i As tblPaymentOption In method
+                arr.Add(i.PayType)
+            Next
+            ' Only an invoice with exactly one payment row is converted. Zero rows also fall
+            ' through to the multiple-entry warning.
+            If arr.Count = 1 Then
+                Dim vals As String
+                ' With one entry, this leaves vals holding its PayType.
+                For Each i In arr
+                    vals = i.ToString
+                Next
+                ' CmbLayout must hold one of these two exact texts. Any other text does nothing
+                ' and shows no message.
+                If CmbLayout.Text = "Cash -> Wallet" Then
+                    If vals.ToUpper = "CASH" Then
+                        Try
+                            Dim db As New DataClasses1DataContext
+                            ' Latest ledger row for this user, company and counter. Its
+                            ' Closing_Amount becomes the new Opening_Amount. If no row matches,
+                            ' reading it below throws, the catch logs it, and no ledger row is
+                            ' written. The payment switch in the next Try still runs.
+                            Dim chkcustalreadyexist As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
+                                                                    Where i.UserName = _UserName _
+                                                            And i.Company_Code = _CompanyCode _
+                                                   And i.Billing_Counter = GblCounterName
+                                                                    Order By i.ID Descending
+                                                                    Select i).FirstOrDefault
+
+                            ' Removing "\bin\x86\Release" makes a run from that build folder read
+                            ' the file from the project folder. Other start folders are used as
+                            ' they are.
+                            Dim OpenText As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+                            Dim OpeningStockPath As String = OpenText & "\BillingCounter.txt"
+                            Dim CounterName As String = ""
+                            If System.IO.File.Exists(OpenText & "\BillingCounter.txt") Then
+                                Using reader As TextReader = New StreamReader(OpeningStockPath)
+                                    CounterName = reader.ReadLine
+                                End Using
+                            End If
+
+                            ' Latest row for the company and counter across all users. It
+                            ' continues the Sr_No sequence, e.g. last Sr_No 41 gives 42, and the
+                            ' first row gets 1.
+                            Dim chkcustalreadyexist1 As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
+                                                                  Where i.Company_Code = _CompanyCode _
+                                                          And i.Billing_Counter = GblCounterName
+                                                                  Order By i.ID Descending
+                                                                  Select i).FirstOrDefault
+
+                            Dim chkcustalreadyexist2 As New Tbl_StaffMaster
+                            With chkcustalreadyexist2
+                                If chkcustalreadyexist1 IsNot Nothing Then
+                                    .Sr_No = chkcustalreadyexist1.Sr_No + 1
+                                Else
+                                    .Sr_No = 1
+                                End If
+
+                                .P_Date = Date.Now
+                                ' The stored counter is the first line of BillingCounter.txt, or
+                                ' empty when the file is absent. The lookups above filter by
+                                ' GblCounterName instead.
+                                .Billing_Counter = CounterName
+                                .UserName = _UserName
+                                .Type = "Adjust"
+                                .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
+                                .Cr_Dr = "DR"
+                                .Opening_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount)
+                                ' DR lowers the staff cash balance, e.g. closing 5000 and grand
+                                ' total 1200 give 3800.
+                                .Closing_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount) - Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
+                                .Sift_No = chkcustalreadyexist.Sift_No
+                                .Remark = "Cash To Wallet"
+                                ' Doc_No ties the ledger entry to the invoice being converted.
+                                .Doc_No = GetRowValue(GridView1, colInvoiceID)
+                                .Company_Code = _CompanyCode
+                            End With
+                            db.Tbl_StaffMasters.InsertOnSubmit(chkcustalreadyexist2)
+                            db.SubmitChanges()
+
+
+                        Catch ex As Exception
+
+                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "---FrmSaleRecord_Print Cash to Wallet---" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                        End Try
+
+                        ' This uses its own data context and Try block, so the ledger entry and
+                        ' the payment change are saved separately. Either one can succeed while
+                        ' the other fails.
+                        Try
+                            Dim dbd As New DataClasses1DataContext
+                            ' ToList()(0) throws if the row is gone by now. The catch below then
+                            ' skips the success message.
+                            Dim payOption As tblPaymentOption = (From cust In dbd.tblPaymentOptions Where cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString()).ToList()(0)
+                            payOption.PayType = "WALLET"
+                            ' Save errors are swallowed here, so the success message can appear
+                            ' even if PayType was not saved.
+                            Try
+                                dbd.SubmitChanges()
+                            Catch ex As Exception
+
+                            End Try
+
+                            ' Counting and listing are two separate queries against the receipts
+                            ' table.
+                            Dim MyBillRecIST = From i In dbd.tblReceipts
+                            Dim xCount = From j In MyBillRecIST Where j.InvoiceNoNew = GetRowValue(GridView1, colInvoiceID).ToString
+
+                            Dim Itms = xCount.Count
+                            Dim rest2 As Object
+                            If Itms = 0 Then
+                                rest2 = Nothing
+                            Else
+
+                                MyBillRecIST = xCount.ToList
+                                ' With no Order By, "Last" is the last receipt in the order the
+                                ' database returns them.
+                                rest2 = MyBillRecIST.Last
+                            End If
+
+                            If rest2 IsNot Nothing Then
+                                Dim comp As Object
+                                comp = rest2
+                                ' comp is typed Object, so PaymentMethod is bound at run time and
+                                ' needs Option Strict Off.
+                                comp.PaymentMethod = "WALLET"
+                                Try
+                                    dbd.SubmitChanges()
+                                Catch ex As Exception
+
+                                End Try
+                            End If
+
+                            XtraMessageBox.Show("Convert to Cash to Wallet", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Catch ex1 As Exception
+
+
+                        End Try
+                    Else
+                        XtraMessageBox.Show("Please Check The Type.Not Cash Type.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End If
+                ElseIf CmbLayout.Text = "Wallet -> Cash" Then
+
+                    If vals.ToUpper = "WALLET" Then
+                        Try
+                            Dim db As New DataClasses1DataContext
+                            Dim chkcustalreadyexist As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
+                                                                    Where i.UserName = _UserName _
+                                                            And i.Company_Code = _CompanyCode _
+                                                   And i.Billing_Counter = GblCounterName
+                                                                    Order By i.ID Descending
+                                                                    Select i).FirstOrDefault
+
+                            Dim OpenText As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+                            Dim OpeningStockPath As String = OpenText & "\BillingCounter.txt"
+                            Dim CounterName As String = ""
+                            If System.IO.File.Exists(OpenText & "\BillingCounter.txt") Then
+                                Using reader As TextReader = New StreamReader(OpeningStockPath)
+                                    CounterName = reader.ReadLine
+                                End Using
+                            End If
+
+                            Dim chkcustalreadyexist1 As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
+                                                               Where i.Company_Code = _CompanyCode _
+                                                       And i.Billing_Counter = GblCounterName
+                                                               Order By i.ID Descending
+                                                               Select i).FirstOrDefault
+
+                            Dim chkcustalreadyexist2 As New Tbl_StaffMaster
+                            With chkcustalreadyexist2
+                                If chkcustalreadyexist1 IsNot Nothing Then
+                                    .Sr_No = chkcustalreadyexist1.Sr_No + 1
+                                Else
+                                    .Sr_No = 1
+                                End If
+
+                                .P_Date = Date.Now
+                                .Billing_Counter = CounterName
+                                .UserName = _UserName
+                                .Type = "BUY"
+                                .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
+                                .Cr_Dr = "CR"
+                                .Opening_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount)
+                                ' CR raises the staff cash balance, e.g. closing 5000 and grand
+                                ' total 1200 give 6200.
+                                .Closing_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
+                                .Sift_No = chkcustalreadyexist.Sift_No
+                                .Remark = "Wallet To Cash"
+                                .Doc_No = GetRowValue(GridView1, colInvoiceID)
+                                .Company_Code = _CompanyCode
+                            End With
+                            db.Tbl_StaffMasters.InsertOnSubmit(chkcustalreadyexist2)
+                            db.SubmitChanges()
+
+
+                        Catch ex As Exception
+
+                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "---FrmSaleRecord_Print Wallet to Cash---" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                        End Try
+
+                        Try
+                            Dim ddd As New DataClasses1DataContext
+                            ' Same flow as Cash -> Wallet, with PayType and the receipt set to
+                            ' CASH.
+                            Dim payOption As tblPaymentOption = (From cust In ddd.tblPaymentOptions Where cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString()).ToList()(0)
+                            payOption.PayType = "CASH"
+                            Try
+                                ddd.SubmitChanges()
+                            Catch ex As Exception
+
+                            End Try
+
+                            Dim MyBillRecIST = From i In ddd.tblReceipts
+                            Dim xCount = From j In MyBillRecIST Where j.InvoiceNoNew = GetRowValue(GridView1, colInvoiceID).ToString
+                            Dim Itms = xCount.Count
+                            Dim rest2 As Object
+                            If Itms = 0 Then
+                                rest2 = Nothing
+                            Else
+
+                                MyBillRecIST = xCount.ToList
+                                rest2 = MyBillRecIST.Last
+                            End If
+
+                            If rest2 IsNot Nothing Then
+                                Dim comp As Object
+                                comp = rest2
+                                comp.PaymentMethod = "CASH"
+                                Try
+                                    ddd.SubmitChanges()
+                                Catch ex As Exception
+
+                                End Try
+                            End If
+
+                            XtraMessageBox.Show("Convert to Wallet To Cash", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Catch ex1 As Exception
+
+
+                        End Try
+                    Else
+                        XtraMessageBox.Show("Please Check The Type.Not Wallet Type.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End If
+                End If
+            Else
+                XtraMessageBox.Show("This Invoice Is Multiple Entry in payment Option!!!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            End If
+
+        Catch ex As Exception
+            ' Any failure outside the inner Try blocks lands here and is only logged. The user
+            ' sees no message.
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "FrmSaleRecord_Print Submit" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+
+        End Try
+    End Sub
+#End Region
+
+End Class

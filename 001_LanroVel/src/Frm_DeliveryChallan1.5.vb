@@ -1,0 +1,251 @@
+Partial Public Class Frm_DeliveryChallan1
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
+                Dim chargableQty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                If chargableQty <> "0" Then
+                    ' Quantity is forced to 1 so the bill amount covers the whole line. That is
+                    ' why the per-unit and total discount can both take the same value below.
+                    SetRowValue(GridView1, colQuantity, "1")
+                    ' This value is provisional; it is overwritten by the recomputed total.
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
+                    Dim Texts As Double = 0
+                    ' Backs the tax-exclusive taxable value out of the tax-inclusive bill amount
+                    ' by dividing by dratenex the sum of the four rates. For example, a bill of
+                    ' 118 with CGST 9, SGST 9, IGST 0 and CESS 0 gives 118 / 1.18 = 100.00.
+                    Texts = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Texts).ToString("F"))
+                    SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
+
+                    Dim discount As Double
+                    ' Per-unit discount is the rate minus the backed-out taxable value. For
+                    ' example, a rate of 120 against a taxable value of 100.00 gives 20.00.
+                    discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+
+                    SetRowValue(GridView1, col1discount, discount)
+                    SetRowValue(GridView1, colTotalDiscount, discount)
+                    Dim newTaxableValues As Double
+                    Dim cgst As Double
+                    Dim lco As Double
+                    Dim co As Double
+                    Dim fr As Double
+
+                    Try
+                        ' When a rate is zero, its amount cell is not written, so whatever that
+                        ' cell already holds is added into the total further down.
+                        newTaxableValues = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        If newTaxableValues <> 0 Then
+                            SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
+                        End If
+                    Catch ex As Exception
+                        ' A failure in one tax step clears the input boxes but still lets the
+                        ' following steps run.
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+                    Try
+                        cgst = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))
+                        If cgst <> 0 Then
+                            SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
+                        End If
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+                    Try
+                        lco = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
+                        If lco <> 0 Then
+                            SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
+                        End If
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+                    Try
+                        co = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))
+                        If co <> 0 Then
+                            SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
+                        End If
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+                    Try
+                        ' The total is rebuilt from the taxable value plus the four tax amounts,
+                        ' each already rounded to two places. It replaces the bill amount written
+                        ' earlier and can differ from it by rounding. For example, 100 + 9 + 9 + 0
+                        ' + 0 = 118.00.
+                        fr = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, fr)
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+                    ' Commits the edited cells of the focused row before the input boxes are
+                    ' cleared.
+                    GridView1.UpdateCurrentRow()
+
+                    txtBillAmt.Text = ""
+                    txtRate.Text = ""
+                    txtDis.Text = ""
+                End If
+
+                ' The inputs are cleared here even when the quantity is zero and nothing was
+                ' applied.
+                txtBillAmt.Text = ""
+                txtRate.Text = ""
+                txtDis.Text = ""
+            Else
+                MessageBox.Show("Please Enter some value.")
+            End If
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Keeps discount = rate - bill amount. When no bill amount is entered, it instead derives bill
+    ''' amount = rate - discount.
+    ''' </summary>
+    Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
+        If txtBillAmt.Text.ToString.Trim <> "" Then
+            If txtRate.Text.ToString.Trim <> "" Then
+                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+            End If
+        Else
+            If txtDis.Text.ToString.Trim <> "" AndAlso txtRate.Text.ToString.Trim <> "" Then
+                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Keeps rate = bill amount + discount. When no bill amount is entered, it derives bill amount
+    ''' = rate - discount.
+    ''' </summary>
+    Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
+        If txtBillAmt.Text.ToString.Trim <> "" Then
+            If txtDis.Text.ToString.Trim <> "" Then
+                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+            End If
+        Else
+            If txtDis.Text.ToString.Trim <> "" AndAlso txtRate.Text.ToString.Trim <> "" Then
+                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Applies the percentage in TextEdit13 to whichever discount column is focused, then
+    ''' recomputes the taxes and the total for the focused row.
+    ''' </summary>
+    Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
+        If TextEdit13.Text.ToString.Trim <> "" Then
+
+            ' These strings must match the grid columns' FieldName values exactly, or neither
+            ' branch runs.
+            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+                ' Quantity is rounded to a whole number before the zero check.
+                Dim chargableQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                If chargableQty <> "0" Then
+                    Dim discount As Double
+                    Dim TaxableValues As Double
+                    discount = 0
+                    TaxableValues = 0
+
+                    ' For example, a rate of 200 at 10% gives 20.00 per unit. With quantity 3,
+                    ' taxable is 600 - 60 = 540.00 and the total discount is 60.00.
+                    discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
+                    SetRowValue(GridView1, col1discount, discount.ToString)
+                    TaxableValues = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)))), 2)
+                    SetRowValue(GridView1, colTaxableValues, TaxableValues)
+                    Dim td As Double
+                    td = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
+                    SetRowValue(GridView1, colTotalDiscount, td)
+                End If
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+                Dim chargableQty As Integer = GetRowValue(GridView1, colQuantity)
+                If chargableQty <> "0" Then
+                    Dim td As Double
+                    Dim TaxableValues1 As Double
+                    td = 0
+                    TaxableValues1 = 0
+
+                    ' The total discount is this percentage of the per-unit rate, not of rate
+                    ' times quantity. For example, a rate of 200 at 10% with quantity 3 gives a
+                    ' total discount of 20.00, taxable 580.00 and per-unit 6.67.
+                    td = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
+                    SetRowValue(GridView1, colTotalDiscount, td.ToString)
+                    TaxableValues1 = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - (td)), 2)
+                    SetRowValue(GridView1, colTaxableValues, TaxableValues1)
+                    Dim td1 As Double
+                    ' Dividing by quantity is guarded by the non-zero check above.
+                    td1 = Math.Round((td / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, col1discount, td1)
+                End If
+            End If
+
+            ' The tax recalculation runs for any focused column and uses whatever taxable value
+            ' the row holds.
+            Dim igst As Double
+            Dim cgst As Double
+            Dim lco As Double
+            Dim co As Double
+            Dim gf As Double
+
+            Try
+                igst = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If igst <> 0 Then
+                    SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                ' On failure, the percentage is cleared and the remaining steps still run.
+                TextEdit13.Text = ""
+            End Try
+
+            Try
+                cgst = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                If cgst <> 0 Then
+                    SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+            Try
+                lco = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
+                If lco <> 0 Then
+                    SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+            Try
+                co = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                If co <> 0 Then
+                    SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+            Try
+                gf = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, gf)
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+
+            TextEdit13.Text = ""
+        Else
+            MessageBox.Show("Please Enter some value.")
+        End If
+    End Sub
+
+End Class

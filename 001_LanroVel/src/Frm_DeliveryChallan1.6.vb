@@ -1,0 +1,199 @@
+Imports LanroVel.GlobalModule
+Imports System.Data.SqlClient
+
+
+Partial Public Class Frm_DeliveryChallan1
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ''' <summary>
+    ''' Applies a percentage discount from TextEdit14 to the focused row. The discount is backed out
+    ''' of the existing taxable value, which itself is never changed here. Example: taxable 1100,
+    ''' 10%, quantity 5 gives FinalResult1 1000, per-unit discount 20, total discount 100, rate 240.
+    ''' </summary>
+    Private Sub WindowsUIButtonPanel6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel6.Click
+        If TextEdit14.Text.ToString.Trim <> "" Then
+            ' The focused grid column picks which discount field the input fills. With any other
+            ' column focused, no discount is written, but the tax amounts and total below are
+            ' still recalculated and the box is cleared.
+            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+                ' A zero quantity skips the discount step, since every value in it divides by
+                ' quantity.
+                Dim MyQty As Integer = GetRowValue(GridView1, colQuantity)
+                If MyQty <> "0" Then
+                    Dim FinalResult1 As Double = 0
+                    Dim FinalResult2 As Double = 0
+                    Dim TotalDiscounts As Double
+                    Dim Discounts As Double
+                    ' This is taxable / (1 + pct/100), so the discount is the part of the taxable
+                    ' value above this base.
+                    FinalResult1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - FinalResult1) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                    ' Reads back the per-unit discount written on the line above, so these two
+                    ' steps must stay in this order.
+                    TotalDiscounts = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, TotalDiscounts)
+                    Discounts = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - FinalResult1 + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, Discounts)
+                End If
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+                Dim MyQty1 As Integer = GetRowValue(GridView1, colQuantity)
+                If MyQty1 <> "0" Then
+                    Dim FinalTotalResult1 As Double = 0
+                    Dim FinalTotalResult2 As Double = 0
+                    Dim TotalDiscounts1 As Double
+                    FinalTotalResult1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                    ' The line below reads this value back from the grid, so it must be written
+                    ' first.
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - FinalTotalResult1).ToString)
+                    TotalDiscounts1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, TotalDiscounts1)
+                    Dim Discounts1 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, Discounts1)
+                End If
+            End If
+
+
+            ' Each tax amount sits in its own Try so that one bad cell does not stop the others.
+            ' On failure the input box is cleared. A tax amount is recalculated only when its rate
+            ' is nonzero; otherwise the previous amount stays in the row.
+            Dim _intVal1 As Double
+            Try
+                _intVal1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If _intVal1 <> 0 Then
+                    SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit14.Text = ""
+            End Try
+            Dim _intVal As Double
+            Try
+                _intVal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
+                If _intVal <> 0 Then
+                    SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit14.Text = ""
+            End Try
+            Try
+                ' SGST is read by field name rather than through colSGST, so the field name must
+                ' match that column.
+                Dim _intVal2 As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                If _intVal2 <> 0 Then
+                    SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit14.Text = ""
+            End Try
+
+            Try
+                Dim _intVal4 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
+                If _intVal4 <> 0 Then
+                    SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit14.Text = ""
+            End Try
+            Try
+                ' Line total is taxable value plus the IGST, CGST, SGST and cess amounts, rounded
+                ' to 2 places. It uses the amounts just recalculated above.
+                Dim FinalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, FinalAmount)
+            Catch ex As Exception
+                TextEdit14.Text = ""
+            End Try
+
+            ' Clears the entry so the next discount starts from an empty box.
+            TextEdit14.Text = ""
+        Else
+            MessageBox.Show("Please Enter some value.")
+        End If
+    End Sub
+    ''' <summary>
+    ''' Applies a discount given as an amount from TextEdit15. The taxable value is kept, and the
+    ''' rate is rebuilt by adding the discount back. Example: taxable 1000, quantity 5, per-unit
+    ''' discount 20 gives rate 220 and total discount 100.
+    ''' </summary>
+    Private Sub WindowsUIButtonPanel7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel7.Click
+        If TextEdit15.Text.ToString.Trim <> "" Then
+            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+                ' Quantity is rounded to a whole number for the zero test, so a quantity below 0.5
+                ' skips the discount step.
+                Dim MyQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                If MyQty <> 0 Then
+                    SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
+                    Dim Rates As Double = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                    SetRowValue(GridView1, col1rate, Rates)
+                    ' Reads the per-unit discount written at the start of this branch back from
+                    ' the grid.
+                    Dim TotalDiscounts As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                    SetRowValue(GridView1, colTotalDiscount, TotalDiscounts)
+                End If
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+                Dim MyQty1 As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                If MyQty1 <> 0 Then
+                    ' Example: total discount 100, taxable 1000, quantity 5 gives rate (1000 +
+                    ' 100) / 5 = 220 and per-unit discount 20.
+                    SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
+                    Dim Rates1 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, Rates1)
+
+                    Dim TotalDiscounts1 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, TotalDiscounts1)
+                End If
+            End If
+
+
+            Try
+                Dim _intVal1 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If _intVal1 <> "0" Then
+                    SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit15.Text = ""
+            End Try
+            Try
+                Dim _intVal As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                If _intVal <> "0" Then
+                    SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit15.Text = ""
+            End Try
+            Try
+                ' Here the SGST rate is held as an Integer only for the nonzero test. The amount
+                ' itself uses the full rate from colSGST.
+                Dim _intVal2 As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                If _intVal2 <> "0" Then
+                    SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit15.Text = ""
+            End Try
+
+            Try
+                Dim _intVal4 As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                If _intVal4 <> "0" Then
+                    SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
+                End If
+            Catch ex As Exception
+                TextEdit15.Text = ""
+            End Try
+            Try
+                Dim FinalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, FinalAmount)
+            Catch ex As Exception
+                TextEdit15.Text = ""
+            End Try
+            TextEdit15.Text = ""
+        Else
+            MessageBox.Show("Please Enter some value.")
+        End If
+    End Sub
+    ''' <summary>
+    ''' Double-click opens the discount panel at the current mouse position.
+    ''' </summary>
+    Private Sub RebtnDiscount_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RebtnDiscount.DoubleClick
+        FlyoutPanel3.ShowBeakForm(Cursor.Position, False)
+    End Sub
+
+End Class

@@ -1,0 +1,99 @@
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.DXErrorProvider
+Imports System.Text
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class Frm_Quotation1
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' components stays Nothing when the form holds no container-owned components, so the check
+        ' avoids a NullReferenceException. When disposing is False the call comes from the
+        ' finalizer, and other managed objects may already be finalized, so they are left alone.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' The base call runs on both paths and after the container, so the RibbonForm always
+        ' releases its own handle and resources, even when components is Nothing.
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents WindowsUIButtonPanel3 As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel
+    Friend WithEvents TextEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TabNavigationPage4 As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents WindowsUIButtonPanel4 As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel
+    Friend WithEvents TextEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TabNavigationPage5 As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents WindowsUIButtonPanel2 As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel
+    Friend WithEvents txtDis As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBillAmt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemButtonEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents FlyoutPanel2 As DevExpress.Utils.FlyoutPanel
+    Friend WithEvents FlyoutPanelControl1 As DevExpress.Utils.FlyoutPanelControl
+    Friend WithEvents ComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents SpinEdit1 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents RepositoryItemCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RepositoryItemCheckEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents colLastQuantity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarCheckItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarCheckItem2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarCheckItem3 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents RepositoryItemSpinEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents FlyoutPanel3 As DevExpress.Utils.FlyoutPanel
+    Friend WithEvents TabPane2 As DevExpress.XtraBars.Navigation.TabPane
+    Friend WithEvents TabNavigationPage1 As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents WindowsUIButtonPanel5 As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel
+    Friend WithEvents TextEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TabNavigationPage2 As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents WindowsUIButtonPanel6 As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel
+    Friend WithEvents TextEdit14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TabNavigationPage6 As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents WindowsUIButtonPanel7 As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel
+    Friend WithEvents TextEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RebtnDiscount As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    ''' <summary>
+    ''' BindingSource is written here without System.Windows.Forms, unlike the other declarations.
+    ''' It resolves only through a project-level import, because this file does not import that
+    ''' namespace.
+    ''' </summary>
+    Friend WithEvents QuotationBindingSource As BindingSource
+    Friend WithEvents Quotation_ListBindingSource As BindingSource
+    Friend WithEvents QuotationTableAdapter As DrateNex_OfficeDataSetTableAdapters.QuotationTableAdapter
+    Friend WithEvents Quotation_ListTableAdapter As DrateNex_OfficeDataSetTableAdapters.Quotation_ListTableAdapter
+    Friend WithEvents Sale_Invoice_Item_ListTableAdapter As DrateNex_OfficeDataSetTableAdapters.Sale_Invoice_Item_ListTableAdapter
+    Friend WithEvents TxtBarcode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ItemForBarcode As DevExpress.XtraLayout.LayoutControlItem
+
+    ''' <summary>
+    ''' The value starts as the default of Mode and holds that until it is assigned. Any branch on
+    ''' the edit mode must not assume it has already been set.
+    ''' </summary>
+    Dim globamode As Mode
+    ''' <summary>
+    ''' A Double field starts at 0.0. A comparison against OldValue made before the first assignment
+    ''' therefore compares against zero.
+    ''' </summary>
+    Dim OldValue As Double
+End Class

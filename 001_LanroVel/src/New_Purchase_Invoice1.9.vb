@@ -1,0 +1,230 @@
+Imports DevExpress.XtraEditors.Repository
+
+
+Imports DevExpress.Utils
+Imports DevExpress.Office.Utils
+Imports System.Data.SqlClient
+Imports System.ComponentModel
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraPivotGrid
+Imports bv = DevExpress.XtraPivotGrid
+Imports Newtonsoft.Json.Linq
+Imports WebSocket4Net
+Imports System.IO
+Imports Newtonsoft.Json
+
+Partial Public Class New_Purchase_Invoice1
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Public Class DeletedList
+        Public Property ItemID As Integer
+        Public Property ItemQuantity As Integer
+        Public Property InvoicrID As Integer
+    End Class
+
+    Private Sub txtBorcode_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBorcode.KeyDown
+        Try
+            ' Validation runs before the Enter check, so it happens on every key press in the box.
+            ' When it fails, "Fill Data" is shown instead.
+            If DxValidationProvider1.Validate() Then
+
+                If e.KeyCode = Keys.Enter Then
+
+                    Dim db = New NewsDBMLDataContext()
+                    ' Items are matched by barcode within the current company only. If barcodes
+                    ' repeat, only the first match is used.
+                    Dim fitem = (From i In db.Itemslinqtables
+                                         Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode
+                                         Select i).FirstOrDefault()
+
+                    If fitem IsNot Nothing Then
+                        GridView1.AddNewRow()
+                        SetRowValue(GridView1, colItem, fitem.id)
+                        SetRowValue(GridView1, colType, fitem.Type)
+
+                        Try
+                            ' ExpireDate.Value throws when the item has no expiry date. The empty
+                            ' Catch swallows that, so such items get no warning and the scan goes
+                            ' on.
+                            If fitem.ExpireDate.Value <> Nothing AndAlso Now >= Convert.ToDateTime(fitem.ExpireDate) Then
+                                Msg("W:Item Date expired")
+                            End If
+                        Catch ex As Exception
+
+                        End Try
+                        SetRowValue(GridView1, colhsn_sac, fitem.HSN_SAC)
+
+                        ' Each scan adds a new row with quantity 1. Scanning the same barcode
+                        ' again adds another row rather than raising the quantity.
+                        Dim SetValue = 1
+                        SetRowValue(GridView1, colQuantity, SetValue)
+                        Dim sdicst As String
+                        ' Convert.ToString turns a missing discount into "", so a null discount is
+                        ' written as 0.0.
+                        sdicst = Convert.ToString(fitem.Discount)
+
+                        If sdicst = "" Then
+                            SetRowValue(GridView1, col1discount, 0.0)
+
+                        Else
+                            SetRowValue(GridView1, col1discount, fitem.Discount)
+
+                        End If
+
+                        Try
+
+
+                            If fitem.Purchase_Include_Tax = True Then
+
+                                Dim salesincludeprice As Double = 0
+                                Dim Total As Double = 0
+
+                                ' Purchase_Price includes tax here, so the IGST share is taken
+                                ' out. Example: price 118 with IGST 18 gives 118 / 1.18 = 100.
+                                salesincludeprice = (Convert.ToDouble(fitem.Purchase_Price) / (1 + (Convert.ToDouble(fitem.IGST) / 100)))
+                                ' The rate is discount × quantity plus the net price, rounded to 2
+                                ' places. Quantity is always 1 at this point, so a discount of 5
+                                ' on the price above gives 105.00.
+                                Total = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + salesincludeprice), 2)
+                                SetRowValue(GridView1, col1rate, Total.ToString)
+
+                                Dim totrate As String = Total.ToString
+
+                                ' Shows the stored tax-inclusive price next to the net rate that
+                                ' was entered.
+                                alert(Me, "Purchase value included", "This item current price is " & fitem.Purchase_Price.ToString & ". But now it is " & totrate)
+                            Else
+                                Dim sprice As String
+                                sprice = Convert.ToString(fitem.Purchase_Price)
+
+                                If sprice = "" Then
+                                    SetRowValue(GridView1, col1rate, 0.00)
+
+                                Else
+                                    SetRowValue(GridView1, col1rate, fitem.Purchase_Price)
+
+                                End If
+
+                            End If
+                        Catch exx As Exception
+                            ' If the net-price step throws, for example because a value does not
+                            ' convert, the stored purchase price is used unchanged.
+                            Dim sprice As String
+                            sprice = Convert.ToString(fitem.Purchase_Price)
+
+                            If sprice = "" Then
+                                SetRowValue(GridView1, col1rate, 0.00)
+
+                            Else
+                                SetRowValue(GridView1, col1rate, fitem.Purchase_Price)
+
+                            End If
+                        End Try
+
+
+                        SetRowValue(GridView1, colDescription, fitem.Description)
+                        ' Only one tax scheme is filled per line. With the IGST column visible,
+                        ' CGST and SGST are zeroed. Otherwise IGST is zeroed and CGST/SGST come
+                        ' from the item.
+                        If colIGST.Visible = True Then
+                            Dim sIGST As Double
+
+                            sIGST = Convert.ToDouble(fitem.IGST)
+                            If sIGST = "0.00" Then
+                                SetRowValue(GridView1, colIGST, 0.0)
+                            Else
+                                SetRowValue(GridView1, colIGST, fitem.IGST)
+                            End If
+
+                            SetRowValue(GridView1, colCGST, 0)
+                            SetRowValue(GridView1, colSGST, 0)
+                        Else
+                            Dim sIGST As Double
+                            SetRowValue(GridView1, colIGST, 0)
+
+                            sIGST = Convert.ToDouble(fitem.CGST)
+                            If sIGST = "0.00" Then
+                                SetRowValue(GridView1, colCGST, 0.0)
+
+                            Else
+                                SetRowValue(GridView1, colCGST, fitem.CGST)
+
+                            End If
+                            Dim sSGST As Double
+
+                            sSGST = Convert.ToDouble(fitem.SGST)
+                            If sSGST = "0.00" Then
+                                SetRowValue(GridView1, colSGST, 0)
+
+                            Else
+                                SetRowValue(GridView1, colSGST, fitem.SGST)
+
+                            End If
+
+                        End If
+
+                        Dim sCESS As Double
+
+                        sCESS = Convert.ToDouble(fitem.CESS)
+                        If sCESS = "0.00" Then
+                            SetRowValue(GridView1, colCESS, 0)
+
+                        Else
+                            SetRowValue(GridView1, colCESS, fitem.CESS)
+
+                        End If
+
+                        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+                        GridView1.FocusedColumn = GridView1.VisibleColumns(2)
+                        GridView1.ShowEditor()
+                        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+                        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+                        GridView1.ShowEditor()
+
+
+                        ' The new row is committed before the box is cleared, so the next scan
+                        ' starts a fresh row.
+                        GridView1.UpdateCurrentRow()
+                        ' Clearing and refocusing lets the next barcode be scanned straight away.
+                        txtBorcode.Text = ""
+                        txtBorcode.Focus()
+                    Else
+                        LanroVel.Msg("BarCode Not Found")
+
+                    End If
+
+                End If
+            Else
+                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                Msg("Fill Data")
+
+            End If
+        Catch ex As Exception
+            ' Errors are only appended to Setting\log.txt under the startup folder, and the key
+            ' press is otherwise ignored.
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & " New Purchase txtborcode.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+
+    Private Sub New_Purchase_Invoice1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        Try
+
+
+            ' These shortcuts call the ribbon handlers with Nothing for sender and args, so those
+            ' handlers must not depend on either.
+            If e.Control AndAlso e.KeyCode = Keys.S Then
+                BarButtonItem1_ItemClick(Nothing, Nothing)
+            ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+                Me.Close()
+            ElseIf e.Control AndAlso e.KeyCode = Keys.B Then
+                BarButtonItem2_ItemClick(Nothing, Nothing)
+
+            ElseIf e.Control AndAlso e.KeyCode = Keys.I Then
+                BarButtonItem5_ItemClick(Nothing, Nothing)
+
+            End If
+        Catch ex As Exception
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & " New Purchase1 MyBase.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,295 @@
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraRichEdit
+Imports DevExpress.XtraEditors
+Imports DevExpress.Utils.Frames
+Imports System.IO.Ports
+Imports Bunifu
+Imports DevExpress.XtraGrid.Views.Grid
+Imports Newtonsoft.Json
+Imports System.Drawing.Printing
+Imports WebSocket4Net
+Imports DevExpress.XtraPrinting
+Imports DevExpress.XtraReports.UI
+Imports System.Drawing.Imaging
+Imports System.Data.SqlClient
+
+Partial Public Class New_Sale_Invoice
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Private Sub WindowsUIButtonPanel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel2.Click
+        Try
+            ' Any exception in this block, such as non-numeric text in the boxes, is swallowed by
+            ' the outer catch, and cells already written stay in the row.
+            If txtBillAmt.Text.ToString.Trim() <> "" And txtRate.Text.ToString.Trim() <> "" Then
+                Dim xouantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                ' A zero quantity leaves the row untouched, but the lines after this block still
+                ' clear the inputs and close the panel.
+                If xouantity <> "0" Then
+                    SetRowValue(GridView1, colQuantity, "1")
+                    ' This is a provisional total. The recomputed sum further down overwrites it,
+                    ' and this value stays only if that step throws.
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(System.Convert.ToDouble(Me.txtBillAmt.Text.ToString), 2))
+
+                    Dim xodiscount As Double
+                    Dim Ototal As Double = 0
+                    Dim x1TotalDIS As Double = 0
+                    'count total 
+                    Ototal = System.Convert.ToDouble(Me.txtBillAmt.Text.ToString) / (1 + (((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")))) / 100))
+
+                    ' Ototal removes tax from the bill: bill / (1 + sum of the four rates / 100).
+                    ' For example, 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100. It is stored
+                    ' as a two-decimal string, so the tax amounts below use the rounded value.
+                    SetRowValue(GridView1, colTaxableValues, System.Convert.ToDouble(Ototal).ToString("F"))
+
+                    SetRowValue(GridView1, col1rate, Math.Round(System.Convert.ToDouble(Me.txtRate.Text.ToString), 2))
+                    ' The discount is the amount by which the rate exceeds the pre-tax value, e.g.
+                    ' rate 120 and taxable 100 give 20. Both cells are read back from the row, so
+                    ' they must be written above first.
+                    xodiscount = Math.Round(System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+
+                    ' Quantity was forced to 1, so the per-unit and total discounts are the same
+                    ' number.
+                    SetRowValue(GridView1, col1discount, xodiscount)
+                    SetRowValue(GridView1, colTotalDiscount, xodiscount)
+
+                    '...........Taxt Calculation part *****************....................
+
+                    Try
+                        Dim xoigstnew As Double = Math.Round(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST"), 2)
+                        If xoigstnew <> "0" Then
+                            SetRowValue(GridView1, colIGSTAmt_, Math.Round((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) / 100, 2))
+
+                        End If
+                    Catch ex As Exception
+                        Me.txtBillAmt.Text = ""
+                        Me.txtRate.Text = ""
+                        Me.txtDis.Text = ""
+
+                    End Try
+
+                    Try
+                        ' CDbl on a DBNull cell throws and lands in the catch.
+                        Dim xogstnew As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))
+                        If xogstnew <> "0" Then
+                            SetRowValue(GridView1, colCGSTAmt_, Math.Round((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100, 2))
+                        End If
+                    Catch ex As Exception
+                        Me.txtBillAmt.Text = ""
+                        Me.txtRate.Text = ""
+                        Me.txtDis.Text = ""
+                    End Try
+
+                    Try
+                        Dim xosgstnew As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST"))
+                        If xosgstnew <> "0" Then
+                            SetRowValue(GridView1, colSGSTAmt_, Math.Round((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) / 100, 2))
+                        End If
+                    Catch ex As Exception
+                        Me.txtBillAmt.Text = ""
+                        Me.txtRate.Text = ""
+                        Me.txtDis.Text = ""
+                    End Try
+
+                    Try
+                        Dim xocessnew As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS"))
+                        If xocessnew <> "0" Then
+                            SetRowValue(GridView1, colCESSAmt_, Math.Round((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) / 100, 2))
+                        End If
+                    Catch ex As Exception
+                        Me.txtBillAmt.Text = ""
+                        Me.txtRate.Text = ""
+                        Me.txtDis.Text = ""
+                    End Try
+
+                    Try
+                        Dim xoTotal As Double
+                        ' This is a sum of separately rounded parts, so it can differ from the
+                        ' entered bill by a cent or so.
+                        xoTotal = Math.Round(((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")))), 2)
+                        SetRowValue(GridView1, colTotalAmt_, xoTotal)
+                    Catch ex As Exception
+                        Me.txtBillAmt.Text = ""
+                        Me.txtRate.Text = ""
+                        Me.txtDis.Text = ""
+                    End Try
+
+                    '...........Taxt Calculation part *****************....................
+                    Me.GridView1.UpdateCurrentRow()
+                    Me.txtBillAmt.Text = ""
+                    Me.txtRate.Text = ""
+                    Me.txtDis.Text = ""
+                    FlyoutPanel1.HideBeakForm(1)
+
+                End If
+                Me.txtBillAmt.Text = ""
+                Me.txtRate.Text = ""
+                Me.txtDis.Text = ""
+                FlyoutPanel1.HideBeakForm(1)
+
+            Else
+                MessageBox.Show("Please Enter some value.")
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+
+    ''' <summary>
+    ''' This keeps rate = bill + discount. A filled bill amount is treated as fixed and the discount
+    ''' is derived from it, e.g. rate 120 and bill 100 give 20.00. Otherwise the bill is derived
+    ''' from rate and discount.
+    ''' </summary>
+    Private Sub txtRate_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRate.Leave
+        If Me.txtBillAmt.Text.ToString.Trim() <> "" Then
+            If Me.txtRate.Text.ToString.Trim() <> "" Then
+                Dim aa As Double
+                aa = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtBillAmt.Text)
+                Me.txtDis.Text = aa.ToString("F")
+            End If
+        Else
+            If Me.txtDis.Text.ToString.Trim() <> "" Then
+                If Me.txtRate.Text.ToString.Trim() <> "" Then
+                    Dim aa As Double
+                    aa = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtDis.Text)
+                    Me.txtBillAmt.Text = aa.ToString("F")
+                End If
+            End If
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' This applies the same rule from the discount box. With a bill amount, rate = bill +
+    ''' discount; without one, bill = rate - discount.
+    ''' </summary>
+    Private Sub txtDis_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDis.Leave
+        If Me.txtBillAmt.Text.ToString.Trim() <> "" Then
+            If Me.txtDis.Text.ToString.Trim() <> "" Then
+                Dim aa As Double
+                aa = System.Convert.ToDouble(Me.txtBillAmt.Text) + System.Convert.ToDouble(Me.txtDis.Text)
+                Me.txtRate.Text = aa.ToString("F")
+            End If
+        Else
+            If Me.txtDis.Text.ToString.Trim() <> "" Then
+                If Me.txtRate.Text.ToString.Trim() <> "" Then
+                    Dim aa As Double
+                    aa = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtDis.Text)
+                    Me.txtBillAmt.Text = aa.ToString("F")
+                End If
+            End If
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' This applies a discount percentage from TextEdit13 to the focused row, and the focused grid
+    ''' column decides which discount cell it fills.
+    ''' </summary>
+    Private Sub WindowsUIButtonPanel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel5.Click
+
+        If Me.TextEdit13.Text.ToString.Trim() <> "" Then
+
+            ' When the focused column is neither discount column, the percentage is ignored, but
+            ' the tax amounts and total are still recomputed from the current taxable value.
+            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+                Dim xouantityRound As Double
+                xouantityRound = Math.Round(GetRowValue(Me.GridView1, colQuantity), 0)
+                If xouantityRound <> "0" Then
+                    Dim xodiscount, xoRateDis, xoTaxableValue, xoTotalDIS As Double
+                    xoRateDis = 0
+                    xodiscount = 0
+                    ' The per-unit discount is a percentage of the unit rate. For example, rate
+                    ' 200, 10% and quantity 3 give 20 per unit, taxable 540, and a total discount
+                    ' of 60.
+                    xoRateDis = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(Me.TextEdit13.Text.ToString) / 100, 2)
+                    SetRowValue(GridView1, col1discount, xoRateDis.ToString)
+                    xoTaxableValue = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) - (xoRateDis * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, colTaxableValues, xoTaxableValue)
+                    ' The per-unit discount is read back from the row, so it must be written
+                    ' first.
+                    xoTotalDIS = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, xoTotalDIS)
+                End If
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+                Dim xouantity As Integer
+                xouantity = GetRowValue(Me.GridView1, colQuantity)
+                ' This check also keeps the division by quantity below from producing Infinity.
+                If xouantity <> "0" Then
+                    Dim xoTotalDIS, xoTaxableValue, xoDis1 As Double
+                    xoTotalDIS = 0
+                    xoTaxableValue = 0
+                    ' The percentage is taken of one unit's rate, not of rate × quantity. For
+                    ' example, rate 200, 10% and quantity 3 give a total discount of 20, taxable
+                    ' 580, and 6.67 per unit.
+                    xoTotalDIS = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(Me.TextEdit13.Text.ToString) / 100, 2)
+                    SetRowValue(GridView1, colTotalDiscount, xoTotalDIS.ToString)
+                    xoTaxableValue = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) - xoTotalDIS, 2)
+                    SetRowValue(GridView1, colTaxableValues, xoTaxableValue)
+                    xoDis1 = Math.Round(xoTotalDIS / System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, xoDis1)
+
+                End If
+            End If
+
+            ' Tax amounts read the taxable value just written to the row, so they must follow the
+            ' discount branch.
+            Try
+                Dim xoigstnew As Double = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colIGST)), 2)
+                If xoigstnew <> "0" Then
+                    SetRowValue(GridView1, colIGSTAmt_, Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colIGST)) / 100, 2))
+                End If
+            Catch ex As Exception
+                Me.TextEdit13.Text = ""
+            End Try
+
+            Try
+                Dim xogstnew As Double = System.Convert.ToDouble(GetRowValue(Me.GridView1, colCGST))
+
+                If xogstnew <> "0" Then
+
+                    SetRowValue(GridView1, colCGSTAmt_, Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colCGST)) / 100, 2))
+
+
+                End If
+            Catch ex As Exception
+                Me.TextEdit13.Text = ""
+            End Try
+
+            Try
+                Dim xosgstnew As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST"))
+                If xosgstnew <> "0" Then
+                    SetRowValue(GridView1, colSGSTAmt_, Math.Round((System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues))) * (System.Convert.ToDouble(GetRowValue(Me.GridView1, colSGST))) / 100, 2))
+                End If
+            Catch ex As Exception
+                Me.TextEdit13.Text = ""
+            End Try
+
+            Try
+                Dim xocessnew As Double = System.Convert.ToDouble(GetRowValue(Me.GridView1, colCESS))
+                If xocessnew <> "0" Then
+                    SetRowValue(GridView1, colCESSAmt_, Math.Round((System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues))) * (System.Convert.ToDouble(GetRowValue(Me.GridView1, colCESS))) / 100, 2))
+                End If
+            Catch ex As Exception
+                Me.TextEdit13.Text = ""
+            End Try
+
+            Try
+                Dim xoTotal As Double
+                ' Each part was rounded on its own, so this can differ slightly from rounding the
+                ' unrounded sum.
+                xoTotal = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colCGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colSGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colIGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colCESSAmt_)), 2)
+
+                SetRowValue(GridView1, colTotalAmt_, xoTotal)
+
+            Catch ex As Exception
+                Me.TextEdit13.Text = ""
+            End Try
+            Me.TextEdit13.Text = ""
+            FlyoutPanel3.HideBeakForm(1)
+
+        Else
+            MessageBox.Show("Please Enter some value.")
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmConnectionStaff
+
+End Class

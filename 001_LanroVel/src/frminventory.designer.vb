@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frminventory
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class
