@@ -2,12 +2,14 @@ Option Strict On
 Option Explicit On
 
 
+Namespace My
+
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "12.0.0.0"), _
  Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
-Friend NotInheritable Class Settings
+Friend NotInheritable Class MySettings
     Inherits Global.System.Configuration.ApplicationSettingsBase
 
-    Private Shared defaultInstance As Settings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New Settings), Settings)
+    Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
 
 #Region "My.Settings Auto-Save Functionality"
 #If _MyType = "WindowsForms" Then
@@ -24,7 +26,7 @@ Friend NotInheritable Class Settings
 #End If
 #End Region
 
-    Public Shared ReadOnly Property [Default]() As Settings
+    Public Shared ReadOnly Property [Default]() As MySettings
         Get
 
 #If _MyType = "WindowsForms" Then
@@ -160,6 +162,7 @@ Friend NotInheritable Class Settings
         End Get
     End Property
 End Class
+End Namespace
 
 Namespace My
 
@@ -168,9 +171,9 @@ Namespace My
     Friend Module MySettingsProperty
 
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
-        Friend ReadOnly Property Settings() As Global.LanroVel.Settings
+        Friend ReadOnly Property Settings() As Global.LanroVel.My.MySettings
             Get
-                Return Global.LanroVel.Settings.Default
+                Return Global.LanroVel.My.MySettings.Default
             End Get
         End Property
     End Module
