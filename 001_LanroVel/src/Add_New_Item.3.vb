@@ -84,10 +84,10 @@ Partial Public Class Add_New_Item
             ItemTableAdapter.Update(DrateNex_OfficeDataSet.Item)
             ' Edits, and new items with CheckEdit3 unticked, stop here. Only new items with
             ' CheckEdit3 ticked go on to create inventory and ledger rows.
-            If globalmode = [Enum].Mode.NewRow And CheckEdit3.Checked = False Then
+            If globalmode = Mode.NewRow And CheckEdit3.Checked = False Then
                 Me.Close()
                 Exit Sub
-            ElseIf globalmode = [Enum].Mode.EditRow Then
+            ElseIf globalmode = Mode.EditRow Then
                 Me.Close()
                 Exit Sub
             End If
@@ -158,7 +158,7 @@ Partial Public Class Add_New_Item
         End Using
     End Sub
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        If globalmode = [Enum].Mode.NewRow Then
+        If globalmode = Mode.NewRow Then
             Dim GetMsg As String = ""
             Dim Result As Boolean = True
             Dim db As New DataClasses1DataContext
@@ -186,7 +186,7 @@ Partial Public Class Add_New_Item
                 Msg(GetMsg)
                 Return
             End If
-        ElseIf globalmode = [Enum].Mode.EditRow Then
+        ElseIf globalmode = Mode.EditRow Then
             Dim GetMsg As String = ""
             Dim Result As Boolean = True
             Dim db As New DataClasses1DataContext

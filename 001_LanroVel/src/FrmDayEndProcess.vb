@@ -9,7 +9,7 @@ Public Class FrmDayEndProcess
     Public Sub Save_StaffMaster()
         Try
             Dim db As New DataClasses1DataContext
-            Dim singleStaffInfo As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.UserName = GlobalModule._UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending((Function(i) i.ID)).Select(Function(i) i).FirstOrDefault
+            Dim singleStaffInfo As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.UserName = GlobalModule._UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
             Dim Str_CounterName As String
             Dim path As String
             ' Stripping the build folder lets a Release run read the settings file from the
@@ -25,7 +25,7 @@ Public Class FrmDayEndProcess
                 End Using
             End If
 
-            Dim CountData As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending((Function(i) i.ID)).Select(Function(i) i).FirstOrDefault
+            Dim CountData As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
 
 
             Dim p As New Tbl_StaffMaster
@@ -79,7 +79,7 @@ Public Class FrmDayEndProcess
             Dim context As New DataClasses1DataContext
             ' Only one closing per calendar date is allowed, whichever counter or user saved it,
             ' because the check matches on the date alone.
-            Dim singleDayEndInfo As DayEndProcess = (From i In context.DayEndProcesses Where i.DayEndDate = Now.Date).OrderByDescending((Function(i) i.DayEndDate)).Select(Function(i) i).FirstOrDefault
+            Dim singleDayEndInfo As DayEndProcess = (From i In context.DayEndProcesses Where i.DayEndDate = Now.Date).OrderByDescending(Function(i) i.DayEndDate).Select(Function(i) i).FirstOrDefault
             If singleDayEndInfo IsNot Nothing Then
                 XtraMessageBox.Show("Today Exists record", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub

@@ -18,7 +18,7 @@ Partial Public Class FrmSaleInvoice_Return
     ''' Mode is stored before InitializeComponent, so it is already set while the designer code runs
     ''' and for the rest of the form's life.
     ''' </summary>
-    Sub New(ByVal Mode As GlobalModule.Mode)
+    Sub New(ByVal Mode As Mode)
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
         Me.MaximizeBox = True
         Me.MaximizeBox = True

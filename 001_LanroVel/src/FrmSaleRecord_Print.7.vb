@@ -131,7 +131,7 @@ Partial Public Class FrmSaleRecord_Print
                             ' Counting and listing are two separate queries against the receipts
                             ' table.
                             Dim MyBillRecIST = From i In dbd.tblReceipts
-                            Dim xCount = From j In MyBillRecIST Where j.InvoiceNoNew = GetRowValue(GridView1, colInvoiceID).ToString
+                            Dim xCount = From j In MyBillRecIST Where j.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString
 
                             Dim Itms = xCount.Count
                             Dim rest2 As Object
@@ -238,7 +238,7 @@ Partial Public Class FrmSaleRecord_Print
                             End Try
 
                             Dim MyBillRecIST = From i In ddd.tblReceipts
-                            Dim xCount = From j In MyBillRecIST Where j.InvoiceNoNew = GetRowValue(GridView1, colInvoiceID).ToString
+                            Dim xCount = From j In MyBillRecIST Where j.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString
                             Dim Itms = xCount.Count
                             Dim rest2 As Object
                             If Itms = 0 Then

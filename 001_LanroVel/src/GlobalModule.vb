@@ -36,9 +36,36 @@ Module GlobalModule
 
 #End Region
 #Region "HideAnimation"
+    Sub StartAnimation(sender As Object, e As ItemClickEventArgs)
+        Startup.TransitionManager1.StartTransition(Startup.PanelControl1)
+    End Sub
     Sub StopAnimation()
         Startup.TransitionManager1.EndTransition()
     End Sub
+    ''' <summary>
+    ''' Draws img scaled to width x height inside a rectangle whose corners are rounded by radius
+    ''' (0 keeps square corners) and returns the new bitmap.
+    ''' </summary>
+    Function RBBL(img As Image, radius As Integer, width As Integer, height As Integer) As Image
+        Dim bmp As New Bitmap(width, height)
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+            g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+            If radius > 0 Then
+                Using path As New Drawing2D.GraphicsPath
+                    Dim d As Integer = radius * 2
+                    path.AddArc(0, 0, d, d, 180, 90)
+                    path.AddArc(width - d - 1, 0, d, d, 270, 90)
+                    path.AddArc(width - d - 1, height - d - 1, d, d, 0, 90)
+                    path.AddArc(0, height - d - 1, d, d, 90, 90)
+                    path.CloseFigure()
+                    g.SetClip(path)
+                End Using
+            End If
+            g.DrawImage(img, 0, 0, width, height)
+        End Using
+        Return bmp
+    End Function
 #End Region
 #Region "SAVE CONNECTION STRING,SAVE POSITION,EDIT FORM WIDTH"
 
@@ -525,6 +552,10 @@ Module GlobalModule
     Public _availablecompany As New ArrayList
 
     Public _verson As String = "1.1.2"
+    Public _SkinName As String = "Office 2010 Blue"
+    Public BltnItems As New Dictionary(Of String, BarButtonItem)
+    Public GblKotNo As Integer = 0
+    Public Gbl_ItemID As Integer = 0
     Public _Build As String = "3600"
     Public _globalloginJson As Login_Json
 

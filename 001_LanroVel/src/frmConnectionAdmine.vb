@@ -35,6 +35,7 @@ Public Class frmConnectionAdmine
                 conn.ConnectionString = My.Settings.Item("DrateNex_OfficeConnectionString")
                 conn.Open()
                 If conn.State = ConnectionState.Open Then
+                    GblConectionString = My.Settings.Item("DrateNex_OfficeConnectionString")
                     WaitStop()
                     If CheckEdit1.Checked = True Then
                         My.Settings.ip = ButtonEdit1.Text

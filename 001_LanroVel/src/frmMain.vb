@@ -35,7 +35,7 @@ Public Class frmMain
         End Try
     End Sub
 
-    Private Sub RgOffline_MessageReceived(sender As Object, msg As WebSocket4Net.MessageReceivedEventArgs)
+    Friend Sub RgOffline_MessageReceived(sender As Object, msg As WebSocket4Net.MessageReceivedEventArgs)
         Dim fromid As String = ""
         Dim toid As String = ""
         Dim errormsg As String = ""
@@ -95,7 +95,7 @@ Public Class frmMain
         End Try
     End Sub
 
-    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Friend Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             txtRgOffUser.Text = getreg(_ProductName, "RegUserName")
             txtRgOffUrl.Text = getreg(_ProductName, "regURL")

@@ -108,11 +108,11 @@ Partial Public Class frmPOSMain
                         db.SubmitChanges()
                     End If
 
-                    ' AsEnumerable loads the rows and filters them in memory, with Invoice_ID
+                    ' AsEnumerable loads the rows and filters them in memory, with Invoice_Code
                     ' compared as text. Every matching list row is deleted, but only the first
                     ' Park and Kot_Entry header is.
                     Dim rc2 = From i In db.Park_List1s.AsEnumerable
-                                Where i.Invoice_ID.ToString = Invoice_No1 And _
+                                Where i.Invoice_Code.ToString = Invoice_No1 And _
                                 i.Company_Code = _CompanyCode Select i
 
                     If Not rc2 Is Nothing Then
@@ -134,7 +134,7 @@ Partial Public Class frmPOSMain
                     End If
 
                     Dim rc3 = From i In db.Kot_EntryLists.AsEnumerable
-                                Where i.Invoice_ID.ToString = Invoice_No1 And _
+                                Where i.Invoice_Code.ToString = Invoice_No1 And _
                                 i.Company_Code = _CompanyCode Select i
 
                     If Not rc3 Is Nothing Then

@@ -92,7 +92,7 @@ Partial Public Class frmPOSMain
             T.SubmitChanges()
 
             Dim Abc = From i As Park_List1 In T.Park_List1s.AsEnumerable
-                      Where (CStr(i.Invoice_ID) = InvoiceID.ToString)
+                      Where (CStr(i.Invoice_Code) = InvoiceID.ToString)
                       Select i
             If Abc Is Nothing Then Exit Sub
             For Each ListRow As Park_List1 In Abc

@@ -64,7 +64,7 @@ Partial Public Class frmPOSMain
                     If myobj IsNot Nothing Then
                         Invoice_No1 = myobj.Invoice_ID
                         Dim dtNew = From i As Park_List1 In s.Park_List1s
-                                Where i.Invoice_ID = myobj.Invoice_ID
+                                Where i.Invoice_Code = myobj.Invoice_ID
                                 Select i
 
                         If dtNew Is Nothing Then Exit Sub

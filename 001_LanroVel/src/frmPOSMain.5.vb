@@ -148,8 +148,8 @@ Partial Public Class frmPOSMain
                     End If
 
                     ' AsEnumerable makes this Where run in memory over the Park_List1s rows.
-                    ' Unlike the Park header, these rows are matched on Invoice_ID alone.
-                    Dim mb = From i In db3dratenexx.Park_List1s.AsEnumerable() Where i.Invoice_ID = Invoice_No1 Select i
+                    ' Unlike the Park header, these rows are matched on Invoice_Code alone.
+                    Dim mb = From i In db3dratenexx.Park_List1s.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
 
                     If Not mb Is Nothing Then
                         ' Each deletion is submitted on its own. A failure partway leaves the
@@ -169,7 +169,7 @@ Partial Public Class frmPOSMain
                         db3dratenexx.SubmitChanges()
                     End If
 
-                    Dim mbz = From i In db3dratenexx.Kot_EntryLists.AsEnumerable() Where i.Invoice_Id = Invoice_No1 Select i
+                    Dim mbz = From i In db3dratenexx.Kot_EntryLists.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
 
                     If Not mbz Is Nothing Then
                         For Each i21 In mbz

@@ -1,0 +1,232 @@
+' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.FlyoutPanel, FlyoutPanelControl and
+' PeekFormButton. The panel stays hidden until shown: ShowPopup shows it over its owner control at the
+' anchor the options name; ShowBeakForm shows it in a small borderless window at a point.
+Imports DevExpress.XtraEditors.ButtonPanel
+
+Namespace DevExpress.Utils
+
+    Public Class FlyoutPanelOptions
+        Public Property AnchorType As DevExpress.Utils.Win.PopupToolWindowAnchor = DevExpress.Utils.Win.PopupToolWindowAnchor.TopLeft
+        Public Property AnimationType As DevExpress.Utils.Win.PopupToolWindowAnimation
+        Public Property CloseOnOuterClick As Boolean
+        Public Property HorzIndent As Integer
+        Public Property VertIndent As Integer
+    End Class
+
+    Public Class FlyoutPanelBeakPanelOptions
+        Public Property BackColor As Color = Color.Empty
+        Public Property BorderColor As Color = Color.Empty
+        Public Property BeakLocation As BeakPanelBeakLocation = BeakPanelBeakLocation.Default
+        Public Property Opacity As Integer = 255
+    End Class
+
+    Public Class FlyoutPanelButtonCollection
+        Inherits List(Of IBaseButton)
+
+        Public Shadows Sub AddRange(ByVal buttons As IBaseButton())
+            MyBase.AddRange(buttons)
+        End Sub
+    End Class
+
+    Public Class FlyoutPanelButtonOptions
+        Public ReadOnly Property Buttons As New FlyoutPanelButtonCollection()
+    End Class
+
+    Public Class FlyoutPanel
+        Inherits UserControl
+        Implements ISupportInitialize
+
+        Private ReadOnly _options As New FlyoutPanelOptions()
+        Private ReadOnly _optionsBeakPanel As New FlyoutPanelBeakPanelOptions()
+        Private ReadOnly _optionsButtonPanel As New FlyoutPanelButtonOptions()
+        Private _beakForm As Form
+        Private _homeParent As Control
+        Private _homeIndex As Integer
+        Private _homeDock As DockStyle
+        Private _homeLocation As Point
+
+        Public Sub New()
+            MyBase.Visible = False
+        End Sub
+
+        Public ReadOnly Property Options As FlyoutPanelOptions
+            Get
+                Return _options
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsBeakPanel As FlyoutPanelBeakPanelOptions
+            Get
+                Return _optionsBeakPanel
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsButtonPanel As FlyoutPanelButtonOptions
+            Get
+                Return _optionsButtonPanel
+            End Get
+        End Property
+
+        ''' <summary>The control the panel shows over (ShowPopup) or next to (ShowBeakForm).</summary>
+        Public Property OwnerControl As Control
+
+        ''' <summary>Shows the panel over its owner control, placed at Options.AnchorType.</summary>
+        Public Sub ShowPopup()
+            If _beakForm IsNot Nothing Then HideBeakForm(True)
+            Dim host As Control = If(OwnerControl, Parent)
+            If host Is Nothing Then Return
+            If Parent IsNot host Then host.Controls.Add(Me)
+            Dim sz As Size = If(AutoSize, GetPreferredSize(Size.Empty), Size)
+            Size = sz
+            Dim area As Rectangle = host.ClientRectangle
+            Dim h As Integer = _options.HorzIndent, v As Integer = _options.VertIndent
+            Dim x As Integer = (area.Width - sz.Width) \ 2
+            Dim y As Integer = v
+            Select Case _options.AnchorType
+                Case DevExpress.Utils.Win.PopupToolWindowAnchor.TopLeft : x = h
+                Case DevExpress.Utils.Win.PopupToolWindowAnchor.TopRight : x = area.Width - sz.Width - h
+                Case DevExpress.Utils.Win.PopupToolWindowAnchor.Left : x = h : y = (area.Height - sz.Height) \ 2
+                Case DevExpress.Utils.Win.PopupToolWindowAnchor.Right : x = area.Width - sz.Width - h : y = (area.Height - sz.Height) \ 2
+                Case DevExpress.Utils.Win.PopupToolWindowAnchor.Center : y = (area.Height - sz.Height) \ 2
+                Case DevExpress.Utils.Win.PopupToolWindowAnchor.Bottom : y = area.Height - sz.Height - v
+                Case DevExpress.Utils.Win.PopupToolWindowAnchor.Manual : x = Left : y = Top
+            End Select
+            Location = New Point(Math.Max(0, x), Math.Max(0, y))
+            Visible = True
+            BringToFront()
+        End Sub
+
+        Public Sub HidePopup()
+            If _beakForm IsNot Nothing Then
+                HideBeakForm(True)
+            Else
+                Visible = False
+            End If
+        End Sub
+
+        ''' <summary>Shows the panel in a beak window next to the owner control.</summary>
+        Public Sub ShowBeakForm()
+            Dim pt As Point = Cursor.Position
+            If OwnerControl IsNot Nothing Then
+                Dim r As Rectangle = OwnerControl.RectangleToScreen(OwnerControl.ClientRectangle)
+                Select Case _optionsBeakPanel.BeakLocation
+                    Case BeakPanelBeakLocation.Left, BeakPanelBeakLocation.West : pt = New Point(r.Right, r.Top + r.Height \ 2)
+                    Case BeakPanelBeakLocation.Right : pt = New Point(r.Left, r.Top + r.Height \ 2)
+                    Case BeakPanelBeakLocation.Bottom, BeakPanelBeakLocation.BottomLeft, BeakPanelBeakLocation.BottomRight : pt = New Point(r.Left + r.Width \ 2, r.Top)
+                    Case Else : pt = New Point(r.Left + r.Width \ 2, r.Bottom)
+                End Select
+            End If
+            ShowBeakForm(pt, False)
+        End Sub
+
+        Public Sub ShowBeakForm(ByVal location As Point)
+            ShowBeakForm(location, False)
+        End Sub
+
+        ''' <summary>Shows the panel in a beak window whose beak points at the screen location.</summary>
+        Public Sub ShowBeakForm(ByVal location As Point, ByVal immediate As Boolean)
+            If _beakForm IsNot Nothing Then HideBeakForm(True)
+            _homeParent = Parent
+            _homeDock = Dock
+            _homeLocation = Me.Location
+            If _homeParent IsNot Nothing Then _homeIndex = _homeParent.Controls.GetChildIndex(Me)
+            Dim sz As Size = If(AutoSize, GetPreferredSize(Size.Empty), Size)
+            Dim f As New Form() With {
+                .FormBorderStyle = FormBorderStyle.None,
+                .ShowInTaskbar = False,
+                .StartPosition = FormStartPosition.Manual,
+                .TopMost = True,
+                .Padding = New Padding(1),
+                .ClientSize = New Size(sz.Width + 2, sz.Height + 2)}
+            f.BackColor = If(_optionsBeakPanel.BorderColor.IsEmpty, SystemColors.ControlDark, _optionsBeakPanel.BorderColor)
+            If Not _optionsBeakPanel.BackColor.IsEmpty Then BackColor = _optionsBeakPanel.BackColor
+            ' The beak's length keeps the window off the point itself.
+            Const gap As Integer = 10
+            Dim x As Integer, y As Integer
+            Select Case _optionsBeakPanel.BeakLocation
+                Case BeakPanelBeakLocation.Left, BeakPanelBeakLocation.West : x = location.X + gap : y = location.Y - f.Height \ 2
+                Case BeakPanelBeakLocation.Right : x = location.X - f.Width - gap : y = location.Y - f.Height \ 2
+                Case BeakPanelBeakLocation.Bottom : x = location.X - f.Width \ 2 : y = location.Y - f.Height - gap
+                Case BeakPanelBeakLocation.BottomLeft : x = location.X : y = location.Y - f.Height - gap
+                Case BeakPanelBeakLocation.BottomRight : x = location.X - f.Width : y = location.Y - f.Height - gap
+                Case BeakPanelBeakLocation.TopLeft : x = location.X : y = location.Y + gap
+                Case BeakPanelBeakLocation.TopRight : x = location.X - f.Width : y = location.Y + gap
+                Case Else : x = location.X - f.Width \ 2 : y = location.Y + gap
+            End Select
+            Dim screen As Rectangle = System.Windows.Forms.Screen.FromPoint(location).WorkingArea
+            x = Math.Max(screen.Left, Math.Min(x, screen.Right - f.Width))
+            y = Math.Max(screen.Top, Math.Min(y, screen.Bottom - f.Height))
+            f.Location = New Point(x, y)
+            Dock = DockStyle.Fill
+            f.Controls.Add(Me)
+            Visible = True
+            AddHandler f.Deactivate, Sub(s, e)
+                                         If _options.CloseOnOuterClick AndAlso _beakForm Is f Then HideBeakForm(True)
+                                     End Sub
+            _beakForm = f
+            Dim owner As Form = If(OwnerControl IsNot Nothing, OwnerControl.FindForm(), If(_homeParent IsNot Nothing, _homeParent.FindForm(), Nothing))
+            If owner IsNot Nothing AndAlso owner IsNot f Then f.Show(owner) Else f.Show()
+        End Sub
+
+        ''' <summary>Closes the beak window and puts the panel back where it was (hidden).</summary>
+        Public Sub HideBeakForm(ByVal immediate As Boolean)
+            Dim f As Form = _beakForm
+            If f Is Nothing Then Return
+            _beakForm = Nothing
+            Visible = False
+            f.Controls.Remove(Me)
+            Dock = _homeDock
+            Location = _homeLocation
+            If _homeParent IsNot Nothing AndAlso Not _homeParent.IsDisposed Then
+                _homeParent.Controls.Add(Me)
+                _homeParent.Controls.SetChildIndex(Me, _homeIndex)
+            End If
+            f.Close()
+            f.Dispose()
+        End Sub
+
+        Public Sub HideBeakForm()
+            HideBeakForm(False)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ''' <summary>The content panel inside a FlyoutPanel.</summary>
+    Public Class FlyoutPanelControl
+        Inherits DevExpress.XtraEditors.PanelControl
+
+        Public Property FlyoutPanel As FlyoutPanel
+    End Class
+
+    Public Class PeekFormButtonProperties
+        Implements IButtonProperties
+
+        Public Property Caption As String Implements IButtonProperties.Caption
+        Public Property Tag As Object Implements IButtonProperties.Tag
+        Public Property Image As Image
+    End Class
+
+    ''' <summary>A button of a flyout panel's button panel.</summary>
+    Public Class PeekFormButton
+        Implements IBaseButton
+
+        Private ReadOnly _properties As New PeekFormButtonProperties()
+
+        Public Sub New(ByVal caption As String, ByVal image As Image)
+            _properties.Caption = caption
+            _properties.Image = image
+        End Sub
+
+        Public ReadOnly Property Properties As IButtonProperties Implements IBaseButton.Properties
+            Get
+                Return _properties
+            End Get
+        End Property
+    End Class
+
+End Namespace

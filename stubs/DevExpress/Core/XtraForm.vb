@@ -1,0 +1,88 @@
+' Stand-in for DevExpress (part 1, Core): DevExpress.XtraEditors.XtraForm, a WinForms Form whose
+' Appearance (font, fore and back colour) is put on the form, with LookAndFeel, FormBorderEffect and CloseBox.
+Namespace DevExpress.XtraEditors
+
+    Public Class XtraForm
+        Inherits Form
+
+        Private ReadOnly _appearance As New DevExpress.Utils.AppearanceObject()
+        Private ReadOnly _lookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Private _formBorderEffect As FormBorderEffect
+        Private _closeBox As Boolean = True
+
+        Public Sub New()
+            AddHandler _appearance.Changed, Sub(s, e) _appearance.ApplyTo(Me)
+            ApplyDefaultFont()
+        End Sub
+
+        Private _ownFont As Boolean
+        Private _applyingDefaultFont As Boolean
+
+        ''' <summary>Takes AppearanceObject.DefaultFont where the form has no font of its own.</summary>
+        Friend Sub ApplyDefaultFont()
+            If _ownFont OrElse Not DevExpress.Utils.AppearanceObject.DefaultFontSet Then Return
+            Dim f As Font = DevExpress.Utils.AppearanceObject.DefaultFont
+            If f.Equals(Font) Then Return
+            _applyingDefaultFont = True
+            Try
+                Font = f
+            Finally
+                _applyingDefaultFont = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
+            If Not _applyingDefaultFont Then _ownFont = True
+            MyBase.OnFontChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            ApplyDefaultFont()
+            MyBase.OnLoad(e)
+        End Sub
+
+        Public ReadOnly Property Appearance As DevExpress.Utils.AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+
+        Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
+            Get
+                Return _lookAndFeel
+            End Get
+        End Property
+
+        ''' <summary>The frame effect (kept; the window manager draws the frame).</summary>
+        Public Property FormBorderEffect As FormBorderEffect
+            Get
+                Return _formBorderEffect
+            End Get
+            Set(value As FormBorderEffect)
+                _formBorderEffect = value
+            End Set
+        End Property
+
+        ''' <summary>Whether the title bar shows the close button.</summary>
+        Public Property CloseBox As Boolean
+            Get
+                Return _closeBox
+            End Get
+            Set(value As Boolean)
+                If _closeBox = value Then Return
+                _closeBox = value
+                If IsHandleCreated Then RecreateHandle()
+            End Set
+        End Property
+
+        Protected Overrides ReadOnly Property CreateParams As CreateParams
+            Get
+                Dim cp As CreateParams = MyBase.CreateParams
+                Const CS_NOCLOSE As Integer = &H200
+                If Not _closeBox Then cp.ClassStyle = cp.ClassStyle Or CS_NOCLOSE
+                Return cp
+            End Get
+        End Property
+    End Class
+
+End Namespace

@@ -1,0 +1,763 @@
+' Stand-in for DevExpress, part 4 (grid): GridView, shown in a virtual-mode DataGridView over the
+' view's rows, with a footer of column summaries, in-cell editing (the column's repository item edits
+' the cell) and the popup edit form; plus its option and appearance objects.
+Imports DevExpress.Utils
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Public Class GridOptionsView
+        Public Property AnimationType As GridAnimationType
+        Public Property ColumnAutoWidth As Boolean = True
+        Public Property ColumnHeaderAutoHeight As DefaultBoolean = DefaultBoolean.Default
+        Public Property EnableAppearanceEvenRow As Boolean
+        Public Property EnableAppearanceOddRow As Boolean
+        Public Property GroupFooterShowMode As GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
+        Public Property NewItemRowPosition As NewItemRowPosition = NewItemRowPosition.None
+        Public Property ShowAutoFilterRow As Boolean
+        Public Property ShowColumnHeaders As Boolean = True
+        Public Property ShowDetailButtons As Boolean = True
+        Public Property ShowFilterPanelMode As ShowFilterPanelMode
+        Public Property ShowFooter As Boolean
+        Public Property ShowGroupPanel As Boolean = True
+        Public Property ShowGroupedColumns As Boolean
+        Public Property ShowHorizontalLines As DefaultBoolean = DefaultBoolean.Default
+        Public Property ShowVerticalLines As DefaultBoolean = DefaultBoolean.Default
+        Public Property ShowIndicator As Boolean = True
+        Public Property ShowPreview As Boolean
+        Public Property ShowBands As Boolean = True
+        Public Property ShowViewCaption As Boolean
+        Public Property RowAutoHeight As Boolean
+        Friend Owner As GridView
+    End Class
+
+    Public Class GridOptionsBehavior
+        Public Property AllowAddRows As DefaultBoolean = DefaultBoolean.Default
+        Public Property AllowDeleteRows As DefaultBoolean = DefaultBoolean.Default
+        Public Property AllowFixedGroups As DefaultBoolean = DefaultBoolean.Default
+        Public Property AllowPixelScrolling As DefaultBoolean = DefaultBoolean.Default
+        Public Property AutoExpandAllGroups As Boolean
+        Public Property AutoPopulateColumns As Boolean = True
+        Public Property Editable As Boolean = True
+        Public Property EditingMode As GridEditingMode = GridEditingMode.Default
+        Public Property [ReadOnly] As Boolean
+    End Class
+
+    Public Class GridOptionsCustomization
+        Public Property AllowSort As Boolean = True
+        Public Property AllowFilter As Boolean = True
+        Public Property AllowGroup As Boolean = True
+        Public Property CustomizationFormSnapMode As DevExpress.Utils.Controls.SnapMode
+    End Class
+
+    Public Class GridOptionsDetail
+        Public Property AutoZoomDetail As Boolean
+        Public Property EnableMasterViewMode As Boolean = True
+    End Class
+
+    Public Class GridOptionsEditForm
+        Public Property EditFormColumnCount As Integer = 3
+        Public Property PopupEditFormWidth As Integer = 500
+    End Class
+
+    Public Class GridOptionsFind
+        Public Property AlwaysVisible As Boolean
+        Public Property FindDelay As Integer = 1000
+        Public Property FindMode As DevExpress.XtraEditors.FindMode
+        Public Property ShowClearButton As Boolean = True
+        Public Property ShowCloseButton As Boolean = True
+        Public Property ShowFindButton As Boolean = True
+    End Class
+
+    Public Class GridOptionsMenu
+        Public Property ShowConditionalFormattingItem As Boolean
+        Public Property EnableColumnMenu As Boolean = True
+    End Class
+
+    Public Class GridOptionsNavigation
+        Public Property AutoFocusNewRow As Boolean
+    End Class
+
+    Public Class GridOptionsPrint
+        Public Property PrintDetails As Boolean
+        Public Property RtfPageHeader As String = ""
+        Public Property RtfPageFooter As String = ""
+    End Class
+
+    Public Class GridOptionsSelection
+        Public Property EnableAppearanceFocusedCell As Boolean = True
+        Public Property EnableAppearanceFocusedRow As Boolean = True
+        Public Property EnableAppearanceHideSelection As Boolean = True
+        Public Property MultiSelect As Boolean
+    End Class
+
+    Public Class GridViewAppearances
+        Public ReadOnly Property Empty As New AppearanceObject()
+        Public ReadOnly Property EvenRow As New AppearanceObject()
+        Public ReadOnly Property OddRow As New AppearanceObject()
+        Public ReadOnly Property FocusedCell As New AppearanceObject()
+        Public ReadOnly Property FocusedRow As New AppearanceObject()
+        Public ReadOnly Property FooterPanel As New AppearanceObject()
+        Public ReadOnly Property GroupFooter As New AppearanceObject()
+        Public ReadOnly Property GroupRow As New AppearanceObject()
+        Public ReadOnly Property GroupPanel As New AppearanceObject()
+        Public ReadOnly Property HeaderPanel As New AppearanceObject()
+        Public ReadOnly Property HideSelectionRow As New AppearanceObject()
+        Public ReadOnly Property Row As New AppearanceObject()
+        Public ReadOnly Property RowSeparator As New AppearanceObject()
+        Public ReadOnly Property SelectedRow As New AppearanceObject()
+        Public ReadOnly Property Preview As New AppearanceObject()
+        Public ReadOnly Property ViewCaption As New AppearanceObject()
+        Public ReadOnly Property BandPanel As New AppearanceObject()
+    End Class
+
+    Public Class GridViewPrintAppearances
+        Public ReadOnly Property FooterPanel As New AppearanceObject()
+        Public ReadOnly Property GroupFooter As New AppearanceObject()
+        Public ReadOnly Property HeaderPanel As New AppearanceObject()
+        Public ReadOnly Property Row As New AppearanceObject()
+        Public ReadOnly Property GroupRow As New AppearanceObject()
+    End Class
+
+    ''' <summary>The DataGridView that shows a GridView.</summary>
+    Friend Class GridViewGrid
+        Inherits DataGridView
+
+        Public Sub New()
+            DoubleBuffered = True
+        End Sub
+    End Class
+
+    Public Class GridView
+        Inherits ColumnView
+
+        Private _host As Panel
+        Private _dgv As GridViewGrid
+        Private _footer As Panel
+        Private _syncing As Boolean
+        Private _building As Boolean
+        Private _groupCount As Integer
+        Private _editor As Control
+        Private _editorColumn As GridColumn
+        Private _editorRow As Integer
+        Private _rowHeight As Integer = -1
+        Private _findPanel As Panel
+        Private _findBox As TextBox
+        Private _newRowLink As LinkLabel
+
+        Public ReadOnly Property OptionsView As New GridOptionsView()
+        Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior()
+        Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization()
+        Public ReadOnly Property OptionsDetail As New GridOptionsDetail()
+        Public ReadOnly Property OptionsEditForm As New GridOptionsEditForm()
+        Public ReadOnly Property OptionsFind As New GridOptionsFind()
+        Public ReadOnly Property OptionsMenu As New GridOptionsMenu()
+        Public ReadOnly Property OptionsNavigation As New GridOptionsNavigation()
+        Public ReadOnly Property OptionsPrint As New GridOptionsPrint()
+        Public ReadOnly Property OptionsSelection As New GridOptionsSelection()
+        Public ReadOnly Property Appearance As New GridViewAppearances()
+        Public ReadOnly Property AppearancePrint As New GridViewPrintAppearances()
+        Public ReadOnly Property GroupSummary As New GridGroupSummaryItemCollection()
+        Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
+        Public Property FocusRectStyle As DrawFocusRectStyle = DrawFocusRectStyle.CellFocus
+        Public Property FixedLineWidth As Integer = 2
+        Public Property GroupFormat As String = "{0}: [#image]{1} {2}"
+        Public Property PreviewFieldName As String = ""
+        Public Property ViewCaption As String = ""
+        Public Property ViewCaptionHeight As Integer = -1
+        Public Property VertScrollVisibility As ScrollVisibility
+        Public Property HorzScrollVisibility As ScrollVisibility
+
+        Public Event RowCellClick As RowCellClickEventHandler
+        Public Event RowClick As RowClickEventHandler
+        Public Event RowStyle As RowStyleEventHandler
+        Public Event CustomDrawCell As RowCellCustomDrawEventHandler
+        Public Event CustomDrawEmptyForeground As CustomDrawEventHandler
+        Public Event ShowingPopupEditForm As ShowingPopupEditFormEventHandler
+
+        Public Property RowHeight As Integer
+            Get
+                Return _rowHeight
+            End Get
+            Set(value As Integer)
+                _rowHeight = value
+                If _dgv IsNot Nothing AndAlso value > 0 Then _dgv.RowTemplate.Height = value : LayoutChanged()
+            End Set
+        End Property
+
+        ''' <summary>The number of grouped columns; set, it groups by the first SortInfo entries.</summary>
+        Public Property GroupCount As Integer
+            Get
+                Return Columns.Where(Function(c) c.GroupIndex >= 0).Count()
+            End Get
+            Set(value As Integer)
+                _groupCount = value
+                For i = 0 To Math.Min(value, SortInfo.Count) - 1
+                    If SortInfo(i).Column IsNot Nothing Then SortInfo(i).Column.GroupIndex = i
+                Next
+            End Set
+        End Property
+
+        Friend Overrides Sub OnSortInfoAdded(index As Integer, info As GridColumnSortInfo)
+            If index < _groupCount AndAlso info.Column IsNot Nothing Then info.Column.GroupIndex = index
+        End Sub
+
+        Friend Overrides Function AutoPopulateColumns() As Boolean
+            Return OptionsBehavior.AutoPopulateColumns
+        End Function
+
+        Public Sub ClearGrouping()
+            BeginUpdate()
+            For Each c In Columns
+                c.GroupIndex = -1
+            Next
+            EndUpdate()
+        End Sub
+
+        Public Sub ExpandAllGroups()
+        End Sub
+
+        Public Sub CollapseAllGroups()
+        End Sub
+
+        ' ---- the display ----
+
+        Friend Overrides Function GetViewControl() As Control
+            If _host Is Nothing Then CreateDisplay()
+            Return _host
+        End Function
+
+        Private Sub CreateDisplay()
+            _host = New Panel() With {.Dock = DockStyle.Fill}
+            _dgv = New GridViewGrid() With {
+                .Dock = DockStyle.Fill,
+                .VirtualMode = True,
+                .AllowUserToAddRows = False,
+                .AllowUserToDeleteRows = False,
+                .AllowUserToResizeRows = False,
+                .SelectionMode = DataGridViewSelectionMode.FullRowSelect,
+                .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2,
+                .BackgroundColor = SystemColors.Window,
+                .BorderStyle = System.Windows.Forms.BorderStyle.None,
+                .RowHeadersWidth = 24}
+            _footer = New Panel() With {.Dock = DockStyle.Bottom, .Height = 22, .Visible = False}
+            _findPanel = New Panel() With {.Dock = DockStyle.Top, .Height = 28, .Visible = False, .Padding = New System.Windows.Forms.Padding(4)}
+            _findBox = New TextBox() With {.Dock = DockStyle.Fill}
+            Dim clear As New Button() With {.Text = "Clear", .Dock = DockStyle.Right, .Width = 60}
+            _findPanel.Controls.Add(_findBox)
+            _findPanel.Controls.Add(clear)
+            _newRowLink = New LinkLabel() With {.Text = "Click here to add a new row", .Height = 22, .TextAlign = ContentAlignment.MiddleCenter, .Visible = False}
+            _host.Controls.Add(_dgv)
+            _host.Controls.Add(_newRowLink)
+            _host.Controls.Add(_footer)
+            _host.Controls.Add(_findPanel)
+            AddHandler _findBox.TextChanged, Sub()
+                                                 FindFilterText = _findBox.Text.Trim()
+                                                 RefreshData()
+                                             End Sub
+            AddHandler clear.Click, Sub() _findBox.Text = ""
+            AddHandler _newRowLink.LinkClicked, Sub()
+                                                    AddNewRow()
+                                                    Dim first = GetVisibleColumnList().FirstOrDefault(Function(c) c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
+                                                    If first IsNot Nothing Then FocusedColumn = first
+                                                    _dgv.Focus()
+                                                    ShowEditor()
+                                                End Sub
+            AddHandler _dgv.CellValueNeeded, AddressOf Dgv_CellValueNeeded
+            AddHandler _dgv.CellValuePushed, AddressOf Dgv_CellValuePushed
+            AddHandler _dgv.CellValidating, AddressOf Dgv_CellValidating
+            AddHandler _dgv.CellBeginEdit, AddressOf Dgv_CellBeginEdit
+            AddHandler _dgv.CellEndEdit, AddressOf Dgv_CellEndEdit
+            AddHandler _dgv.CurrentCellChanged, AddressOf Dgv_CurrentCellChanged
+            AddHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_CurrentCellDirtyStateChanged
+            AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
+            AddHandler _dgv.CellMouseClick, AddressOf Dgv_CellMouseClick
+            AddHandler _dgv.ColumnHeaderMouseClick, AddressOf Dgv_ColumnHeaderMouseClick
+            AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
+            AddHandler _dgv.CellPainting, AddressOf Dgv_CellPainting
+            AddHandler _dgv.Paint, AddressOf Dgv_Paint
+            AddHandler _dgv.Click, Sub(s, e)
+                                       RaiseClick(e)
+                                       GridControl?.RaiseGridClick(e)
+                                   End Sub
+            AddHandler _dgv.DoubleClick, Sub(s, e)
+                                             RaiseDoubleClick(e)
+                                             GridControl?.RaiseGridDoubleClick(e)
+                                         End Sub
+            AddHandler _dgv.KeyDown, Sub(s, e)
+                                         RaiseKeyDown(e)
+                                         If Not e.Handled Then GridControl?.RaiseGridKeyDown(e)
+                                     End Sub
+            AddHandler _dgv.KeyPress, Sub(s, e) RaiseKeyPress(e)
+            AddHandler _dgv.KeyUp, Sub(s, e) RaiseKeyUp(e)
+            AddHandler _dgv.MouseDown, Sub(s, e) RaiseMouseDown(e)
+            AddHandler _dgv.MouseUp, Sub(s, e) RaiseMouseUp(e)
+            AddHandler _dgv.GotFocus, Sub(s, e) RaiseGotFocus(e)
+            AddHandler _dgv.LostFocus, Sub(s, e) RaiseLostFocus(e)
+            AddHandler _dgv.Scroll, Sub(s, e) _footer.Invalidate()
+            AddHandler _dgv.ColumnWidthChanged, Sub(s, e) _footer.Invalidate()
+            AddHandler _dgv.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler _footer.Paint, AddressOf Footer_Paint
+            LayoutChanged()
+        End Sub
+
+        ''' <summary>Rebuilds the DataGridView's columns and options from the view.</summary>
+        Public Overrides Sub LayoutChanged()
+            If _dgv Is Nothing OrElse IsLocked OrElse _building Then Return
+            _building = True
+            _syncing = True
+            Try
+                HideEditor()
+                Dim editable = OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
+                _dgv.ReadOnly = Not editable
+                _dgv.MultiSelect = OptionsSelection.MultiSelect
+                _dgv.RowHeadersVisible = OptionsView.ShowIndicator
+                _dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
+                _dgv.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+                If _rowHeight > 0 Then _dgv.RowTemplate.Height = _rowHeight
+                If Appearance.Row.Font IsNot Nothing Then _dgv.DefaultCellStyle.Font = Appearance.Row.Font
+                If Appearance.HeaderPanel.Font IsNot Nothing Then _dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
+                If Not Appearance.Empty.BackColor.IsEmpty Then _dgv.BackgroundColor = Appearance.Empty.BackColor
+                If Not Appearance.FocusedRow.BackColor.IsEmpty Then _dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor
+                If Not Appearance.FocusedRow.ForeColor.IsEmpty Then _dgv.DefaultCellStyle.SelectionForeColor = Appearance.FocusedRow.ForeColor
+                _dgv.RowCount = 0
+                _dgv.Columns.Clear()
+                For Each col In GetVisibleColumnList()
+                    Dim t = col.ColumnType
+                    Dim u = If(Nullable.GetUnderlyingType(t), t)
+                    Dim dc As DataGridViewColumn
+                    If u Is GetType(Boolean) AndAlso col.ColumnEdit Is Nothing OrElse (col.ColumnEdit IsNot Nothing AndAlso col.ColumnEdit.GetType().Name.Contains("CheckEdit")) Then
+                        dc = New DataGridViewCheckBoxColumn()
+                    ElseIf u Is GetType(Byte()) OrElse GetType(Image).IsAssignableFrom(u) Then
+                        dc = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
+                    Else
+                        dc = New DataGridViewTextBoxColumn()
+                    End If
+                    dc.Tag = col
+                    dc.Name = If(String.IsNullOrEmpty(col.Name), col.FieldName, col.Name)
+                    dc.HeaderText = col.Caption
+                    dc.ToolTipText = col.ToolTip
+                    dc.SortMode = DataGridViewColumnSortMode.Programmatic
+                    If col.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending Then dc.HeaderCell.SortGlyphDirection = SortOrder.Ascending
+                    If col.SortOrder = DevExpress.Data.ColumnSortOrder.Descending Then dc.HeaderCell.SortGlyphDirection = SortOrder.Descending
+                    dc.Width = Math.Max(col.Width, 5)
+                    dc.FillWeight = Math.Max(col.Width, 5)
+                    If col.MinWidth > 0 Then dc.MinimumWidth = Math.Max(col.MinWidth, 2)
+                    If col.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
+                    dc.ReadOnly = Not col.OptionsColumn.AllowEdit OrElse col.OptionsColumn.ReadOnly OrElse col.UnboundNode IsNot Nothing
+                    dc.Frozen = col.Fixed = FixedStyle.Left
+                    ApplyAppearance(dc.DefaultCellStyle, col.AppearanceCell)
+                    ApplyAppearance(dc.HeaderCell.Style, col.AppearanceHeader)
+                    _dgv.Columns.Add(dc)
+                Next
+            Finally
+                _building = False
+                _syncing = False
+            End Try
+            DataChanged(True)
+            SyncFocusToDisplay()
+        End Sub
+
+        Private Shared Sub ApplyAppearance(style As DataGridViewCellStyle, a As AppearanceObject)
+            If a Is Nothing Then Return
+            If Not a.BackColor.IsEmpty Then style.BackColor = a.BackColor
+            If Not a.ForeColor.IsEmpty Then style.ForeColor = a.ForeColor
+            If a.Font IsNot Nothing Then style.Font = a.Font
+            Select Case a.TextOptions.HAlignment
+                Case HorzAlignment.Near : style.Alignment = DataGridViewContentAlignment.MiddleLeft
+                Case HorzAlignment.Center : style.Alignment = DataGridViewContentAlignment.MiddleCenter
+                Case HorzAlignment.Far : style.Alignment = DataGridViewContentAlignment.MiddleRight
+            End Select
+        End Sub
+
+        Friend Overrides Sub DataChanged(rowsChanged As Boolean)
+            If _dgv Is Nothing OrElse _building Then Return
+            If rowsChanged AndAlso _dgv.RowCount <> If(_dgv.Columns.Count = 0, 0, RowCount) Then
+                _syncing = True
+                Try
+                    HideEditor()
+                    If _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit()
+                    _dgv.RowCount = If(_dgv.Columns.Count = 0, 0, RowCount)
+                Finally
+                    _syncing = False
+                End Try
+            End If
+            _dgv.Invalidate()
+            _footer.Invalidate()
+            UpdateStrips()
+        End Sub
+
+        ''' <summary>Shows the find panel, the new item row and the footer as the options say.</summary>
+        Private Sub UpdateStrips()
+            _findPanel.Visible = OptionsFind.AlwaysVisible
+            _footer.Visible = OptionsView.ShowFooter
+            Dim pos = OptionsView.NewItemRowPosition
+            _newRowLink.Visible = pos <> NewItemRowPosition.None AndAlso OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly AndAlso OptionsBehavior.AllowAddRows <> DefaultBoolean.False
+            _newRowLink.Dock = If(pos = NewItemRowPosition.Bottom, DockStyle.Bottom, DockStyle.Top)
+        End Sub
+
+        Friend Overrides Sub SyncFocusToDisplay()
+            If _dgv Is Nothing OrElse _building OrElse _dgv.Columns.Count = 0 Then Return
+            Dim h = FocusedRowHandle
+            If Not IsValidRowHandle(h) OrElse h >= _dgv.RowCount Then Return
+            Dim ci = 0
+            If FocusedColumn IsNot Nothing Then
+                For i = 0 To _dgv.Columns.Count - 1
+                    If _dgv.Columns(i).Tag Is FocusedColumn Then ci = i
+                Next
+            ElseIf _dgv.CurrentCell IsNot Nothing Then
+                ci = _dgv.CurrentCell.ColumnIndex
+            End If
+            If _dgv.CurrentCell IsNot Nothing AndAlso _dgv.CurrentCell.RowIndex = h AndAlso _dgv.CurrentCell.ColumnIndex = ci Then Return
+            _syncing = True
+            Try
+                HideEditor()
+                _dgv.CurrentCell = _dgv(ci, h)
+            Catch ex As InvalidOperationException
+            Finally
+                _syncing = False
+            End Try
+        End Sub
+
+        Private Function ColumnOf(index As Integer) As GridColumn
+            If index < 0 OrElse index >= _dgv.Columns.Count Then Return Nothing
+            Return TryCast(_dgv.Columns(index).Tag, GridColumn)
+        End Function
+
+        Private Sub Dgv_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
+            Dim col = ColumnOf(e.ColumnIndex)
+            If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            Dim v = GetRowCellValue(e.RowIndex, col)
+            Dim dc = _dgv.Columns(e.ColumnIndex)
+            If TypeOf dc Is DataGridViewCheckBoxColumn Then
+                e.Value = DevExpress.XtraGrid.CriteriaNode.Truth(DevExpress.XtraGrid.CriteriaNode.Norm(v))
+            ElseIf TypeOf dc Is DataGridViewImageColumn Then
+                If TypeOf v Is Image Then
+                    e.Value = v
+                ElseIf TypeOf v Is Byte() AndAlso CType(v, Byte()).Length > 0 Then
+                    Try
+                        e.Value = Image.FromStream(New IO.MemoryStream(CType(v, Byte())))
+                    Catch ex As Exception
+                        e.Value = Nothing
+                    End Try
+                End If
+            Else
+                e.Value = FormatCellValue(col, v)
+            End If
+        End Sub
+
+        Private Sub Dgv_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
+            If _syncing OrElse Not _dgv.IsCurrentCellInEditMode OrElse TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
+            Dim v As Object = e.FormattedValue
+            Dim err = ValidateEditorValue(v)
+            If err IsNot Nothing Then
+                e.Cancel = True
+                _dgv.Rows(e.RowIndex).ErrorText = err
+            Else
+                _dgv.Rows(e.RowIndex).ErrorText = ""
+            End If
+        End Sub
+
+        Private Sub Dgv_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
+            Dim col = ColumnOf(e.ColumnIndex)
+            If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            Dim old = FormatCellValue(col, GetRowCellValue(e.RowIndex, col))
+            If TypeOf e.Value Is String AndAlso CStr(e.Value) = old Then Return
+            SetRowCellValue(e.RowIndex, col, e.Value)
+        End Sub
+
+        Private Sub Dgv_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs)
+            If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Sub
+
+        Private Sub Dgv_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
+            Dim col = ColumnOf(e.ColumnIndex)
+            If col Is Nothing OrElse Not OptionsBehavior.Editable OrElse Not col.OptionsColumn.AllowEdit Then
+                e.Cancel = True
+                Return
+            End If
+            If Not RaiseShowingEditor() Then
+                e.Cancel = True
+                Return
+            End If
+            If col.ColumnEdit IsNot Nothing AndAlso Not TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
+                e.Cancel = True
+                ShowRepositoryEditor(col, e.RowIndex, e.ColumnIndex)
+            End If
+        End Sub
+
+        Private Sub Dgv_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs)
+            RaiseHiddenEditor()
+        End Sub
+
+        Private Sub Dgv_CurrentCellChanged(sender As Object, e As EventArgs)
+            If _syncing OrElse _building OrElse _dgv.CurrentCell Is Nothing Then Return
+            Dim col = ColumnOf(_dgv.CurrentCell.ColumnIndex)
+            Dim h = _dgv.CurrentCell.RowIndex
+            If h <> FocusedRowHandle Then SetFocusedRow(h, True)
+            If col IsNot Nothing AndAlso col IsNot FocusedColumn Then SetFocusedColumnFromDisplay(col)
+        End Sub
+
+        Private Sub Dgv_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs)
+            If _syncing OrElse _building Then Return
+            Dim newRow = If(_dgv.CurrentCell Is Nothing, -1, _dgv.CurrentCell.RowIndex)
+            If Not RaiseBeforeLeaveRow(e.RowIndex) Then e.Cancel = True
+        End Sub
+
+        Private Sub Dgv_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            If e.RowIndex < 0 Then Return
+            Dim col = ColumnOf(e.ColumnIndex)
+            Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+            RaiseEvent RowClick(Me, New RowClickEventArgs(me2, e.RowIndex))
+            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, col))
+        End Sub
+
+        Private Sub Dgv_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim col = ColumnOf(e.ColumnIndex)
+            If col Is Nothing OrElse Not OptionsCustomization.AllowSort OrElse e.Button <> MouseButtons.Left Then Return
+            Dim next1 = If(col.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending, DevExpress.Data.ColumnSortOrder.Descending, DevExpress.Data.ColumnSortOrder.Ascending)
+            BeginUpdate()
+            For Each c In Columns
+                If c IsNot col AndAlso c.GroupIndex < 0 Then c.SortOrder = DevExpress.Data.ColumnSortOrder.None
+            Next
+            SortInfo.Clear()
+            col.SortOrder = next1
+            EndUpdate()
+        End Sub
+
+        Private Sub Dgv_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+            If Not IsValidRowHandle(e.RowIndex) Then Return
+            Dim col = ColumnOf(e.ColumnIndex)
+            If RowStyleEvent IsNot Nothing Then
+                Dim a As New AppearanceObject()
+                RaiseEvent RowStyle(Me, New RowStyleEventArgs(e.RowIndex, a))
+                ApplyAppearance(e.CellStyle, a)
+            End If
+            For Each r In FormatRules
+                If r.Enabled AndAlso r.Rule IsNot Nothing AndAlso (r.ApplyToRow OrElse r.ColumnApplyTo Is col OrElse (r.ColumnApplyTo Is Nothing AndAlso r.Column Is col)) Then
+                    If r.Rule.Matches(Me, r.Column, e.RowIndex) Then r.Rule.Apply(e.CellStyle, _dgv.Font)
+                End If
+            Next
+        End Sub
+
+        Private Sub Dgv_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+            If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim col = ColumnOf(e.ColumnIndex)
+            If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            Dim a As New AppearanceObject()
+            Dim args As New RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, a, e.RowIndex, col, GetRowCellValue(e.RowIndex, col), Convert.ToString(e.FormattedValue))
+            RaiseEvent CustomDrawCell(Me, args)
+            If args.Handled Then
+                e.Handled = True
+            Else
+                ApplyAppearance(e.CellStyle, a)
+                If args.DisplayText <> Convert.ToString(e.FormattedValue) AndAlso TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then
+                    e.PaintBackground(e.CellBounds, _dgv.Rows(e.RowIndex).Selected)
+                    TextRenderer.DrawText(e.Graphics, args.DisplayText, If(e.CellStyle.Font, _dgv.Font), e.CellBounds, If(_dgv.Rows(e.RowIndex).Selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+                    e.Handled = True
+                End If
+            End If
+        End Sub
+
+        Private Sub Dgv_Paint(sender As Object, e As PaintEventArgs)
+            If RowCount > 0 OrElse CustomDrawEmptyForegroundEvent Is Nothing Then Return
+            Dim top = If(_dgv.ColumnHeadersVisible, _dgv.ColumnHeadersHeight, 0)
+            Dim r As New Rectangle(0, top, _dgv.ClientSize.Width, Math.Max(0, _dgv.ClientSize.Height - top))
+            Try
+                RaiseEvent CustomDrawEmptyForeground(Me, New CustomDrawEventArgs(e.Graphics, r, Appearance.Empty))
+            Catch ex As Exception
+            End Try
+        End Sub
+
+        Private Sub Footer_Paint(sender As Object, e As PaintEventArgs)
+            e.Graphics.Clear(SystemColors.Control)
+            Dim font = If(Appearance.FooterPanel.Font, _dgv.Font)
+            For i = 0 To _dgv.Columns.Count - 1
+                Dim col = ColumnOf(i)
+                If col Is Nothing OrElse col.Summary.Count = 0 Then Continue For
+                Dim r = _dgv.GetColumnDisplayRectangle(i, False)
+                If r.Width <= 0 Then Continue For
+                Dim text = String.Join(" ", col.Summary.Select(Function(s) s.GetDisplayText(s.SummaryValue)))
+                TextRenderer.DrawText(e.Graphics, text, font, New Rectangle(r.X, 2, r.Width, _footer.Height - 4), SystemColors.ControlText, TextFormatFlags.Right Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+            Next
+        End Sub
+
+        ' ---- selection ----
+
+        Public Overrides Function GetSelectedRows() As Integer()
+            If _dgv IsNot Nothing AndAlso _dgv.SelectedRows.Count > 0 Then
+                Return _dgv.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).Where(Function(h) IsValidRowHandle(h)).OrderBy(Function(h) h).ToArray()
+            End If
+            Return MyBase.GetSelectedRows()
+        End Function
+
+        Public Overrides Sub SelectAll()
+            If _dgv IsNot Nothing AndAlso OptionsSelection.MultiSelect Then _dgv.SelectAll()
+        End Sub
+
+        Public Overrides Sub ClearSelection()
+            _dgv?.ClearSelection()
+        End Sub
+
+        Public Overrides Sub SelectRow(rowHandle As Integer)
+            If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then _dgv.Rows(rowHandle).Selected = True
+        End Sub
+
+        Public Sub BestFitColumns(Optional fast As Boolean = False)
+            If _dgv Is Nothing OrElse OptionsView.ColumnAutoWidth Then Return
+            _dgv.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+        End Sub
+
+        ' ---- editors ----
+
+        Public Overrides Sub ShowEditor()
+            If _dgv Is Nothing Then Return
+            SyncFocusToDisplay()
+            If _dgv.CurrentCell IsNot Nothing Then _dgv.BeginEdit(True)
+        End Sub
+
+        Private Sub ShowRepositoryEditor(col As GridColumn, rowIndex As Integer, colIndex As Integer)
+            HideEditor()
+            Dim ed As Control = col.ColumnEdit.CreateEditor()
+            If ed Is Nothing Then Return
+            _editor = ed
+            _editorColumn = col
+            _editorRow = rowIndex
+            ed.Bounds = _dgv.GetCellDisplayRectangle(colIndex, rowIndex, False)
+            _dgv.Controls.Add(ed)
+            Dim v = GetRowCellValue(rowIndex, col)
+            CObj(ed).EditValue = If(TypeOf v Is DBNull, Nothing, v)
+            AddHandler ed.Leave, Sub(s, e) If s Is _editor Then PostEditor() : HideEditor()
+            AddHandler ed.KeyDown, AddressOf Editor_KeyDown
+            ed.Focus()
+        End Sub
+
+        Private Sub Editor_KeyDown(sender As Object, e As KeyEventArgs)
+            If sender IsNot _editor Then Return
+            If e.KeyCode = Keys.Enter Then
+                PostEditor()
+                HideEditor()
+                _dgv.Focus()
+            ElseIf e.KeyCode = Keys.Escape Then
+                HideEditor()
+                _dgv.Focus()
+            End If
+        End Sub
+
+        ''' <summary>Writes the open editor's value to its cell.</summary>
+        Public Overrides Function PostEditor() As Boolean
+            If _editor IsNot Nothing Then
+                Dim v As Object = CObj(_editor).EditValue
+                Dim err = ValidateEditorValue(v)
+                If err IsNot Nothing Then
+                    MessageBox.Show(err, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Return False
+                End If
+                Dim old = GetRowCellValue(_editorRow, _editorColumn)
+                If Not Object.Equals(DevExpress.XtraGrid.CriteriaNode.Norm(old), DevExpress.XtraGrid.CriteriaNode.Norm(v)) Then SetRowCellValue(_editorRow, _editorColumn, If(v, DBNull.Value))
+                Return True
+            End If
+            If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then Return _dgv.EndEdit()
+            Return True
+        End Function
+
+        Public Overrides Sub HideEditor()
+            If _editor IsNot Nothing Then
+                Dim ed = _editor
+                _editor = Nothing
+                _dgv.Controls.Remove(ed)
+                ed.Dispose()
+                RaiseHiddenEditor()
+            ElseIf _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode AndAlso Not _syncing Then
+                _dgv.CancelEdit()
+                _dgv.EndEdit()
+            End If
+        End Sub
+
+        Public Overrides Sub CloseEditor()
+            PostEditor()
+            HideEditor()
+        End Sub
+
+        ''' <summary>Shows the focused row's fields in a dialog; Update writes them to the row.</summary>
+        Public Sub ShowEditForm()
+            Dim h = FocusedRowHandle
+            If Not IsValidRowHandle(h) Then Return
+            Dim cols = GetVisibleColumnList().Where(Function(c) c.OptionsEditForm.Visible <> DefaultBoolean.False AndAlso c.UnboundNode Is Nothing).ToList()
+            Dim f As New Form() With {.Text = "Edit", .Width = Math.Max(200, OptionsEditForm.PopupEditFormWidth), .StartPosition = FormStartPosition.CenterParent, .ShowInTaskbar = False}
+            Dim table As New TableLayoutPanel() With {.Dock = DockStyle.Fill, .AutoScroll = True, .Padding = New System.Windows.Forms.Padding(8)}
+            Dim perRow = Math.Max(1, OptionsEditForm.EditFormColumnCount)
+            table.ColumnCount = perRow * 2
+            For i = 0 To perRow - 1
+                table.ColumnStyles.Add(New ColumnStyle(SizeType.AutoSize))
+                table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0F / perRow))
+            Next
+            Dim editors As New List(Of KeyValuePair(Of GridColumn, Control))
+            Dim n = 0
+            For Each c In cols
+                Dim v = GetRowCellValue(h, c)
+                Dim ed As Control
+                Dim u = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
+                If c.ColumnEdit IsNot Nothing Then
+                    ed = c.ColumnEdit.CreateEditor()
+                    CObj(ed).EditValue = If(TypeOf v Is DBNull, Nothing, v)
+                ElseIf u Is GetType(Boolean) Then
+                    ed = New CheckBox() With {.Checked = DevExpress.XtraGrid.CriteriaNode.Truth(DevExpress.XtraGrid.CriteriaNode.Norm(v))}
+                Else
+                    ed = New TextBox() With {.Text = FormatCellValue(c, v)}
+                End If
+                ed.Dock = DockStyle.Fill
+                ed.Enabled = c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly
+                table.Controls.Add(New Label() With {.Text = c.Caption & ":", .AutoSize = True, .Anchor = AnchorStyles.Left}, (n Mod perRow) * 2, n \ perRow)
+                table.Controls.Add(ed, (n Mod perRow) * 2 + 1, n \ perRow)
+                editors.Add(New KeyValuePair(Of GridColumn, Control)(c, ed))
+                n += 1
+            Next
+            Dim buttons As New FlowLayoutPanel() With {.Dock = DockStyle.Bottom, .FlowDirection = FlowDirection.RightToLeft, .Height = 36}
+            Dim cancel As New Button() With {.Text = "Cancel", .DialogResult = DialogResult.Cancel}
+            Dim ok As New Button() With {.Text = "Update"}
+            buttons.Controls.Add(cancel)
+            buttons.Controls.Add(ok)
+            f.Controls.Add(table)
+            f.Controls.Add(buttons)
+            f.CancelButton = cancel
+            f.AcceptButton = ok
+            f.Height = Math.Min(600, 90 + 30 * ((n + perRow - 1) \ perRow))
+            AddHandler ok.Click,
+                Sub()
+                    For Each kv In editors
+                        If Not kv.Value.Enabled Then Continue For
+                        Dim v As Object
+                        If TypeOf kv.Value Is CheckBox Then
+                            v = CType(kv.Value, CheckBox).Checked
+                        ElseIf TypeOf kv.Value Is TextBox Then
+                            v = kv.Value.Text
+                        Else
+                            v = CObj(kv.Value).EditValue
+                        End If
+                        Dim err = ValidateEditorValue(v, kv.Key)
+                        If err IsNot Nothing Then
+                            MessageBox.Show(err, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            kv.Value.Focus()
+                            Return
+                        End If
+                        Dim old = GetRowCellValue(h, kv.Key)
+                        If TypeOf kv.Value Is TextBox AndAlso CStr(v) = FormatCellValue(kv.Key, old) Then Continue For
+                        SetRowCellValue(h, kv.Key, If(v, DBNull.Value))
+                    Next
+                    If UpdateCurrentRow() Then f.DialogResult = DialogResult.OK
+                End Sub
+            Dim args As New ShowingPopupEditFormEventArgs(f)
+            RaiseEvent ShowingPopupEditForm(Me, args)
+            If Not args.Allow Then Return
+            Dim owner = If(GridControl IsNot Nothing, GridControl.FindForm(), Nothing)
+            If f.ShowDialog(owner) <> DialogResult.OK AndAlso IsNewItemRow(h) Then DeleteRow(h)
+            f.Dispose()
+        End Sub
+
+        Public Sub CloseEditForm()
+        End Sub
+    End Class
+
+End Namespace

@@ -1,0 +1,56 @@
+' Stand-in for DevExpress (part 8, reports): DevExpress.XtraReports.UI.ReportPrintTool. Print sends the report's
+' pages to the printer named in PrinterSettings through WinForms printing; ShowPreviewDialog shows them.
+Imports System.Drawing.Printing
+
+Namespace DevExpress.XtraPrinting
+
+    Public Class PrintingSystemBase
+        Public Property ShowPrintStatusDialog As Boolean = True
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraReports.UI
+
+    ' The printer the pages go to; none named means the default printer.
+    Public Class ReportPrinterSettings
+        Public Property PrinterName As String
+    End Class
+
+    Public Class ReportPrintTool
+
+        Private ReadOnly _report As XtraReport
+
+        Public Sub New(report As DevExpress.XtraReports.IReport)
+            _report = DirectCast(report, XtraReport)
+        End Sub
+
+        Public ReadOnly Property PrinterSettings As New ReportPrinterSettings()
+        Public ReadOnly Property PrintingSystem As New DevExpress.XtraPrinting.PrintingSystemBase()
+
+        Public Sub Print()
+            Using doc = _report.MakePrintDocument(PrinterSettings.PrinterName)
+                If Not PrintingSystem.ShowPrintStatusDialog Then doc.PrintController = New StandardPrintController()
+                doc.Print()
+            End Using
+        End Sub
+
+        ' The pages one under the other, with a button that prints them.
+        Public Sub ShowPreviewDialog()
+            Using dlg As New Form With {.Text = "Print Preview", .WindowState = FormWindowState.Maximized, .ShowInTaskbar = False, .StartPosition = FormStartPosition.CenterScreen, .Size = New Size(900, 700)}
+                Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.DimGray}
+                For n = 0 To _report.PageCount - 1
+                    Dim img = _report.RenderImage(n)
+                    pages.Controls.Add(New PictureBox With {.Image = img, .Size = img.Size, .Margin = New Padding(20, 10, 20, 10)})
+                Next
+                Dim bar As New ToolStrip()
+                bar.Items.Add(New ToolStripButton("Print", Nothing, Sub() Print()))
+                bar.Items.Add(New ToolStripLabel(_report.PageCount & " page(s)"))
+                dlg.Controls.Add(pages)
+                dlg.Controls.Add(bar)
+                dlg.ShowDialog()
+            End Using
+        End Sub
+    End Class
+
+End Namespace
