@@ -386,7 +386,6 @@ Partial Class Startup
         Me.RibbonPageGroup11 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.RibbonPageGroup12 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.RibbonPageGroup13 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
-        Me.RibbonPageGroup14 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.edtDeleteOrder = New DevExpress.XtraBars.BarEditItem()
         Me.edtKeepSortApplied = New DevExpress.XtraBars.BarEditItem()
@@ -2252,7 +2251,7 @@ Partial Class Startup
         '
         'RibbonPage2
         '
-        Me.RibbonPage2.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroup7, Me.RibbonPageGroup8, Me.RibbonPageGroup11, Me.RibbonPageGroup13, Me.RibbonPageGroup14})
+        Me.RibbonPage2.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroup7, Me.RibbonPageGroup8, Me.RibbonPageGroup11, Me.RibbonPageGroup13})
         Me.RibbonPage2.Name = "RibbonPage2"
         Me.RibbonPage2.Text = "Reports and Settings"
         '
@@ -2486,14 +2485,6 @@ Partial Class Startup
         Me.RibbonPageGroup13.Name = "RibbonPageGroup13"
         Me.RibbonPageGroup13.ShowCaptionButton = False
         Me.RibbonPageGroup13.Text = "Recharge Grid"
-        '
-        'RibbonPageGroup14
-        '
-        Me.RibbonPageGroup14.AllowTextClipping = False
-        Me.RibbonPageGroup14.Name = "RibbonPageGroup14"
-        Me.RibbonPageGroup14.ShowCaptionButton = False
-        Me.RibbonPageGroup14.Text = ""
-        Me.RibbonPageGroup14.Visible = False
         '
         'RepositoryItemSearchControl1
         '
@@ -2845,7 +2836,6 @@ Partial Class Startup
     Friend WithEvents RibbonPageGroup11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents RibbonPageGroup12 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents RibbonPageGroup13 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents RibbonPageGroup14 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents edtDeleteOrder As DevExpress.XtraBars.BarEditItem
     Friend WithEvents edtKeepSortApplied As DevExpress.XtraBars.BarEditItem

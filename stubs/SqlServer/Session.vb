@@ -891,7 +891,9 @@ Namespace SqlServer
                     Dim decl(rd.FieldCount - 1) As String
                     For i = 0 To rd.FieldCount - 1
                         Try
-                            decl(i) = rd.GetDataTypeName(i).ToLowerInvariant()
+                            ' INTEGER/REAL/TEXT/BLOB in capitals is how the provider names a value with no declared type
+                            Dim dn = rd.GetDataTypeName(i)
+                            decl(i) = If(dn = "INTEGER" OrElse dn = "REAL" OrElse dn = "TEXT" OrElse dn = "BLOB", "", dn.ToLowerInvariant())
                         Catch
                             decl(i) = ""
                         End Try
@@ -932,7 +934,6 @@ Namespace SqlServer
                 Case "float", "double" : Return WireType.Float
                 Case "decimal", "numeric", "money", "smallmoney" : Return WireType.Decimal
                 Case "varchar", "nvarchar", "char", "nchar", "text", "ntext", "sysname", "uniqueidentifier", "xml", "time"
-                    If decl = "text" AndAlso rows.Count > 0 Then Exit Select
                     Return WireType.NVarChar
                 Case "varbinary", "binary", "image" : Return WireType.VarBinary
                 Case "date" : Return WireType.Date
@@ -958,7 +959,7 @@ Namespace SqlServer
                     If Not LooksIsoDate(CStr(v)) Then allDates = False
                 End If
             Next
-            If Not anyValue Then Return If(decl = "text", WireType.NVarChar, WireType.Int)
+            If Not anyValue Then Return WireType.Int
             If hasBlob Then Return WireType.VarBinary
             If hasText Then Return If(allDates AndAlso Not hasLong AndAlso Not hasDouble, WireType.DateTime, WireType.NVarChar)
             If hasDouble Then Return WireType.Float

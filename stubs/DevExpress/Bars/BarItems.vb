@@ -280,7 +280,7 @@ Namespace DevExpress.XtraBars
             End Get
         End Property
 
-        Public Property Manager As BarManager
+        Friend Property Manager As BarManager
             Get
                 Return fManager
             End Get
@@ -347,10 +347,6 @@ Namespace DevExpress.XtraBars
         End Property
 
         ' Raises ItemClick (the item's, then its manager's) as a click on the given link does.
-        Public Sub PerformClick()
-            PerformClick(Nothing, Nothing)
-        End Sub
-
         Friend Overridable Sub PerformClick(link As BarItemLink, fallbackManager As BarManager)
             If Not fEnabled Then Return
             Dim e As New ItemClickEventArgs(Me, If(link, New BarItemLink(Me)))
@@ -383,8 +379,7 @@ Namespace DevExpress.XtraBars
 
         Friend ReadOnly Property IsLarge As Boolean
             Get
-                Return fLargeGlyph IsNot Nothing OrElse
-                    (RibbonStyle And DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large) = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+                Return fLargeGlyph IsNot Nothing OrElse RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
             End Get
         End Property
 

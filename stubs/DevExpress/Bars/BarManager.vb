@@ -22,15 +22,6 @@ Namespace DevExpress.XtraBars
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(name As String) As BarItem
-            Get
-                For Each i As BarItem In List
-                    If i.Name = name Then Return i
-                Next
-                Return Nothing
-            End Get
-        End Property
-
         Public Function Add(item As BarItem) As Integer
             If List.Contains(item) Then Return List.IndexOf(item)
             Return List.Add(item)

@@ -156,15 +156,6 @@ Namespace DevExpress.XtraBars.Ribbon
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(name As String) As RibbonPageGroup
-            Get
-                For Each g As RibbonPageGroup In List
-                    If g.Name = name Then Return g
-                Next
-                Return Nothing
-            End Get
-        End Property
-
         Public Function Add(group As RibbonPageGroup) As Integer
             Return List.Add(group)
         End Function
@@ -178,10 +169,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Sub Remove(group As RibbonPageGroup)
             If List.Contains(group) Then List.Remove(group)
         End Sub
-
-        Public Function Contains(group As RibbonPageGroup) As Boolean
-            Return List.Contains(group)
-        End Function
 
         Protected Overrides Sub OnInsertComplete(index As Integer, value As Object)
             MyBase.OnInsertComplete(index, value)
@@ -307,14 +294,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Sub Remove(page As RibbonPage)
             If List.Contains(page) Then List.Remove(page)
         End Sub
-
-        Public Function Contains(page As RibbonPage) As Boolean
-            Return List.Contains(page)
-        End Function
-
-        Public Function IndexOf(page As RibbonPage) As Integer
-            Return List.IndexOf(page)
-        End Function
 
         Public Sub CopyTo(array As RibbonPage(), index As Integer)
             InnerList.CopyTo(array, index)
@@ -454,19 +433,9 @@ Namespace DevExpress.XtraBars.Ribbon
             Return List.Add(category)
         End Function
 
-        Public Sub AddRange(categories As RibbonPageCategory())
-            For Each c As RibbonPageCategory In categories
-                If c IsNot Nothing Then Add(c)
-            Next
-        End Sub
-
         Public Sub Remove(category As RibbonPageCategory)
             If List.Contains(category) Then List.Remove(category)
         End Sub
-
-        Public Function Contains(category As RibbonPageCategory) As Boolean
-            Return List.Contains(category)
-        End Function
 
         Protected Overrides Sub OnInsertComplete(index As Integer, value As Object)
             MyBase.OnInsertComplete(index, value)

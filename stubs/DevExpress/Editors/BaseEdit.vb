@@ -29,7 +29,8 @@ Namespace DevExpress.XtraEditors
                 Controls.Add(fInner)
                 HookInner(fInner)
             End If
-            SetStyle(ControlStyles.Selectable, True)
+            ' Tab and Shift+Tab go to the hosted control; Focus() still hands the focus on to it.
+            SetStyle(ControlStyles.Selectable, fInner Is Nothing)
             Size = New Size(100, 20)
         End Sub
 
@@ -41,12 +42,6 @@ Namespace DevExpress.XtraEditors
         Protected Overridable Function CreateInnerControl() As Control
             Return New Label With {.TextAlign = ContentAlignment.MiddleLeft}
         End Function
-
-        Protected ReadOnly Property InnerControl As Control
-            Get
-                Return fInner
-            End Get
-        End Property
 
         ' Forwards the hosted controls' keys and clicks to this editor's own events.
         Protected Sub HookInner(c As Control)

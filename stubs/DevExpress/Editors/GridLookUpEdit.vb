@@ -49,9 +49,16 @@ Namespace DevExpress.XtraEditors
                 AddHandler view.KeyDown, AddressOf ViewKeyDown
             End If
             If fGrid.MainView IsNot view Then fGrid.MainView = view
-            fGrid.DataSource = Properties.DataSource
-            FocusCurrent(view)
+            fGrid.DataSource = PopupSource()
             Return fGrid
+        End Function
+
+        ' The rows the drop-down's grid binds to: a BindingSource's list itself, so that moving in the drop-down
+        ' does not move the BindingSource's current row.
+        Private Function PopupSource() As Object
+            Dim ds As Object = Properties.DataSource
+            If TypeOf ds Is BindingSource Then Return CType(ds, BindingSource).List
+            Return ds
         End Function
 
         Private Sub FocusCurrent(view As DevExpress.XtraGrid.Views.Grid.GridView)
@@ -69,6 +76,11 @@ Namespace DevExpress.XtraEditors
             Loop
         End Sub
 
+        Friend Overrides Sub OnPopupShown(content As Control)
+            MyBase.OnPopupShown(content)
+            FocusCurrent(Properties.View)
+        End Sub
+
         Private Sub ViewRowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs)
             If e.Button <> MouseButtons.Left OrElse e.RowHandle < 0 OrElse Not IsPopupOpen Then Return
             Properties.View.FocusedRowHandle = e.RowHandle
@@ -83,7 +95,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Friend Overrides Sub FilterList(list As Control, text As String)
-            fGrid.DataSource = LookUpData.Filter(Properties.DataSource, text)
+            fGrid.DataSource = LookUpData.Filter(PopupSource(), text)
         End Sub
 
         Friend Overrides Function FocusedKey(list As Control, ByRef found As Boolean) As Object

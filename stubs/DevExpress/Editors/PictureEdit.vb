@@ -45,12 +45,20 @@ Namespace DevExpress.XtraEditors
                 Return fImage
             End Get
             Set(value As Image)
-                If Properties.PictureStoreMode = PictureStoreMode.ByteArray Then
+                If StoresBytes Then
                     EditValue = ImageToBytes(value)
                 Else
                     EditValue = value
                 End If
             End Set
+        End Property
+
+        ' Bytes when the store mode asks for them, or when the value already is bytes (a bound image column).
+        Private ReadOnly Property StoresBytes As Boolean
+            Get
+                If Properties.PictureStoreMode = PictureStoreMode.ByteArray Then Return True
+                Return Properties.PictureStoreMode = PictureStoreMode.Default AndAlso TypeOf EditValue Is Byte()
+            End Get
         End Property
 
         Friend Shared Function ImageToBytes(img As Image) As Byte()
@@ -104,7 +112,7 @@ Namespace DevExpress.XtraEditors
             If Properties.ReadOnly Then Return
             Using dlg As New OpenFileDialog With {.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.png;*.gif;*.tif;*.tiff|All files|*.*"}
                 If dlg.ShowDialog(FindForm()) <> DialogResult.OK Then Return
-                If Properties.PictureStoreMode = PictureStoreMode.ByteArray Then
+                If StoresBytes Then
                     EditValue = IO.File.ReadAllBytes(dlg.FileName)
                 Else
                     EditValue = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(dlg.FileName)))

@@ -59,6 +59,7 @@ Namespace DevExpress.XtraEditors
             If screenPos.X + fPopup.Width > area.Right Then screenPos.X = Math.Max(area.Left, area.Right - fPopup.Width)
             fPopup.Location = screenPos
             fPopup.Show(FindForm())
+            fPopup.Activate()
             OnPopupShown(content)
         End Sub
 

@@ -116,6 +116,9 @@ Namespace DevExpress.XtraEditors
             MyBase.ApplyAppearance()
             Dim a As DevExpress.Utils.AppearanceObject = MyBase.Properties.Appearance
             If a.Options.UseTextOptions Then fTextBox.TextAlign = ToHorizontalAlignment(a.TextOptions.HAlignment)
+            ' A text box does not take its parent's colours: give it the appearance's own.
+            If a.Options.UseBackColor AndAlso Not a.BackColor.IsEmpty Then fTextBox.BackColor = Color.FromArgb(255, a.BackColor)
+            If a.Options.UseForeColor AndAlso Not a.ForeColor.IsEmpty Then fTextBox.ForeColor = a.ForeColor
             Dim item As RepositoryItemTextEdit = TryCast(MyBase.Properties, RepositoryItemTextEdit)
             If item IsNot Nothing Then
                 fTextBox.UseSystemPasswordChar = item.UseSystemPasswordChar

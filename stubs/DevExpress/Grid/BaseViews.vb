@@ -58,7 +58,12 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If InitCount > 0 Then InitCount -= 1
-            If InitCount = 0 Then LayoutChanged()
+            If InitCount = 0 Then OnLoaded()
+        End Sub
+
+        ''' <summary>Called when the designer's initialization ends.</summary>
+        Friend Overridable Sub OnLoaded()
+            LayoutChanged()
         End Sub
 
         Public Overridable Sub BeginUpdate()
@@ -483,6 +488,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Overridable Sub DataChanged(rowsChanged As Boolean)
         End Sub
 
+        Friend Overrides Sub OnLoaded()
+            If DataList IsNot Nothing Then RefreshData()
+            LayoutChanged()
+        End Sub
+
         Friend Overridable Sub OnSortInfoAdded(index As Integer, info As GridColumnSortInfo)
         End Sub
 
@@ -668,6 +678,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Property FocusedColumn As GridColumn
             Get
+                If _focusedColumn Is Nothing Then EnsureFocusedColumn()
                 Return _focusedColumn
             End Get
             Set(value As GridColumn)
@@ -678,6 +689,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                 RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(prev, value))
             End Set
         End Property
+
+        ''' <summary>Gives the view a focused column (the first visible one) without raising an event.</summary>
+        Friend Sub EnsureFocusedColumn()
+            Dim vis = GetVisibleColumnList()
+            If vis.Count > 0 AndAlso (_focusedColumn Is Nothing OrElse Not vis.Contains(_focusedColumn)) Then _focusedColumn = vis(0)
+        End Sub
 
         Friend Sub SetFocusedColumnFromDisplay(value As GridColumn)
             FocusedColumn = value
@@ -945,7 +962,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
             UnboundValues.Remove(item)
             RefreshData()
-            RaiseEvent RowDeleted(Me, NewRowDeletedEventArgs(rowHandle, If(CObj(row), item)))
+            RaiseEvent RowDeleted(Me, New DevExpress.Data.RowDeletedEventArgs(rowHandle, If(CObj(row), item)))
         End Sub
 
         Public Sub DeleteSelectedRows()
@@ -954,13 +971,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 DeleteRow(h)
             Next
         End Sub
-
-        Private Shared Function NewRowDeletedEventArgs(rowHandle As Integer, row As Object) As DevExpress.Data.RowDeletedEventArgs
-            Dim t = GetType(DevExpress.Data.RowDeletedEventArgs)
-            Dim c = t.GetConstructor(New Type() {GetType(Integer), GetType(Object)})
-            If c IsNot Nothing Then Return CType(c.Invoke(New Object() {rowHandle, row}), DevExpress.Data.RowDeletedEventArgs)
-            Return CType(Activator.CreateInstance(t), DevExpress.Data.RowDeletedEventArgs)
-        End Function
 
         ' ---- editors ----
 
@@ -991,27 +1001,15 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Raises ValidatingEditor for a typed value: gives the error text, or Nothing when valid.</summary>
         Friend Function ValidateEditorValue(ByRef value As Object, Optional editFormColumn As GridColumn = Nothing) As String
-            Dim t = GetType(DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
             Dim e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs
-            Dim c = t.GetConstructor(New Type() {GetType(Object)})
             If editFormColumn IsNot Nothing Then
-                e = New DevExpress.XtraGrid.Views.Grid.EditFormValidateEditorEventArgs(editFormColumn)
-            ElseIf c IsNot Nothing Then
-                e = CType(c.Invoke(New Object() {value}), DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
+                e = New DevExpress.XtraGrid.Views.Grid.EditFormValidateEditorEventArgs(editFormColumn) With {.Value = value}
             Else
-                e = CType(Activator.CreateInstance(t), DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
+                e = New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(value)
             End If
-            Dim vp = t.GetProperty("Value")
-            If vp IsNot Nothing AndAlso vp.CanWrite Then vp.SetValue(e, value)
             RaiseEvent ValidatingEditor(Me, e)
-            Dim vprop = t.GetProperty("Value")
-            If vprop IsNot Nothing Then value = vprop.GetValue(e)
-            Dim validProp = t.GetProperty("Valid")
-            If validProp IsNot Nothing AndAlso Not CBool(validProp.GetValue(e)) Then
-                Dim errProp = t.GetProperty("ErrorText")
-                Dim msg = If(errProp IsNot Nothing, Convert.ToString(errProp.GetValue(e)), "")
-                Return If(String.IsNullOrEmpty(msg), "Invalid value", msg)
-            End If
+            value = e.Value
+            If Not e.Valid Then Return If(String.IsNullOrEmpty(e.ErrorText), "Invalid value", e.ErrorText)
             Return Nothing
         End Function
 

@@ -124,9 +124,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Friend Class GridViewGrid
         Inherits DataGridView
 
+        Friend EnterKeyHook As Func(Of Keys, Boolean)
+
         Public Sub New()
             DoubleBuffered = True
         End Sub
+
+        ' The grid handles Enter itself without a KeyDown event: the view's KeyDown sees it first.
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso EnterKeyHook IsNot Nothing AndAlso EnterKeyHook(keyData) Then Return True
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
     End Class
 
     Public Class GridView
@@ -144,7 +152,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _rowHeight As Integer = -1
         Private _findPanel As Panel
         Private _findBox As TextBox
-        Private _newRowLink As LinkLabel
+        Private _newRowLink As Label
 
         Public ReadOnly Property OptionsView As New GridOptionsView()
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior()
@@ -242,12 +250,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 .BorderStyle = System.Windows.Forms.BorderStyle.None,
                 .RowHeadersWidth = 24}
             _footer = New Panel() With {.Dock = DockStyle.Bottom, .Height = 22, .Visible = False}
-            _findPanel = New Panel() With {.Dock = DockStyle.Top, .Height = 28, .Visible = False, .Padding = New System.Windows.Forms.Padding(4)}
+            _findPanel = New Panel() With {.Dock = DockStyle.Top, .Height = 32, .Visible = False, .Padding = New System.Windows.Forms.Padding(4)}
             _findBox = New TextBox() With {.Dock = DockStyle.Fill}
-            Dim clear As New Button() With {.Text = "Clear", .Dock = DockStyle.Right, .Width = 60}
+            Dim clear As New Button() With {.Text = "Clear", .Dock = DockStyle.Right, .Width = 60, .Height = 24}
             _findPanel.Controls.Add(_findBox)
             _findPanel.Controls.Add(clear)
-            _newRowLink = New LinkLabel() With {.Text = "Click here to add a new row", .Height = 22, .TextAlign = ContentAlignment.MiddleCenter, .Visible = False}
+            _newRowLink = New Label() With {.Text = "Click here to add a new row", .AutoSize = False, .Height = 22, .TextAlign = ContentAlignment.MiddleCenter, .ForeColor = Color.Blue, .BackColor = SystemColors.Window, .Cursor = Cursors.Hand, .Visible = False}
             _host.Controls.Add(_dgv)
             _host.Controls.Add(_newRowLink)
             _host.Controls.Add(_footer)
@@ -257,7 +265,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                                  RefreshData()
                                              End Sub
             AddHandler clear.Click, Sub() _findBox.Text = ""
-            AddHandler _newRowLink.LinkClicked, Sub()
+            AddHandler _newRowLink.Click, Sub()
                                                     AddNewRow()
                                                     Dim first = GetVisibleColumnList().FirstOrDefault(Function(c) c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
                                                     If first IsNot Nothing Then FocusedColumn = first
@@ -289,6 +297,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                          RaiseKeyDown(e)
                                          If Not e.Handled Then GridControl?.RaiseGridKeyDown(e)
                                      End Sub
+            _dgv.EnterKeyHook = Function(k)
+                                    Dim e As New KeyEventArgs(k)
+                                    RaiseKeyDown(e)
+                                    Return e.Handled
+                                End Function
             AddHandler _dgv.KeyPress, Sub(s, e) RaiseKeyPress(e)
             AddHandler _dgv.KeyUp, Sub(s, e) RaiseKeyUp(e)
             AddHandler _dgv.MouseDown, Sub(s, e) RaiseMouseDown(e)
@@ -351,6 +364,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     ApplyAppearance(dc.HeaderCell.Style, col.AppearanceHeader)
                     _dgv.Columns.Add(dc)
                 Next
+                EnsureFocusedColumn()
             Finally
                 _building = False
                 _syncing = False
@@ -619,7 +633,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub ShowRepositoryEditor(col As GridColumn, rowIndex As Integer, colIndex As Integer)
             HideEditor()
-            Dim ed As Control = col.ColumnEdit.CreateEditor()
+            Dim ed As DevExpress.XtraEditors.BaseEdit = col.ColumnEdit.CreateEditor()
             If ed Is Nothing Then Return
             _editor = ed
             _editorColumn = col
@@ -627,8 +641,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ed.Bounds = _dgv.GetCellDisplayRectangle(colIndex, rowIndex, False)
             _dgv.Controls.Add(ed)
             Dim v = GetRowCellValue(rowIndex, col)
-            CObj(ed).EditValue = If(TypeOf v Is DBNull, Nothing, v)
-            AddHandler ed.Leave, Sub(s, e) If s Is _editor Then PostEditor() : HideEditor()
+            ed.EditValue = If(TypeOf v Is DBNull, Nothing, v)
+            AddHandler ed.Leave, Sub(s, e)
+                                     If s IsNot _editor Then Return
+                                     PostEditor()
+                                     _dgv.BeginInvoke(New MethodInvoker(Sub() If _editor Is s Then HideEditor()))
+                                 End Sub
             AddHandler ed.KeyDown, AddressOf Editor_KeyDown
             ed.Focus()
         End Sub
@@ -648,7 +666,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>Writes the open editor's value to its cell.</summary>
         Public Overrides Function PostEditor() As Boolean
             If _editor IsNot Nothing Then
-                Dim v As Object = CObj(_editor).EditValue
+                Dim v As Object = CType(_editor, DevExpress.XtraEditors.BaseEdit).EditValue
                 Dim err = ValidateEditorValue(v)
                 If err IsNot Nothing Then
                     MessageBox.Show(err, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -700,8 +718,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim ed As Control
                 Dim u = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
                 If c.ColumnEdit IsNot Nothing Then
-                    ed = c.ColumnEdit.CreateEditor()
-                    CObj(ed).EditValue = If(TypeOf v Is DBNull, Nothing, v)
+                    Dim be = c.ColumnEdit.CreateEditor()
+                    be.EditValue = If(TypeOf v Is DBNull, Nothing, v)
+                    ed = be
                 ElseIf u Is GetType(Boolean) Then
                     ed = New CheckBox() With {.Checked = DevExpress.XtraGrid.CriteriaNode.Truth(DevExpress.XtraGrid.CriteriaNode.Norm(v))}
                 Else
@@ -734,7 +753,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         ElseIf TypeOf kv.Value Is TextBox Then
                             v = kv.Value.Text
                         Else
-                            v = CObj(kv.Value).EditValue
+                            v = CType(kv.Value, DevExpress.XtraEditors.BaseEdit).EditValue
                         End If
                         Dim err = ValidateEditorValue(v, kv.Key)
                         If err IsNot Nothing Then

@@ -251,7 +251,8 @@ Namespace DevExpress.XtraGrid.Views.Tile
             _tiles.Clear()
             _groupHeaders.Clear()
             If Not Appearance.EmptySpace.BackColor.IsEmpty Then _panel.BackColor = Appearance.EmptySpace.BackColor
-            Dim pad = OptionsTiles.Padding
+            Dim p0 = OptionsTiles.Padding
+            Dim pad As New System.Windows.Forms.Padding(Math.Max(0, p0.Left), Math.Max(0, p0.Top), Math.Max(0, p0.Right), Math.Max(0, p0.Bottom))
             Dim gap = OptionsTiles.IndentBetweenItems
             Dim size = OptionsTiles.ItemSize
             Dim client = _panel.ClientSize
@@ -416,7 +417,7 @@ Namespace DevExpress.XtraGrid.Views.Tile
                 Dim text As String = el.Text
                 If el.Column IsNot Nothing Then
                     value = GetRowCellValue(h, el.Column)
-                    text = If(String.IsNullOrEmpty(el.Text), GetRowCellDisplayText(h, el.Column), el.Text & " " & GetRowCellDisplayText(h, el.Column))
+                    text = GetRowCellDisplayText(h, el.Column)
                 End If
                 Dim img As Image = el.Image
                 If TypeOf value Is Image Then img = CType(value, Image)
@@ -496,6 +497,10 @@ Namespace DevExpress.XtraGrid.Views.Tile
             If align = DevExpress.XtraEditors.TileItemContentAlignment.Manual OrElse (align = DevExpress.XtraEditors.TileItemContentAlignment.Default AndAlso Not location.IsEmpty) Then
                 x = inner.Left + location.X
                 y = inner.Top + location.Y
+            ElseIf align <> DevExpress.XtraEditors.TileItemContentAlignment.Default Then
+                ' the location shifts the aligned element
+                x += location.X
+                y += location.Y
             ElseIf align = DevExpress.XtraEditors.TileItemContentAlignment.Default AndAlso placed.Count > 0 Then
                 ' an element without a place goes under the previous one
                 Dim prev = placed.LastOrDefault(Function(p) Not p.IsEmpty)
