@@ -87,7 +87,7 @@ Public Class DayEndProcessReport
         {.Id = Startup.RibbonControl1.Manager.GetNewItemId,
          .Caption = "Export To Excel",
          .LargeGlyph = New System.Drawing.Bitmap("Images\ExportExcel.png")}
-        AddHandler barBtnExcel.ItemClick, Sub() ExporttoItem()
+        AddHandler barBtnExcel.ItemClick, Sub() Me.ExporttoItem()
         rgbiExportToExcel.ItemLinks.AddRange(New BarButtonItem() {barBtnExcel})
 
         ''ADDITIONAL

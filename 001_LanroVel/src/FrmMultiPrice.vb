@@ -27,7 +27,7 @@ Public Class frmMultiPrice
         End Try
     End Sub
 
-    Private Sub LookUpEdit1_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles LookUpEdit1.Properties.ButtonClick
+    Private Sub LookUpEdit1_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles LookUpEdit1.ButtonClick
         If (e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus) Then
             Child(New FrmADD_Category(), False)
             ' ClearBeforeFill is set, so refilling replaces the category rows rather than adding

@@ -57,6 +57,35 @@ Public Class FrmMultiPrice_Set
     End Sub
 
     ''' <summary>
+    ''' Fills dtDetail with one row per item of the company for category G_CID: the stored
+    ''' Multi_PriceMaster row where there is one, otherwise a new row (ID 0, Price 0) at the item's
+    ''' selling price, which the save inserts once a price is given.
+    ''' </summary>
+    Private Sub FrmMultiPrice_Set_Load(ByVal sender As Object, ByVal e As EventArgs)
+        dtDetail = PayDetailTable()
+        Dim CategoryName As String
+        Using cn As New SqlConnection(con)
+            cn.Open()
+            Dim cmd As New SqlCommand("SELECT [Master Category] FROM [dbo].[Master Category] WHERE [id] = @id", cn)
+            cmd.Parameters.AddWithValue("@id", G_CID)
+            CategoryName = Convert.ToString(cmd.ExecuteScalar())
+        End Using
+        Dim db As New DataClasses1DataContext
+        Dim Stored = (From i In db.Multi_PriceMasters Where i.Category_ID = G_CID And i.Company_Code = _CompanyCode Select i).ToList
+        For Each item As DataRow In DrateNex_OfficeDataSet.Item.Rows
+            Dim ItemID As Integer = item("id")
+            Dim m As Multi_PriceMaster = Stored.FirstOrDefault(Function(x) x.Item = ItemID)
+            If m IsNot Nothing Then
+                dtDetail.Rows.Add(m.ID, ItemID, m.Description, m.Type, m.HSN_SAC, G_CID, m.Category_Name, Convert.ToDouble(m.Price), _CompanyCode, Convert.ToDouble(m.SellingPrice), Convert.ToBoolean(m.SellIncludeTax), Convert.ToDouble(m.Different), Convert.ToDouble(m.Per))
+            Else
+                Dim Selling As Double = Val(item("Selling Price").ToString)
+                dtDetail.Rows.Add(0, ItemID, item("Description").ToString, item("Type").ToString, item("HSN/SAC").ToString, G_CID, CategoryName, 0.0, _CompanyCode, Selling, Convert.ToBoolean(IIf(IsDBNull(item("Sell Include Tax")), False, item("Sell Include Tax"))), Selling, 0.0)
+            End If
+        Next
+        GridControl1.DataSource = dtDetail
+    End Sub
+
+    ''' <summary>
     ''' Per is Price as a percentage of Selling Price, and Different is Selling Price minus Price.
     ''' For example, 200 and 150 give Per 75 and Different 50, and Price then works out again to
     ''' 150.

@@ -23,13 +23,6 @@ Partial Public Class FrmNewPurchase_Order
 
 
     ''' <summary>
-    ''' Pairs a row ID with the name of the table that row came from.
-    ''' </summary>
-    Public Class DeletedList
-        Public iID As Integer
-        Public itable As String
-    End Class
-    ''' <summary>
     ''' Mode decides what gets loaded. InitializeComponent must run before the Select because the
     ''' adapters, dataset and binding source it uses are created there.
     ''' </summary>

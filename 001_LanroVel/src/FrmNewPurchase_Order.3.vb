@@ -335,4 +335,8 @@ Partial Public Class FrmNewPurchase_Order
         GetFromSearchLookup = i
     End Function
 
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub mh(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

@@ -22,7 +22,13 @@ Imports System.Drawing.Printing
 Partial Public Class FrmNewPurchase_Order
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
+    ''' <summary>
+    ''' A line removed from the order: its item, quantity and order id, and the row ID with the
+    ''' name of the table that row came from.
+    ''' </summary>
     Public Class DeletedList
+        Public iID As Integer
+        Public itable As String
         Public Property ItemID As Integer
         Public Property ItemQuantity As Integer
         Public Property OrderID As Integer

@@ -309,4 +309,8 @@ Partial Public Class FrmNewPurchase_Order1
             WaitStop()
         End If
     End Sub
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub LeaveNow(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

@@ -312,4 +312,8 @@ Partial Public Class FrmSaleInvoice_Return
     End Function
 
 
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

@@ -302,4 +302,8 @@ Partial Public Class FrmSaleInvoice_Return1
     End Sub
 
 
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub rx(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

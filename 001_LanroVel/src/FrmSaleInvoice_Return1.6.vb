@@ -184,13 +184,13 @@ Partial Public Class FrmSaleInvoice_Return1
     End Sub
 
     Private Sub BarButtonItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
-        Child(New LanroVel.New_Business(Mode.NewRow))
+        Child(New LanroVel.New_Business(Mode.NewRow, 1))
         ' Refills the business list, so a business added in the child form can be picked here.
         BusinessTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Business, _CompanyCode)
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem6.ItemClick
-        Child(New LanroVel.Add_New_Item(Mode.NewRow))
+        Child(New LanroVel.Add_New_Item(Mode.NewRow, -1))
         ' Refills the item list for the same reason, for items added in the child form.
         ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)
     End Sub

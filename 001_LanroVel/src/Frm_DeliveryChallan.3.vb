@@ -332,4 +332,8 @@ Partial Public Class Frm_DeliveryChallan
         Return val
     End Function
 
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub py(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

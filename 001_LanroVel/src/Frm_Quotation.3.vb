@@ -315,4 +315,8 @@ Partial Public Class Frm_Quotation
         Return sID
 
     End Function
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub qc(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

@@ -152,13 +152,13 @@ Partial Public Class Frm_Quotation
     End Sub
 
     Private Sub BarButtonItem5_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem5.ItemClick
-        GlobalModule.Child(New New_Business(Mode.NewRow), True)
+        GlobalModule.Child(New New_Business(Mode.NewRow, 1), True)
         ' Refilled so a business added in the child form can be picked here.
         BusinessTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Business, _CompanyCode)
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem6.ItemClick
-        GlobalModule.Child(New Add_New_Item(Mode.NewRow), True)
+        GlobalModule.Child(New Add_New_Item(Mode.NewRow, -1), True)
         ' Refilled so an item added in the child form appears in the item lookup.
         ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)
     End Sub

@@ -228,4 +228,8 @@ Partial Public Class Frm_Quotation1
             WindowsUIButtonPanel1.Enabled = False
         End If
     End Sub
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub qe(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

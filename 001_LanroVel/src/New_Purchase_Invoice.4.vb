@@ -224,4 +224,8 @@ Partial Public Class New_Purchase_Invoice
 
     End Sub
 
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub og(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

@@ -213,4 +213,8 @@ Partial Public Class New_Purchase_Invoice1
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(s.Properties.View, DevExpress.XtraGrid.Views.Grid.GridView)
         GetFromSearchLookup = view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub fall(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
 End Class

@@ -232,7 +232,7 @@ Partial Public Class New_Purchase_Invoice1
     Private Sub BarButtonItem5_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem5.ItemClick
         ' The item table is refilled after opening Add_New_Item, so the item search can list a
         ' newly added item.
-        Child(New Add_New_Item(Mode.NewRow, , , -1), False)
+        Child(New Add_New_Item(Mode.NewRow, -1), False)
         ItemTableAdapter.Fill(DrateNex_OfficeDataSet.Item, _CompanyCode)
     End Sub
 

@@ -55,6 +55,28 @@ Public Class Sale_InvoiceWindow
     End Function
 
     ''' <summary>
+    ''' Ribbon "Remove": deletes the focused invoice, then its item lines (matched on Invoice_Code
+    ''' equal to the invoice id), as the delivery challan list does.
+    ''' </summary>
+    Private Sub DeleteRecord(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+        If CheckRow(GridView1) Then
+            If Question("Are you sure to delete this Sale Invoice ?") Then
+                Dim dc As New DataClasses1DataContext
+                Dim rowId As Integer = CInt(Val(GetRowValue(GridView1, colid)))
+                Dim invoice As Sale_Invoice = (From i In dc.Sale_Invoices Where i.id = rowId Select i).FirstOrDefault
+                dc.Sale_Invoices.DeleteOnSubmit(invoice)
+                dc.SubmitChanges()
+                For Each item In (From i In dc.Sale_Invoice_Item_Lists Where i.Invoice_Code = rowId Select i).ToList
+                    dc.Sale_Invoice_Item_Lists.DeleteOnSubmit(item)
+                Next
+                dc.SubmitChanges()
+                MessageBox.Show("Delete Record Successfull.....")
+                refresh()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Index 0 of each array is the caption and index 1 the name. Both arrays need at least two
     ''' entries or the indexing throws.
     ''' </summary>

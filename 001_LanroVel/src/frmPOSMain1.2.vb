@@ -40,7 +40,7 @@ Partial Public Class frmPOSMain1
 
                 ' Convert.ToInt32 rounds to the nearest whole rupee, with halves going to the even
                 ' number: 1234.5 shows as 1234 and 1235.5 as 1236.
-                btnTodaySales.Caption = "Today Sales Rs." & Convert.ToInt32(dt.Rows(0).Item("Sale_Amt"))
+                btnTodaySales.Caption = "Today Sales Rs." & System.Convert.ToInt32(dt.Rows(0).Item("Sale_Amt"))
 
             End If
 
@@ -56,7 +56,7 @@ Partial Public Class frmPOSMain1
                 da1.Fill(dt)
             End Using
             If dt.Rows.Count > 0 Then
-                btnCashCounter.Caption = "Cash Counter Rs." & Convert.ToInt32(dt.Rows(0).Item("Closing_Amount"))
+                btnCashCounter.Caption = "Cash Counter Rs." & System.Convert.ToInt32(dt.Rows(0).Item("Closing_Amount"))
             End If
 
             cn.Close()

@@ -81,10 +81,5 @@ Partial Public Class frmPOSMain1
     ''' handlers or raise the event.
     ''' </summary>
     Private Shared Event EnterKeyPressed As EnterKeyEventHandler
-    ''' <summary>
-    ''' A Dim at class level is Private in Visual Basic. Both strings start as Nothing until
-    ''' assigned.
-    ''' </summary>
-    Dim consss As String
 
 End Class

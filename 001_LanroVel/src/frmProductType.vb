@@ -16,7 +16,7 @@ Public Class frmProductType
     End Sub
 
     Private Sub frmProductType_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Call GridMajorProperty(GridView1)
+        Call GridMajorProperty(GridView1, True, GridDesign.Simple, True)
 
         Dim puc As Integer = _CompanyCode
         ' Only the current company's product types are loaded.

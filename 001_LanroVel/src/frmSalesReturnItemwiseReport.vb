@@ -133,7 +133,7 @@ Public Class frmSalesReturnItemwiseReport
             Dim IService As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, MailMsg)
             IService.Export()
             Dim client As New SmtpClient(_EmailHost)
-            Dim basicAuthenticationInfo As New System.Net.NetworkCredential(_From, IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword))
+            Dim basicAuthenticationInfo As New System.Net.NetworkCredential(_From, CStr(IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)))
             client.Port = 587
             client.Credentials = basicAuthenticationInfo
             client.EnableSsl = True

@@ -11,6 +11,8 @@ Namespace DevExpress.XtraEditors
         Private fEditValue As Object
         Private ReadOnly fInner As Control
         Private fStyleController As IStyleController
+        Private ReadOnly fInPlace As Boolean
+        Private fEntered As Boolean
 
         Public Event EditValueChanged As EventHandler
 
@@ -20,6 +22,7 @@ Namespace DevExpress.XtraEditors
 
         ' An editor for a given repository item (the grid's in-cell editor); Nothing makes the editor's own item.
         Friend Sub New(item As RepositoryItem)
+            fInPlace = item IsNot Nothing
             If item Is Nothing Then item = CreateRepositoryItem()
             fProperties = item
             AddHandler item.PropertiesChanged, AddressOf OnPropertiesChangedHandler
@@ -145,7 +148,20 @@ Namespace DevExpress.XtraEditors
 
         Protected Overridable Sub OnEditValueChanged(e As EventArgs)
             RaiseEvent EditValueChanged(Me, e)
-            fProperties.RaiseEditValueChanged(Me, e)
+            If RaisesItemEvents Then fProperties.RaiseEditValueChanged(Me, e)
+        End Sub
+
+        ' An in-cell editor tells its repository item of changes only once the user is in it: the value the grid
+        ' puts in when it opens the editor is no edit.
+        Friend ReadOnly Property RaisesItemEvents As Boolean
+            Get
+                Return Not fInPlace OrElse fEntered
+            End Get
+        End Property
+
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            fEntered = True
+            MyBase.OnEnter(e)
         End Sub
 
         ' Shows the edit value in the hosted control.

@@ -55,7 +55,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overridable Sub OnCheckedChanged(e As EventArgs)
             RaiseEvent CheckedChanged(Me, e)
-            Properties.RaiseCheckedChanged(Me, e)
+            If RaisesItemEvents Then Properties.RaiseCheckedChanged(Me, e)
         End Sub
 
         Friend Shared Function ToBoolean(value As Object) As Boolean

@@ -186,7 +186,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
-        Public Property DropDownRows As Integer = 7
+        Friend Property DropDownRows As Integer = 7
 
         Public Property Sorted As Boolean
             Get

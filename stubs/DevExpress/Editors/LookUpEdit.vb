@@ -343,10 +343,12 @@ Namespace DevExpress.XtraEditors.Repository
         Friend Event RowsChanged As EventHandler
 
         Private Sub OnSourceListChanged(sender As Object, e As ListChangedEventArgs)
+            fKeyIndex = Nothing
             RaiseEvent RowsChanged(Me, EventArgs.Empty)
         End Sub
 
         Private Sub OnDataChanged()
+            fKeyIndex = Nothing
             OnPropertiesChanged()
         End Sub
 
@@ -370,8 +372,25 @@ Namespace DevExpress.XtraEditors.Repository
             Return FieldValue(rowIndex, fValueMember)
         End Function
 
+        ' Row positions by key text, built on first use and dropped when the rows or members change.
+        Private fKeyIndex As Dictionary(Of String, Integer)
+
         Friend Function IndexOfKey(key As Object) As Integer
             If key Is Nothing OrElse TypeOf key Is DBNull Then Return -1
+            If fKeyIndex Is Nothing Then
+                Dim map As New Dictionary(Of String, Integer)
+                Dim rowList As IList = Rows()
+                Dim rowProps As PropertyDescriptorCollection = LookUpData.GetProperties(fDataSource)
+                For i As Integer = 0 To rowList.Count - 1
+                    Dim k As Object = LookUpData.GetValue(rowProps, rowList(i), fValueMember)
+                    If k Is Nothing OrElse TypeOf k Is DBNull Then Continue For
+                    Dim text As String = Convert.ToString(k, Globalization.CultureInfo.InvariantCulture)
+                    If Not map.ContainsKey(text) Then map.Add(text, i)
+                Next
+                fKeyIndex = map
+            End If
+            Dim found As Integer
+            If fKeyIndex.TryGetValue(Convert.ToString(key, Globalization.CultureInfo.InvariantCulture), found) Then Return found
             Dim list As IList = Rows()
             Dim props As PropertyDescriptorCollection = LookUpData.GetProperties(fDataSource)
             For i As Integer = 0 To list.Count - 1

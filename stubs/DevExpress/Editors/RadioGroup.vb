@@ -185,7 +185,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property ItemHorzAlignment As DevExpress.XtraEditors.RadioItemHorzAlignment
 
-        Public Property Columns As Integer
+        Friend Property Columns As Integer
             Get
                 Return fColumns
             End Get
@@ -232,7 +232,7 @@ Namespace DevExpress.XtraEditors.Controls
 
         Public Property Value As Object
         Public Property Description As String = ""
-        Public Property Enabled As Boolean = True
+        Friend Property Enabled As Boolean = True
     End Class
 
     Public Class RadioGroupItemCollection

@@ -22,8 +22,28 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
-        Public Property NullValuePrompt As String = ""
+        Private fNullValuePrompt As String = ""
+        Private fNullValuePromptShowForEmptyValue As Boolean
+
+        Public Property NullValuePrompt As String
+            Get
+                Return fNullValuePrompt
+            End Get
+            Set(value As String)
+                fNullValuePrompt = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
         Public Property NullValuePromptShowForEmptyValue As Boolean
+            Get
+                Return fNullValuePromptShowForEmptyValue
+            End Get
+            Set(value As Boolean)
+                fNullValuePromptShowForEmptyValue = value
+                OnPropertiesChanged()
+            End Set
+        End Property
         Public Property ContextImage As Image
 
         Public Property PasswordChar As Char

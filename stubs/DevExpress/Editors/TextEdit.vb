@@ -8,6 +8,7 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
 
         Private fTextBox As TextBox
+        Private fPrompt As Label
         Private fUpdating As Boolean
 
         Public Sub New()
@@ -27,6 +28,12 @@ Namespace DevExpress.XtraEditors
             AddHandler fTextBox.TextChanged, AddressOf TextBoxTextChanged
             AddHandler fTextBox.KeyPress, AddressOf TextBoxKeyPress
             AddHandler fTextBox.Leave, AddressOf TextBoxLeave
+            ' Properties.NullValuePrompt: grey text over the empty box while the box has no focus.
+            fPrompt = New Label With {.Dock = DockStyle.Fill, .ForeColor = SystemColors.GrayText, .BackColor = SystemColors.Window,
+                                      .TextAlign = ContentAlignment.MiddleLeft, .Visible = False, .AutoSize = False}
+            AddHandler fPrompt.Click, Sub(s, e) fTextBox.Focus()
+            AddHandler fTextBox.Enter, Sub(s, e) ShowPrompt()
+            fTextBox.Controls.Add(fPrompt)
             Return fTextBox
         End Function
 
@@ -97,6 +104,18 @@ Namespace DevExpress.XtraEditors
 
         Private Sub TextBoxLeave(sender As Object, e As EventArgs)
             CommitText()
+            ShowPrompt()
+        End Sub
+
+        Private Sub ShowPrompt()
+            Dim item As RepositoryItemTextEdit = TryCast(MyBase.Properties, RepositoryItemTextEdit)
+            Dim show As Boolean = item IsNot Nothing AndAlso Not String.IsNullOrEmpty(item.NullValuePrompt) AndAlso Not fTextBox.Focused AndAlso fTextBox.Text = ""
+            If show AndAlso Not item.NullValuePromptShowForEmptyValue Then show = EditValue Is Nothing OrElse TypeOf EditValue Is DBNull
+            If show Then
+                fPrompt.Text = item.NullValuePrompt
+                fPrompt.BackColor = fTextBox.BackColor
+            End If
+            fPrompt.Visible = show
         End Sub
 
         Protected Overrides Sub UpdateInner()
@@ -110,6 +129,7 @@ Namespace DevExpress.XtraEditors
             Finally
                 fUpdating = False
             End Try
+            ShowPrompt()
         End Sub
 
         Protected Overrides Sub ApplyAppearance()

@@ -1,5 +1,5 @@
-' Stand-in for DevExpress, parts 4 and 5: the banded grid views (shown as a grid with band captions
-' above their columns' captions), CardView, and LayoutView (one card per row listing its fields).
+' Stand-in for DevExpress, parts 4 and 5: the banded grid views (shown as a plain grid of their
+' columns; bands are kept as settings), CardView, and LayoutView (one card per row listing its fields).
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base

@@ -1,6 +1,6 @@
 ' Stand-in for DevExpress, part 4 (grid): BaseView and ColumnView, the views' data engine.
 ' A view works on the rows of its GridControl's DataSource/DataMember (a BindingSource, DataTable,
-' DataView, a list of objects, or any IListSource such as a data source component): row rowHandles are
+' DataView, a list of objects, or any IListSource such as a data source component): row handles are
 ' positions in the filtered and sorted order; values go through the list's property descriptors.
 Imports DevExpress.XtraGrid.Columns
 
@@ -390,6 +390,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                             Continue For
                         End If
                         If Not String.IsNullOrEmpty(FindFilterText) AndAlso Not MatchesFindText(item) Then Continue For
+                        If AutoFilterTexts.Count > 0 AndAlso Not MatchesAutoFilter(item) Then Continue For
                         If ActiveFilterEnabled AndAlso (_filterNode IsNot Nothing OrElse filters.Count > 0) Then
                             Dim getter As Func(Of String, Object) = Function(f) GetItemValue(item, f)
                             Dim ok = True
@@ -445,6 +446,16 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>The text of the find panel: rows show when a visible column's text contains it.</summary>
         Friend FindFilterText As String = ""
+
+        ''' <summary>The texts typed into the auto filter row: a row shows when each column's text begins with its text.</summary>
+        Friend ReadOnly AutoFilterTexts As New Dictionary(Of GridColumn, String)
+
+        Private Function MatchesAutoFilter(item As Object) As Boolean
+            For Each kv In AutoFilterTexts
+                If Not FormatCellValue(kv.Key, GetItemValue(item, kv.Key.FieldName)).StartsWith(kv.Value, StringComparison.CurrentCultureIgnoreCase) Then Return False
+            Next
+            Return True
+        End Function
 
         Private Function MatchesFindText(item As Object) As Boolean
             For Each c In GetVisibleColumnList()
@@ -1015,7 +1026,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ' ---- summaries ----
 
-        ''' <summary>A total over the filtered rows (or the given row rowHandles).</summary>
+        ''' <summary>A total over the filtered rows (or the given row handles).</summary>
         Friend Function ComputeSummary(type As DevExpress.Data.SummaryItemType, fieldName As String, rowHandles As IEnumerable(Of Integer)) As Object
             If rowHandles Is Nothing Then rowHandles = Enumerable.Range(0, RowCount)
             Dim values As New List(Of Object)

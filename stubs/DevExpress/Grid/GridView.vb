@@ -153,6 +153,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _findPanel As Panel
         Private _findBox As TextBox
         Private _newRowLink As Label
+        Private _autoFilterPanel As Panel
+        Private ReadOnly _autoFilterBoxes As New Dictionary(Of GridColumn, TextBox)
 
         Public ReadOnly Property OptionsView As New GridOptionsView()
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior()
@@ -259,7 +261,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _host.Controls.Add(_dgv)
             _host.Controls.Add(_newRowLink)
             _host.Controls.Add(_footer)
+            _autoFilterPanel = New Panel() With {.Dock = DockStyle.Top, .Height = 24, .Visible = False}
+            _host.Controls.Add(_autoFilterPanel)
             _host.Controls.Add(_findPanel)
+            AddHandler _dgv.Scroll, Sub(s, e) PositionAutoFilter()
+            AddHandler _dgv.ColumnWidthChanged, Sub(s, e) PositionAutoFilter()
+            AddHandler _dgv.Resize, Sub(s, e) PositionAutoFilter()
+            AddHandler _dgv.Paint, Sub(s, e) PositionAutoFilter()
             AddHandler _findBox.TextChanged, Sub()
                                                  FindFilterText = _findBox.Text.Trim()
                                                  RefreshData()
@@ -365,6 +373,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     _dgv.Columns.Add(dc)
                 Next
                 EnsureFocusedColumn()
+                BuildAutoFilter()
             Finally
                 _building = False
                 _syncing = False
@@ -402,8 +411,45 @@ Namespace DevExpress.XtraGrid.Views.Grid
             UpdateStrips()
         End Sub
 
+        ''' <summary>One text box per visible column in the auto filter row.</summary>
+        Private Sub BuildAutoFilter()
+            For Each b In _autoFilterBoxes.Values
+                _autoFilterPanel.Controls.Remove(b)
+                b.Dispose()
+            Next
+            _autoFilterBoxes.Clear()
+            For Each col In GetVisibleColumnList()
+                Dim c = col
+                Dim tb As New TextBox()
+                If AutoFilterTexts.ContainsKey(c) Then tb.Text = AutoFilterTexts(c)
+                AddHandler tb.TextChanged, Sub()
+                                               If tb.Text = "" Then AutoFilterTexts.Remove(c) Else AutoFilterTexts(c) = tb.Text
+                                               RefreshData()
+                                           End Sub
+                _autoFilterBoxes(c) = tb
+                _autoFilterPanel.Controls.Add(tb)
+            Next
+            PositionAutoFilter()
+        End Sub
+
+        Private Sub PositionAutoFilter()
+            If _autoFilterPanel Is Nothing OrElse Not _autoFilterPanel.Visible Then Return
+            For i = 0 To _dgv.Columns.Count - 1
+                Dim col = ColumnOf(i)
+                Dim tb As TextBox = Nothing
+                If col Is Nothing OrElse Not _autoFilterBoxes.TryGetValue(col, tb) Then Continue For
+                Dim r = _dgv.GetColumnDisplayRectangle(i, False)
+                tb.Visible = r.Width > 0
+                If r.Width > 0 Then tb.Bounds = New Rectangle(r.X, 1, r.Width, 22)
+            Next
+        End Sub
+
         ''' <summary>Shows the find panel, the new item row and the footer as the options say.</summary>
         Private Sub UpdateStrips()
+            If _autoFilterPanel.Visible <> OptionsView.ShowAutoFilterRow Then
+                _autoFilterPanel.Visible = OptionsView.ShowAutoFilterRow
+                PositionAutoFilter()
+            End If
             _findPanel.Visible = OptionsFind.AlwaysVisible
             _footer.Visible = OptionsView.ShowFooter
             Dim pos = OptionsView.NewItemRowPosition
@@ -763,6 +809,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         End If
                         Dim old = GetRowCellValue(h, kv.Key)
                         If TypeOf kv.Value Is TextBox AndAlso CStr(v) = FormatCellValue(kv.Key, old) Then Continue For
+                        If Object.Equals(DevExpress.XtraGrid.CriteriaNode.Norm(old), DevExpress.XtraGrid.CriteriaNode.Norm(v)) Then Continue For
                         SetRowCellValue(h, kv.Key, If(v, DBNull.Value))
                     Next
                     If UpdateCurrentRow() Then f.DialogResult = DialogResult.OK

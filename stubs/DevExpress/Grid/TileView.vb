@@ -265,42 +265,45 @@ Namespace DevExpress.XtraGrid.Views.Tile
                 perLine = If(OptionsTiles.ColumnCount > 0, OptionsTiles.ColumnCount, Math.Max(1, (client.Width - pad.Horizontal - SystemInformation.VerticalScrollBarWidth + gap) \ (size.Width + gap)))
             End If
             Dim groupCol = ColumnSet.GroupColumn
-            Dim line = 0, pos = 0
-            Dim lineStart = If(horizontal, pad.Left, pad.Top)
+            Dim groupTextH = If(groupCol IsNot Nothing, 24, 0)
+            Dim x = pad.Left, y = pad.Top, pos = 0
             Dim lastGroup As String = Nothing
             Dim maxRight = 0, maxBottom = 0
-            Dim groupTextH = If(groupCol IsNot Nothing, 24, 0)
             For h = 0 To RowCount - 1
                 If groupCol IsNot Nothing Then
                     Dim g = GetRowCellDisplayText(h, groupCol)
                     If lastGroup Is Nothing OrElse g <> lastGroup Then
+                        ' a new group starts a new line (or column) after an indent, under its caption
+                        If pos > 0 Then
+                            If horizontal Then x += size.Width + gap Else y += size.Height + gap
+                            pos = 0
+                        End If
                         If lastGroup IsNot Nothing Then
-                            If horizontal Then
-                                lineStart += (line + If(pos > 0, 1, 0)) * (size.Width + gap) - gap + OptionsTiles.IndentBetweenGroups
-                            Else
-                                lineStart += (line + If(pos > 0, 1, 0)) * (size.Height + gap) - gap + OptionsTiles.IndentBetweenGroups + groupTextH
-                            End If
-                            line = 0 : pos = 0
+                            If horizontal Then x += OptionsTiles.IndentBetweenGroups Else y += OptionsTiles.IndentBetweenGroups
                         End If
                         lastGroup = g
                         If horizontal Then
-                            _groupHeaders.Add(New KeyValuePair(Of String, Rectangle)(g, New Rectangle(lineStart, pad.Top, size.Width, groupTextH)))
+                            _groupHeaders.Add(New KeyValuePair(Of String, Rectangle)(g, New Rectangle(x, pad.Top, size.Width, groupTextH)))
                         Else
-                            _groupHeaders.Add(New KeyValuePair(Of String, Rectangle)(g, New Rectangle(pad.Left, lineStart, client.Width - pad.Horizontal, groupTextH)))
+                            _groupHeaders.Add(New KeyValuePair(Of String, Rectangle)(g, New Rectangle(pad.Left, y, Math.Max(size.Width, client.Width - pad.Horizontal), groupTextH)))
+                            y += groupTextH
                         End If
                     End If
                 End If
                 Dim r As Rectangle
                 If horizontal Then
-                    r = New Rectangle(lineStart + line * (size.Width + gap), pad.Top + groupTextH + pos * (size.Height + gap), size.Width, size.Height)
+                    r = New Rectangle(x, pad.Top + groupTextH + pos * (size.Height + gap), size.Width, size.Height)
                 Else
-                    r = New Rectangle(pad.Left + pos * (size.Width + gap), lineStart + If(groupCol IsNot Nothing AndAlso h = 0, groupTextH, 0) + line * (size.Height + gap), size.Width, size.Height)
+                    r = New Rectangle(pad.Left + pos * (size.Width + gap), y, size.Width, size.Height)
                 End If
                 _tiles.Add(New KeyValuePair(Of Integer, Rectangle)(h, r))
                 maxRight = Math.Max(maxRight, r.Right)
                 maxBottom = Math.Max(maxBottom, r.Bottom)
                 pos += 1
-                If pos >= perLine Then pos = 0 : line += 1
+                If pos >= perLine Then
+                    pos = 0
+                    If horizontal Then x += size.Width + gap Else y += size.Height + gap
+                End If
             Next
             _panel.AutoScrollMinSize = New Size(maxRight + pad.Right, maxBottom + pad.Bottom)
             _panel.Invalidate()

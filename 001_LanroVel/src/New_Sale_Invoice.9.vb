@@ -1,0 +1,368 @@
+Imports System.Math
+Imports DevExpress.XtraGrid.Views.Grid
+
+Partial Public Class New_Sale_Invoice
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
+    Private Sub rz(sender As Object, e As EventArgs)
+        GridView1_BeforeLeaveRow(sender, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' The time stamped on inventory ledger entries.
+    ''' </summary>
+    Function RTime() As Date
+        Return Now
+    End Function
+
+    ''' <summary>
+    ''' Rewrites stock for an edited invoice. Deleted rows are handled first, then each grid row.
+    ''' Every entry takes the latest ledger row for its item as its balance, so entries form a
+    ''' running total per item.
+    ''' </summary>
+    Sub Saveinventoryfor_edit_time()
+
+        Dim _DB_Purchase As New NewsDBMLDataContext
+        For Each i As DeletedList In iDeletedDictionary
+            Dim TempItem = i.ItemID
+            Dim TempQuantity = i.ItemQuantity
+            ' The newest ledger row by id holds the current balance. An item with no ledger rows
+            ' gets no entry.
+            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim b As Integer?
+
+            If Not a Is Nothing Then
+                b = a.Available
+
+
+                Dim _Ledger As New tblinventoryledger
+                With _Ledger
+                    .Date = Now
+                    .Doc_No = TextEdit1.Text
+                    .Item = Val(TempItem)
+                    ' Returned stock is added back, e.g. balance 10 with 3 returned gives 13.
+                    .Available = Convert.ToInt32(b) + TempQuantity
+                    .Type = "Sale Item Return"
+                    .Note = "<color=red>" & TempQuantity.ToString & " Item returned"
+                    .Counter_Name = GblCounterName
+                    .User_ID = _UserName
+                End With
+                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
+                ' Submitting each entry right away lets the next lookup for the same item see this
+                ' balance.
+                _DB_Purchase.SubmitChanges()
+            End If
+        Next
+
+
+        For i = 0 To GridView1.DataRowCount - 1
+            Dim TempItem As Integer = GridView1.GetRowCellValue(i, colItem)
+            Dim TempQuantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
+            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim b As Integer?
+            ' A row with no last quantity is compared against -1, so it is written unless its
+            ' quantity is -1. A row whose quantity did not change writes nothing.
+            If Not a Is Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
+                b = a.Available
+                Dim _Ledger As New tblinventoryledger
+                ' No last quantity means the row was added during this edit, so its whole quantity
+                ' counts as sold.
+                If IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)) Then
+
+                    With _Ledger
+                        .Date = Now
+                        .Doc_No = TextEdit1.Text
+                        .Item = Val(TempItem)
+                        .Type = "Sale Item Again"
+                        .Available = Convert.ToInt32(b) - Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
+                        .Type = "Sale Item"
+                        .Sold = Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
+                        .Note = "<color=gray>" & GridView1.GetRowCellValue(i, colQuantity).ToString & " Item Sale From Edit Invoice"
+                        .Counter_Name = GblCounterName
+                        .User_ID = _UserName
+                    End With
+
+                Else
+
+                    With _Ledger
+                        .Date = Now
+                        .Doc_No = TextEdit1.Text
+                        .Item = Val(TempItem)
+                        ' A lower quantity is a return. The difference goes back to stock, e.g.
+                        ' last 5 and now 3 gives a balance 2 higher.
+                        If GridView1.GetRowCellValue(i, colQuantity) < GridView1.GetRowCellValue(i, colLastQuantity) Then
+                            .Type = "Sale Item Returned"
+                            .Note = Convert.ToDouble(Convert.ToDouble((GridView1.GetRowCellValue(i, colLastQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)))).ToString & "Item Returned"
+
+                            .Available = Convert.ToInt32(b) + Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                        Else
+                            ' A higher quantity sells only the difference, e.g. last 3 and now 5
+                            ' gives Sold 2 and a balance 2 lower.
+                            .Type = "Sale Item"
+
+                            .Sold = Convert.ToInt32((Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)) - Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity))))
+                            .Note = "<color=gray>" & .Sold.ToString & " Item sale from Edit"
+                            .Available = Convert.ToInt32(b) - Convert.ToInt32(.Sold)
+                            .Counter_Name = GblCounterName
+                            .User_ID = _UserName
+                        End If
+                    End With
+                End If
+
+                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
+                _DB_Purchase.SubmitChanges()
+            End If
+        Next
+
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Writes one sale entry per grid row for a new invoice, subtracting the quantity from the
+    ''' item's latest balance.
+    ''' </summary>
+    Sub saveinventory()
+        Dim _DB_Purchase As New NewsDBMLDataContext
+        For i As Integer = 0 To GridView1.DataRowCount - 1
+            Dim TempItem As Integer = GridView1.GetRowCellValue(i, colItem)
+            Dim TempQuantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
+            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim b As Integer?
+            If Not a Is Nothing Then
+                b = a.Available
+                Dim _Ledger As New tblinventoryledger
+                With _Ledger
+                    .Sold = Convert.ToInt32(TempQuantity)
+                    .Available = Convert.ToInt32(b) - Convert.ToInt32(TempQuantity)
+                    .Date = Now
+                    .Note = "<color=gray>" & Convert.ToInt32(TempQuantity).ToString & " Item Sold"
+                    .Type = "Sale"
+                    If Invoice_ID.ToString = "" Then
+                        .Doc_No = TextEdit1.Text
+                    Else
+                        ' Uses the same number the save button puts on the invoice, padded by the
+                        ' zero format in s. For example, prefix "SI", s "0000" and Invoice_ID 41
+                        ' give "SI0042". s must be filled before this runs.
+                        .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
+                    End If
+                    .Item = Val(TempItem)
+                    .Counter_Name = GblCounterName
+                    .User_ID = _UserName
+                End With
+                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
+                _DB_Purchase.SubmitChanges()
+            End If
+        Next
+
+    End Sub
+
+
+
+    Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
+
+        If TextEdit7.Text.ToString.Trim = "" Then
+
+            MessageBox.Show("Please Enter some value.")
+
+        Else
+
+            Dim View As GridView = CType(GridControl1.FocusedView, GridView)
+            Dim row As DataRowView = View.GetRow(View.FocusedRowHandle)
+
+            Dim Qty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+
+            ' A zero quantity leaves the row unchanged, which also avoids dividing by zero when
+            ' the rate is worked out.
+            If Qty = "0" Then
+
+            Else
+
+                Dim vv As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
+                ' This value is provisional and is replaced once the taxes are recalculated.
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
+
+                Dim fixx As Double = 0
+                Dim kk As Double = 0
+
+                ' The entered total includes all taxes, so dividing by dratenex the summed rates
+                ' gives the pre-tax taxable value. For example, a total of 100 with CGST 9 and
+                ' SGST 9 gives 100 / 1.18 = 84.745….
+                fixx = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+
+
+                ' The unit rate is worked back as (per-unit discount × quantity + taxable value) /
+                ' quantity. For example, a discount of 5, quantity 2 and taxable value 100 give a
+                ' rate of 55.
+                kk = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + fixx) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+
+
+                ' "F" stores the taxable value at two decimals, and the tax amounts below are
+                ' computed from this stored value.
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(fixx).ToString("F"))
+                SetRowValue(GridView1, col1rate, kk.ToString)
+                SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2))
+
+                Try
+                    ' Each tax amount is written only when its rate is non-zero. If a step fails,
+                    ' the entry box is cleared and the later steps still run.
+                    If Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2) <> 0 Then
+
+                        SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
+
+                    End If
+                Catch ex As Exception
+                    TextEdit7.Text = ""
+                End Try
+                Try
+                    If Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2) <> 0 Then
+
+                        SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
+
+                    End If
+                Catch ex As Exception
+                    TextEdit7.Text = ""
+                End Try
+
+                Try
+                    If Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2) <> 0 Then
+                        SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
+                    End If
+                Catch ex As Exception
+                    TextEdit7.Text = ""
+                End Try
+
+                Try
+                    If Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2) <> 0 Then
+                        SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
+                    End If
+                Catch ex As Exception
+                    TextEdit7.Text = ""
+                End Try
+
+
+                Try
+                    ' The total is rebuilt from the rounded tax amounts, so it can differ from the
+                    ' figure entered and replaces the value set earlier. For example, 100 entered
+                    ' gives taxable 84.75, CGST and SGST 7.63 each, and a total of 100.01.
+                    Dim TotalSum As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, TotalSum)
+                Catch ex As Exception
+                    TextEdit7.Text = ""
+                End Try
+
+                ' Commits the edited cells to the focused row.
+                GridView1.UpdateCurrentRow()
+                TextEdit7.Text = ""
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Applies a line total (TextEdit8) and quantity (TextEdit9) to the focused row, then works
+    ''' back to taxable value, discount and tax. Example at 9% CGST and 9% SGST, quantity 2, rate
+    ''' 60: total 118 gives taxable 100, gross 120, discount 10 per unit and 20 in total.
+    ''' </summary>
+    Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
+        Try
+
+            If Not TextEdit8.Text.Trim = "" And Not TextEdit9.Text.Trim = "" And Not TextEdit8.Text.Trim = "0" And Not TextEdit9.Text.Trim = "0" Then
+                ' Gross value before discount: entered quantity times the unit rate, rounded to 2
+                ' places.
+                Dim rate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
+                Dim DisGridValue As Double = 0
+                Dim Dis1 As Double = 0
+                ' Strips all tax out of the entered total: total / (1 + sum of the four
+                ' percentages / 100), e.g. 118 / 1.18 = 100.
+                DisGridValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(DisGridValue).ToString("F"))
+                ' Per-unit discount is the gap between gross and taxable value, spread over the
+                ' quantity.
+                SetRowValue(GridView1, col1discount, Math.Round((rate - DisGridValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                ' Reads Quantity and 1/Discount back from the grid, so the quantity and discount
+                ' writes above must run first.
+                Dim totaldiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, totaldiscount)
+
+                ' Each tax step has its own Try: a failure clears both input boxes but the later
+                ' steps still run. A zero percentage leaves that amount cell as it was, and the
+                ' net total below still adds it.
+                Dim IGstAmt As Double
+                Try
+                    IGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    If (IGstAmt) = 0 Then
+                    Else
+                        ' Uses the taxable value stored in the grid, which was written as
+                        ' two-decimal text.
+                        SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
+                    End If
+                Catch ex As Exception
+                    TextEdit8.Text = ""
+                    TextEdit9.Text = ""
+                End Try
+                Dim CGstAmt As Double
+                Try
+                    CGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If (CGstAmt) = 0 Then
+                    Else
+                        SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
+                    End If
+                Catch ex As Exception
+                    TextEdit8.Text = ""
+                    TextEdit9.Text = ""
+                End Try
+                Dim SGstAmt As Double
+                Try
+                    SGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If (SGstAmt) = 0 Then
+                    Else
+                        SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
+                    End If
+                Catch ex As Exception
+                    TextEdit8.Text = ""
+                    TextEdit9.Text = ""
+                End Try
+                Dim CessAmt As Double
+
+                Try
+                    CessAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If (CessAmt) = 0 Then
+                    Else
+                        SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
+                    End If
+                Catch ex As Exception
+                    TextEdit8.Text = ""
+                    TextEdit9.Text = ""
+                End Try
+                ' Overwrites the total written earlier with taxable value plus the four tax
+                ' amounts, e.g. 100 + 9 + 9 = 118. Rounding can make it differ slightly from the
+                ' entered total.
+                Try
+                    Dim NetTotal As Double
+                    NetTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, NetTotal)
+                Catch ex As Exception
+                    TextEdit8.Text = ""
+                    TextEdit9.Text = ""
+                End Try
+
+                ' Commits the edited cells of the focused row.
+                GridView1.UpdateCurrentRow()
+                TextEdit8.Text = ""
+                TextEdit9.Text = ""
+            Else
+
+                MessageBox.Show("Please Enter some value or Zero not allow.")
+
+            End If
+        Catch ex As Exception
+            TextEdit8.Text = ""
+            TextEdit9.Text = ""
+        End Try
+
+    End Sub
+End Class
