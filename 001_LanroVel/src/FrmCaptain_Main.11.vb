@@ -322,6 +322,7 @@ Partial Public Class FrmCaptain_Main
     Private Sub TileView3_ItemPress(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView3.ItemPress
 
         Try
+            GblKotNo = GetRowValue(TileView3, colKot_No1)
 
             Dim db = New DataClasses1DataContext
 

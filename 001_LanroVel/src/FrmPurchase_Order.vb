@@ -122,8 +122,10 @@ Public Class FrmPurchase_Order
                 Dim cp As DevExpress.XtraBars.Ribbon.RibbonPageCategory = (From i In Startup.RibbonControl1.PageCategories Where i.Name = CategoryCaptionAndName(0)).FirstOrDefault
                 ' The page to select is looked up in the category of the currently selected page.
                 Dim rp As DevExpress.XtraBars.Ribbon.RibbonPage = (From i In Startup.RibbonControl1.SelectedPage.Category.Pages Where i.Name = PageCaptionAndName(0)).FirstOrDefault
+                ' The main ribbon holds no such category or page yet: the category is made here.
+                If cp Is Nothing Then cp = New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.Name = CategoryCaptionAndName(0)}
                 cp.Color = CategoryColor
-                cp.Pages.Add(FirstCategoryFirstPage)
+                If FirstCategoryFirstPage IsNot Nothing Then cp.Pages.Add(FirstCategoryFirstPage)
                 Me.BeginInvoke(New Action(Sub()
                                               Startup.RibbonControl1.SelectedPage = rp
                                           End Sub))
@@ -171,8 +173,22 @@ Public Class FrmPurchase_Order
                 ' Adds an empty page to the category.
                 Dim page100 As New DevExpress.XtraBars.Ribbon.RibbonPage("Page100")
                 cp.Pages.Add(page100)
+                ' The list's own items on that page: a new order, the focused order made into a
+                ' purchase invoice, and its print (preview or quick print).
+                Dim btnNewOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "New"}
+                AddHandler btnNewOrder.ItemClick, Sub() NewRecord()
+                Dim btnOrderToInvoice As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Order To Invoice"}
+                AddHandler btnOrderToInvoice.ItemClick, Sub() InvoiceRecord(Mode.ChangeAttenstion)
+                Dim btnPrintOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Print"}
+                AddHandler btnPrintOrder.ItemClick, Sub() Reporting(LanroVel.Reporting.PRINTSHOW)
+                Dim btnQuickPrintOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Quick Print"}
+                AddHandler btnQuickPrintOrder.ItemClick, Sub() Reporting(LanroVel.Reporting.QUICKPRINT)
+                Dim OrderGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Order") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+                OrderGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnNewOrder, btnOrderToInvoice, btnPrintOrder, btnQuickPrintOrder})
+                page100.Groups.Add(OrderGroup)
                 Me.BeginInvoke(New Action(Sub()
                                               Startup.RibbonControl1.PageCategories.Add(cp)
+                                              Startup.RibbonControl1.SelectedPage = page100
                                           End Sub))
 
             End Sub)

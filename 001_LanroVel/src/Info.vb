@@ -14,7 +14,7 @@ Public Class Info
             LabelControl5.Text = "Licence: activated"
             btnActivate.Enabled = False
         Else
-            LabelControl5.Text = "Licence: trial, expires on " & lic.ExpireDate.ToShortDateString
+            LabelControl5.Text = "Licence: " & lic.License() & ", trial expiration date " & lic.ExpireDate.ToShortDateString
         End If
     End Sub
 

@@ -27,7 +27,6 @@ Public Class NewCompany
                 SetCurrentRowValueViaBinding(CompanyBindingSource, "Invoice Length", 5)
             Case Mode.EditRow
                 ' ManageCompany puts the focused row's id into EditRecordID first.
-                Me.Text = " Edit Company"
                 Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, EditRecordID)
         End Select
     End Sub

@@ -459,7 +459,7 @@ Public Class Sales_DateWise_Reprot
     End Sub
     Private Shared Sub MailSetting_item_Click(sender As Object, e As ItemClickEventArgs)
 
-        Child(Startup.Email_Manager, False)
+        Child(Email_Manager, False)
 
     End Sub
 

@@ -15,6 +15,9 @@ Imports DevExpress.XtraReports.UI
 ''' in the designer.
 ''' </summary>
 Public Class Sales_Return_ItemWise_Report
+    ' The parameterless action the ribbon handlers wrap and invoke.
+    Private Delegate Sub f()
+
     ''' <summary>
     ''' Builds this screen's ribbon category and page and adds them to the main ribbon. Both arrays
     ''' need at least two entries: index 0 is the caption and index 1 the name.

@@ -9,6 +9,9 @@ Partial Public Class frmPOSMain
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Sub Save_StaffMaster()
+        Save_StaffMaster(RadioGroup2, LabelControl10, Invoice_ID, s, SaleInvoiceBindingSource)
+    End Sub
+    Friend Shared Sub Save_StaffMaster(RadioGroup2 As RadioGroup, LabelControl10 As Control, Invoice_ID As Integer, s As StringBuilder, SaleInvoiceBindingSource As BindingSource)
         Try
 
             Dim db As New DataClasses1DataContext
@@ -81,6 +84,9 @@ Partial Public Class frmPOSMain
         End Try
     End Sub
     Sub Save_PaymentOption()
+        Save_PaymentOption(RadioGroup2, LabelControl10, LookUpEdit1, Invoice_ID, s, SaleInvoiceBindingSource, AddressOf GETCODE_Receipt)
+    End Sub
+    Friend Shared Sub Save_PaymentOption(RadioGroup2 As RadioGroup, LabelControl10 As Control, LookUpEdit1 As LookUpEdit, Invoice_ID As Integer, s As StringBuilder, SaleInvoiceBindingSource As BindingSource, GETCODE_Receipt As Func(Of Object))
         Try
             Dim db As New DataClasses1DataContext
 

@@ -118,6 +118,9 @@ Partial Public Class frmPOSMain
     ''' as 0.
     ''' </summary>
     Sub gettingoverallvalues()
+        gettingoverallvalues(LabelControl6, LabelControl8, LabelControl12, LabelControl10, SaleInvoiceBindingSource)
+    End Sub
+    Friend Shared Sub gettingoverallvalues(LabelControl6 As Control, LabelControl8 As Control, LabelControl12 As Control, LabelControl10 As Control, SaleInvoiceBindingSource As BindingSource)
         Dim txtdiscountdata
         Dim txttaxdata
         Dim txttotaldata

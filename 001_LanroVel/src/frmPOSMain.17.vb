@@ -168,13 +168,13 @@ Partial Public Class frmPOSMain
 
     ''' <summary>
     ''' Double-clicking a parked order loads it back into the billing grid. Items are matched on the
-    ''' park invoice code, while Invoice_No1 takes the invoice ID.
+    ''' park's invoice ID, which is their invoice code, and Invoice_No1 takes it too.
     ''' </summary>
     Private Sub RepUnPark_DoubleClick(sender As Object, e As EventArgs) Handles RepUnPark.DoubleClick
         Try
             Invoice_No1 = GetRowValue(GridView4, colInvoiceID)
             Dim database As New DataClasses1DataContext
-            Dim sr = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = GetRowValue(GridView4, ColParkInvoice_Code) Select i
+            Dim sr = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = GetRowValue(GridView4, colInvoiceID) Select i
             If sr Is Nothing Then
                 Exit Sub
             End If

@@ -79,7 +79,7 @@ Partial Public Class frmPOSMain
         End Try
     End Sub
 
-    Private Sub RptbtnDelete_DoubleClick(sender As Object, e As EventArgs) Handles RptbtnDelete.DoubleClick
+    Private Sub RptbtnDelete_DoubleClick(sender As Object, e As EventArgs) Handles RptbtnDelete.DoubleClick, btnDelete.Click
         Try
             Dim T As DataClasses1DataContext = New DataClasses1DataContext
             Dim InvoiceID As Integer = CInt(GetRowValue(GridView4, colInvoiceID))

@@ -190,9 +190,9 @@ Partial Public Class frmPOSMain
                         Me.PnlPaymentOption.Visible = True
                     End If
                 End If
-                ' Save_Sales runs in every branch, whether or not the company is paid, and even
+                ' save runs in every branch, whether or not the company is paid, and even
                 ' when the payment panel has only just been opened.
-                Save_Sales()
+                save()
                 SimpleButton9_Click(Nothing, Nothing)
                 rr()
             End If

@@ -16,6 +16,9 @@ Partial Public Class frmPOSMain
     ''' its previous text.
     ''' </summary>
     Private Sub Get_KotNo()
+        Get_KotNo(lblKotNo)
+    End Sub
+    Friend Shared Sub Get_KotNo(lblKotNo As DevExpress.XtraEditors.LabelControl)
         Try
             Dim Db As New DataClasses1DataContext
 

@@ -48,6 +48,9 @@ Partial Public Class frmPOSMain
     ''' first number is 1.
     ''' </summary>
     Function GETCODE()
+        Return GETCODE(CompanyBindingSource)
+    End Function
+    Friend Shared Function GETCODE(CompanyBindingSource As BindingSource)
 
         Dim s As String
         Dim strZero As New StringBuilder
@@ -75,6 +78,9 @@ Partial Public Class frmPOSMain
     ''' prefix or padding.
     ''' </summary>
     Function GETCODE_Park()
+        Return GETCODE_Park(CompanyBindingSource)
+    End Function
+    Friend Shared Function GETCODE_Park(CompanyBindingSource As BindingSource)
 
 
         Dim strZero As New StringBuilder
@@ -161,7 +167,7 @@ Partial Public Class frmPOSMain
     ''' Returns the first summary value of the column. If the column has no summary item, it returns
     ''' the string "None", so callers may get either a number or text.
     ''' </summary>
-    Public Function GetTotal(col As GridColumn)
+    Public Shared Function GetTotal(col As GridColumn)
         Try
             Return (TryCast(col.Summary(0), GridSummaryItem)).SummaryValue
         Catch ex As Exception

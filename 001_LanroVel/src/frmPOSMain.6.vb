@@ -14,6 +14,13 @@ Partial Public Class frmPOSMain
 #Region "Enter Key Press Event"
 
     Public Sub LeaveOrEditvalueEvent()
+        LeaveOrEditvalueEvent(GridView5, colTotalDiscount, GridColumn3, colQuantity, GridColumn2, colTaxableValues, colwithoutGSTTotal, colWithoutGSTRate_New, colWithoutGSTDiscount, stablerate, colIGST, colCGST, colSGST, colCESS, colB2cTaxable, colCompanyCode, colSGSTAmt_, colCGSTAmt_, colIGSTAmt_, colCESSAmt_, colTotalAmt_, colGSTDiscount, Me.Tag, AddressOf rr)
+    End Sub
+    ''' <summary>
+    ''' The line calculation of a bill grid, shared by the POS and captain screens: each passes its
+    ''' own grid, columns, state tag and footer refresh.
+    ''' </summary>
+    Friend Shared Sub LeaveOrEditvalueEvent(GridView5 As GridView, colTotalDiscount As GridColumn, GridColumn3 As GridColumn, colQuantity As GridColumn, GridColumn2 As GridColumn, colTaxableValues As GridColumn, colwithoutGSTTotal As GridColumn, colWithoutGSTRate_New As GridColumn, colWithoutGSTDiscount As GridColumn, stablerate As GridColumn, colIGST As GridColumn, colCGST As GridColumn, colSGST As GridColumn, colCESS As GridColumn, colB2cTaxable As GridColumn, colCompanyCode As GridColumn, colSGSTAmt_ As GridColumn, colCGSTAmt_ As GridColumn, colIGSTAmt_ As GridColumn, colCESSAmt_ As GridColumn, colTotalAmt_ As GridColumn, colGSTDiscount As GridColumn, Tag As Object, rr As Action)
         ' GridColumn3 is taken per unit, so the line discount scales with quantity. The later
         ' steps read colTotalDiscount, so this must run first.
         SetRowValue(GridView5, colTotalDiscount, GetRowValue(GridView5, GridColumn3) * GetRowValue(GridView5, colQuantity))
@@ -37,7 +44,7 @@ Partial Public Class frmPOSMain
         ' If the tag matches the company state, the line is charged CGST plus SGST. Otherwise it
         ' is charged IGST. The amounts for the other branch are set to 0 so the totals never add
         ' both.
-        If Me.Tag = _CompanyState Then
+        If Tag = _CompanyState Then
             SetRowValue(GridView5, colSGSTAmt_, (GetRowValue(GridView5, colTaxableValues) * GetRowValue(GridView5, colSGST) / 100))
             SetRowValue(GridView5, colCGSTAmt_, (GetRowValue(GridView5, colTaxableValues) * GetRowValue(GridView5, colCGST) / 100))
             SetRowValue(GridView5, colIGSTAmt_, 0)
@@ -73,6 +80,13 @@ Partial Public Class frmPOSMain
 
     End Sub
     Public Sub rr()
+        rr(lblQty, LabelControl6, LabelControl8, LabelControl1, colQuantity, colTotalDiscount, colTotalAmt_, colIGSTAmt_, colSGSTAmt_, colCGSTAmt_, colCESSAmt_)
+    End Sub
+    ''' <summary>
+    ''' The footer totals of a bill grid (quantity, discount, total, tax), shared by the POS and
+    ''' captain screens.
+    ''' </summary>
+    Friend Shared Sub rr(lblQty As Control, LabelControl6 As Control, LabelControl8 As Control, LabelControl1 As Control, colQuantity As GridColumn, colTotalDiscount As GridColumn, colTotalAmt_ As GridColumn, colIGSTAmt_ As GridColumn, colSGSTAmt_ As GridColumn, colCGSTAmt_ As GridColumn, colCESSAmt_ As GridColumn)
         lblQty.Text = GetTotal(colQuantity).ToString
         LabelControl6.Text = GetTotal(colTotalDiscount).ToString
         LabelControl8.Text = GetTotal(colTotalAmt_).ToString

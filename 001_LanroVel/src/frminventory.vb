@@ -13,4 +13,8 @@ Partial Public Class frminventory
         SqlDataSource2.Fill()
     End Function
 
+    Private Async Sub frminventory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Await LoadInventoryAsync()
+    End Sub
+
 End Class

@@ -1,6 +1,16 @@
 Imports LanroVel.BrasatixPOSDataSetTableAdapters
 Partial Public Class inventoryDetail_Report
 
+    Public Sub New(ByVal itemRowHandle As Integer)
+        InitializeComponent()
+        ' The detail query reads the item from Gbl_ItemID.
+        Gbl_ItemID = itemRowHandle
+    End Sub
+
+    Private Async Sub inventoryDetail_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Await LoadDetailAsync()
+    End Sub
+
     Private Async Function LoadDetailAsync() As Task
         ' The XpoProvider prefix selects the SQL Server provider; both parameters must be set
         ' before Fill runs the query.

@@ -23,6 +23,25 @@ Namespace DevExpress.XtraEditors
             Invalidate()
         End Sub
 
+        ' The updater sets its labels from a worker thread (CheckForIllegalCrossThreadCalls off), which
+        ' WinForms on Windows tolerates and Mono's does not: the text goes through the UI thread.
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If InvokeRequired AndAlso IsHandleCreated Then
+                    BeginInvoke(New Action(Of String)(AddressOf SetText), value)
+                Else
+                    SetText(value)
+                End If
+            End Set
+        End Property
+
+        Private Sub SetText(value As String)
+            MyBase.Text = value
+        End Sub
+
         Public ReadOnly Property Appearance As DevExpress.Utils.AppearanceObject
             Get
                 Return fAppearance

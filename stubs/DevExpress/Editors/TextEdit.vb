@@ -29,7 +29,7 @@ Namespace DevExpress.XtraEditors
             AddHandler fTextBox.KeyPress, AddressOf TextBoxKeyPress
             AddHandler fTextBox.Leave, AddressOf TextBoxLeave
             ' Properties.NullValuePrompt: grey text over the empty box while the box has no focus.
-            fPrompt = New Label With {.Dock = DockStyle.Fill, .ForeColor = SystemColors.GrayText, .BackColor = SystemColors.Window,
+            fPrompt = New Label With {.ForeColor = SystemColors.GrayText, .BackColor = SystemColors.Window,
                                       .TextAlign = ContentAlignment.MiddleLeft, .Visible = False, .AutoSize = False}
             AddHandler fPrompt.Click, Sub(s, e) fTextBox.Focus()
             AddHandler fTextBox.Enter, Sub(s, e) ShowPrompt()
@@ -114,6 +114,7 @@ Namespace DevExpress.XtraEditors
             If show Then
                 fPrompt.Text = item.NullValuePrompt
                 fPrompt.BackColor = fTextBox.BackColor
+                fPrompt.Bounds = New Rectangle(2, 2, Math.Max(0, fTextBox.ClientSize.Width - 4), Math.Max(0, fTextBox.ClientSize.Height - 4))
             End If
             fPrompt.Visible = show
         End Sub

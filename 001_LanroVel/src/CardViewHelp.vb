@@ -1,0 +1,3 @@
+Public Class CardViewHelp
+
+End Class

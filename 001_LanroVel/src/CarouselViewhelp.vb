@@ -1,0 +1,3 @@
+Public Class CarouselViewhelp
+
+End Class

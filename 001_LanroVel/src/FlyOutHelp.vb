@@ -1,0 +1,3 @@
+Public Class FlyOutHelp
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ListViewHelp2
+
+End Class

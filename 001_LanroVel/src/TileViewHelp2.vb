@@ -1,0 +1,3 @@
+Public Class TileViewHelp2
+
+End Class

@@ -1,0 +1,37 @@
+Imports System.IO
+
+Public Class frmUserBalanceNotify
+
+    Private dt As New DataTable
+    Private publicmode As NotifyMode
+    Private PublicMEM As MemoryStream = Nothing
+
+    Public Sub New(ByVal id As Integer, ByVal mode As NotifyMode, ByVal MEM As MemoryStream)
+        InitializeComponent()
+        ' From, To and Current Balance are read by the template but have no grid column.
+        FillNotify(dt, "SELECT b.[User ID], b.[Business Name], b.[Mobile], b.[Email ID], b.[Address], c.[CompanyName], " & _
+            "(SELECT MIN(l.[Date]) FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id]) AS [From], " & _
+            "(SELECT MAX(l.[Date]) FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id]) AS [To], (SELECT " & _
+            "SUM(bb.[CreditDebit]) FROM [Business Balance] bb WHERE bb.[Business] = b.[id]) AS [Current Balance] " & _
+            "FROM [Business] b LEFT JOIN [Company] c ON c.[id] = b.[Company Code] WHERE b.[id] = @id", id)
+        GridControl1.DataSource = dt
+        publicmode = mode
+        PublicMEM = MEM
+    End Sub
+
+    Private Async Sub frmUserBalanceNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Try
+            ' Sent on a background task so the marquee runs; messages are shown back on this thread.
+            Dim Result As String = Await Task.Run(Function() SendNotify(dt, publicmode, "Business Balance", PublicMEM))
+            If Result Is Nothing Then
+                DialogResult = DialogResult.OK
+            Else
+                Msg(Result)
+            End If
+        Catch ex As Exception
+            Me.DialogResult = DialogResult.No
+            ErrorMessage(ex)
+        End Try
+        Me.Close()
+    End Sub
+End Class
