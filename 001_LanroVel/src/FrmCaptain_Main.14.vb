@@ -135,9 +135,9 @@ Partial Public Class FrmCaptain_Main
             Dim db As New DataClasses1DataContext
             If ParkCode <> "" AndAlso ParkCode <> "0" Then
                 db.Parks.DeleteAllOnSubmit(From i In db.Parks Where i.Invoice_ID = ParkCode And i.Company_Code = _CompanyCode Select i)
-                db.Park_List1s.DeleteAllOnSubmit(From i In db.Park_List1s Where i.Invoice_Code = Val(ParkCode) And i.Company_Code = _CompanyCode Select i)
+                db.Park_List1s.DeleteAllOnSubmit(From i In db.Park_List1s Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Company_Code = _CompanyCode Select i)
                 db.Kot_Entries.DeleteAllOnSubmit(From i In db.Kot_Entries Where i.Invoice_ID = ParkCode And i.Company_Code = _CompanyCode Select i)
-                db.Kot_EntryLists.DeleteAllOnSubmit(From i In db.Kot_EntryLists Where i.Invoice_Code = Val(ParkCode) And i.Company_Code = _CompanyCode Select i)
+                db.Kot_EntryLists.DeleteAllOnSubmit(From i In db.Kot_EntryLists Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Company_Code = _CompanyCode Select i)
                 db.SubmitChanges()
             End If
 

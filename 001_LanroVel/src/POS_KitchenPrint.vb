@@ -52,15 +52,15 @@ Public Class POS_KitchenPrint
         End If
         y = POS_Sale_Report.AddRule(header, y, w)
         POS_Sale_Report.AddCell(header, "Item", 0, y, w * 0.6!, True)
-        POS_Sale_Report.AddCell(header, "Qty", w * 0.6!, y, w * 0.15!, True, DevExpress.XtraPrinting.TextAlignment.MiddleRight)
-        POS_Sale_Report.AddCell(header, "Remark", w * 0.75!, y, w * 0.25!, True)
+        POS_Sale_Report.AddCell(header, "Qty", w * 0.6!, y, w * 0.12!, True, DevExpress.XtraPrinting.TextAlignment.MiddleRight)
+        POS_Sale_Report.AddCell(header, "Remark", w * 0.76!, y, w * 0.24!, True)
         y = POS_Sale_Report.AddRule(header, y + 16, w)
         header.HeightF = y
 
         Dim detail As New DetailBand
         POS_Sale_Report.AddField(detail, "[Item Name]", 0, w * 0.6!, Nothing, DevExpress.XtraPrinting.TextAlignment.MiddleLeft)
-        POS_Sale_Report.AddField(detail, "[Quantity]", w * 0.6!, w * 0.15!, "{0:0.###}", DevExpress.XtraPrinting.TextAlignment.MiddleRight)
-        POS_Sale_Report.AddField(detail, "[Remark]", w * 0.75!, w * 0.25!, Nothing, DevExpress.XtraPrinting.TextAlignment.MiddleLeft)
+        POS_Sale_Report.AddField(detail, "[Quantity]", w * 0.6!, w * 0.12!, "{0:0.###}", DevExpress.XtraPrinting.TextAlignment.MiddleRight)
+        POS_Sale_Report.AddField(detail, "[Remark]", w * 0.76!, w * 0.24!, Nothing, DevExpress.XtraPrinting.TextAlignment.MiddleLeft)
         detail.HeightF = 16
 
         Dim footer As New ReportFooterBand

@@ -64,7 +64,7 @@ Partial Class Startup
         Me.BarButtonItem34 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarSubItem6 = New DevExpress.XtraBars.BarSubItem()
         Me.BarButtonItem35 = New DevExpress.XtraBars.BarButtonItem()
-        Me.TransitionManager1 = New DevExpress.Utils.Animation.TransitionManager(Me.components)
+        Me.TransitionManager1 = New DevExpress.Utils.Animation.TransitionManager()
         Me.BarButtonItem15 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem36 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem37 = New DevExpress.XtraBars.BarButtonItem()

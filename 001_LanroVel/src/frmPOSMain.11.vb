@@ -110,7 +110,7 @@ Partial Public Class frmPOSMain
     Public Sub Linq_Management_ForNew()
         Linq_Management_ForNew(LookUpEdit1, colTotalAmt_, Invoice_ID, s, SaleInvoiceBindingSource)
     End Sub
-    Friend Shared Sub Linq_Management_ForNew(LookUpEdit1 As DevExpress.XtraEditors.LookUpEdit, colTotalAmt_ As DevExpress.XtraGrid.Columns.GridColumn, Invoice_ID As Integer, s As StringBuilder, SaleInvoiceBindingSource As BindingSource)
+    Friend Shared Sub Linq_Management_ForNew(LookUpEdit1 As DevExpress.XtraEditors.LookUpEdit, colTotalAmt_ As DevExpress.XtraGrid.Columns.GridColumn, Invoice_ID As Integer, s As System.Text.StringBuilder, SaleInvoiceBindingSource As BindingSource)
 
         Try
             Dim ctx As New DataClasses1DataContext()

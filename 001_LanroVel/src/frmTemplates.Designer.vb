@@ -56,7 +56,6 @@ Partial Class frmTemplates
         'SimpleButton1
         '
         Me.SimpleButton1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.SimpleButton1.DialogResult = System.Windows.Forms.DialogResult.Yes
         Me.SimpleButton1.Location = New System.Drawing.Point(513, 8)
         Me.SimpleButton1.Name = "SimpleButton1"
         Me.SimpleButton1.Size = New System.Drawing.Size(75, 23)

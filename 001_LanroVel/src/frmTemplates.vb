@@ -18,4 +18,9 @@ Public Class frmTemplates
         If ListBoxControl1.SelectedItem Is Nothing Then Exit Sub
         RichEditControl1.LoadDocument(ListBoxControl1.SelectedItem.ToString)
     End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        Me.DialogResult = DialogResult.Yes
+        Me.Close()
+    End Sub
 End Class

@@ -10,7 +10,7 @@ Public Class frmsaleinvoicenotify
         InitializeComponent()
         FillNotify(dt, "SELECT s.[Invoice ID], s.[Invoice Date], s.[Due Date], b.[Business Name], b.[Mobile], b.[Email ID], " & _
             "s.[Billing Address], s.[Total Taxable], s.[Total Tax], s.[Grand Total], c.[CompanyName] FROM [Sale " & _
-            "Invoice] s LEFT JOIN [Business] b ON b.[id] = CONVERT(Int, s.[Business Name]) LEFT JOIN [Company] c " & _
+            "Invoice] s LEFT JOIN [Business] b ON CONVERT(varchar(50), b.[id]) = s.[Business Name] LEFT JOIN [Company] c " & _
             "ON c.[id] = s.[Company Code] WHERE s.[id] = @id", id)
         GridControl1.DataSource = dt
         publicmode = mode

@@ -25,7 +25,14 @@ Module Program
     Private Certificate As X509Certificate2
     Private ReadOnly Counter As New Object
 
+    <Runtime.InteropServices.DllImport("libc", EntryPoint:="setenv")>
+    Private Function SetEnv(name As String, value As String, overwrite As Integer) As Integer
+    End Function
+
     Sub Main(args As String())
+        ' Mono's SmtpClient offers TLS 1.0 only; openssl.cnf beside the server allows it. OpenSSL reads
+        ' OPENSSL_CONF when it starts, that is at the first TLS or certificate work below.
+        SetEnv("OPENSSL_CONF", Path.Combine(AppContext.BaseDirectory, "openssl.cnf"), 1)
         If args.Length < 3 Then
             Console.WriteLine("usage: MailServer <port> <user> <password> [folder]")
             Environment.Exit(2)

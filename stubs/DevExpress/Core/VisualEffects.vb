@@ -40,6 +40,8 @@ Namespace DevExpress.Utils.VisualEffects
         Implements ISupportInitialize
 
         Private ReadOnly _elements As New List(Of AdornerElement)
+
+        Public Property Owner As Control
         Private _updateCount As Integer
 
         Public Sub New(ByVal container As IContainer)

@@ -73,6 +73,13 @@ Namespace DevExpress.XtraEditors.Controls
             Me.New(kind, caption, width, enabled, visible, isLeft, imageLocation, image, shortcut, appearance, toolTip, tag, superTip, enableImageTransparency)
         End Sub
 
+        Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean, isLeft As Boolean,
+                       imageLocation As DevExpress.XtraEditors.ImageLocation, image As Image, imageUri As String, shortcut As Object, appearance As Object,
+                       appearanceHovered As Object, appearancePressed As Object, appearanceDisabled As Object,
+                       toolTip As String, tag As Object, superTip As Object, enableImageTransparency As Boolean)
+            Me.New(kind, caption, width, enabled, visible, isLeft, imageLocation, image, shortcut, appearance, toolTip, tag, superTip, enableImageTransparency)
+        End Sub
+
         Public Property Kind As ButtonPredefines
             Get
                 Return fKind

@@ -9,6 +9,8 @@ Namespace DevExpress.XtraEditors
     Public Class PictureEdit
         Inherits BaseEdit
 
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+
         Private fBox As PictureBox
         Private fImage As Image
 

@@ -75,6 +75,12 @@ Namespace DevExpress.XtraRichEdit.API.Native
             Return True
         End Function
 
+        Public ReadOnly Property CaretPosition As DocumentPosition
+            Get
+                Return New DocumentPosition(_box.SelectionStart)
+            End Get
+        End Property
+
         Public Sub InsertText(position As DocumentPosition, text As String)
             _box.Select(Math.Min(position.Position, _box.TextLength), 0)
             _box.SelectedText = text
@@ -84,6 +90,11 @@ Namespace DevExpress.XtraRichEdit.API.Native
 End Namespace
 
 Namespace DevExpress.XtraRichEdit
+
+    Public Enum DocumentFormat
+        PlainText
+        Rtf
+    End Enum
 
     Public Class RichEditControl
         Inherits RichTextBox
@@ -101,6 +112,10 @@ Namespace DevExpress.XtraRichEdit
             Else
                 LoadFile(fileName, RichTextBoxStreamType.PlainText)
             End If
+        End Sub
+
+        Public Sub SaveDocument(fileName As String, format As DocumentFormat)
+            SaveFile(fileName, If(format = DocumentFormat.Rtf, RichTextBoxStreamType.RichText, RichTextBoxStreamType.PlainText))
         End Sub
     End Class
 
