@@ -100,7 +100,6 @@ Partial Public Class FrmCaptain_Main
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Captain_ID", _UserName)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Table_ID", GblTableId)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OrderType", lbltype.Text)
-            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Business Name", Val(LookUpEdit1.EditValue))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Company Code", _CompanyCode)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Total Invoice", GetTotal(colTotalAmt_) - Val(LabelControl12.Text))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "POSfinalpayment", Val(LabelControl10.Text))

@@ -18,7 +18,9 @@ Public Class Database
         Hosts.WaitForPort(port)
         ConnectionString = $"Data Source=127.0.0.1,{port};Initial Catalog=DrateNex Office;User ID=sa;Password=Secret1"
         LanroVel.My.Settings("DrateNex_OfficeConnectionString") = ConnectionString
-        ' Until the program's RibbonClass.FireUpdateDatabaseQuery is in the build, its script is applied here the same way.
+        LanroVel.GblConectionString = ConnectionString
+        ' The schema with the rows a first start needs, batch by batch as RibbonClass.FireUpdateDatabaseQuery
+        ' applies it (that one reads it beside the program, and the test host is not the program).
         Dim script = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Schema.sql"))
         Using c As New SqlConnection(ConnectionString)
             c.Open()

@@ -1,0 +1,95 @@
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+
+' One UI thread for the whole run: the program's forms are made and driven on it, as in the program.
+' Modal windows that open meanwhile (message boxes, the program's dialogs) are answered by the handlers
+' the test has given; a message box nobody handles is answered with its first button and its text kept.
+Public Module Ui
+    Private ReadOnly Started As New ManualResetEvent(False)
+    Private Holder As Control
+    Private WithEvents Watch As Windows.Forms.Timer
+    Public ReadOnly Handlers As New List(Of Func(Of Form, Boolean))
+    Public ReadOnly Messages As New List(Of String)
+    Public MessageAnswer As DialogResult = DialogResult.OK
+
+    Private Sub EnsureStarted()
+        SyncLock Started
+            If Holder IsNot Nothing Then Return
+            Dim t As New Thread(Sub()
+                                    Application.EnableVisualStyles()
+                                    Holder = New Control()
+                                    Dim handle = Holder.Handle
+                                    Watch = New Windows.Forms.Timer With {.Interval = 150}
+                                    Watch.Start()
+                                    Started.Set()
+                                    Application.Run()
+                                End Sub)
+            t.SetApartmentState(ApartmentState.STA)
+            t.IsBackground = True
+            t.Start()
+            Started.WaitOne()
+        End SyncLock
+    End Sub
+
+    ' Runs the body on the UI thread and waits for it; its exception is the caller's.
+    Public Sub [Do](body As Action, Optional seconds As Integer = 120)
+        EnsureStarted()
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEvent(False)
+        Holder.BeginInvoke(New Action(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub))
+        If Not done.WaitOne(seconds * 1000) Then Throw New TimeoutException("the UI did not finish: " & String.Join(" | ", Messages))
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Public Function [Get](Of T)(body As Func(Of T)) As T
+        Dim result As T
+        [Do](Sub() result = body())
+        Return result
+    End Function
+
+    ' Clears what a previous test left: its handlers, its messages and its open windows.
+    Public Sub Reset()
+        [Do](Sub()
+                 Handlers.Clear()
+                 Messages.Clear()
+                 MessageAnswer = DialogResult.OK
+                 For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                     f.Dispose()
+                 Next
+             End Sub)
+    End Sub
+
+    Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible OrElse f.IsDisposed Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)
+                Messages.Add(CStr(text))
+                f.DialogResult = MessageAnswer
+                Continue For
+            End If
+            For Each h In Handlers.ToList()
+                If h(f) Then Exit For
+            Next
+        Next
+    End Sub
+
+    ' The first control of the given type and name inside a window.
+    Public Function Find(Of T As Control)(root As Control, name As String) As T
+        If TypeOf root Is T AndAlso root.Name = name Then Return CType(root, T)
+        For Each c As Control In root.Controls
+            Dim found = Find(Of T)(c, name)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+End Module
