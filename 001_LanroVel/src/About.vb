@@ -36,7 +36,7 @@ Public Class About
         End If
 
         Dim LM As Workstation.LicenseManagement
-        LM = New Workstation.LicenseManagement("Speech1", _ProductName, 7)
+        LM = New Workstation.LicenseManagement("Speech1", _ProductName, 15)
 
         LabelControl9.Text = "Trial expiration date: <B>" + LM.ExpireDate.ToShortDateString
         ' Replaces the designer caption " About", which has a leading space.

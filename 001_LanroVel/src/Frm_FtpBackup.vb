@@ -194,6 +194,8 @@ Public Class Frm_FtpBackup
             'saving file in temprary folder
             FileName = Date.Now.ToString("dd_MM_yyyy_HHmmss") + ".bak"
             filetoupload = Application.StartupPath + "\\Temp\\" + FileName
+            ' The program ships no Temp folder: it is made on first use.
+            Directory.CreateDirectory(Application.StartupPath + "\\Temp")
             conn.Open()
             comm = New SqlCommand("BACKUP DATABASE @DbName TO DISK = @Disk", conn)
             comm.Parameters.AddWithValue("@DbName", consss1 & "\DATA\Restaurant_POS.mdf")
