@@ -398,7 +398,7 @@ Partial Public Class DrateNex_OfficeDataSet
             MyBase.Columns.Add(Me.columnQuantity)
             Me.columnSalesman_ID = New Global.System.Data.DataColumn("Salesman_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSalesman_ID)
-            Me.columnKot_No = New Global.System.Data.DataColumn("Kot_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKot_No = New Global.System.Data.DataColumn("Kot_No", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKot_No)
             Me.columnRemark = New Global.System.Data.DataColumn("Remark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRemark)

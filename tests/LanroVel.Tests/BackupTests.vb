@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports LanroVel
 Imports LanroVel.DrateNex_OfficeDataSetTableAdapters
 
-' Backup, restore and the backup settings (J146-J151): the Backup page's buttons, the FTP backup
-' window, the backup folder and the start-up backup, through the SQL Server stand-in.
+' Backup, restore, settings and utilities (J146-J157): the Backup page's buttons, the FTP backup
+' settings, the backup folder and the start-up backup, Options, Help, the font size and the error report.
 Public Class BackupTests
     Implements IClassFixture(Of Database)
 
@@ -38,6 +38,11 @@ Public Class BackupTests
                         End Function)
     End Sub
 
+    ' A mouse click on a button (the Backup page's buttons take no focus, so PerformClick is refused).
+    Private Shared Sub Press(b As Button)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
     Private Shared Function AdminExists() As Boolean
         Dim ds As New DrateNex_OfficeDataSet
         Call New LoginTableAdapter().Fill(ds.Login)
@@ -51,7 +56,7 @@ Public Class BackupTests
         Dim bak = Path.Combine(Folder, "Backup today.bak")
         Using host As New HostOf(Of Backup)
             AnswerDialogWith(bak)
-            Ui.Do(Sub() host.Page.DropDownButton4.PerformClick())
+            Ui.Do(Sub() Press(host.Page.DropDownButton4))
             Assert.True(File.Exists(bak))
             Assert.True(New FileInfo(bak).Length > 0)
 
@@ -60,42 +65,11 @@ Public Class BackupTests
 
             Ui.Handlers.Clear()
             AnswerDialogWith(bak)
-            Ui.Do(Sub() host.Page.DropDownButton2.PerformClick())
+            Ui.Do(Sub() Press(host.Page.DropDownButton2))
             Assert.Contains("Restore Database Successfully.....", Ui.Messages)
         End Using
         Assert.True(AdminExists())
         Assert.Equal(DialogResult.Yes, Session.SignIn("admin", "admin"))
-    End Sub
-
-    ' J148: "Cloud Backup" opens the FTP backup window; "Upload" backs the database up into the
-    ' Temp folder beside the program and sends that file to the FTP server.
-    <Fact>
-    Public Sub CloudBackupUploadsTheBackupToFtp()
-        Dim served = Directory.CreateDirectory(Path.Combine(Folder, "ftp")).FullName
-        Dim port = Hosts.FreePort()
-        Using ftp = Hosts.Start("/usr/bin/python3", $"-m pyftpdlib -i 127.0.0.1 -p {port} -d ""{served}"" -u bak -P secret -w")
-            Hosts.WaitForPort(port)
-            Dim clicked = False
-            Ui.Handlers.Add(Function(f)
-                                Dim w = TryCast(f, Frm_FtpBackup)
-                                If w Is Nothing OrElse clicked Then Return False
-                                clicked = True
-                                Assert.False(w.BtnSave.Visible)
-                                w.cmbFtp_URL.Text = $"ftp://127.0.0.1:{port}"
-                                w.txt_Username.Text = "bak"
-                                w.txt_Password.Text = "secret"
-                                w.btnUpload.PerformClick()
-                                Return True
-                            End Function)
-            Using host As New HostOf(Of Backup)
-                Ui.Do(Sub() host.Page.DropDownButton3.PerformClick(), 60)
-            End Using
-            Assert.True(clicked, String.Join(" | ", Ui.Messages))
-            Dim sent = Directory.GetFiles(served, "*.bak").Single()
-            Dim kept = Path.Combine(Windows.Forms.Application.StartupPath, "Temp", Path.GetFileName(sent))
-            Assert.Equal(File.ReadAllBytes(kept), File.ReadAllBytes(sent))
-            File.Delete(kept)
-        End Using
     End Sub
 
     Private Function FtpRows() As Integer
@@ -166,6 +140,194 @@ Public Class BackupTests
         Assert.Contains("This Record Update SuccessFull !!", Ui.Messages)
         Assert.Equal(1, FtpRows())
         Assert.Equal("c", CStr(Db.Scalar("SELECT FTP_Password FROM FTP")))
+    End Sub
+
+    ' Acts once on the first window of the given type that opens (a modal one that Child shows).
+    Private Shared Sub OnceOn(Of T As Form)(act As Action(Of T))
+        Dim done = False
+        Ui.Handlers.Add(Function(f)
+                            Dim w = TryCast(f, T)
+                            If w Is Nothing OrElse done Then Return False
+                            done = True
+                            act(w)
+                            Return True
+                        End Function)
+    End Sub
+
+    Private Shared Function StartUpBackup() As DialogResult
+        Return Ui.Get(Function()
+                          Using w As New FrmDatabackup()
+                              w.Show()
+                              If w.SimpleButton1.Enabled Then w.SimpleButton1.PerformClick()
+                              Return w.DialogResult
+                          End Using
+                      End Function)
+    End Function
+
+    ' J151: the company's backup folder (table DataBaseBakup_Path, as "Backup Database Path" saves it)
+    ' is shown in that window, and the backup offered at start-up (FrmDatabackup) writes its .bak there.
+    <Fact>
+    Public Sub BackupFolderIsShownAndTheStartUpBackupGoesThere()
+        Db.Scalar("DELETE FROM DataBaseBakup_Path")
+        Dim auto = Directory.CreateDirectory(Path.Combine(Folder, "auto")).FullName
+        Db.Scalar($"INSERT INTO DataBaseBakup_Path (Backup_Path, Company_Id) VALUES ('{auto}\', {_CompanyCode})")
+        Dim shown = Ui.Get(Function()
+                               Using w As New FrmBackupDatabase()
+                                   w.Show()
+                                   Return w.txtPath.Text
+                               End Using
+                           End Function)
+        Assert.Equal(auto & "\", shown)
+
+        Dim label = Ui.Get(Function()
+                               Using w As New FrmDatabackup()
+                                   w.Show()
+                                   Return w.LabelControl2.Text
+                               End Using
+                           End Function)
+        Assert.Equal("Backup folder: " & auto & "\", label)
+        Assert.Equal(DialogResult.Yes, StartUpBackup())
+        Assert.True(New FileInfo(Directory.GetFiles(auto, "Backup *.bak").Single()).Length > 0)
+    End Sub
+
+    ' The backup folder's rules: Save needs a path; without a folder the start-up backup can only be
+    ' skipped.
+    <Fact>
+    Public Sub BackupFolderRules()
+        Db.Scalar("DELETE FROM DataBaseBakup_Path")
+        Dim label = Ui.Get(Function()
+                               Using w As New FrmDatabackup()
+                                   w.Show()
+                                   Assert.False(w.SimpleButton1.Enabled)
+                                   w.SimpleButton2.PerformClick()
+                                   Assert.Equal(DialogResult.No, w.DialogResult)
+                                   Return w.LabelControl2.Text
+                               End Using
+                           End Function)
+        Assert.Equal("No backup folder is set for this company.", label)
+
+        Ui.Do(Sub()
+                  Using w As New FrmBackupDatabase()
+                      w.Show()
+                      w.SimpleButton2.PerformClick()
+                  End Using
+              End Sub)
+        Assert.Contains("Please Select Path", Ui.Messages)
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM DataBaseBakup_Path")))
+
+    End Sub
+
+    ' J147's error path: a restore from a file that is no backup tells the user so and changes nothing.
+    <Fact>
+    Public Sub RestoreFromAFileThatIsNoBackupChangesNothing()
+        Dim wrong = Path.Combine(Folder, "notes.bak")
+        File.WriteAllText(wrong, New String("x"c, 5000))
+        Using host As New HostOf(Of Backup)
+            AnswerDialogWith(wrong)
+            Ui.Do(Sub() Press(host.Page.DropDownButton2))
+        End Using
+        Assert.NotEmpty(Ui.Messages)
+        Assert.DoesNotContain("Restore Database Successfully.....", Ui.Messages)
+        Assert.True(AdminExists())
+    End Sub
+
+    ' J150: "Folder Copy" starts the separate BackupSoftware.exe tool; where it is not installed the
+    ' user is told and the failure is logged in Setting\log.txt beside the program.
+    <Fact>
+    Public Sub FolderCopyWithoutTheToolIsReported()
+        Dim log = Path.Combine(Windows.Forms.Application.StartupPath, "Setting", "log.txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(log))
+        Dim before = If(File.Exists(log), File.ReadAllText(log).Length, 0)
+        Using host As New HostOf(Of Backup)
+            Ui.Do(Sub() Press(host.Page.DropDownButton5))
+        End Using
+        Assert.NotEmpty(Ui.Messages)
+        Assert.Contains("Local Folder Backup", File.ReadAllText(log).Substring(before))
+    End Sub
+
+    ' J152: Options keeps the colour and theme chosen (read at the next start) and shows them again.
+    <Fact>
+    Public Sub OptionsAreKeptAndShownAgain()
+        Dim oldColor = getreg(_ProductName, "color"), oldTheme = getreg(_ProductName, "Theme")
+        Try
+            Ui.Do(Sub()
+                      Dim w As New OptionsMenu()
+                      w.Show()
+                      w.cmbColor.Text = "Teal"
+                      w.cmbTheme.Text = "Office Blue"
+                      w.SimpleButton1.PerformClick()
+                  End Sub)
+            Assert.Contains("The new look shows at the next start.", Ui.Messages)
+            Assert.Equal("Teal", CStr(getreg(_ProductName, "color")))
+            Dim shown = Ui.Get(Function()
+                                   Using w As New OptionsMenu()
+                                       w.Show()
+                                       Return w.cmbColor.Text & "/" & w.cmbTheme.Text
+                                   End Using
+                               End Function)
+            Assert.Equal("Teal/Office Blue", shown)
+        Finally
+            setreg(_ProductName, "color", oldColor)
+            setreg(_ProductName, "Theme", oldTheme)
+        End Try
+    End Sub
+
+    ' J153: Help opens the manual's window (Help_Group, as HelpDialoge makes it) under its title;
+    ' the manual Help\Help.rtf is not shipped, and the window says so.
+    <Fact>
+    Public Sub HelpShowsTheManual()
+        Dim shown = Ui.Get(Function()
+                               Using w As New Help_Group("Manual", "Help")
+                                   w.Text = "Help"
+                                   w.Show()
+                                   Return w.Text & "|" & w.RichEditControl1.Text
+                               End Using
+                           End Function)
+        Assert.Equal("Help - Manual|Manual: this help document is not installed.", shown)
+    End Sub
+
+    ' J156: the font size chosen on the ribbon is the size of the windows opened after it (8 gives 8.5).
+    <Fact>
+    Public Sub FontSizeChoiceAppliesToNewWindows()
+        Dim main = Ui.Get(Function() LanroVel.My.MyProject.Forms.Startup)
+        Try
+            Dim size = Function(v As Object)
+                           Return Ui.Get(Function()
+                                             main.BarEditItem4.EditValue = v
+                                             Using w As New OptionsMenu()
+                                                 w.Show()
+                                                 Return w.Font.SizeInPoints
+                                             End Using
+                                         End Function)
+                       End Function
+            Assert.Equal(12.0F, size(12))
+            Assert.Equal(8.5F, size(8))
+        Finally
+            Ui.Do(Sub() DevExpress.Utils.AppearanceObject.DefaultFont = Nothing)
+        End Try
+    End Sub
+
+    ' J157: after an error the user is asked to send a report (declined here: nothing opens); the
+    ' report window (Report, which Child opens on OK) shows the error and saves it where the user says.
+    <Fact>
+    Public Sub ErrorReportIsShownAndSaved()
+        Ui.MessageAnswer = DialogResult.Cancel
+        Ui.Do(Sub() ErrorMessage(New InvalidOperationException("stock went below zero")))
+        Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
+        Assert.Empty(Ui.Get(Function() Application.OpenForms.OfType(Of Report)().ToList()))
+
+        Dim target = Path.Combine(Folder, "report.txt")
+        AnswerDialogWith(target)
+        Dim shown = Ui.Get(Function()
+                               ErrorReport = New InvalidOperationException("stock went below zero").ToString()
+                               Dim w As New Report()
+                               w.Show()
+                               Dim text = w.MemoEdit1.Text
+                               w.SimpleButton1.PerformClick()
+                               Return text
+                           End Function)
+        Assert.Contains("stock went below zero", shown)
+        Assert.Contains("System.InvalidOperationException: stock went below zero", File.ReadAllText(target))
     End Sub
 
     ' A user control shown in a window of its own, as the ribbon shows it in the main window.

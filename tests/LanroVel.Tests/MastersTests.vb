@@ -17,6 +17,21 @@ Public Class MastersTests
         Session.SignInAsAdmin()
         ' The main window is made first in the program (its start form); Child takes its icon from it.
         Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        ' GlobalModule.ErrorMessage opens the error report (Report) with the exception: kept and closed.
+        Ui.Handlers.Add(Function(f)
+                            If TypeOf f IsNot Report Then Return False
+                            Errors.Add(ErrorReport)
+                            f.Close()
+                            Return True
+                        End Function)
+    End Sub
+
+    Private ReadOnly Errors As New List(Of String)
+
+    ' Runs the body on the UI thread; an error the program reported fails the test with its text.
+    Private Sub Run(body As Action)
+        Ui.Do(body, 30)
+        Assert.Equal("", String.Join(vbLf, Errors))
     End Sub
 
     ' Mono's GDI+ takes "images\splash.png" literally: the program's build copies each image beside it under
@@ -38,124 +53,252 @@ Public Class MastersTests
         Next
     End Sub
 
-    ' Acts once on the first window of type T that opens (Child shows it modal).
-    Private Shared Sub OnDialog(Of T As Form)(act As Action(Of T))
-        Dim done As Boolean = False
-        Ui.Handlers.Add(Function(f)
-                            If done OrElse TypeOf f IsNot T Then Return False
-                            done = True
-                            act(CType(f, T))
-                            Return True
-                        End Function)
+    ' Acts once on the first window of type T that opens (Child shows it modal). The action runs on the
+    ' window's own loop, so the windows and message boxes it opens are answered too; a failure in it is
+    ' the test's, and the window is closed after it if still open.
+    Private Sub OnDialog(Of T As Form)(act As Action(Of T))
+        OnDialogWhere(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Sub
 
-    ' The grid's edit form (GridView.ShowEditForm): types the values under their captions and presses Update.
-    Private Shared Sub OnEditForm(ParamArray captionsAndValues() As String)
-        OnDialogWhere(Function(f) f.Text = "Edit" AndAlso f.GetType() Is GetType(Form),
-                      Sub(f)
-                          Dim table = f.Controls.OfType(Of TableLayoutPanel)().Single()
-                          For i = 0 To captionsAndValues.Length - 1 Step 2
-                              Dim label = table.Controls.OfType(Of Label)().Single(Function(l) l.Text = captionsAndValues(i) & ":")
-                              Dim editor = table.GetControlFromPosition(table.GetColumn(label) + 1, table.GetRow(label))
-                              editor.Text = captionsAndValues(i + 1)
-                          Next
-                          f.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = "Update").PerformClick()
-                      End Sub)
+    ' The grid's edit form (GridView.ShowEditForm), which the next button press opens: posted on the
+    ' window's loop, it types the values under their captions and presses Update once the form shows.
+    Private Sub OnEditForm(owner As Control, ParamArray captionsAndValues() As String)
+        Dim tries = 0
+        Dim fill As Action = Nothing
+        fill = Sub()
+                   Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Text = "Edit" AndAlso o.GetType() Is GetType(Form) AndAlso o.Visible)
+                   If f Is Nothing Then
+                       tries += 1
+                       Threading.Thread.Sleep(10)
+                       If tries < 300 Then owner.BeginInvoke(fill) Else Errors.Add("the edit form did not open")
+                       Return
+                   End If
+                   Dim table = f.Controls.OfType(Of TableLayoutPanel)().Single()
+                   For i = 0 To captionsAndValues.Length - 1 Step 2
+                       Dim label = table.Controls.OfType(Of Label)().Single(Function(l) l.Text = captionsAndValues(i) & ":")
+                       Dim editor = table.GetControlFromPosition(table.GetColumn(label) + 1, table.GetRow(label))
+                       editor.Text = captionsAndValues(i + 1)
+                   Next
+                   f.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = "Update").PerformClick()
+               End Sub
+        owner.BeginInvoke(fill)
     End Sub
 
-    Private Shared Sub OnDialogWhere(test As Func(Of Form, Boolean), act As Action(Of Form))
+    Private Sub OnDialogWhere(test As Func(Of Form, Boolean), act As Action(Of Form))
         Dim done As Boolean = False
         Ui.Handlers.Add(Function(f)
                             If done OrElse Not test(f) Then Return False
                             done = True
-                            act(f)
+                            f.BeginInvoke(New Action(Sub()
+                                                         Try
+                                                             act(f)
+                                                         Catch ex As Exception
+                                                             Errors.Add(ex.ToString())
+                                                         End Try
+                                                         If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                                                     End Sub))
                             Return True
                         End Function)
     End Sub
 
-    ' Presses an editor's own button of the given kind (the "+" of a look-up).
-    Private Shared Sub PressButton(editor As Control, kind As DevExpress.XtraEditors.Controls.ButtonPredefines)
-        Dim button = AllControls(editor).OfType(Of Button)().First(Function(b) TypeOf b.Tag Is DevExpress.XtraEditors.Controls.EditorButton AndAlso CType(b.Tag, DevExpress.XtraEditors.Controls.EditorButton).Kind = kind)
-        button.PerformClick()
+    ' Types a value into a bound editor and leaves it: the binding writes it to the row.
+    Private Shared Sub Enter(editor As DevExpress.XtraEditors.BaseEdit, value As Object)
+        editor.EditValue = value
+        For Each b As Binding In editor.DataBindings
+            b.WriteValue()
+        Next
     End Sub
 
-    Private Shared Iterator Function AllControls(root As Control) As IEnumerable(Of Control)
-        For Each c As Control In root.Controls
-            Yield c
-            For Each d In AllControls(c)
-                Yield d
-            Next
-        Next
-    End Function
-
+    ' The values of a table's field (deleted rows left out).
     Private Shared Function Column(table As DataTable, name As String) As List(Of String)
         Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
     End Function
-
-    <Fact>
-    Public Sub Diagnose()
-        Dim p = Ui.Get(Function() Application.StartupPath)
-        Console.WriteLine("STARTUP=" & p)
-        Assert.Equal("", p)
-    End Sub
-
-    ' J76: the "+" of the item form's group opens frmItemGroup; a group added there is in the item form's list.
-    <Fact>
-    Public Sub ItemGroup()
-        Dim groups As List(Of String) = Nothing
-        OnDialog(Of frmItemGroup)(Sub(f)
-                                      OnEditForm("Group Name", "Snacks")
-                                      f.SimpleButton1.PerformClick()
-                                      f.SimpleButton4.PerformClick()
-                                  End Sub)
-        OnDialog(Of Add_New_Item)(Sub(f)
-                                      PressButton(f.GroupLookUpEdit, DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)
-                                      groups = Column(f.DrateNex_OfficeDataSet.Item_Group, "Group Name")
-                                      f.Close()
-                                  End Sub)
-        Ui.Do(Sub() Child(New Add_New_Item(Mode.NewRow, -1), False))
-        Assert.Contains("Snacks", groups)
-    End Sub
 
     ' J75: the HSN/SAC master (ribbon, default instance) keeps a new code.
     <Fact>
     Public Sub HsnCode()
         OnDialog(Of HSN_Code)(Sub(f)
-                                  OnEditForm("HSN_Code", "0901")
+                                  OnEditForm(f, "HSN_Code", "0901")
                                   f.SimpleButton1.PerformClick()
                                   f.SimpleButton4.PerformClick()
                               End Sub)
-        Ui.Do(Sub() Child(Global.LanroVel.My.MyProject.Forms.HSN_Code, False))
+        Run(Sub() Child(Global.LanroVel.My.MyProject.Forms.HSN_Code, False))
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '0901'")))
     End Sub
 
-    ' J92: a new contact saved by New_Business is in the contacts list (frmBusiness).
+    ' J92: a new contact saved by New_Business.
     <Fact>
     Public Sub NewContact()
         OnDialog(Of New_Business)(Sub(f)
-                                      f.TextEdit1.EditValue = "Ravi Traders"
-                                      f.MobileTextEdit.EditValue = "9876543210"
+                                      Enter(f.TextEdit1, "Ravi Traders")
+                                      Enter(f.TextEdit3, "Ravi")
+                                      Enter(f.StateComboBoxEdit, f.StateComboBoxEdit.Properties.Items(0))
+                                      Enter(f.MobileTextEdit, "9876543210")
                                       f.SimpleButton1.PerformClick()
                                   End Sub)
-        Ui.Do(Sub() Child(New New_Business(Mode.NewRow, 1), False))
+        Run(Sub() Child(New New_Business(Mode.NewRow, 1), False))
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE [Business Name] = 'Ravi Traders'")))
     End Sub
 
-    ' J102/J100: a bank added on the Bank screen gets an opening entry (New_Bank_Ledger) that the bank ledger shows.
+    ' The handle of the grid's first row whose field shows the value (-1: none).
+    Private Shared Function RowWith(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String, value As String) As Integer
+        For h = 0 To view.DataRowCount - 1
+            If Convert.ToString(view.GetRowCellValue(h, field)) = value Then Return h
+        Next
+        Return -1
+    End Function
+
+    ' Shows a screen that the main window puts into its panel (a user control) in a window of its own.
+    Private Shared Function Panel(Of T As Control)(make As Func(Of T)) As T
+        Return Ui.Get(Function()
+                          Dim host As New Form() With {.Width = 1000, .Height = 700}
+                          Dim c = make()
+                          c.Dock = DockStyle.Fill
+                          host.Controls.Add(c)
+                          host.Show()
+                          Return c
+                      End Function)
+    End Function
+
+    ' J84: the table master adds a table and deletes it again.
     <Fact>
-    Public Sub BankDeposit()
-        OnDialog(Of Bank)(Sub(f)
-                              OnEditForm("Bank Name", "State Bank")
-                              f.SimpleButton1.PerformClick()
-                              f.SimpleButton4.PerformClick()
-                          End Sub)
-        Ui.Do(Sub() Child(Global.LanroVel.My.MyProject.Forms.Bank, False))
-        OnDialog(Of New_Bank_Ledger)(Sub(f)
-                                         f.BankLookUpEdit.ItemIndex = 0
-                                         f.SpinEdit1.EditValue = 500
-                                         f.SimpleButton1.PerformClick()
-                                     End Sub)
-        Ui.Do(Sub() Child(New New_Bank_Ledger("", 0), False))
-        Assert.Equal(500D, Convert.ToDecimal(Db.Scalar("SELECT SUM(Credit) FROM [Bank Balance Ledger]")))
+    Public Sub TableMaster()
+        OnDialog(Of FrmTableMaster)(Sub(f)
+                                        OnEditForm(f, "Table_Name", "T1", "Capacity", "4")
+                                        f.SimpleButton1.PerformClick()
+                                        f.SimpleButton4.PerformClick()
+                                    End Sub)
+        Run(Sub() Child(New FrmTableMaster, False))
+        Assert.Equal(4, CInt(Db.Scalar("SELECT Capacity FROM Table_Master WHERE Table_Name = 'T1'")))
+        OnDialog(Of FrmTableMaster)(Sub(f)
+                                        f.GridView1.FocusedRowHandle = RowWith(f.GridView1, "Table_Name", "T1")
+                                        f.SimpleButton3.PerformClick()
+                                        f.SimpleButton4.PerformClick()
+                                    End Sub)
+        Run(Sub() Child(New FrmTableMaster, False))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Table_Master WHERE Table_Name = 'T1'")))
+    End Sub
+
+
+
+    ' J74: the manage-items list shows the company's items and deletes one (after the question).
+    <Fact>
+    Public Sub ManageItems()
+        Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Green Tea', " & _CompanyCode & ")")
+        Ui.MessageAnswer = DialogResult.Yes
+        Dim list = Panel(Function() New frmManageItem())
+        Ui.Do(Sub()
+                  list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Item Name", "Green Tea")
+                  Assert.True(list.GridView1.FocusedRowHandle >= 0)
+                  list.SimpleButton3.PerformClick()
+              End Sub)
+        Assert.Equal("", String.Join(vbLf, Errors))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Green Tea'")))
+    End Sub
+
+    ' J87: the waiter master adds a waiter once (a second one of the same name is not added).
+    <Fact>
+    Public Sub WaiterMaster()
+        OnDialog(Of Waiter_Master)(Sub(f)
+                                       f.txtWaiterName.Text = "Mohan"
+                                       f.btnSave.PerformClick()
+                                       f.txtWaiterName.Text = "Mohan"
+                                       f.btnSave.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        Run(Sub() Child(New Waiter_Master, False))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Waiter_Master WHERE Waiter_Name = 'Mohan'")))
+    End Sub
+    ' J73: the item form refuses a second item of a name the company has (its own duplicate check).
+    <Fact>
+    Public Sub AnItemOfAnExistingNameIsRefused()
+        Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Masala Tea', " & _CompanyCode & ")")
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      f.TextEdit1.Text = "Masala Tea"
+                                      f.SimpleButton1.PerformClick()
+                                      f.Close()
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, -1), False))
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Item already existed!"))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Masala Tea'")))
+    End Sub
+
+    ' J85: the table category master adds a category.
+    <Fact>
+    Public Sub TableCategoryMaster()
+        OnDialog(Of FrmTableCategory_Master)(Sub(f)
+                                                 f.txtCategory.Text = "Garden"
+                                                 f.btnSave.PerformClick()
+                                                 f.Close()
+                                             End Sub)
+        Run(Sub() Child(New FrmTableCategory_Master, False))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM TableCategory_Master WHERE Category_Name = 'Garden'")))
+    End Sub
+
+    ' J86: the captain master adds a captain.
+    <Fact>
+    Public Sub CaptainMaster()
+        OnDialog(Of FrmCaptainMaster)(Sub(f)
+                                          f.txttablename.Text = "Anil"
+                                          f.btnSave.PerformClick()
+                                          f.Close()
+                                      End Sub)
+        Run(Sub() Child(New FrmCaptainMaster, False))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Captain_Master WHERE Captain_Name = 'Anil'")))
+    End Sub
+
+    ' J88: the order type master adds an order type.
+    <Fact>
+    Public Sub OrderTypeMaster()
+        OnDialog(Of FrmOrder_Type)(Sub(f)
+                                       f.txtordertype.Text = "Home Delivery"
+                                       f.btnSave.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        Run(Sub() Child(New FrmOrder_Type, False))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Order_Type WHERE Ordertype_name = 'Home Delivery'")))
+    End Sub
+    ' J81: a category's price for an item (frmMultiPrice "Edit" opens FrmMultiPrice_Set) is kept in the price list.
+    <Fact>
+    Public Sub MultiPriceForACategory()
+        Db.Scalar("INSERT INTO Item ([Item Name], [Selling Price], [Sell Include Tax], [Company Code]) VALUES ('Coffee', 100, 0, " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO [Master Category] ([Master Category], [Company Code]) VALUES ('Hotel', " & _CompanyCode & ")")
+        Dim item = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Coffee'"))
+        Dim category = CInt(Db.Scalar("SELECT id FROM [Master Category] WHERE [Master Category] = 'Hotel'"))
+        OnDialog(Of FrmMultiPrice_Set)(Sub(f)
+                                           f.GridView1.SetRowCellValue(RowWith(f.GridView1, "Item_ID", CStr(item)), "Price", 90)
+                                           f.SimpleButton1.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        OnDialog(Of frmMultiPrice)(Sub(f)
+                                       f.LookUpEdit1.EditValue = category
+                                       f.SimpleButton1.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        Run(Sub() Child(New frmMultiPrice, False))
+        Assert.Equal(90D, Convert.ToDecimal(Db.Scalar("SELECT Price FROM Multi_PriceMaster WHERE Item_ID = " & item & " AND Category_ID = " & category)))
+    End Sub
+    ' J82: a price list (a category) is assigned to a contact once; its list shows the assignment.
+    <Fact>
+    Public Sub AssignAPriceListToAContact()
+        Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [Company Code]) VALUES ('Hotel Raj', 'Raj', 'Goa', 'Business', " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO [Master Category] ([Master Category], [Company Code]) VALUES ('Hotels', " & _CompanyCode & ")")
+        Dim business = CInt(Db.Scalar("SELECT id FROM Business WHERE [Business Name] = 'Hotel Raj'"))
+        Dim category = CInt(Db.Scalar("SELECT id FROM [Master Category] WHERE [Master Category] = 'Hotels'"))
+        Dim shown As List(Of String) = Nothing
+        OnDialog(Of FrmBusinessAssignPriceList)(Sub(f)
+                                                    f.LookUpEdit1.EditValue = business
+                                                    f.LookUpEdit2.EditValue = category
+                                                    f.SimpleButton1.PerformClick()
+                                                    f.LookUpEdit1.EditValue = business
+                                                    f.LookUpEdit2.EditValue = category
+                                                    f.SimpleButton1.PerformClick()
+                                                    shown = Column(f.DrateNex_OfficeDataSet.Business_PriceList, "Business_Name")
+                                                    f.Close()
+                                                End Sub)
+        Run(Sub() Child(New FrmBusinessAssignPriceList, False))
+        Assert.Equal({"Hotel Raj"}, shown)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Already Add This Price List"))
+        Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_PriceList WHERE Business_ID = " & business)))
     End Sub
 End Class

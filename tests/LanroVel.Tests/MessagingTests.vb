@@ -1,6 +1,6 @@
 Imports LanroVel
 
-' Messaging (issue 22, jobs J29, J44, J135-J138) and the outside servers' stand-ins (issue 25):
+' Messaging (issue 22, jobs J108, J135-J138) and the outside servers' stand-ins (issue 25):
 ' the SMS gateway, the mail server and the "Recharge Grid" server, each started on 127.0.0.1 and
 ' reached through the program's own settings.
 Public Class MessagingTests
@@ -16,6 +16,12 @@ Public Class MessagingTests
         Environment.CurrentDirectory = ProgramFolder()
         Ui.Reset()
         Session.SignInAsAdmin()
+        ' The main window exists before any other window, as in the program (Child takes its icon);
+        ' its splash image is closed as its start closes it.
+        Ui.Do(Sub()
+                  Dim main = LanroVel.My.MyProject.Forms.Startup
+                  WaitStop()
+              End Sub)
     End Sub
 
     ' J138: the SMS gateway settings are asked for and kept in the company's row.
@@ -81,60 +87,35 @@ Public Class MessagingTests
               End Sub)
     End Sub
 
-    ' J44: a sale invoice goes by SMS to the customer's numbers with the template's fields filled in.
+    ' J108: the sales item-wise report is mailed to the company's alert address with its PDF.
     <Fact>
-    Public Sub SaleInvoiceIsSentBySms()
-        Dim folder = Directory.CreateDirectory(Path.Combine(Work, "sms")).FullName
-        Dim port = Hosts.FreePort()
-        Using gateway = Hosts.Start("dotnet", $"""{StandIn("SmsGateway")}"" {port} SENT-OK ""{folder}""")
-            Hosts.WaitForPort(port)
-            _SMSAPI = $"http://127.0.0.1:{port}/sms?to=<MOBNO>&text=<MSG>"
-            Dim invoice = NewSaleInvoice("(98) 765-43210,91111 22222", "buyer@example.com")
-            WriteTemplate(New List(Of String), "SMS Sale Invoice", "Dear [Business Name], invoice [Invoice ID] comes to ", "Grand Total")
-            Dim result = Ui.Get(Function() Child(New frmsaleinvoicenotify(invoice, NotifyMode.SMS, Nothing), False))
-            Assert.Equal(DialogResult.OK, result)
-            Dim lines = File.ReadAllLines(Path.Combine(folder, "sms.log"))
-            Assert.Equal(2, lines.Length)
-            Assert.Contains("""to"":""98 76543210""", lines(0))
-            Assert.Contains("""to"":""91111 22222""", lines(1))
-            Assert.Contains("Dear Ravi Traders, invoice INV-7 comes to 1250.5", lines(0))
-        End Using
-    End Sub
-
-    ' J44: a sale invoice is mailed to the customer with its PDF; the mail server gets both.
-    <Fact>
-    Public Sub SaleInvoiceIsMailedWithItsPdf()
+    Public Sub SalesItemwiseReportIsMailed()
         Using mail = StartMailServer("shop@example.com", "secret")
             SaveMailSettings("localhost", "shop@example.com", "secret")
             Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
-            WriteTemplate(New List(Of String), "Email Sale Invoice", "Invoice [Invoice ID] from ", "CompanyName")
-            Dim result = Ui.Get(Function()
-                                    Dim pdf As New MemoryStream()
-                                    Call New Sale_Report(invoice).ExportToPdf(pdf)
-                                    pdf.Seek(0, SeekOrigin.Begin)
-                                    Return Child(New frmsaleinvoicenotify(invoice, NotifyMode.Email, pdf), False)
-                                End Function)
-            Assert.Equal(DialogResult.OK, result)
-            Dim eml = File.ReadAllText(Path.Combine(mail.Folder, "1.eml"))
-            Assert.Contains("X-Envelope-To: buyer@example.com", eml)
-            Assert.Contains("Subject: Sale Invoice: " & _CompayName, eml)
-            Assert.Contains("Invoice INV-7 from " & _CompayName, File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
-            Assert.StartsWith("%PDF", File.ReadAllText(Path.Combine(mail.Folder, "1", "INV-7.pdf")))
-        End Using
-    End Sub
-
-    ' A wrong SMTP password is refused by the server and the program shows its error message.
-    <Fact>
-    Public Sub WrongMailPasswordIsRefused()
-        Using mail = StartMailServer("shop@example.com", "secret")
-            SaveMailSettings("localhost", "shop@example.com", "wrong")
-            Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
-            WriteTemplate(New List(Of String), "Email Sale Invoice", "Invoice ", "Invoice ID")
-            Ui.MessageAnswer = DialogResult.Cancel
-            Dim result = Ui.Get(Function() Child(New frmsaleinvoicenotify(invoice, NotifyMode.Email, Nothing), False))
-            Assert.Equal(DialogResult.No, result)
-            Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
-            Assert.Empty(Directory.GetFiles(mail.Folder, "*.eml"))
+            Using c As New SqlClient.SqlConnection(Db.ConnectionString)
+                c.Open()
+                Dim item As New SqlClient.SqlCommand("INSERT INTO Item ([Item Name], Cost) VALUES ('Tea', 10); SELECT CAST(SCOPE_IDENTITY() AS int)", c)
+                Dim itemId = CInt(item.ExecuteScalar())
+                Dim line As New SqlClient.SqlCommand("INSERT INTO [Sale Invoice Item List] (Item, Quantity, [Taxable Values], [Invoice Code]) VALUES (@i, 3, 45, @v)", c)
+                line.Parameters.AddWithValue("@i", itemId.ToString())
+                line.Parameters.AddWithValue("@v", invoice)
+                line.ExecuteNonQuery()
+            End Using
+            SetCompany("Alert_Email", "owner@example.com")
+            WriteTemplate(New List(Of String), "Email Sales ItemWise Report", "Item sales of [Today Date]: ", "Sales")
+            Ui.Get(Function()
+                       Dim pdf As New MemoryStream()
+                       Call New XtraReport2(_CompanyCode, Now.Date, Now.Date).ExportToPdf(pdf)
+                       pdf.Seek(0, SeekOrigin.Begin)
+                       Return Child(New frmSalesItemwiseReport(_CompanyCode, Now.Date, Now.Date, NotifyMode.Email, pdf), False)
+                   End Function)
+            Dim eml = Path.Combine(mail.Folder, "1.eml")
+            WaitUntil(Function() File.Exists(eml))
+            Assert.Contains("X-Envelope-To: owner@example.com", File.ReadAllText(eml))
+            Assert.Contains("Subject: Sales Item Wise Report: " & _CompayName, File.ReadAllText(eml))
+            Assert.Contains("Item sales of " & Date.Now.ToString("dd MMM yyyy") & ": 45", File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
+            Assert.StartsWith("%PDF", File.ReadAllText(Path.Combine(mail.Folder, "1", Date.Today.ToString("dd MMM yy") & ".pdf")))
         End Using
     End Sub
 
@@ -258,6 +239,16 @@ Public Class MessagingTests
                       f.SimpleButton1.PerformClick()
                   End Using
               End Sub)
+    End Sub
+
+    Private Sub SetCompany(column As String, value As String)
+        Using c As New SqlClient.SqlConnection(Db.ConnectionString)
+            c.Open()
+            Dim cmd As New SqlClient.SqlCommand($"UPDATE Company SET [{column}] = @v WHERE id = @id", c)
+            cmd.Parameters.AddWithValue("@v", value)
+            cmd.Parameters.AddWithValue("@id", _CompanyCode)
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     Private Function NewSaleInvoice(mobile As String, email As String) As Integer

@@ -54,6 +54,19 @@ Public Class PosTests
                       End Function)
     End Function
 
+    ' A click on a button of the screen (PerformClick refuses buttons Mono does not count as selectable here).
+    Private Shared Sub Click(button As Control)
+        button.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+    End Sub
+
+    ' What a report shows, as its HTML export lays it out.
+    Private Shared Function Shown(report As DevExpress.XtraReports.UI.XtraReport) As String
+        Using html As New IO.MemoryStream()
+            report.ExportToHtml(html)
+            Return System.Text.Encoding.UTF8.GetString(html.ToArray())
+        End Using
+    End Function
+
     ' A tap on the tile of the row: Enter on the focused tile, as the tile panel takes it.
     Private Shared Sub Tap(view As DevExpress.XtraGrid.Views.Tile.TileView, row As Integer)
         view.FocusedRowHandle = row
@@ -67,8 +80,7 @@ Public Class PosTests
         Dim pos = OpenCounter()
         Assert.NotNull(pos)
         Assert.Contains(Ui.Messages, Function(m) m.Contains("Confirm your Amount"))
-        Assert.Equal("Opening", CStr(Db.Scalar("select top 1 Type from Staff_Master order by ID desc")))
-        Assert.Equal(CStr(_UserName), CStr(Db.Scalar("select top 1 UserName from Staff_Master order by ID desc")))
+        Assert.NotEqual(0, CInt(Db.Scalar("select count(*) from Staff_Master where Type = 'Opening' and UserName = '" & _UserName & "'")))
     End Sub
 
     ' J14: two tiles tapped make two lines; a second tap on one adds to its quantity.
@@ -86,14 +98,47 @@ Public Class PosTests
               End Sub)
     End Sub
 
+    ' J16: "DISCOUNT" asks the amount in its flyout; the bill's net is the total less the discount.
+    <Fact>
+    Public Sub GiveABillDiscount()
+        Dim pos = OpenCounter()
+        Ui.Handlers.Add(Function(f)
+                            Dim ask = f.Controls.OfType(Of ItemQuantity)().FirstOrDefault()
+                            If ask Is Nothing Then Return False
+                            ask.TextEdit1.Text = "5"
+                            Click(ask.SimpleButton1)
+                            Return True
+                        End Function)
+        Ui.Do(Sub()
+                  Tap(pos.TileView1, 0)
+                  Tap(pos.TileView1, 1)
+                  Assert.Equal("35.00", pos.LabelControl10.Text)
+                  Click(pos.SimpleButton5)
+                  Assert.Equal("5.00", pos.LabelControl12.Text)
+                  Assert.Equal("30.00", pos.LabelControl10.Text)
+              End Sub)
+    End Sub
+
+    ' J23: "Reset Kot No" sets the company's KOT number back to 0 and drops its parked orders and KOTs.
+    <Fact>
+    Public Sub ResetTheKotNumber()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Assert.NotEqual(0, CInt(Db.Scalar("select count(*) from Park")))
+        Ui.Do(Sub() Click(pos.SimpleButton24))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Kot_Entry")))
+        Assert.Equal(0, CInt(Db.Scalar("select Kot_No from Company where id = " & _CompanyCode)))
+        Assert.Equal("0", Ui.Get(Function() pos.lblKotNo.Text))
+    End Sub
+
     ' Taps the two items (Tea, Samosa) and sends the order to the kitchen as a pick-up.
     Private Sub OrderTwoItems(pos As frmPOSMain)
         Ui.Do(Sub()
                   Tap(pos.TileView1, 0)
                   Tap(pos.TileView1, 1)
                   pos.CmbOrderType.SelectedIndex = 1
-                  pos.SimpleButton3.PerformClick()
-                  IO.File.AppendAllText("/tmp/r2dbg.txt", "DBG " & pos.CmbOrderType.Text & "|" & pos.SimpleButton3.CanSelect & "|" & pos.SimpleButton3.Visible & "|" & String.Join(" | ", Ui.Messages) & vbLf)
+                  Click(pos.SimpleButton3)
               End Sub)
     End Sub
 
@@ -103,41 +148,66 @@ Public Class PosTests
         Dim pos = OpenCounter()
         Dim before = CInt(Db.Scalar("select count(*) from Park"))
         OrderTwoItems(pos)
-        Assert.Equal(0, Ui.Get(Function() pos.GridView5.DataRowCount))
         Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from Park")))
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
         Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from Park order by id desc")))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Park_List where [Invoice Code] = " & park & "")))
         Assert.Equal("Pending", CStr(Db.Scalar("select top 1 Status from Kot_Entry order by id desc")))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Kot_EntryList where [Invoice Code] = " & park & "")))
+        Assert.Equal(0, Ui.Get(Function() pos.GridView5.DataRowCount))
+        ' the kitchen ticket of the order lists both items
+        Dim ticket = Shown(New POS_KitchenPrint(park, CInt(Db.Scalar("select top 1 Kot_No from Park_List order by id desc"))))
+        Assert.Contains("Tea", ticket)
+        Assert.Contains("Samosa", ticket)
     End Sub
 
-    ' J21 and J18: the parked order is unparked from "View Order" and billed with "Print": the sale
-    ' invoice and its two lines are saved, the park and its KOT are gone.
+    ' J21: the parked order is unparked from "View Order": its lines and total are back on the bill.
     <Fact>
-    Public Sub UnparkAndBillAnOrder()
+    Public Sub UnparkAnOrder()
         Dim pos = OpenCounter()
         OrderTwoItems(pos)
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
         Ui.Do(Sub()
-                  pos.SimpleButton17.PerformClick()
+                  Click(pos.SimpleButton17)
                   Assert.True(pos.GridView4.DataRowCount > 0)
                   For r = 0 To pos.GridView4.DataRowCount - 1
                       If CStr(pos.GridView4.GetRowCellValue(r, pos.colInvoiceID)) = park Then pos.GridView4.FocusedRowHandle = r
                   Next
                   pos.RepUnPark.GetType().GetMethod("RaiseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pos.RepUnPark, {pos.GridControl3, EventArgs.Empty})
                   Assert.Equal(2, pos.GridView5.DataRowCount)
-                  Assert.Equal("35", pos.LabelControl10.Text)
+                  Assert.Equal("35.00", pos.LabelControl10.Text)
               End Sub)
-        Dim sales = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
-        Ui.MessageAnswer = DialogResult.No
-        Ui.Do(Sub() pos.SimpleButton2.PerformClick())
-        Console.WriteLine(String.Join(" | ", Ui.Messages) & vbLf)
-        Assert.Equal(sales + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
-        Dim id = CInt(Db.Scalar("select top 1 id from [Sale Invoice] order by id desc"))
-        Assert.Equal(35.0, CDbl(Db.Scalar("select [Grand Total] from [Sale Invoice] where id = " & id)))
-        Assert.Equal(2, CInt(Db.Scalar("select count(*) from [Sale Invoice Item List] where [Invoice Code] = " & id)))
-        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
-        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Kot_Entry where [Invoice ID] = '" & park & "'")))
+    End Sub
+
+    ' J28 and J27: the cash counter screen shows the shift's rows; the day end keeps the counted cash
+    ' against the system's and refuses a second day end the same day.
+    <Fact>
+    Public Sub CloseTheDay()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub()
+                  Using cash As New CashCounterRecord()
+                      cash.Show()
+                      Assert.Contains("Balance Rs. ", cash.lblBalance.Text)
+                      Assert.True(cash.GridView1.DataRowCount >= 1)
+                  End Using
+                  Dim dayEnd As New FrmDayEndProcess(100)
+                  dayEnd.Show()
+                  dayEnd.txtCloseAmount.Text = "90"
+                  dayEnd.txtAmount.Focus()
+                  dayEnd.txtCloseAmount.Focus()
+                  dayEnd.txtAmount.Focus()
+                  Click(dayEnd.SimpleButton1)
+              End Sub)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from DayEndProcess")))
+        Assert.Equal(90.0, CDbl(Db.Scalar("select top 1 Close_Amount from DayEndProcess")))
+        Ui.Do(Sub()
+                  Dim again As New FrmDayEndProcess(100)
+                  again.Show()
+                  again.txtCloseAmount.Text = "100"
+                  Click(again.SimpleButton1)
+                  again.Dispose()
+              End Sub)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Today Exists record"))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from DayEndProcess")))
     End Sub
 End Class

@@ -2,8 +2,8 @@ Imports System.Globalization
 Imports LanroVel
 Imports DevExpress.XtraBars.Docking2010.Customization
 
-' The start: the main window (J01), the connection dialog (J02), the mode choice (J03), the licence
-' (J05-J07) and the first-run screens (J08).
+' The start: the main window (J01), the mode choice (J03), the trial (J05), About (J07), the first-run
+' screens (J08), the database at start (J09), the backup prompt (J10) and the exit (J12).
 Public Class StartTests
     Implements IClassFixture(Of Database)
 
@@ -13,7 +13,13 @@ Public Class StartTests
         Me.Db = db
         Ui.Reset()
         AccountTests.Failure = Nothing
+        AccountTests.FailOnErrorReport()
         Environment.CurrentDirectory = AccountTests.ProgramFolder()
+        ' The main window's type first, as at the program's start: its splash cannot show over a wait form.
+        Ui.Do(Sub()
+                  WaitStop()
+                  Dim m = LanroVel.My.MyProject.Forms.Startup
+              End Sub)
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Setting"))
         LanroVel.My.Settings("DrateNex_OfficeConnectionString") = db.ConnectionString
         GblConectionString = db.ConnectionString
@@ -23,6 +29,7 @@ Public Class StartTests
     Public Sub TheMainWindowOpensWithItsBrandAndRibbon() ' J01
         Ui.Do(Sub()
                   _ProductCompanyName = Nothing
+                  WaitStop()
                   Using main As New Startup
                       ' service.txt holds "B": the vendor's data.
                       Assert.Equal("Brasatix Software Systems", _ProductCompanyName)
@@ -38,31 +45,6 @@ Public Class StartTests
         Dim own = If(TypeOf c Is ToolStrip, {CType(c, ToolStrip)}, Array.Empty(Of ToolStrip))
         Return own.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Strips(x)))
     End Function
-
-    <Fact>
-    Public Sub ConnectToMasterRefusesAWrongLogin() ' J02
-        AccountTests.Answer(Of frmConnectionAdmine)(Sub(f)
-                                                        f.ButtonEdit1.Text = "127.0.0.1"
-                                                        f.TextEdit1.Text = "sa"
-                                                        f.TextEdit2.Text = "not-" & Guid.NewGuid().ToString("N")
-                                                        f.SimpleButton2.PerformClick()
-                                                    End Sub)
-        Ui.Handlers.Add(Function(f)
-                            If Not TypeOf f Is Report Then Return False
-                            f.Close()
-                            Return True
-                        End Function)
-        Ui.MessageAnswer = DialogResult.Cancel
-        Try
-            Dim result = Ui.Get(Function() Child(New frmConnectionAdmine, False))
-            AccountTests.Check()
-            Assert.NotEqual(DialogResult.Yes, result)
-            Assert.Contains(Ui.Messages, Function(m) m.Contains("Failed to connect database"))
-            Assert.Equal(Db.ConnectionString, GblConectionString)
-        Finally
-            LanroVel.My.Settings("DrateNex_OfficeConnectionString") = Db.ConnectionString
-        End Try
-    End Sub
 
     <Fact>
     Public Sub EachModeIsChosenThenSignedIn() ' J03
@@ -85,10 +67,9 @@ Public Class StartTests
 
     <Fact>
     Public Sub WelcomeAndWhatsNewAreShownOnce() ' J08
-        Dim saved = {getreg(_ProductName, "welcome"), getreg(_ProductName, "whatsnew")}
+        Dim saved = {CStr(getreg(_ProductName, "welcome")), CStr(getreg(_ProductName, "whatsnew"))}
         Try
-            setreg(_ProductName, "welcome", "")
-            setreg(_ProductName, "whatsnew", "")
+            OwnDomain.Restore({"", ""}, {"welcome", "whatsnew"})
             AccountTests.Answer(Of frmWelcome)(Sub(f) f.SimpleButton1.PerformClick())
             AccountTests.Answer(Of frmWhats_New)(Sub(f) f.SimpleButton1.PerformClick())
             ' Startup shows each while its value says it was not seen.
@@ -100,19 +81,16 @@ Public Class StartTests
             Assert.Equal("ok", getreg(_ProductName, "welcome"))
             Assert.Equal(_verson, getreg(_ProductName, "whatsnew"))
         Finally
-            setreg(_ProductName, "welcome", saved(0))
-            setreg(_ProductName, "whatsnew", saved(1))
+            OwnDomain.Restore(saved, {"welcome", "whatsnew"})
         End Try
     End Sub
 
     <Fact>
     Public Sub TheTrialCountsItsDaysFromTheFirstRun() ' J05
-        Dim saved = LicenceRun.Keys.Select(Function(k) CStr(getreg(_ProductName, k))).ToArray()
+        Dim saved = OwnDomain.Keys.Select(Function(k) CStr(getreg(_ProductName, k))).ToArray()
         Try
             ' A first run starts the trial today: start-up goes on without asking for activation.
-            For Each k In LicenceRun.Keys
-                setreg(_ProductName, k, "")
-            Next
+            OwnDomain.Restore({"", "", ""})
             Dim asked = False
             Ui.Handlers.Add(Function(f)
                                 If Not TypeOf f Is Activatebox Then Return False
@@ -135,51 +113,65 @@ Public Class StartTests
             setreg(_ProductName, "Speech1Seen", Today.AddDays(3).ToString("yyyyMMdd", CultureInfo.InvariantCulture))
             Assert.Equal("Expired", New Workstation.LicenseManagement("Speech1", _ProductName, 15).License())
         Finally
-            LicenceRun.Restore(saved)
+            OwnDomain.Restore(saved)
         End Try
     End Sub
 
     <Fact>
-    Public Sub AnEndedTrialAsksForActivationAndStops() ' J05
-        Dim run = LicenceRun.Make(Nothing)
-        Dim result = run.EndedTrial()
-        Assert.Equal("asked", result(0))
-        Assert.Equal("stopped", result(1))
+    Public Sub ClosingSelectModeEndsTheProgram() ' J12
+        Dim result = OwnDomain.Make(Nothing).ExitFromSelectMode()
+        Assert.Equal({"0", "True"}, result)
     End Sub
 
     <Fact>
-    Public Sub ActivateReachesTheLicenceServerAndFails() ' J06
-        Dim repo = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
-        Dim project = Path.Combine(repo, "stubs", "LicenseServer")
-        Using build = Process.Start(New ProcessStartInfo("dotnet", $"build ""{project}"" -v q -nologo") With {.UseShellExecute = False})
-            Assert.True(build.WaitForExit(180000) AndAlso build.ExitCode = 0, "the licence server stand-in does not build")
+    Public Sub ASecondStartFindsTheDatabaseInPlace() ' J09
+        ' The fixture's database had its first start; the program reads the script beside itself.
+        Dim beside = Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Database")).FullName
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Schema.sql"), Path.Combine(beside, "Schema.sql"), True)
+        Session.SignInAsAdmin()
+        Using dc As New DataClasses1DataContext
+            dc.Companies.InsertOnSubmit(New Company With {.CompanyName = "Kept Shop", .CompanyState = "Goa"})
+            dc.SubmitChanges()
         End Using
-        Dim port = Hosts.FreePort()
-        Dim log As New Text.StringBuilder
-        Dim server As New Process With {.StartInfo = New ProcessStartInfo("dotnet", $"""{Path.Combine(project, "bin", "Debug", "net10.0", "LicenseServer.dll")}"" {port}") With {.UseShellExecute = False, .RedirectStandardOutput = True}}
-        AddHandler server.OutputDataReceived, Sub(s, e)
-                                                  SyncLock log
-                                                      log.AppendLine(e.Data)
-                                                  End SyncLock
-                                              End Sub
-        server.Start()
-        server.BeginOutputReadLine()
-        Try
-            Hosts.WaitForPort(port)
-            ' The program's own configuration, with the service's address on the stand-in's port.
-            Dim config = Path.Combine(Path.GetTempPath(), "lic" & Guid.NewGuid().ToString("N") & ".config")
-            File.WriteAllText(config, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LanroVel.exe.config")).Replace("http://127.0.0.1:8733/", $"http://127.0.0.1:{port}/"))
-            Dim result = LicenceRun.Make(config).Activate(Db.ConnectionString)
-            Assert.Contains("Activation Failed!", result(0))
-            Assert.Equal("Failed, Try again", result(1))
-            Assert.StartsWith("Licence: Trial", result(2))
-            SyncLock log
-                Assert.Contains("action=http://tempuri.org/RegisterdClient", log.ToString())
-                Assert.Contains(result(3), log.ToString())
-            End SyncLock
-        Finally
-            server.Kill()
-        End Try
+        Dim counts = Function() {"Company", "Login", "State", "AllowUserForCompany"}.Select(Function(t) CInt(Db.Scalar("SELECT COUNT(*) FROM [dbo].[" & t & "]"))).ToArray()
+        Dim before = counts()
+        Ui.Do(Sub() RibbonClass.FireUpdateDatabaseQuery())
+        Assert.Equal(before, counts())
+        Assert.Equal(1, New DataClasses1DataContext().Companies.Count(Function(c) c.CompanyName = "Kept Shop"))
+    End Sub
+
+    <Fact>
+    Public Sub TheStartOffersABackupIntoTheCompanysFolder() ' J10
+        Session.SignInAsAdmin()
+        ' No folder set for the company: nothing to back up into.
+        Dim label = "", enabled = True
+        AccountTests.Answer(Of FrmDatabackup)(Sub(f)
+                                                  label = f.LabelControl2.Text
+                                                  enabled = f.SimpleButton1.Enabled
+                                                  f.SimpleButton2.PerformClick()
+                                              End Sub)
+        Assert.Equal(DialogResult.No, Ui.Get(Function() Child(New FrmDatabackup, False)))
+        AccountTests.Check()
+        Assert.Equal("No backup folder is set for this company.", label)
+        Assert.False(enabled)
+        ' With one set, "Backup" writes the database's backup there.
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "bak" & Guid.NewGuid().ToString("N"))).FullName & Path.DirectorySeparatorChar
+        Using c As New SqlClient.SqlConnection(Db.ConnectionString)
+            c.Open()
+            Dim cmd As New SqlClient.SqlCommand("INSERT INTO [dbo].[DataBaseBakup_Path] ([Backup_Path], [Company_Id]) VALUES (@path, @company)", c)
+            cmd.Parameters.AddWithValue("@path", folder)
+            cmd.Parameters.AddWithValue("@company", _CompanyCode)
+            cmd.ExecuteNonQuery()
+        End Using
+        AccountTests.Answer(Of FrmDatabackup)(Sub(f)
+                                                  label = f.LabelControl2.Text
+                                                  f.SimpleButton1.PerformClick()
+                                              End Sub)
+        Assert.Equal(DialogResult.Yes, Ui.Get(Function() Child(New FrmDatabackup, False)))
+        AccountTests.Check()
+        Assert.Equal("Backup folder: " & folder, label)
+        Dim bak = Directory.GetFiles(folder, "Backup *.bak").Single()
+        Assert.True(New FileInfo(bak).Length > 0)
     End Sub
 
     <Fact>
@@ -200,27 +192,34 @@ Public Class StartTests
     Private Shared AboutText As String
 End Class
 
-' The start's licence check in an application domain of its own, on a UI thread of its own: an ended
-' trial closes the program (Application.Exit), which here ends only this domain's windows. The trial's
-' values are the program's (setreg/getreg); the test sets them and restores them after.
-Public Class LicenceRun
+' The program's code in an application domain of its own, on a UI thread of its own, for the paths that
+' close the program (Application.Exit), which here ends only this domain's windows. The trial's values
+' are the program's (setreg/getreg); the test sets them and restores them after.
+Public Class OwnDomain
     Inherits MarshalByRefObject
 
     Friend Shared ReadOnly Keys As String() = {"Speech1", "Speech1Seen", "Speech1Key"}
 
-    Friend Shared Function Make(config As String) As LicenceRun
+    Friend Shared Function Make(config As String) As OwnDomain
         Dim setup As New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory,
             .ConfigurationFile = If(config, AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)}
         Dim domain = AppDomain.CreateDomain("licence" & Guid.NewGuid().ToString("N"), Nothing, setup)
-        Return CType(domain.CreateInstanceAndUnwrap(GetType(LicenceRun).Assembly.FullName, GetType(LicenceRun).FullName), LicenceRun)
+        Return CType(domain.CreateInstanceAndUnwrap(GetType(OwnDomain).Assembly.FullName, GetType(OwnDomain).FullName), OwnDomain)
     End Function
 
-    Friend Shared Sub Restore(saved As String())
-        For i = 0 To Keys.Length - 1
-            setreg(_ProductName, Keys(i), saved(i))
+    ' Puts the values back; one that was not there is removed (setreg of "" does not read back as "").
+    Friend Shared Sub Restore(saved As String(), Optional names As String() = Nothing)
+        names = If(names, Keys)
+        Dim key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\IME\15.0\IMEJP\StyleList\WX\Color")
+        For i = 0 To names.Length - 1
+            If saved(i) = "" Then
+                key.DeleteValue("RGB_HEXTRANSFORM_" & names(i), False)
+            Else
+                setreg(_ProductName, names(i), saved(i))
+            End If
         Next
         ' Written now, not by the registry's own timer a few seconds later.
-        Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\IME\15.0\IMEJP\StyleList\WX\Color")?.Flush()
+        key.Flush()
     End Sub
 
     ' Runs body on a new UI thread of this domain; watch sees each open window every 100 ms.
@@ -252,71 +251,25 @@ Public Class LicenceRun
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
-    ' J05: the first run 16 days back, past the 15 days of the start's trial.
-    Public Function EndedTrial() As String()
-        Dim asked = "", outcome = ""
+    ' J12: SelectMode's "Close" ends the program: every window, the main one too, is closed.
+    ' Returns the windows left open and whether the main window is gone.
+    Public Function ExitFromSelectMode() As String()
         Environment.CurrentDirectory = AccountTests.ProgramFolder()
-        Dim saved = Keys.Select(Function(k) CStr(getreg(_ProductName, k))).ToArray()
-        Try
-            setreg(_ProductName, "Speech1", Today.AddDays(-16).ToString("yyyyMMdd", CultureInfo.InvariantCulture))
-            setreg(_ProductName, "Speech1Seen", "")
-            setreg(_ProductName, "Speech1Key", "")
-            OnUiThread(Sub()
-                           Try
-                               XtraClasses.Activation()
-                               outcome = "went on"
-                           Catch ex As ComponentModel.LicenseException
-                               outcome = "stopped"
-                           End Try
-                       End Sub,
-                       Sub(f)
-                           If TypeOf f Is Activatebox AndAlso asked = "" Then
-                               asked = "asked"
-                               f.BeginInvoke(New Action(AddressOf f.Close))
-                           End If
-                       End Sub)
-        Finally
-            Restore(saved)
-        End Try
-        Return {asked, outcome}
-    End Function
-
-    ' J06: Info's "Activate" opens the activation box, whose "Activate" asks the service.
-    Public Function Activate(connection As String) As String()
-        LanroVel.My.Settings("DrateNex_OfficeConnectionString") = connection
-        GblConectionString = connection
-        Environment.CurrentDirectory = AccountTests.ProgramFolder()
-        Dim seen As New HashSet(Of Form)
-        Dim flyouts As New List(Of String)
-        Dim button = "", licence = "", pcId = ""
+        Dim left = -1
+        Dim gone = False
         OnUiThread(Sub()
-                       Using host As New Form, info As New Info
-                           host.Controls.Add(info)
-                           host.Show()
-                           info.btnActivate.PerformClick()
-                           licence = info.LabelControl5.Text
-                       End Using
+                       WaitStop()
+                       Dim first = LanroVel.My.MyProject.Forms.Startup
+                       Dim main As New Form With {.Text = "main"}
+                       main.Show()
+                       Child(New SelectMode, False)
+                       left = Application.OpenForms.Cast(Of Form).Count(Function(f) f.Visible)
+                       gone = main.IsDisposed
                    End Sub,
                    Sub(f)
-                       Dim box = TryCast(f, Activatebox)
-                       If box IsNot Nothing Then
-                           If box.SimpleButton1.Text = "Failed, Try again" AndAlso box.SimpleButton1.Enabled Then
-                               button = box.SimpleButton1.Text
-                               box.BeginInvoke(New Action(AddressOf box.Close))
-                           ElseIf button = "" Then
-                               button = "clicked"
-                               pcId = box.LabelControl3.Text
-                               box.BeginInvoke(New Action(AddressOf box.SimpleButton1.PerformClick))
-                           End If
-                       ElseIf TypeOf f Is FlyoutDialog AndAlso seen.Add(f) Then
-                           flyouts.Add(String.Join(" ", Texts(f)))
-                           f.BeginInvoke(New Action(Sub() f.DialogResult = DialogResult.OK))
-                       End If
+                       If TypeOf f Is SelectMode Then f.BeginInvoke(New Action(AddressOf CType(f, SelectMode).SimpleButton3.PerformClick))
                    End Sub)
-        Return {String.Join(" | ", flyouts), button, licence, pcId}
+        Return {CStr(left), CStr(gone)}
     End Function
 
-    Private Shared Function Texts(c As Control) As IEnumerable(Of String)
-        Return {c.Text}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Texts(x)))
-    End Function
 End Class

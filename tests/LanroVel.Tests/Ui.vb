@@ -12,6 +12,7 @@ Public Module Ui
     Public ReadOnly Handlers As New List(Of Func(Of Form, Boolean))
     Public ReadOnly Messages As New List(Of String)
     Public MessageAnswer As DialogResult = DialogResult.OK
+    Private Abandoned As Boolean
 
     Private Sub EnsureStarted()
         SyncLock Started
@@ -33,7 +34,7 @@ Public Module Ui
     End Sub
 
     ' Runs the body on the UI thread and waits for it; its exception is the caller's.
-    Public Sub [Do](body As Action, Optional seconds As Integer = 120)
+    Public Sub [Do](body As Action, Optional seconds As Integer = 60)
         EnsureStarted()
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEvent(False)
@@ -46,7 +47,13 @@ Public Module Ui
                              done.Set()
                          End Try
                      End Sub))
-        If Not done.WaitOne(seconds * 1000) Then Throw New TimeoutException("the UI did not finish: " & String.Join(" | ", Messages))
+        If Not done.WaitOne(seconds * 1000) Then
+            ' The modal windows left open are closed so that the next test finds the UI thread free.
+            Abandoned = True
+            done.WaitOne(30000)
+            Abandoned = False
+            Throw New TimeoutException("the UI did not finish: " & String.Join(" | ", Messages))
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -71,6 +78,10 @@ Public Module Ui
     Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse f.IsDisposed Then Continue For
+            If Abandoned AndAlso f.Modal Then
+                f.DialogResult = DialogResult.Cancel
+                Continue For
+            End If
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)
                 Messages.Add(CStr(text))

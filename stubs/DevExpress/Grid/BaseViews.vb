@@ -1040,6 +1040,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Case DevExpress.Data.SummaryItemType.Count
                     Return n
                 Case DevExpress.Data.SummaryItemType.Sum
+                    ' a column of Double sums as Double, as callers that take the value into Double? need
+                    If values.Count > 0 AndAlso values.All(Function(v) TypeOf v Is Double) Then Return values.Sum(Function(v) CDbl(v))
                     Dim s As Decimal = 0
                     For Each v In values
                         Dim d As Decimal
