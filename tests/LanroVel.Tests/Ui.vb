@@ -17,6 +17,8 @@ Public Module Ui
     Private Sub EnsureStarted()
         SyncLock Started
             If Holder IsNot Nothing Then Return
+            ' The program reads its files (images, reports) relative to its own folder.
+            Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
             Dim t As New Thread(Sub()
                                     Application.EnableVisualStyles()
                                     Holder = New Control()
