@@ -309,8 +309,46 @@ Namespace DevExpress.DataAccess.Sql
         End Property
 
         Public Function GetList() As IList Implements IListSource.GetList
-            Return CType(_data, IListSource).GetList()
+            Return New QueryViews(_data)
         End Function
+
+        ' The DataSet's views; a member bound before its query is added (the designer binds first) gets its table then.
+        Private Class QueryViews
+            Inherits DataViewManager
+            Implements ITypedList
+
+            Public Sub New(data As DataSet)
+                MyBase.New(data)
+            End Sub
+
+            Public Function GetItemProperties(listAccessors As PropertyDescriptor()) As PropertyDescriptorCollection Implements ITypedList.GetItemProperties
+                Dim found = CType(New DataViewManager(DataSet), ITypedList).GetItemProperties(listAccessors)
+                If listAccessors IsNot Nothing AndAlso listAccessors.Length > 0 Then Return found
+                Return New QueryProperties(DataSet, found)
+            End Function
+
+            Public Function GetListName(listAccessors As PropertyDescriptor()) As String Implements ITypedList.GetListName
+                Return CType(New DataViewManager(DataSet), ITypedList).GetListName(listAccessors)
+            End Function
+        End Class
+
+        Private Class QueryProperties
+            Inherits PropertyDescriptorCollection
+
+            Private ReadOnly _set As DataSet
+
+            Public Sub New(data As DataSet, found As PropertyDescriptorCollection)
+                MyBase.New(found.Cast(Of PropertyDescriptor)().ToArray())
+                _set = data
+            End Sub
+
+            Public Overrides Function Find(name As String, ignoreCase As Boolean) As PropertyDescriptor
+                Dim p = MyBase.Find(name, ignoreCase)
+                If p IsNot Nothing OrElse String.IsNullOrEmpty(name) OrElse _set.Tables.Contains(name) Then Return p
+                _set.Tables.Add(name)
+                Return CType(New DataViewManager(_set), ITypedList).GetItemProperties(Nothing).Find(name, ignoreCase)
+            End Function
+        End Class
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
