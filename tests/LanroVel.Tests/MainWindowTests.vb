@@ -42,6 +42,12 @@ Public Class MainWindowTests
             End Try
             failed.AddRange(Ui.Messages.Where(Function(m) m.StartsWith("We encounter an error")).Select(Function(m) n & ": " & m))
         Next
+        ' The dialogs' default instances were only hidden: dropped, as the program drops them, for the tests after.
+        Ui.Do(Sub()
+                  For Each p In GetType(LanroVel.My.MyProject.MyForms).GetProperties().Where(Function(x) x.CanWrite AndAlso x.Name <> "Startup")
+                      p.SetValue(LanroVel.My.MyProject.Forms, Nothing)
+                  Next
+              End Sub)
         Assert.Empty(failed)
         Assert.Superset(New HashSet(Of String)({"ManageCompany", "Sale_InvoiceWindow", "frmBusiness", "frmManageItem", "frmBank"}), screens)
     End Sub
