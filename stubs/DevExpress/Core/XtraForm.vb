@@ -71,7 +71,7 @@ Namespace DevExpress.XtraEditors
             Set(value As Boolean)
                 If _closeBox = value Then Return
                 _closeBox = value
-                If IsHandleCreated Then RecreateHandle()
+                If IsHandleCreated Then UpdateStyles()
             End Set
         End Property
 
