@@ -38,7 +38,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private fApplicationDocumentCaption As String = ""
 
         Private ReadOnly fHeader As New ToolStrip With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden,
-            .CanOverflow = True, .RenderMode = ToolStripRenderMode.System, .Padding = New Padding(2, 0, 2, 0)}
+            .CanOverflow = True, .RenderMode = ToolStripRenderMode.System, .Padding = New Padding(2, 0, 2, 0), .ShowItemToolTips = False}
         Private ReadOnly fBody As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True,
             .BackColor = SystemColors.Control, .Padding = New Padding(2)}
         Private fHeaderShown As New List(Of Object)
@@ -367,7 +367,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
             Private ReadOnly fStrip As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden,
                 .CanOverflow = False, .AutoSize = False, .BackColor = SystemColors.Control, .RenderMode = ToolStripRenderMode.System,
-                .LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow}
+                .LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow, .ShowItemToolTips = False}
             Private ReadOnly fCaption As New Label With {.Dock = DockStyle.Bottom, .Height = 16, .TextAlign = ContentAlignment.MiddleCenter,
                 .ForeColor = SystemColors.GrayText}
 
