@@ -3,7 +3,7 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Ribbon
 
 ' The account jobs, started from the main window's ribbon as the admin of a first start uses them:
-' users (J143), permissions (J144), Account and Info (J145).
+' companies (J140), users (J143), permissions (J144), Account and Info (J145).
 Public Class AccountTests
     Implements IClassFixture(Of Database)
 
@@ -118,6 +118,58 @@ Public Class AccountTests
         Next
         Throw New Exception($"no row with {field} = {value}")
     End Function
+
+    ' The company list (ManageCompany, as the ribbon opens it) with its own ribbon page built by its Load.
+    Private Shared Function CompanyList() As ManageCompany
+        Dim list = Ui.Get(Function()
+                              ClickRibbon(Main().BarButtonItem2)
+                              Return Screen(Of ManageCompany)()
+                          End Function)
+        Dim until = Now.AddSeconds(10)
+        Do Until Ui.Get(Function() BltnItems.ContainsKey("ManageCompany_Edit")) OrElse Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Return list
+    End Function
+
+    ' A click on one of the buttons the company list put on the ribbon ("New", "Edit"...).
+    Private Shared Sub ClickCompanyItem(action As String)
+        Ui.Do(Sub()
+                  Dim item = BltnItems("ManageCompany_" & action)
+                  item.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ACompanyIsAddedAndEditedFromTheList() ' J140
+        Dim list = CompanyList()
+        Answer(Of NewCompany)(Sub(f)
+                                  f.CompanyNameTextEdit.Text = "Corner Shop"
+                                  f.CompanyStateComboBoxEdit.EditValue = "Goa"
+                                  f.SimpleButton2.PerformClick()
+                              End Sub)
+        ClickCompanyItem("New")
+        Check()
+        Dim id As Integer
+        Using dc As New DataClasses1DataContext
+            Dim saved = dc.Companies.Single(Function(c) c.CompanyName = "Corner Shop")
+            Assert.Equal("Goa", saved.CompanyState)
+            id = saved.id
+        End Using
+
+        ' Edit: the focused row opens in the editor, and its change is saved to that row.
+        Answer(Of NewCompany)(Sub(f)
+                                  Assert.Equal("Corner Shop", f.CompanyNameTextEdit.Text)
+                                  f.CompanyAddressTextEdit.Text = "2 Market Lane"
+                                  f.SimpleButton2.PerformClick()
+                              End Sub)
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowOf(list.GridView1, "id", id))
+        ClickCompanyItem("Edit")
+        Check()
+        Using dc As New DataClasses1DataContext
+            Assert.Equal("2 Market Lane", dc.Companies.Single(Function(c) c.id = id).CompanyAddress)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub AccountAndInfoShowTheUserAndCompany() ' J145

@@ -164,13 +164,20 @@ Public Class BackupTests
                       End Function)
     End Function
 
-    ' J151: the company's backup folder (table DataBaseBakup_Path, as "Backup Database Path" saves it)
-    ' is shown in that window, and the backup offered at start-up (FrmDatabackup) writes its .bak there.
+    ' J151: "Backup Database Path" (from the ribbon) saves the folder the user picks as the company's (table
+    ' DataBaseBakup_Path) and shows it again; the backup offered at start-up (FrmDatabackup) writes its .bak there.
     <Fact>
-    Public Sub BackupFolderIsShownAndTheStartUpBackupGoesThere()
+    Public Sub BackupFolderIsSavedAndTheStartUpBackupGoesThere()
         Db.Scalar("DELETE FROM DataBaseBakup_Path")
         Dim auto = Directory.CreateDirectory(Path.Combine(Folder, "auto")).FullName
-        Db.Scalar($"INSERT INTO DataBaseBakup_Path (Backup_Path, Company_Id) VALUES ('{auto}\', {_CompanyCode})")
+        AnswerDialogWith(auto)
+        AccountTests.Answer(Of FrmBackupDatabase)(Sub(f)
+                                                      f.SimpleButton1.PerformClick()
+                                                      f.SimpleButton2.PerformClick()
+                                                  End Sub)
+        Ui.Do(Sub() AccountTests.ClickRibbon(LanroVel.My.MyProject.Forms.Startup.BarButtonItem251))
+        AccountTests.Check()
+        Assert.Equal(auto & "\", CStr(Db.Scalar("SELECT Backup_Path FROM DataBaseBakup_Path WHERE Company_Id = " & _CompanyCode)))
         Dim shown = Ui.Get(Function()
                                Using w As New FrmBackupDatabase()
                                    w.Show()

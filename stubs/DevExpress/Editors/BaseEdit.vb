@@ -13,6 +13,7 @@ Namespace DevExpress.XtraEditors
         Private fStyleController As IStyleController
         Private ReadOnly fInPlace As Boolean
         Private fEntered As Boolean
+        Private fBindingPush As Boolean
 
         Public Event EditValueChanged As EventHandler
 
@@ -35,6 +36,7 @@ Namespace DevExpress.XtraEditors
             ' Tab and Shift+Tab go to the hosted control; Focus() still hands the focus on to it.
             SetStyle(ControlStyles.Selectable, fInner Is Nothing)
             Size = New Size(100, 20)
+            AddHandler DataBindings.CollectionChanged, AddressOf DataBindingsChanged
         End Sub
 
         Protected Overridable Function CreateRepositoryItem() As RepositoryItem
@@ -132,10 +134,13 @@ Namespace DevExpress.XtraEditors
                 Return fEditValue
             End Get
             Set(value As Object)
+                Dim pushed As Boolean = fBindingPush
+                fBindingPush = False
                 If Object.Equals(fEditValue, value) Then Return
                 fEditValue = value
                 UpdateInner()
                 OnEditValueChanged(EventArgs.Empty)
+                If Not pushed Then WriteBindings()
             End Set
         End Property
 
@@ -144,6 +149,29 @@ Namespace DevExpress.XtraEditors
             If Object.Equals(fEditValue, value) Then Return
             fEditValue = value
             OnEditValueChanged(EventArgs.Empty)
+            WriteBindings()
+        End Sub
+
+        ' A binding of the value formats its source's value just before it puts it in the editor: that value is
+        ' no edit and is not written back.
+        Private Sub DataBindingsChanged(sender As Object, e As System.ComponentModel.CollectionChangeEventArgs)
+            Dim b As Binding = TryCast(e.Element, Binding)
+            If e.Action = System.ComponentModel.CollectionChangeAction.Add AndAlso b IsNot Nothing AndAlso IsValueBinding(b) Then
+                AddHandler b.Format, Sub(s, a) fBindingPush = True
+            End If
+        End Sub
+
+        Private Shared Function IsValueBinding(b As Binding) As Boolean
+            Return b.PropertyName = "EditValue" OrElse b.PropertyName = "Text"
+        End Function
+
+        ' An edit, set in code or entered, goes to the source of the value's bindings at once: a bound editor's
+        ' changed value is kept in its row when the row's edit ends (Mono's bindings write it back only when
+        ' the editor itself is validated).
+        Private Sub WriteBindings()
+            For Each b As Binding In DataBindings
+                If IsValueBinding(b) AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
+            Next
         End Sub
 
         Protected Overridable Sub OnEditValueChanged(e As EventArgs)
