@@ -2,8 +2,8 @@ Imports System.Globalization
 Imports LanroVel
 Imports DevExpress.XtraBars.Docking2010.Customization
 
-' The start: the main window (J01), the mode choice (J03), the trial (J05), About (J07), the first-run
-' screens (J08), the database at start (J09), the backup prompt (J10) and the exit (J12).
+' The start: the main window (J01), the mode choice (J03), the trial and activation (J05, J06), About (J07),
+' the first-run screens (J08), the database at start (J09), the backup prompt (J10) and the exit (J12).
 Public Class StartTests
     Implements IClassFixture(Of Database)
 
@@ -118,6 +118,22 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub AnEndedTrialStopsTheStartAndActivationIsRefused() ' J05, J06
+        Dim port = Hosts.FreePort()
+        Using server = Process.Start(New ProcessStartInfo("dotnet", $"""{MessagingTests.StandIn("LicenseServer")}"" {port}") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Hosts.WaitForPort(port)
+            ' The program's configuration with the service's address on the stand-in's port.
+            Dim config = Path.Combine(Path.GetTempPath(), "lic" & Guid.NewGuid().ToString("N") & ".config")
+            File.WriteAllText(config, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LanroVel.exe.config")).Replace("http://127.0.0.1:8733/", $"http://127.0.0.1:{port}/"))
+            Dim result = OwnDomain.Make(config).EndedTrial()
+            server.Kill()
+            Assert.Contains("Activation Failed!", result(0))
+            Assert.Equal({"Failed, Try again", "stopped", "Expired"}, result.Skip(1).Take(3))
+            Assert.Matches("action=http://tempuri.org/RegisterdClient .*" & result(4), server.StandardOutput.ReadToEnd())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClosingSelectModeEndsTheProgram() ' J12
         Dim result = OwnDomain.Make(Nothing).ExitFromSelectMode()
         Assert.Equal({"0", "True"}, result)
@@ -222,9 +238,12 @@ Public Class OwnDomain
         key.Flush()
     End Sub
 
-    ' Runs body on a new UI thread of this domain; watch sees each open window every 100 ms.
+    ' Runs body on a new UI thread of this domain; watch sees each open window every 100 ms. The body's end
+    ' is awaited, not the thread's: after Application.Exit a loop that a window of another thread ran may
+    ' keep it.
     Private Shared Sub OnUiThread(body As Action, watch As Action(Of Form))
         Dim failure As Exception = Nothing
+        Dim done As New Threading.ManualResetEvent(False)
         Dim t As New Threading.Thread(Sub()
                                           Dim holder As New Control()
                                           Dim h = holder.Handle
@@ -241,13 +260,15 @@ Public Class OwnDomain
                                                                             Catch ex As Exception
                                                                                 failure = ex
                                                                             End Try
+                                                                            done.Set()
                                                                             Application.ExitThread()
                                                                         End Sub))
                                           Application.Run()
                                       End Sub)
         t.SetApartmentState(Threading.ApartmentState.STA)
+        t.IsBackground = True
         t.Start()
-        If Not t.Join(90000) Then Throw New TimeoutException("the licence check did not finish")
+        If Not done.WaitOne(90000) Then Throw New TimeoutException("the licence check did not finish")
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
@@ -270,6 +291,46 @@ Public Class OwnDomain
                        If TypeOf f Is SelectMode Then f.BeginInvoke(New Action(AddressOf CType(f, SelectMode).SimpleButton3.PerformClick))
                    End Sub)
         Return {CStr(left), CStr(gone)}
+    End Function
+
+    ' J05 and J06 in a registry store of this domain's own: the first run 16 days back, past the start's 15
+    ' days of trial. The start's check shows the activation box, whose "Activate" asks the licence server.
+    ' Returns the texts of the message shown, the button after it, how the start ended, the licence after it
+    ' and the PC id the box showed.
+    Public Function EndedTrial() As String()
+        Dim store = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "reg" & Guid.NewGuid().ToString("N"))).FullName
+        GetType(Microsoft.Win32.Registry).Assembly.GetType("Microsoft.Win32.KeyHandler").GetField("user_store", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, store)
+        setreg(_ProductName, "Speech1", Today.AddDays(-16).ToString("yyyyMMdd", CultureInfo.InvariantCulture))
+        Dim message = "", button = "", outcome = "", pcId = ""
+        OnUiThread(Sub()
+                       Try
+                           XtraClasses.Activation()
+                           outcome = "went on"
+                       Catch ex As ComponentModel.LicenseException
+                           outcome = "stopped"
+                       End Try
+                   End Sub,
+                   Sub(f)
+                       Dim box = TryCast(f, Activatebox)
+                       If box IsNot Nothing Then
+                           If box.SimpleButton1.Text = "Failed, Try again" AndAlso box.SimpleButton1.Enabled Then
+                               button = box.SimpleButton1.Text
+                               box.BeginInvoke(New Action(AddressOf box.Close))
+                           ElseIf pcId = "" Then
+                               pcId = box.LabelControl3.Text
+                               ' A click as the mouse gives it (PerformClick is refused while the box is not yet active).
+                               box.BeginInvoke(New Action(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box.SimpleButton1, {EventArgs.Empty})))
+                           End If
+                       ElseIf TypeOf f Is FlyoutDialog AndAlso message = "" Then
+                           message = String.Join(" ", Texts(f))
+                           f.BeginInvoke(New Action(Sub() f.DialogResult = DialogResult.OK))
+                       End If
+                   End Sub)
+        Return {message, button, outcome, New Workstation.LicenseManagement("Speech1", _ProductName, 15).License(), pcId}
+    End Function
+
+    Private Shared Function Texts(c As Control) As IEnumerable(Of String)
+        Return {c.Text}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Texts(x)))
     End Function
 
 End Class
