@@ -3,7 +3,7 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Ribbon
 
 ' The account jobs, started from the main window's ribbon as the admin of a first start uses them:
-' companies (J140), users (J143), permissions (J144), Account and Info (J145).
+' companies (J140, J141), the adjust password (J142), users (J143), permissions (J144), Account and Info (J145).
 Public Class AccountTests
     Implements IClassFixture(Of Database)
 
@@ -172,6 +172,30 @@ Public Class AccountTests
     End Sub
 
     <Fact>
+    Public Sub AnotherCompanyCannotBeChosen() ' J141
+        Ui.Do(Sub() ClickRibbon(Main().BarButtonItem1))
+        Assert.Contains("In this beta version we're not allow you to choose another company", Ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub TheAdjustPasswordIsChangedOnlyWithTheOldOne() ' J142
+        Dim change = Sub(old As String, [new] As String)
+                         Answer(Of FrmAdjust_ChangePwd)(Sub(f)
+                                                            f.txtOldPwd.Text = old
+                                                            f.txtNewPwd.Text = [new]
+                                                            f.SimpleButton1.PerformClick()
+                                                        End Sub)
+                         Ui.Do(Sub() ClickRibbon(Main().BarButtonItem243))
+                         Check()
+                     End Sub
+        change("wrong", "x")
+        Assert.Contains("Password is incorrect", Ui.Messages)
+        Assert.Equal("admin", Login("admin")("Adjust_Pwd"))
+        change("admin", "adj2")
+        Assert.Equal("adj2", Login("admin")("Adjust_Pwd"))
+    End Sub
+
+    <Fact>
     Public Sub AccountAndInfoShowTheUserAndCompany() ' J145
         Ui.Do(Sub()
                   ClickRibbon(Main().BarButtonItem181)
@@ -205,6 +229,7 @@ Public Class AccountTests
         Assert.Equal("adj", saved("Adjust_Pwd"))
         Assert.True(CBool(saved("IsPOS")))
         Assert.False(CBool(saved("ISManager")))
+        Assert.Equal("admin", Login("admin")("UserPassword"))
     End Sub
 
     <Fact>

@@ -367,6 +367,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If e.ListChangedType = ListChangedType.Reset Then Props = GetItemProperties(DataList)
                 If PendingNew IsNot Nothing AndAlso DataList IsNot Nothing AndAlso Not DataList.Contains(PendingNew) Then PendingNew = Nothing
                 RefreshData()
+                ' A row the code added through the BindingSource (AddNew) is focused and so made its current row,
+                ' which the code then fills: Mono's BindingSource stays on the row it was on.
+                If e.ListChangedType = ListChangedType.ItemAdded AndAlso TypeOf _dataSource Is BindingSource AndAlso e.NewIndex < DataList.Count Then
+                    Dim added = TryCast(DataList(e.NewIndex), DataRowView)
+                    If added IsNot Nothing AndAlso added.IsNew Then SetFocusedRow(GetRowHandle(e.NewIndex), False)
+                End If
             End If
         End Sub
 
