@@ -3,7 +3,7 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Ribbon
 
 ' The account jobs, started from the main window's ribbon as the admin of a first start uses them:
-' users (J143), permissions (J144), Account and Info (J145).
+' companies (J140, J141), the adjust password (J142), users (J143), permissions (J144), Account and Info (J145).
 Public Class AccountTests
     Implements IClassFixture(Of Database)
 
@@ -119,6 +119,82 @@ Public Class AccountTests
         Throw New Exception($"no row with {field} = {value}")
     End Function
 
+    ' The company list (ManageCompany, as the ribbon opens it) with its own ribbon page built by its Load.
+    Private Shared Function CompanyList() As ManageCompany
+        Dim list = Ui.Get(Function()
+                              ClickRibbon(Main().BarButtonItem2)
+                              Return Screen(Of ManageCompany)()
+                          End Function)
+        Dim until = Now.AddSeconds(10)
+        Do Until Ui.Get(Function() BltnItems.ContainsKey("ManageCompany_Edit")) OrElse Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Return list
+    End Function
+
+    ' A click on one of the buttons the company list put on the ribbon ("New", "Edit"...).
+    Private Shared Sub ClickCompanyItem(action As String)
+        Ui.Do(Sub()
+                  Dim item = BltnItems("ManageCompany_" & action)
+                  item.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ACompanyIsAddedAndEditedFromTheList() ' J140
+        Dim list = CompanyList()
+        Answer(Of NewCompany)(Sub(f)
+                                  f.CompanyNameTextEdit.Text = "Corner Shop"
+                                  f.CompanyStateComboBoxEdit.EditValue = "Goa"
+                                  f.SimpleButton2.PerformClick()
+                              End Sub)
+        ClickCompanyItem("New")
+        Check()
+        Dim id As Integer
+        Using dc As New DataClasses1DataContext
+            Dim saved = dc.Companies.Single(Function(c) c.CompanyName = "Corner Shop")
+            Assert.Equal("Goa", saved.CompanyState)
+            id = saved.id
+        End Using
+
+        ' Edit: the focused row opens in the editor, and its change is saved to that row.
+        Answer(Of NewCompany)(Sub(f)
+                                  Assert.Equal("Corner Shop", f.CompanyNameTextEdit.Text)
+                                  f.CompanyAddressTextEdit.Text = "2 Market Lane"
+                                  f.SimpleButton2.PerformClick()
+                              End Sub)
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowOf(list.GridView1, "id", id))
+        ClickCompanyItem("Edit")
+        Check()
+        Using dc As New DataClasses1DataContext
+            Assert.Equal("2 Market Lane", dc.Companies.Single(Function(c) c.id = id).CompanyAddress)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnotherCompanyCannotBeChosen() ' J141
+        Ui.Do(Sub() ClickRibbon(Main().BarButtonItem1))
+        Assert.Contains("In this beta version we're not allow you to choose another company", Ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub TheAdjustPasswordIsChangedOnlyWithTheOldOne() ' J142
+        Dim change = Sub(old As String, [new] As String)
+                         Answer(Of FrmAdjust_ChangePwd)(Sub(f)
+                                                            f.txtOldPwd.Text = old
+                                                            f.txtNewPwd.Text = [new]
+                                                            f.SimpleButton1.PerformClick()
+                                                        End Sub)
+                         Ui.Do(Sub() ClickRibbon(Main().BarButtonItem243))
+                         Check()
+                     End Sub
+        change("wrong", "x")
+        Assert.Contains("Password is incorrect", Ui.Messages)
+        Assert.Equal("admin", Login("admin")("Adjust_Pwd"))
+        change("admin", "adj2")
+        Assert.Equal("adj2", Login("admin")("Adjust_Pwd"))
+    End Sub
+
     <Fact>
     Public Sub AccountAndInfoShowTheUserAndCompany() ' J145
         Ui.Do(Sub()
@@ -153,6 +229,7 @@ Public Class AccountTests
         Assert.Equal("adj", saved("Adjust_Pwd"))
         Assert.True(CBool(saved("IsPOS")))
         Assert.False(CBool(saved("ISManager")))
+        Assert.Equal("admin", Login("admin")("UserPassword"))
     End Sub
 
     <Fact>
