@@ -1291,7 +1291,7 @@ Partial Public Class DrateNex_OfficeDataSet
             MyBase.Columns.Add(Me.columnInvoice_Date)
             Me.columnInvoice_ID = New Global.System.Data.DataColumn("Invoice ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInvoice_ID)
-            Me.columnIspaid = New Global.System.Data.DataColumn("Ispaid", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIspaid = New Global.System.Data.DataColumn("Ispaid", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIspaid)
             Me.columnMonth = New Global.System.Data.DataColumn("Month", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMonth)

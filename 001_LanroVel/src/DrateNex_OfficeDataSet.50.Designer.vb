@@ -55,10 +55,10 @@ Partial Public Class DrateNex_OfficeDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Ispaid() As Boolean
+        Public Property Ispaid() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableSale_Invoice.IspaidColumn),Boolean)
+                    Return CType(Me(Me.tableSale_Invoice.IspaidColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Ispaid' in table 'Sale Invoice' is DBNull.", e)
                 End Try

@@ -15,9 +15,11 @@ Public Class PosTests
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
     End Sub
 
-    ' Two items of the company, kept by the Item adapter as the item master screen keeps them.
+    ' Two items of the company, kept by the Item adapter as the item master screen keeps them, and the
+    ' walk-in customer "Visitor" that a new bill takes.
     Private Sub SeedItems()
         If CInt(Db.Scalar("select count(*) from [Item]")) > 0 Then Return
+        Db.Scalar("insert into Business ([Business Name], [User Name], [State], [Company Code]) values ('Visitor', 'Visitor', '" & _CompanyState & "', " & _CompanyCode & ")")
         Dim ds As New DrateNex_OfficeDataSet
         Dim adapter As New ItemTableAdapter
         For Each item In {New With {.Name = "Tea", .Price = 20.0}, New With {.Name = "Samosa", .Price = 15.0}}
@@ -47,11 +49,16 @@ Public Class PosTests
         Session.SignInAsAdmin()
         SeedItems()
         Ui.MessageAnswer = DialogResult.Yes
-        Return Ui.Get(Function()
-                          Dim handler As New frmHandler()
-                          handler.Show()
-                          Return handler.Controls.OfType(Of frmPOSMain)().Single()
-                      End Function)
+        Dim pos = Ui.Get(Function()
+                             Dim handler As New frmHandler()
+                             handler.Show()
+                             Return handler.Controls.OfType(Of frmPOSMain)().Single()
+                         End Function)
+        ' The screen starts its first bill on its one-shot Timer1, as a cashier finds it ready.
+        While Ui.Get(Function() pos.Timer1.Enabled)
+            Threading.Thread.Sleep(50)
+        End While
+        Return pos
     End Function
 
     ' A click on a button of the screen (PerformClick refuses buttons Mono does not count as selectable here).
@@ -166,6 +173,15 @@ Public Class PosTests
     Public Sub UnparkAnOrder()
         Dim pos = OpenCounter()
         OrderTwoItems(pos)
+        Unpark(pos)
+        Ui.Do(Sub()
+                  Assert.Equal(2, pos.GridView5.DataRowCount)
+                  Assert.Equal("35.00", pos.LabelControl10.Text)
+              End Sub)
+    End Sub
+
+    ' Opens "View Order" and double-clicks the last parked order.
+    Private Sub Unpark(pos As frmPOSMain)
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
         Ui.Do(Sub()
                   Click(pos.SimpleButton17)
@@ -174,9 +190,26 @@ Public Class PosTests
                       If CStr(pos.GridView4.GetRowCellValue(r, pos.colInvoiceID)) = park Then pos.GridView4.FocusedRowHandle = r
                   Next
                   pos.RepUnPark.GetType().GetMethod("RaiseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pos.RepUnPark, {pos.GridControl3, EventArgs.Empty})
-                  Assert.Equal(2, pos.GridView5.DataRowCount)
-                  Assert.Equal("35.00", pos.LabelControl10.Text)
               End Sub)
+    End Sub
+
+    ' J18: the unparked order is printed as a paid bill: a Sale Invoice with its lines, the park gone.
+    <Fact>
+    Public Sub PrintAnUnparkedBill()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Ui.Do(Sub()
+                  pos.ChkISPaid.Checked = True
+                  pos.ChkNoPrint.Checked = True
+                  Click(pos.SimpleButton2)
+              End Sub)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+        Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
+        Assert.Equal("Paid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
     End Sub
 
     ' J28 and J27: the cash counter screen shows the shift's rows; the day end keeps the counted cash
