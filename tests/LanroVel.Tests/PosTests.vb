@@ -145,6 +145,7 @@ Public Class PosTests
                   Tap(pos.TileView1, 0)
                   Tap(pos.TileView1, 1)
                   pos.CmbOrderType.SelectedIndex = 1
+                  pos.CmbCaptain.EditValue = CInt(_UserName)
                   Click(pos.SimpleButton3)
               End Sub)
     End Sub
@@ -210,6 +211,65 @@ Public Class PosTests
         Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
         Assert.Equal("Paid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
+    End Sub
+
+    ' Opens the kitchen display as the start does in mode K: frmHandlerKot holds FrmKotMain.
+    Private Function OpenKitchen() As FrmKotMain
+        Return Ui.Get(Function()
+                          Dim handler As New frmHandlerKot()
+                          handler.Show()
+                          Return handler.Controls.OfType(Of FrmKotMain)().Single()
+                      End Function)
+    End Function
+
+    ' A press on the button of a grid's in-cell button editor.
+    Private Shared Sub Press(item As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+        item.GetType().GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {item, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(item.Buttons(0))})
+    End Sub
+
+    ' J33: the kitchen lists the order's pending lines; "+1" makes Tea ready, "Kot N Complate" completes
+    ' the KOT with all its lines, and the pending list no longer shows it.
+    <Fact>
+    Public Sub CompleteAKotInTheKitchen()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Dim kot = OpenKitchen()
+        Ui.Do(Sub()
+                  Dim mine = Enumerable.Range(0, kot.GridView2.DataRowCount).Where(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colInvoiceID)) = park).ToList()
+                  Assert.Equal(2, mine.Count)
+                  kot.GridView2.FocusedRowHandle = mine.First(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colItemName)) = "Tea")
+                  Press(kot.RepositoryItemButtonEdit5)
+              End Sub)
+        Assert.Equal("Ready", CStr(Db.Scalar("select k.Status from Kot_EntryList k join Item i on i.id = k.Item where i.[Item Name] = 'Tea' and k.[Invoice Code] = " & park)))
+        Assert.Equal("Pending", CStr(Db.Scalar("select Status from Kot_Entry where [Invoice ID] = '" & park & "'")))
+        Ui.Do(Sub() Click(kot.SimpleButton9))
+        Assert.Equal("Complate", CStr(Db.Scalar("select Status from Kot_Entry where [Invoice ID] = '" & park & "'")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Kot_EntryList where Status <> 'Ready' and [Invoice Code] = " & park)))
+        Assert.Equal(0, Ui.Get(Function() Enumerable.Range(0, kot.GridView2.DataRowCount).Count(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colInvoiceID)) = park)))
+    End Sub
+
+    ' J34: "Pending Item Report" totals the items still to cook, ordered against done.
+    <Fact>
+    Public Sub ReportThePendingKotItems()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim kot = OpenKitchen()
+        ' Child gives the report the icon of the main form, made first at the program's start.
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        Dim rows As New List(Of String)
+        Ui.Handlers.Add(Function(f)
+                            Dim report = TryCast(f, RptPendingKotItem)
+                            If report Is Nothing Then Return False
+                            For r = 0 To report.GridView1.DataRowCount - 1
+                                rows.Add(report.GridView1.GetRowCellValue(r, report.colItemName) & "=" & CInt(report.GridView1.GetRowCellValue(r, report.colPending)))
+                            Next
+                            report.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Click(kot.SimpleButton2))
+        Assert.Contains(rows, Function(r) r.StartsWith("Tea=") AndAlso CInt(r.Substring(4)) >= 1)
+        Assert.Contains(rows, Function(r) r.StartsWith("Samosa=") AndAlso CInt(r.Substring(7)) >= 1)
     End Sub
 
     ' J28 and J27: the cash counter screen shows the shift's rows; the day end keeps the counted cash
