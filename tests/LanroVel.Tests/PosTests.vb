@@ -272,6 +272,52 @@ Public Class PosTests
         Assert.Contains(rows, Function(r) r.StartsWith("Samosa=") AndAlso CInt(r.Substring(7)) >= 1)
     End Sub
 
+    ' Opens the captain screen as the start does in mode C: frmHandlerCaptain first asks the table or
+    ' order type (FrmTableDisplay, here "Pick Up"), then holds FrmCaptain_Main.
+    Private Function OpenCaptain() As FrmCaptain_Main
+        Session.SignInAsAdmin()
+        SeedItems()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        Ui.Handlers.Add(Function(f)
+                            Dim pick = TryCast(f, FrmTableDisplay)
+                            If pick Is Nothing Then Return False
+                            Click(pick.SimpleButton2)
+                            Return True
+                        End Function)
+        ' The captain's KOT ticket is printed and then always previewed: the preview is closed.
+        Ui.Handlers.Add(Function(f)
+                            If f.Text <> "Print Preview" Then Return False
+                            f.Close()
+                            Return True
+                        End Function)
+        Return Ui.Get(Function()
+                          Dim handler As New frmHandlerCaptain()
+                          handler.Show()
+                          Return handler.Controls.OfType(Of FrmCaptain_Main)().Single()
+                      End Function)
+    End Function
+
+    ' J35 and J36: the captain's pick-up order of two tiles goes to the kitchen as a KOT with its lines
+    ' and is parked; the screen shows the KOT among the order type's tiles.
+    <Fact>
+    Public Sub TakeACaptainOrder()
+        Dim cap = OpenCaptain()
+        Assert.Equal("Pick Up", Ui.Get(Function() cap.lbltype.Text))
+        Dim before = CInt(Db.Scalar("select count(*) from Kot_Entry"))
+        Ui.Do(Sub() Tap(cap.TileView1, 0), 20)
+        Ui.Do(Sub() Tap(cap.TileView1, 1), 20)
+        Assert.Equal(2, Ui.Get(Function() cap.GridView5.DataRowCount))
+        Ui.Do(Sub() Click(cap.SimpleButton3), 20)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from Kot_Entry")))
+        Dim order = CStr(Db.Scalar("select top 1 [Invoice ID] from Kot_Entry order by id desc"))
+        Dim kotNo = CInt(Db.Scalar("select top 1 KotNo from Kot_Entry order by id desc"))
+        Assert.Equal("Pick Up", CStr(Db.Scalar("select top 1 OrderType from Kot_Entry order by id desc")))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Kot_EntryList where [Invoice Code] = " & order)))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & order & "'")))
+        Assert.Equal(0, Ui.Get(Function() cap.GridView5.DataRowCount))
+        Assert.Contains(kotNo, Ui.Get(Function() Enumerable.Range(0, cap.TileView3.DataRowCount).Select(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No"))).ToList()))
+    End Sub
+
     ' J28 and J27: the cash counter screen shows the shift's rows; the day end keeps the counted cash
     ' against the system's and refuses a second day end the same day.
     <Fact>
