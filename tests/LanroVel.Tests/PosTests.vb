@@ -290,12 +290,35 @@ Public Class PosTests
                             f.Close()
                             Return True
                         End Function)
-        Return Ui.Get(Function()
-                          Dim handler As New frmHandlerCaptain()
-                          handler.Show()
-                          Return handler.Controls.OfType(Of FrmCaptain_Main)().Single()
-                      End Function)
+        Dim cap = Ui.Get(Function()
+                             Dim handler As New frmHandlerCaptain()
+                             handler.Show()
+                             Return handler.Controls.OfType(Of FrmCaptain_Main)().Single()
+                         End Function)
+        ' Like the counter, the screen starts its first bill on its one-shot Timer1.
+        While Ui.Get(Function() cap.Timer1.Enabled)
+            Threading.Thread.Sleep(50)
+        End While
+        Return cap
     End Function
+
+    ' Taps the two items on the captain screen and sends the order ("Order"); gives the KOT's order id.
+    Private Function CaptainOrder(cap As FrmCaptain_Main) As String
+        Ui.Do(Sub() Tap(cap.TileView1, 0), 20)
+        Ui.Do(Sub() Tap(cap.TileView1, 1), 20)
+        Assert.Equal(2, Ui.Get(Function() cap.GridView5.DataRowCount))
+        Ui.Do(Sub() Click(cap.SimpleButton3), 20)
+        Return CStr(Db.Scalar("select top 1 [Invoice ID] from Kot_Entry order by id desc"))
+    End Function
+
+    ' Taps the KOT tile of the order: its lines come back on the captain's bill.
+    Private Sub OpenKot(cap As FrmCaptain_Main, order As String)
+        Dim kotNo = CInt(Db.Scalar("select KotNo from Kot_Entry where [Invoice ID] = '" & order & "'"))
+        Ui.Do(Sub()
+                  Dim tile = Enumerable.Range(0, cap.TileView3.DataRowCount).First(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No")) = kotNo)
+                  Tap(cap.TileView3, tile)
+              End Sub)
+    End Sub
 
     ' J35 and J36: the captain's pick-up order of two tiles goes to the kitchen as a KOT with its lines
     ' and is parked; the screen shows the KOT among the order type's tiles.
@@ -304,18 +327,52 @@ Public Class PosTests
         Dim cap = OpenCaptain()
         Assert.Equal("Pick Up", Ui.Get(Function() cap.lbltype.Text))
         Dim before = CInt(Db.Scalar("select count(*) from Kot_Entry"))
-        Ui.Do(Sub() Tap(cap.TileView1, 0), 20)
-        Ui.Do(Sub() Tap(cap.TileView1, 1), 20)
-        Assert.Equal(2, Ui.Get(Function() cap.GridView5.DataRowCount))
-        Ui.Do(Sub() Click(cap.SimpleButton3), 20)
+        Dim order = CaptainOrder(cap)
         Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from Kot_Entry")))
-        Dim order = CStr(Db.Scalar("select top 1 [Invoice ID] from Kot_Entry order by id desc"))
-        Dim kotNo = CInt(Db.Scalar("select top 1 KotNo from Kot_Entry order by id desc"))
-        Assert.Equal("Pick Up", CStr(Db.Scalar("select top 1 OrderType from Kot_Entry order by id desc")))
+        Dim kotNo = CInt(Db.Scalar("select KotNo from Kot_Entry where [Invoice ID] = '" & order & "'"))
+        Assert.Equal("Pick Up", CStr(Db.Scalar("select OrderType from Kot_Entry where [Invoice ID] = '" & order & "'")))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Kot_EntryList where [Invoice Code] = " & order)))
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & order & "'")))
         Assert.Equal(0, Ui.Get(Function() cap.GridView5.DataRowCount))
         Assert.Contains(kotNo, Ui.Get(Function() Enumerable.Range(0, cap.TileView3.DataRowCount).Select(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No"))).ToList()))
+    End Sub
+
+    ' J37: the captain opens the KOT, "Print" and "Ok" as unpaid: a Sale Invoice of 35 marked UnPaid; the
+    ' parked order and its KOT are gone.
+    <Fact>
+    Public Sub BillACaptainOrder()
+        Dim cap = OpenCaptain()
+        Dim order = CaptainOrder(cap)
+        OpenKot(cap, order)
+        Assert.Equal(2, Ui.Get(Function() cap.GridView5.DataRowCount))
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Ui.Do(Sub()
+                  Click(cap.SimpleButton8)
+                  Assert.True(cap.Panel1.Visible)
+                  Click(cap.SimpleButton13)
+              End Sub, 20)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+        Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
+        Assert.Equal("UnPaid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & order & "'")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Kot_Entry where [Invoice ID] = '" & order & "'")))
+    End Sub
+
+    ' J38: "Preview Report" lists the running order's lines of the order type.
+    <Fact>
+    Public Sub PreviewTheRunningBill()
+        Dim cap = OpenCaptain()
+        CaptainOrder(cap)
+        Dim lines = -1
+        Ui.Handlers.Add(Function(f)
+                            Dim preview = TryCast(f, FrmPerviewReport)
+                            If preview Is Nothing Then Return False
+                            lines = preview.GridView1.DataRowCount
+                            preview.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Click(cap.SimpleButton12), 20)
+        Assert.True(lines >= 2)
     End Sub
 
     ' J28 and J27: the cash counter screen shows the shift's rows; the day end keeps the counted cash

@@ -58,9 +58,11 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ' The text of the chosen item's value (the code compares it with the values, e.g. RadiIsPaid.Text = 1).
         Public Overrides Property Text As String
             Get
-                Return DisplayText
+                If fSelectedIndex < 0 Then Return ""
+                Return Convert.ToString(Properties.Items(fSelectedIndex).Value)
             End Get
             Set(value As String)
                 For i As Integer = 0 To Properties.Items.Count - 1
