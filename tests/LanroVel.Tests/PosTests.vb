@@ -213,6 +213,36 @@ Public Class PosTests
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
     End Sub
 
+    ' J19: with the payment option on, "Print" opens the payment panel; 20 in cash and 15 by cheque make
+    ' the bill's 35 and "Submit" saves the sale with one payment row for each.
+    <Fact>
+    Public Sub SplitThePayment()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Ui.Do(Sub()
+                  pos.ChkPayOption.Checked = True
+                  pos.ChkISPaid.Checked = True
+                  pos.ChkNoPrint.Checked = True
+                  Click(pos.SimpleButton2)
+                  Assert.True(pos.PnlPaymentOption.Visible)
+                  Click(pos.btn_Cash)
+                  pos.txtAmount.Text = "20"
+                  Click(pos.btn_ok)
+                  Click(pos.btn_Cheque)
+                  pos.txtAmount.Text = "15"
+                  pos.cmbBank.Text = "State Bank"
+                  Click(pos.btn_ok)
+                  Assert.Equal(2, pos.GridView6.DataRowCount)
+                  Click(pos.SimpleButton15)
+              End Sub)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        Assert.Equal(35.0, CDbl(Db.Scalar("select sum(Amount) from Payment_Option where Invoice_ID = '" & invoice & "'")))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Payment_Option where Invoice_ID = '" & invoice & "'")))
+    End Sub
+
     ' Opens the kitchen display as the start does in mode K: frmHandlerKot holds FrmKotMain.
     Private Function OpenKitchen() As FrmKotMain
         Return Ui.Get(Function()
