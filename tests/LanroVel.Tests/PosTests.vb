@@ -243,6 +243,36 @@ Public Class PosTests
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Payment_Option where Invoice_ID = '" & invoice & "'")))
     End Sub
 
+    ' J24: "Staff Manage" keeps the counter's cash: a deposit of 100 and a withdrawal of 30 move the
+    ' closing cash by 70; an adjustment with a wrong adjust password is refused and adds no row.
+    <Fact>
+    Public Sub MoveCounterCash()
+        Dim pos = OpenCounter()
+        Dim last = "select top 1 Closing_Amount from Staff_Master where UserName = '" & _UserName & "' order by ID desc"
+        Dim start = CDbl(Db.Scalar(last))
+        Dim rows = CInt(Db.Scalar("select count(*) from Staff_Master"))
+        Ui.Do(Sub()
+                  Dim item = pos.BarButtonItem3
+                  item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+                  Assert.True(pos.PnlStaffManage.Visible)
+                  For Each move In {New With {.Type = "Deposit", .Amount = "100"}, New With {.Type = "WithDraw", .Amount = "30"}}
+                      pos.ComboBoxEdit1.Text = move.Type
+                      pos.TextEdit3.Text = move.Amount
+                      Click(pos.SimpleButton18)
+                  Next
+              End Sub)
+        Assert.Equal(start + 70, CDbl(Db.Scalar(last)))
+        Assert.Equal(rows + 2, CInt(Db.Scalar("select count(*) from Staff_Master")))
+        Ui.Do(Sub()
+                  pos.ComboBoxEdit1.Text = "Adjust"
+                  pos.TextEdit3.Text = "5"
+                  pos.txtPassword.Text = "not the password"
+                  Click(pos.SimpleButton18)
+              End Sub)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Password is incorrect!"))
+        Assert.Equal(rows + 2, CInt(Db.Scalar("select count(*) from Staff_Master")))
+    End Sub
+
     ' Opens the kitchen display as the start does in mode K: frmHandlerKot holds FrmKotMain.
     Private Function OpenKitchen() As FrmKotMain
         Return Ui.Get(Function()
