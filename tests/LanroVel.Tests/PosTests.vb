@@ -105,6 +105,33 @@ Public Class PosTests
               End Sub)
     End Sub
 
+    ' J15: with quick customer on, "New" opens the quick form; the customer it saves is the company's,
+    ' in its state, and the bill's customer list has it.
+    <Fact>
+    Public Sub QuickAddACustomer()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        Ui.Handlers.Add(Function(f)
+                            Dim quick = TryCast(f, FrmQuickBusinessSave)
+                            If quick Is Nothing Then Return False
+                            ' typed field by field, as the cashier moves from one to the next
+                            quick.TextEdit1.Focus()
+                            quick.TextEdit1.Text = "Ravi"
+                            quick.MobileTextEdit.Focus()
+                            quick.MobileTextEdit.Text = "9876543210"
+                            quick.SimpleButton1.Focus()
+                            Click(quick.SimpleButton1)
+                            Return True
+                        End Function)
+        Ui.Do(Sub()
+                  pos.ChkQuickCust.Checked = True
+                  Click(pos.SimpleButton1)
+              End Sub, 20)
+        Assert.Equal(_CompanyState, CStr(Db.Scalar("select [State] from Business where [Business Name] = 'Ravi' and [Company Code] = " & _CompanyCode)))
+        Assert.Equal("9876543210", CStr(Db.Scalar("select Mobile from Business where [Business Name] = 'Ravi'")))
+        Assert.Contains("Ravi", Ui.Get(Function() pos.DrateNex_OfficeDataSet.Business.Select(Function(b) CStr(b("Business Name"))).ToList()))
+    End Sub
+
     ' J16: "DISCOUNT" asks the amount in its flyout; the bill's net is the total less the discount.
     <Fact>
     Public Sub GiveABillDiscount()
@@ -203,6 +230,7 @@ Public Class PosTests
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
         Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
         Ui.Do(Sub()
+                  pos.ChkPayOption.Checked = False
                   pos.ChkISPaid.Checked = True
                   pos.ChkNoPrint.Checked = True
                   Click(pos.SimpleButton2)
@@ -241,6 +269,8 @@ Public Class PosTests
         Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
         Assert.Equal(35.0, CDbl(Db.Scalar("select sum(Amount) from Payment_Option where Invoice_ID = '" & invoice & "'")))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Payment_Option where Invoice_ID = '" & invoice & "'")))
+        ' the option is kept in the registry: back to the default for the next screens
+        Ui.Do(Sub() pos.ChkPayOption.Checked = False)
     End Sub
 
     ' J24: "Staff Manage" keeps the counter's cash: a deposit of 100 and a withdrawal of 30 move the
@@ -248,7 +278,7 @@ Public Class PosTests
     <Fact>
     Public Sub MoveCounterCash()
         Dim pos = OpenCounter()
-        Dim last = "select top 1 Closing_Amount from Staff_Master where UserName = '" & _UserName & "' order by ID desc"
+        Dim last = "select top 1 Closing_Amount from Staff_Master where UserName = '" & _UserName & "' and Billing_Counter = '" & GblCounterName & "' order by ID desc"
         Dim start = CDbl(Db.Scalar(last))
         Dim rows = CInt(Db.Scalar("select count(*) from Staff_Master"))
         Ui.Do(Sub()
