@@ -15,9 +15,11 @@ Public Class PosTests
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
     End Sub
 
-    ' Two items of the company, kept by the Item adapter as the item master screen keeps them.
+    ' Two items of the company, kept by the Item adapter as the item master screen keeps them, and the
+    ' walk-in customer "Visitor" that a new bill takes.
     Private Sub SeedItems()
         If CInt(Db.Scalar("select count(*) from [Item]")) > 0 Then Return
+        Db.Scalar("insert into Business ([Business Name], [User Name], [State], [Company Code]) values ('Visitor', 'Visitor', '" & _CompanyState & "', " & _CompanyCode & ")")
         Dim ds As New DrateNex_OfficeDataSet
         Dim adapter As New ItemTableAdapter
         For Each item In {New With {.Name = "Tea", .Price = 20.0}, New With {.Name = "Samosa", .Price = 15.0}}
@@ -47,11 +49,16 @@ Public Class PosTests
         Session.SignInAsAdmin()
         SeedItems()
         Ui.MessageAnswer = DialogResult.Yes
-        Return Ui.Get(Function()
-                          Dim handler As New frmHandler()
-                          handler.Show()
-                          Return handler.Controls.OfType(Of frmPOSMain)().Single()
-                      End Function)
+        Dim pos = Ui.Get(Function()
+                             Dim handler As New frmHandler()
+                             handler.Show()
+                             Return handler.Controls.OfType(Of frmPOSMain)().Single()
+                         End Function)
+        ' The screen starts its first bill on its one-shot Timer1, as a cashier finds it ready.
+        While Ui.Get(Function() pos.Timer1.Enabled)
+            Threading.Thread.Sleep(50)
+        End While
+        Return pos
     End Function
 
     ' A click on a button of the screen (PerformClick refuses buttons Mono does not count as selectable here).
@@ -98,6 +105,33 @@ Public Class PosTests
               End Sub)
     End Sub
 
+    ' J15: with quick customer on, "New" opens the quick form; the customer it saves is the company's,
+    ' in its state, and the bill's customer list has it.
+    <Fact>
+    Public Sub QuickAddACustomer()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        Ui.Handlers.Add(Function(f)
+                            Dim quick = TryCast(f, FrmQuickBusinessSave)
+                            If quick Is Nothing Then Return False
+                            ' typed field by field, as the cashier moves from one to the next
+                            quick.TextEdit1.Focus()
+                            quick.TextEdit1.Text = "Ravi"
+                            quick.MobileTextEdit.Focus()
+                            quick.MobileTextEdit.Text = "9876543210"
+                            quick.SimpleButton1.Focus()
+                            Click(quick.SimpleButton1)
+                            Return True
+                        End Function)
+        Ui.Do(Sub()
+                  pos.ChkQuickCust.Checked = True
+                  Click(pos.SimpleButton1)
+              End Sub, 20)
+        Assert.Equal(_CompanyState, CStr(Db.Scalar("select [State] from Business where [Business Name] = 'Ravi' and [Company Code] = " & _CompanyCode)))
+        Assert.Equal("9876543210", CStr(Db.Scalar("select Mobile from Business where [Business Name] = 'Ravi'")))
+        Assert.Contains("Ravi", Ui.Get(Function() pos.DrateNex_OfficeDataSet.Business.Select(Function(b) CStr(b("Business Name"))).ToList()))
+    End Sub
+
     ' J16: "DISCOUNT" asks the amount in its flyout; the bill's net is the total less the discount.
     <Fact>
     Public Sub GiveABillDiscount()
@@ -138,6 +172,7 @@ Public Class PosTests
                   Tap(pos.TileView1, 0)
                   Tap(pos.TileView1, 1)
                   pos.CmbOrderType.SelectedIndex = 1
+                  pos.CmbCaptain.EditValue = CInt(_UserName)
                   Click(pos.SimpleButton3)
               End Sub)
     End Sub
@@ -166,6 +201,15 @@ Public Class PosTests
     Public Sub UnparkAnOrder()
         Dim pos = OpenCounter()
         OrderTwoItems(pos)
+        Unpark(pos)
+        Ui.Do(Sub()
+                  Assert.Equal(2, pos.GridView5.DataRowCount)
+                  Assert.Equal("35.00", pos.LabelControl10.Text)
+              End Sub)
+    End Sub
+
+    ' Opens "View Order" and double-clicks the last parked order.
+    Private Sub Unpark(pos As frmPOSMain)
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
         Ui.Do(Sub()
                   Click(pos.SimpleButton17)
@@ -174,9 +218,251 @@ Public Class PosTests
                       If CStr(pos.GridView4.GetRowCellValue(r, pos.colInvoiceID)) = park Then pos.GridView4.FocusedRowHandle = r
                   Next
                   pos.RepUnPark.GetType().GetMethod("RaiseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pos.RepUnPark, {pos.GridControl3, EventArgs.Empty})
-                  Assert.Equal(2, pos.GridView5.DataRowCount)
-                  Assert.Equal("35.00", pos.LabelControl10.Text)
               End Sub)
+    End Sub
+
+    ' J18: the unparked order is printed as a paid bill: a Sale Invoice with its lines, the park gone.
+    <Fact>
+    Public Sub PrintAnUnparkedBill()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Ui.Do(Sub()
+                  pos.ChkPayOption.Checked = False
+                  pos.ChkISPaid.Checked = True
+                  pos.ChkNoPrint.Checked = True
+                  Click(pos.SimpleButton2)
+              End Sub)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+        Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
+        Assert.Equal("Paid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
+    End Sub
+
+    ' J19: with the payment option on, "Print" opens the payment panel; 20 in cash and 15 by cheque make
+    ' the bill's 35 and "Submit" saves the sale with one payment row for each.
+    <Fact>
+    Public Sub SplitThePayment()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Ui.Do(Sub()
+                  pos.ChkPayOption.Checked = True
+                  pos.ChkISPaid.Checked = True
+                  pos.ChkNoPrint.Checked = True
+                  Click(pos.SimpleButton2)
+                  Assert.True(pos.PnlPaymentOption.Visible)
+                  Click(pos.btn_Cash)
+                  pos.txtAmount.Text = "20"
+                  Click(pos.btn_ok)
+                  Click(pos.btn_Cheque)
+                  pos.txtAmount.Text = "15"
+                  pos.cmbBank.Text = "State Bank"
+                  Click(pos.btn_ok)
+                  Assert.Equal(2, pos.GridView6.DataRowCount)
+                  Click(pos.SimpleButton15)
+              End Sub)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        Assert.Equal(35.0, CDbl(Db.Scalar("select sum(Amount) from Payment_Option where Invoice_ID = '" & invoice & "'")))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Payment_Option where Invoice_ID = '" & invoice & "'")))
+        ' the option is kept in the registry: back to the default for the next screens
+        Ui.Do(Sub() pos.ChkPayOption.Checked = False)
+    End Sub
+
+    ' J24: "Staff Manage" keeps the counter's cash: a deposit of 100 and a withdrawal of 30 move the
+    ' closing cash by 70; an adjustment with a wrong adjust password is refused and adds no row.
+    <Fact>
+    Public Sub MoveCounterCash()
+        Dim pos = OpenCounter()
+        Dim last = "select top 1 Closing_Amount from Staff_Master where UserName = '" & _UserName & "' and Billing_Counter = '" & GblCounterName & "' order by ID desc"
+        Dim start = CDbl(Db.Scalar(last))
+        Dim rows = CInt(Db.Scalar("select count(*) from Staff_Master"))
+        Ui.Do(Sub()
+                  Dim item = pos.BarButtonItem3
+                  item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+                  Assert.True(pos.PnlStaffManage.Visible)
+                  For Each move In {New With {.Type = "Deposit", .Amount = "100"}, New With {.Type = "WithDraw", .Amount = "30"}}
+                      pos.ComboBoxEdit1.Text = move.Type
+                      pos.TextEdit3.Text = move.Amount
+                      Click(pos.SimpleButton18)
+                  Next
+              End Sub)
+        Assert.Equal(start + 70, CDbl(Db.Scalar(last)))
+        Assert.Equal(rows + 2, CInt(Db.Scalar("select count(*) from Staff_Master")))
+        Ui.Do(Sub()
+                  pos.ComboBoxEdit1.Text = "Adjust"
+                  pos.TextEdit3.Text = "5"
+                  pos.txtPassword.Text = "not the password"
+                  Click(pos.SimpleButton18)
+              End Sub)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Password is incorrect!"))
+        Assert.Equal(rows + 2, CInt(Db.Scalar("select count(*) from Staff_Master")))
+    End Sub
+
+    ' Opens the kitchen display as the start does in mode K: frmHandlerKot holds FrmKotMain.
+    Private Function OpenKitchen() As FrmKotMain
+        Return Ui.Get(Function()
+                          Dim handler As New frmHandlerKot()
+                          handler.Show()
+                          Return handler.Controls.OfType(Of FrmKotMain)().Single()
+                      End Function)
+    End Function
+
+    ' A press on the button of a grid's in-cell button editor.
+    Private Shared Sub Press(item As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+        item.GetType().GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {item, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(item.Buttons(0))})
+    End Sub
+
+    ' J33: the kitchen lists the order's pending lines; "+1" makes Tea ready, "Kot N Complate" completes
+    ' the KOT with all its lines, and the pending list no longer shows it.
+    <Fact>
+    Public Sub CompleteAKotInTheKitchen()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Dim kot = OpenKitchen()
+        Ui.Do(Sub()
+                  Dim mine = Enumerable.Range(0, kot.GridView2.DataRowCount).Where(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colInvoiceID)) = park).ToList()
+                  Assert.Equal(2, mine.Count)
+                  kot.GridView2.FocusedRowHandle = mine.First(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colItemName)) = "Tea")
+                  Press(kot.RepositoryItemButtonEdit5)
+              End Sub)
+        Assert.Equal("Ready", CStr(Db.Scalar("select k.Status from Kot_EntryList k join Item i on i.id = k.Item where i.[Item Name] = 'Tea' and k.[Invoice Code] = " & park)))
+        Assert.Equal("Pending", CStr(Db.Scalar("select Status from Kot_Entry where [Invoice ID] = '" & park & "'")))
+        Ui.Do(Sub() Click(kot.SimpleButton9))
+        Assert.Equal("Complate", CStr(Db.Scalar("select Status from Kot_Entry where [Invoice ID] = '" & park & "'")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Kot_EntryList where Status <> 'Ready' and [Invoice Code] = " & park)))
+        Assert.Equal(0, Ui.Get(Function() Enumerable.Range(0, kot.GridView2.DataRowCount).Count(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colInvoiceID)) = park)))
+    End Sub
+
+    ' J34: "Pending Item Report" totals the items still to cook, ordered against done.
+    <Fact>
+    Public Sub ReportThePendingKotItems()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim kot = OpenKitchen()
+        ' Child gives the report the icon of the main form, made first at the program's start.
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        Dim rows As New List(Of String)
+        Ui.Handlers.Add(Function(f)
+                            Dim report = TryCast(f, RptPendingKotItem)
+                            If report Is Nothing Then Return False
+                            For r = 0 To report.GridView1.DataRowCount - 1
+                                rows.Add(report.GridView1.GetRowCellValue(r, report.colItemName) & "=" & CInt(report.GridView1.GetRowCellValue(r, report.colPending)))
+                            Next
+                            report.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Click(kot.SimpleButton2))
+        Assert.Contains(rows, Function(r) r.StartsWith("Tea=") AndAlso CInt(r.Substring(4)) >= 1)
+        Assert.Contains(rows, Function(r) r.StartsWith("Samosa=") AndAlso CInt(r.Substring(7)) >= 1)
+    End Sub
+
+    ' Opens the captain screen as the start does in mode C: frmHandlerCaptain first asks the table or
+    ' order type (FrmTableDisplay, here "Pick Up"), then holds FrmCaptain_Main.
+    Private Function OpenCaptain() As FrmCaptain_Main
+        Session.SignInAsAdmin()
+        SeedItems()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        Ui.Handlers.Add(Function(f)
+                            Dim pick = TryCast(f, FrmTableDisplay)
+                            If pick Is Nothing Then Return False
+                            Click(pick.SimpleButton2)
+                            Return True
+                        End Function)
+        ' The captain's KOT ticket is printed and then always previewed: the preview is closed.
+        Ui.Handlers.Add(Function(f)
+                            If f.Text <> "Print Preview" Then Return False
+                            f.Close()
+                            Return True
+                        End Function)
+        Dim cap = Ui.Get(Function()
+                             Dim handler As New frmHandlerCaptain()
+                             handler.Show()
+                             Return handler.Controls.OfType(Of FrmCaptain_Main)().Single()
+                         End Function)
+        ' Like the counter, the screen starts its first bill on its one-shot Timer1.
+        While Ui.Get(Function() cap.Timer1.Enabled)
+            Threading.Thread.Sleep(50)
+        End While
+        Return cap
+    End Function
+
+    ' Taps the two items on the captain screen and sends the order ("Order"); gives the KOT's order id.
+    Private Function CaptainOrder(cap As FrmCaptain_Main) As String
+        Ui.Do(Sub() Tap(cap.TileView1, 0), 20)
+        Ui.Do(Sub() Tap(cap.TileView1, 1), 20)
+        Assert.Equal(2, Ui.Get(Function() cap.GridView5.DataRowCount))
+        Ui.Do(Sub() Click(cap.SimpleButton3), 20)
+        Return CStr(Db.Scalar("select top 1 [Invoice ID] from Kot_Entry order by id desc"))
+    End Function
+
+    ' Taps the KOT tile of the order: its lines come back on the captain's bill.
+    Private Sub OpenKot(cap As FrmCaptain_Main, order As String)
+        Dim kotNo = CInt(Db.Scalar("select KotNo from Kot_Entry where [Invoice ID] = '" & order & "'"))
+        Ui.Do(Sub()
+                  Dim tile = Enumerable.Range(0, cap.TileView3.DataRowCount).First(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No")) = kotNo)
+                  Tap(cap.TileView3, tile)
+              End Sub)
+    End Sub
+
+    ' J35 and J36: the captain's pick-up order of two tiles goes to the kitchen as a KOT with its lines
+    ' and is parked; the screen shows the KOT among the order type's tiles.
+    <Fact>
+    Public Sub TakeACaptainOrder()
+        Dim cap = OpenCaptain()
+        Assert.Equal("Pick Up", Ui.Get(Function() cap.lbltype.Text))
+        Dim before = CInt(Db.Scalar("select count(*) from Kot_Entry"))
+        Dim order = CaptainOrder(cap)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from Kot_Entry")))
+        Dim kotNo = CInt(Db.Scalar("select KotNo from Kot_Entry where [Invoice ID] = '" & order & "'"))
+        Assert.Equal("Pick Up", CStr(Db.Scalar("select OrderType from Kot_Entry where [Invoice ID] = '" & order & "'")))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Kot_EntryList where [Invoice Code] = " & order)))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & order & "'")))
+        Assert.Equal(0, Ui.Get(Function() cap.GridView5.DataRowCount))
+        Assert.Contains(kotNo, Ui.Get(Function() Enumerable.Range(0, cap.TileView3.DataRowCount).Select(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No"))).ToList()))
+    End Sub
+
+    ' J37: the captain opens the KOT, "Print" and "Ok" as unpaid: a Sale Invoice of 35 marked UnPaid; the
+    ' parked order and its KOT are gone.
+    <Fact>
+    Public Sub BillACaptainOrder()
+        Dim cap = OpenCaptain()
+        Dim order = CaptainOrder(cap)
+        OpenKot(cap, order)
+        Assert.Equal(2, Ui.Get(Function() cap.GridView5.DataRowCount))
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Ui.Do(Sub()
+                  Click(cap.SimpleButton8)
+                  Assert.True(cap.Panel1.Visible)
+                  Click(cap.SimpleButton13)
+              End Sub, 20)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+        Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
+        Assert.Equal("UnPaid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & order & "'")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Kot_Entry where [Invoice ID] = '" & order & "'")))
+    End Sub
+
+    ' J38: "Preview Report" lists the running order's lines of the order type.
+    <Fact>
+    Public Sub PreviewTheRunningBill()
+        Dim cap = OpenCaptain()
+        CaptainOrder(cap)
+        Dim lines = -1
+        Ui.Handlers.Add(Function(f)
+                            Dim preview = TryCast(f, FrmPerviewReport)
+                            If preview Is Nothing Then Return False
+                            lines = preview.GridView1.DataRowCount
+                            preview.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Click(cap.SimpleButton12), 20)
+        Assert.True(lines >= 2)
     End Sub
 
     ' J28 and J27: the cash counter screen shows the shift's rows; the day end keeps the counted cash
