@@ -544,20 +544,24 @@ Namespace DevExpress.XtraReports.UI
             Dim firstRow = If(ctx.Rows.Count > 0, ctx.Rows(0), Nothing)
             Dim lastRow = If(ctx.Rows.Count > 0, ctx.Rows(ctx.Rows.Count - 1), Nothing)
 
+            Dim printPageHeader = Sub()
+                                      If pageHeader IsNot Nothing AndAlso pageHeader.Visible Then
+                                          ctx.PageNumber = laid.Count
+                                          printNo += 1
+                                          Dim items As New List(Of PageItem)
+                                          pageHeader.Render(ctx, New PointF(Margins.Left, y), items)
+                                          items.ForEach(Sub(i) i.Row = printNo)
+                                          page.AddRange(items)
+                                          y += pageHeader.HeightF
+                                      End If
+                                  End Sub
+            ' The first page takes its page header under the report header.
             Dim newPage = Sub()
                               page = New List(Of PageItem)
                               laid.Add(page)
                               y = Margins.Top
                               pageFooters.Add(Tuple.Create(page, ctx.Current))
-                              If pageHeader IsNot Nothing AndAlso pageHeader.Visible Then
-                                  ctx.PageNumber = laid.Count
-                                  printNo += 1
-                                  Dim items As New List(Of PageItem)
-                                  pageHeader.Render(ctx, New PointF(Margins.Left, y), items)
-                                  items.ForEach(Sub(i) i.Row = printNo)
-                                  page.AddRange(items)
-                                  y += pageHeader.HeightF
-                              End If
+                              If laid.Count > 1 Then printPageHeader()
                           End Sub
             Dim print = Sub(b As Band)
                             If b Is Nothing OrElse Not b.Visible Then Return
@@ -574,6 +578,7 @@ Namespace DevExpress.XtraReports.UI
             ctx.Current = firstRow
             newPage()
             print(BandOf(Of ReportHeaderBand)())
+            printPageHeader()
             print(BandOf(Of GroupHeaderBand)())
             Dim detail = BandOf(Of DetailBand)()
             For Each r In ctx.Rows
