@@ -41,6 +41,11 @@ Public Class ReportsTests
         Save("Sale Invoice Item List", ds.Sale_Invoice_Item_List, New Sale_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 100.0, "1/Rate", 10.0, "Taxable Values", 1000.0, "CGST", 9.0, "CGST Amt_", 90.0, "SGST", 9.0, "SGST Amt_", 90.0, "IGST", 0.0, "IGST Amt_", 0.0, "CESS", 0.0, "CESS Amt_", 0.0, "Total Amt_", 1180.0, "Invoice Code", b2b, "Company Code", c)
         Dim b2c = Save("Sale Invoice", ds.Sale_Invoice, New Sale_InvoiceTableAdapter, "Invoice ID", "G2", "Invoice Date", New Date(2021, 3, 6), "Company Code", c, "Business Name", CStr(acme), "Total Taxable", 200.0, "Total Tax", 36.0, "Total IGST", 0.0, "Total CGST", 18.0, "Total SGST", 18.0, "Total CESS", 0.0, "Grand Total", 236.0, "Month", "March", "Year", 2021, "Is_Deleted", False)
         Save("Sale Invoice Item List", ds.Sale_Invoice_Item_List, New Sale_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 20.0, "1/Rate", 10.0, "Taxable Values", 200.0, "CGST", 9.0, "CGST Amt_", 18.0, "SGST", 9.0, "SGST Amt_", 18.0, "IGST", 0.0, "IGST Amt_", 0.0, "CESS", 0.0, "CESS Amt_", 0.0, "Total Amt_", 236.0, "Invoice Code", b2c, "Company Code", c)
+        ' A return of 5 cups of the first and a purchase of 300 cups in the same month.
+        Dim ret = Save("Sale_Invoice_Return", ds.Sale_Invoice_Return, New Sale_Invoice_ReturnTableAdapter, "Invoice ID", "R1", "Invoice Date", New Date(2021, 3, 7), "Company Code", c, "Business Name", CStr(acme))
+        Save("Sale_Invoice_ReturnList", ds.Sale_Invoice_ReturnList, New Sale_Invoice_ReturnListTableAdapter, "Item", CStr(tea), "Quantity", 5.0, "Taxable Values", 50.0, "CGST Amt_", 4.5, "SGST Amt_", 4.5, "Total Amt_", 59.0, "Invoice Code", ret, "Company Code", c)
+        Dim buy = Save("Purchase Invoice", ds.Purchase_Invoice, New Purchase_InvoiceTableAdapter, "Invoice ID", "P1", "Invoice Date", New Date(2021, 3, 2), "Company Code", c, "Vendor Name", CStr(acme))
+        Save("Purchase Invoice Item List", ds.Purchase_Invoice_Item_List, New Purchase_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 300, "Taxable Values", 1500.0, "CGST Amt_", 135.0, "SGST Amt_", 135.0, "Total Amt_", 1770.0, "Invoice Code", CStr(buy), "Company Code", c)
         Seeded = True
     End Sub
 
@@ -56,6 +61,73 @@ Public Class ReportsTests
         Assert.Equal(1, CInt(rows("B2B")("No. of Invoices")))
         Assert.Equal(1000.0, CDbl(rows("B2B")("Taxable Value")))
         Assert.Equal(236.0, CDbl(rows("B2CS")("Invoice Value")))
+    End Sub
+
+    ' The program's main window (its default instance), whose ribbon the screens build their pages in.
+    Private Shared ReadOnly Property MainForm As Startup
+        Get
+            Return LanroVel.My.MyProject.Forms.Startup
+        End Get
+    End Property
+
+    ' The screen in a window of its own, as Startup docks it in its panel; its Load builds its ribbon page.
+    Private Function Open(name As String) As Object
+        Dim screen As Control = Nothing
+        Dim before = Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Count)
+        Ui.Do(Sub()
+                  Dim host As New Form With {.Width = 1000, .Height = 700}
+                  screen = CType(Activator.CreateInstance(GetType(Startup).Assembly.GetType("LanroVel." & name)), Control)
+                  screen.Dock = DockStyle.Fill
+                  host.Controls.Add(screen)
+                  host.Show()
+              End Sub)
+        Dim until = Now.AddSeconds(10)
+        Do Until Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Count) <> before OrElse Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Return screen
+    End Function
+
+    ' A control of the screen, by its designer name.
+    Private Shared Function Part(screen As Object, name As String) As Object
+        Return screen.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(screen)
+    End Function
+
+    ' The text of a PDF file (poppler's pdftotext).
+    Private Shared Function PdfText(file As String) As String
+        Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
+    ' J108-J116: each period report, opened as Startup opens it, shows the month's rows and totals on its
+    ' grid; its period report, exported to PDF from the focused row, carries the same total.
+    <Theory>
+    <InlineData("Sales_ItemWise_Report", 1, "Sales", 1200.0)>
+    <InlineData("Sales_CategoryWise_Report", 1, "Profit", 600.0)>
+    <InlineData("Sales_DateWise_Reprot", 2, "TotGrandTot", 1416.0)>
+    <InlineData("Sales_Return_ItemWise_Report", 1, "Qty", 5.0)>
+    <InlineData("Sales_Retrun_CategoryWise_Report", 1, "Sales", 50.0)>
+    <InlineData("Sales_Return_DateWise_Reprot", 1, "TotGrandTot", 59.0)>
+    <InlineData("Purchase_ItemWise_Report", 1, "TotCost", 1500.0)>
+    <InlineData("Purchase_CategoryWise_Report", 1, "Sales", 3600.0)>
+    <InlineData("Purchase_DateWise_Reprot", 1, "TotGrandTot", 1770.0)>
+    Public Sub PeriodReport(name As String, rows As Integer, column As String, total As Double)
+        Dim screen = Open(name)
+        Ui.Do(Sub()
+                  Part(screen, "DateEdit1").DateTime = New Date(2021, 3, 1)
+                  Part(screen, "DateEdit2").DateTime = New Date(2021, 3, 31)
+                  Part(screen, "SimpleButton1").PerformClick()
+                  Dim grid = Part(screen, "GridView1")
+                  Assert.Equal(rows, CInt(grid.DataRowCount))
+                  Assert.Equal(total, Enumerable.Range(0, rows).Sum(Function(r) CDbl(grid.GetRowCellValue(r, column))))
+              End Sub)
+        Dim pdf = Path.Combine(Path.GetTempPath(), name & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Ui.Do(Sub() screen.Reporting(LanroVel.Reporting.PDF))
+        Dim text = PdfText(pdf)
+        Assert.Contains(total.ToString("n2"), text)
+        Assert.InRange(text.IndexOf(_CompayName), 0, text.IndexOf("Qty")) ' the report header above the page header
     End Sub
 
 End Class
