@@ -22,6 +22,33 @@ Module NotifyModule
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Sends on a background task so the form's marquee runs; the outcome comes back to the form's
+    ''' own thread (OK when sent, No on a failure), which shows what went wrong and closes the form.
+    ''' </summary>
+    Sub SendAndClose(ByVal f As Form, ByVal dt As DataTable, ByVal Mode As NotifyMode, ByVal Name As String, ByVal MEM As MemoryStream)
+        Task.Run(Sub()
+                     Dim Result As String = Nothing
+                     Dim Failure As Exception = Nothing
+                     Try
+                         Result = SendNotify(dt, Mode, Name, MEM)
+                     Catch ex As Exception
+                         Failure = ex
+                     End Try
+                     f.BeginInvoke(Sub()
+                                       If Failure IsNot Nothing Then
+                                           f.DialogResult = DialogResult.No
+                                           ErrorMessage(Failure)
+                                       ElseIf Result Is Nothing Then
+                                           f.DialogResult = DialogResult.OK
+                                       Else
+                                           Msg(Result)
+                                       End If
+                                       f.Close()
+                                   End Sub)
+                 End Sub)
+    End Sub
+
     ''' <summary>Sends the row's message; returns the text to show when nothing could be sent.</summary>
     Function SendNotify(ByVal dt As DataTable, ByVal Mode As NotifyMode, ByVal Name As String, ByVal MEM As MemoryStream) As String
         If Not My.Computer.Network.IsAvailable Then Return "Internet not connected, Try after connect internet"

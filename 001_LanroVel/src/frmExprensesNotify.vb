@@ -16,19 +16,7 @@ Public Class frmExprensesNotify
         PublicMEM = MEM
     End Sub
 
-    Private Async Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        Try
-            ' Sent on a background task so the marquee runs; messages are shown back on this thread.
-            Dim Result As String = Await Task.Run(Function() SendNotify(dt, publicmode, "Expenses", PublicMEM))
-            If Result Is Nothing Then
-                DialogResult = DialogResult.OK
-            Else
-                Msg(Result)
-            End If
-        Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            ErrorMessage(ex)
-        End Try
-        Me.Close()
+    Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        SendAndClose(Me, dt, publicmode, "Expenses", PublicMEM)
     End Sub
 End Class

@@ -27,20 +27,85 @@ Public Class MessagingTests
     ' J138: the SMS gateway settings are asked for and kept in the company's row.
     <Fact>
     Public Sub SmsSettingsAreKeptForTheCompany()
-        Ui.Handlers.Add(AddressOf AnswerSmsSetting)
-        Ui.Do(Sub() RibbonClass.SMSMMANAGER())
+        SaveSmsSettings("http://127.0.0.1:1/sms?to=<MOBNO>&text=<MSG>")
         Assert.Equal("http://127.0.0.1:1/sms?to=<MOBNO>&text=<MSG>", CStr(Db.Scalar("SELECT SMSURL FROM Company WHERE id = " & _CompanyCode)))
         Assert.Equal("SENT-OK", CStr(Db.Scalar("SELECT SMSResponse FROM Company WHERE id = " & _CompanyCode)))
         Assert.Equal("SENT-OK", _SMSRESPONSE)
     End Sub
 
-    Private Function AnswerSmsSetting(f As Form) As Boolean
-        If f.Text <> "SMS Setting" Then Return False
-        Dim box = f.Controls.OfType(Of TextBox).Single()
-        Dim label = f.Controls.OfType(Of Label).Single().Text
-        box.Text = If(label.StartsWith("SMS gateway URL"), "http://127.0.0.1:1/sms?to=<MOBNO>&text=<MSG>", "SENT-OK")
-        f.DialogResult = DialogResult.OK
-        Return True
+    ' J44: a sale invoice picked in its list goes by SMS through the company's gateway, with the template's text.
+    <Fact>
+    Public Sub SaleInvoiceIsSentBySms()
+        Using sms = StartSmsGateway()
+            Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
+            WriteTemplate(New List(Of String), "SMS Sale Invoice", "Bill [Invoice ID] of [Business Name]: ", "Grand Total")
+            SendFromSaleList(invoice, LanroVel.Reporting.SMS)
+            WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
+            Assert.Contains("""to"":""98765"",""text"":""Bill INV-7 of Ravi Traders: 1250.5", File.ReadAllText(sms.Folder & "/sms.log"))
+        End Using
+    End Sub
+
+    ' J44: the sale invoice goes by e-mail to its customer with its PDF and the template's text.
+    <Fact>
+    Public Sub SaleInvoiceIsMailedWithItsPdf()
+        Using mail = StartMailServer("shop@example.com", "secret")
+            SaveMailSettings("localhost", "shop@example.com", "secret")
+            Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
+            WriteTemplate(New List(Of String), "Email Sale Invoice", "Dear [Business Name], your bill comes to ", "Grand Total")
+            SendFromSaleList(invoice, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
+            WaitUntil(Function() File.Exists(Path.Combine(mail.Folder, "1.eml")))
+            Assert.Contains("X-Envelope-To: buyer@example.com", File.ReadAllText(Path.Combine(mail.Folder, "1.eml")))
+            Assert.Contains("Dear Ravi Traders, your bill comes to 1250.5", File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
+            Assert.StartsWith("%PDF", File.ReadAllText(Path.Combine(mail.Folder, "1", "INV-7.pdf")))
+        End Using
+    End Sub
+
+    ' J44: a wrong mail password is refused by the server and the program shows its error message.
+    <Fact>
+    Public Sub WrongMailPasswordShowsTheError()
+        Using mail = StartMailServer("shop@example.com", "secret")
+            SaveMailSettings("localhost", "shop@example.com", "wrong")
+            Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
+            WriteTemplate(New List(Of String), "Email Sale Invoice", "Your bill: ", "Grand Total")
+            Ui.MessageAnswer = DialogResult.Cancel
+            SendFromSaleList(invoice, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
+            Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
+            Assert.False(File.Exists(Path.Combine(mail.Folder, "1.eml")))
+        End Using
+    End Sub
+
+    ' The sale invoice list, filled as it loads, with the invoice focused; then the ribbon item's action.
+    Private Sub SendFromSaleList(invoice As Integer, mode As LanroVel.Reporting)
+        Ui.Do(Sub()
+                  Dim host As New Form With {.Width = 1000, .Height = 700}
+                  Dim list As New Sale_InvoiceWindow With {.Dock = DockStyle.Fill}
+                  host.Controls.Add(list)
+                  host.Show()
+                  list.refresh()
+                  list.GridView1.FocusedRowHandle = Enumerable.Range(0, list.GridView1.RowCount).First(Function(r) CInt(list.GridView1.GetRowCellValue(r, "id")) = invoice)
+                  list.Reporting(mode)
+              End Sub)
+    End Sub
+
+    Private Sub SaveSmsSettings(url As String)
+        Ui.Handlers.Add(Function(f)
+                            If f.Text <> "SMS Setting" Then Return False
+                            Dim box = f.Controls.OfType(Of TextBox).Single()
+                            box.Text = If(f.Controls.OfType(Of Label).Single().Text.StartsWith("SMS gateway URL"), url, "SENT-OK")
+                            f.DialogResult = DialogResult.OK
+                            Return True
+                        End Function)
+        Ui.Do(Sub() RibbonClass.SMSMMANAGER())
+    End Sub
+
+    ' The SMS gateway stand-in on a free port, named by the company's SMS URL.
+    Private Function StartSmsGateway() As MailHost
+        Dim folder = Directory.CreateDirectory(Path.Combine(Work, "sms" & Guid.NewGuid().ToString("N"))).FullName
+        Dim port = Hosts.FreePort()
+        Dim server = Hosts.Start("dotnet", $"""{StandIn("SmsGateway")}"" {port} SENT-OK ""{folder}""")
+        Hosts.WaitForPort(port)
+        SaveSmsSettings($"http://127.0.0.1:{port}/sms?to=<MOBNO>&text=<MSG>")
+        Return New MailHost With {.Server = server, .Folder = folder}
     End Function
 
     ' J137: the company's mail settings are saved and used from then on.
