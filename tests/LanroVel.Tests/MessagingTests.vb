@@ -39,7 +39,7 @@ Public Class MessagingTests
         Using sms = StartSmsGateway()
             Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
             WriteTemplate(New List(Of String), "SMS Sale Invoice", "Bill [Invoice ID] of [Business Name]: ", "Grand Total")
-            SendFromSaleList(invoice, LanroVel.Reporting.SMS)
+            SendFromList(Function() New Sale_InvoiceWindow, invoice, LanroVel.Reporting.SMS)
             WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
             Assert.Contains("""to"":""98765"",""text"":""Bill INV-7 of Ravi Traders: 1250.5", File.ReadAllText(sms.Folder & "/sms.log"))
         End Using
@@ -52,7 +52,7 @@ Public Class MessagingTests
             SaveMailSettings("localhost", "shop@example.com", "secret")
             Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
             WriteTemplate(New List(Of String), "Email Sale Invoice", "Dear [Business Name], your bill comes to ", "Grand Total")
-            SendFromSaleList(invoice, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
+            SendFromList(Function() New Sale_InvoiceWindow, invoice, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
             WaitUntil(Function() File.Exists(Path.Combine(mail.Folder, "1.eml")))
             Assert.Contains("X-Envelope-To: buyer@example.com", File.ReadAllText(Path.Combine(mail.Folder, "1.eml")))
             Assert.Contains("Dear Ravi Traders, your bill comes to 1250.5", File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
@@ -68,21 +68,51 @@ Public Class MessagingTests
             Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
             WriteTemplate(New List(Of String), "Email Sale Invoice", "Your bill: ", "Grand Total")
             Ui.MessageAnswer = DialogResult.Cancel
-            SendFromSaleList(invoice, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
+            SendFromList(Function() New Sale_InvoiceWindow, invoice, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
             Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
             Assert.False(File.Exists(Path.Combine(mail.Folder, "1.eml")))
         End Using
     End Sub
 
-    ' The sale invoice list, filled as it loads, with the invoice focused; then the ribbon item's action.
-    Private Sub SendFromSaleList(invoice As Integer, mode As LanroVel.Reporting)
+    ' J53: a receipt picked in its list goes by SMS to its customer with the template's text.
+    <Fact>
+    Public Sub ReceiptIsSentBySms()
+        Using sms = StartSmsGateway()
+            Dim business = NewBusiness("98765", "buyer@example.com")
+            Dim receipt = Insert("INSERT INTO Receipt ([Receipt Number], [Date], Amount, [Payment Method], [Business Name], [Company Code]) VALUES ('RCP-3', @d, 500, 'Cash', @b, @c)", business)
+            WriteTemplate(New List(Of String), "SMS Receipt", "Receipt [Receipt Number]: received with thanks ", "Amount")
+            SendFromList(Function() New Receipt, receipt, LanroVel.Reporting.SMS)
+            WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
+            Assert.Contains("""to"":""98765"",""text"":""Receipt RCP-3: received with thanks 500", File.ReadAllText(sms.Folder & "/sms.log"))
+        End Using
+    End Sub
+
+    ' J29: the POS's current-balance alert sends today's takings by pay type to the company's alert number.
+    <Fact>
+    Public Sub CurrentBalanceAlertIsSentBySms()
+        Using sms = StartSmsGateway()
+            NewSaleInvoice("98765", "buyer@example.com")
+            Insert("INSERT INTO Staff_Master (P_Date, Closing_Amount, Company_Code) VALUES (@d, 300, @c)", 0)
+            SetCompany("Alter_SMS", "91234")
+            WriteTemplate(New List(Of String), "SMS Alert Current Balance", "Today: ", "Paytype")
+            Ui.Get(Function() Child(New FrmPosCurrentSms(Now.Date, NotifyMode.SMS, Nothing), False))
+            WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
+            Assert.Contains("""to"":""91234"",""text"":""Today: Counter Cash = 300\r\nCASH = 1250.5/- \r\nGrand Total =  1250.5\r\nTot Invoice = 1\r\nTot Amt =1250.5", File.ReadAllText(sms.Folder & "/sms.log"))
+        End Using
+    End Sub
+
+    ' A list in a window of its own (the program shows it in its main panel), filled as it loads, with the
+    ' document focused; then what its ribbon item runs.
+    Private Sub SendFromList(make As Func(Of Object), id As Integer, mode As LanroVel.Reporting)
         Ui.Do(Sub()
                   Dim host As New Form With {.Width = 1000, .Height = 700}
-                  Dim list As New Sale_InvoiceWindow With {.Dock = DockStyle.Fill}
+                  Dim list = make()
+                  list.Dock = DockStyle.Fill
                   host.Controls.Add(list)
                   host.Show()
                   list.refresh()
-                  list.GridView1.FocusedRowHandle = Enumerable.Range(0, list.GridView1.RowCount).First(Function(r) CInt(list.GridView1.GetRowCellValue(r, "id")) = invoice)
+                  Dim view As Object = Ui.Find(Of DevExpress.XtraGrid.GridControl)(list, "GridControl1").MainView
+                  view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).First(Function(r) CInt(view.GetRowCellValue(r, "id")) = id)
                   list.Reporting(mode)
               End Sub)
     End Sub
@@ -316,7 +346,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    Private Function NewSaleInvoice(mobile As String, email As String) As Integer
+    Private Function NewBusiness(mobile As String, email As String) As Integer
         Using c As New SqlClient.SqlConnection(Db.ConnectionString)
             c.Open()
             Dim b As New SqlClient.SqlCommand("INSERT INTO Business ([Business Name], [User Name], Mobile, [Email ID], State, [Company Code]) VALUES (@n, @n, @m, @e, 'Delhi', @c); SELECT CAST(SCOPE_IDENTITY() AS int)", c)
@@ -324,13 +354,24 @@ Public Class MessagingTests
             b.Parameters.AddWithValue("@m", mobile)
             b.Parameters.AddWithValue("@e", email)
             b.Parameters.AddWithValue("@c", _CompanyCode)
-            Dim business = CInt(b.ExecuteScalar())
-            Dim s As New SqlClient.SqlCommand("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], [Grand Total]) VALUES ('INV-7', @d, @b, @c, 1250.5); SELECT CAST(SCOPE_IDENTITY() AS int)", c)
+            Return CInt(b.ExecuteScalar())
+        End Using
+    End Function
+
+    ' Inserts a row (@d today, @b the given business, @c the company) and gives its id.
+    Private Function Insert(sql As String, business As Integer) As Integer
+        Using c As New SqlClient.SqlConnection(Db.ConnectionString)
+            c.Open()
+            Dim s As New SqlClient.SqlCommand(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", c)
             s.Parameters.AddWithValue("@d", Date.Today)
-            s.Parameters.AddWithValue("@b", business.ToString())
+            s.Parameters.AddWithValue("@b", business)
             s.Parameters.AddWithValue("@c", _CompanyCode)
             Return CInt(s.ExecuteScalar())
         End Using
+    End Function
+
+    Private Function NewSaleInvoice(mobile As String, email As String) As Integer
+        Return Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], [Grand Total]) VALUES ('INV-7', @d, @b, @c, 1250.5)", NewBusiness(mobile, email))
     End Function
 
     ' The mail stand-in on port 587 (the port every sender of the program uses), its CA trusted by
