@@ -69,7 +69,7 @@ Public Class MessagingTests
             WriteTemplate(New List(Of String), "Email Sale Invoice", "Your bill: ", "Grand Total")
             Ui.MessageAnswer = DialogResult.Cancel
             SendFromList(Function() New Sale_InvoiceWindow, invoice, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
-            Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
+            WaitUntil(Function() Ui.Messages.Contains("We encounter an error! Please send us report now!"))
             Assert.False(File.Exists(Path.Combine(mail.Folder, "1.eml")))
         End Using
     End Sub
@@ -79,7 +79,7 @@ Public Class MessagingTests
     Public Sub ReceiptIsSentBySms()
         Using sms = StartSmsGateway()
             Dim business = NewBusiness("98765", "buyer@example.com")
-            Dim receipt = Insert("INSERT INTO Receipt ([Receipt Number], [Date], Amount, [Payment Method], [Business Name], [Company Code]) VALUES ('RCP-3', @d, 500, 'Cash', @b, @c)", business)
+            Dim receipt = Insert("INSERT INTO Receipt ([Receipt Number], [Date], Amount, [Payment Method], [Business Name], [Company Code]) VALUES ('RCP-3', @d, 500, 'Cash', @p0, @c)", business)
             WriteTemplate(New List(Of String), "SMS Receipt", "Receipt [Receipt Number]: received with thanks ", "Amount")
             SendFromList(Function() New Receipt, receipt, LanroVel.Reporting.SMS)
             WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
@@ -92,7 +92,7 @@ Public Class MessagingTests
     Public Sub CurrentBalanceAlertIsSentBySms()
         Using sms = StartSmsGateway()
             NewSaleInvoice("98765", "buyer@example.com")
-            Insert("INSERT INTO Staff_Master (P_Date, Closing_Amount, Company_Code) VALUES (@d, 300, @c)", 0)
+            Insert("INSERT INTO Staff_Master (P_Date, Closing_Amount, Company_Code) VALUES (@d, 300, @c)")
             SetCompany("Alter_SMS", "91234")
             WriteTemplate(New List(Of String), "SMS Alert Current Balance", "Today: ", "Paytype")
             Ui.Get(Function() Child(New FrmPosCurrentSms(Now.Date, NotifyMode.SMS, Nothing), False))
@@ -104,15 +104,24 @@ Public Class MessagingTests
     ' A list in a window of its own (the program shows it in its main panel), filled as it loads, with the
     ' document focused; then what its ribbon item runs.
     Private Sub SendFromList(make As Func(Of Object), id As Integer, mode As LanroVel.Reporting)
+        Dim list As Object = Nothing
         Ui.Do(Sub()
                   Dim host As New Form With {.Width = 1000, .Height = 700}
-                  Dim list = make()
+                  list = make()
                   list.Dock = DockStyle.Fill
                   host.Controls.Add(list)
                   host.Show()
                   list.refresh()
+              End Sub)
+        ' The grid shows the rows once its binding has caught up.
+        Dim row = Function() As Integer
+                      Dim view As Object = Ui.Find(Of DevExpress.XtraGrid.GridControl)(list, "GridControl1").MainView
+                      Return Enumerable.Range(0, view.RowCount).Concat({-1}).First(Function(r) r = -1 OrElse CInt(view.GetRowCellValue(r, "id")) = id)
+                  End Function
+        WaitUntil(Function() Ui.Get(row) >= 0)
+        Ui.Do(Sub()
                   Dim view As Object = Ui.Find(Of DevExpress.XtraGrid.GridControl)(list, "GridControl1").MainView
-                  view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).First(Function(r) CInt(view.GetRowCellValue(r, "id")) = id)
+                  view.FocusedRowHandle = row()
                   list.Reporting(mode)
               End Sub)
     End Sub
@@ -182,34 +191,38 @@ Public Class MessagingTests
               End Sub)
     End Sub
 
-    ' J108: the sales item-wise report is mailed to the company's alert address with its PDF.
-    <Fact>
-    Public Sub SalesItemwiseReportIsMailed()
+    ' J108-J116: each period report is mailed to the company's alert address with the report's PDF and
+    ' its template's totals, as the report's Mail button does it (each on a day of its own).
+    <Theory>
+    <InlineData("frmSalesItemwiseReport", "XtraReport2", "Sales ItemWise", "Sales Item Wise Report", "Sale Invoice", "Sale Invoice Item List", 1)>
+    <InlineData("frmSalesCategorywiseReport", "XtraReport3", "Sales CategoryWise", "Sales Category Wise Report", "Sale Invoice", "Sale Invoice Item List", 2)>
+    <InlineData("frmSalesDatewiseReport", "XtraReport4", "Sales DateWise", "Sales Date Wise Report", "Sale Invoice", "Sale Invoice Item List", 3)>
+    <InlineData("frmSalesReturnItemwiseReport", "Rpt_SaleReturn_ItemWIse", "Sales Return ItemWise", "Sale Return Item Wise Report", "Sale_Invoice_Return", "Sale_Invoice_ReturnList", 4)>
+    <InlineData("frmSalesReturnCategorywiseReport", "Rpt_SaleReturn_CategoryWise", "Sales Return CategoryWise", "Sale Return Category Wise Report", "Sale_Invoice_Return", "Sale_Invoice_ReturnList", 5)>
+    <InlineData("frmSalesReturnDatewiseReport", "Rpt_SaleReturn_DateWise", "Sales Return DateWise", "Sale Return Date Wise Report", "Sale_Invoice_Return", "Sale_Invoice_ReturnList", 6)>
+    <InlineData("frmPurchaseItemwiseReport", "Rpt_PurchaseItemWise", "Purchase ItemWise", "Purchase Item Wise Report", "Purchase Invoice", "Purchase Invoice Item List", 7)>
+    <InlineData("frmPurchaseCategorywiseReport", "Rpt_PurchaseCatgoryWise", "Purchase CategoryWise", "Purchase Category Wise Report", "Purchase Invoice", "Purchase Invoice Item List", 8)>
+    <InlineData("frmPurchaseDatewiseReport", "Rpt_PurchaseDateWise", "Purchase DateWise", "Purchase Date Wise Report", "Purchase Invoice", "Purchase Invoice Item List", 9)>
+    Public Sub PeriodReportIsMailed(form As String, report As String, template As String, subject As String, document As String, lines As String, daysAgo As Integer)
+        Dim day = Date.Today.AddDays(-daysAgo)
         Using mail = StartMailServer("shop@example.com", "secret")
             SaveMailSettings("localhost", "shop@example.com", "secret")
-            Dim invoice = NewSaleInvoice("98765", "buyer@example.com")
-            Using c As New SqlClient.SqlConnection(Db.ConnectionString)
-                c.Open()
-                Dim item As New SqlClient.SqlCommand("INSERT INTO Item ([Item Name], Cost) VALUES ('Tea', 10); SELECT CAST(SCOPE_IDENTITY() AS int)", c)
-                Dim itemId = CInt(item.ExecuteScalar())
-                Dim line As New SqlClient.SqlCommand("INSERT INTO [Sale Invoice Item List] (Item, Quantity, [Taxable Values], [Invoice Code]) VALUES (@i, 3, 45, @v)", c)
-                line.Parameters.AddWithValue("@i", itemId.ToString())
-                line.Parameters.AddWithValue("@v", invoice)
-                line.ExecuteNonQuery()
-            End Using
             SetCompany("Alert_Email", "owner@example.com")
-            WriteTemplate(New List(Of String), "Email Sales ItemWise Report", "Item sales of [Today Date]: ", "Sales")
+            Dim group = Insert("INSERT INTO [Item Group] ([Group Name], [Company Code]) VALUES ('Drinks', @c)")
+            Dim item = Insert($"INSERT INTO Item ([Item Name], Cost, [Group], [Company Code]) VALUES ('Tea', 10, @p0, @c)", group.ToString())
+            Dim doc = Insert($"INSERT INTO [{document}] ([Invoice ID], [Invoice Date], [Company Code]) VALUES ('D-1', @p0, @c)", day)
+            Insert($"INSERT INTO [{lines}] (Item, Quantity, [Taxable Values], [Invoice Code], [Company Code]) VALUES (@p0, 3, 45, @p1, @c)", item.ToString(), doc.ToString())
+            WriteTemplate(New List(Of String), "Email " & template & " Report", "Quantity sold till [Today Date]: ", "Qty")
             Ui.Get(Function()
                        Dim pdf As New MemoryStream()
-                       Call New XtraReport2(_CompanyCode, Now.Date, Now.Date).ExportToPdf(pdf)
+                       CType(Activator.CreateInstance(GetType(Startup).Assembly.GetType("LanroVel." & report), _CompanyCode, day, day), DevExpress.XtraReports.UI.XtraReport).ExportToPdf(pdf)
                        pdf.Seek(0, SeekOrigin.Begin)
-                       Return Child(New frmSalesItemwiseReport(_CompanyCode, Now.Date, Now.Date, NotifyMode.Email, pdf), False)
+                       Return Child(Activator.CreateInstance(GetType(Startup).Assembly.GetType("LanroVel." & form), _CompanyCode, day, day, NotifyMode.Email, pdf), False)
                    End Function)
-            Dim eml = Path.Combine(mail.Folder, "1.eml")
-            WaitUntil(Function() File.Exists(eml))
-            Assert.Contains("X-Envelope-To: owner@example.com", File.ReadAllText(eml))
-            Assert.Contains("Subject: Sales Item Wise Report: " & _CompayName, File.ReadAllText(eml))
-            Assert.Contains("Item sales of " & Date.Now.ToString("dd MMM yyyy") & ": 45", File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
+            WaitUntil(Function() File.Exists(Path.Combine(mail.Folder, "1.eml")))
+            Assert.Contains("X-Envelope-To: owner@example.com", File.ReadAllText(Path.Combine(mail.Folder, "1.eml")))
+            Assert.Contains("Subject: " & subject & ": " & _CompayName, File.ReadAllText(Path.Combine(mail.Folder, "1.eml")))
+            Assert.Contains("Quantity sold till " & Date.Now.ToString("dd MMM yyyy") & ": 3", File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
             Assert.StartsWith("%PDF", File.ReadAllText(Path.Combine(mail.Folder, "1", Date.Today.ToString("dd MMM yy") & ".pdf")))
         End Using
     End Sub
@@ -358,20 +371,22 @@ Public Class MessagingTests
         End Using
     End Function
 
-    ' Inserts a row (@d today, @b the given business, @c the company) and gives its id.
-    Private Function Insert(sql As String, business As Integer) As Integer
+    ' Inserts a row (@d today, @c the company, @p0, @p1... the given values) and gives its id.
+    Private Function Insert(sql As String, ParamArray values() As Object) As Integer
         Using c As New SqlClient.SqlConnection(Db.ConnectionString)
             c.Open()
             Dim s As New SqlClient.SqlCommand(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", c)
             s.Parameters.AddWithValue("@d", Date.Today)
-            s.Parameters.AddWithValue("@b", business)
+            For i = 0 To values.Length - 1
+                s.Parameters.AddWithValue("@p" & i, values(i))
+            Next
             s.Parameters.AddWithValue("@c", _CompanyCode)
             Return CInt(s.ExecuteScalar())
         End Using
     End Function
 
     Private Function NewSaleInvoice(mobile As String, email As String) As Integer
-        Return Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], [Grand Total]) VALUES ('INV-7', @d, @b, @c, 1250.5)", NewBusiness(mobile, email))
+        Return Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], [Grand Total]) VALUES ('INV-7', @d, @p0, @c, 1250.5)", NewBusiness(mobile, email))
     End Function
 
     ' The mail stand-in on port 587 (the port every sender of the program uses), its CA trusted by
@@ -404,6 +419,16 @@ Public Class MessagingTests
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Server.Dispose()
+            ' The next test's server gets port 587 only once this one has let it go.
+            WaitUntil(Function()
+                          Try
+                              Using c As New Net.Sockets.TcpClient("127.0.0.1", 587)
+                              End Using
+                              Return False
+                          Catch ex As Net.Sockets.SocketException
+                              Return True
+                          End Try
+                      End Function)
         End Sub
     End Class
 End Class
