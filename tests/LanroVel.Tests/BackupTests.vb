@@ -21,7 +21,7 @@ Public Class BackupTests
 
     ' Answers the program's next file or folder dialog with the given path, as a user who types it
     ' and presses Save/Open/OK.
-    Private Shared Sub AnswerDialogWith(path As String)
+    Friend Shared Sub AnswerDialogWith(path As String)
         Ui.Handlers.Add(Function(f)
                             If f.GetType().Name <> "DialogForm" Then Return False
                             Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)

@@ -105,15 +105,29 @@ Public Class EditorsTests
         item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
     End Sub
 
-    ' Answers the next window of type T once with the given action.
+    ' Answers the next window of type T once with the given action; its failure lands in Ui.Messages.
     Private Sub OnWindow(Of T As Form)(act As Action(Of T))
         Dim done = False
         Ui.Handlers.Add(Function(f)
                             If done OrElse TypeOf f IsNot T Then Return False
                             done = True
-                            act(CType(f, T))
+                            Try
+                                act(CType(f, T))
+                            Catch ex As Exception
+                                ' The failure is kept for the test's message and the window closed, so the test does not hang.
+                                Ui.Messages.Add(ex.ToString())
+                                f.Dispose()
+                            End Try
                             Return True
                         End Function)
+    End Sub
+
+    ' Picks a value in an editor and leaves it: leaving writes the value into the bound row.
+    Private Shared Sub Pick(editor As DevExpress.XtraEditors.BaseEdit, value As Object)
+        editor.EditValue = value
+        For Each b As Binding In editor.DataBindings
+            b.WriteValue()
+        Next
     End Sub
 
     ' ---- sale invoices ----
@@ -136,7 +150,7 @@ Public Class EditorsTests
 
     Private Function NewSaleInvoice(list As Sale_InvoiceWindow) As Integer
         OnWindow(Of New_Sale_Invoice)(Sub(f)
-                                          f.TextEdit2.EditValue = CustomerId
+                                          Pick(f.TextEdit2, CustomerId)
                                           AddSaleLine(f, ItemA, 2, 100)
                                           AddSaleLine(f, ItemB, 3, 50)
                                           ClickItem(f.BarButtonItem1)
@@ -147,13 +161,85 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceIsCreatedWithTwoLines()
-        ' J40 (the list's New; J39, the list showing it, is not checked: its grid gets no rows, see the report)
+        ' J40 (the list's New)
         Seed()
         Dim list = OpenSaleList()
         Dim id = NewSaleInvoice(list)
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & id)))
         Assert.Equal(2 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & id)), 2)
     End Sub
+
+    ' Focuses the list's row of the given document, as a click on it does.
+    Private Shared Sub Focus(view As DevExpress.XtraGrid.Views.Grid.GridView, id As Integer)
+        Ui.Do(Sub() view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).First(Function(r) CInt(view.GetRowCellValue(r, "id")) = id))
+    End Sub
+
+    <Fact>
+    Public Sub SaleInvoiceIsListedAndEdited()
+        ' J39, J41: the list shows the new invoice; its Edit reopens it with its lines and saves the change.
+        Seed()
+        Dim list = OpenSaleList()
+        Dim id = NewSaleInvoice(list)
+        Focus(list.GridView1, id)
+        Dim lines = 0
+        OnWindow(Of New_Sale_Invoice)(Sub(f)
+                                          lines = f.GridView1.DataRowCount
+                                          f.GridView1.FocusedRowHandle = 0
+                                          f.GridView1.SetFocusedRowCellValue(f.colQuantity, 5)
+                                          f.GridView1.FocusedColumn = f.GridView1.VisibleColumns(1)
+                                          f.GridView1.FocusedColumn = f.GridView1.VisibleColumns(0)
+                                          f.GridView1.UpdateCurrentRow()
+                                          ClickItem(f.BarButtonItem1)
+                                      End Sub)
+        Click("ctrinvsale", "Edit")
+        Assert.Equal(2, lines)
+        Assert.Equal(5.0, CDbl(Db.Scalar("SELECT Quantity FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & id & " AND Item = '" & ItemA & "'")))
+        Assert.Equal(5 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & id)), 2)
+    End Sub
+
+    <Fact>
+    Public Sub SaleInvoiceIsDeleted()
+        ' J42: the list's Remove, answered Yes, deletes the invoice and its lines.
+        Seed()
+        Dim list = OpenSaleList()
+        Dim id = NewSaleInvoice(list)
+        Focus(list.GridView1, id)
+        Ui.MessageAnswer = DialogResult.Yes
+        Click("ctrinvsale", "Remove")
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice] WHERE id = " & id)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub SaleInvoiceIsExportedToPdf()
+        ' J43: Invoice > Export To > PDF writes the invoice to the file the save dialog names.
+        Seed()
+        Dim list = OpenSaleList()
+        Dim id = NewSaleInvoice(list)
+        Focus(list.GridView1, id)
+        Dim pdf = Path.Combine(Path.GetTempPath(), "inv" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Click("ctrinvsale", "PDF")
+        Assert.StartsWith("%PDF", File.ReadAllText(pdf))
+    End Sub
+
+    <Fact>
+    Public Sub SaleInvoiceBecomesQuotationAndChallan()
+        ' J45, J46: Invoice To Quotation and Invoice To Delivery Challan save the invoice's lines as a new document.
+        Seed()
+        Dim list = OpenSaleList()
+        Dim id = NewSaleInvoice(list)
+        Focus(list.GridView1, id)
+        OnWindow(Of Frm_Quotation1)(Sub(f) ClickItem(f.BarButtonItem1))
+        Click("ctrinvsale", "Invoice To Quotation")
+        Dim q = CInt(Db.Scalar("SELECT MAX(id) FROM Quotation"))
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & q)))
+        OnWindow(Of Frm_DeliveryChallan1)(Sub(f) ClickItem(f.BarButtonItem1))
+        Click("ctrinvsale", "Invoice To Delivery Challan")
+        Dim c = CInt(Db.Scalar("SELECT MAX(id) FROM Delivery_Challan"))
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Delivery_Challan_List WHERE [Challan ID] = " & c)))
+    End Sub
+
 
     ' The list as its Load builds it (the Load's work, run here: in the test host the list's Load, which hands
     ' its work to the UI thread through Task.Run and Invoke, does not build the page).
