@@ -44,13 +44,24 @@ Public Class MastersTests
             For Each f In Directory.GetFiles(Path.Combine(root, folder), "*", SearchOption.AllDirectories)
                 Dim name = f.Substring(root.Length).TrimStart("/"c)
                 If name.Contains("\") OrElse present.Contains(name.Replace("/", "\")) Then Continue For
-                ' MONO_IOMAP would map the literal name back onto the file itself: cp writes it as it is.
-                Dim info As New ProcessStartInfo("cp", $"""{name}"" ""{name.Replace("/", "\")}""") With {.WorkingDirectory = root, .UseShellExecute = False}
-                Using cp = Process.Start(info)
-                    cp.WaitForExit()
-                End Using
+                Copy(f, Path.Combine(root, name.Replace("/", "\")))
             Next
         Next
+        ' The item form loads its letter icons from StartupPath & "\\Aikawns\\X.png" (the test host's folder):
+        ' found through MONO_IOMAP in Aikawns, read by GDI+ under the literal name.
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Aikawns"))
+        For Each f In Directory.GetFiles(Path.Combine(root, "Aikawns"))
+            File.Copy(f, Path.Combine(Application.StartupPath, "Aikawns", Path.GetFileName(f)), True)
+            Copy(f, Application.StartupPath & "\\Aikawns\\" & Path.GetFileName(f))
+        Next
+    End Sub
+
+    ' MONO_IOMAP would map a literal name back onto the file itself: cp writes it as it is (single quotes keep
+    ' the backslashes as they are).
+    Private Shared Sub Copy(source As String, target As String)
+        Using cp = Process.Start(New ProcessStartInfo("cp", $"'{source}' '{target}'") With {.UseShellExecute = False})
+            cp.WaitForExit()
+        End Using
     End Sub
 
     ' Acts once on the first window of type T that opens (Child shows it modal). The action runs on the
@@ -221,6 +232,25 @@ Public Class MastersTests
         Run(Sub() Child(New Add_New_Item(Mode.NewRow, -1), False))
         Assert.Contains(Ui.Messages, Function(m) m.Contains("Item already existed!"))
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Masala Tea'")))
+    End Sub
+
+    ' J73: a new item with opening stock: the item with its letter icon, its stock and its opening ledger entry.
+    <Fact>
+    Public Sub NewItemWithOpeningStock()
+        Db.Scalar("INSERT INTO HSN (HSN_Code, Description, IGST, SGST, CGST, CESS) VALUES ('0902', 'Tea', 5, 2.5, 2.5, 0)")
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      Enter(f.TextEdit1, "Ginger Tea")
+                                      Enter(f.TextEdit2, "0902")
+                                      Enter(f.IGSTTextEdit, "5")
+                                      Enter(f.CESSTextEdit, "0")
+                                      f.CheckEdit3.Checked = True
+                                      f.SpinEdit1.EditValue = 5D
+                                      f.SimpleButton1.PerformClick()
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
+        Dim item = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Ginger Tea' AND Image IS NOT NULL"))
+        Assert.Equal(5, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & item)))
+        Assert.Equal(5, CInt(Db.Scalar("SELECT Available FROM tblinventoryledger WHERE Type = 'Opening' AND Item = " & item)))
     End Sub
 
     ' J85: the table category master adds a category.
