@@ -331,4 +331,60 @@ Public Class MastersTests
         Assert.Contains(Ui.Messages, Function(m) m.Contains("Already Add This Price List"))
         Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_PriceList WHERE Business_ID = " & business)))
     End Sub
+
+    ' J102: the bank master (ribbon, default instance) keeps a new bank.
+    <Fact>
+    Public Sub BankMaster()
+        OnDialog(Of Bank)(Sub(f)
+                              OnEditForm(f, "Bank Name", "Union Bank", "A/C No", "7788")
+                              f.SimpleButton1.PerformClick()
+                              f.SimpleButton4.PerformClick()
+                          End Sub)
+        Run(Sub() Child(Global.LanroVel.My.MyProject.Forms.Bank, False))
+        Assert.Equal("7788", Db.Scalar("SELECT [A/C No] FROM Banks WHERE [Bank Name] = 'Union Bank' AND [Company Code] = " & _CompanyCode))
+    End Sub
+
+    ' A bank of the company with an opening deposit, as New_Bank_Ledger (ribbon "New") keeps it; its id.
+    Private Function BankWithDeposit(name As String, amount As Decimal) As Integer
+        Db.Scalar("INSERT INTO Banks ([Bank Name], [Company Code]) VALUES ('" & name & "', " & _CompanyCode & ")")
+        Dim bank = CInt(Db.Scalar("SELECT id FROM Banks WHERE [Bank Name] = '" & name & "'"))
+        OnDialog(Of New_Bank_Ledger)(Sub(f)
+                                         Enter(f.BankLookUpEdit, bank)
+                                         f.SpinEdit1.EditValue = amount
+                                         f.SimpleButton1.PerformClick()
+                                     End Sub)
+        Run(Sub() Child(New New_Bank_Ledger("", 0), False))
+        Return bank
+    End Function
+
+    ' J100: a deposit into a new bank account: its balance row and its opening ledger entry.
+    <Fact>
+    Public Sub BankDeposit()
+        Dim bank = BankWithDeposit("Canara", 500D)
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance] WHERE BankName = " & bank)))
+        Assert.Equal(500, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Bank Balance Ledger] WHERE Type = 'Opening' AND Credit = 500 AND identy = " & bank)))
+    End Sub
+
+    ' J99: the bank accounts list shows the bank's ledger; "Adjust" adds to its balance, "Remove" deletes it.
+    <Fact>
+    Public Sub BankAccounts()
+        Dim bank = BankWithDeposit("Indian Bank", 300D)
+        Dim list = Panel(Function() New frmBank())
+        Dim ledger As List(Of String) = Nothing
+        Ui.Do(Sub()
+                  list.AdvBandedGridView2.FocusedRowHandle = RowWith(list.AdvBandedGridView2, "Bank Name", "Indian Bank")
+                  ledger = Enumerable.Range(0, list.GridView1.DataRowCount).Select(Function(h) Convert.ToString(list.GridView1.GetRowCellValue(h, "Type"))).ToList()
+              End Sub)
+        Assert.Equal({"Opening"}, ledger)
+        OnDialog(Of New_Bank_Ledger)(Sub(f)
+                                         f.SpinEdit1.EditValue = 200D
+                                         f.SimpleButton1.PerformClick()
+                                     End Sub)
+        Run(Sub() list.adjust())
+        Assert.Equal(500, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Bank Balance Ledger] WHERE Type = 'Adjust' AND identy = " & bank)))
+        Ui.Do(Sub() list.deleterec())
+        Assert.Equal("", String.Join(vbLf, Errors))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance Ledger] WHERE identy = " & bank)))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance] WHERE BankName = " & bank)))
+    End Sub
 End Class

@@ -951,7 +951,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Sub DeleteRow(rowHandle As Integer)
             Dim item = GetRow(rowHandle)
-            If item Is Nothing Then Return
+            If item Is Nothing OrElse (_bindingList IsNot Nothing AndAlso Not _bindingList.AllowRemove) Then Return
             Dim idx = DataList.IndexOf(item)
             Dim row = GetDataRow(rowHandle)
             _refreshing = True

@@ -338,7 +338,7 @@ Namespace DevExpress.DataAccess.Sql
             Private ReadOnly _set As DataSet
 
             Public Sub New(data As DataSet, found As PropertyDescriptorCollection)
-                MyBase.New(found.Cast(Of PropertyDescriptor)().ToArray())
+                MyBase.New(found.Cast(Of PropertyDescriptor)().Select(Function(p) CType(New ResultView(p), PropertyDescriptor)).ToArray())
                 _set = data
             End Sub
 
@@ -346,7 +346,52 @@ Namespace DevExpress.DataAccess.Sql
                 Dim p = MyBase.Find(name, ignoreCase)
                 If p IsNot Nothing OrElse String.IsNullOrEmpty(name) OrElse _set.Tables.Contains(name) Then Return p
                 _set.Tables.Add(name)
-                Return CType(New DataViewManager(_set), ITypedList).GetItemProperties(Nothing).Find(name, ignoreCase)
+                Return New ResultView(CType(New DataViewManager(_set), ITypedList).GetItemProperties(Nothing).Find(name, ignoreCase))
+            End Function
+        End Class
+
+        ' A query's rows are read-only: a grid's DeleteRow leaves them (the list refills on the next Fill).
+        Private Class ResultView
+            Inherits PropertyDescriptor
+
+            Private ReadOnly _inner As PropertyDescriptor
+
+            Public Sub New(inner As PropertyDescriptor)
+                MyBase.New(inner)
+                _inner = inner
+            End Sub
+
+            Public Overrides Function GetValue(component As Object) As Object
+                Dim view = TryCast(_inner.GetValue(component), DataView)
+                If view IsNot Nothing Then view.AllowDelete = False
+                Return If(view, _inner.GetValue(component))
+            End Function
+
+            Public Overrides ReadOnly Property ComponentType As Type
+                Get
+                    Return _inner.ComponentType
+                End Get
+            End Property
+            Public Overrides ReadOnly Property IsReadOnly As Boolean
+                Get
+                    Return _inner.IsReadOnly
+                End Get
+            End Property
+            Public Overrides ReadOnly Property PropertyType As Type
+                Get
+                    Return _inner.PropertyType
+                End Get
+            End Property
+            Public Overrides Function CanResetValue(component As Object) As Boolean
+                Return False
+            End Function
+            Public Overrides Sub ResetValue(component As Object)
+            End Sub
+            Public Overrides Sub SetValue(component As Object, value As Object)
+                _inner.SetValue(component, value)
+            End Sub
+            Public Overrides Function ShouldSerializeValue(component As Object) As Boolean
+                Return False
             End Function
         End Class
 
