@@ -387,4 +387,66 @@ Public Class MastersTests
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance Ledger] WHERE identy = " & bank)))
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance] WHERE BankName = " & bank)))
     End Sub
+
+    ' A contact of the company; its id.
+    Private Function Contact(name As String) As Integer
+        Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [Company Code]) VALUES ('" & name & "', 'x', 'Goa', 'Business', " & _CompanyCode & ")")
+        Return CInt(Db.Scalar("SELECT id FROM Business WHERE [Business Name] = '" & name & "'"))
+    End Function
+
+    ' The values a grid shows in one field, row by row.
+    Private Shared Function Shown(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of String)
+        Return Ui.Get(Function() Enumerable.Range(0, view.DataRowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, field))).ToList())
+    End Function
+
+    ' J98: the balances screen's "New" keeps an opening balance (New_Ledger); "Adjust" a debit on it.
+    <Fact>
+    Public Sub OpeningBalanceAndAdjustment()
+        Dim business = Contact("Sharma Stores")
+        Dim list = Panel(Function() New frmBusiness_Balance())
+        OnDialog(Of New_Ledger)(Sub(f)
+                                    Enter(f.BusinessLookUpEdit, business)
+                                    f.SpinEdit1.EditValue = 1000D
+                                    f.SimpleButton1.PerformClick()
+                                End Sub)
+        Run(Sub() list.SimpleButton1.PerformClick())
+        OnDialog(Of New_Ledger)(Sub(f)
+                                    f.SpinEdit1.EditValue = 300D
+                                    f.ComboBoxEdit1.SelectedIndex = 1
+                                    f.SimpleButton1.PerformClick()
+                                End Sub)
+        Run(Sub()
+                list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Sharma Stores")
+                list.SimpleButton2.PerformClick()
+            End Sub)
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM [Business Balance] WHERE Business = " & business)))
+        Assert.Equal(1000, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Opening' AND Identy = " & business)))
+        Assert.Equal(700, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Adjust' AND Identy = " & business)))
+    End Sub
+
+    ' J97: the balances list shows each contact's latest closing balance.
+    <Fact>
+    Public Sub ContactBalances()
+        Dim business = Contact("Gupta Agencies")
+        For Each closing In {250, 400}
+            Db.Scalar("INSERT INTO [Business Balance Ledger] (Identy, [Closing Balance], [Company Code]) VALUES (" & business & ", " & closing & ", " & _CompanyCode & ")")
+        Next
+        Dim list = Panel(Function() New frmBusiness_Balance())
+        Dim row = Ui.Get(Function() RowWith(list.GridView1, "Business Name", "Gupta Agencies"))
+        Assert.Equal("400", Ui.Get(Function() Convert.ToString(list.GridView1.GetRowCellValue(row, "Closing Balance"))))
+    End Sub
+
+    ' J77: the inventory shows an item's latest available stock and its ledger entries.
+    <Fact>
+    Public Sub Inventory()
+        Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Sugar', " & _CompanyCode & ")")
+        Dim item = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Sugar'"))
+        For Each available In {5, 3}
+            Db.Scalar("INSERT INTO tblinventoryledger (Item, Available, Type) VALUES (" & item & ", " & available & ", 'Sale')")
+        Next
+        Dim list = Panel(Function() New frminventory())
+        Dim row = Ui.Get(Function() RowWith(list.GridView1, "Item Name", "Sugar"))
+        Assert.Equal("3", Ui.Get(Function() Convert.ToString(list.GridView1.GetRowCellValue(row, "Available"))))
+        Assert.Equal(2, Shown(list.GridView2, "Item Name").Where(Function(n) n = "Sugar").Count())
+    End Sub
 End Class
