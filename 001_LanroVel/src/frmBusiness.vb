@@ -52,12 +52,13 @@ Public Class frmBusiness
     End Sub
     ''' <summary>
     ''' Builds the ribbon category, page and buttons for this screen. The objects are created inside
-    ''' Task.Run, and only the steps that touch Startup.RibbonControl1 are marshalled with
-    ''' Startup.Invoke. The click handlers run when the buttons are clicked, not while the task
-    ''' runs.
+    ''' Task.Run, and only the steps that touch Startup.RibbonControl1 are marshalled with the main
+    ''' window's Invoke (taken before the task: there, Startup would be the worker thread's own new
+    ''' window). The click handlers run when the buttons are clicked, not while the task runs.
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         HideAllHeader()
+        Dim main = Startup
         Task.Run(Sub()
                      Dim RibbonPageCategory1 As New DevExpress.XtraBars.Ribbon.RibbonPageCategory
                      With RibbonPageCategory1
@@ -277,8 +278,8 @@ Public Class frmBusiness
                      ' aview is invoked before bview so that the page belongs to a category
                      ' already in the ribbon when it is selected.
                      Dim aview = Sub() Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory1)
-                     Startup.Invoke(aview)
-                     Startup.Invoke(bview)
+                     main.Invoke(aview)
+                     main.Invoke(bview)
                  End Sub)
     End Sub
 

@@ -56,7 +56,7 @@ Public Class EditorsTests
     End Sub
 
     ' The list in a window of its own (Startup puts it in its panel); its Load builds the ribbon page.
-    Private Function OpenList(make As Func(Of Control), category As String) As Control
+    Friend Shared Function OpenList(make As Func(Of Control), category As String) As Control
         Dim list As Control = Nothing
         Ui.Do(Sub()
                   For Each old In MainForm.RibbonControl1.PageCategories.Where(Function(p) p.Name = category).ToList()
@@ -75,7 +75,7 @@ Public Class EditorsTests
         Return list
     End Function
 
-    Private Function RibbonItem(category As String, caption As String) As DevExpress.XtraBars.BarItem
+    Friend Shared Function RibbonItem(category As String, caption As String) As DevExpress.XtraBars.BarItem
         Dim cat = MainForm.RibbonControl1.PageCategories.Last(Function(p) p.Name = category)
         Dim items As New List(Of DevExpress.XtraBars.BarItem)
         For Each page In cat.Pages
@@ -97,7 +97,7 @@ Public Class EditorsTests
     End Function
 
     ' A click on a ribbon item of the list's page (runs on the UI thread; modal editors are answered by handlers).
-    Private Sub Click(category As String, caption As String)
+    Friend Shared Sub Click(category As String, caption As String)
         Ui.Do(Sub() ClickItem(RibbonItem(category, caption)))
     End Sub
 

@@ -15,8 +15,9 @@ Public Class MastersTests
         ImagesUnderBackslashNames()
         Ui.Reset()
         Session.SignInAsAdmin()
-        ' The main window is made first in the program (its start form); Child takes its icon from it.
-        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        ' The main window is made first in the program (its start form); Child takes its icon from it, and the
+        ' lists build their ribbon pages in it through its window.
+        Ui.Do(Sub() Assert.NotEqual(IntPtr.Zero, Global.LanroVel.My.MyProject.Forms.Startup.Handle))
         ' GlobalModule.ErrorMessage opens the error report (Report) with the exception: kept and closed.
         Ui.Handlers.Add(Function(f)
                             If TypeOf f IsNot Report Then Return False
@@ -390,7 +391,7 @@ Public Class MastersTests
 
     ' A contact of the company; its id.
     Private Function Contact(name As String) As Integer
-        Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [Company Code]) VALUES ('" & name & "', 'x', 'Goa', 'Business', " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [GST Tin], [Company Code]) VALUES ('" & name & "', 'x', 'Goa', 'Business', '30AAAAA" & name.Length & "', " & _CompanyCode & ")")
         Return CInt(Db.Scalar("SELECT id FROM Business WHERE [Business Name] = '" & name & "'"))
     End Function
 
@@ -448,5 +449,25 @@ Public Class MastersTests
         Dim row = Ui.Get(Function() RowWith(list.GridView1, "Item Name", "Sugar"))
         Assert.Equal("3", Ui.Get(Function() Convert.ToString(list.GridView1.GetRowCellValue(row, "Available"))))
         Assert.Equal(2, Shown(list.GridView2, "Item Name").Where(Function(n) n = "Sugar").Count())
+    End Sub
+
+    ' J91, J93: the contact list shows a contact; its "Edit" changes it and "Delete" (after the question) removes it.
+    <Fact>
+    Public Sub EditAndDeleteAContact()
+        Dim business = Contact("Verma Sons")
+        Dim list = CType(EditorsTests.OpenList(Function() New frmBusiness(), "rcbusiness"), frmBusiness)
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Verma Sons"))
+        OnDialog(Of New_Business)(Sub(f)
+                                      Enter(f.MobileTextEdit, "9000000001")
+                                      f.SimpleButton1.PerformClick()
+                                  End Sub)
+        EditorsTests.Click("rcbusiness", "Edit")
+        Assert.Equal("", String.Join(vbLf, Errors))
+        Assert.Equal("9000000001", Convert.ToString(Db.Scalar("SELECT Mobile FROM Business WHERE id = " & business)))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Verma Sons"))
+        EditorsTests.Click("rcbusiness", "Delete")
+        Assert.Equal("", String.Join(vbLf, Errors))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE id = " & business)))
     End Sub
 End Class
