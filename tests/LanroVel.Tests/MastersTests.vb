@@ -470,4 +470,26 @@ Public Class MastersTests
         Assert.Equal("", String.Join(vbLf, Errors))
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE id = " & business)))
     End Sub
+
+    ' A click on an editor's button (its "+" opens a master).
+    Private Shared Sub ClickButton(editor As DevExpress.XtraEditors.ButtonEdit, index As Integer)
+        editor.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, {editor.Properties.Buttons(index)})
+    End Sub
+
+    ' J76: the item form's "+" beside the group opens the item group master; the group added there is in the form's list.
+    <Fact>
+    Public Sub ItemGroupFromTheItemForm()
+        Dim groups As List(Of String) = Nothing
+        OnDialog(Of frmItemGroup)(Sub(g)
+                                      OnEditForm(g, "Group Name", "Beverages")
+                                      g.SimpleButton1.PerformClick()
+                                      g.SimpleButton4.PerformClick()
+                                  End Sub)
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      ClickButton(f.GroupLookUpEdit, 1)
+                                      groups = Column(f.DrateNex_OfficeDataSet.Item_Group, "Group Name")
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
+        Assert.Contains("Beverages", groups)
+    End Sub
 End Class
