@@ -72,13 +72,13 @@ Public Class MastersTests
         OnDialogWhere(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Sub
 
-    ' The grid's edit form (GridView.ShowEditForm), which the next button press opens: posted on the
+    ' The grid's edit form (GridView.ShowEditForm, titled by the grid's options), which the next button press opens: posted on the
     ' window's loop, it types the values under their captions and presses Update once the form shows.
     Private Sub OnEditForm(owner As Control, ParamArray captionsAndValues() As String)
         Dim tries = 0
         Dim fill As Action = Nothing
         fill = Sub()
-                   Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Text = "Edit" AndAlso o.GetType() Is GetType(Form) AndAlso o.Visible)
+                   Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.GetType() Is GetType(Form) AndAlso o.Visible)
                    If f Is Nothing Then
                        tries += 1
                        Threading.Thread.Sleep(10)
@@ -491,5 +491,22 @@ Public Class MastersTests
                                   End Sub)
         Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
         Assert.Contains("Beverages", groups)
+    End Sub
+
+    ' J94: the contact form's "+" beside the group opens the business groups; the group added there is in its list.
+    <Fact>
+    Public Sub BusinessGroupFromTheContactForm()
+        Dim groups As List(Of String) = Nothing
+        OnDialog(Of frmBusiness_Group)(Sub(g)
+                                           OnEditForm(g, "GroupName", "Wholesalers")
+                                           g.SimpleButton1.PerformClick()
+                                           g.SimpleButton4.PerformClick()
+                                       End Sub)
+        OnDialog(Of New_Business)(Sub(f)
+                                      ClickButton(f.GroupLookUpEdit, 1)
+                                      groups = Column(f.DrateNex_OfficeDataSet.tblBusinessGroup, "GroupName")
+                                  End Sub)
+        Run(Sub() Child(New New_Business(Mode.NewRow, 1), False))
+        Assert.Contains("Wholesalers", groups)
     End Sub
 End Class
