@@ -509,4 +509,21 @@ Public Class MastersTests
         Run(Sub() Child(New New_Business(Mode.NewRow, 1), False))
         Assert.Contains("Wholesalers", groups)
     End Sub
+
+    ' J90: the billing counter setup shows the counter's name and keeps the new one for the POS screens.
+    <Fact>
+    Public Sub BillingCounter()
+        Dim file = Application.StartupPath & "\BillingCounter.txt"
+        IO.File.WriteAllText(file, "Counter 1")
+        Dim shown As String = Nothing
+        OnDialog(Of Frm_BillingCounter)(Sub(f)
+                                            shown = f.TextEdit1.Text
+                                            f.TextEdit1.Text = "Counter 2"
+                                            f.SimpleButton1.PerformClick()
+                                        End Sub)
+        Run(Sub() Child(New Frm_BillingCounter("Edit"), False))
+        Assert.Equal("Counter 1", shown)
+        Assert.Equal("Counter 2", IO.File.ReadAllText(file))
+        Assert.Equal("Counter 2", GblCounterName)
+    End Sub
 End Class
