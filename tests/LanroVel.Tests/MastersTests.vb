@@ -526,4 +526,20 @@ Public Class MastersTests
         Assert.Equal("Counter 2", IO.File.ReadAllText(file))
         Assert.Equal("Counter 2", GblCounterName)
     End Sub
+
+    ' J89: the kitchen printer setup lists the installed printers and keeps the chosen one for the KOT prints.
+    <Fact>
+    Public Sub KitchenPrinter()
+        Dim file = Application.StartupPath & "\KitchenPrinter.txt"
+        IO.File.WriteAllText(file, "PDF")
+        Dim printers As List(Of String) = Nothing
+        OnDialog(Of FrmKitchenPrint_Master)(Sub(f)
+                                                printers = f.CmdPrint.Items.Cast(Of Object).Select(Function(p) CStr(p)).ToList()
+                                                f.CmdPrint.Text = "Kitchen"
+                                                f.btnSave.PerformClick()
+                                            End Sub)
+        Run(Sub() Child(New FrmKitchenPrint_Master("Edit"), False))
+        Assert.Contains("Kitchen", printers)
+        Assert.Equal("Kitchen", IO.File.ReadAllText(file))
+    End Sub
 End Class
