@@ -542,4 +542,26 @@ Public Class MastersTests
         Assert.Contains("Kitchen", printers)
         Assert.Equal("Kitchen", IO.File.ReadAllText(file))
     End Sub
+
+    ' J83: a price list (a category) is assigned to a business group once; its list shows the assignment.
+    <Fact>
+    Public Sub AssignAPriceListToABusinessGroup()
+        Db.Scalar("INSERT INTO tblBusinessGroup (GroupName, [Company Code]) VALUES ('Retailers', " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO [Master Category] ([Master Category], [Company Code]) VALUES ('Retail', " & _CompanyCode & ")")
+        Dim group = CInt(Db.Scalar("SELECT id FROM tblBusinessGroup WHERE GroupName = 'Retailers'"))
+        Dim category = CInt(Db.Scalar("SELECT id FROM [Master Category] WHERE [Master Category] = 'Retail'"))
+        Dim shown As List(Of String) = Nothing
+        OnDialog(Of FrmBusiness_CatAssignPriceList)(Sub(f)
+                                                        For i = 1 To 2
+                                                            f.LookUpEdit1.EditValue = group
+                                                            f.LookUpEdit2.EditValue = category
+                                                            f.SimpleButton1.PerformClick()
+                                                        Next
+                                                        shown = Column(f.DrateNex_OfficeDataSet.Business_CategoryWisePriceList, "PriceList_CatName")
+                                                    End Sub)
+        Run(Sub() Child(New FrmBusiness_CatAssignPriceList, False))
+        Assert.Equal({"Retail"}, shown)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Already Add This Price List"))
+        Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_CategoryWisePriceList WHERE Business_CategoryID = " & group)))
+    End Sub
 End Class
