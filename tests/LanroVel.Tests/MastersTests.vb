@@ -15,8 +15,9 @@ Public Class MastersTests
         ImagesUnderBackslashNames()
         Ui.Reset()
         Session.SignInAsAdmin()
-        ' The main window is made first in the program (its start form); Child takes its icon from it.
-        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        ' The main window is made first in the program (its start form); Child takes its icon from it, and the
+        ' lists build their ribbon pages in it through its window.
+        Ui.Do(Sub() Assert.NotEqual(IntPtr.Zero, Global.LanroVel.My.MyProject.Forms.Startup.Handle))
         ' GlobalModule.ErrorMessage opens the error report (Report) with the exception: kept and closed.
         Ui.Handlers.Add(Function(f)
                             If TypeOf f IsNot Report Then Return False
@@ -44,13 +45,24 @@ Public Class MastersTests
             For Each f In Directory.GetFiles(Path.Combine(root, folder), "*", SearchOption.AllDirectories)
                 Dim name = f.Substring(root.Length).TrimStart("/"c)
                 If name.Contains("\") OrElse present.Contains(name.Replace("/", "\")) Then Continue For
-                ' MONO_IOMAP would map the literal name back onto the file itself: cp writes it as it is.
-                Dim info As New ProcessStartInfo("cp", $"""{name}"" ""{name.Replace("/", "\")}""") With {.WorkingDirectory = root, .UseShellExecute = False}
-                Using cp = Process.Start(info)
-                    cp.WaitForExit()
-                End Using
+                Copy(f, Path.Combine(root, name.Replace("/", "\")))
             Next
         Next
+        ' The item form loads its letter icons from StartupPath & "\\Aikawns\\X.png" (the test host's folder):
+        ' found through MONO_IOMAP in Aikawns, read by GDI+ under the literal name.
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Aikawns"))
+        For Each f In Directory.GetFiles(Path.Combine(root, "Aikawns"))
+            File.Copy(f, Path.Combine(Application.StartupPath, "Aikawns", Path.GetFileName(f)), True)
+            Copy(f, Application.StartupPath & "\\Aikawns\\" & Path.GetFileName(f))
+        Next
+    End Sub
+
+    ' MONO_IOMAP would map a literal name back onto the file itself: cp writes it as it is (single quotes keep
+    ' the backslashes as they are).
+    Private Shared Sub Copy(source As String, target As String)
+        Using cp = Process.Start(New ProcessStartInfo("cp", $"'{source}' '{target}'") With {.UseShellExecute = False})
+            cp.WaitForExit()
+        End Using
     End Sub
 
     ' Acts once on the first window of type T that opens (Child shows it modal). The action runs on the
@@ -60,13 +72,13 @@ Public Class MastersTests
         OnDialogWhere(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Sub
 
-    ' The grid's edit form (GridView.ShowEditForm), which the next button press opens: posted on the
+    ' The grid's edit form (GridView.ShowEditForm, titled by the grid's options), which the next button press opens: posted on the
     ' window's loop, it types the values under their captions and presses Update once the form shows.
     Private Sub OnEditForm(owner As Control, ParamArray captionsAndValues() As String)
         Dim tries = 0
         Dim fill As Action = Nothing
         fill = Sub()
-                   Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Text = "Edit" AndAlso o.GetType() Is GetType(Form) AndAlso o.Visible)
+                   Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.GetType() Is GetType(Form) AndAlso o.Visible)
                    If f Is Nothing Then
                        tries += 1
                        Threading.Thread.Sleep(10)
@@ -223,6 +235,25 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Masala Tea'")))
     End Sub
 
+    ' J73: a new item with opening stock: the item with its letter icon, its stock and its opening ledger entry.
+    <Fact>
+    Public Sub NewItemWithOpeningStock()
+        Db.Scalar("INSERT INTO HSN (HSN_Code, Description, IGST, SGST, CGST, CESS) VALUES ('0902', 'Tea', 5, 2.5, 2.5, 0)")
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      Enter(f.TextEdit1, "Ginger Tea")
+                                      Enter(f.TextEdit2, "0902")
+                                      Enter(f.IGSTTextEdit, "5")
+                                      Enter(f.CESSTextEdit, "0")
+                                      f.CheckEdit3.Checked = True
+                                      f.SpinEdit1.EditValue = 5D
+                                      f.SimpleButton1.PerformClick()
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
+        Dim item = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Ginger Tea' AND Image IS NOT NULL"))
+        Assert.Equal(5, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & item)))
+        Assert.Equal(5, CInt(Db.Scalar("SELECT Available FROM tblinventoryledger WHERE Type = 'Opening' AND Item = " & item)))
+    End Sub
+
     ' J85: the table category master adds a category.
     <Fact>
     Public Sub TableCategoryMaster()
@@ -300,5 +331,237 @@ Public Class MastersTests
         Assert.Equal({"Hotel Raj"}, shown)
         Assert.Contains(Ui.Messages, Function(m) m.Contains("Already Add This Price List"))
         Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_PriceList WHERE Business_ID = " & business)))
+    End Sub
+
+    ' J102: the bank master (ribbon, default instance) keeps a new bank.
+    <Fact>
+    Public Sub BankMaster()
+        OnDialog(Of Bank)(Sub(f)
+                              OnEditForm(f, "Bank Name", "Union Bank", "A/C No", "7788")
+                              f.SimpleButton1.PerformClick()
+                              f.SimpleButton4.PerformClick()
+                          End Sub)
+        Run(Sub() Child(Global.LanroVel.My.MyProject.Forms.Bank, False))
+        Assert.Equal("7788", Db.Scalar("SELECT [A/C No] FROM Banks WHERE [Bank Name] = 'Union Bank' AND [Company Code] = " & _CompanyCode))
+    End Sub
+
+    ' A bank of the company with an opening deposit, as New_Bank_Ledger (ribbon "New") keeps it; its id.
+    Private Function BankWithDeposit(name As String, amount As Decimal) As Integer
+        Db.Scalar("INSERT INTO Banks ([Bank Name], [Company Code]) VALUES ('" & name & "', " & _CompanyCode & ")")
+        Dim bank = CInt(Db.Scalar("SELECT id FROM Banks WHERE [Bank Name] = '" & name & "'"))
+        OnDialog(Of New_Bank_Ledger)(Sub(f)
+                                         Enter(f.BankLookUpEdit, bank)
+                                         f.SpinEdit1.EditValue = amount
+                                         f.SimpleButton1.PerformClick()
+                                     End Sub)
+        Run(Sub() Child(New New_Bank_Ledger("", 0), False))
+        Return bank
+    End Function
+
+    ' J100: a deposit into a new bank account: its balance row and its opening ledger entry.
+    <Fact>
+    Public Sub BankDeposit()
+        Dim bank = BankWithDeposit("Canara", 500D)
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance] WHERE BankName = " & bank)))
+        Assert.Equal(500, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Bank Balance Ledger] WHERE Type = 'Opening' AND Credit = 500 AND identy = " & bank)))
+    End Sub
+
+    ' J99: the bank accounts list shows the bank's ledger; "Adjust" adds to its balance, "Remove" deletes it.
+    <Fact>
+    Public Sub BankAccounts()
+        Dim bank = BankWithDeposit("Indian Bank", 300D)
+        Dim list = Panel(Function() New frmBank())
+        Dim ledger As List(Of String) = Nothing
+        Ui.Do(Sub()
+                  list.AdvBandedGridView2.FocusedRowHandle = RowWith(list.AdvBandedGridView2, "Bank Name", "Indian Bank")
+                  ledger = Enumerable.Range(0, list.GridView1.DataRowCount).Select(Function(h) Convert.ToString(list.GridView1.GetRowCellValue(h, "Type"))).ToList()
+              End Sub)
+        Assert.Equal({"Opening"}, ledger)
+        OnDialog(Of New_Bank_Ledger)(Sub(f)
+                                         f.SpinEdit1.EditValue = 200D
+                                         f.SimpleButton1.PerformClick()
+                                     End Sub)
+        Run(Sub() list.adjust())
+        Assert.Equal(500, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Bank Balance Ledger] WHERE Type = 'Adjust' AND identy = " & bank)))
+        Ui.Do(Sub() list.deleterec())
+        Assert.Equal("", String.Join(vbLf, Errors))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance Ledger] WHERE identy = " & bank)))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance] WHERE BankName = " & bank)))
+    End Sub
+
+    ' A contact of the company; its id.
+    Private Function Contact(name As String) As Integer
+        Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [GST Tin], [Company Code]) VALUES ('" & name & "', 'x', 'Goa', 'Business', '30AAAAA" & name.Length & "', " & _CompanyCode & ")")
+        Return CInt(Db.Scalar("SELECT id FROM Business WHERE [Business Name] = '" & name & "'"))
+    End Function
+
+    ' The values a grid shows in one field, row by row.
+    Private Shared Function Shown(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of String)
+        Return Ui.Get(Function() Enumerable.Range(0, view.DataRowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, field))).ToList())
+    End Function
+
+    ' J98: the balances screen's "New" keeps an opening balance (New_Ledger); "Adjust" a debit on it.
+    <Fact>
+    Public Sub OpeningBalanceAndAdjustment()
+        Dim business = Contact("Sharma Stores")
+        Dim list = Panel(Function() New frmBusiness_Balance())
+        OnDialog(Of New_Ledger)(Sub(f)
+                                    Enter(f.BusinessLookUpEdit, business)
+                                    f.SpinEdit1.EditValue = 1000D
+                                    f.SimpleButton1.PerformClick()
+                                End Sub)
+        Run(Sub() list.SimpleButton1.PerformClick())
+        OnDialog(Of New_Ledger)(Sub(f)
+                                    f.SpinEdit1.EditValue = 300D
+                                    f.ComboBoxEdit1.SelectedIndex = 1
+                                    f.SimpleButton1.PerformClick()
+                                End Sub)
+        Run(Sub()
+                list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Sharma Stores")
+                list.SimpleButton2.PerformClick()
+            End Sub)
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM [Business Balance] WHERE Business = " & business)))
+        Assert.Equal(1000, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Opening' AND Identy = " & business)))
+        Assert.Equal(700, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Adjust' AND Identy = " & business)))
+    End Sub
+
+    ' J97: the balances list shows each contact's latest closing balance.
+    <Fact>
+    Public Sub ContactBalances()
+        Dim business = Contact("Gupta Agencies")
+        For Each closing In {250, 400}
+            Db.Scalar("INSERT INTO [Business Balance Ledger] (Identy, [Closing Balance], [Company Code]) VALUES (" & business & ", " & closing & ", " & _CompanyCode & ")")
+        Next
+        Dim list = Panel(Function() New frmBusiness_Balance())
+        Dim row = Ui.Get(Function() RowWith(list.GridView1, "Business Name", "Gupta Agencies"))
+        Assert.Equal("400", Ui.Get(Function() Convert.ToString(list.GridView1.GetRowCellValue(row, "Closing Balance"))))
+    End Sub
+
+    ' J77: the inventory shows an item's latest available stock and its ledger entries.
+    <Fact>
+    Public Sub Inventory()
+        Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Sugar', " & _CompanyCode & ")")
+        Dim item = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Sugar'"))
+        For Each available In {5, 3}
+            Db.Scalar("INSERT INTO tblinventoryledger (Item, Available, Type) VALUES (" & item & ", " & available & ", 'Sale')")
+        Next
+        Dim list = Panel(Function() New frminventory())
+        Dim row = Ui.Get(Function() RowWith(list.GridView1, "Item Name", "Sugar"))
+        Assert.Equal("3", Ui.Get(Function() Convert.ToString(list.GridView1.GetRowCellValue(row, "Available"))))
+        Assert.Equal(2, Shown(list.GridView2, "Item Name").Where(Function(n) n = "Sugar").Count())
+    End Sub
+
+    ' J91, J93: the contact list shows a contact; its "Edit" changes it and "Delete" (after the question) removes it.
+    <Fact>
+    Public Sub EditAndDeleteAContact()
+        Dim business = Contact("Verma Sons")
+        Dim list = CType(EditorsTests.OpenList(Function() New frmBusiness(), "rcbusiness"), frmBusiness)
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Verma Sons"))
+        OnDialog(Of New_Business)(Sub(f)
+                                      Enter(f.MobileTextEdit, "9000000001")
+                                      f.SimpleButton1.PerformClick()
+                                  End Sub)
+        EditorsTests.Click("rcbusiness", "Edit")
+        Assert.Equal("", String.Join(vbLf, Errors))
+        Assert.Equal("9000000001", Convert.ToString(Db.Scalar("SELECT Mobile FROM Business WHERE id = " & business)))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Verma Sons"))
+        EditorsTests.Click("rcbusiness", "Delete")
+        Assert.Equal("", String.Join(vbLf, Errors))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE id = " & business)))
+    End Sub
+
+    ' A click on an editor's button (its "+" opens a master).
+    Private Shared Sub ClickButton(editor As DevExpress.XtraEditors.ButtonEdit, index As Integer)
+        editor.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, {editor.Properties.Buttons(index)})
+    End Sub
+
+    ' J76: the item form's "+" beside the group opens the item group master; the group added there is in the form's list.
+    <Fact>
+    Public Sub ItemGroupFromTheItemForm()
+        Dim groups As List(Of String) = Nothing
+        OnDialog(Of frmItemGroup)(Sub(g)
+                                      OnEditForm(g, "Group Name", "Beverages")
+                                      g.SimpleButton1.PerformClick()
+                                      g.SimpleButton4.PerformClick()
+                                  End Sub)
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      ClickButton(f.GroupLookUpEdit, 1)
+                                      groups = Column(f.DrateNex_OfficeDataSet.Item_Group, "Group Name")
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
+        Assert.Contains("Beverages", groups)
+    End Sub
+
+    ' J94: the contact form's "+" beside the group opens the business groups; the group added there is in its list.
+    <Fact>
+    Public Sub BusinessGroupFromTheContactForm()
+        Dim groups As List(Of String) = Nothing
+        OnDialog(Of frmBusiness_Group)(Sub(g)
+                                           OnEditForm(g, "GroupName", "Wholesalers")
+                                           g.SimpleButton1.PerformClick()
+                                           g.SimpleButton4.PerformClick()
+                                       End Sub)
+        OnDialog(Of New_Business)(Sub(f)
+                                      ClickButton(f.GroupLookUpEdit, 1)
+                                      groups = Column(f.DrateNex_OfficeDataSet.tblBusinessGroup, "GroupName")
+                                  End Sub)
+        Run(Sub() Child(New New_Business(Mode.NewRow, 1), False))
+        Assert.Contains("Wholesalers", groups)
+    End Sub
+
+    ' J90: the billing counter setup shows the counter's name and keeps the new one for the POS screens.
+    <Fact>
+    Public Sub BillingCounter()
+        Dim file = Application.StartupPath & "\BillingCounter.txt"
+        IO.File.WriteAllText(file, "Counter 1")
+        Dim shown As String = Nothing
+        OnDialog(Of Frm_BillingCounter)(Sub(f)
+                                            shown = f.TextEdit1.Text
+                                            f.TextEdit1.Text = "Counter 2"
+                                            f.SimpleButton1.PerformClick()
+                                        End Sub)
+        Run(Sub() Child(New Frm_BillingCounter("Edit"), False))
+        Assert.Equal("Counter 1", shown)
+        Assert.Equal("Counter 2", IO.File.ReadAllText(file))
+        Assert.Equal("Counter 2", GblCounterName)
+    End Sub
+
+    ' J89: the kitchen printer setup lists the installed printers and keeps the chosen one for the KOT prints.
+    <Fact>
+    Public Sub KitchenPrinter()
+        Dim file = Application.StartupPath & "\KitchenPrinter.txt"
+        IO.File.WriteAllText(file, "PDF")
+        Dim printers As List(Of String) = Nothing
+        OnDialog(Of FrmKitchenPrint_Master)(Sub(f)
+                                                printers = f.CmdPrint.Items.Cast(Of Object).Select(Function(p) CStr(p)).ToList()
+                                                f.CmdPrint.Text = "Kitchen"
+                                                f.btnSave.PerformClick()
+                                            End Sub)
+        Run(Sub() Child(New FrmKitchenPrint_Master("Edit"), False))
+        Assert.Contains("Kitchen", printers)
+        Assert.Equal("Kitchen", IO.File.ReadAllText(file))
+    End Sub
+
+    ' J83: a price list (a category) is assigned to a business group once; its list shows the assignment.
+    <Fact>
+    Public Sub AssignAPriceListToABusinessGroup()
+        Db.Scalar("INSERT INTO tblBusinessGroup (GroupName, [Company Code]) VALUES ('Retailers', " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO [Master Category] ([Master Category], [Company Code]) VALUES ('Retail', " & _CompanyCode & ")")
+        Dim group = CInt(Db.Scalar("SELECT id FROM tblBusinessGroup WHERE GroupName = 'Retailers'"))
+        Dim category = CInt(Db.Scalar("SELECT id FROM [Master Category] WHERE [Master Category] = 'Retail'"))
+        Dim shown As List(Of String) = Nothing
+        OnDialog(Of FrmBusiness_CatAssignPriceList)(Sub(f)
+                                                        For i = 1 To 2
+                                                            f.LookUpEdit1.EditValue = group
+                                                            f.LookUpEdit2.EditValue = category
+                                                            f.SimpleButton1.PerformClick()
+                                                        Next
+                                                        shown = Column(f.DrateNex_OfficeDataSet.Business_CategoryWisePriceList, "PriceList_CatName")
+                                                    End Sub)
+        Run(Sub() Child(New FrmBusiness_CatAssignPriceList, False))
+        Assert.Equal({"Retail"}, shown)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Already Add This Price List"))
+        Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_CategoryWisePriceList WHERE Business_CategoryID = " & group)))
     End Sub
 End Class
