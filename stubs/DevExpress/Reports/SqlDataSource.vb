@@ -254,12 +254,20 @@ Namespace DevExpress.DataAccess.Sql
             Return t
         End Function
 
-        ' The text after "XpoProvider=MSSqlServer;" or, without it, the named connection string.
+        ' The text after "XpoProvider=MSSqlServer;" or, without it, the named connection string: an entry of the
+        ' configuration, else the setting the name gives ("Assembly.Settings.Name": that assembly's settings' Name).
         Private Function ConnectionText() As String
             Dim cs = Connection.ConnectionString
             If String.IsNullOrEmpty(cs) AndAlso Not String.IsNullOrEmpty(ConnectionName) Then
                 Dim entry = Configuration.ConfigurationManager.ConnectionStrings(ConnectionName)
-                If entry IsNot Nothing Then cs = entry.ConnectionString
+                If entry IsNot Nothing Then
+                    cs = entry.ConnectionString
+                ElseIf ConnectionName.Contains(".Settings.") Then
+                    Dim owner = ConnectionName.Substring(0, ConnectionName.IndexOf(".Settings."))
+                    Dim settings = AppDomain.CurrentDomain.GetAssemblies().Where(Function(a) a.GetName().Name = owner).SelectMany(Function(a) a.GetTypes()).FirstOrDefault(Function(t) GetType(Configuration.ApplicationSettingsBase).IsAssignableFrom(t))
+                    Dim instance = TryCast(settings?.GetProperty("Default")?.GetValue(Nothing), Configuration.ApplicationSettingsBase)
+                    If instance IsNot Nothing Then cs = CStr(instance(ConnectionName.Substring(ConnectionName.LastIndexOf("."c) + 1)))
+                End If
             End If
             If cs Is Nothing Then Return ""
             Dim parts = cs.Split(";"c).Where(Function(p) Not p.Trim().StartsWith("XpoProvider=", StringComparison.OrdinalIgnoreCase))
