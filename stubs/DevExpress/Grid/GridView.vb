@@ -602,6 +602,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Sub Dgv_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+            ' A cell whose column or row went away while the grid painted (the program refilled it from an event on the
+            ' way) is not painted: WinForms would throw in the paint.
+            Dim grid = CType(sender, DataGridView)
+            If e.ColumnIndex >= grid.Columns.Count OrElse e.RowIndex >= grid.Rows.Count Then
+                e.Handled = True
+                Return
+            End If
             If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim col = ColumnOf(e.ColumnIndex)
             If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
