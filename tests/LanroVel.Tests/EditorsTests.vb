@@ -55,7 +55,7 @@ Public Class EditorsTests
         Seeded = True
     End Sub
 
-    ' The list in a window of its own (Startup puts it in its panel); its Load builds the ribbon page.
+    ' The list added to a shown window, as Startup adds it to its panel; its Load builds the ribbon page.
     Private Function OpenList(make As Func(Of Control), category As String) As Control
         Dim list As Control = Nothing
         Ui.Do(Sub()
@@ -63,15 +63,23 @@ Public Class EditorsTests
                       MainForm.RibbonControl1.PageCategories.Remove(old)
                   Next
                   Dim host As New Form With {.Width = 1000, .Height = 700}
+                  host.Show()
                   list = make()
                   list.Dock = DockStyle.Fill
                   host.Controls.Add(list)
-                  host.Show()
               End Sub)
-        Dim until = Now.AddSeconds(5)
-        Do Until Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category)) OrElse Now > until
-            Threading.Thread.Sleep(100)
-        Loop
+        Dim built = Function(seconds As Integer)
+                        Dim until = Now.AddSeconds(seconds)
+                        Do Until Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category)) OrElse Now > until
+                            Threading.Thread.Sleep(100)
+                        Loop
+                        Return Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category))
+                    End Function
+        ' Under Mono the Load's Invoke from its task is now and then lost (its window handle was made anew on the way):
+        ' the Load is raised once more, as the list's next showing would.
+        If Not built(5) Then Ui.Do(Sub() GetType(UserControl).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty}))
+        built(15)
+        Assert.True(Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category)), category & " was not built")
         Return list
     End Function
 
@@ -93,7 +101,9 @@ Public Class EditorsTests
                 Next
             Next
         Next
-        Return items.First(Function(i) i.Caption = caption)
+        Dim found = items.FirstOrDefault(Function(i) i.Caption = caption)
+        If found Is Nothing Then Throw New InvalidOperationException(caption & " is not among " & String.Join(", ", items.Select(Function(i) i.Caption)) & " of " & MainForm.RibbonControl1.PageCategories.Count & " categories")
+        Return found
     End Function
 
     ' A click on a ribbon item of the list's page (runs on the UI thread; modal editors are answered by handlers).
@@ -132,27 +142,36 @@ Public Class EditorsTests
 
     ' ---- sale invoices ----
 
-    ' Fills a line of New_Sale_Invoice as picking the item does, then moves on (FocusedColumnChanged recalculates it).
-    Private Shared Sub AddSaleLine(f As New_Sale_Invoice, item As Integer, qty As Double, rate As Double)
-        f.GridView1.AddNewRow()
-        f.GridView1.SetFocusedRowCellValue(f.colItem, item)
-        f.GridView1.SetFocusedRowCellValue(f.colQuantity, qty)
-        f.GridView1.SetFocusedRowCellValue(f.col1rate, rate)
-        f.GridView1.SetFocusedRowCellValue(f.col1discount, 0)
-        f.GridView1.SetFocusedRowCellValue(f.colCGST, 9)
-        f.GridView1.SetFocusedRowCellValue(f.colSGST, 9)
-        f.GridView1.SetFocusedRowCellValue(f.colIGST, 0)
-        f.GridView1.SetFocusedRowCellValue(f.colCESS, 0)
-        f.GridView1.FocusedColumn = f.GridView1.VisibleColumns(1)
-        f.GridView1.FocusedColumn = f.GridView1.VisibleColumns(0)
-        f.GridView1.UpdateCurrentRow()
+    ' Fills a line of an editor's item grid as picking the item does, then moves on (FocusedColumnChanged
+    ' recalculates it). The editors' grids share their field names.
+    Private Shared Sub AddLine(view As DevExpress.XtraGrid.Views.Grid.GridView, item As Integer, qty As Double, rate As Double)
+        view.AddNewRow()
+        Dim cells As New Dictionary(Of String, Object) From {{"Item", item}, {"Quantity", qty}, {"1/Rate", rate}, {"1/Discount", 0}, {"CGST", 9}, {"SGST", 9}, {"IGST", 0}, {"CESS", 0}}
+        For Each cell In cells
+            view.SetFocusedRowCellValue(view.Columns(cell.Key), cell.Value)
+        Next
+        Commit(view)
+    End Sub
+
+    ' Moves off the row's first column and back, and ends the row's edit, as the user's next click does.
+    Private Shared Sub Commit(view As DevExpress.XtraGrid.Views.Grid.GridView)
+        view.FocusedColumn = view.VisibleColumns(1)
+        view.FocusedColumn = view.VisibleColumns(0)
+        view.UpdateCurrentRow()
+    End Sub
+
+    ' Sets the quantity of the first line.
+    Private Shared Sub SetFirstQuantity(view As DevExpress.XtraGrid.Views.Grid.GridView, qty As Double)
+        view.FocusedRowHandle = 0
+        view.SetFocusedRowCellValue(view.Columns("Quantity"), qty)
+        Commit(view)
     End Sub
 
     Private Function NewSaleInvoice(list As Sale_InvoiceWindow) As Integer
         OnWindow(Of New_Sale_Invoice)(Sub(f)
                                           Pick(f.TextEdit2, CustomerId)
-                                          AddSaleLine(f, ItemA, 2, 100)
-                                          AddSaleLine(f, ItemB, 3, 50)
+                                          AddLine(f.GridView1, ItemA, 2, 100)
+                                          AddLine(f.GridView1, ItemB, 3, 50)
                                           ClickItem(f.BarButtonItem1)
                                       End Sub)
         Click("ctrinvsale", "New")
@@ -184,11 +203,7 @@ Public Class EditorsTests
         Dim lines = 0
         OnWindow(Of New_Sale_Invoice)(Sub(f)
                                           lines = f.GridView1.DataRowCount
-                                          f.GridView1.FocusedRowHandle = 0
-                                          f.GridView1.SetFocusedRowCellValue(f.colQuantity, 5)
-                                          f.GridView1.FocusedColumn = f.GridView1.VisibleColumns(1)
-                                          f.GridView1.FocusedColumn = f.GridView1.VisibleColumns(0)
-                                          f.GridView1.UpdateCurrentRow()
+                                          SetFirstQuantity(f.GridView1, 5)
                                           ClickItem(f.BarButtonItem1)
                                       End Sub)
         Click("ctrinvsale", "Edit")
@@ -241,17 +256,168 @@ Public Class EditorsTests
     End Sub
 
 
-    ' The list as its Load builds it (the Load's work, run here: in the test host the list's Load, which hands
-    ' its work to the UI thread through Task.Run and Invoke, does not build the page).
     Private Function OpenSaleList() As Sale_InvoiceWindow
-        Dim list = CType(OpenList(Function() New Sale_InvoiceWindow, "ctrinvsale"), Sale_InvoiceWindow)
-        Ui.Do(Sub()
-                  If MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = "ctrinvsale") Then Return
-                  GridMajorProperty(list.GridView1, False, GridDesign.Advanced, True)
-                  list.CreateOwnPage({"Invoice", "ctrinvsale"}, Drawing.Color.FromArgb(146, 200, 152), {"Sale", "pagesforsale"})
-                  list.refresh()
-              End Sub)
-        Return list
+        Return CType(OpenList(Function() New Sale_InvoiceWindow, "ctrinvsale"), Sale_InvoiceWindow)
     End Function
+
+    ' ---- quotations and delivery challans ----
+
+    ' Saves a new document with two lines through the list's New and returns its id.
+    Private Function NewDocument(Of T As Form)(category As String, table As String, fill As Action(Of T)) As Integer
+        OnWindow(Of T)(fill)
+        Click(category, "New")
+        Return CInt(Db.Scalar("SELECT MAX(id) FROM " & table))
+    End Function
+
+    <Fact>
+    Public Sub QuotationIsCreatedEditedAndDeleted()
+        ' J55-J57: the quotation list's New saves two lines, Edit changes one, Remove deletes all.
+        Seed()
+        Dim list = CType(OpenList(Function() New FrmQuotation, "ctrQuotationChallan"), FrmQuotation)
+        Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
+                                                                                      Pick(f.TextEdit2, CustomerId)
+                                                                                      AddLine(f.GridView1, ItemA, 2, 100)
+                                                                                      AddLine(f.GridView1, ItemB, 3, 50)
+                                                                                      ClickItem(f.BarButtonItem1)
+                                                                                  End Sub)
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & id)))
+        Focus(list.GridView1, id)
+        OnWindow(Of Frm_Quotation)(Sub(f)
+                                       SetFirstQuantity(f.GridView1, 5)
+                                       ClickItem(f.BarButtonItem1)
+                                   End Sub)
+        Click("ctrQuotationChallan", "Edit")
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & id)))
+        Assert.Equal(5 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM Quotation WHERE id = " & id)), 2)
+        Focus(list.GridView1, id)
+        Ui.MessageAnswer = DialogResult.Yes
+        Click("ctrQuotationChallan", "Remove")
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation WHERE id = " & id)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub QuotationIsExportedToPdf()
+        ' J59: Invoice > Export To > PDF writes the quotation to the file the save dialog names.
+        Seed()
+        Dim list = CType(OpenList(Function() New FrmQuotation, "ctrQuotationChallan"), FrmQuotation)
+        Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
+                                                                                      Pick(f.TextEdit2, CustomerId)
+                                                                                      AddLine(f.GridView1, ItemA, 2, 100)
+                                                                                      AddLine(f.GridView1, ItemB, 3, 50)
+                                                                                      ClickItem(f.BarButtonItem1)
+                                                                                  End Sub)
+        Focus(list.GridView1, id)
+        Dim pdf = Path.Combine(Path.GetTempPath(), "quo" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Click("ctrQuotationChallan", "PDF")
+        Assert.StartsWith("%PDF", File.ReadAllText(pdf))
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryChallanIsCreatedEditedExportedAndDeleted()
+        ' J60-J63: the challan list's New saves two lines, Edit changes one, Export To PDF writes it, Remove deletes it.
+        Seed()
+        Dim list = CType(OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan"), DeliveryChallan)
+        Dim id = NewDocument(Of Frm_DeliveryChallan)("ctrDeliveryChallan", "Delivery_Challan", Sub(f)
+                                                                                                  Pick(f.TextEdit2, CustomerId)
+                                                                                                  AddLine(f.GridView1, ItemA, 2, 100)
+                                                                                                  AddLine(f.GridView1, ItemB, 3, 50)
+                                                                                                  ClickItem(f.BarButtonItem1)
+                                                                                              End Sub)
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Delivery_Challan_List WHERE [Challan ID] = " & id)))
+        Focus(list.GridView1, id)
+        OnWindow(Of Frm_DeliveryChallan)(Sub(f)
+                                             SetFirstQuantity(f.GridView1, 5)
+                                             ClickItem(f.BarButtonItem1)
+                                         End Sub)
+        Click("ctrDeliveryChallan", "Edit")
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Delivery_Challan_List WHERE [Challan ID] = " & id)))
+        Assert.Equal(5 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM Delivery_Challan WHERE id = " & id)), 2)
+        Focus(list.GridView1, id)
+        Dim pdf = Path.Combine(Path.GetTempPath(), "dc" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Click("ctrDeliveryChallan", "PDF")
+        Assert.StartsWith("%PDF", File.ReadAllText(pdf))
+        Ui.MessageAnswer = DialogResult.Yes
+        Click("ctrDeliveryChallan", "Remove")
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Delivery_Challan WHERE id = " & id)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Delivery_Challan_List WHERE [Challan ID] = " & id)))
+    End Sub
+
+    ' ---- sale returns ----
+
+    <Fact>
+    Public Sub SaleReturnIsCreatedEditedAndExported()
+        ' J47-J49: a return against a sale takes the sale's lines, Edit changes one, Export To PDF writes it.
+        Seed()
+        Dim inv = NewSaleInvoice(OpenSaleList())
+        Dim list = CType(OpenList(Function() New SaleInvoice_Return, "ctrinvsaleReturn"), SaleInvoice_Return)
+        Dim id = NewDocument(Of FrmSaleInvoice_Return)("ctrinvsaleReturn", "Sale_Invoice_Return", Sub(f)
+                                                                                                      Pick(f.TextEdit1, inv)
+                                                                                                      ClickItem(f.BarButtonItem1)
+                                                                                                  End Sub)
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Sale_Invoice_ReturnList WHERE [Invoice Code] = " & id)))
+        Focus(list.GridView1, id)
+        OnWindow(Of FrmSaleInvoice_Return1)(Sub(f)
+                                                SetFirstQuantity(f.GridView1, 1)
+                                                ClickItem(f.BarButtonItem1)
+                                            End Sub)
+        Click("ctrinvsaleReturn", "Edit")
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Sale_Invoice_ReturnList WHERE [Invoice Code] = " & id)))
+        Assert.Equal(1 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM Sale_Invoice_Return WHERE id = " & id)), 2)
+        Focus(list.GridView1, id)
+        Dim pdf = Path.Combine(Path.GetTempPath(), "ret" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Click("ctrinvsaleReturn", "PDF")
+        Assert.StartsWith("%PDF", File.ReadAllText(pdf))
+    End Sub
+
+    ' ---- purchase ----
+
+    Private Function NewPurchaseInvoice() As Integer
+        Return NewDocument(Of New_Purchase_Invoice)("ctrinvpurchase", "[Purchase Invoice]", Sub(f)
+                                                                                                Pick(f.TextEdit1, "P-" & Guid.NewGuid().ToString("N").Substring(0, 6))
+                                                                                                Pick(f.TextEdit2, CustomerId)
+                                                                                                AddLine(f.GridView1, ItemA, 2, 80)
+                                                                                                AddLine(f.GridView1, ItemB, 3, 40)
+                                                                                                ClickItem(f.BarButtonItem1)
+                                                                                            End Sub)
+    End Function
+
+    <Fact>
+    Public Sub PurchaseInvoiceIsEnteredEditedAndOrdered()
+        ' J64-J66, J68: New saves two lines, Edit changes one, Change Attention saves a purchase order with the lines.
+        Seed()
+        Dim list = CType(OpenList(Function() New frm_Purchase_Invoice, "ctrinvpurchase"), frm_Purchase_Invoice)
+        Dim id = NewPurchaseInvoice()
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & id & "'")))
+        Focus(list.GridView1, id)
+        OnWindow(Of New_Purchase_Invoice)(Sub(f)
+                                              SetFirstQuantity(f.GridView1, 5)
+                                              ClickItem(f.BarButtonItem1)
+                                          End Sub)
+        Click("ctrinvpurchase", "Edit")
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & id & "'")))
+        Assert.Equal(5 * 80 * 1.18 + 3 * 40 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Purchase Invoice] WHERE id = " & id)), 2)
+        Focus(list.GridView1, id)
+        OnWindow(Of FrmNewPurchase_Order1)(Sub(f) ClickItem(f.BarButtonItem1))
+        Click("ctrinvpurchase", "Change Attention")
+        Dim order = CInt(Db.Scalar("SELECT MAX(id) FROM Purchase_Invoice_Order"))
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & order)))
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseInvoiceInTheLedgerIsNotDeleted()
+        ' J67: Delete refuses an invoice that the supplier's ledger holds.
+        Seed()
+        Dim list = CType(OpenList(Function() New frm_Purchase_Invoice, "ctrinvpurchase"), frm_Purchase_Invoice)
+        Dim id = NewPurchaseInvoice()
+        Focus(list.GridView1, id)
+        Ui.MessageAnswer = DialogResult.Yes
+        Click("ctrinvpurchase", "Delete")
+        Assert.Contains(Ui.Messages, Function(m) m.StartsWith("Delete operation has failed"))
+        Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice] WHERE id = " & id)))
+    End Sub
 
 End Class

@@ -21,6 +21,8 @@ Public Module Ui
             Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
             Dim t As New Thread(Sub()
                                     Application.EnableVisualStyles()
+                                    ' An exception the UI thread leaves (a grid's paint) is kept with the messages; Mono's modal error window would stop the thread.
+                                    AddHandler Application.ThreadException, Sub(s, e) Messages.Add(e.Exception.ToString())
                                     Holder = New Control()
                                     Dim handle = Holder.Handle
                                     Watch = New Windows.Forms.Timer With {.Interval = 150}
