@@ -45,6 +45,18 @@ Public Class MessagingTests
         End Using
     End Sub
 
+    ' J44: a customer without a mobile number gets no SMS; the program says so.
+    <Fact>
+    Public Sub SaleInvoiceWithoutMobileIsNotSent()
+        Using sms = StartSmsGateway()
+            Dim invoice = NewSaleInvoice("", "buyer@example.com")
+            WriteTemplate(New List(Of String), "SMS Sale Invoice", "Bill: ", "Grand Total")
+            SendFromList(Function() New Sale_InvoiceWindow, invoice, LanroVel.Reporting.SMS)
+            WaitUntil(Function() Ui.Messages.Contains("Mobile Number not available"))
+            Assert.False(File.Exists(sms.Folder & "/sms.log"))
+        End Using
+    End Sub
+
     ' J44: the sale invoice goes by e-mail to its customer with its PDF and the template's text.
     <Fact>
     Public Sub SaleInvoiceIsMailedWithItsPdf()
