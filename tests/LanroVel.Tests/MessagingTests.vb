@@ -1,6 +1,6 @@
 Imports LanroVel
 
-' Messaging (issue 22, jobs J108, J135-J138) and the outside servers' stand-ins (issue 25):
+' Messaging (issue 22, jobs J29, J44, J53, J108-J116, J135-J138) and the outside servers' stand-ins (issue 25):
 ' the SMS gateway, the mail server and the "Recharge Grid" server, each started on 127.0.0.1 and
 ' reached through the program's own settings.
 Public Class MessagingTests
