@@ -1,6 +1,6 @@
 Imports LanroVel
 
-' Messaging (issue 22, jobs J108, J135-J138) and the outside servers' stand-ins (issue 25):
+' Messaging (issue 22, jobs J29, J44, J53, J108-J116, J135-J138) and the outside servers' stand-ins (issue 25):
 ' the SMS gateway, the mail server and the "Recharge Grid" server, each started on 127.0.0.1 and
 ' reached through the program's own settings.
 Public Class MessagingTests
@@ -42,6 +42,18 @@ Public Class MessagingTests
             SendFromList(Function() New Sale_InvoiceWindow, invoice, LanroVel.Reporting.SMS)
             WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
             Assert.Contains("""to"":""98765"",""text"":""Bill INV-7 of Ravi Traders: 1250.5", File.ReadAllText(sms.Folder & "/sms.log"))
+        End Using
+    End Sub
+
+    ' J44: a customer without a mobile number gets no SMS; the program says so.
+    <Fact>
+    Public Sub SaleInvoiceWithoutMobileIsNotSent()
+        Using sms = StartSmsGateway()
+            Dim invoice = NewSaleInvoice("", "buyer@example.com")
+            WriteTemplate(New List(Of String), "SMS Sale Invoice", "Bill: ", "Grand Total")
+            SendFromList(Function() New Sale_InvoiceWindow, invoice, LanroVel.Reporting.SMS)
+            WaitUntil(Function() Ui.Messages.Contains("Mobile Number not available"))
+            Assert.False(File.Exists(sms.Folder & "/sms.log"))
         End Using
     End Sub
 
