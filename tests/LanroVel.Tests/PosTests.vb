@@ -221,6 +221,38 @@ Public Class PosTests
               End Sub)
     End Sub
 
+    ' J22: "View Table" picks the table T1; its order is parked on the table, which turns "Running Table";
+    ' picking T1 again brings the order back on the bill.
+    <Fact>
+    Public Sub OrderForATable()
+        Session.SignInAsAdmin()
+        Db.Scalar("insert into Table_Master (Table_Name, [Type], Capacity, Company_ID) values ('T1', 'Blank Table', 4, " & _CompanyCode & ")")
+        Dim table = CInt(Db.Scalar("select max(Table_ID) from Table_Master"))
+        Dim pos = OpenCounter()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        Ui.Handlers.Add(Function(f)
+                            Dim pick = TryCast(f, FrmTableDisplay)
+                            If pick Is Nothing Then Return False
+                            Tap(pick.TileView6, Enumerable.Range(0, pick.TileView6.DataRowCount).First(Function(r) CInt(pick.TileView6.GetRowCellValue(r, pick.colTable_ID)) = table))
+                            Return True
+                        End Function)
+        Ui.Do(Sub()
+                  Click(pos.SimpleButton25)
+                  Assert.Equal(table, CInt(pos.cmdTable.EditValue))
+                  Tap(pos.TileView1, 0)
+                  Tap(pos.TileView1, 1)
+                  pos.CmbOrderType.Text = "Table"
+                  Click(pos.SimpleButton3)
+                  Assert.Equal(0, pos.GridView5.DataRowCount)
+              End Sub, 30)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Park where Table_ID = " & table)))
+        Assert.Equal("Running Table", CStr(Db.Scalar("select [Type] from Table_Master where Table_ID = " & table)))
+        Ui.Do(Sub()
+                  Click(pos.SimpleButton25)
+                  Assert.Equal(2, pos.GridView5.DataRowCount)
+              End Sub, 30)
+    End Sub
+
     ' J18: the unparked order is printed as a paid bill: a Sale Invoice with its lines, the park gone.
     <Fact>
     Public Sub PrintAnUnparkedBill()
