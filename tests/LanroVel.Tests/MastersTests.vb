@@ -564,4 +564,26 @@ Public Class MastersTests
         Assert.Contains(Ui.Messages, Function(m) m.Contains("Already Add This Price List"))
         Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_CategoryWisePriceList WHERE Business_CategoryID = " & group)))
     End Sub
+
+    ' J79: a production recipe: the finished item with its raw items and their units.
+    <Fact>
+    Public Sub ProductionRecipe()
+        For Each name In {"Lemonade", "Lemon"}
+            Db.Scalar("INSERT INTO Item ([Item Name], Measure, Cost, [Company Code]) VALUES ('" & name & "', 'PCS', 4, " & _CompanyCode & ")")
+        Next
+        Dim product = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Lemonade'"))
+        Dim raw = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Lemon'"))
+        OnDialog(Of Frm_Production)(Sub(f)
+                                        f.cmdPItem.EditValue = product
+                                        f.txtUnititem.Text = "1"
+                                        f.cmdPRow.EditValue = raw
+                                        f.txtUnitRow.Text = "2"
+                                        f.BtnAdd.PerformClick()
+                                        f.BtnSave.PerformClick()
+                                    End Sub)
+        Run(Sub() Child(New Frm_Production(Mode.NewRow), False))
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Save SuccessFully"))
+        Dim recipe = CInt(Db.Scalar("SELECT ID FROM Producttion_Master WHERE P_ItemID = " & product))
+        Assert.Equal(2, CInt(Db.Scalar("SELECT Unit FROM Production_Row_Detail WHERE P_ItemID = " & recipe & " AND P_Row_ID = " & raw)))
+    End Sub
 End Class
