@@ -586,4 +586,29 @@ Public Class MastersTests
         Dim recipe = CInt(Db.Scalar("SELECT ID FROM Producttion_Master WHERE P_ItemID = " & product))
         Assert.Equal(2, CInt(Db.Scalar("SELECT Unit FROM Production_Row_Detail WHERE P_ItemID = " & recipe & " AND P_Row_ID = " & raw)))
     End Sub
+
+    ' J80: finishing a production adds the made units to the item's stock and takes its recipe's raw items out.
+    <Fact>
+    Public Sub FinishProduction()
+        For Each name In {"Iced Tea", "Tea Leaf"}
+            Db.Scalar("INSERT INTO Item ([Item Name], Measure, Cost, [Company Code]) VALUES ('" & name & "', 'PCS', 1, " & _CompanyCode & ")")
+        Next
+        Dim product = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Iced Tea'"))
+        Dim raw = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Tea Leaf'"))
+        Db.Scalar("INSERT INTO Producttion_Master (P_ItemID, Company_ID, Unit, Unit_Measurement) VALUES (" & product & ", " & _CompanyCode & ", 1, 'PCS')")
+        Dim recipe = CInt(Db.Scalar("SELECT ID FROM Producttion_Master WHERE P_ItemID = " & product))
+        Db.Scalar("INSERT INTO Production_Row_Detail (P_ItemID, P_Row_ID, Company_ID, Unit, Unit_Measurement) VALUES (" & recipe & ", " & raw & ", " & _CompanyCode & ", 2, 'PCS')")
+        For Each stock In {(product, 0), (raw, 10)}
+            Db.Scalar("INSERT INTO tblInventory (Item, CreditDebit, [Company Code]) VALUES (" & stock.Item1 & ", " & stock.Item2 & ", " & _CompanyCode & ")")
+        Next
+        Ui.MessageAnswer = DialogResult.Yes
+        OnDialog(Of FrmFinishProduction)(Sub(f)
+                                             f.txtUnititem.Text = "3"
+                                             f.cmdPItem.EditValue = product
+                                             f.BtnSave.PerformClick()
+                                         End Sub)
+        Run(Sub() Child(New FrmFinishProduction(Mode.NewRow), False))
+        Assert.Equal(3, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & product)))
+        Assert.Equal(4, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
+    End Sub
 End Class
