@@ -611,4 +611,26 @@ Public Class MastersTests
         Assert.Equal(3, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & product)))
         Assert.Equal(4, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
     End Sub
+
+    ' J95: the contact list's "Send SMS" sends the typed message to the selected contact through the company's SMS gateway.
+    <Fact>
+    Public Sub BulkSms()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sms" & Guid.NewGuid().ToString("N"))).FullName
+        Dim port = Hosts.FreePort()
+        Using gateway = Hosts.Start("dotnet", $"""{MessagingTests.StandIn("SmsGateway")}"" {port} SENT-OK ""{folder}""")
+            Hosts.WaitForPort(port)
+            _SMSAPI = $"http://127.0.0.1:{port}/sms?to=<MOBNO>&text=<MSG>"
+            _SMSRESPONSE = "SENT-OK"
+            Db.Scalar("UPDATE Business SET Mobile = '9811111111' WHERE id = " & Contact("Kapoor Bros"))
+            Dim list = CType(EditorsTests.OpenList(Function() New frmBusiness(), "rcbusiness"), frmBusiness)
+            Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Kapoor Bros"))
+            OnDialogWhere(Function(f) f.Text = "Message", Sub(f)
+                                                              f.Controls.OfType(Of TextBox).Single().Text = "Sale today"
+                                                              f.Controls.OfType(Of Button).Single(Function(b) b.Text = "OK").PerformClick()
+                                                          End Sub)
+            EditorsTests.Click("rcbusiness", "Send SMS")
+        End Using
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("SUCCESS =  1"))
+        Assert.Contains("9811111111", File.ReadAllText(Path.Combine(folder, "sms.log")))
+    End Sub
 End Class

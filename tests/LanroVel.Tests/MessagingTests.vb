@@ -192,7 +192,7 @@ Public Class MessagingTests
         Return {"Debug", "Release"}.Select(Function(c) Path.Combine(repo, "001_LanroVel", "src", "bin", c, "net48")).First(Function(d) File.Exists(Path.Combine(d, "LanroVel.exe")))
     End Function
 
-    Private Shared Function StandIn(name As String) As String
+    Friend Shared Function StandIn(name As String) As String
         Dim repo = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
         Dim dll = Path.Combine(repo, "stubs", name, "bin", "Debug", "net10.0", name & ".dll")
         If Not File.Exists(dll) Then
