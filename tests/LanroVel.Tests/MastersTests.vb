@@ -371,12 +371,8 @@ Public Class MastersTests
     Public Sub BankAccounts()
         Dim bank = BankWithDeposit("Indian Bank", 300D)
         Dim list = Panel(Function() New frmBank())
-        Dim ledger As List(Of String) = Nothing
-        Ui.Do(Sub()
-                  list.AdvBandedGridView2.FocusedRowHandle = RowWith(list.AdvBandedGridView2, "Bank Name", "Indian Bank")
-                  ledger = Enumerable.Range(0, list.GridView1.DataRowCount).Select(Function(h) Convert.ToString(list.GridView1.GetRowCellValue(h, "Type"))).ToList()
-              End Sub)
-        Assert.Equal({"Opening"}, ledger)
+        Ui.Do(Sub() list.AdvBandedGridView2.FocusedRowHandle = RowWith(list.AdvBandedGridView2, "Bank Name", "Indian Bank"))
+        Assert.Equal({"Opening"}, Shown(list.GridView1, "Type"))
         OnDialog(Of New_Bank_Ledger)(Sub(f)
                                          f.SpinEdit1.EditValue = 200D
                                          f.SimpleButton1.PerformClick()
