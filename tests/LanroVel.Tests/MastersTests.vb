@@ -371,12 +371,8 @@ Public Class MastersTests
     Public Sub BankAccounts()
         Dim bank = BankWithDeposit("Indian Bank", 300D)
         Dim list = Panel(Function() New frmBank())
-        Dim ledger As List(Of String) = Nothing
-        Ui.Do(Sub()
-                  list.AdvBandedGridView2.FocusedRowHandle = RowWith(list.AdvBandedGridView2, "Bank Name", "Indian Bank")
-                  ledger = Enumerable.Range(0, list.GridView1.DataRowCount).Select(Function(h) Convert.ToString(list.GridView1.GetRowCellValue(h, "Type"))).ToList()
-              End Sub)
-        Assert.Equal({"Opening"}, ledger)
+        Ui.Do(Sub() list.AdvBandedGridView2.FocusedRowHandle = RowWith(list.AdvBandedGridView2, "Bank Name", "Indian Bank"))
+        Assert.Equal({"Opening"}, Shown(list.GridView1, "Type"))
         OnDialog(Of New_Bank_Ledger)(Sub(f)
                                          f.SpinEdit1.EditValue = 200D
                                          f.SimpleButton1.PerformClick()
@@ -563,5 +559,74 @@ Public Class MastersTests
         Assert.Equal({"Retail"}, shown)
         Assert.Contains(Ui.Messages, Function(m) m.Contains("Already Add This Price List"))
         Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_CategoryWisePriceList WHERE Business_CategoryID = " & group)))
+    End Sub
+
+    ' J79: a production recipe: the finished item with its raw items and their units.
+    <Fact>
+    Public Sub ProductionRecipe()
+        For Each name In {"Lemonade", "Lemon"}
+            Db.Scalar("INSERT INTO Item ([Item Name], Measure, Cost, [Company Code]) VALUES ('" & name & "', 'PCS', 4, " & _CompanyCode & ")")
+        Next
+        Dim product = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Lemonade'"))
+        Dim raw = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Lemon'"))
+        OnDialog(Of Frm_Production)(Sub(f)
+                                        f.cmdPItem.EditValue = product
+                                        f.txtUnititem.Text = "1"
+                                        f.cmdPRow.EditValue = raw
+                                        f.txtUnitRow.Text = "2"
+                                        f.BtnAdd.PerformClick()
+                                        f.BtnSave.PerformClick()
+                                    End Sub)
+        Run(Sub() Child(New Frm_Production(Mode.NewRow), False))
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Save SuccessFully"))
+        Dim recipe = CInt(Db.Scalar("SELECT ID FROM Producttion_Master WHERE P_ItemID = " & product))
+        Assert.Equal(2, CInt(Db.Scalar("SELECT Unit FROM Production_Row_Detail WHERE P_ItemID = " & recipe & " AND P_Row_ID = " & raw)))
+    End Sub
+
+    ' J80: finishing a production adds the made units to the item's stock and takes its recipe's raw items out.
+    <Fact>
+    Public Sub FinishProduction()
+        For Each name In {"Iced Tea", "Tea Leaf"}
+            Db.Scalar("INSERT INTO Item ([Item Name], Measure, Cost, [Company Code]) VALUES ('" & name & "', 'PCS', 1, " & _CompanyCode & ")")
+        Next
+        Dim product = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Iced Tea'"))
+        Dim raw = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Tea Leaf'"))
+        Db.Scalar("INSERT INTO Producttion_Master (P_ItemID, Company_ID, Unit, Unit_Measurement) VALUES (" & product & ", " & _CompanyCode & ", 1, 'PCS')")
+        Dim recipe = CInt(Db.Scalar("SELECT ID FROM Producttion_Master WHERE P_ItemID = " & product))
+        Db.Scalar("INSERT INTO Production_Row_Detail (P_ItemID, P_Row_ID, Company_ID, Unit, Unit_Measurement) VALUES (" & recipe & ", " & raw & ", " & _CompanyCode & ", 2, 'PCS')")
+        For Each stock In {(product, 0), (raw, 10)}
+            Db.Scalar("INSERT INTO tblInventory (Item, CreditDebit, [Company Code]) VALUES (" & stock.Item1 & ", " & stock.Item2 & ", " & _CompanyCode & ")")
+        Next
+        Ui.MessageAnswer = DialogResult.Yes
+        OnDialog(Of FrmFinishProduction)(Sub(f)
+                                             f.txtUnititem.Text = "3"
+                                             f.cmdPItem.EditValue = product
+                                             f.BtnSave.PerformClick()
+                                         End Sub)
+        Run(Sub() Child(New FrmFinishProduction(Mode.NewRow), False))
+        Assert.Equal(3, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & product)))
+        Assert.Equal(4, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
+    End Sub
+
+    ' J95: the contact list's "Send SMS" sends the typed message to the selected contact through the company's SMS gateway.
+    <Fact>
+    Public Sub BulkSms()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sms" & Guid.NewGuid().ToString("N"))).FullName
+        Dim port = Hosts.FreePort()
+        Using gateway = Hosts.Start("dotnet", $"""{MessagingTests.StandIn("SmsGateway")}"" {port} SENT-OK ""{folder}""")
+            Hosts.WaitForPort(port)
+            _SMSAPI = $"http://127.0.0.1:{port}/sms?to=<MOBNO>&text=<MSG>"
+            _SMSRESPONSE = "SENT-OK"
+            Db.Scalar("UPDATE Business SET Mobile = '9811111111' WHERE id = " & Contact("Kapoor Bros"))
+            Dim list = CType(EditorsTests.OpenList(Function() New frmBusiness(), "rcbusiness"), frmBusiness)
+            Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Kapoor Bros"))
+            OnDialogWhere(Function(f) f.Text = "Message", Sub(f)
+                                                              f.Controls.OfType(Of TextBox).Single().Text = "Sale today"
+                                                              f.Controls.OfType(Of Button).Single(Function(b) b.Text = "OK").PerformClick()
+                                                          End Sub)
+            EditorsTests.Click("rcbusiness", "Send SMS")
+        End Using
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("SUCCESS =  1"))
+        Assert.Contains("9811111111", File.ReadAllText(Path.Combine(folder, "sms.log")))
     End Sub
 End Class
