@@ -85,6 +85,30 @@ Public Class BackupTests
               End Sub)
     End Sub
 
+    ' J148: "Cloud Backup" backs the database up and uploads the file to the FTP account.
+    <Fact>
+    Public Sub CloudBackupIsUploaded()
+        Dim served = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ftp" & Guid.NewGuid().ToString("N"))).FullName
+        Dim port = Hosts.FreePort()
+        Using ftp = Hosts.Start("/usr/bin/python3", $"-m pyftpdlib -i 127.0.0.1 -p {port} -d ""{served}"" -u bk -P secret -w")
+            Hosts.WaitForPort(port)
+            Dim w As Frm_FtpBackup = Nothing
+            Ui.Do(Sub()
+                      w = New Frm_FtpBackup(1)
+                      w.Show()
+                      w.cmbFtp_URL.Text = $"ftp://127.0.0.1:{port}"
+                      w.txt_Username.Text = "bk"
+                      w.txt_Password.Text = "secret"
+                      w.btnUpload.PerformClick()
+                  End Sub)
+            Dim until = Now.AddSeconds(30)
+            Do Until Ui.Get(Function() w.IsDisposed) OrElse Now > until
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.Single(Directory.GetFiles(served, "*.bak"))
+        End Using
+    End Sub
+
     ' J149: the FTP account is saved in table FTP, and picking its address again shows its user and
     ' password for an update.
     <Fact>

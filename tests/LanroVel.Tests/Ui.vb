@@ -25,6 +25,9 @@ Public Module Ui
                                     AddHandler Application.ThreadException, Sub(s, e) Messages.Add(e.Exception.ToString())
                                     Holder = New Control()
                                     Dim handle = Holder.Handle
+                                    ' Mono posts every await's and background worker's return to one control, made on the thread that
+                                    ' made the process's first control: in the program that is its UI thread, here it is this one.
+                                    GetType(WindowsFormsSynchronizationContext).GetField("invoke_control", BindingFlags.NonPublic Or BindingFlags.Static)?.SetValue(Nothing, Holder)
                                     Watch = New Windows.Forms.Timer With {.Interval = 150}
                                     Watch.Start()
                                     Started.Set()
