@@ -141,7 +141,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub ACompanyIsAddedAndEditedFromTheList() ' J140
+    Public Sub ACompanyIsAddedEditedAndDeletedFromTheList() ' J140
         Dim list = CompanyList()
         Answer(Of NewCompany)(Sub(f)
                                   f.CompanyNameTextEdit.Text = "Corner Shop"
@@ -169,6 +169,13 @@ Public Class AccountTests
         Using dc As New DataClasses1DataContext
             Assert.Equal("2 Market Lane", dc.Companies.Single(Function(c) c.id = id).CompanyAddress)
         End Using
+
+        ' Delete, once the user says Yes.
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowOf(list.GridView1, "id", id))
+        ClickCompanyItem("Delete")
+        Assert.Contains("Are you sure to delete this record?", Ui.Messages)
+        Assert.False(New DataClasses1DataContext().Companies.Any(Function(c) c.id = id))
     End Sub
 
     <Fact>
