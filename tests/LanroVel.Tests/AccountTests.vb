@@ -3,7 +3,8 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Ribbon
 
 ' The account jobs, started from the main window's ribbon as the admin of a first start uses them:
-' companies (J140, J141), the adjust password (J142), users (J143), permissions (J144), Account and Info (J145).
+' the notifications (J139), companies (J140, J141), the adjust password (J142), users (J143), permissions (J144),
+' Account and Info (J145).
 Public Class AccountTests
     Implements IClassFixture(Of Database)
 
@@ -176,6 +177,25 @@ Public Class AccountTests
         ClickCompanyItem("Delete")
         Assert.Contains("Are you sure to delete this record?", Ui.Messages)
         Assert.False(New DataClasses1DataContext().Companies.Any(Function(c) c.id = id))
+    End Sub
+
+    <Fact>
+    Public Sub NotificationsAreCountedAndCleared() ' J139
+        Dim m = Ui.Get(Function() Main())
+        Ui.Do(Sub()
+                  ClickRibbon(m.BarButtonItem137)
+                  ClickRibbon(m.BarButtonItem137)
+                  Assert.Equal(2, CInt(m.BarButtonItem134.Tag))
+                  Assert.Equal("2", m.AdornerUIManager1.Elements.OfType(Of DevExpress.Utils.VisualEffects.Badge)().Single().Properties.Text)
+                  ClickRibbon(m.BarButtonItem134)
+                  Assert.Equal("There're no notification available", m.LabelControl8.Text)
+                  m.ListBoxControl1.Items.Add("Stock is low")
+                  ClickRibbon(m.BarButtonItem134)
+                  Assert.Equal("Clear All", m.LabelControl8.Text)
+                  GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.LabelControl8, {EventArgs.Empty})
+                  Assert.Equal(0, CInt(m.BarButtonItem134.Tag))
+                  Assert.Equal(0, m.ListBoxControl1.Items.Count)
+              End Sub)
     End Sub
 
     <Fact>
