@@ -125,8 +125,12 @@ Public Class StartTests
             ' The program's configuration with the service's address on the stand-in's port.
             Dim config = Path.Combine(Path.GetTempPath(), "lic" & Guid.NewGuid().ToString("N") & ".config")
             File.WriteAllText(config, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LanroVel.exe.config")).Replace("http://127.0.0.1:8733/", $"http://127.0.0.1:{port}/"))
-            Dim result = OwnDomain.Make(config).EndedTrial()
-            server.Kill()
+            Dim result As String()
+            Try
+                result = OwnDomain.Make(config).EndedTrial()
+            Finally
+                server.Kill()
+            End Try
             Assert.Contains("Activation Failed!", result(0))
             Assert.Equal({"Failed, Try again", "stopped", "Expired"}, result.Skip(1).Take(3))
             Assert.Matches("action=http://tempuri.org/RegisterdClient .*" & result(4), server.StandardOutput.ReadToEnd())
