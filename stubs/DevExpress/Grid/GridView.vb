@@ -437,7 +437,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For i = 0 To _dgv.Columns.Count - 1
                 Dim col = ColumnOf(i)
                 Dim tb As TextBox = Nothing
-                If col Is Nothing OrElse Not _autoFilterBoxes.TryGetValue(col, tb) Then Continue For
+                If col Is Nothing OrElse Not _autoFilterBoxes.TryGetValue(col, tb) OrElse tb.IsDisposed Then Continue For
                 Dim r = _dgv.GetColumnDisplayRectangle(i, False)
                 tb.Visible = r.Width > 0
                 If r.Width > 0 Then tb.Bounds = New Rectangle(r.X, 1, r.Width, 22)
