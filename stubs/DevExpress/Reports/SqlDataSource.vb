@@ -260,6 +260,10 @@ Namespace DevExpress.DataAccess.Sql
             If String.IsNullOrEmpty(cs) AndAlso Not String.IsNullOrEmpty(ConnectionName) Then
                 Dim entry = Configuration.ConfigurationManager.ConnectionStrings(ConnectionName)
                 If entry IsNot Nothing Then cs = entry.ConnectionString
+                ' Else a name "<Project>.Settings.<Setting>" is the project's setting of that name, as it stands now.
+                Dim names = ConnectionName.Split("."c)
+                Dim settings = AppDomain.CurrentDomain.GetAssemblies().Select(Function(a) a.GetType(names(0) & ".My.MySettings", False)).FirstOrDefault(Function(t) t IsNot Nothing)
+                If entry Is Nothing AndAlso settings IsNot Nothing Then cs = CStr(CType(settings.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)(names.Last()))
             End If
             If cs Is Nothing Then Return ""
             Dim parts = cs.Split(";"c).Where(Function(p) Not p.Trim().StartsWith("XpoProvider=", StringComparison.OrdinalIgnoreCase))
