@@ -75,7 +75,7 @@ Public Class EditorsTests
         Return list
     End Function
 
-    Friend Shared Function RibbonItem(category As String, caption As String) As DevExpress.XtraBars.BarItem
+    Private Function RibbonItem(category As String, caption As String) As DevExpress.XtraBars.BarItem
         Dim cat = MainForm.RibbonControl1.PageCategories.Last(Function(p) p.Name = category)
         Dim items As New List(Of DevExpress.XtraBars.BarItem)
         For Each page In cat.Pages
@@ -101,7 +101,7 @@ Public Class EditorsTests
         Ui.Do(Sub() ClickItem(RibbonItem(category, caption)))
     End Sub
 
-    Friend Shared Sub ClickItem(item As DevExpress.XtraBars.BarItem)
+    Private Shared Sub ClickItem(item As DevExpress.XtraBars.BarItem)
         item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
     End Sub
 

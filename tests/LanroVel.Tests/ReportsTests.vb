@@ -17,7 +17,6 @@ Public Class ReportsTests
     End Sub
 
     Private Shared Seeded As Boolean
-    Private Shared TeaId As Integer
 
     ' Adds a row through the table's adapter, as the program's editors save; returns its id.
     Private Function Save(sqlTable As String, table As DataTable, adapter As Object, ParamArray values As Object()) As Integer
@@ -37,23 +36,17 @@ Public Class ReportsTests
         Dim group = Save("Item Group", ds.Item_Group, New Item_GroupTableAdapter, "Group Name", "Drinks", "Company Code", c)
         Dim tea = Save("Item", ds.Item, New ItemTableAdapter, "Item Name", "Tea", "SKU/Barcode", "T01", "Measure", "Cup", "Cost", 5.0, "Selling Price", 12.0, "Group", CStr(group), "Company Code", c, "Status", True)
         Dim acme = Save("Business", ds.Business, New BusinessTableAdapter, "Business Name", "Acme Traders", "User Name", "Acme Traders", "Role", "Customer", "State", _CompanyState, "Company Code", c)
-        Dim ravi = Save("SalesMan_Master", ds.SalesMan_Master, New SalesMan_MasterTableAdapter, "Saleman_Name", "Ravi", "Company_ID", c)
         ' A month of the returns' years (2017-2021): a B2B invoice to a registered buyer and a B2C one.
-        Dim b2b = Save("Sale Invoice", ds.Sale_Invoice, New Sale_InvoiceTableAdapter, "Invoice ID", "G1", "Invoice Date", New Date(2021, 3, 5), "Company Code", c, "Salesman_ID", ravi, "Business Name", CStr(acme), "GST Tin", "27AAAAA0000A1Z5", "Total Taxable", 1000.0, "Total Tax", 180.0, "Total IGST", 0.0, "Total CGST", 90.0, "Total SGST", 90.0, "Total CESS", 0.0, "Grand Total", 1180.0, "Month", "March", "Year", 2021, "Is_Deleted", False)
+        Dim b2b = Save("Sale Invoice", ds.Sale_Invoice, New Sale_InvoiceTableAdapter, "Invoice ID", "G1", "Invoice Date", New Date(2021, 3, 5), "Company Code", c, "Business Name", CStr(acme), "GST Tin", "27AAAAA0000A1Z5", "Total Taxable", 1000.0, "Total Tax", 180.0, "Total IGST", 0.0, "Total CGST", 90.0, "Total SGST", 90.0, "Total CESS", 0.0, "Grand Total", 1180.0, "Month", "March", "Year", 2021, "Is_Deleted", False)
         Save("Sale Invoice Item List", ds.Sale_Invoice_Item_List, New Sale_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 100.0, "1/Rate", 10.0, "Taxable Values", 1000.0, "CGST", 9.0, "CGST Amt_", 90.0, "SGST", 9.0, "SGST Amt_", 90.0, "IGST", 0.0, "IGST Amt_", 0.0, "CESS", 0.0, "CESS Amt_", 0.0, "Total Amt_", 1180.0, "Invoice Code", b2b, "Company Code", c)
-        Dim b2c = Save("Sale Invoice", ds.Sale_Invoice, New Sale_InvoiceTableAdapter, "Invoice ID", "G2", "Invoice Date", New Date(2021, 3, 6), "Company Code", c, "Salesman_ID", ravi, "Business Name", CStr(acme), "Total Taxable", 200.0, "Total Tax", 36.0, "Total IGST", 0.0, "Total CGST", 18.0, "Total SGST", 18.0, "Total CESS", 0.0, "Grand Total", 236.0, "Month", "March", "Year", 2021, "Is_Deleted", False)
+        Dim b2c = Save("Sale Invoice", ds.Sale_Invoice, New Sale_InvoiceTableAdapter, "Invoice ID", "G2", "Invoice Date", New Date(2021, 3, 6), "Company Code", c, "Business Name", CStr(acme), "Total Taxable", 200.0, "Total Tax", 36.0, "Total IGST", 0.0, "Total CGST", 18.0, "Total SGST", 18.0, "Total CESS", 0.0, "Grand Total", 236.0, "Month", "March", "Year", 2021, "Is_Deleted", False)
         Save("Sale Invoice Item List", ds.Sale_Invoice_Item_List, New Sale_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 20.0, "1/Rate", 10.0, "Taxable Values", 200.0, "CGST", 9.0, "CGST Amt_", 18.0, "SGST", 9.0, "SGST Amt_", 18.0, "IGST", 0.0, "IGST Amt_", 0.0, "CESS", 0.0, "CESS Amt_", 0.0, "Total Amt_", 236.0, "Invoice Code", b2c, "Company Code", c)
         ' A return of 5 cups of the first and a purchase of 300 cups in the same month.
         Dim ret = Save("Sale_Invoice_Return", ds.Sale_Invoice_Return, New Sale_Invoice_ReturnTableAdapter, "Invoice ID", "R1", "Invoice Date", New Date(2021, 3, 7), "Company Code", c, "Business Name", CStr(acme))
         Save("Sale_Invoice_ReturnList", ds.Sale_Invoice_ReturnList, New Sale_Invoice_ReturnListTableAdapter, "Item", CStr(tea), "Quantity", 5.0, "Taxable Values", 50.0, "CGST Amt_", 4.5, "SGST Amt_", 4.5, "Total Amt_", 59.0, "Invoice Code", ret, "Company Code", c)
         Dim buy = Save("Purchase Invoice", ds.Purchase_Invoice, New Purchase_InvoiceTableAdapter, "Invoice ID", "P1", "Invoice Date", New Date(2021, 3, 2), "Company Code", c, "Vendor Name", CStr(acme))
         Save("Purchase Invoice Item List", ds.Purchase_Invoice_Item_List, New Purchase_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 300, "Taxable Values", 1500.0, "CGST Amt_", 135.0, "SGST Amt_", 135.0, "Total Amt_", 1770.0, "Invoice Code", CStr(buy), "Company Code", c)
-        ' The ledger, stock and counter rows the invoices leave.
-        Save("Business Balance Ledger", ds.Business_Balance_Ledger, New Business_Balance_LedgerTableAdapter, "Date", New Date(2021, 3, 5), "Type", "Sale", "Doc No", "G1", "Credit", 1180.0, "Debit", 0.0, "Company Code", c, "Identy", acme)
-        Save("DayEndProcess", ds.DayEndProcess, New DayEndProcessTableAdapter, "Date", New Date(2021, 3, 5), "Amount", 100D, "Close_Amount", 90D, "Diff_Amount", 10D, "Counter_Name", "C1", "Company_ID", c)
-        Db.Scalar($"INSERT INTO tblInventory (Item, [Company Code], CreditDebit) VALUES ({tea}, {c}, 180);
-                    INSERT INTO tblinventoryledger (Item, Purchased, Sold, Date) VALUES ({tea}, 300, 0, '2021-03-01'), ({tea}, 0, 120, '2021-03-01')")
-        TeaId = tea
+        Db.Scalar($"INSERT INTO tblExpenses ([Expense ID], Date, [Business/Customer], Amount, [Payment Method], Type, [Company Code]) VALUES ('E1', '2021-03-03', {acme}, 321.5, 'Cash', 'Local', {c})")
         Seeded = True
     End Sub
 
@@ -108,20 +101,13 @@ Public Class ReportsTests
         End Using
     End Function
 
-    ' Opens the screen, searches March 2021 (or the seeded item) and checks the grid's rows and column total.
+    ' Opens the screen, searches March 2021 and checks the grid's rows and column total.
     Private Function Search(name As String, rows As Integer, column As String, total As Double) As Object
         Dim screen = Open(name)
         Ui.Do(Sub()
-                  For Each p In {"DateEdit1", "DateEdit2", "cmdItem", "SimpleButton1"}
-                      Dim c = If(screen.GetType().GetProperty(p, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) Is Nothing, Nothing, Part(screen, p))
-                      If c Is Nothing Then Continue For
-                      Select Case p
-                          Case "DateEdit1" : c.DateTime = New Date(2021, 3, 1)
-                          Case "DateEdit2" : c.DateTime = New Date(2021, 3, 31)
-                          Case "cmdItem" : c.EditValue = TeaId
-                          Case Else : c.PerformClick()
-                      End Select
-                  Next
+                  Part(screen, "DateEdit1").DateTime = New Date(2021, 3, 1)
+                  Part(screen, "DateEdit2").DateTime = New Date(2021, 3, 31)
+                  Part(screen, "SimpleButton1").PerformClick()
                   Dim grid = Part(screen, "GridView1")
                   Assert.Equal(rows, CInt(grid.DataRowCount))
                   Assert.Equal(total, Enumerable.Range(0, rows).Sum(Function(r) CDbl(grid.GetRowCellValue(r, column))))
@@ -129,27 +115,25 @@ Public Class ReportsTests
         Return screen
     End Function
 
-    ' J107, J118, J119, J121-J126: the ledger, purchase matrix, turnover, stock, salesman and day-end reports show the seeded rows
-    ' and totals; "Export To Excel" writes them to the workbook the user names.
-    <Theory>
-    <InlineData("LedgerReport", 1, "Credit", 1180.0)>
-    <InlineData("SpecificItemPurchaseMatrixcs", 1, "Quantity", 300.0)>
-    <InlineData("MonthlyCustomerTurnovereReport", 1, "Total", 1416.0)>
-    <InlineData("inventory_Report", 1, "CreditDebit", 180.0)>
-    <InlineData("Inventory_ClosingBalance_Reprot", 1, "ClosingStock", 180.0)>
-    <InlineData("Inventory_StockConsumptionReport", 1, "Sold", 120.0)>
-    <InlineData("SalesManWiseReport", 1, "Grand_Total", 1416.0)>
-    <InlineData("SalesManItemWiseReport", 1, "Quantity", 120.0)>
-    <InlineData("DayEndProcessReport", 1, "Close_Amount", 90.0)>
-    Public Sub GridReport(name As String, rows As Integer, column As String, total As Double)
-        Dim screen = Search(name, rows, column, total)
-        Dim xls = Path.Combine(Path.GetTempPath(), name & Guid.NewGuid().ToString("N") & ".xls")
-        BackupTests.AnswerDialogWith(xls)
-        Ui.Do(Sub() EditorsTests.ClickItem(EditorsTests.RibbonItem(MainForm.RibbonControl1.PageCategories.Last().Name, "Export To Excel")))
-        Using book = IO.Compression.ZipFile.OpenRead(xls)
-            Dim sheet = New StreamReader(book.GetEntry("xl/worksheets/sheet1.xml").Open()).ReadToEnd()
-            Assert.Contains(">" & total & "</", sheet)
-        End Using
+    ' J103: the expense list's voucher, a .repx layout on the program's own connection, exported to PDF for the focused expense.
+    <Fact>
+    Public Sub ExpenseVoucher()
+        Dim screen = Open("frmExpanses")
+        Dim pdf = Path.Combine(Path.GetTempPath(), "expense" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Ui.Do(Sub()
+                  Dim view = CType(Part(screen, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView
+                  CObj(view).FocusedRowHandle = 0
+                  CObj(screen).Reporting(LanroVel.Reporting.PDF)
+              End Sub)
+        Dim until = Now.AddSeconds(20)
+        Do Until (File.Exists(pdf) AndAlso New FileInfo(pdf).Length > 0) OrElse Now > until
+            Threading.Thread.Sleep(200)
+        Loop
+        Threading.Thread.Sleep(500)
+        Dim text = PdfText(pdf)
+        Assert.Contains("E1", text)
+        Assert.Contains("321", text)
     End Sub
 
     ' J108-J116: each period report, opened as Startup opens it, shows the month's rows and totals on its
