@@ -1,7 +1,8 @@
 Imports LanroVel
 Imports LanroVel.DrateNex_OfficeDataSetTableAdapters
 
-' GST returns: the GSTR-1 summary (J131) of a month with sales, by section, with the invoices' figures.
+' Reports: the period report screens with their period reports (J108-J116), the expense voucher (J103) and
+' the GSTR-1 summary (J131) of a month with sales, by section, with the invoices' figures.
 Public Class ReportsTests
     Implements IClassFixture(Of Database)
 
