@@ -1,7 +1,8 @@
 Imports LanroVel
 Imports LanroVel.DrateNex_OfficeDataSetTableAdapters
 
-' GST returns: the GSTR-1 summary (J131) of a month with sales, by section, with the invoices' figures.
+' Reports: the period report screens with their period reports (J108-J116), the expense voucher (J103) and
+' the GSTR-1 summary (J131) of a month with sales, by section, with the invoices' figures.
 Public Class ReportsTests
     Implements IClassFixture(Of Database)
 
@@ -46,6 +47,7 @@ Public Class ReportsTests
         Save("Sale_Invoice_ReturnList", ds.Sale_Invoice_ReturnList, New Sale_Invoice_ReturnListTableAdapter, "Item", CStr(tea), "Quantity", 5.0, "Taxable Values", 50.0, "CGST Amt_", 4.5, "SGST Amt_", 4.5, "Total Amt_", 59.0, "Invoice Code", ret, "Company Code", c)
         Dim buy = Save("Purchase Invoice", ds.Purchase_Invoice, New Purchase_InvoiceTableAdapter, "Invoice ID", "P1", "Invoice Date", New Date(2021, 3, 2), "Company Code", c, "Vendor Name", CStr(acme))
         Save("Purchase Invoice Item List", ds.Purchase_Invoice_Item_List, New Purchase_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 300, "Taxable Values", 1500.0, "CGST Amt_", 135.0, "SGST Amt_", 135.0, "Total Amt_", 1770.0, "Invoice Code", CStr(buy), "Company Code", c)
+        Db.Scalar($"INSERT INTO tblExpenses ([Expense ID], Date, [Business/Customer], Amount, [Payment Method], Type, [Company Code]) VALUES ('E1', '2021-03-03', {acme}, 321.5, 'Cash', 'Local', {c})")
         Seeded = True
     End Sub
 
@@ -73,7 +75,7 @@ Public Class ReportsTests
     ' The screen in a window of its own, as Startup docks it in its panel; its Load builds its ribbon page.
     Private Function Open(name As String) As Object
         Dim screen As Control = Nothing
-        Dim before = Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Count)
+        Dim before = Ui.Get(Function() MainForm.RibbonControl1.PageCategories.LastOrDefault())
         Ui.Do(Sub()
                   Dim host As New Form With {.Width = 1000, .Height = 700}
                   screen = CType(Activator.CreateInstance(GetType(Startup).Assembly.GetType("LanroVel." & name)), Control)
@@ -82,7 +84,7 @@ Public Class ReportsTests
                   host.Show()
               End Sub)
         Dim until = Now.AddSeconds(10)
-        Do Until Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Count) <> before OrElse Now > until
+        Do Until Ui.Get(Function() MainForm.RibbonControl1.PageCategories.LastOrDefault()) IsNot before OrElse Now > until
             Threading.Thread.Sleep(100)
         Loop
         Return screen
@@ -100,6 +102,41 @@ Public Class ReportsTests
         End Using
     End Function
 
+    ' Opens the screen, searches March 2021 and checks the grid's rows and column total.
+    Private Function Search(name As String, rows As Integer, column As String, total As Double) As Object
+        Dim screen = Open(name)
+        Ui.Do(Sub()
+                  Part(screen, "DateEdit1").DateTime = New Date(2021, 3, 1)
+                  Part(screen, "DateEdit2").DateTime = New Date(2021, 3, 31)
+                  Part(screen, "SimpleButton1").PerformClick()
+                  Dim grid = Part(screen, "GridView1")
+                  Assert.Equal(rows, CInt(grid.DataRowCount))
+                  Assert.Equal(total, Enumerable.Range(0, rows).Sum(Function(r) CDbl(grid.GetRowCellValue(r, column))))
+              End Sub)
+        Return screen
+    End Function
+
+    ' J103: the expense list's voucher, a .repx layout on the program's own connection, exported to PDF for the focused expense.
+    <Fact>
+    Public Sub ExpenseVoucher()
+        Dim screen = Open("frmExpanses")
+        Dim pdf = Path.Combine(Path.GetTempPath(), "expense" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Ui.Do(Sub()
+                  Dim view = CType(Part(screen, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView
+                  CObj(view).FocusedRowHandle = 0
+                  CObj(screen).Reporting(LanroVel.Reporting.PDF)
+              End Sub)
+        Dim until = Now.AddSeconds(20)
+        Do Until (File.Exists(pdf) AndAlso New FileInfo(pdf).Length > 0) OrElse Now > until
+            Threading.Thread.Sleep(200)
+        Loop
+        Threading.Thread.Sleep(500)
+        Dim text = PdfText(pdf)
+        Assert.Contains("E1", text)
+        Assert.Contains("321", text)
+    End Sub
+
     ' J108-J116: each period report, opened as Startup opens it, shows the month's rows and totals on its
     ' grid; its period report, exported to PDF from the focused row, carries the same total.
     <Theory>
@@ -113,15 +150,7 @@ Public Class ReportsTests
     <InlineData("Purchase_CategoryWise_Report", 1, "Sales", 3600.0)>
     <InlineData("Purchase_DateWise_Reprot", 1, "TotGrandTot", 1770.0)>
     Public Sub PeriodReport(name As String, rows As Integer, column As String, total As Double)
-        Dim screen = Open(name)
-        Ui.Do(Sub()
-                  Part(screen, "DateEdit1").DateTime = New Date(2021, 3, 1)
-                  Part(screen, "DateEdit2").DateTime = New Date(2021, 3, 31)
-                  Part(screen, "SimpleButton1").PerformClick()
-                  Dim grid = Part(screen, "GridView1")
-                  Assert.Equal(rows, CInt(grid.DataRowCount))
-                  Assert.Equal(total, Enumerable.Range(0, rows).Sum(Function(r) CDbl(grid.GetRowCellValue(r, column))))
-              End Sub)
+        Dim screen = Search(name, rows, column, total)
         Dim pdf = Path.Combine(Path.GetTempPath(), name & Guid.NewGuid().ToString("N") & ".pdf")
         BackupTests.AnswerDialogWith(pdf)
         Ui.Do(Sub() screen.Reporting(LanroVel.Reporting.PDF))
