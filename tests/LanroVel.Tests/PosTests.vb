@@ -55,7 +55,9 @@ Public Class PosTests
                              Return handler.Controls.OfType(Of frmPOSMain)().Single()
                          End Function)
         ' The screen starts its first bill on its one-shot Timer1, as a cashier finds it ready.
+        Dim until = Now.AddSeconds(30)
         While Ui.Get(Function() pos.Timer1.Enabled)
+            Assert.True(Now < until, "the screen's first bill was not started: " & String.Join(" | ", Ui.Messages.Take(3)))
             Threading.Thread.Sleep(50)
         End While
         Return pos

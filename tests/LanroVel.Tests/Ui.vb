@@ -79,6 +79,13 @@ Public Module Ui
                  For Each f In Application.OpenForms.Cast(Of Form).ToList()
                      f.Dispose()
                  Next
+                 ' Mono keeps a modal window as its thread's main form after it closed; one disposed here
+                 ' would be asked for its handle by the next drop-down that opens.
+                 Dim any = BindingFlags.Public Or BindingFlags.NonPublic
+                 Dim thread = GetType(Application).GetNestedType("MWFThread", any)
+                 Dim current = thread?.GetProperty("Current", any Or BindingFlags.Static)?.GetValue(Nothing)
+                 Dim context = TryCast(If(current Is Nothing, Nothing, thread.GetProperty("Context", any Or BindingFlags.Instance).GetValue(current)), ApplicationContext)
+                 If context?.MainForm IsNot Nothing AndAlso context.MainForm.IsDisposed Then context.MainForm = Nothing
              End Sub)
     End Sub
 
