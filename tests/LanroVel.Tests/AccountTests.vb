@@ -183,10 +183,12 @@ Public Class AccountTests
     Public Sub NotificationsAreCountedAndCleared() ' J139
         Dim m = Ui.Get(Function() Main())
         Ui.Do(Sub()
+                  ' The count goes on from what earlier clicks in this run left.
+                  Dim start = CInt(m.BarButtonItem134.Tag)
                   ClickRibbon(m.BarButtonItem137)
                   ClickRibbon(m.BarButtonItem137)
-                  Assert.Equal(2, CInt(m.BarButtonItem134.Tag))
-                  Assert.Equal("2", m.AdornerUIManager1.Elements.OfType(Of DevExpress.Utils.VisualEffects.Badge)().Single().Properties.Text)
+                  Assert.Equal(start + 2, CInt(m.BarButtonItem134.Tag))
+                  Assert.Equal(CStr(start + 2), m.AdornerUIManager1.Elements.OfType(Of DevExpress.Utils.VisualEffects.Badge)().Single().Properties.Text)
                   ClickRibbon(m.BarButtonItem134)
                   Assert.Equal("There're no notification available", m.LabelControl8.Text)
                   m.ListBoxControl1.Items.Add("Stock is low")
