@@ -130,7 +130,8 @@ Public Class FrmPurchase_Order
                                               Startup.RibbonControl1.SelectedPage = rp
                                           End Sub))
 
-                Dim bei As DevExpress.XtraBars.BarEditItem = (From i In Startup.BarManager1.Items Where i.Name = "edtDeleteOrder" Select i).FirstOrDefault
+                ' The main window's item: this runs on a task, whose own default Startup would be another window.
+                Dim bei As DevExpress.XtraBars.BarEditItem = (From i In CType(Me.Invoke(New Func(Of Startup)(Function() Startup)), Startup).BarManager1.Items Where i.Name = "edtDeleteOrder" Select i).FirstOrDefault
                 AddHandler bei.ItemClick, Sub(ByVal sender1 As Object, ByVal e1 As DevExpress.XtraBars.ItemClickEventArgs)
                                               If CheckRow(Me.GridView1) Then
                                                   Dim db As New DataClasses1DataContext

@@ -420,4 +420,42 @@ Public Class EditorsTests
         Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice] WHERE id = " & id)))
     End Sub
 
+    <Fact>
+    Public Sub PurchaseOrderIsCreatedInvoicedPrintedAndDeleted()
+        ' J69-J72: the order list's New saves two lines, Order To Invoice saves them as a purchase invoice,
+        ' Print previews the order, and the main window's Delete Order removes the order and its lines.
+        Seed()
+        Dim list = CType(OpenList(Function() New FrmPurchase_Order, "PurchaseOrder"), FrmPurchase_Order)
+        Dim id = NewDocument(Of FrmNewPurchase_Order)("PurchaseOrder", "Purchase_Invoice_Order", Sub(f)
+                                                                                                   Pick(f.TextEdit1, "O-1")
+                                                                                                   Pick(f.TextEdit2, CustomerId)
+                                                                                                   AddLine(f.GridView1, ItemA, 2, 80)
+                                                                                                   AddLine(f.GridView1, ItemB, 3, 40)
+                                                                                                   ClickItem(f.BarButtonItem1)
+                                                                                               End Sub)
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
+        Focus(list.GridView1, id)
+        OnWindow(Of New_Purchase_Invoice1)(Sub(f)
+                                               Pick(f.TextEdit1, "P-" & Guid.NewGuid().ToString("N").Substring(0, 6))
+                                               ClickItem(f.BarButtonItem1)
+                                           End Sub)
+        Click("PurchaseOrder", "Order To Invoice")
+        Dim inv = CInt(Db.Scalar("SELECT MAX(id) FROM [Purchase Invoice]"))
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & inv & "'")))
+        Focus(list.GridView1, id)
+        Dim pages = ""
+        Ui.Handlers.Add(Function(f)
+                            If f.Text <> "Print Preview" Then Return False
+                            pages = f.Controls.OfType(Of ToolStrip)().Single().Items(1).Text
+                            f.Close()
+                            Return True
+                        End Function)
+        Click("PurchaseOrder", "Print")
+        Assert.Equal("1 page(s)", pages)
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Do(Sub() ClickItem(MainForm.edtDeleteOrder))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order WHERE id = " & id)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
+    End Sub
+
 End Class

@@ -137,6 +137,9 @@ Namespace DevExpress.XtraEditors
                 Dim pushed As Boolean = fBindingPush
                 fBindingPush = False
                 If Object.Equals(fEditValue, value) Then Return
+                ' A binding brings back the value the editor wrote, as its source's column keeps it (an id as text):
+                ' that is no change.
+                If pushed AndAlso fEditValue IsNot Nothing AndAlso value IsNot Nothing AndAlso fEditValue.ToString() = value.ToString() Then Return
                 fEditValue = value
                 UpdateInner()
                 OnEditValueChanged(EventArgs.Empty)
