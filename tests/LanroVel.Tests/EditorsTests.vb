@@ -458,4 +458,20 @@ Public Class EditorsTests
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
     End Sub
 
+    ' ---- salesmen ----
+
+    <Fact>
+    Public Sub SalesmanIsAdded()
+        ' J54: the main window's Salesman item opens the master; Save stores the salesman.
+        OnWindow(Of SalesMan_Master)(Sub(f)
+                                         f.txtSalesCode.Text = "S1"
+                                         f.TextEdit1.Text = "Ravi"
+                                         f.txtMobileNo.Text = "9000000001"
+                                         f.btnSave.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Ui.Do(Sub() ClickItem(MainForm.BarButtonItem239))
+        Assert.Equal("9000000001", CStr(Db.Scalar("SELECT Moblie_No FROM SalesMan_Master WHERE Saleman_Name = 'Ravi'")))
+    End Sub
+
 End Class
