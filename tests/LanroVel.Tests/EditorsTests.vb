@@ -458,6 +458,22 @@ Public Class EditorsTests
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
     End Sub
 
+    ' ---- receipts ----
+
+    <Fact>
+    Public Sub ReceiptIsRecorded()
+        ' J50, J51: the receipt list's New records a payment from the customer.
+        Seed()
+        OpenList(Function() New Receipt, "ctrpayment")
+        OnWindow(Of New_Receipt)(Sub(f)
+                                     Pick(f.LookUpEdit1, CustomerId)
+                                     Pick(f.AmountSpinEdit, 250)
+                                     f.SimpleButton1.PerformClick()
+                                 End Sub)
+        Click("ctrpayment", "New")
+        Assert.Equal(250.0, CDbl(Db.Scalar("SELECT MAX(Amount) FROM Receipt")))
+    End Sub
+
     ' ---- salesmen ----
 
     <Fact>
