@@ -461,10 +461,10 @@ Public Class EditorsTests
     ' ---- receipts ----
 
     <Fact>
-    Public Sub ReceiptIsRecorded()
-        ' J50, J51: the receipt list's New records a payment from the customer.
+    Public Sub ReceiptIsRecordedEditedAndDeleted()
+        ' J50-J52: the receipt list's New records a payment from the customer, Edit changes it, Delete removes it.
         Seed()
-        OpenList(Function() New Receipt, "ctrpayment")
+        Dim list = CType(OpenList(Function() New Receipt, "ctrpayment"), Receipt)
         OnWindow(Of New_Receipt)(Sub(f)
                                      Pick(f.LookUpEdit1, CustomerId)
                                      Pick(f.AmountSpinEdit, 250)
@@ -472,6 +472,18 @@ Public Class EditorsTests
                                  End Sub)
         Click("ctrpayment", "New")
         Assert.Equal(250.0, CDbl(Db.Scalar("SELECT MAX(Amount) FROM Receipt")))
+        Dim id = CInt(Db.Scalar("SELECT MAX(id) FROM Receipt"))
+        Focus(list.GridView1, id)
+        OnWindow(Of New_Receipt)(Sub(f)
+                                     Pick(f.AmountSpinEdit, 300)
+                                     f.SimpleButton1.PerformClick()
+                                 End Sub)
+        Click("ctrpayment", "Edit")
+        Assert.Equal(300.0, CDbl(Db.Scalar("SELECT Amount FROM Receipt WHERE id = " & id)))
+        Focus(list.GridView1, id)
+        Ui.MessageAnswer = DialogResult.Yes
+        Click("ctrpayment", "Delete")
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Receipt WHERE id = " & id)))
     End Sub
 
     ' ---- salesmen ----
