@@ -420,4 +420,86 @@ Public Class EditorsTests
         Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice] WHERE id = " & id)))
     End Sub
 
+    <Fact>
+    Public Sub PurchaseOrderIsCreatedInvoicedPrintedAndDeleted()
+        ' J69-J72: the order list's New saves two lines, Order To Invoice saves them as a purchase invoice,
+        ' Print previews the order, and the main window's Delete Order removes the order and its lines.
+        Seed()
+        Dim list = CType(OpenList(Function() New FrmPurchase_Order, "PurchaseOrder"), FrmPurchase_Order)
+        Dim id = NewDocument(Of FrmNewPurchase_Order)("PurchaseOrder", "Purchase_Invoice_Order", Sub(f)
+                                                                                                   Pick(f.TextEdit1, "O-1")
+                                                                                                   Pick(f.TextEdit2, CustomerId)
+                                                                                                   AddLine(f.GridView1, ItemA, 2, 80)
+                                                                                                   AddLine(f.GridView1, ItemB, 3, 40)
+                                                                                                   ClickItem(f.BarButtonItem1)
+                                                                                               End Sub)
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
+        Focus(list.GridView1, id)
+        OnWindow(Of New_Purchase_Invoice1)(Sub(f)
+                                               Pick(f.TextEdit1, "P-" & Guid.NewGuid().ToString("N").Substring(0, 6))
+                                               ClickItem(f.BarButtonItem1)
+                                           End Sub)
+        Click("PurchaseOrder", "Order To Invoice")
+        Dim inv = CInt(Db.Scalar("SELECT MAX(id) FROM [Purchase Invoice]"))
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & inv & "'")))
+        Focus(list.GridView1, id)
+        Dim pages = ""
+        Ui.Handlers.Add(Function(f)
+                            If f.Text <> "Print Preview" Then Return False
+                            pages = f.Controls.OfType(Of ToolStrip)().Single().Items(1).Text
+                            f.Close()
+                            Return True
+                        End Function)
+        Click("PurchaseOrder", "Print")
+        Assert.Equal("1 page(s)", pages)
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Do(Sub() ClickItem(MainForm.edtDeleteOrder))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order WHERE id = " & id)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
+    End Sub
+
+    ' ---- receipts ----
+
+    <Fact>
+    Public Sub ReceiptIsRecordedEditedAndDeleted()
+        ' J50-J52: the receipt list's New records a payment from the customer, Edit changes it, Delete removes it.
+        Seed()
+        Dim list = CType(OpenList(Function() New Receipt, "ctrpayment"), Receipt)
+        OnWindow(Of New_Receipt)(Sub(f)
+                                     Pick(f.LookUpEdit1, CustomerId)
+                                     Pick(f.AmountSpinEdit, 250)
+                                     f.SimpleButton1.PerformClick()
+                                 End Sub)
+        Click("ctrpayment", "New")
+        Assert.Equal(250.0, CDbl(Db.Scalar("SELECT MAX(Amount) FROM Receipt")))
+        Dim id = CInt(Db.Scalar("SELECT MAX(id) FROM Receipt"))
+        Focus(list.GridView1, id)
+        OnWindow(Of New_Receipt)(Sub(f)
+                                     Pick(f.AmountSpinEdit, 300)
+                                     f.SimpleButton1.PerformClick()
+                                 End Sub)
+        Click("ctrpayment", "Edit")
+        Assert.Equal(300.0, CDbl(Db.Scalar("SELECT Amount FROM Receipt WHERE id = " & id)))
+        Focus(list.GridView1, id)
+        Ui.MessageAnswer = DialogResult.Yes
+        Click("ctrpayment", "Delete")
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Receipt WHERE id = " & id)))
+    End Sub
+
+    ' ---- salesmen ----
+
+    <Fact>
+    Public Sub SalesmanIsAdded()
+        ' J54: the main window's Salesman item opens the master; Save stores the salesman.
+        OnWindow(Of SalesMan_Master)(Sub(f)
+                                         f.txtSalesCode.Text = "S1"
+                                         f.TextEdit1.Text = "Ravi"
+                                         f.txtMobileNo.Text = "9000000001"
+                                         f.btnSave.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Ui.Do(Sub() ClickItem(MainForm.BarButtonItem239))
+        Assert.Equal("9000000001", CStr(Db.Scalar("SELECT Moblie_No FROM SalesMan_Master WHERE Saleman_Name = 'Ravi'")))
+    End Sub
+
 End Class
