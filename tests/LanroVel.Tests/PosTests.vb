@@ -528,4 +528,70 @@ Public Class PosTests
         Assert.Contains(Ui.Messages, Function(m) m.Contains("Today Exists record"))
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from DayEndProcess")))
     End Sub
+
+    ' J17: the line's sales man button picks a sales man in its flyout, the remark button adds a note;
+    ' the order sent to the kitchen keeps both on the item's KOT line.
+    <Fact>
+    Public Sub AssignASalesmanAndARemark()
+        Dim pos = OpenCounter()
+        Db.Scalar("insert into SalesMan_Master (Saleman_Code, Saleman_Name, Company_ID) values ('S1', 'Mohan', " & _CompanyCode & ")")
+        Dim salesman = CInt(Db.Scalar("select max(Salesman_ID) from SalesMan_Master"))
+        Ui.Handlers.Add(Function(f)
+                            Dim pick = f.Controls.OfType(Of Salesman_Select)().FirstOrDefault()
+                            If pick Is Nothing Then Return False
+                            pick.cmbSales.EditValue = salesman
+                            Click(pick.SimpleButton1)
+                            Return True
+                        End Function)
+        Ui.Handlers.Add(Function(f)
+                            Dim remark = f.Controls.OfType(Of FrmRemrak_Add)().FirstOrDefault()
+                            If remark Is Nothing Then Return False
+                            remark.TextEdit1.Text = "less sugar"
+                            Click(remark.SimpleButton1)
+                            Return True
+                        End Function)
+        Ui.Do(Sub()
+                  Tap(pos.TileView1, 0)
+                  Press(pos.btnSalesMan)
+                  Press(pos.RepbtnRemark)
+                  pos.CmbOrderType.SelectedIndex = 1
+                  pos.CmbCaptain.EditValue = CInt(_UserName)
+                  Click(pos.SimpleButton3)
+              End Sub)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Assert.Equal(salesman, CInt(Db.Scalar("select Salesman_ID from Kot_EntryList where [Invoice Code] = " & park)))
+        Assert.Equal("less sugar", CStr(Db.Scalar("select Remark from Kot_EntryList where [Invoice Code] = " & park)))
+    End Sub
+
+    ' J25: "Receipt" takes 50 in cash from the customer: the Receipt row, the counter's cash row, and the
+    ' receipt printed with its number.
+    <Fact>
+    Public Sub TakeACustomerPayment()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        Dim customer = CInt(Db.Scalar("select top 1 id from Business where [Business Name] = 'Visitor'"))
+        Dim number As String = Nothing
+        Ui.Handlers.Add(Function(f)
+                            Dim receipt = TryCast(f, PosReceipt)
+                            If receipt Is Nothing Then Return False
+                            If number IsNot Nothing Then Return True
+                            receipt.LookUpEdit1.EditValue = customer
+                            receipt.AmountSpinEdit.EditValue = 50
+                            receipt.ImageComboBoxEdit1.EditValue = "Cash"
+                            number = CStr(receipt.ReceiptBindingSource.Current("Receipt Number"))
+                            ' Saved from the form's own loop: the question it asks then is answered by the next tick.
+                            receipt.BeginInvoke(New Action(Sub() Click(receipt.SimpleButton1)))
+                            Return True
+                        End Function)
+        ' No preview of the printed receipt.
+        Ui.MessageAnswer = DialogResult.No
+        Ui.Do(Sub()
+                  Dim item = pos.BarButtonItem4
+                  item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+              End Sub)
+        Assert.Equal(50.0, CDbl(Db.Scalar("select Amount from Receipt where [Receipt Number] = '" & number & "'")))
+        Assert.Equal(customer, CInt(Db.Scalar("select [Business Name] from Receipt where [Receipt Number] = '" & number & "'")))
+        Assert.Equal("Cash Receipt", CStr(Db.Scalar("select [Type] from Staff_Master where Doc_No = '" & number & "'")))
+        Assert.Contains(number, Shown(New XtraReport1(number)))
+    End Sub
 End Class
