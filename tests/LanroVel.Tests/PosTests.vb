@@ -594,4 +594,33 @@ Public Class PosTests
         Assert.Equal("Cash Receipt", CStr(Db.Scalar("select [Type] from Staff_Master where Doc_No = '" & number & "'")))
         Assert.Contains(number, Shown(New XtraReport1(number)))
     End Sub
+
+    ' J31: after a paid bill, "DashBorad" shows today's bills and sales as the Sale Invoice rows hold them.
+    <Fact>
+    Public Sub ShowTheDashboard()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Ui.Do(Sub()
+                  pos.ChkPayOption.Checked = False
+                  pos.ChkISPaid.Checked = True
+                  pos.ChkNoPrint.Checked = True
+                  Click(pos.SimpleButton2)
+              End Sub)
+        Dim shown As String = Nothing
+        Ui.Handlers.Add(Function(f)
+                            Dim board = f.Controls.OfType(Of DashBoard)().FirstOrDefault()
+                            If board Is Nothing Then Return False
+                            shown = board.lblBills.Text & "|" & board.lblToday.Text
+                            f.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub()
+                  Dim item = pos.BarButtonItem6
+                  item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+              End Sub)
+        Dim bills = CInt(Db.Scalar("select count(*) from [Sale Invoice] where [Company Code] = " & _CompanyCode))
+        Dim sales = CDbl(Db.Scalar("select sum([Grand Total]) from [Sale Invoice] where [Company Code] = " & _CompanyCode))
+        Assert.Equal("Today Bills " & bills & "|Today Rs. " & sales.ToString("n2"), shown)
+    End Sub
 End Class
