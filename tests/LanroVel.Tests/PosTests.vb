@@ -623,4 +623,36 @@ Public Class PosTests
         Dim sales = CDbl(Db.Scalar("select sum([Grand Total]) from [Sale Invoice] where [Company Code] = " & _CompanyCode))
         Assert.Equal("Today Bills " & bills & "|Today Rs. " & sales.ToString("n2"), shown)
     End Sub
+
+    ' J32: "Shortcut" shows the shortcut panel and locks the bill's panels; its close button frees them.
+    <Fact>
+    Public Sub ShowTheShortcuts()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub()
+                  Click(pos.btnShortCut)
+                  Assert.True(pos.PnlShortcut.Visible)
+                  Assert.False(pos.PanelControl3.Enabled)
+                  Click(pos.SimpleButton21)
+                  Assert.False(pos.PnlShortcut.Visible)
+                  Assert.True(pos.PanelControl3.Enabled)
+              End Sub)
+    End Sub
+
+    ' J30: the duplicate and direct print options are kept: the next counter screen opens with them on.
+    <Fact>
+    Public Sub KeepThePrintSettings()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub()
+                  pos.ChkDuplicatePrint.Checked = True
+                  pos.ChkDirectPrint.Checked = True
+              End Sub)
+        Dim again = OpenCounter()
+        Ui.Do(Sub()
+                  Assert.True(again.ChkDuplicatePrint.Checked)
+                  Assert.True(again.ChkDirectPrint.Checked)
+                  ' back to the default for the next screens
+                  again.ChkDuplicatePrint.Checked = False
+                  again.ChkDirectPrint.Checked = False
+              End Sub)
+    End Sub
 End Class
