@@ -591,9 +591,9 @@ Public Class PosTests
                   Dim item = pos.BarButtonItem4
                   item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
               End Sub)
-        Assert.Equal(50.0, CDbl(Db.Scalar("select Amount from Receipt where [Receipt Number] = '" & number & "'")))
-        Assert.Equal(customer, CInt(Db.Scalar("select [Business Name] from Receipt where [Receipt Number] = '" & number & "'")))
-        Assert.Equal("Cash Receipt", CStr(Db.Scalar("select [Type] from Staff_Master where Doc_No = '" & number & "'")))
+        Assert.Equal(50.0, CDbl(Db.Scalar("select top 1 Amount from Receipt where [Receipt Number] = '" & number & "' order by id desc")))
+        Assert.Equal(customer, CInt(Db.Scalar("select top 1 [Business Name] from Receipt where [Receipt Number] = '" & number & "' order by id desc")))
+        Assert.Equal("Cash Receipt", CStr(Db.Scalar("select top 1 [Type] from Staff_Master where Doc_No = '" & number & "' order by id desc")))
         Assert.Contains(number, Shown(New XtraReport1(number)))
     End Sub
 
