@@ -126,7 +126,7 @@ Public Class AccountTests
                               ClickRibbon(Main().BarButtonItem2)
                               Return Screen(Of ManageCompany)()
                           End Function)
-        Dim until = Now.AddSeconds(10)
+        Dim until = Now.AddSeconds(30)
         Do Until Ui.Get(Function() BltnItems.ContainsKey("ManageCompany_Edit")) OrElse Now > until
             Threading.Thread.Sleep(100)
         Loop

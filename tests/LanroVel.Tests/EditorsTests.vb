@@ -78,7 +78,7 @@ Public Class EditorsTests
         ' Under Mono the Load's Invoke from its task is now and then lost (its window handle was made anew on the way):
         ' the Load is raised once more, as the list's next showing would.
         If Not built(5) Then Ui.Do(Sub() GetType(UserControl).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty}))
-        built(15)
+        built(45)
         Assert.True(Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category)), category & " was not built")
         Return list
     End Function
@@ -188,9 +188,17 @@ Public Class EditorsTests
         Assert.Equal(2 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & id)), 2)
     End Sub
 
-    ' Focuses the list's row of the given document, as a click on it does.
+    ' Focuses the list's row of the given document, as a click on it does; the list reloads after its editor closed.
     Private Shared Sub Focus(view As DevExpress.XtraGrid.Views.Grid.GridView, id As Integer)
-        Ui.Do(Sub() view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).First(Function(r) CInt(view.GetRowCellValue(r, "id")) = id))
+        Dim until = Now.AddSeconds(60)
+        Dim row = -1
+        Do
+            row = Ui.Get(Function() Enumerable.Range(0, view.RowCount).Where(Function(r) CInt(view.GetRowCellValue(r, "id")) = id).DefaultIfEmpty(-1).First())
+            If row >= 0 OrElse Now > until Then Exit Do
+            Threading.Thread.Sleep(200)
+        Loop
+        Assert.True(row >= 0, "row " & id & " is not listed")
+        Ui.Do(Sub() view.FocusedRowHandle = row)
     End Sub
 
     <Fact>

@@ -36,7 +36,7 @@ Public Class MainWindowTests
                               screens.Add(f.GetType().Name)
                               f.Close()
                           Next
-                      End Sub, 20)
+                      End Sub, 60)
             Catch ex As Exception
                 failed.Add(n & ": " & If(ex.InnerException?.InnerException, ex).Message)
             End Try

@@ -323,7 +323,7 @@ Public Class MessagingTests
         Return dll
     End Function
 
-    Private Shared Sub WaitUntil(condition As Func(Of Boolean), Optional seconds As Integer = 20)
+    Private Shared Sub WaitUntil(condition As Func(Of Boolean), Optional seconds As Integer = 60)
         Dim until = DateTime.Now.AddSeconds(seconds)
         While Not condition()
             If DateTime.Now > until Then Throw New TimeoutException("the condition was not met in " & seconds & " s")

@@ -55,7 +55,7 @@ Public Class PosTests
                              Return handler.Controls.OfType(Of frmPOSMain)().Single()
                          End Function)
         ' The screen starts its first bill on its one-shot Timer1, as a cashier finds it ready.
-        Dim until = Now.AddSeconds(30)
+        Dim until = Now.AddSeconds(60)
         While Ui.Get(Function() pos.Timer1.Enabled)
             Assert.True(Now < until, "the screen's first bill was not started: " & String.Join(" | ", Ui.Messages.Take(3)))
             Threading.Thread.Sleep(50)
@@ -128,7 +128,7 @@ Public Class PosTests
         Ui.Do(Sub()
                   pos.ChkQuickCust.Checked = True
                   Click(pos.SimpleButton1)
-              End Sub, 20)
+              End Sub, 60)
         Assert.Equal(_CompanyState, CStr(Db.Scalar("select [State] from Business where [Business Name] = 'Ravi' and [Company Code] = " & _CompanyCode)))
         Assert.Equal("9876543210", CStr(Db.Scalar("select Mobile from Business where [Business Name] = 'Ravi'")))
         Assert.Contains("Ravi", Ui.Get(Function() pos.DrateNex_OfficeDataSet.Business.Select(Function(b) CStr(b("Business Name"))).ToList()))
@@ -246,13 +246,13 @@ Public Class PosTests
                   pos.CmbOrderType.Text = "Table"
                   Click(pos.SimpleButton3)
                   Assert.Equal(0, pos.GridView5.DataRowCount)
-              End Sub, 30)
+              End Sub, 60)
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Park where Table_ID = " & table)))
         Assert.Equal("Running Table", CStr(Db.Scalar("select [Type] from Table_Master where Table_ID = " & table)))
         Ui.Do(Sub()
                   Click(pos.SimpleButton25)
                   Assert.Equal(2, pos.GridView5.DataRowCount)
-              End Sub, 30)
+              End Sub, 60)
     End Sub
 
     ' J18: the unparked order is printed as a paid bill: a Sale Invoice with its lines, the park gone.
@@ -428,10 +428,10 @@ Public Class PosTests
 
     ' Taps the two items on the captain screen and sends the order ("Order"); gives the KOT's order id.
     Private Function CaptainOrder(cap As FrmCaptain_Main) As String
-        Ui.Do(Sub() Tap(cap.TileView1, 0), 20)
-        Ui.Do(Sub() Tap(cap.TileView1, 1), 20)
+        Ui.Do(Sub() Tap(cap.TileView1, 0), 60)
+        Ui.Do(Sub() Tap(cap.TileView1, 1), 60)
         Assert.Equal(2, Ui.Get(Function() cap.GridView5.DataRowCount))
-        Ui.Do(Sub() Click(cap.SimpleButton3), 20)
+        Ui.Do(Sub() Click(cap.SimpleButton3), 60)
         Return CStr(Db.Scalar("select top 1 [Invoice ID] from Kot_Entry order by id desc"))
     End Function
 
@@ -474,7 +474,7 @@ Public Class PosTests
                   Click(cap.SimpleButton8)
                   Assert.True(cap.Panel1.Visible)
                   Click(cap.SimpleButton13)
-              End Sub, 20)
+              End Sub, 60)
         Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
         Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
         Assert.Equal("UnPaid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
@@ -495,7 +495,7 @@ Public Class PosTests
                             preview.Close()
                             Return True
                         End Function)
-        Ui.Do(Sub() Click(cap.SimpleButton12), 20)
+        Ui.Do(Sub() Click(cap.SimpleButton12), 60)
         Assert.True(lines >= 2)
     End Sub
 

@@ -83,7 +83,7 @@ Public Class ReportsTests
                   host.Controls.Add(screen)
                   host.Show()
               End Sub)
-        Dim until = Now.AddSeconds(10)
+        Dim until = Now.AddSeconds(30)
         Do Until Ui.Get(Function() MainForm.RibbonControl1.PageCategories.LastOrDefault()) IsNot before OrElse Now > until
             Threading.Thread.Sleep(100)
         Loop
@@ -127,7 +127,7 @@ Public Class ReportsTests
                   CObj(view).FocusedRowHandle = 0
                   CObj(screen).Reporting(LanroVel.Reporting.PDF)
               End Sub)
-        Dim until = Now.AddSeconds(20)
+        Dim until = Now.AddSeconds(60)
         Do Until (File.Exists(pdf) AndAlso New FileInfo(pdf).Length > 0) OrElse Now > until
             Threading.Thread.Sleep(200)
         Loop

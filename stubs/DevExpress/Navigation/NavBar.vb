@@ -165,6 +165,8 @@ Namespace DevExpress.XtraNavBar
 
         Private _active As NavBarGroup
         Private _initializing As Boolean
+        Private _rebuilding As Boolean
+        Private _builtWidth As Integer = -1
         Private ReadOnly _body As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True}
 
         Public Event LinkClicked As NavBarLinkEventHandler
@@ -191,7 +193,10 @@ Namespace DevExpress.XtraNavBar
 
         ' Headers for every group; the links of the active group (and of expanded groups in an explorer bar).
         Friend Sub Rebuild()
-            If _initializing Then Return
+            ' A resize raised while the controls are rebuilt waits for the rebuild (Mono's z-order update fails inside it).
+            If _initializing OrElse _rebuilding Then Return
+            _rebuilding = True
+            _builtWidth = ClientSize.Width
             _body.SuspendLayout()
             _body.Controls.Clear()
             Dim w = Math.Max(60, ClientSize.Width - 22)
@@ -223,11 +228,12 @@ Namespace DevExpress.XtraNavBar
                 End If
             Next
             _body.ResumeLayout()
+            _rebuilding = False
         End Sub
 
         Protected Overrides Sub OnResize(e As EventArgs)
             MyBase.OnResize(e)
-            Rebuild()
+            If ClientSize.Width <> _builtWidth Then Rebuild()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -185,6 +185,8 @@ Namespace DevExpress.XtraBars.Navigation
         Implements ISupportInitialize
 
         Private _initializing As Boolean
+        Private _rebuilding As Boolean
+        Private _builtWidth As Integer = -1
         Private ReadOnly _body As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True}
 
         Public Sub New()
@@ -210,13 +212,17 @@ Namespace DevExpress.XtraBars.Navigation
         End Class
 
         Friend Sub Rebuild()
-            If _initializing Then Return
+            ' A resize raised while the controls are rebuilt waits for the rebuild (Mono's z-order update fails inside it).
+            If _initializing OrElse _rebuilding Then Return
+            _rebuilding = True
+            _builtWidth = ClientSize.Width
             _body.SuspendLayout()
             _body.Controls.Clear()
             For Each el In Elements
                 Add(el, 0)
             Next
             _body.ResumeLayout()
+            _rebuilding = False
         End Sub
 
         Private Sub Add(el As AccordionControlElement, level As Integer)
@@ -250,7 +256,7 @@ Namespace DevExpress.XtraBars.Navigation
 
         Protected Overrides Sub OnResize(e As EventArgs)
             MyBase.OnResize(e)
-            Rebuild()
+            If ClientSize.Width <> _builtWidth Then Rebuild()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
