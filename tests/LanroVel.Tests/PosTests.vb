@@ -76,6 +76,25 @@ Public Class PosTests
         End Using
     End Function
 
+    ' The text of the PDF that the cups-pdf queue writing to the folder (under $HOME/PDF) makes of the
+    ' next print: waits for a file that was not there before the print and has the given text.
+    Private Shared Function Printed(folder As String, before As String(), text As String) As String
+        Dim until = Now.AddSeconds(60)
+        Do
+            For Each f In PdfsIn(folder).Except(before)
+                Dim shown = ReportsTests.PdfText(f)
+                If shown.Contains(text) Then Return shown
+            Next
+            Assert.True(Now < until, "no print landed in " & folder)
+            Threading.Thread.Sleep(500)
+        Loop
+    End Function
+
+    Private Shared Function PdfsIn(folder As String) As String()
+        Dim dir = Path.Combine(Environment.GetEnvironmentVariable("HOME"), folder)
+        Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), {})
+    End Function
+
     ' A tap on the tile of the row: Enter on the focused tile, as the tile panel takes it.
     Private Shared Sub Tap(view As DevExpress.XtraGrid.Views.Tile.TileView, row As Integer)
         view.FocusedRowHandle = row
@@ -184,6 +203,9 @@ Public Class PosTests
     Public Sub SendAnOrderToTheKitchen()
         Dim pos = OpenCounter()
         Dim before = CInt(Db.Scalar("select count(*) from Park"))
+        ' the kitchen printer set up as J89 keeps it: the Kitchen queue
+        File.WriteAllText(Application.StartupPath & "\KitchenPrinter.txt", "Kitchen")
+        Dim pdfs = PdfsIn("PDF/Kitchen")
         OrderTwoItems(pos)
         Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from Park")))
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
@@ -196,6 +218,8 @@ Public Class PosTests
         Dim ticket = Shown(New POS_KitchenPrint(park, CInt(Db.Scalar("select top 1 Kot_No from Park_List order by id desc"))))
         Assert.Contains("Tea", ticket)
         Assert.Contains("Samosa", ticket)
+        ' and it was printed on the Kitchen queue
+        Assert.Contains("Samosa", Printed("PDF/Kitchen", pdfs, "Tea"))
     End Sub
 
     ' J21: the parked order is unparked from "View Order": its lines and total are back on the bill.
@@ -255,7 +279,8 @@ Public Class PosTests
               End Sub, 30)
     End Sub
 
-    ' J18: the unparked order is printed as a paid bill: a Sale Invoice with its lines, the park gone.
+    ' J18: the unparked order is printed as a paid bill: a Sale Invoice with its lines, the park gone, the
+    ' bill printed on the default printer (the PDF queue).
     <Fact>
     Public Sub PrintAnUnparkedBill()
         Dim pos = OpenCounter()
@@ -263,16 +288,25 @@ Public Class PosTests
         Unpark(pos)
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
         Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Dim pdfs = PdfsIn("PDF")
         Ui.Do(Sub()
                   pos.ChkPayOption.Checked = False
                   pos.ChkISPaid.Checked = True
-                  pos.ChkNoPrint.Checked = True
+                  pos.ChkNoPrint.Checked = False
+                  pos.ChkDirectPrint.Checked = True
                   Click(pos.SimpleButton2)
+                  ' the options are kept in the registry: back to no printing for the next screens
+                  pos.ChkDirectPrint.Checked = False
+                  pos.ChkNoPrint.Checked = True
               End Sub)
         Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
         Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
         Assert.Equal("Paid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
+        ' the bill was printed on the default queue
+        Dim bill = Printed("PDF", pdfs, "Samosa")
+        Assert.Contains("Tea", bill)
+        Assert.Contains("35.00", bill)
     End Sub
 
     ' J19: with the payment option on, "Print" opens the payment panel; 20 in cash and 15 by cheque make

@@ -771,7 +771,10 @@ Namespace DevExpress.XtraReports.UI
             Dim n = 0
             AddHandler doc.BeginPrint, Sub() n = 0
             AddHandler doc.PrintPage, Sub(s, e)
-                                          e.Graphics.PageUnit = GraphicsUnit.Display
+                                          ' Hundredths of an inch as points scaled by 0.72: on Mono's printer surface text
+                                          ' drawn in Display units is misplaced and clipped away.
+                                          e.Graphics.PageUnit = GraphicsUnit.Point
+                                          e.Graphics.ScaleTransform(0.72F, 0.72F)
                                           If n < Pages.Count Then DrawPage(e.Graphics, Pages(n))
                                           n += 1
                                           e.HasMorePages = n < Pages.Count
