@@ -259,20 +259,62 @@ Public Class PosTests
     <Fact>
     Public Sub PrintAnUnparkedBill()
         Dim pos = OpenCounter()
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Dim park = PayABill(pos)
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+        Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
+        Assert.Equal("Paid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
+    End Sub
+
+    ' Orders the two items, unparks the order and saves it as a bill paid in cash, with "No Print" on;
+    ' gives the parked order's id.
+    Private Function PayABill(pos As frmPOSMain) As String
         OrderTwoItems(pos)
         Unpark(pos)
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
-        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
         Ui.Do(Sub()
                   pos.ChkPayOption.Checked = False
                   pos.ChkISPaid.Checked = True
                   pos.ChkNoPrint.Checked = True
                   Click(pos.SimpleButton2)
               End Sub)
-        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
-        Assert.Equal(35.0, CDbl(Db.Scalar("select top 1 [Grand Total] from [Sale Invoice] order by id desc")))
-        Assert.Equal("Paid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
-        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
+        Return park
+    End Function
+
+    ' J26: with the bill layout chosen in the POS settings, "Last Billing Record" lists today's bills;
+    ' "Print" prints the focused one again, and the print lands on the default printer.
+    <Fact>
+    Public Sub ReprintALastBill()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        PayABill(pos)
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        Dim printed = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim start = Now.AddSeconds(-2)
+        Dim listed As New List(Of String)
+        Ui.Handlers.Add(Function(f)
+                            Dim record = TryCast(f, FrmSaleRecord_Print)
+                            ' the bills are listed by a background load once the window shows
+                            If record Is Nothing OrElse record.GridView1.DataRowCount = 0 Then Return False
+                            For r = 0 To record.GridView1.DataRowCount - 1
+                                listed.Add(CStr(record.GridView1.GetRowCellValue(r, record.colInvoiceID)))
+                            Next
+                            record.GridView1.FocusedRowHandle = listed.IndexOf(invoice)
+                            Click(record.SimpleButton2)
+                            record.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub()
+                  pos.RadioGroup1.SelectedIndex = 1
+                  Click(pos.SimpleButton8)
+              End Sub)
+        Assert.Contains(invoice, listed)
+        Dim until = Now.AddSeconds(60)
+        While Not IO.Directory.Exists(printed) OrElse Not IO.Directory.GetFiles(printed, "*.pdf").Any(Function(p) IO.File.GetLastWriteTime(p) >= start)
+            Assert.True(Now < until, "the bill was not printed again")
+            Threading.Thread.Sleep(200)
+        End While
     End Sub
 
     ' J19: with the payment option on, "Print" opens the payment panel; 20 in cash and 15 by cheque make
@@ -499,17 +541,11 @@ Public Class PosTests
         Assert.True(lines >= 2)
     End Sub
 
-    ' J28 and J27: the cash counter screen shows the shift's rows; the day end keeps the counted cash
-    ' against the system's and refuses a second day end the same day.
+    ' J27: the day end keeps the counted cash against the system's and refuses a second day end the same day.
     <Fact>
     Public Sub CloseTheDay()
         Dim pos = OpenCounter()
         Ui.Do(Sub()
-                  Using cash As New CashCounterRecord()
-                      cash.Show()
-                      Assert.Contains("Balance Rs. ", cash.lblBalance.Text)
-                      Assert.True(cash.GridView1.DataRowCount >= 1)
-                  End Using
                   Dim dayEnd As New FrmDayEndProcess(100)
                   dayEnd.Show()
                   dayEnd.txtCloseAmount.Text = "90"
@@ -597,33 +633,48 @@ Public Class PosTests
         Assert.Contains(number, Shown(New XtraReport1(number)))
     End Sub
 
-    ' J31: after a paid bill, "DashBorad" shows today's bills and sales as the Sale Invoice rows hold them.
+    ' J28 and J31: after a paid bill, "Today Sales", "Cash Counter", "Daily Cash Counter" and "DashBorad"
+    ' show the day's bills, sales and counter cash as the saved rows hold them.
     <Fact>
-    Public Sub ShowTheDashboard()
+    Public Sub ShowTheDaysFigures()
         Dim pos = OpenCounter()
-        OrderTwoItems(pos)
-        Unpark(pos)
-        Ui.Do(Sub()
-                  pos.ChkPayOption.Checked = False
-                  pos.ChkISPaid.Checked = True
-                  pos.ChkNoPrint.Checked = True
-                  Click(pos.SimpleButton2)
-              End Sub)
-        Dim shown As String = Nothing
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        PayABill(pos)
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        Dim shown As New Dictionary(Of String, String)
         Ui.Handlers.Add(Function(f)
                             Dim board = f.Controls.OfType(Of DashBoard)().FirstOrDefault()
-                            If board Is Nothing Then Return False
-                            shown = board.lblBills.Text & "|" & board.lblToday.Text
+                            If board IsNot Nothing Then shown("board") = board.lblBills.Text & "|" & board.lblToday.Text
+                            If TypeOf f Is TodaySalesRecord Then shown("sales") = DirectCast(f, TodaySalesRecord).lblTotal.Text
+                            If TypeOf f Is CashCounterRecord Then shown("cash") = DirectCast(f, CashCounterRecord).lblBalance.Text
+                            Dim daily = TryCast(f, DailyCashCounterReport)
+                            If daily IsNot Nothing Then
+                                Dim view = daily.GridView1
+                                Dim row = Enumerable.Range(0, view.DataRowCount).Single(Function(r) CStr(view.GetRowCellValue(r, "Billing Counter")) = GblCounterName)
+                                shown("daily") = CDbl(view.GetRowCellValue(row, "Cash In")).ToString("n2") & "|" & CDbl(view.GetRowCellValue(row, "Closing")).ToString("n2")
+                            End If
+                            If board Is Nothing AndAlso Not (TypeOf f Is TodaySalesRecord OrElse TypeOf f Is CashCounterRecord OrElse daily IsNot Nothing) Then Return False
                             f.Close()
                             Return True
                         End Function)
         Ui.Do(Sub()
-                  Dim item = pos.BarButtonItem6
-                  item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+                  For Each item In {pos.btnTodaySales, pos.btnCashCounter, pos.BarButtonItem5, pos.BarButtonItem6}
+                      item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+                  Next
               End Sub)
-        Dim bills = CInt(Db.Scalar("select count(*) from [Sale Invoice] where [Company Code] = " & _CompanyCode))
-        Dim sales = CDbl(Db.Scalar("select sum([Grand Total]) from [Sale Invoice] where [Company Code] = " & _CompanyCode))
-        Assert.Equal("Today Bills " & bills & "|Today Rs. " & sales.ToString("n2"), shown)
+        Dim today = " from [Sale Invoice] where [Company Code] = " & _CompanyCode & " and [Invoice Date] = '" & Now.ToString("yyyy-MM-dd") & "'"
+        Dim bills = CInt(Db.Scalar("select count(*)" & today))
+        Dim sales = CDbl(Db.Scalar("select sum([Grand Total])" & today))
+        Assert.Equal("Today Bills " & bills & "|Today Rs. " & sales.ToString("n2"), shown("board"))
+        Assert.Equal("Bills: " & bills & "     Total Sales Rs. " & sales.ToString("n2"), shown("sales"))
+        ' the bill's cash is a CR row of the counter
+        Dim counter = " from Staff_Master where Billing_Counter = '" & GblCounterName & "' and Company_Code = " & _CompanyCode
+        Assert.Equal(35.0, CDbl(Db.Scalar("select Amount" & counter & " and Cr_Dr = 'CR' and Doc_No = '" & invoice & "'")))
+        Dim cashIn = CDbl(Db.Scalar("select sum(Amount)" & counter & " and Cr_Dr = 'CR' and P_Date >= '" & Now.ToString("yyyy-MM-dd") & "'"))
+        Dim balance = CDbl(Db.Scalar("select top 1 Closing_Amount" & counter & " order by ID desc"))
+        Assert.Contains("Cash In Rs. " & cashIn.ToString("n2"), shown("cash"))
+        Assert.EndsWith("Balance Rs. " & balance.ToString("n2"), shown("cash"))
+        Assert.Equal(cashIn.ToString("n2") & "|" & balance.ToString("n2"), shown("daily"))
     End Sub
 
     ' J32: "Shortcut" shows the shortcut panel and locks the bill's panels; its close button frees them.
