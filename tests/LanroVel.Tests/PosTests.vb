@@ -267,15 +267,15 @@ Public Class PosTests
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
     End Sub
 
-    ' Orders the two items, unparks the order and saves it as a bill paid in cash, with "No Print" on;
-    ' gives the parked order's id.
-    Private Function PayABill(pos As frmPOSMain) As String
+    ' Orders the two items, unparks the order and saves it as a bill paid in cash (or left unpaid), with
+    ' "No Print" on; gives the parked order's id.
+    Private Function PayABill(pos As frmPOSMain, Optional paid As Boolean = True) As String
         OrderTwoItems(pos)
         Unpark(pos)
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
         Ui.Do(Sub()
                   pos.ChkPayOption.Checked = False
-                  pos.ChkISPaid.Checked = True
+                  pos.ChkISPaid.Checked = paid
                   pos.ChkNoPrint.Checked = True
                   Click(pos.SimpleButton2)
               End Sub)
@@ -283,16 +283,17 @@ Public Class PosTests
     End Function
 
     ' J26: with the bill layout chosen in the POS settings, "Last Billing Record" lists today's bills;
-    ' "Print" prints the focused one again, and the print lands on the default printer.
+    ' "Print" prints the unpaid bill again, on the default printer, and its pay button settles it in cash.
     <Fact>
-    Public Sub ReprintALastBill()
+    Public Sub ReprintAndSettleALastBill()
         Dim pos = OpenCounter()
         Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
-        PayABill(pos)
+        PayABill(pos, False)
         Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
         Dim printed = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim start = Now.AddSeconds(-2)
         Dim listed As New List(Of String)
+        Dim settling = False
         Ui.Handlers.Add(Function(f)
                             Dim record = TryCast(f, FrmSaleRecord_Print)
                             ' the bills are listed by a background load once the window shows
@@ -302,6 +303,9 @@ Public Class PosTests
                             Next
                             record.GridView1.FocusedRowHandle = listed.IndexOf(invoice)
                             Click(record.SimpleButton2)
+                            Press(record.RepositoryItemButtonEdit1)
+                            settling = record.Panel2.Visible
+                            Click(record.SimpleButton15)
                             record.Close()
                             Return True
                         End Function)
@@ -310,11 +314,14 @@ Public Class PosTests
                   Click(pos.SimpleButton8)
               End Sub)
         Assert.Contains(invoice, listed)
+        Assert.True(settling)
         Dim until = Now.AddSeconds(60)
         While Not IO.Directory.Exists(printed) OrElse Not IO.Directory.GetFiles(printed, "*.pdf").Any(Function(p) IO.File.GetLastWriteTime(p) >= start)
             Assert.True(Now < until, "the bill was not printed again")
             Threading.Thread.Sleep(200)
         End While
+        Assert.Equal("Paid", CStr(Db.Scalar("select Ispaid from [Sale Invoice] where [Invoice ID] = '" & invoice & "'")))
+        Assert.Equal("Cash", CStr(Db.Scalar("select PayType from Payment_Option where Invoice_ID = '" & invoice & "'")))
     End Sub
 
     ' J19: with the payment option on, "Print" opens the payment panel; 20 in cash and 15 by cheque make
