@@ -104,7 +104,9 @@ Public Class FrmPurchase_Order
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         HideAllHeader()
         ' Ribbon lookup runs on a worker task, and only the page selection and the category add
-        ' are posted to the UI thread.
+        ' are posted to the UI thread. The view toggles are the main window's, taken here: on the task,
+        ' Startup would be a new window of its own.
+        Dim main = Startup
         Dim s = Task.Run(
             Sub()
                 Dim pages(Startup.RibbonControl1.Pages.Count - 1) As DevExpress.XtraBars.Ribbon.RibbonPage
@@ -156,18 +158,18 @@ Public Class FrmPurchase_Order
                                                   End If
                                               End If
                                           End Sub
-                Dim bei1 As DevExpress.XtraBars.BarEditItem = (From i In Startup.BarManager1.Items Where i.Name = "edtKeepSortApplied" Select i).FirstOrDefault
+                Dim bei1 As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtKeepSortApplied" Select i).FirstOrDefault
                 AddHandler bei1.EditValueChanged, Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
                                                       ' Unchecked enables fixed groups and checked
                                                       ' disables them; the two toggles below are inverted
                                                       ' the same way.
                                                       If bei1.EditValue = False Then Me.GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True Else Me.GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                   End Sub
-                Dim bei2 As DevExpress.XtraBars.BarEditItem = (From i In Startup.BarManager1.Items Where i.Name = "edtGroupSummary" Select i).FirstOrDefault
+                Dim bei2 As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtGroupSummary" Select i).FirstOrDefault
                 AddHandler bei2.EditValueChanged, Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
                                                       If bei2.EditValue = False Then Me.GridView1.OptionsView.ShowFooter = True Else Me.GridView1.OptionsView.ShowFooter = False
                                                   End Sub
-                Dim bei3 As DevExpress.XtraBars.BarEditItem = (From i In Startup.BarManager1.Items Where i.Name = "edtScrollByPixelInGroups" Select i).FirstOrDefault
+                Dim bei3 As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtScrollByPixelInGroups" Select i).FirstOrDefault
                 AddHandler bei3.EditValueChanged, Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
                                                       If bei3.EditValue = False Then Me.GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True Else Me.GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.False
                                                   End Sub

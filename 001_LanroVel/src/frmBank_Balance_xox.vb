@@ -10,12 +10,13 @@ Public Class frmBank_Balance_xox
         HideAllHeader()
 
         ' This body runs on a thread-pool thread. Only the calls wrapped in Invoke run on this
-        ' control's UI thread.
+        ' control's UI thread. The main window is taken here: on the worker, Startup would be a new one.
+        Dim main = Startup
         Task.Run(Sub()
                      Dim Category As Ribbon.RibbonPageCategory = Nothing, UserbalanceRespage As Ribbon.RibbonPage = Nothing
                      ' Categories are matched by Name, not caption, so changing index 1 creates a
                      ' second category instead of reusing the first.
-                     If Startup.RibbonControl1.PageCategories.Item(CategoryCaptionAndName(1)) Is Nothing Then
+                     If main.RibbonControl1.PageCategories.Item(CategoryCaptionAndName(1)) Is Nothing Then
                          Category = New Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor) With {.Name = CategoryCaptionAndName(1)}
                          UserbalanceRespage = New Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
                          Category.Pages.AddRange(New Ribbon.RibbonPage() {UserbalanceRespage})
@@ -23,7 +24,7 @@ Public Class frmBank_Balance_xox
                          ' ribbon in a single Add.
                          Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(Category))
                      Else
-                         Category = Startup.RibbonControl1.PageCategories.Item(CategoryCaptionAndName(1))
+                         Category = main.RibbonControl1.PageCategories.Item(CategoryCaptionAndName(1))
                          UserbalanceRespage = Category.Pages.Item(PageCaptionAndName(1))
                          ' The category can exist without this page, for example when another
                          ' screen created the category. In that case only the page is added.

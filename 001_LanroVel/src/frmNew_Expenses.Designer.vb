@@ -537,7 +537,7 @@ Partial Class frmNew_Expenses
         Me.CategoryGridLookUpEdit.Properties.Appearance.Options.UseFont = True
         Me.CategoryGridLookUpEdit.Properties.Appearance.Options.UseTextOptions = True
         Me.CategoryGridLookUpEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.CategoryGridLookUpEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis)})
+        Me.CategoryGridLookUpEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)})
         Me.CategoryGridLookUpEdit.Properties.DataSource = Me.BindingSource4
         Me.CategoryGridLookUpEdit.Properties.DisplayMember = "SubCategory"
         Me.CategoryGridLookUpEdit.Properties.NullText = ""
