@@ -111,7 +111,7 @@ Public Class EditorsTests
         Ui.Do(Sub() ClickItem(RibbonItem(category, caption)))
     End Sub
 
-    Private Shared Sub ClickItem(item As DevExpress.XtraBars.BarItem)
+    Friend Shared Sub ClickItem(item As DevExpress.XtraBars.BarItem)
         item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
     End Sub
 

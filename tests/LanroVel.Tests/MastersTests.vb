@@ -346,7 +346,7 @@ Public Class MastersTests
     End Sub
 
     ' A bank of the company with an opening deposit, as New_Bank_Ledger (ribbon "New") keeps it; its id.
-    Private Function BankWithDeposit(name As String, amount As Decimal) As Integer
+    Private Function BankWithDeposit(name As String, amount As Decimal, Optional open As Action = Nothing) As Integer
         Db.Scalar("INSERT INTO Banks ([Bank Name], [Company Code]) VALUES ('" & name & "', " & _CompanyCode & ")")
         Dim bank = CInt(Db.Scalar("SELECT id FROM Banks WHERE [Bank Name] = '" & name & "'"))
         OnDialog(Of New_Bank_Ledger)(Sub(f)
@@ -354,7 +354,7 @@ Public Class MastersTests
                                          f.SpinEdit1.EditValue = amount
                                          f.SimpleButton1.PerformClick()
                                      End Sub)
-        Run(Sub() Child(New New_Bank_Ledger("", 0), False))
+        Run(If(open, Sub() Child(New New_Bank_Ledger("", 0), False)))
         Return bank
     End Function
 
@@ -390,6 +390,78 @@ Public Class MastersTests
         Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [GST Tin], [Company Code]) VALUES ('" & name & "', 'x', 'Goa', 'Business', '30AAAAA" & name.Length & "', " & _CompanyCode & ")")
         Return CInt(Db.Scalar("SELECT id FROM Business WHERE [Business Name] = '" & name & "'"))
     End Function
+
+    ' Opens the bank book as the main window does. Its task puts the page into the ribbon before the page's items and
+    ' selects the page last: that is waited for.
+    Private Shared Function BankBookOpened() As frmBank_Balance_xox
+        Dim book = CType(EditorsTests.OpenList(Function() New frmBank_Balance_xox(), "ldguserbalance"), frmBank_Balance_xox)
+        Dim until = Now.AddSeconds(15)
+        Do Until Ui.Get(Function() If(Global.LanroVel.My.MyProject.Forms.Startup.RibbonControl1.SelectedPage?.Name, "") = "blanacepage") OrElse Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Return book
+    End Function
+
+    ' J101: the bank book builds its ribbon page in the main window; its "Deposite Withdral" keeps a bank entry, and the
+    ' book opened again lists the bank with its balance.
+    <Fact>
+    Public Sub BankBook()
+        BankBookOpened()
+        Dim bank = BankWithDeposit("Axis", 700D, Sub() EditorsTests.ClickItem(EditorsTests.RibbonItem("ldguserbalance", "Deposite" & vbCrLf & "Withdral")))
+        Assert.Equal(700, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Bank Balance Ledger] WHERE Type = 'Opening' AND identy = " & bank)))
+        Dim book = BankBookOpened()
+        Assert.Contains("Axis", Ui.Get(Function() New BindingSource(book.SqlDataSource1, "Bank Balance").Cast(Of DataRowView).Select(Function(r) CStr(r("Bank Name"))).ToList()))
+    End Sub
+
+    ' J104: a local expense from the bank book's "Expense": kept under its category, and the amount paid in the chosen
+    ' contact's ledger.
+    <Fact>
+    Public Sub LocalExpense()
+        Dim business = Contact("Mehta Traders")
+        Db.Scalar("INSERT INTO [Business Balance Ledger] (Identy, [Closing Balance], [Company Code]) VALUES (" & business & ", 1000, " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO tblExpensesCategoryxoxo (CategoryName, SubCategory, [Company Code]) VALUES ('Office', 'Stationery', " & _CompanyCode & ")")
+        Dim category = CInt(Db.Scalar("SELECT id FROM tblExpensesCategoryxoxo WHERE SubCategory = 'Stationery'"))
+        BankBookOpened()
+        OnDialog(Of frmNew_Expenses)(Sub(f)
+                                         ' The contacts come from the form's task.
+                                         Dim until = Now.AddSeconds(15)
+                                         Do While f.BindingSource2.Count = 0 AndAlso Now < until
+                                             Application.DoEvents()
+                                         Loop
+                                         ' The contact picked in the drop-down's grid (its handler reads the focused row).
+                                         ClickButton(f.GridLookUpEdit1, 0)
+                                         f.GridLookUpEdit1.Properties.View.FocusedRowHandle = RowWith(f.GridLookUpEdit1.Properties.View, "id", CStr(business))
+                                         Enter(f.GridLookUpEdit1, business)
+                                         ClickButton(f.GridLookUpEdit1, 0)
+                                         Enter(f.CategoryGridLookUpEdit, category)
+                                         Enter(f.AmountSpinEdit, 250D)
+                                         EditorsTests.ClickItem(f.BarButtonItem1)
+                                     End Sub)
+        Run(Sub() EditorsTests.ClickItem(EditorsTests.RibbonItem("ldguserbalance", "Expense")))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM tblExpenses WHERE Type = 'Un-Billed' AND Amount = 250 AND Category = " & category & " AND [Business/Customer] = " & business)))
+        Assert.Equal(1250, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Expenses' AND Identy = " & business)))
+    End Sub
+
+    ' J105: the expense form's "+" beside the category opens the category list; a category made there ("New") with a
+    ' sub-category is in the form's list.
+    <Fact>
+    Public Sub ExpenseCategoryFromTheExpenseForm()
+        Dim categories As List(Of String) = Nothing
+        OnDialog(Of frmNew_Category_xox)(Sub(c)
+                                             c.TextEdit1.Text = "Travel"
+                                             OnEditForm(c, "SubCategory", "Taxi")
+                                             c.SimpleButton2.PerformClick()
+                                             c.SimpleButton1.PerformClick()
+                                         End Sub)
+        OnDialog(Of frmCategory_List_xox)(Sub(l) l.SimpleButton1.PerformClick())
+        OnDialog(Of frmNew_Expenses)(Sub(f)
+                                         ClickButton(f.CategoryGridLookUpEdit, 1)
+                                         categories = f.BindingSource4.Cast(Of DataRowView).Select(Function(r) CStr(r("SubCategory"))).ToList()
+                                     End Sub)
+        Run(Sub() Child(New frmNew_Expenses(""), False))
+        Assert.Contains("Taxi", categories)
+        Assert.Equal("Travel", Db.Scalar("SELECT CategoryName FROM tblExpensesCategoryxoxo WHERE SubCategory = 'Taxi'"))
+    End Sub
 
     ' The values a grid shows in one field, row by row.
     Private Shared Function Shown(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of String)
@@ -487,6 +559,27 @@ Public Class MastersTests
                                   End Sub)
         Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
         Assert.Contains("Beverages", groups)
+    End Sub
+
+    ' The item form's "+" beside the brand opens the brands of the chosen product type; the brand added there is in the
+    ' form's list (tags, offers and units go the item group's way).
+    <Fact>
+    Public Sub BrandFromTheItemForm()
+        Db.Scalar("INSERT INTO [Product Type] (Name, [Company Code]) VALUES ('Snacks', " & _CompanyCode & ")")
+        Dim type = CInt(Db.Scalar("SELECT id FROM [Product Type] WHERE Name = 'Snacks'"))
+        Dim brands As List(Of String) = Nothing
+        OnDialog(Of frmAddBrands)(Sub(b)
+                                      OnEditForm(b, "Name", "Haldiram")
+                                      b.SimpleButton1.PerformClick()
+                                      b.SimpleButton4.PerformClick()
+                                  End Sub)
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      Enter(f.LookUpEdit1, type)
+                                      ClickButton(f.LookUpEdit2, 1)
+                                      brands = Column(f.DrateNex_OfficeDataSet.Brand, "Name")
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
+        Assert.Contains("Haldiram", brands)
     End Sub
 
     ' J94: the contact form's "+" beside the group opens the business groups; the group added there is in its list.
