@@ -428,11 +428,7 @@ Public Class MastersTests
                                          Do While f.BindingSource2.Count = 0 AndAlso Now < until
                                              Application.DoEvents()
                                          Loop
-                                         ' The contact picked in the drop-down's grid (its handler reads the focused row).
-                                         ClickButton(f.GridLookUpEdit1, 0)
-                                         f.GridLookUpEdit1.Properties.View.FocusedRowHandle = RowWith(f.GridLookUpEdit1.Properties.View, "id", CStr(business))
-                                         Enter(f.GridLookUpEdit1, business)
-                                         ClickButton(f.GridLookUpEdit1, 0)
+                                         PickInList(f.GridLookUpEdit1, business)
                                          Enter(f.CategoryGridLookUpEdit, category)
                                          Enter(f.AmountSpinEdit, 250D)
                                          EditorsTests.ClickItem(f.BarButtonItem1)
@@ -440,6 +436,29 @@ Public Class MastersTests
         Run(Sub() EditorsTests.ClickItem(EditorsTests.RibbonItem("ldguserbalance", "Expense")))
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM tblExpenses WHERE Type = 'Un-Billed' AND Amount = 250 AND Category = " & category & " AND [Business/Customer] = " & business)))
         Assert.Equal(1250, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Expenses' AND Identy = " & business)))
+    End Sub
+
+    ' J104: a purchase expense from the main ribbon: the amount is the picked purchase invoice's grand total, kept as paid
+    ' against that purchase under the chosen GST kind.
+    <Fact>
+    Public Sub PurchaseExpense()
+        Dim business = Contact("Joshi Suppliers")
+        Db.Scalar("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Grand Total], [Company Code]) VALUES ('PI-7', '" & business & "', 480, " & _CompanyCode & ")")
+        Dim invoice = CInt(Db.Scalar("SELECT id FROM [Purchase Invoice] WHERE [Invoice ID] = 'PI-7'"))
+        OnDialog(Of frmNew_Expenses)(Sub(f)
+                                         PickInList(f.AllPurchasesGridLookUpEdit, invoice)
+                                         EditorsTests.ClickItem(f.BarButtonItem2)
+                                     End Sub)
+        Run(Sub() EditorsTests.ClickItem(Global.LanroVel.My.MyProject.Forms.Startup.BarButtonItem172))
+        Assert.Equal(480, CInt(Db.Scalar("SELECT Amount FROM tblExpenses WHERE Type = 'With GST' AND [Payment Against Purchase] = 'True' AND InvoiceID = '" & invoice & "'")))
+    End Sub
+
+    ' Picks a row in a grid look-up's drop-down as a click on it does (the forms' handlers read the focused row).
+    Private Shared Sub PickInList(editor As DevExpress.XtraEditors.GridLookUpEdit, id As Integer)
+        ClickButton(editor, 0)
+        editor.Properties.View.FocusedRowHandle = RowWith(editor.Properties.View, "id", CStr(id))
+        Enter(editor, id)
+        ClickButton(editor, 0)
     End Sub
 
     ' J105: the expense form's "+" beside the category opens the category list; a category made there ("New") with a
