@@ -482,6 +482,29 @@ Public Class MastersTests
         Assert.Equal("Travel", Db.Scalar("SELECT CategoryName FROM tblExpensesCategoryxoxo WHERE SubCategory = 'Taxi'"))
     End Sub
 
+    ' J105: the category list's "Edit" renames a category, its "Delete" (after the question) removes it.
+    <Fact>
+    Public Sub EditAndDeleteAnExpenseCategory()
+        Db.Scalar("INSERT INTO tblExpensesCategoryxoxo (CategoryName, SubCategory, [Company Code]) VALUES ('Rent', 'Shop', " & _CompanyCode & ")")
+        Dim id = CInt(Db.Scalar("SELECT id FROM tblExpensesCategoryxoxo WHERE SubCategory = 'Shop'"))
+        Dim renamed As Object = Nothing
+        Ui.MessageAnswer = DialogResult.Yes
+        OnDialog(Of frmNew_Category_xox)(Sub(c)
+                                             c.TextEdit1.Text = "Lease"
+                                             c.SimpleButton1.PerformClick()
+                                         End Sub)
+        OnDialog(Of frmCategory_List_xox)(Sub(l)
+                                              l.GridView1.FocusedRowHandle = RowWith(l.GridView1, "id", CStr(id))
+                                              l.SimpleButton2.PerformClick()
+                                              renamed = Db.Scalar("SELECT CategoryName FROM tblExpensesCategoryxoxo WHERE id = " & id)
+                                              l.GridView1.FocusedRowHandle = RowWith(l.GridView1, "id", CStr(id))
+                                              l.SimpleButton3.PerformClick()
+                                          End Sub)
+        Run(Sub() Child(New frmCategory_List_xox(), False))
+        Assert.Equal("Lease", renamed)
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM tblExpensesCategoryxoxo WHERE id = " & id)))
+    End Sub
+
     ' The values a grid shows in one field, row by row.
     Private Shared Function Shown(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of String)
         Return Ui.Get(Function() Enumerable.Range(0, view.DataRowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, field))).ToList())
