@@ -1,0 +1,121 @@
+Imports System.Reflection
+Imports LanroVel
+
+' Charts and pivot (issue 9): the monthly GST view's pie charts (J130), the salesman reports' bar charts
+' (J124, J125) and the table picker's pivot of the tables by type, each opened as the program opens it.
+Public Class ChartsTests
+    Implements IClassFixture(Of Database)
+
+    Private ReadOnly Db As Database
+
+    Public Sub New(db As Database)
+        Me.Db = db
+        Ui.Reset()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Setting"))
+        Session.SignInAsAdmin()
+    End Sub
+
+    ' The points a chart draws for its series: the series' own, or one for each row of the chart's data.
+    Private Shared Function Points(chart As DevExpress.XtraCharts.ChartControl, series As Integer) As String()
+        Dim drawn = GetType(DevExpress.XtraCharts.ChartControl).GetMethod("PointsOf", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(chart, {chart.Series(series)})
+        Return CType(drawn, IEnumerable(Of DevExpress.XtraCharts.SeriesPoint)).Select(Function(p) Convert.ToString(p.Argument) & ": " & p.Values(0)).ToArray()
+    End Function
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+    ' J130: the GST view opens on the year 2019 with its sales' and purchases' taxes in the two pies; the
+    ' month picked in its bar narrows both pies to that month, and the label gives the tax difference.
+    <Fact>
+    Public Sub MonthlyGstCharts()
+        Dim c = _CompanyCode
+        Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('M1', '2019-03-05', {c}, 180, 0, 90, 90, 0, 1180, 'March', 2019), ('M2', '2019-04-05', {c}, 50, 50, 0, 0, 0, 550, 'April', 2019), ('M3', '2020-03-05', {c}, 7, 7, 0, 0, 0, 107, 'March', 2020)")
+        Db.Scalar($"INSERT INTO [Purchase Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('P1', '2019-03-02', {c}, 60, 0, 30, 30, 0, 560, 'March', 2019)")
+        Dim screen = CType(EditorsTests.OpenList(Function() New frmMonthly_Report_xox, "rctaxreturn"), frmMonthly_Report_xox)
+        Ui.Do(Sub()
+                  Assert.Equal({"IGST: 50", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
+                  Dim march = Descendants(screen.NavBarControl1).OfType(Of LinkLabel).First(Function(l) l.Text = "March")
+                  GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(march, {New LinkLabelLinkClickedEventArgs(march.Links(0))})
+                  Assert.Equal({"IGST: 0", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
+                  Assert.Equal({"IGST: 0", "CGST: 30", "SGST: 30", "CESS: 0"}, Points(screen.ChartControl2, 0))
+                  Assert.Equal("120", screen.lblDiffernet.Text)
+              End Sub)
+    End Sub
+
+    ' Two salesmen's sales on 10 June 2019 (one deleted invoice among them), once for the class.
+    Private Shared Seeded As Boolean
+    Private Sub SalesmenWithSales()
+        If Seeded Then Return
+        Dim c = _CompanyCode
+        Db.Scalar($"INSERT INTO SalesMan_Master (Saleman_Code, Saleman_Name, Company_ID) VALUES ('S1', 'Ravi', {c}), ('S2', 'Asha', {c})")
+        Dim ravi = CInt(Db.Scalar("SELECT Salesman_ID FROM SalesMan_Master WHERE Saleman_Name = 'Ravi'"))
+        Dim asha = CInt(Db.Scalar("SELECT Salesman_ID FROM SalesMan_Master WHERE Saleman_Name = 'Asha'"))
+        Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Tea', " & c & "), ('Cake', " & c & ")")
+        Dim tea = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Tea'"))
+        Dim cake = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Cake'"))
+        For Each sale In {(ravi, tea, 100.0, False), (ravi, cake, 50.0, False), (asha, tea, 30.0, False), (asha, cake, 999.0, True)}
+            Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Grand Total], [Salesman_ID], [Is_Deleted]) VALUES ('S', '2019-06-10', {c}, {sale.Item3}, {sale.Item1}, {If(sale.Item4, 1, 0)})")
+            Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([Item], [Quantity], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('{sale.Item2}', 1, {sale.Item3}, (SELECT MAX(id) FROM [Sale Invoice]), {c})")
+        Next
+        Seeded = True
+    End Sub
+
+    ' Searches 10 June 2019 on a salesman report: its date editors, then its Search button.
+    Private Shared Sub SearchJune10(from As DevExpress.XtraEditors.DateEdit, [to] As DevExpress.XtraEditors.DateEdit, search As DevExpress.XtraEditors.SimpleButton)
+        Ui.Do(Sub()
+                  from.DateTime = New Date(2019, 6, 10)
+                  [to].DateTime = New Date(2019, 6, 10)
+                  search.PerformClick()
+              End Sub)
+    End Sub
+
+    ' J124: the salesman report opens on today (no sales); searching the day of the sales charts each
+    ' salesman's total, the deleted invoice left out.
+    <Fact>
+    Public Sub SalesmanChart()
+        SalesmenWithSales()
+        Dim screen = CType(EditorsTests.OpenList(Function() New SalesManWiseReport, "ctrSalesManWiseReport"), SalesManWiseReport)
+        Assert.Empty(Ui.Get(Function() Points(screen.ChartControl1, 0)))
+        SearchJune10(screen.DateEdit1, screen.DateEdit2, screen.SimpleButton1)
+        Assert.Equal({"Asha: 30", "Ravi: 150"}, Ui.Get(Function() Points(screen.ChartControl1, 0)))
+    End Sub
+
+    ' J125: the salesman item-wise report charts the item lines by salesman and by item.
+    <Fact>
+    Public Sub SalesmanItemChart()
+        SalesmenWithSales()
+        Dim screen = CType(EditorsTests.OpenList(Function() New SalesManItemWiseReport, "ctrSalesManItemWiseReport"), SalesManItemWiseReport)
+        SearchJune10(screen.DateEdit1, screen.DateEdit2, screen.SimpleButton1)
+        Ui.Do(Sub()
+                  Assert.Equal({"Asha: 30", "Ravi: 50", "Ravi: 100"}, Points(screen.ChartControl1, 0))
+                  Assert.Equal({"Tea: 30", "Cake: 50", "Tea: 100"}, Points(screen.ChartControl1, 1))
+              End Sub)
+    End Sub
+
+    ' The table picker (the POS's and the captain's "View Table") counts the company's tables by their
+    ' state in its pivot: a row per capacity and table, a column per state, and grand totals.
+    <Fact>
+    Public Sub TablePickerPivot()
+        Dim c = _CompanyCode
+        Db.Scalar($"INSERT INTO Table_Master (Table_Name, [Type], Capacity, Company_ID) VALUES ('T1', 'Blank Table', 4, {c}), ('T2', 'Blank Table', 2, {c}), ('T3', 'Running Table', 4, {c}), ('X1', 'Blank Table', 4, {c + 1})")
+        Dim cells As DataTable = Nothing
+        Ui.Handlers.Add(Function(f)
+                            Dim pick = TryCast(f, FrmTableDisplay)
+                            If pick Is Nothing Then Return False
+                            cells = CType(pick.PivotGridControl1.Controls.OfType(Of DataGridView).Single().DataSource, DataTable)
+                            pick.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Child(New FrmTableDisplay, False))
+        Dim total = cells.Rows.Cast(Of DataRow).Single(Function(r) CStr(r(0)) = "Grand Total")
+        Assert.Equal(2, CInt(total("Blank Table")))
+        Assert.Equal(1, CInt(total("Running Table")))
+        Assert.Equal(3, CInt(total("Grand Total")))
+        Dim t3 = cells.Rows.Cast(Of DataRow).Single(Function(r) CStr(r(0)) = "4 | T3")
+        Assert.True(IsDBNull(t3("Blank Table")))
+        Assert.Equal(1, CInt(t3("Running Table")))
+    End Sub
+
+End Class
