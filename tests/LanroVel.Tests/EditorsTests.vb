@@ -480,6 +480,16 @@ Public Class EditorsTests
                                  End Sub)
         Click("ctrpayment", "Edit")
         Assert.Equal(300.0, CDbl(Db.Scalar("SELECT Amount FROM Receipt WHERE id = " & id)))
+        ' J53: its PDF (Receipt_Report.repx, exported after the list's task hands it back to the window) shows the new amount.
+        Focus(list.GridView1, id)
+        Dim pdf = Path.Combine(Path.GetTempPath(), "receipt" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Click("ctrpayment", "PDF")
+        Dim until = Now.AddSeconds(30)
+        Do Until Ui.Messages.Any(Function(m) m.Contains("Open location")) OrElse Now > until
+            Threading.Thread.Sleep(200)
+        Loop
+        Assert.Contains("300.00", ReportsTests.PdfText(pdf))
         Focus(list.GridView1, id)
         Ui.MessageAnswer = DialogResult.Yes
         Click("ctrpayment", "Delete")

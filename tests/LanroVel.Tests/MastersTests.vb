@@ -366,13 +366,21 @@ Public Class MastersTests
         Assert.Equal(500, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Bank Balance Ledger] WHERE Type = 'Opening' AND Credit = 500 AND identy = " & bank)))
     End Sub
 
-    ' J99: the bank accounts list shows the bank's ledger; "Adjust" adds to its balance, "Remove" deletes it.
+    ' J99: the bank accounts list shows the bank's ledger and its credit and debit in the chart; the ribbon's PDF
+    ' exports its ledger report (Bank_Ledger_Report.repx); "Adjust" adds to its balance, "Remove" deletes it.
     <Fact>
     Public Sub BankAccounts()
         Dim bank = BankWithDeposit("Indian Bank", 300D)
         Dim list = Panel(Function() New frmBank())
         Ui.Do(Sub() list.AdvBandedGridView2.FocusedRowHandle = RowWith(list.AdvBandedGridView2, "Bank Name", "Indian Bank"))
         Assert.Equal({"Opening"}, Shown(list.GridView1, "Type"))
+        Assert.Equal({"Credit: 300", "Debit: 0"}, Ui.Get(Function() list.ChartControl1.Series(0).Points.Select(Function(p) Convert.ToString(p.Argument) & ": " & p.Values(0)).ToArray()))
+        Dim pdf = Path.Combine(Path.GetTempPath(), "bank" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        EditorsTests.Click("ldguserbalance", "PDF")
+        Dim text = ReportsTests.PdfText(pdf)
+        Assert.Contains("Indian Bank", text)
+        Assert.Contains("300.00", text)
         OnDialog(Of New_Bank_Ledger)(Sub(f)
                                          f.SpinEdit1.EditValue = 200D
                                          f.SimpleButton1.PerformClick()

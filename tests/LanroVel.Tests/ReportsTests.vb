@@ -96,7 +96,7 @@ Public Class ReportsTests
     End Function
 
     ' The text of a PDF file (poppler's pdftotext).
-    Private Shared Function PdfText(file As String) As String
+    Friend Shared Function PdfText(file As String) As String
         Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Return p.StandardOutput.ReadToEnd()
         End Using
