@@ -26,22 +26,65 @@ Public Class ChartsTests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
-    ' J130: the GST view opens on the year 2019 with its sales' and purchases' taxes in the two pies; the
-    ' month picked in its bar narrows both pies to that month, and the label gives the tax difference.
-    <Fact>
-    Public Sub MonthlyGstCharts()
+    ' Sales of March and April 2019 (one March line of HSN 0902) and of March 2020, a purchase of March 2019;
+    ' the GST view opened as the main window opens it (on 2019), March picked in its months' bar.
+    Private Shared GstSeeded As Boolean
+    Private Function GstViewOnMarch() As frmMonthly_Report_xox
         Dim c = _CompanyCode
-        Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('M1', '2019-03-05', {c}, 180, 0, 90, 90, 0, 1180, 'March', 2019), ('M2', '2019-04-05', {c}, 50, 50, 0, 0, 0, 550, 'April', 2019), ('M3', '2020-03-05', {c}, 7, 7, 0, 0, 0, 107, 'March', 2020)")
-        Db.Scalar($"INSERT INTO [Purchase Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('P1', '2019-03-02', {c}, 60, 0, 30, 30, 0, 560, 'March', 2019)")
+        If Not GstSeeded Then
+            Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('M1', '2019-03-05', {c}, 180, 0, 90, 90, 0, 1180, 'March', 2019), ('M2', '2019-04-05', {c}, 50, 50, 0, 0, 0, 550, 'April', 2019), ('M3', '2020-03-05', {c}, 7, 7, 0, 0, 0, 107, 'March', 2020)")
+            Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([HSN/SAC], [Quantity], [Taxable Values], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('0902', 10, 1000, 1180, (SELECT id FROM [Sale Invoice] WHERE [Invoice ID] = 'M1'), {c})")
+            Db.Scalar($"INSERT INTO [Purchase Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('P1', '2019-03-02', {c}, 60, 0, 30, 30, 0, 560, 'March', 2019)")
+            GstSeeded = True
+        End If
         Dim screen = CType(EditorsTests.OpenList(Function() New frmMonthly_Report_xox, "rctaxreturn"), frmMonthly_Report_xox)
         Ui.Do(Sub()
                   Assert.Equal({"IGST: 50", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
                   Dim march = Descendants(screen.NavBarControl1).OfType(Of LinkLabel).First(Function(l) l.Text = "March")
                   GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(march, {New LinkLabelLinkClickedEventArgs(march.Links(0))})
+              End Sub)
+        Return screen
+    End Function
+
+    ' J130: the GST view opens with the year's sales' and purchases' taxes in its two pies; the month picked
+    ' narrows both pies to that month, and the label gives the tax difference.
+    <Fact>
+    Public Sub MonthlyGstCharts()
+        Dim screen = GstViewOnMarch()
+        Ui.Do(Sub()
                   Assert.Equal({"IGST: 0", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
                   Assert.Equal({"IGST: 0", "CGST: 30", "SGST: 30", "CESS: 0"}, Points(screen.ChartControl2, 0))
                   Assert.Equal("120", screen.lblDiffernet.Text)
               End Sub)
+    End Sub
+
+    ' J132: the view's "GSTR-1 Excel" asks where to save, sums the month's lines by HSN (its workbook on a
+    ' task), and once done its OK hands the chosen file to the actions window.
+    <Fact>
+    Public Sub Gstr1Excel()
+        GstViewOnMarch()
+        Dim xlsx = Path.Combine(Path.GetTempPath(), "gstr1" & Guid.NewGuid().ToString("N") & ".xlsx")
+        BackupTests.AnswerDialogWith(xlsx)
+        Dim hsn As DataRow = Nothing, saved As String = Nothing
+        Ui.Handlers.Add(Function(f)
+                            Dim export = TryCast(f, frmGSTR_1_Json)
+                            If export Is Nothing OrElse Not export.SimpleButton1.Enabled OrElse hsn IsNot Nothing Then Return export IsNot Nothing
+                            hsn = CType(export.GridView1.GetDataRow(0), DataRow)
+                            export.BeginInvoke(New Action(Sub() export.SimpleButton1.PerformClick()))
+                            Return True
+                        End Function)
+        Ui.Handlers.Add(Function(f)
+                            Dim actions = TryCast(f, frmActions)
+                            If actions Is Nothing Then Return False
+                            saved = actions.LabelControl2.Text
+                            actions.Close()
+                            Return True
+                        End Function)
+        EditorsTests.Click("rctaxreturn", "GSTR-1 Excel")
+        Assert.Equal("", String.Join(vbLf, Ui.Messages))
+        Assert.Equal("0902", CStr(hsn("HSN/SAC")))
+        Assert.Equal(1000.0, CDbl(hsn("Sum_Taxable Values")))
+        Assert.Equal(xlsx, saved)
     End Sub
 
     ' Two salesmen's sales on 10 June 2019 (one deleted invoice among them), once for the class.
