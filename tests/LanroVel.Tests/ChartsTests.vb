@@ -58,19 +58,19 @@ Public Class ChartsTests
               End Sub)
     End Sub
 
-    ' J132: the view's "GSTR-1 Excel" asks where to save, sums the month's lines by HSN (its workbook on a
-    ' task), and once done its OK hands the chosen file to the actions window.
-    <Fact>
-    Public Sub Gstr1Excel()
-        GstViewOnMarch()
-        Dim xlsx = Path.Combine(Path.GetTempPath(), "gstr1" & Guid.NewGuid().ToString("N") & ".xlsx")
-        BackupTests.AnswerDialogWith(xlsx)
-        Dim hsn As DataRow = Nothing, saved As String = Nothing
+    ' Clicks an export on the GST view's ribbon and answers its save dialog with a new file; once the export's
+    ' window T is done, takes its grid's first row and presses its OK. Gives the row, the file, and the file
+    ' the actions window then offers.
+    Private Function Export(Of T As Form)(caption As String, extension As String, view As Func(Of T, DevExpress.XtraGrid.Views.Grid.GridView), ok As Func(Of T, DevExpress.XtraEditors.SimpleButton)) As (Row As DataRow, File As String, Saved As String)
+        Dim target = Path.Combine(Path.GetTempPath(), "gstr" & Guid.NewGuid().ToString("N") & extension)
+        BackupTests.AnswerDialogWith(target)
+        Dim row As DataRow = Nothing, saved As String = Nothing
         Ui.Handlers.Add(Function(f)
-                            Dim export = TryCast(f, frmGSTR_1_Json)
-                            If export Is Nothing OrElse Not export.SimpleButton1.Enabled OrElse hsn IsNot Nothing Then Return export IsNot Nothing
-                            hsn = CType(export.GridView1.GetDataRow(0), DataRow)
-                            export.BeginInvoke(New Action(Sub() export.SimpleButton1.PerformClick()))
+                            If TypeOf f IsNot T Then Return False
+                            Dim window = CType(f, T)
+                            If Not ok(window).Enabled OrElse row IsNot Nothing Then Return True
+                            row = view(window).GetDataRow(0)
+                            window.BeginInvoke(New Action(Sub() ok(window).PerformClick()))
                             Return True
                         End Function)
         Ui.Handlers.Add(Function(f)
@@ -80,11 +80,28 @@ Public Class ChartsTests
                             actions.Close()
                             Return True
                         End Function)
-        EditorsTests.Click("rctaxreturn", "GSTR-1 Excel")
+        EditorsTests.Click("rctaxreturn", caption)
         Assert.Equal("", String.Join(vbLf, Ui.Messages))
-        Assert.Equal("0902", CStr(hsn("HSN/SAC")))
-        Assert.Equal(1000.0, CDbl(hsn("Sum_Taxable Values")))
-        Assert.Equal(xlsx, saved)
+        Return (row, target, saved)
+    End Function
+
+    ' J132: the view's "GSTR-1 Excel" sums the month's lines by HSN (its workbook on a task) into the file asked for.
+    <Fact>
+    Public Sub Gstr1Excel()
+        GstViewOnMarch()
+        Dim done = Export(Of frmGSTR_1_Json)("GSTR-1 Excel", ".xlsx", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Assert.Equal("0902", CStr(done.Row("HSN/SAC")))
+        Assert.Equal(1000.0, CDbl(done.Row("Sum_Taxable Values")))
+        Assert.Equal(done.File, done.Saved)
+    End Sub
+
+    ' J134: the view's "GSTR-3B" sums the month's purchases into the file asked for.
+    <Fact>
+    Public Sub Gstr3B()
+        GstViewOnMarch()
+        Dim done = Export(Of frmGSTR_3_B)("GSTR-3B", ".xlsx", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Assert.Equal(30.0, CDbl(done.Row("Total CGST")))
+        Assert.Equal(done.File, done.Saved)
     End Sub
 
     ' Two salesmen's sales on 10 June 2019 (one deleted invoice among them), once for the class.
