@@ -423,7 +423,7 @@ Public Class EditorsTests
     <Fact>
     Public Sub PurchaseOrderIsCreatedInvoicedPrintedAndDeleted()
         ' J69-J72: the order list's New saves two lines, Order To Invoice saves them as a purchase invoice,
-        ' Print previews the order, and the main window's Delete Order removes the order and its lines.
+        ' Print and Quick Print preview the order (its two layouts), and the main window's Delete Order removes the order and its lines.
         Seed()
         Dim list = CType(OpenList(Function() New FrmPurchase_Order, "PurchaseOrder"), FrmPurchase_Order)
         Dim id = NewDocument(Of FrmNewPurchase_Order)("PurchaseOrder", "Purchase_Invoice_Order", Sub(f)
@@ -443,15 +443,16 @@ Public Class EditorsTests
         Dim inv = CInt(Db.Scalar("SELECT MAX(id) FROM [Purchase Invoice]"))
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & inv & "'")))
         Focus(list.GridView1, id)
-        Dim pages = ""
+        Dim pages As New List(Of String)
         Ui.Handlers.Add(Function(f)
                             If f.Text <> "Print Preview" Then Return False
-                            pages = f.Controls.OfType(Of ToolStrip)().Single().Items(1).Text
+                            pages.Add(f.Controls.OfType(Of ToolStrip)().Single().Items(1).Text)
                             f.Close()
                             Return True
                         End Function)
         Click("PurchaseOrder", "Print")
-        Assert.Equal("1 page(s)", pages)
+        Click("PurchaseOrder", "Quick Print")
+        Assert.Equal({"1 page(s)", "1 page(s)"}, pages)
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Do(Sub() ClickItem(MainForm.edtDeleteOrder))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order WHERE id = " & id)))
