@@ -884,7 +884,7 @@ Partial Class frmMonthly_Report_xox
         '
         Me.NavBarItem10.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
         Me.NavBarItem10.Appearance.Options.UseFont = True
-        Me.NavBarItem10.Caption = "Octomber"
+        Me.NavBarItem10.Caption = "October"
         Me.NavBarItem10.Name = "NavBarItem10"
         '
         'NavBarItem11

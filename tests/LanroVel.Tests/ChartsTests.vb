@@ -26,22 +26,22 @@ Public Class ChartsTests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
-    ' Sales of March and April 2019 (one March line of HSN 0902) and of March 2020, a purchase of March 2019;
-    ' the GST view opened as the main window opens it (on 2019), March picked in its months' bar.
+    ' Sales of October and April 2019 (one October line of HSN 0902) and of March 2020, a purchase of October
+    ' 2019; the GST view opened as the main window opens it (on 2019), October picked in its months' bar.
     Private Shared GstSeeded As Boolean
-    Private Function GstViewOnMarch() As frmMonthly_Report_xox
+    Private Function GstViewOnOctober() As frmMonthly_Report_xox
         Dim c = _CompanyCode
         If Not GstSeeded Then
-            Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('M1', '2019-03-05', {c}, 180, 0, 90, 90, 0, 1180, 'March', 2019), ('M2', '2019-04-05', {c}, 50, 50, 0, 0, 0, 550, 'April', 2019), ('M3', '2020-03-05', {c}, 7, 7, 0, 0, 0, 107, 'March', 2020)")
+            Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('M1', '2019-10-05', {c}, 180, 0, 90, 90, 0, 1180, 'October', 2019), ('M2', '2019-04-05', {c}, 50, 50, 0, 0, 0, 550, 'April', 2019), ('M3', '2020-03-05', {c}, 7, 7, 0, 0, 0, 107, 'March', 2020)")
             Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([HSN/SAC], [Quantity], [Taxable Values], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('0902', 10, 1000, 1180, (SELECT id FROM [Sale Invoice] WHERE [Invoice ID] = 'M1'), {c})")
-            Db.Scalar($"INSERT INTO [Purchase Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('P1', '2019-03-02', {c}, 60, 0, 30, 30, 0, 560, 'March', 2019)")
+            Db.Scalar($"INSERT INTO [Purchase Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('P1', '2019-10-02', {c}, 60, 0, 30, 30, 0, 560, 'October', 2019)")
             GstSeeded = True
         End If
         Dim screen = CType(EditorsTests.OpenList(Function() New frmMonthly_Report_xox, "rctaxreturn"), frmMonthly_Report_xox)
         Ui.Do(Sub()
                   Assert.Equal({"IGST: 50", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
-                  Dim march = Descendants(screen.NavBarControl1).OfType(Of LinkLabel).First(Function(l) l.Text = "March")
-                  GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(march, {New LinkLabelLinkClickedEventArgs(march.Links(0))})
+                  Dim month = Descendants(screen.NavBarControl1).OfType(Of LinkLabel).First(Function(l) l.Text = "October")
+                  GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(month, {New LinkLabelLinkClickedEventArgs(month.Links(0))})
               End Sub)
         Return screen
     End Function
@@ -50,7 +50,7 @@ Public Class ChartsTests
     ' narrows both pies to that month, and the label gives the tax difference.
     <Fact>
     Public Sub MonthlyGstCharts()
-        Dim screen = GstViewOnMarch()
+        Dim screen = GstViewOnOctober()
         Ui.Do(Sub()
                   Assert.Equal({"IGST: 0", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
                   Assert.Equal({"IGST: 0", "CGST: 30", "SGST: 30", "CESS: 0"}, Points(screen.ChartControl2, 0))
@@ -88,7 +88,7 @@ Public Class ChartsTests
     ' J132: the view's "GSTR-1 Excel" sums the month's lines by HSN (its workbook on a task) into the file asked for.
     <Fact>
     Public Sub Gstr1Excel()
-        GstViewOnMarch()
+        GstViewOnOctober()
         Dim done = Export(Of frmGSTR_1_Json)("GSTR-1 Excel", ".xlsx", Function(f) f.GridView1, Function(f) f.SimpleButton1)
         Assert.Equal("0902", CStr(done.Row("HSN/SAC")))
         Assert.Equal(1000.0, CDbl(done.Row("Sum_Taxable Values")))
@@ -98,7 +98,7 @@ Public Class ChartsTests
     ' J134: the view's "GSTR-3B" sums the month's purchases into the file asked for.
     <Fact>
     Public Sub Gstr3B()
-        GstViewOnMarch()
+        GstViewOnOctober()
         Dim done = Export(Of frmGSTR_3_B)("GSTR-3B", ".xlsx", Function(f) f.GridView1, Function(f) f.SimpleButton1)
         Assert.Equal(30.0, CDbl(done.Row("Total CGST")))
         Assert.Equal(done.File, done.Saved)
