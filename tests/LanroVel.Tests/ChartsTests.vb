@@ -1,8 +1,9 @@
 Imports System.Reflection
 Imports LanroVel
 
-' Charts and pivot (issue 9): the monthly GST view's pie charts (J130), the salesman reports' bar charts
-' (J124, J125) and the table picker's pivot of the tables by type, each opened as the program opens it.
+' Charts, pivot and workbook (issue 9): the monthly GST view's pie charts (J130) and its GSTR-1 Excel and
+' GSTR-3B exports (J132, J134), the salesman reports' bar charts (J124, J125) and the table picker's pivot
+' of the tables by type, each opened as the program opens it.
 Public Class ChartsTests
     Implements IClassFixture(Of Database)
 
