@@ -431,7 +431,7 @@ Public Class EditorsTests
     <Fact>
     Public Sub PurchaseOrderIsCreatedInvoicedPrintedAndDeleted()
         ' J69-J72: the order list's New saves two lines, Order To Invoice saves them as a purchase invoice,
-        ' Print previews the order, and the main window's Delete Order removes the order and its lines.
+        ' Print and Quick Print preview the order (its two layouts), and the main window's Delete Order removes the order and its lines.
         Seed()
         Dim list = CType(OpenList(Function() New FrmPurchase_Order, "PurchaseOrder"), FrmPurchase_Order)
         Dim id = NewDocument(Of FrmNewPurchase_Order)("PurchaseOrder", "Purchase_Invoice_Order", Sub(f)
@@ -451,15 +451,16 @@ Public Class EditorsTests
         Dim inv = CInt(Db.Scalar("SELECT MAX(id) FROM [Purchase Invoice]"))
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & inv & "'")))
         Focus(list.GridView1, id)
-        Dim pages = ""
+        Dim pages As New List(Of String)
         Ui.Handlers.Add(Function(f)
                             If f.Text <> "Print Preview" Then Return False
-                            pages = f.Controls.OfType(Of ToolStrip)().Single().Items(1).Text
+                            pages.Add(f.Controls.OfType(Of ToolStrip)().Single().Items(1).Text)
                             f.Close()
                             Return True
                         End Function)
         Click("PurchaseOrder", "Print")
-        Assert.Equal("1 page(s)", pages)
+        Click("PurchaseOrder", "Quick Print")
+        Assert.Equal({"1 page(s)", "1 page(s)"}, pages)
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Do(Sub() ClickItem(MainForm.edtDeleteOrder))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order WHERE id = " & id)))
@@ -488,6 +489,16 @@ Public Class EditorsTests
                                  End Sub)
         Click("ctrpayment", "Edit")
         Assert.Equal(300.0, CDbl(Db.Scalar("SELECT Amount FROM Receipt WHERE id = " & id)))
+        ' J53: its PDF (Receipt_Report.repx, exported after the list's task hands it back to the window) shows the new amount.
+        Focus(list.GridView1, id)
+        Dim pdf = Path.Combine(Path.GetTempPath(), "receipt" & Guid.NewGuid().ToString("N") & ".pdf")
+        BackupTests.AnswerDialogWith(pdf)
+        Click("ctrpayment", "PDF")
+        Dim until = Now.AddSeconds(30)
+        Do Until Ui.Messages.Any(Function(m) m.Contains("Open location")) OrElse Now > until
+            Threading.Thread.Sleep(200)
+        Loop
+        Assert.Contains("300.00", ReportsTests.PdfText(pdf))
         Focus(list.GridView1, id)
         Ui.MessageAnswer = DialogResult.Yes
         Click("ctrpayment", "Delete")

@@ -1,0 +1,182 @@
+Imports System.Reflection
+Imports LanroVel
+
+' Charts, pivot and workbook (issue 9): the monthly GST view's pie charts (J130) and its GSTR-1 Excel and
+' GSTR-3B exports (J132, J134), the salesman reports' bar charts (J124, J125) and the table picker's pivot
+' of the tables by type, each opened as the program opens it.
+Public Class ChartsTests
+    Implements IClassFixture(Of Database)
+
+    Private ReadOnly Db As Database
+
+    Public Sub New(db As Database)
+        Me.Db = db
+        Ui.Reset()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Setting"))
+        Session.SignInAsAdmin()
+    End Sub
+
+    ' The points a chart draws for its series: the series' own, or one for each row of the chart's data.
+    Private Shared Function Points(chart As DevExpress.XtraCharts.ChartControl, series As Integer) As String()
+        Dim drawn = GetType(DevExpress.XtraCharts.ChartControl).GetMethod("PointsOf", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(chart, {chart.Series(series)})
+        Return CType(drawn, IEnumerable(Of DevExpress.XtraCharts.SeriesPoint)).Select(Function(p) Convert.ToString(p.Argument) & ": " & p.Values(0)).ToArray()
+    End Function
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+    ' Sales of October and April 2019 (one October line of HSN 0902) and of March 2020, a purchase of October
+    ' 2019; the GST view opened as the main window opens it (on 2019), October picked in its months' bar.
+    Private Shared GstSeeded As Boolean
+    Private Function GstViewOnOctober() As frmMonthly_Report_xox
+        Dim c = _CompanyCode
+        If Not GstSeeded Then
+            Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('M1', '2019-10-05', {c}, 180, 0, 90, 90, 0, 1180, 'October', 2019), ('M2', '2019-04-05', {c}, 50, 50, 0, 0, 0, 550, 'April', 2019), ('M3', '2020-03-05', {c}, 7, 7, 0, 0, 0, 107, 'March', 2020)")
+            Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([HSN/SAC], [Quantity], [Taxable Values], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('0902', 10, 1000, 1180, (SELECT id FROM [Sale Invoice] WHERE [Invoice ID] = 'M1'), {c})")
+            Db.Scalar($"INSERT INTO [Purchase Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('P1', '2019-10-02', {c}, 60, 0, 30, 30, 0, 560, 'October', 2019)")
+            GstSeeded = True
+        End If
+        Dim screen = CType(EditorsTests.OpenList(Function() New frmMonthly_Report_xox, "rctaxreturn"), frmMonthly_Report_xox)
+        Ui.Do(Sub()
+                  Assert.Equal({"IGST: 50", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
+                  Dim month = Descendants(screen.NavBarControl1).OfType(Of LinkLabel).First(Function(l) l.Text = "October")
+                  GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(month, {New LinkLabelLinkClickedEventArgs(month.Links(0))})
+              End Sub)
+        Return screen
+    End Function
+
+    ' J130: the GST view opens with the year's sales' and purchases' taxes in its two pies; the month picked
+    ' narrows both pies to that month, and the label gives the tax difference.
+    <Fact>
+    Public Sub MonthlyGstCharts()
+        Dim screen = GstViewOnOctober()
+        Ui.Do(Sub()
+                  Assert.Equal({"IGST: 0", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
+                  Assert.Equal({"IGST: 0", "CGST: 30", "SGST: 30", "CESS: 0"}, Points(screen.ChartControl2, 0))
+                  Assert.Equal("120", screen.lblDiffernet.Text)
+              End Sub)
+    End Sub
+
+    ' Clicks an export on the GST view's ribbon and answers its save dialog with a new file; once the export's
+    ' window T is done, takes its grid's first row and presses its OK. Gives the row, the file, and the file
+    ' the actions window then offers.
+    Private Function Export(Of T As Form)(caption As String, extension As String, view As Func(Of T, DevExpress.XtraGrid.Views.Grid.GridView), ok As Func(Of T, DevExpress.XtraEditors.SimpleButton)) As (Row As DataRow, File As String, Saved As String)
+        Dim target = Path.Combine(Path.GetTempPath(), "gstr" & Guid.NewGuid().ToString("N") & extension)
+        BackupTests.AnswerDialogWith(target)
+        Dim row As DataRow = Nothing, saved As String = Nothing
+        Ui.Handlers.Add(Function(f)
+                            If TypeOf f IsNot T Then Return False
+                            Dim window = CType(f, T)
+                            If Not ok(window).Enabled OrElse row IsNot Nothing Then Return True
+                            row = view(window).GetDataRow(0)
+                            window.BeginInvoke(New Action(Sub() ok(window).PerformClick()))
+                            Return True
+                        End Function)
+        Ui.Handlers.Add(Function(f)
+                            Dim actions = TryCast(f, frmActions)
+                            If actions Is Nothing Then Return False
+                            saved = actions.LabelControl2.Text
+                            actions.Close()
+                            Return True
+                        End Function)
+        EditorsTests.Click("rctaxreturn", caption)
+        Assert.Equal("", String.Join(vbLf, Ui.Messages))
+        Return (row, target, saved)
+    End Function
+
+    ' J132: the view's "GSTR-1 Excel" sums the month's lines by HSN (its workbook on a task) into the file asked for.
+    <Fact>
+    Public Sub Gstr1Excel()
+        GstViewOnOctober()
+        Dim done = Export(Of frmGSTR_1_Json)("GSTR-1 Excel", ".xlsx", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Assert.Equal("0902", CStr(done.Row("HSN/SAC")))
+        Assert.Equal(1000.0, CDbl(done.Row("Sum_Taxable Values")))
+        Assert.Equal(done.File, done.Saved)
+    End Sub
+
+    ' J134: the view's "GSTR-3B" sums the month's purchases into the file asked for.
+    <Fact>
+    Public Sub Gstr3B()
+        GstViewOnOctober()
+        Dim done = Export(Of frmGSTR_3_B)("GSTR-3B", ".xlsx", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Assert.Equal(30.0, CDbl(done.Row("Total CGST")))
+        Assert.Equal(done.File, done.Saved)
+    End Sub
+
+    ' Two salesmen's sales on 10 June 2019 (one deleted invoice among them), once for the class.
+    Private Shared Seeded As Boolean
+    Private Sub SalesmenWithSales()
+        If Seeded Then Return
+        Dim c = _CompanyCode
+        Db.Scalar($"INSERT INTO SalesMan_Master (Saleman_Code, Saleman_Name, Company_ID) VALUES ('S1', 'Ravi', {c}), ('S2', 'Asha', {c})")
+        Dim ravi = CInt(Db.Scalar("SELECT Salesman_ID FROM SalesMan_Master WHERE Saleman_Name = 'Ravi'"))
+        Dim asha = CInt(Db.Scalar("SELECT Salesman_ID FROM SalesMan_Master WHERE Saleman_Name = 'Asha'"))
+        Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Tea', " & c & "), ('Cake', " & c & ")")
+        Dim tea = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Tea'"))
+        Dim cake = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Cake'"))
+        For Each sale In {(ravi, tea, 100.0, False), (ravi, cake, 50.0, False), (asha, tea, 30.0, False), (asha, cake, 999.0, True)}
+            Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Grand Total], [Salesman_ID], [Is_Deleted]) VALUES ('S', '2019-06-10', {c}, {sale.Item3}, {sale.Item1}, {If(sale.Item4, 1, 0)})")
+            Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([Item], [Quantity], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('{sale.Item2}', 1, {sale.Item3}, (SELECT MAX(id) FROM [Sale Invoice]), {c})")
+        Next
+        Seeded = True
+    End Sub
+
+    ' Searches 10 June 2019 on a salesman report: its date editors, then its Search button.
+    Private Shared Sub SearchJune10(from As DevExpress.XtraEditors.DateEdit, [to] As DevExpress.XtraEditors.DateEdit, search As DevExpress.XtraEditors.SimpleButton)
+        Ui.Do(Sub()
+                  from.DateTime = New Date(2019, 6, 10)
+                  [to].DateTime = New Date(2019, 6, 10)
+                  search.PerformClick()
+              End Sub)
+    End Sub
+
+    ' J124: the salesman report opens on today (no sales); searching the day of the sales charts each
+    ' salesman's total, the deleted invoice left out.
+    <Fact>
+    Public Sub SalesmanChart()
+        SalesmenWithSales()
+        Dim screen = CType(EditorsTests.OpenList(Function() New SalesManWiseReport, "ctrSalesManWiseReport"), SalesManWiseReport)
+        Assert.Empty(Ui.Get(Function() Points(screen.ChartControl1, 0)))
+        SearchJune10(screen.DateEdit1, screen.DateEdit2, screen.SimpleButton1)
+        Assert.Equal({"Asha: 30", "Ravi: 150"}, Ui.Get(Function() Points(screen.ChartControl1, 0)))
+    End Sub
+
+    ' J125: the salesman item-wise report charts the item lines by salesman and by item.
+    <Fact>
+    Public Sub SalesmanItemChart()
+        SalesmenWithSales()
+        Dim screen = CType(EditorsTests.OpenList(Function() New SalesManItemWiseReport, "ctrSalesManItemWiseReport"), SalesManItemWiseReport)
+        SearchJune10(screen.DateEdit1, screen.DateEdit2, screen.SimpleButton1)
+        Ui.Do(Sub()
+                  Assert.Equal({"Asha: 30", "Ravi: 50", "Ravi: 100"}, Points(screen.ChartControl1, 0))
+                  Assert.Equal({"Tea: 30", "Cake: 50", "Tea: 100"}, Points(screen.ChartControl1, 1))
+              End Sub)
+    End Sub
+
+    ' The table picker (the POS's and the captain's "View Table") counts the company's tables by their
+    ' state in its pivot: a row per capacity and table, a column per state, and grand totals.
+    <Fact>
+    Public Sub TablePickerPivot()
+        Dim c = _CompanyCode
+        Db.Scalar($"INSERT INTO Table_Master (Table_Name, [Type], Capacity, Company_ID) VALUES ('T1', 'Blank Table', 4, {c}), ('T2', 'Blank Table', 2, {c}), ('T3', 'Running Table', 4, {c}), ('X1', 'Blank Table', 4, {c + 1})")
+        Dim cells As DataTable = Nothing
+        Ui.Handlers.Add(Function(f)
+                            Dim pick = TryCast(f, FrmTableDisplay)
+                            If pick Is Nothing Then Return False
+                            cells = CType(pick.PivotGridControl1.Controls.OfType(Of DataGridView).Single().DataSource, DataTable)
+                            pick.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Child(New FrmTableDisplay, False))
+        Dim total = cells.Rows.Cast(Of DataRow).Single(Function(r) CStr(r(0)) = "Grand Total")
+        Assert.Equal(2, CInt(total("Blank Table")))
+        Assert.Equal(1, CInt(total("Running Table")))
+        Assert.Equal(3, CInt(total("Grand Total")))
+        Dim t3 = cells.Rows.Cast(Of DataRow).Single(Function(r) CStr(r(0)) = "4 | T3")
+        Assert.True(IsDBNull(t3("Blank Table")))
+        Assert.Equal(1, CInt(t3("Running Table")))
+    End Sub
+
+End Class
