@@ -35,9 +35,9 @@ Public Class EditorsTests
         End Get
     End Property
 
-    ' A customer (as New_Business saves one, with its opening ledger row) and two items, once per class.
+    ' A customer (as New_Business saves one, with its opening ledger row), two items and a salesman, once per class.
     Private Shared Seeded As Boolean
-    Private Shared CustomerId, ItemA, ItemB As Integer
+    Private Shared CustomerId, ItemA, ItemB, SalesmanId As Integer
 
     Private Sub Seed()
         If Seeded Then Return
@@ -51,7 +51,11 @@ Public Class EditorsTests
         dc.linqItems.InsertOnSubmit(a)
         dc.linqItems.InsertOnSubmit(c)
         dc.SubmitChanges()
-        CustomerId = b.id : ItemA = a.id : ItemB = c.id
+        Dim man As New tblSalesMan_Master With {.Saleman_Code = "S0", .Saleman_Name = "Mohan", .Company_ID = _CompanyCode}
+        Dim sdc As New NewsDBMLDataContext
+        sdc.tblSalesMan_Masters.InsertOnSubmit(man)
+        sdc.SubmitChanges()
+        CustomerId = b.id : ItemA = a.id : ItemB = c.id : SalesmanId = man.Salesman_ID
         Seeded = True
     End Sub
 
@@ -294,6 +298,33 @@ Public Class EditorsTests
         Click("ctrQuotationChallan", "Remove")
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation WHERE id = " & id)))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub QuotationBecomesSaleInvoice()
+        ' J58: Quotation To Invoice opens the new sale invoice with the quotation's lines; its Save keeps them.
+        Seed()
+        Dim list = CType(OpenList(Function() New FrmQuotation, "ctrQuotationChallan"), FrmQuotation)
+        Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
+                                                                                      Pick(f.TextEdit2, CustomerId)
+                                                                                      AddLine(f.GridView1, ItemA, 2, 100)
+                                                                                      AddLine(f.GridView1, ItemB, 3, 50)
+                                                                                      ClickItem(f.BarButtonItem1)
+                                                                                  End Sub)
+        Focus(list.GridView1, id)
+        Dim before = CInt(Db.Scalar("SELECT COALESCE(MAX(id), 0) FROM [Sale Invoice]"))
+        ' The invoice asks each line's salesman (its Salesman column), which a quotation does not hold.
+        OnWindow(Of New_Sale_Invoice1)(Sub(f)
+                                           For r = 0 To f.GridView1.DataRowCount - 1
+                                               f.GridView1.SetRowCellValue(r, f.ColSalesman_ID, SalesmanId)
+                                           Next
+                                           ClickItem(f.BarButtonItem1)
+                                       End Sub)
+        Click("ctrQuotationChallan", "Quotation To Invoice")
+        Dim inv = CInt(Db.Scalar("SELECT MAX(id) FROM [Sale Invoice]"))
+        Assert.True(inv > before, String.Join(vbLf, Ui.Messages))
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & inv)))
+        Assert.Equal(2 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & inv)), 2)
     End Sub
 
     <Fact>
