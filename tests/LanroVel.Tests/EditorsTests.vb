@@ -24,6 +24,13 @@ Public Class EditorsTests
         End Using
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Setting"))
         If _CompanyCode = 0 Then Session.SignInAsAdmin()
+        ' The program's error window (GlobalModule.ErrorMessage) keeps its error with the messages and is closed.
+        Ui.Handlers.Add(Function(f)
+                            If TypeOf f IsNot Report Then Return False
+                            Ui.Messages.Add(ErrorReport)
+                            f.Close()
+                            Return True
+                        End Function)
     End Sub
 
     ' ---- helpers ----
@@ -125,13 +132,17 @@ Public Class EditorsTests
         Ui.Handlers.Add(Function(f)
                             If done OrElse TypeOf f IsNot T Then Return False
                             done = True
-                            Try
-                                act(CType(f, T))
-                            Catch ex As Exception
-                                ' The failure is kept for the test's message and the window closed, so the test does not hang.
-                                Ui.Messages.Add(ex.ToString())
-                                f.Dispose()
-                            End Try
+                            ' The action runs once the watch's tick has returned: Mono's timer does not tick again inside its
+                            ' own tick, so a message box the action opens (the program's error window) would wait unanswered.
+                            f.BeginInvoke(New Action(Sub()
+                                                         Try
+                                                             act(CType(f, T))
+                                                         Catch ex As Exception
+                                                             ' The failure is kept for the test's message and the window closed, so the test does not hang.
+                                                             Ui.Messages.Add(ex.ToString())
+                                                             f.Dispose()
+                                                         End Try
+                                                     End Sub))
                             Return True
                         End Function)
     End Sub
