@@ -182,13 +182,33 @@ Public Class ReportsTests
     End Sub
 
     ' The screen a ribbon item of the main window puts into its panel, in a window of its own (the main
-    ' window is not shown here), once its Load has built its ribbon page and filled it.
+    ' window is not shown here), once its Load has built its ribbon page and filled it. The Load's return
+    ' from its task to the UI thread is lost when the screen's window handle is made anew in the move: the
+    ' Load is then raised once more, as the screen's next showing would (late, so that no slow first one
+    ' reloads the screen after the test searched it).
     Private Shared Function FromRibbon(item As String, category As String) As Object
-        Return EditorsTests.OpenList(Function()
-                                         Dim bar = MainForm.RibbonControl1.Items.Cast(Of DevExpress.XtraBars.BarItem).First(Function(i) i.Name = item)
-                                         bar.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {Nothing, Nothing})
-                                         Return MainForm.PanelControl1.Controls(0)
-                                     End Function, category)
+        Dim screen = Ui.Get(Function()
+                                For Each old In MainForm.RibbonControl1.PageCategories.Where(Function(p) p.Name = category).ToList()
+                                    MainForm.RibbonControl1.PageCategories.Remove(old)
+                                Next
+                                Dim bar = MainForm.RibbonControl1.Items.Cast(Of DevExpress.XtraBars.BarItem).First(Function(i) i.Name = item)
+                                bar.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {Nothing, Nothing})
+                                Dim made = MainForm.PanelControl1.Controls(0)
+                                Dim host As New Form With {.Width = 1000, .Height = 700}
+                                host.Controls.Add(made)
+                                host.Show()
+                                Return made
+                            End Function)
+        Dim built = Function(seconds As Integer)
+                        Dim until = Now.AddSeconds(seconds)
+                        Do Until Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category)) OrElse Now > until
+                            Threading.Thread.Sleep(100)
+                        Loop
+                        Return Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category))
+                    End Function
+        If Not built(15) Then Ui.Do(Sub() GetType(UserControl).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {EventArgs.Empty}))
+        Assert.True(built(30), category & " was not built")
+        Return screen
     End Function
 
     ' J107, J117-J128: each grid report, opened from its ribbon item, shows the saved documents' figures for
