@@ -1,8 +1,10 @@
 Imports LanroVel
 Imports LanroVel.DrateNex_OfficeDataSetTableAdapters
 
-' Reports: the period report screens with their period reports (J108-J116), the expense voucher (J103) and
-' the GSTR-1 summary (J131) of a month with sales, by section, with the invoices' figures.
+' Reports: the period report screens with their period reports (J108-J116), the expense voucher (J103),
+' the GSTR-1 summary (J131) of a month with sales, by section, with the invoices' figures, the inventory
+' report's item ledger (J121), the monthly GST view (J130), the report designer (J129) and the editors'
+' hover help.
 Public Class ReportsTests
     Implements IClassFixture(Of Database)
 
@@ -48,6 +50,9 @@ Public Class ReportsTests
         Dim buy = Save("Purchase Invoice", ds.Purchase_Invoice, New Purchase_InvoiceTableAdapter, "Invoice ID", "P1", "Invoice Date", New Date(2021, 3, 2), "Company Code", c, "Vendor Name", CStr(acme))
         Save("Purchase Invoice Item List", ds.Purchase_Invoice_Item_List, New Purchase_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 300, "Taxable Values", 1500.0, "CGST Amt_", 135.0, "SGST Amt_", 135.0, "Total Amt_", 1770.0, "Invoice Code", CStr(buy), "Company Code", c)
         Db.Scalar($"INSERT INTO tblExpenses ([Expense ID], Date, [Business/Customer], Amount, [Payment Method], Type, [Company Code]) VALUES ('E1', '2021-03-03', {acme}, 321.5, 'Cash', 'Local', {c})")
+        ' The tea's stock ledger and its stock.
+        Db.Scalar($"INSERT INTO tblInventory (Item, [Company Code], CreditDebit) VALUES ({tea}, {c}, 220)")
+        Db.Scalar($"INSERT INTO tblinventoryledger (Item, Purchased, Sold, Date, Type) VALUES ({tea}, 50, 0, '2021-02-01', 'Opening'), ({tea}, 300, 0, '2021-03-02', 'Purchase'), ({tea}, 0, 100, '2021-03-05', 'Sale'), ({tea}, 0, 20, '2021-03-06', 'Sale'), ({tea}, 0, 10, '2021-04-02', 'Sale')")
         Seeded = True
     End Sub
 
@@ -157,6 +162,128 @@ Public Class ReportsTests
         Dim text = PdfText(pdf)
         Assert.Contains(total.ToString("n2"), text)
         Assert.InRange(text.IndexOf(_CompayName), 0, text.IndexOf("Qty")) ' the report header above the page header
+    End Sub
+
+    ' The screen a ribbon item of the main window puts into its panel, in a window of its own (the main
+    ' window is not shown here), once its Load has built its ribbon page and filled it. The Load's return
+    ' from its task to the UI thread is lost when the screen's window handle is made anew in the move: the
+    ' Load is then raised once more, as the screen's next showing would (late, so that no slow first one
+    ' reloads the screen after the test searched it).
+    Private Shared Function FromRibbon(item As String, category As String) As Object
+        Dim screen = Ui.Get(Function()
+                                For Each old In MainForm.RibbonControl1.PageCategories.Where(Function(p) p.Name = category).ToList()
+                                    MainForm.RibbonControl1.PageCategories.Remove(old)
+                                Next
+                                Dim bar = MainForm.RibbonControl1.Items.Cast(Of DevExpress.XtraBars.BarItem).First(Function(i) i.Name = item)
+                                bar.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {Nothing, Nothing})
+                                Dim made = MainForm.PanelControl1.Controls(0)
+                                Dim host As New Form With {.Width = 1000, .Height = 700}
+                                host.Controls.Add(made)
+                                host.Show()
+                                Return made
+                            End Function)
+        Dim built = Function(seconds As Integer)
+                        Dim until = Now.AddSeconds(seconds)
+                        Do Until Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category)) OrElse Now > until
+                            Threading.Thread.Sleep(100)
+                        Loop
+                        Return Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Any(Function(p) p.Name = category))
+                    End Function
+        If Not built(15) Then Ui.Do(Sub() GetType(UserControl).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {EventArgs.Empty}))
+        Assert.True(built(30), category & " was not built")
+        Return screen
+    End Function
+
+    ' J121: a double-click on the inventory report's item opens the item's stock ledger with its rows.
+    <Fact>
+    Public Sub InventoryItemLedger()
+        Dim screen = FromRibbon("BarButtonItem232", "ctrInventoryReport")
+        Dim sold As New List(Of Integer)
+        AccountTests.Failure = Nothing
+        AccountTests.Answer(Of inventoryDetail_Report)(Sub(f) sold.AddRange(Enumerable.Range(0, f.GridView1.DataRowCount).Select(Function(r) CInt(f.GridView1.GetRowCellValue(r, "Sold")))))
+        Ui.Do(Sub()
+                  Dim grid = Part(screen, "GridView1")
+                  grid.FocusedRowHandle = 0
+                  grid.GetType().GetMethod("RaiseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+              End Sub)
+        AccountTests.Check()
+        Assert.Equal({0, 0, 100, 20, 10}, sold.ToArray())
+    End Sub
+
+    ' J130: the monthly GST view, opened from its ribbon item, for 2021 and March: the month's sales tax on
+    ' its grid and pie, and the difference of sales and purchase tax.
+    <Fact>
+    Public Sub MonthlyGst()
+        Dim screen As frmMonthly_Report_xox = FromRibbon("BarButtonItem54", "rctaxreturn")
+        Ui.Do(Sub()
+                  Dim bar = screen.OfficeNavigationBar1
+                  Using g = bar.CreateGraphics()
+                      Dim rects = CType(bar.GetType().GetMethod("ItemRects", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {g}), List(Of Drawing.Rectangle))
+                      Dim at = rects(bar.Items.FindIndex(Function(i) i.Text = "2021"))
+                      bar.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New MouseEventArgs(MouseButtons.Left, 1, at.X + 5, at.Y + 5, 0)})
+                  End Using
+                  Dim march = AllControls(screen.NavBarControl1).OfType(Of LinkLabel)().Single(Function(x) x.Text = "March")
+                  march.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(march, {New LinkLabelLinkClickedEventArgs(march.Links(0))})
+                  Assert.Equal(1, screen.GridView1.DataRowCount)
+                  Assert.Equal(216.0, CDbl(screen.GridView1.GetRowCellValue(0, "Tax")))
+                  Assert.Equal(108.0, screen.ChartControl1.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint).First(Function(p) CStr(p.Argument) = "CGST").Values(0))
+                  Assert.Equal("216", screen.lblDiffernet.Text)
+              End Sub)
+    End Sub
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ' J129: the report designer, opened from the ribbon for the receipt's layout, lists its fields; a label's
+    ' text changed in the list and saved lands in the layout file.
+    <Fact>
+    Public Sub ReportDesigner()
+        ' The designer reads and writes Report\<name>.repx beside the program: the layout is put back after.
+        Dim layout = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Report", "Receipt_Report.repx")
+        Dim original = File.ReadAllText(layout)
+        Dim shown As Integer
+        AccountTests.Failure = Nothing
+        AccountTests.FailOnErrorReport()
+        AccountTests.Answer(Of Rpt_Devloper)(Sub(f)
+                                                 Dim grid = f.DataGridView1
+                                                 shown = grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                                                 grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Text").Value) = "Received From").Cells("Text").Value = "Paid By"
+                                                 f.SimpleButton1.PerformClick()
+                                             End Sub)
+        Dim saved As Xml.Linq.XDocument
+        Try
+            Ui.Do(Sub()
+                      Dim bar = MainForm.RibbonControl1.Items.Cast(Of DevExpress.XtraBars.BarItem).First(Function(i) i.Name = "BarButtonItem154")
+                      bar.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {Nothing, Nothing})
+                  End Sub)
+            AccountTests.Check()
+            saved = Xml.Linq.XDocument.Load(layout)
+        Finally
+            File.WriteAllText(layout, original)
+        End Try
+        Dim texts = saved.Descendants().Select(Function(e) CStr(e.Attribute("Text"))).ToList()
+        Assert.Contains("Paid By", texts)
+        Assert.DoesNotContain("Received From", texts)
+        Assert.Equal(shown, saved.Root.Elements("Band").Elements().Sum(Function(e) If(e.Name.LocalName = "Table", e.Elements("Row").Elements("Cell").Count(), 1)))
+    End Sub
+
+    ' The hover help: an editor's help text (GlobalModule.FlyHelp) shows in the FlyOutHelp panel beside
+    ' its control while the mouse is over it.
+    <Fact>
+    Public Sub HoverHelp()
+        Ui.Do(Sub()
+                  Using f As New New_Business(Mode.NewRow, 0)
+                      f.Show()
+                      Dim raise = Sub(name As String) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.CheckEdit1, {EventArgs.Empty})
+                      raise("OnMouseHover")
+                      Dim help = GlobalModule.FlyOutHelp.Controls.OfType(Of FlyOutHelp).Single()
+                      Assert.Equal("Add this user into balancing ledger", help.LabelControl1.Text)
+                      Assert.True(GlobalModule.FlyOutHelp.FindForm()?.Visible)
+                      raise("OnMouseLeave")
+                      Assert.Null(GlobalModule.FlyOutHelp.FindForm())
+                  End Using
+              End Sub)
     End Sub
 
 End Class
