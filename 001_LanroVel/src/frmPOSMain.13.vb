@@ -234,6 +234,8 @@ Partial Public Class frmPOSMain
         Try
             DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
             SaleInvoiceBindingSource.AddNew()
+            ' the new bill's row is made current (Mono's BindingSource stays on the saved bill's row)
+            SaleInvoiceBindingSource.MoveLast()
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", GETCODE())
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice Date]", Now)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Due Date]", Now)
