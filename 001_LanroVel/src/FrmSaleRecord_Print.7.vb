@@ -139,7 +139,7 @@ Partial Public Class FrmSaleRecord_Print
                                 rest2 = Nothing
                             Else
 
-                                MyBillRecIST = xCount.ToList
+                                MyBillRecIST = xCount.ToList.AsQueryable
                                 ' With no Order By, "Last" is the last receipt in the order the
                                 ' database returns them.
                                 rest2 = MyBillRecIST.Last
@@ -245,7 +245,7 @@ Partial Public Class FrmSaleRecord_Print
                                 rest2 = Nothing
                             Else
 
-                                MyBillRecIST = xCount.ToList
+                                MyBillRecIST = xCount.ToList.AsQueryable
                                 rest2 = MyBillRecIST.Last
                             End If
 
