@@ -353,6 +353,74 @@ Public Class PosTests
         Assert.Equal("Cash", CStr(Db.Scalar("select PayType from Payment_Option where Invoice_ID = '" & invoice & "'")))
     End Sub
 
+    ' J26: "Last Billing Record" searched by the bill number lists that bill alone; "Cash -> Wallet" turns
+    ' its cash payment and receipt into wallet ones and takes the cash off the counter; "Wallet -> Cash" back.
+    ' Two bills are paid on the one screen: the second is a bill of its own.
+    <Fact>
+    Public Sub ConvertALastBillsPayment()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        PayABill(pos)
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        PayABill(pos)
+        Dim listed As New List(Of String)
+        Dim converted As New List(Of String)
+        Ui.Handlers.Add(Function(f)
+                            Dim record = TryCast(f, FrmSaleRecord_Print)
+                            ' the bills are listed by a background load once the window shows
+                            If record Is Nothing OrElse record.GridView1.DataRowCount = 0 Then Return False
+                            If listed.Count > 0 Then Return True
+                            record.TextEdit1.Text = invoice
+                            Click(record.SimpleButton1)
+                            For r = 0 To record.GridView1.DataRowCount - 1
+                                listed.Add(CStr(record.GridView1.GetRowCellValue(r, record.colInvoiceID)))
+                            Next
+                            record.GridView1.FocusedRowHandle = 0
+                            ' Converted from the window's own loop: the message each conversion shows is answered by the next tick.
+                            record.BeginInvoke(New Action(Sub()
+                                                              For Each way In {"Cash -> Wallet", "Wallet -> Cash"}
+                                                                  record.CmbLayout.Text = way
+                                                                  Click(record.SimpleButton5)
+                                                                  converted.Add(Db.Scalar("select PayType from Payment_Option where Invoice_ID = '" & invoice & "'") & "|" &
+                                                                                Db.Scalar("select top 1 [Payment Method] from Receipt where Invoice_No = '" & invoice & "' order by id desc"))
+                                                              Next
+                                                              record.Close()
+                                                          End Sub))
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Click(pos.SimpleButton8))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from [Sale Invoice] where [Invoice ID] >= '" & invoice & "'")))
+        Assert.Equal({invoice}, listed)
+        Assert.Equal({"WALLET|WALLET", "CASH|CASH"}, converted)
+        Dim counter = "select Amount from Staff_Master where Doc_No = '" & invoice & "' and Remark = "
+        Assert.Equal(35.0, CDbl(Db.Scalar(counter & "'Cash To Wallet' and Cr_Dr = 'DR'")))
+        Assert.Equal(35.0, CDbl(Db.Scalar(counter & "'Wallet To Cash' and Cr_Dr = 'CR'")))
+    End Sub
+
+    ' J28: "Report" lists the user's cash rows of the counter: the shift's opening and the bill's cash.
+    <Fact>
+    Public Sub ShowMyShiftReport()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        PayABill(pos)
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        Dim rows As New List(Of String)
+        Ui.Handlers.Add(Function(f)
+                            Dim report = TryCast(f, StaffMasterRpt_Pos)
+                            ' the rows are loaded by a background load once the window shows
+                            If report Is Nothing OrElse report.GridView1.DataRowCount = 0 Then Return False
+                            For r = 0 To report.GridView1.DataRowCount - 1
+                                rows.Add(report.GridView1.GetRowCellValue(r, report.colType) & "|" & report.GridView1.GetRowCellValue(r, report.colDoc_No) & "|" & CDbl(report.GridView1.GetRowCellValue(r, report.colAmount)))
+                            Next
+                            report.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Press(pos.BarButtonItem2))
+        Assert.Equal(CInt(Db.Scalar("select count(*) from Staff_Master where UserName = '" & _UserName & "' and Company_Code = " & _CompanyCode)), rows.Count)
+        Assert.Contains(rows, Function(r) r.StartsWith("Opening|"))
+        Assert.Contains("BUY|" & invoice & "|35", rows)
+    End Sub
+
     ' J19: with the payment option on, "Print" opens the payment panel; 20 in cash and 15 by cheque make
     ' the bill's 35 and "Submit" saves the sale with one payment row for each.
     <Fact>
@@ -394,8 +462,7 @@ Public Class PosTests
         Dim start = CDbl(Db.Scalar(last))
         Dim rows = CInt(Db.Scalar("select count(*) from Staff_Master"))
         Ui.Do(Sub()
-                  Dim item = pos.BarButtonItem3
-                  item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+                  Press(pos.BarButtonItem3)
                   Assert.True(pos.PnlStaffManage.Visible)
                   For Each move In {New With {.Type = "Deposit", .Amount = "100"}, New With {.Type = "WithDraw", .Amount = "30"}}
                       pos.ComboBoxEdit1.Text = move.Type
@@ -427,6 +494,11 @@ Public Class PosTests
     ' A press on the button of a grid's in-cell button editor.
     Private Shared Sub Press(item As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
         item.GetType().GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {item, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(item.Buttons(0))})
+    End Sub
+
+    ' A click on a ribbon or bar item, as its link raises it.
+    Private Shared Sub Press(item As DevExpress.XtraBars.BarItem)
+        item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
     End Sub
 
     ' J33: the kitchen lists the order's pending lines; "+1" makes Tea ready, "Kot N Complate" completes
@@ -561,6 +633,7 @@ Public Class PosTests
     End Sub
 
     ' J38: "Preview Report" lists the running order's lines of the order type.
+    ' J28: the captain's day screens open from its ribbon.
     <Fact>
     Public Sub PreviewTheRunningBill()
         Dim cap = OpenCaptain()
@@ -575,6 +648,21 @@ Public Class PosTests
                         End Function)
         Ui.Do(Sub() Click(cap.SimpleButton12), 60)
         Assert.True(lines >= 2)
+        Dim opened As New List(Of String)
+        Ui.Handlers.Add(Function(f)
+                            If Not (TypeOf f Is StaffMasterRpt_Pos OrElse TypeOf f Is DailyCashCounterReport OrElse TypeOf f Is TodaySalesRecord OrElse TypeOf f Is CashCounterRecord) Then Return False
+                            ' the shift report loads the shift's rows in the background once it shows
+                            If TypeOf f Is StaffMasterRpt_Pos AndAlso DirectCast(f, StaffMasterRpt_Pos).GridView1.DataRowCount = 0 Then Return True
+                            opened.Add(f.GetType().Name)
+                            f.Close()
+                            Return True
+                        End Function)
+        Ui.Do(Sub()
+                  For Each item In {cap.BarButtonItem2, cap.BarButtonItem5, cap.btnTodaySales, cap.btnCashCounter}
+                      Press(item)
+                  Next
+              End Sub)
+        Assert.Equal({"StaffMasterRpt_Pos", "DailyCashCounterReport", "TodaySalesRecord", "CashCounterRecord"}, opened)
     End Sub
 
     ' J27: the day end keeps the counted cash against the system's and refuses a second day end the same day.
@@ -659,10 +747,7 @@ Public Class PosTests
                         End Function)
         ' No preview of the printed receipt.
         Ui.MessageAnswer = DialogResult.No
-        Ui.Do(Sub()
-                  Dim item = pos.BarButtonItem4
-                  item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
-              End Sub)
+        Ui.Do(Sub() Press(pos.BarButtonItem4))
         Assert.Equal(50.0, CDbl(Db.Scalar("select top 1 Amount from Receipt where [Receipt Number] = '" & number & "' order by id desc")))
         Assert.Equal(customer, CInt(Db.Scalar("select top 1 [Business Name] from Receipt where [Receipt Number] = '" & number & "' order by id desc")))
         Assert.Equal("Cash Receipt", CStr(Db.Scalar("select top 1 [Type] from Staff_Master where Doc_No = '" & number & "' order by id desc")))
@@ -695,7 +780,7 @@ Public Class PosTests
                         End Function)
         Ui.Do(Sub()
                   For Each item In {pos.btnTodaySales, pos.btnCashCounter, pos.BarButtonItem5, pos.BarButtonItem6}
-                      item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+                      Press(item)
                   Next
               End Sub)
         Dim today = " from [Sale Invoice] where [Company Code] = " & _CompanyCode & " and [Invoice Date] = '" & Now.ToString("yyyy-MM-dd") & "'"
