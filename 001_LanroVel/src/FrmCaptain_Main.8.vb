@@ -85,6 +85,8 @@ Partial Public Class FrmCaptain_Main
             ' Clearing the item list keeps the previous sale's lines out of the new invoice.
             Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
             SaleInvoiceBindingSource.AddNew()
+            ' the new bill's row is made current (Mono's BindingSource stays on the saved bill's row)
+            SaleInvoiceBindingSource.MoveLast()
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", GETCODE())
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice Date]", Now())
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Due Date]", Now())

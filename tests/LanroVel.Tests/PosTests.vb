@@ -630,6 +630,13 @@ Public Class PosTests
         Assert.Equal("UnPaid", CStr(Db.Scalar("select top 1 Ispaid from [Sale Invoice] order by id desc")))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & order & "'")))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Kot_Entry where [Invoice ID] = '" & order & "'")))
+        ' a second order billed on the same screen is a bill of its own
+        OpenKot(cap, CaptainOrder(cap))
+        Ui.Do(Sub()
+                  Click(cap.SimpleButton8)
+                  Click(cap.SimpleButton13)
+              End Sub, 60)
+        Assert.Equal(before + 2, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
     End Sub
 
     ' J38: "Preview Report" lists the running order's lines of the order type.
