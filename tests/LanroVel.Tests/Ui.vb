@@ -89,7 +89,16 @@ Public Module Ui
              End Sub)
     End Sub
 
+    ' The windows whose handler is running.
+    Private ReadOnly Answering As New HashSet(Of Form)
+
+    ' The scan runs after the tick has returned: Mono's timer does not tick again inside its own tick, so a
+    ' message box that a handler's action opens would otherwise wait unanswered.
     Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
+        Holder.BeginInvoke(New Action(AddressOf Scan))
+    End Sub
+
+    Private Sub Scan()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse f.IsDisposed Then Continue For
             If Abandoned AndAlso f.Modal Then
@@ -102,9 +111,14 @@ Public Module Ui
                 f.DialogResult = MessageAnswer
                 Continue For
             End If
-            For Each h In Handlers.ToList()
-                If h(f) Then Exit For
-            Next
+            If Not Answering.Add(f) Then Continue For
+            Try
+                For Each h In Handlers.ToList()
+                    If h(f) Then Exit For
+                Next
+            Finally
+                Answering.Remove(f)
+            End Try
         Next
     End Sub
 
