@@ -51,7 +51,7 @@ Public Class AccountTests
         button.PerformClick()
     End Sub
 
-    Private Shared Function Strips(c As Control) As IEnumerable(Of ToolStrip)
+    Friend Shared Function Strips(c As Control) As IEnumerable(Of ToolStrip)
         Dim own = If(TypeOf c Is ToolStrip, {CType(c, ToolStrip)}, Array.Empty(Of ToolStrip))
         Return own.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Strips(x)))
     End Function

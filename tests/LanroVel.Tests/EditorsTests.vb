@@ -13,8 +13,7 @@ Public Class EditorsTests
         Me.Db = db
         Ui.Reset()
         ' The program's code loads its images by relative paths such as "Images\G.png"; its build folder holds them.
-        Dim repo = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
-        Environment.CurrentDirectory = {"Debug", "Release"}.Select(Function(c) Path.Combine(repo, "001_LanroVel", "src", "bin", c, "net48")).First(Function(d) File.Exists(Path.Combine(d, "LanroVel.exe")))
+        Environment.CurrentDirectory = AccountTests.ProgramFolder()
         ' The build's copy under backslash names skips names with spaces ("Images\PrintListRange (2).png"): made
         ' here with cp, as managed file calls map backslashes under MONO_IOMAP.
         Dim script = Path.Combine(Path.GetTempPath(), "r3images.sh")
@@ -132,17 +131,13 @@ Public Class EditorsTests
         Ui.Handlers.Add(Function(f)
                             If done OrElse TypeOf f IsNot T Then Return False
                             done = True
-                            ' The action runs once the watch's tick has returned: Mono's timer does not tick again inside its
-                            ' own tick, so a message box the action opens (the program's error window) would wait unanswered.
-                            f.BeginInvoke(New Action(Sub()
-                                                         Try
-                                                             act(CType(f, T))
-                                                         Catch ex As Exception
-                                                             ' The failure is kept for the test's message and the window closed, so the test does not hang.
-                                                             Ui.Messages.Add(ex.ToString())
-                                                             f.Dispose()
-                                                         End Try
-                                                     End Sub))
+                            Try
+                                act(CType(f, T))
+                            Catch ex As Exception
+                                ' The failure is kept for the test's message and the window closed, so the test does not hang.
+                                Ui.Messages.Add(ex.ToString())
+                                f.Dispose()
+                            End Try
                             Return True
                         End Function)
     End Sub

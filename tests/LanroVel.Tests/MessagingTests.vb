@@ -13,7 +13,7 @@ Public Class MessagingTests
         Me.Db = db
         Work = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "msg" & Guid.NewGuid().ToString("N"))).FullName
         ' The program reads its files (images, the templates under SMS\ and EMAIL\) beside itself.
-        Environment.CurrentDirectory = ProgramFolder()
+        Environment.CurrentDirectory = AccountTests.ProgramFolder()
         Ui.Reset()
         Session.SignInAsAdmin()
         ' The main window exists before any other window, as in the program (Child takes its icon);
@@ -307,11 +307,6 @@ Public Class MessagingTests
     ' --- helpers ---
 
     ' The program's build folder, where its relative paths (images\splash.png ...) lead.
-    Private Shared Function ProgramFolder() As String
-        Dim repo = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
-        Return {"Debug", "Release"}.Select(Function(c) Path.Combine(repo, "001_LanroVel", "src", "bin", c, "net48")).First(Function(d) File.Exists(Path.Combine(d, "LanroVel.exe")))
-    End Function
-
     Friend Shared Function StandIn(name As String) As String
         Dim repo = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
         Dim dll = Path.Combine(repo, "stubs", name, "bin", "Debug", "net10.0", name & ".dll")

@@ -498,7 +498,7 @@ Public Class PosTests
 
     ' A click on a ribbon or bar item, as its link raises it.
     Private Shared Sub Press(item As DevExpress.XtraBars.BarItem)
-        item.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {Nothing, Nothing})
+        EditorsTests.ClickItem(item)
     End Sub
 
     ' J33: the kitchen lists the order's pending lines; "+1" makes Tea ready, "Kot N Complate" completes

@@ -34,17 +34,12 @@ Public Class StartTests
                       ' service.txt holds "B": the vendor's data.
                       Assert.Equal("Brasatix Software Systems", _ProductCompanyName)
                       Dim h = main.RibbonControl1.Handle
-                      Dim captions = Strips(main).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).Select(Function(t) t.Text).ToList()
+                      Dim captions = AccountTests.Strips(main).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).Select(Function(t) t.Text).ToList()
                       Assert.Contains(main.RibbonControl1.SelectedPage.Text, captions)
                       Assert.True(main.RibbonControl1.Pages.Count > 1)
                   End Using
               End Sub)
     End Sub
-
-    Private Shared Function Strips(c As Control) As IEnumerable(Of ToolStrip)
-        Dim own = If(TypeOf c Is ToolStrip, {CType(c, ToolStrip)}, Array.Empty(Of ToolStrip))
-        Return own.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Strips(x)))
-    End Function
 
     <Fact>
     Public Sub EachModeIsChosenThenSignedIn() ' J03
