@@ -15,6 +15,13 @@ Public Class ChartsTests
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Setting"))
         Session.SignInAsAdmin()
+        ' The main window's type is made first, as at the program's start: its shared constructor shows the
+        ' splash, which fails while a screen's wait window is up.
+        Ui.Do(Sub()
+                  WaitStop()
+                  Dim main = LanroVel.My.MyProject.Forms.Startup
+                  WaitStop()
+              End Sub)
     End Sub
 
     ' The points a chart draws for its series: the series' own, or one for each row of the chart's data.
