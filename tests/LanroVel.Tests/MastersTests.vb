@@ -59,7 +59,7 @@ Public Class MastersTests
 
     ' MONO_IOMAP would map a literal name back onto the file itself: cp writes it as it is (single quotes keep
     ' the backslashes as they are).
-    Private Shared Sub Copy(source As String, target As String)
+    Friend Shared Sub Copy(source As String, target As String)
         Using cp = Process.Start(New ProcessStartInfo("cp", $"'{source}' '{target}'") With {.UseShellExecute = False})
             cp.WaitForExit()
         End Using

@@ -20,6 +20,7 @@ Public Class ReportsTests
     End Sub
 
     Private Shared Seeded As Boolean
+    Private Shared TeaId, AcmeId As Integer
 
     ' Adds a row through the table's adapter, as the program's editors save; returns its id.
     Private Function Save(sqlTable As String, table As DataTable, adapter As Object, ParamArray values As Object()) As Integer
@@ -50,9 +51,23 @@ Public Class ReportsTests
         Dim buy = Save("Purchase Invoice", ds.Purchase_Invoice, New Purchase_InvoiceTableAdapter, "Invoice ID", "P1", "Invoice Date", New Date(2021, 3, 2), "Company Code", c, "Vendor Name", CStr(acme))
         Save("Purchase Invoice Item List", ds.Purchase_Invoice_Item_List, New Purchase_Invoice_Item_ListTableAdapter, "Item", CStr(tea), "Quantity", 300, "Taxable Values", 1500.0, "CGST Amt_", 135.0, "SGST Amt_", 135.0, "Total Amt_", 1770.0, "Invoice Code", CStr(buy), "Company Code", c)
         Db.Scalar($"INSERT INTO tblExpenses ([Expense ID], Date, [Business/Customer], Amount, [Payment Method], Type, [Company Code]) VALUES ('E1', '2021-03-03', {acme}, 321.5, 'Cash', 'Local', {c})")
-        ' The tea's stock ledger and its stock.
-        Db.Scalar($"INSERT INTO tblInventory (Item, [Company Code], CreditDebit) VALUES ({tea}, {c}, 220)")
+        ' Both invoices sold by Ravi at counter C1 by the admin; that counter's cash entries and day end on the
+        ' 5th; Acme's ledger (100 before March, 1180 credit and 500 debit in it); the tea's stock ledger (50
+        ' before March, 300 bought and 120 sold in it, 10 sold in April) and its stock of 220.
+        Dim admin = CInt(Db.Scalar("SELECT id FROM Login WHERE UserName = 'admin'"))
+        Dim ravi = Save("SalesMan_Master", ds.SalesMan_Master, New SalesMan_MasterTableAdapter, "Saleman_Name", "Ravi", "Company_ID", c)
+        Db.Scalar($"UPDATE [Sale Invoice] SET Salesman_ID = {ravi}, User_ID = {admin}, Counter_Name = 'C1' WHERE id IN ({b2b}, {b2c})")
+        Db.Scalar($"INSERT INTO Staff_Master (P_Date, Billing_Counter, UserName, Type, Amount, Sift_No, Company_Code) VALUES ('2021-03-05', 'C1', {admin}, 'Opening', 100, 1, {c}), ('2021-03-05', 'C1', {admin}, 'BUY', 1180, 1, {c})")
+        Db.Scalar($"INSERT INTO DayEndProcess (Date, Amount, Close_Amount, Diff_Amount, Counter_Name, User_ID, Company_ID) VALUES ('2021-03-05', 1280, 1270, -10, 'C1', {admin}, {c})")
+        Db.Scalar($"INSERT INTO [Business Balance Ledger] (Date, Type, Credit, Debit, [Company Code], Identy) VALUES ('2021-02-01', 'Opening', 100, 0, {c}, {acme}), ('2021-03-05', 'Sale', 1180, 0, {c}, {acme}), ('2021-03-20', 'Receipt', 0, 500, {c}, {acme})")
         Db.Scalar($"INSERT INTO tblinventoryledger (Item, Purchased, Sold, Date, Type) VALUES ({tea}, 50, 0, '2021-02-01', 'Opening'), ({tea}, 300, 0, '2021-03-02', 'Purchase'), ({tea}, 0, 100, '2021-03-05', 'Sale'), ({tea}, 0, 20, '2021-03-06', 'Sale'), ({tea}, 0, 10, '2021-04-02', 'Sale')")
+        Db.Scalar($"INSERT INTO tblInventory (Item, [Company Code], CreditDebit) VALUES ({tea}, {c}, 220)")
+        TeaId = tea : AcmeId = acme
+        ' The matrix reports load their glyphs from StartupPath & "\Images\X.png" (the test host's folder), read
+        ' by GDI+ under the literal name.
+        For Each f In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images"), "*.png")
+            MastersTests.Copy(f, Application.StartupPath & "\Images\" & Path.GetFileName(f))
+        Next
         Seeded = True
     End Sub
 
@@ -97,7 +112,7 @@ Public Class ReportsTests
 
     ' A control of the screen, by its designer name.
     Private Shared Function Part(screen As Object, name As String) As Object
-        Return screen.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(screen)
+        Return screen.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(screen)
     End Function
 
     ' The text of a PDF file (poppler's pdftotext).
@@ -193,6 +208,49 @@ Public Class ReportsTests
         Assert.True(built(30), category & " was not built")
         Return screen
     End Function
+
+    ' J107, J117-J120, J122, J123, J126-J128: each grid report, opened from the main window's ribbon, shows the
+    ' saved documents' figures for the period (or the tea, or Acme) searched; "Export To Excel" writes the same
+    ' rows to the chosen file. (The inventory and salesman reports are J121, J124 and J125.)
+    <Theory>
+    <InlineData("BarButtonItem238", "ctrLedgerReport", "2021-03-01", "ClosingStock", 1, 780.0)>
+    <InlineData("BarButtonItem215", "ctrSalesMatrixReport", "2021-03-01", "Quantity", 1, 120.0)>
+    <InlineData("BarButtonItem216", "ctrPurchaseMatrixReport", "2021-03-01", "Quantity", 1, 300.0)>
+    <InlineData("BarButtonItem221", "ctrMonthlyTurnoverReport", "2021-03-01", "Total", 1, 1416.0)>
+    <InlineData("BarButtonItem222", "ctrInventoryReport", "2021-03-01", "Quantity", 1, 120.0)>
+    <InlineData("BarButtonItem233", "ctrClosingBalReport", "2021-03-31", "ClosingStock", 1, 230.0)>
+    <InlineData("BarButtonItem234", "ctrstockconsumptionReport", "2021-03-01", "Sold", 1, 120.0)>
+    <InlineData("BarButtonItem242", "ctrDayEndProcessReport", "2021-03-01", "Diff_Amount", 1, -10.0)>
+    <InlineData("BarButtonItem244", "ctrDailyCashCounterReport", "2021-03-01", "CashSale", 1, 1180.0)>
+    <InlineData("BarButtonItem194", "ctrStaff", "2021-03-01", "Amount", 2, 1280.0)>
+    Public Sub GridReport(item As String, category As String, from As String, column As String, rows As Integer, total As Double)
+        Dim screen = FromRibbon(item, category)
+        Dim caption = Ui.Get(Function()
+                                 Dim edit = Sub(control As String, value As Object)
+                                                If Part(screen, control) IsNot Nothing Then Part(screen, control).EditValue = value
+                                            End Sub
+                                 edit("DateEdit1", CDate(from))
+                                 edit("DateEdit2", New Date(2021, 3, 31))
+                                 edit("cmdItem", TeaId)
+                                 edit("CmdContact", AcmeId)
+                                 Part(screen, "SimpleButton1")?.PerformClick()
+                                 Dim grid = Part(screen, "GridView1")
+                                 Assert.Equal(rows, CInt(grid.DataRowCount))
+                                 Assert.Equal(total, Enumerable.Range(0, rows).Sum(Function(r) CDbl(grid.GetRowCellValue(r, column))))
+                                 Return CStr(grid.Columns(column).Caption)
+                             End Function)
+        If category = "ctrStaff" Then Return ' its page has no export
+        Dim xls = Path.Combine(Path.GetTempPath(), category & Guid.NewGuid().ToString("N") & ".xls")
+        BackupTests.AnswerDialogWith(xls)
+        Ui.MessageAnswer = DialogResult.No ' "Do You Want To Open the File Now?"
+        EditorsTests.Click(category, "Export To Excel")
+        Using stream = File.OpenRead(xls), book As New ClosedXML.Excel.XLWorkbook(stream)
+            Dim sheet = book.Worksheet(1)
+            Dim col = sheet.Row(1).CellsUsed().First(Function(c) c.GetString() = caption).Address.ColumnNumber
+            Assert.Equal(rows + 1, sheet.LastRowUsed().RowNumber())
+            Assert.Equal(total, Enumerable.Range(2, rows).Sum(Function(r) CDbl(sheet.Cell(r, col).GetString())))
+        End Using
+    End Sub
 
     ' J121: a double-click on the inventory report's item opens the item's stock ledger with its rows.
     <Fact>
