@@ -189,6 +189,12 @@ Public Class AccountTests
                   ClickRibbon(m.BarButtonItem137)
                   Assert.Equal(start + 2, CInt(m.BarButtonItem134.Tag))
                   Assert.Equal(CStr(start + 2), m.AdornerUIManager1.Elements.OfType(Of DevExpress.Utils.VisualEffects.Badge)().Single().Properties.Text)
+                  ' The count is drawn over the Notifications button's top left corner.
+                  Dim button = Strips(m.RibbonControl1).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).Single(Function(t) t.Text = "Notifications")
+                  Using shot As New Drawing.Bitmap(button.Width, button.Height), g = Drawing.Graphics.FromImage(shot)
+                      button.GetType().GetMethod("OnPaint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {New PaintEventArgs(g, New Drawing.Rectangle(Drawing.Point.Empty, shot.Size))})
+                      Assert.Equal(Drawing.Color.Coral.ToArgb(), shot.GetPixel(1, 1).ToArgb())
+                  End Using
                   ClickRibbon(m.BarButtonItem134)
                   Assert.Equal("There're no notification available", m.LabelControl8.Text)
                   m.ListBoxControl1.Items.Add("Stock is low")

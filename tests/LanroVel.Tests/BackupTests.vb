@@ -317,21 +317,27 @@ Public Class BackupTests
         Assert.Equal("Help - Manual|Manual: this help document is not installed.", shown)
     End Sub
 
-    ' J156: the font size chosen on the ribbon is the size of the windows opened after it (8 gives 8.5).
+    ' J156: the font size chosen on the ribbon's track bar is the size of the windows opened after it (8 gives 8.5).
     <Fact>
     Public Sub FontSizeChoiceAppliesToNewWindows()
         Dim main = Ui.Get(Function() LanroVel.My.MyProject.Forms.Startup)
+        Dim bars As Func(Of Control, IEnumerable(Of TrackBar)) = Function(c) c.Controls.OfType(Of TrackBar).Concat(c.Controls.Cast(Of Control).SelectMany(bars))
         Try
-            Dim size = Function(v As Object)
+            Dim size = Function(v As Integer)
                            Return Ui.Get(Function()
-                                             main.BarEditItem4.EditValue = v
+                                             Dim h = main.RibbonControl1.Handle
+                                             Application.DoEvents()
+                                             ' The user moves the thumb of the track bar the ribbon shows (the editor is entered first).
+                                             Dim bar = bars(main.RibbonControl1).Single()
+                                             GetType(Control).GetMethod("OnEnter", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(bar.Parent, {EventArgs.Empty})
+                                             bar.Value = v
                                              Using w As New OptionsMenu()
                                                  w.Show()
                                                  Return w.Font.SizeInPoints
                                              End Using
                                          End Function)
                        End Function
-            Assert.Equal(12.0F, size(12))
+            Assert.Equal(10.0F, size(10))
             Assert.Equal(8.5F, size(8))
         Finally
             Ui.Do(Sub() DevExpress.Utils.AppearanceObject.DefaultFont = Nothing)

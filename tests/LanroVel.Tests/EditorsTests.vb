@@ -540,6 +540,7 @@ Public Class EditorsTests
         Ui.MessageAnswer = DialogResult.Yes
         Click("ctrpayment", "Delete")
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Receipt WHERE id = " & id)))
+        Assert.True(Ui.Get(Function() list.FindForm().Enabled))
     End Sub
 
     ' ---- salesmen ----

@@ -587,6 +587,8 @@ Public Class MastersTests
         EditorsTests.Click("rcbusiness", "Delete")
         Assert.Equal("", String.Join(vbLf, Errors))
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE id = " & business)))
+        ' The delete-mode form closed itself and could not be shown: the window of the list takes clicks again.
+        Assert.True(Ui.Get(Function() list.FindForm().Enabled))
     End Sub
 
     ' A click on an editor's button (its "+" opens a master).

@@ -296,6 +296,19 @@ Namespace DevExpress.XtraBars
             fManager = value
         End Sub
 
+        ' The badge an AdornerUIManager puts on this item, which its ribbon buttons draw.
+        Private fBadge As DevExpress.Utils.VisualEffects.Badge
+
+        Friend Property Badge As DevExpress.Utils.VisualEffects.Badge
+            Get
+                Return fBadge
+            End Get
+            Set(value As DevExpress.Utils.VisualEffects.Badge)
+                fBadge = value
+                UpdateLinks()
+            End Set
+        End Property
+
         Public Overridable Property Caption As String
             Get
                 Return fCaption
@@ -404,7 +417,7 @@ Namespace DevExpress.XtraBars
             If inMenu Then
                 t = New ToolStripMenuItem()
             Else
-                Dim b As New ToolStripButton()
+                Dim b As New BadgedButton(Me)
                 If IsLarge Then
                     b.TextImageRelation = TextImageRelation.ImageAboveText
                     b.ImageAlign = ContentAlignment.TopCenter
@@ -428,6 +441,7 @@ Namespace DevExpress.XtraBars
             t.Visible = fVisibility <> BarItemVisibility.Never
             Dim f As AppearanceObject = If(TypeOf t Is ToolStripMenuItem, ItemInMenuAppearance.Normal, ItemAppearance.Normal)
             If f.Options.UseFont Then t.Font = f.Font
+            t.Invalidate()
         End Sub
 
         ' Puts the current state on every shown tool strip item (on its own thread).
@@ -458,6 +472,22 @@ Namespace DevExpress.XtraBars
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso fManager IsNot Nothing Then fManager.Items.Remove(Me)
             MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    ' A button that shows an item on a ribbon: its item's badge is drawn over it.
+    Friend Class BadgedButton
+        Inherits ToolStripButton
+
+        Private ReadOnly fItem As BarItem
+
+        Friend Sub New(item As BarItem)
+            fItem = item
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If fItem.Badge IsNot Nothing Then fItem.Badge.Paint(e.Graphics, New Rectangle(Point.Empty, Size))
         End Sub
     End Class
 

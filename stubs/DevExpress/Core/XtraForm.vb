@@ -38,8 +38,26 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
             ApplyDefaultFont()
+            _shownRaised = False
             MyBase.OnLoad(e)
         End Sub
+
+        ' Shown comes once after each Load, as in .NET; Mono raises it again for a form made visible inside its own
+        ' Shown handler.
+        Private _shownRaised As Boolean
+
+        Protected Overrides Sub OnShown(ByVal e As EventArgs)
+            If _shownRaised Then Return
+            _shownRaised = True
+            MyBase.OnShown(e)
+        End Sub
+
+        ' .NET makes the dialog's window before its loop disables the other windows, so a dialog that is disposed throws
+        ' with them still enabled; Mono disables them first and leaves them so.
+        Public Overloads Function ShowDialog() As DialogResult
+            If IsDisposed Then Throw New ObjectDisposedException(Me.GetType().FullName)
+            Return MyBase.ShowDialog()
+        End Function
 
         Public ReadOnly Property Appearance As DevExpress.Utils.AppearanceObject
             Get

@@ -69,11 +69,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemPopupBase
     End Class
 
-    ' The settings of a zoom track bar (declared by the forms, not shown).
-    Public Class RepositoryItemZoomTrackBar
-        Inherits RepositoryItem
-    End Class
-
     ' The search button of a SearchControl.
     Public Class SearchButton
         Inherits DevExpress.XtraEditors.Controls.EditorButton

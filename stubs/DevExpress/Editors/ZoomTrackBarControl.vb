@@ -1,0 +1,55 @@
+' Stand-in for DevExpress WinForms (part 2, basic editors): ZoomTrackBarControl, hosting a TrackBar whose thumb
+' (dragged, clicked, or moved by the arrow keys and the wheel) sets EditValue, a whole number from 0 to 10.
+Imports DevExpress.XtraEditors.Repository
+
+Namespace DevExpress.XtraEditors
+
+    Public Class ZoomTrackBarControl
+        Inherits BaseEdit
+
+        Private fBar As TrackBar
+        Private fShowing As Boolean
+
+        Public Sub New()
+            MyBase.New()
+        End Sub
+
+        Friend Sub New(item As RepositoryItem)
+            MyBase.New(item)
+        End Sub
+
+        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
+            Return New RepositoryItemZoomTrackBar()
+        End Function
+
+        Protected Overrides Function CreateInnerControl() As Control
+            fBar = New TrackBar With {.AutoSize = False, .TickStyle = TickStyle.None, .Minimum = 0, .Maximum = 10, .LargeChange = 5}
+            AddHandler fBar.ValueChanged, Sub()
+                                              If Not fShowing Then SetEditValueFromInner(fBar.Value)
+                                          End Sub
+            Return fBar
+        End Function
+
+        Protected Overrides Sub UpdateInner()
+            Dim d As Decimal
+            If EditValue Is Nothing OrElse Not Decimal.TryParse(EditValue.ToString(), d) Then Return
+            fShowing = True
+            fBar.Value = Math.Max(fBar.Minimum, Math.Min(fBar.Maximum, CInt(d)))
+            fShowing = False
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Repository
+
+    ' The settings of a zoom track bar.
+    Public Class RepositoryItemZoomTrackBar
+        Inherits RepositoryItem
+
+        Public Overrides Function CreateEditor() As DevExpress.XtraEditors.BaseEdit
+            Return New DevExpress.XtraEditors.ZoomTrackBarControl(Me)
+        End Function
+    End Class
+
+End Namespace
