@@ -133,6 +133,11 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub GoToManagementFromAPosStartShowsTheMainWindow() ' J11
+        Assert.Equal({"1", "True"}, OwnDomain.Make(Nothing).GoToManagementFromAPosStart(Db.ConnectionString))
+    End Sub
+
+    <Fact>
     Public Sub ClosingSelectModeEndsTheProgram() ' J12
         Dim result = OwnDomain.Make(Nothing).ExitFromSelectMode()
         Assert.Equal({"0", "True"}, result)
@@ -290,6 +295,56 @@ Public Class OwnDomain
                        If TypeOf f Is SelectMode Then f.BeginInvoke(New Action(AddressOf CType(f, SelectMode).SimpleButton3.PerformClick))
                    End Sub)
         Return {CStr(left), CStr(gone)}
+    End Function
+
+    ' J11: the start as Startup runs it on a master PC's registry of this domain's own, in POS mode, and the counter's
+    ' "Go to Management". Returns how often Connect To Master opened (a second time it is cancelled) and whether the
+    ' main window shows.
+    Public Function GoToManagementFromAPosStart(connection As String) As String()
+        Environment.CurrentDirectory = AccountTests.ProgramFolder()
+        Dim store = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "reg" & Guid.NewGuid().ToString("N"))).FullName
+        GetType(Microsoft.Win32.Registry).Assembly.GetType("Microsoft.Win32.KeyHandler").GetField("user_store", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, store)
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Brasatix Software System", "OnlyForMasterPC", "1")
+        Dim connects = 0, shown = False
+        Dim seen As New HashSet(Of Form)
+        OnUiThread(Sub()
+                       WaitStop()
+                       LanroVel.My.MyProject.Forms.Startup.Show()
+                       shown = LanroVel.My.MyProject.Forms.Startup.Visible
+                   End Sub,
+                   Sub(f)
+                       ' The counter's screen comes once the shift question (asked in its Load) has its Yes.
+                       If TypeOf f Is frmHandler AndAlso Not f.Controls.OfType(Of frmPOSMain)().Any() Then Return
+                       If Not seen.Add(f) Then Return
+                       Dim act = Sub(a As Action) f.BeginInvoke(a)
+                       If TypeOf f Is frmConnectionAdmine Then
+                           connects += 1
+                           LanroVel.My.Settings("DrateNex_OfficeConnectionString") = connection
+                           GblConectionString = connection
+                           f.DialogResult = If(connects = 1, DialogResult.Yes, DialogResult.Cancel)
+                       ElseIf TypeOf f Is frmWelcome Then
+                           act(AddressOf CType(f, frmWelcome).SimpleButton1.PerformClick)
+                       ElseIf TypeOf f Is frmWhats_New Then
+                           act(AddressOf CType(f, frmWhats_New).SimpleButton1.PerformClick)
+                       ElseIf TypeOf f Is SelectMode Then
+                           act(AddressOf CType(f, SelectMode).btnPos.PerformClick)
+                       ElseIf TypeOf f Is FlyoutDialog Then
+                           Dim panel = f.Controls.OfType(Of Sign_in).Single()
+                           panel.txtUserName.Text = "admin"
+                           panel.txtPassword.Text = "admin"
+                           act(AddressOf panel.btnSignIn.PerformClick)
+                       ElseIf TypeOf f Is Select_Company Then
+                           CType(f, Select_Company).ListBoxControl1.SelectedIndex = 0
+                           act(AddressOf CType(f, Select_Company).SimpleButton1.PerformClick)
+                       ElseIf TypeOf f Is FrmDatabackup Then
+                           act(AddressOf CType(f, FrmDatabackup).SimpleButton2.PerformClick)
+                       ElseIf f.GetType().Name = "MessageBoxForm" Then
+                           f.DialogResult = DialogResult.Yes
+                       ElseIf TypeOf f Is frmHandler Then
+                           act(AddressOf f.Controls.OfType(Of frmPOSMain)().Single().SimpleButton11.PerformClick)
+                       End If
+                   End Sub)
+        Return {CStr(connects), CStr(shown)}
     End Function
 
     ' J05 and J06 in a registry store of this domain's own: the first run 16 days back, past the start's 15
