@@ -691,6 +691,10 @@ Namespace DevExpress.XtraBars
                                         End Sub
                 AddHandler ed.Click, Sub() PerformClick(link, fallbackManager)
                 panel.Controls.Add(ed)
+            Else
+                ' Without an editor the item is clicked like a button.
+                AddHandler lbl.Click, Sub() PerformClick(link, fallbackManager)
+                AddHandler panel.Click, Sub() PerformClick(link, fallbackManager)
             End If
             Return New ToolStripControlHost(panel) With {.AutoSize = True}
         End Function

@@ -13,6 +13,7 @@ Namespace DevExpress.XtraEditors
 
         Private fBox As PictureBox
         Private fImage As Image
+        Private fMenu As DevExpress.Utils.Menu.DXPopupMenu
 
         Public Sub New()
             MyBase.New()
@@ -28,13 +29,20 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Function CreateInnerControl() As Control
             fBox = New PictureBox With {.SizeMode = PictureBoxSizeMode.Zoom}
-            Dim menu As New ContextMenuStrip()
-            menu.Items.Add("Load...", Nothing, AddressOf MenuLoad)
-            menu.Items.Add("Save As...", Nothing, AddressOf MenuSave)
-            menu.Items.Add("Delete", Nothing, AddressOf MenuClear)
-            fBox.ContextMenuStrip = menu
+            fMenu = New DevExpress.Utils.Menu.DXPopupMenu()
+            fMenu.Items.Add(New DevExpress.Utils.Menu.DXMenuItem("Load...", AddressOf MenuLoad))
+            fMenu.Items.Add(New DevExpress.Utils.Menu.DXMenuItem("Save As...", AddressOf MenuSave))
+            fMenu.Items.Add(New DevExpress.Utils.Menu.DXMenuItem("Delete", AddressOf MenuClear))
+            fBox.ContextMenuStrip = fMenu.CreateStrip()
             Return fBox
         End Function
+
+        ' The picture's menu (Load, Save As, Delete), shown on a right click.
+        Protected ReadOnly Property Menu As DevExpress.Utils.Menu.DXPopupMenu
+            Get
+                Return fMenu
+            End Get
+        End Property
 
         Public Shadows ReadOnly Property Properties As RepositoryItemPictureEdit
             Get

@@ -166,10 +166,10 @@ Namespace DevExpress.XtraEditors
             End Using
         End Sub
 
-        ' A click on the arrow (or anywhere when the arrow is not split off) shows the drop-down control.
+        ' A click on the arrow (or anywhere when the arrow is not split off or hidden) shows the drop-down control.
         Protected Overrides Sub OnMouseUp(mevent As MouseEventArgs)
             If DropDownControl IsNot Nothing AndAlso mevent.Button = MouseButtons.Left AndAlso
-               (fArrowStyle = DropDownArrowStyle.Show OrElse mevent.X >= Width - ArrowWidth) Then
+               (fArrowStyle = DropDownArrowStyle.Show OrElse fArrowStyle = DropDownArrowStyle.Hide OrElse mevent.X >= Width - ArrowWidth) Then
                 ShowDropDown()
                 Return
             End If

@@ -15,7 +15,16 @@ Namespace DevExpress.XtraGrid
         Private Function CreateDocument() As Drawing.Printing.PrintDocument
             Dim doc As New Drawing.Printing.PrintDocument() With {.DocumentName = If(String.IsNullOrEmpty(_title), "Grid", _title)}
             AddHandler doc.BeginPrint, Sub() _nextRow = 1
-            AddHandler doc.PrintPage, AddressOf PrintPage
+            AddHandler doc.PrintPage, Sub(s, e)
+                                          ' Hundredths of an inch as points scaled by 0.72, as the report printer does: on
+                                          ' Mono's printer surface text drawn in Display units is clipped away (its preview
+                                          ' pages keep them).
+                                          If TypeOf doc.PrintController IsNot Drawing.Printing.PreviewPrintController Then
+                                              e.Graphics.PageUnit = GraphicsUnit.Point
+                                              e.Graphics.ScaleTransform(0.72F, 0.72F)
+                                          End If
+                                          PrintPage(s, e)
+                                      End Sub
             Return doc
         End Function
 
@@ -25,12 +34,16 @@ Namespace DevExpress.XtraGrid
             End Using
         End Sub
 
+        ' The pages in the preview window reports show, whose button prints them.
         Public Sub ShowPreview()
+            Dim pages As New List(Of Image)
             Using doc = CreateDocument()
-                Using dlg As New PrintPreviewDialog() With {.Document = doc, .Width = 900, .Height = 700}
-                    dlg.ShowDialog()
-                End Using
+                Dim preview As New Drawing.Printing.PreviewPrintController()
+                doc.PrintController = preview
+                doc.Print()
+                pages.AddRange(preview.GetPreviewPageInfo().Select(Function(p) p.Image))
             End Using
+            DevExpress.XtraReports.UI.ReportPrintTool.ShowPreviewWindow(pages, AddressOf Print)
         End Sub
 
         Private Sub PrintPage(sender As Object, e As Drawing.Printing.PrintPageEventArgs)

@@ -35,17 +35,20 @@ Namespace DevExpress.XtraReports.UI
             End Using
         End Sub
 
-        ' The pages one under the other, with a button that prints them.
         Public Sub ShowPreviewDialog()
+            ShowPreviewWindow(Enumerable.Range(0, _report.PageCount).Select(Function(n) CType(_report.RenderImage(n), Image)).ToList(), AddressOf Print)
+        End Sub
+
+        ' The pages one under the other, with a button that prints them.
+        Friend Shared Sub ShowPreviewWindow(images As List(Of Image), print As Action)
             Using dlg As New Form With {.Text = "Print Preview", .WindowState = FormWindowState.Maximized, .ShowInTaskbar = False, .StartPosition = FormStartPosition.CenterScreen, .Size = New Size(900, 700)}
                 Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.DimGray}
-                For n = 0 To _report.PageCount - 1
-                    Dim img = _report.RenderImage(n)
+                For Each img In images
                     pages.Controls.Add(New PictureBox With {.Image = img, .Size = img.Size, .Margin = New Padding(20, 10, 20, 10)})
                 Next
                 Dim bar As New ToolStrip()
-                bar.Items.Add(New ToolStripButton("Print", Nothing, Sub() Print()))
-                bar.Items.Add(New ToolStripLabel(_report.PageCount & " page(s)"))
+                bar.Items.Add(New ToolStripButton("Print", Nothing, Sub() print()))
+                bar.Items.Add(New ToolStripLabel(images.Count & " page(s)"))
                 dlg.Controls.Add(pages)
                 dlg.Controls.Add(bar)
                 dlg.ShowDialog()
