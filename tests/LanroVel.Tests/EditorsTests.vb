@@ -499,7 +499,20 @@ Public Class EditorsTests
         Click("PurchaseOrder", "Quick Print")
         Assert.Equal({"1 page(s)", "1 page(s)"}, pages)
         Ui.MessageAnswer = DialogResult.Yes
-        Ui.Do(Sub() ClickItem(MainForm.edtDeleteOrder))
+        ' Delete Order is an edit item without an editor on the main window's ribbon: its caption is clicked.
+        Ui.Do(Sub()
+                  Dim ribbon = MainForm.RibbonControl1
+                  Dim handle = ribbon.Handle
+                  ribbon.SelectedPage = ribbon.Pages.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPage).First(Function(p) p.Groups.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPageGroup).Any(Function(g) g.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink).Any(Function(l) l.Item Is MainForm.edtDeleteOrder)))
+                  Dim caption As Control = Nothing
+                  For i = 1 To 50
+                      Application.DoEvents()
+                      caption = AccountTests.Strips(ribbon).SelectMany(Function(s) s.Items.OfType(Of ToolStripControlHost)).SelectMany(Function(h) h.Control.Controls.Cast(Of Control)).FirstOrDefault(Function(c) c.Text = "Delete Order")
+                      If caption IsNot Nothing Then Exit For
+                      Threading.Thread.Sleep(20)
+                  Next
+                  caption.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(caption, {EventArgs.Empty})
+              End Sub)
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order WHERE id = " & id)))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
     End Sub

@@ -254,6 +254,27 @@ Public Class MastersTests
         Assert.Equal(5, CInt(Db.Scalar("SELECT Available FROM tblinventoryledger WHERE Type = 'Opening' AND Item = " & item)))
     End Sub
 
+    ' J73: a left click on the item form's photo box opens its image menu (found as the form finds it); "Load..." puts the chosen picture in the box.
+    <Fact>
+    Public Sub ItemPhotoIsLoadedFromALeftClick()
+        Dim png = Path.Combine(Path.GetTempPath(), "photo" & Guid.NewGuid().ToString("N") & ".png")
+        Using b As New Bitmap(8, 8)
+            b.Save(png, Imaging.ImageFormat.Png)
+        End Using
+        Dim loaded = False
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                                      f.PictureEdit1.GetType().GetMethod("OnMouseDown", flags).Invoke(f.PictureEdit1, {New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)})
+                                      Dim menu = CType(f.PictureEdit1.GetType().GetProperty("Menu", flags).GetValue(f.PictureEdit1), DevExpress.Utils.Menu.DXPopupMenu)
+                                      BackupTests.AnswerDialogWith(png)
+                                      Dim load = menu.Items.First(Function(i) i.Caption = "Load...")
+                                      load.GetType().GetMethod("PerformClick", flags).Invoke(load, Nothing)
+                                      loaded = f.PictureEdit1.EditValue IsNot Nothing
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
+        Assert.True(loaded)
+    End Sub
+
     ' J85: the table category master adds a category.
     <Fact>
     Public Sub TableCategoryMaster()
@@ -439,7 +460,7 @@ Public Class MastersTests
                                          PickInList(f.GridLookUpEdit1, business)
                                          Enter(f.CategoryGridLookUpEdit, category)
                                          Enter(f.AmountSpinEdit, 250D)
-                                         EditorsTests.ClickItem(f.BarButtonItem1)
+                                         SaveThrough(f, f.BarButtonItem1)
                                      End Sub)
         Run(Sub() EditorsTests.ClickItem(EditorsTests.RibbonItem("ldguserbalance", "Expense")))
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM tblExpenses WHERE Type = 'Un-Billed' AND Amount = 250 AND Category = " & category & " AND [Business/Customer] = " & business)))
@@ -455,10 +476,17 @@ Public Class MastersTests
         Dim invoice = CInt(Db.Scalar("SELECT id FROM [Purchase Invoice] WHERE [Invoice ID] = 'PI-7'"))
         OnDialog(Of frmNew_Expenses)(Sub(f)
                                          PickInList(f.AllPurchasesGridLookUpEdit, invoice)
-                                         EditorsTests.ClickItem(f.BarButtonItem2)
+                                         SaveThrough(f, f.BarButtonItem2)
                                      End Sub)
         Run(Sub() EditorsTests.ClickItem(Global.LanroVel.My.MyProject.Forms.Startup.BarButtonItem172))
         Assert.Equal(480, CInt(Db.Scalar("SELECT Amount FROM tblExpenses WHERE Type = 'With GST' AND [Payment Against Purchase] = 'True' AND InvoiceID = '" & invoice & "'")))
+    End Sub
+
+    ' A click on the expense form's Save opens its menu (the button's drop-down); the item is clicked there.
+    Private Shared Sub SaveThrough(f As frmNew_Expenses, item As DevExpress.XtraBars.BarItem)
+        f.DropDownButton1.GetType().GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DropDownButton1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Dim menu = CType(GetType(DevExpress.XtraBars.PopupMenu).GetField("fMenu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f.PopupMenu1), ContextMenuStrip)
+        menu.Items.Cast(Of ToolStripItem)().First(Function(t) t.Text = item.Caption).PerformClick()
     End Sub
 
     ' Picks a row in a grid look-up's drop-down as a click on it does (the forms' handlers read the focused row).
@@ -587,6 +615,20 @@ Public Class MastersTests
         EditorsTests.Click("rcbusiness", "Delete")
         Assert.Equal("", String.Join(vbLf, Errors))
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE id = " & business)))
+    End Sub
+
+    ' J91: the contact list's "Print", and the print button of its "Print Preview", put the contacts' text on the default printer.
+    <Fact>
+    Public Sub ContactListIsPrinted()
+        Contact("Kapoor Mills")
+        EditorsTests.OpenList(Function() New frmBusiness(), "rcbusiness")
+        Dim pdfs = PosTests.PdfsIn("PDF")
+        EditorsTests.Click("rcbusiness", "Print")
+        PosTests.Printed("PDF", pdfs, "Kapoor Mills")
+        pdfs = PosTests.PdfsIn("PDF")
+        OnDialogWhere(Function(f) f.Text = "Print Preview", Sub(f) f.Controls.OfType(Of ToolStrip)().Single().Items(0).PerformClick())
+        EditorsTests.Click("rcbusiness", "Print Preview")
+        PosTests.Printed("PDF", pdfs, "Kapoor Mills")
     End Sub
 
     ' A click on an editor's button (its "+" opens a master).
