@@ -224,7 +224,12 @@ Public Class frmGSTR_1_Json
                                       SqlDataSource1.Fill()
                                   End Sub))
                     ProgressBarControl1.Invoke(New Action(Sub() ProgressBarControl1.EditValue = 70))
-
+                    ' The return's JSON: the company, its period (MMyyyy) and the turnover asked for
+                    ' before, with the B2CL section; sections not built are left out.
+                    IO.File.WriteAllText(Saving, Newtonsoft.Json.JsonConvert.SerializeObject(New CompanyInfo With {
+                        .gstin = _CompanyGSTTin, .fp = Date.ParseExact(XMonth & " " & XYear, "MMMM yyyy", Globalization.CultureInfo.InvariantCulture).ToString("MMyyyy"),
+                        .gt = _CompanyAnualTurnOver, .cur_gt = _companyQuartlyTurnOver, .b2cl = function_b2cl()},
+                        New Newtonsoft.Json.JsonSerializerSettings With {.NullValueHandling = Newtonsoft.Json.NullValueHandling.Ignore}))
                     ProgressBarControl1.Invoke(New Action(Sub() ProgressBarControl1.EditValue = 95))
 
                     PictureEdit1.Invoke(New Action(
@@ -286,6 +291,16 @@ Public Class frmGSTR_1_Json
                ' Worksheets is zero-based, so index 2 is the third sheet, the same one
                ' function_b2cl_excel writes to.
                worksheet = workbook.Worksheets(2)
+               function_b2cl_excel()
+               ' .xlsx takes the whole workbook; the .zip holds that sheet as CSV.
+               If EditRecordInvoiceID = "csv" Then
+                   workbook.Worksheets.ActiveWorksheet = worksheet
+                   Using zip As New IO.Compression.ZipArchive(IO.File.Create(Saving), IO.Compression.ZipArchiveMode.Create), csv = zip.CreateEntry("b2cl.csv").Open()
+                       workbook.SaveDocument(csv, DevExpress.Spreadsheet.DocumentFormat.Csv)
+                   End Using
+               Else
+                   workbook.SaveDocument(Saving, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
+               End If
                ProgressBarControl1.Invoke(New Action(Sub() ProgressBarControl1.EditValue = 80))
                ProgressBarControl1.Invoke(New Action(Sub() ProgressBarControl1.EditValue = 90))
                ProgressBarControl1.Invoke(New Action(Sub() ProgressBarControl1.EditValue = 95))

@@ -67,10 +67,12 @@ Public Class frmGSTR_3_B
                                            Me.Invoke(Sub() ProgressBarControl1.EditValue = 20)
                                            Me.Invoke(Sub() ProgressBarControl1.EditValue = 30)
                                            Me.Invoke(Sub() ProgressBarControl1.EditValue = 40)
-                                           ' DB_Purchase rebinds the grid, so it runs through
+                                           ' The sale grid is written to the file, then
+                                           ' DB_Purchase rebinds the grid, so both run through
                                            ' Invoke on the UI thread; the progress values before
-                                           ' it are fixed steps, not measured.
+                                           ' them are fixed steps, not measured.
                                            Me.Invoke(Sub()
+                                                         GridView1.ExportToXlsx(Saving)
                                                          DB_Purchase()
                                                          ProgressBarControl1.EditValue = 80
                                                      End Sub)

@@ -618,6 +618,23 @@ Namespace SqlServer
                     Dim s = DirectCast(st, CreateIndexStatement)
                     NonQuery("CREATE " & If(s.Unique, "UNIQUE ", "") & "INDEX IF NOT EXISTS [" & s.Name.Value & "] ON [" & s.OnName.BaseIdentifier.Value & "] (" &
                              String.Join(", ", s.Columns.Select(Function(c) "[" & c.Column.MultiPartIdentifier.Identifiers.Last().Value & "]")) & ")")
+                Case TypeOf st Is TriggerStatementBody
+                    ' a DML trigger: a SQLite row trigger for each of its actions, with inserted and deleted as the row's NEW and OLD
+                    Dim s = DirectCast(st, TriggerStatementBody)
+                    Dim table = s.TriggerObject.Name.BaseIdentifier.Value
+                    Dim columns As New List(Of String)
+                    Using cmd = Command("SELECT name FROM pragma_table_info('" & table.Replace("'", "''") & "')"), rd = cmd.ExecuteReader()
+                        While rd.Read() : columns.Add(rd.GetString(0)) : End While
+                    End Using
+                    For Each r In tr.RowTables.Where(Function(x) x.FirstTokenIndex > s.FirstTokenIndex AndAlso x.LastTokenIndex <= s.LastTokenIndex)
+                        tr.RowTable(r, columns)
+                    Next
+                    Dim body = String.Concat(s.StatementList.Statements.Where(Function(b) TypeOf b Is InsertStatement OrElse TypeOf b Is UpdateStatement OrElse TypeOf b Is DeleteStatement).Select(Function(b) tr.Text(b).Trim().TrimEnd(";"c) & "; "))
+                    For Each a In s.TriggerActions
+                        Dim name = s.Name.BaseIdentifier.Value & If(s.TriggerActions.Count > 1, "_" & a.TriggerActionType.ToString(), "")
+                        If Not TypeOf st Is CreateTriggerStatement Then Exec("DROP TRIGGER IF EXISTS [" & name & "]")
+                        NonQuery("CREATE TRIGGER [" & name & "] AFTER " & a.TriggerActionType.ToString().ToUpperInvariant() & " ON [" & table & "] FOR EACH ROW BEGIN " & body & "END")
+                    Next
                 Case TypeOf st Is BeginTransactionStatement
                     BeginTran()
                 Case TypeOf st Is CommitTransactionStatement

@@ -205,6 +205,21 @@ Namespace SqlServer
             End Select
         End Sub
 
+        ''' <summary>The inserted and deleted tables that a trigger's statements read.</summary>
+        Public ReadOnly RowTables As New List(Of NamedTableReference)
+
+        Public Overrides Sub Visit(node As NamedTableReference)
+            Dim n = node.SchemaObject.BaseIdentifier.Value
+            If node.SchemaObject.Identifiers.Count = 1 AndAlso (n.Equals("inserted", StringComparison.OrdinalIgnoreCase) OrElse n.Equals("deleted", StringComparison.OrdinalIgnoreCase)) Then RowTables.Add(node)
+        End Sub
+
+        ''' <summary>A trigger's inserted or deleted table as the one row of SQLite's row trigger: NEW or OLD.</summary>
+        Public Sub RowTable(node As NamedTableReference, columns As IEnumerable(Of String))
+            Dim n = node.SchemaObject.BaseIdentifier.Value.ToLowerInvariant()
+            Dim row = If(n = "inserted", "NEW.[", "OLD.[")
+            Replace(node.SchemaObject.FirstTokenIndex, "(SELECT " & String.Join(", ", columns.Select(Function(c) row & c & "] AS [" & c & "]")) & ")" & If(node.Alias Is Nothing, " AS [" & n & "]", ""))
+        End Sub
+
         Public Overrides Sub Visit(node As LeftFunctionCall)
             Replace(node.FirstTokenIndex, "tsql_left")
         End Sub

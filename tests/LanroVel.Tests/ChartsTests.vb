@@ -34,20 +34,24 @@ Public Class ChartsTests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
-    ' Sales of October and April 2019 (one October line of HSN 0902) and of March 2020, a purchase of October
-    ' 2019; the GST view opened as the main window opens it (on 2019), October picked in its months' bar.
+    ' Sales of October and April 2019 (one October line of HSN 0902) and of March 2020, a B2CL sale of October
+    ' 2019 (over 250000, to a buyer in Maharashtra, state code 27), a purchase of October 2019; the GST view
+    ' opened as the main window opens it (on 2019), October picked in its months' bar.
     Private Shared GstSeeded As Boolean
     Private Function GstViewOnOctober() As frmMonthly_Report_xox
         Dim c = _CompanyCode
         If Not GstSeeded Then
             Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('M1', '2019-10-05', {c}, 180, 0, 90, 90, 0, 1180, 'October', 2019), ('M2', '2019-04-05', {c}, 50, 50, 0, 0, 0, 550, 'April', 2019), ('M3', '2020-03-05', {c}, 7, 7, 0, 0, 0, 107, 'March', 2020)")
             Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([HSN/SAC], [Quantity], [Taxable Values], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('0902', 10, 1000, 1180, (SELECT id FROM [Sale Invoice] WHERE [Invoice ID] = 'M1'), {c})")
+            Db.Scalar($"INSERT INTO Business ([Business Name], [User Name], State, [Company Code]) VALUES ('Pune Foods', 'Pune Foods', 'Maharashtra', {c})")
+            Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Business Name], [Total Taxable], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('B1', '2019-10-20', {c}, (SELECT MAX(id) FROM Business), 300000, 54000, 54000, 0, 0, 0, 354000, 'October', 2019)")
+            Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([HSN/SAC], [Quantity], [Taxable Values], [IGST], [IGST Amt.], [CGST], [SGST], [CESS], [CESS Amt.], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('1006', 1000, 300000, 18, 54000, 0, 0, 0, 0, 354000, (SELECT id FROM [Sale Invoice] WHERE [Invoice ID] = 'B1'), {c})")
             Db.Scalar($"INSERT INTO [Purchase Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('P1', '2019-10-02', {c}, 60, 0, 30, 30, 0, 560, 'October', 2019)")
             GstSeeded = True
         End If
         Dim screen = CType(EditorsTests.OpenList(Function() New frmMonthly_Report_xox, "rctaxreturn"), frmMonthly_Report_xox)
         Ui.Do(Sub()
-                  Assert.Equal({"IGST: 50", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
+                  Assert.Equal({"IGST: 54050", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
                   Dim month = Descendants(screen.NavBarControl1).OfType(Of LinkLabel).First(Function(l) l.Text = "October")
                   GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(month, {New LinkLabelLinkClickedEventArgs(month.Links(0))})
               End Sub)
@@ -60,9 +64,9 @@ Public Class ChartsTests
     Public Sub MonthlyGstCharts()
         Dim screen = GstViewOnOctober()
         Ui.Do(Sub()
-                  Assert.Equal({"IGST: 0", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
+                  Assert.Equal({"IGST: 54000", "CGST: 90", "SGST: 90", "CESS: 0"}, Points(screen.ChartControl1, 0))
                   Assert.Equal({"IGST: 0", "CGST: 30", "SGST: 30", "CESS: 0"}, Points(screen.ChartControl2, 0))
-                  Assert.Equal("120", screen.lblDiffernet.Text)
+                  Assert.Equal("54120", screen.lblDiffernet.Text)
               End Sub)
     End Sub
 
@@ -93,7 +97,9 @@ Public Class ChartsTests
         Return (row, target, saved)
     End Function
 
-    ' J132: the view's "GSTR-1 Excel" sums the month's lines by HSN (its workbook on a task) into the file asked for.
+    ' J132: the view's "GSTR-1 Excel" sums the month's lines by HSN (its workbook on a task) and writes the
+    ' workbook, its B2CL sheet with the large inter-state sale (number, value, state code, rate, taxable), to
+    ' the file asked for.
     <Fact>
     Public Sub Gstr1Excel()
         GstViewOnOctober()
@@ -101,15 +107,51 @@ Public Class ChartsTests
         Assert.Equal("0902", CStr(done.Row("HSN/SAC")))
         Assert.Equal(1000.0, CDbl(done.Row("Sum_Taxable Values")))
         Assert.Equal(done.File, done.Saved)
+        Using book As New ClosedXML.Excel.XLWorkbook(done.File)
+            Assert.Equal({"B1", "354000", "27", "18", "300000"}, {"A5", "C5", "D5", "E5", "F5"}.Select(Function(a) book.Worksheet(3).Cell(a).GetString()))
+        End Using
     End Sub
 
-    ' J134: the view's "GSTR-3B" sums the month's purchases into the file asked for.
+    ' J132: "GSTR-1 CSV" writes that B2CL sheet as CSV into the .zip asked for.
+    <Fact>
+    Public Sub Gstr1Csv()
+        GstViewOnOctober()
+        Dim done = Export(Of frmGSTR_1_Json)("GSTR-1 CSV", ".zip", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Using zip = IO.Compression.ZipFile.OpenRead(done.File), csv As New StreamReader(zip.GetEntry("b2cl.csv").Open())
+            Assert.Matches("^B1,.+,354000,27,18,300000,0$", csv.ReadLine())
+        End Using
+    End Sub
+
+    ' J133: "GSTR-1 Json", after the turnover asked for, writes the return's JSON: period, turnover and the
+    ' B2CL section with the large inter-state sale.
+    <Fact>
+    Public Sub Gstr1Json()
+        GstViewOnOctober()
+        Ui.Handlers.Add(Function(f)
+                            Dim turnover = TryCast(f, frmTurnOver)
+                            If turnover Is Nothing Then Return False
+                            turnover.SpinEdit1.Value = 2500000
+                            turnover.SimpleButton1.PerformClick()
+                            Return True
+                        End Function)
+        Dim done = Export(Of frmGSTR_1_Json)("GSTR-1 Json", ".json", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Dim json = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(done.File))
+        Assert.Equal({"102019", "2500000"}, {CStr(json("fp")), CStr(json("gt"))})
+        Dim inv = json("b2cl").Single(Function(s) CStr(s("pos")) = "27")("Inv").Single()
+        Assert.Equal({"B1", "354000", "54000"}, {CStr(inv("inum")), CStr(inv("val")), CStr(inv("itms")(0)("itm_det")("iamt"))})
+    End Sub
+
+    ' J134: the view's "GSTR-3B" writes the month's sales by state (the inter-state one's taxable and IGST) to
+    ' the file asked for and sums the month's purchases.
     <Fact>
     Public Sub Gstr3B()
         GstViewOnOctober()
         Dim done = Export(Of frmGSTR_3_B)("GSTR-3B", ".xlsx", Function(f) f.GridView1, Function(f) f.SimpleButton1)
         Assert.Equal(30.0, CDbl(done.Row("Total CGST")))
         Assert.Equal(done.File, done.Saved)
+        Using book As New ClosedXML.Excel.XLWorkbook(done.File)
+            Assert.Contains(book.Worksheet(1).RowsUsed(), Function(r) {"Maharashtra", "300000", "54000"}.All(Function(v) r.CellsUsed().Any(Function(c) c.GetString() = v)))
+        End Using
     End Sub
 
     ' Two salesmen's sales on 10 June 2019 (one deleted invoice among them), once for the class.

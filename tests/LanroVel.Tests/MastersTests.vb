@@ -726,7 +726,8 @@ Public Class MastersTests
         Assert.Equal(2, CInt(Db.Scalar("SELECT Unit FROM Production_Row_Detail WHERE P_ItemID = " & recipe & " AND P_Row_ID = " & raw)))
     End Sub
 
-    ' J80: finishing a production adds the made units to the item's stock and takes its recipe's raw items out.
+    ' J80: finishing a production adds the made units to the item's stock and takes its recipe's raw items out,
+    ' from the stock after a purchase of the raw item and a sale of the product.
     <Fact>
     Public Sub FinishProduction()
         For Each name In {"Iced Tea", "Tea Leaf"}
@@ -737,9 +738,10 @@ Public Class MastersTests
         Db.Scalar("INSERT INTO Producttion_Master (P_ItemID, Company_ID, Unit, Unit_Measurement) VALUES (" & product & ", " & _CompanyCode & ", 1, 'PCS')")
         Dim recipe = CInt(Db.Scalar("SELECT ID FROM Producttion_Master WHERE P_ItemID = " & product))
         Db.Scalar("INSERT INTO Production_Row_Detail (P_ItemID, P_Row_ID, Company_ID, Unit, Unit_Measurement) VALUES (" & recipe & ", " & raw & ", " & _CompanyCode & ", 2, 'PCS')")
-        For Each stock In {(product, 0), (raw, 10)}
+        For Each stock In {(product, 2), (raw, 10)}
             Db.Scalar("INSERT INTO tblInventory (Item, CreditDebit, [Company Code]) VALUES (" & stock.Item1 & ", " & stock.Item2 & ", " & _CompanyCode & ")")
         Next
+        Db.Scalar("INSERT INTO tblinventoryledger (Item, Purchased, Sold, Available, Type) VALUES (" & raw & ", 5, 0, 15, 'Purchase'), (" & product & ", 0, 1, 1, 'Sale')")
         Ui.MessageAnswer = DialogResult.Yes
         OnDialog(Of FrmFinishProduction)(Sub(f)
                                              f.txtUnititem.Text = "3"
@@ -747,8 +749,8 @@ Public Class MastersTests
                                              f.BtnSave.PerformClick()
                                          End Sub)
         Run(Sub() Child(New FrmFinishProduction(Mode.NewRow), False))
-        Assert.Equal(3, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & product)))
-        Assert.Equal(4, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
+        Assert.Equal(4, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & product)))
+        Assert.Equal(9, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
     End Sub
 
     ' J95: the contact list's "Send SMS" sends the typed message to the selected contact through the company's SMS gateway.

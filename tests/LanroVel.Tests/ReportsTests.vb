@@ -53,15 +53,15 @@ Public Class ReportsTests
         Db.Scalar($"INSERT INTO tblExpenses ([Expense ID], Date, [Business/Customer], Amount, [Payment Method], Type, [Company Code]) VALUES ('E1', '2021-03-03', {acme}, 321.5, 'Cash', 'Local', {c})")
         ' Both invoices sold by Ravi at counter C1 by the admin; that counter's cash entries and day end on the
         ' 5th; Acme's ledger (100 before March, 1180 credit and 500 debit in it); the tea's stock ledger (50
-        ' before March, 300 bought and 120 sold in it, 10 sold in April) and its stock of 220.
+        ' before March, 300 bought and 120 sold in it, 10 sold in April), each row with the stock after it.
         Dim admin = CInt(Db.Scalar("SELECT id FROM Login WHERE UserName = 'admin'"))
         Dim ravi = Save("SalesMan_Master", ds.SalesMan_Master, New SalesMan_MasterTableAdapter, "Saleman_Name", "Ravi", "Company_ID", c)
         Db.Scalar($"UPDATE [Sale Invoice] SET Salesman_ID = {ravi}, User_ID = {admin}, Counter_Name = 'C1' WHERE id IN ({b2b}, {b2c})")
         Db.Scalar($"INSERT INTO Staff_Master (P_Date, Billing_Counter, UserName, Type, Amount, Sift_No, Company_Code) VALUES ('2021-03-05', 'C1', {admin}, 'Opening', 100, 1, {c}), ('2021-03-05', 'C1', {admin}, 'BUY', 1180, 1, {c})")
         Db.Scalar($"INSERT INTO DayEndProcess (Date, Amount, Close_Amount, Diff_Amount, Counter_Name, User_ID, Company_ID) VALUES ('2021-03-05', 1280, 1270, -10, 'C1', {admin}, {c})")
         Db.Scalar($"INSERT INTO [Business Balance Ledger] (Date, Type, Credit, Debit, [Company Code], Identy) VALUES ('2021-02-01', 'Opening', 100, 0, {c}, {acme}), ('2021-03-05', 'Sale', 1180, 0, {c}, {acme}), ('2021-03-20', 'Receipt', 0, 500, {c}, {acme})")
-        Db.Scalar($"INSERT INTO tblinventoryledger (Item, Purchased, Sold, Date, Type) VALUES ({tea}, 50, 0, '2021-02-01', 'Opening'), ({tea}, 300, 0, '2021-03-02', 'Purchase'), ({tea}, 0, 100, '2021-03-05', 'Sale'), ({tea}, 0, 20, '2021-03-06', 'Sale'), ({tea}, 0, 10, '2021-04-02', 'Sale')")
-        Db.Scalar($"INSERT INTO tblInventory (Item, [Company Code], CreditDebit) VALUES ({tea}, {c}, 220)")
+        Db.Scalar($"INSERT INTO tblInventory (Item, [Company Code], CreditDebit) VALUES ({tea}, {c}, 0)")
+        Db.Scalar($"INSERT INTO tblinventoryledger (Item, Purchased, Sold, Available, Date, Type) VALUES ({tea}, 50, 0, 50, '2021-02-01', 'Opening'), ({tea}, 300, 0, 350, '2021-03-02', 'Purchase'), ({tea}, 0, 100, 250, '2021-03-05', 'Sale'), ({tea}, 0, 20, 230, '2021-03-06', 'Sale'), ({tea}, 0, 10, 220, '2021-04-02', 'Sale')")
         TeaId = tea : AcmeId = acme
         ' The matrix reports load their glyphs from StartupPath & "\Images\X.png" (the test host's folder), read
         ' by GDI+ under the literal name.
@@ -252,10 +252,12 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' J121: a double-click on the inventory report's item opens the item's stock ledger with its rows.
+    ' J121: the inventory report shows the item's stock after its last ledger row, as the inventory does; a
+    ' double-click on the item opens its stock ledger with its rows.
     <Fact>
     Public Sub InventoryItemLedger()
         Dim screen = FromRibbon("BarButtonItem232", "ctrInventoryReport")
+        Assert.Equal(220, Ui.Get(Function() CInt(Part(screen, "GridView1").GetRowCellValue(0, "CreditDebit"))))
         Dim sold As New List(Of Integer)
         AccountTests.Failure = Nothing
         AccountTests.Answer(Of inventoryDetail_Report)(Sub(f) sold.AddRange(Enumerable.Range(0, f.GridView1.DataRowCount).Select(Function(r) CInt(f.GridView1.GetRowCellValue(r, "Sold")))))

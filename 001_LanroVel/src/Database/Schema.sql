@@ -308,6 +308,14 @@ CREATE TABLE [dbo].[tblinventoryledger] (
 );
 GO
 
+-- An item's current stock (tblInventory.CreditDebit) follows its stock ledger: each new ledger row's
+-- Available becomes the item's stock.
+CREATE OR ALTER TRIGGER [dbo].[tblinventoryledger_Stock] ON [dbo].[tblinventoryledger] AFTER INSERT AS
+SET NOCOUNT ON;
+UPDATE [dbo].[tblInventory] SET [CreditDebit] = (SELECT TOP 1 i.[Available] FROM inserted i WHERE i.[Item] = [tblInventory].[Item] ORDER BY i.[id] DESC)
+WHERE [Item] IN (SELECT [Item] FROM inserted);
+GO
+
 IF NOT EXISTS (SELECT * FROM sys.tables WHERE name = 'Multi_PriceMaster')
 CREATE TABLE [dbo].[Multi_PriceMaster] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
