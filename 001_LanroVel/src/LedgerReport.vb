@@ -64,6 +64,7 @@ Public Class LedgerReport
         barSubItem1.AddItems(New BarButtonItem() {barButtonItem6})
 
         popupMenu1.ItemLinks.AddRange(New BarItem() {barButtonItem3})
+        barButtonItem1.DropDownControl = popupMenu1
 
         Dim ribbonPageGroup2 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action")
         ribbonPageGroup2.ShowCaptionButton = False

@@ -69,24 +69,26 @@ Public Class ManageCompany
         SqlDataSource1.Fill()
     End Sub
     ''' <summary>
-    ''' Ribbon work runs inside Task.Run. Calls that touch Startup.RibbonControl1 go through
-    ''' Me.Invoke so they run on the UI thread. HideAllHeader runs first, on the caller's thread.
+    ''' Ribbon work runs inside Task.Run. Calls that touch Startup.RibbonControl1 go through the main
+    ''' window's Invoke (taken before the task: there, Startup would be the worker thread's own new
+    ''' window) so they run on the UI thread. HideAllHeader runs first, on the caller's thread.
     ''' </summary>
     Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color, ByVal PageCaptionAndName() As String)
         HideAllHeader()
+        Dim main = Startup
         Dim ts As Task = Task.Run(Sub()
 
                                       Dim RPC As RibbonPageCategory
                                       Dim RP As RibbonPage
                                       RPC = New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True)
-                                      Me.Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(RPC))
+                                      main.Invoke(Sub() main.RibbonControl1.PageCategories.Add(RPC))
                                       ' The page name joins both Name entries, e.g.
                                       ' {"Manage","ctrmanagecompany"} with
                                       ' {"Company","pageforcompany"} gives
                                       ' "ctrmanagecompany-pageforcompany-Page".
                                       RP = New RibbonPage(PageCaptionAndName(0)) With {.Name = CategoryCaptionAndName(1) & "-" & PageCaptionAndName(1) & "-Page", .Text = PageCaptionAndName(0)}
                                       RPC.Pages.Add(RP)
-                                      Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RP)
+                                      main.Invoke(Sub() main.RibbonControl1.SelectedPage = RP)
 
                                       'Add Commnad
                                       Dim ri As RibbonPageGroup

@@ -198,6 +198,10 @@ Partial Public Class Startup
             AddHandler Rg_Offline_WebSoc.MessageReceived, AddressOf RgOffline_MessageReceived
             AddHandler Rg_Offline_WebSoc.Error, AddressOf RgOffline_WebSocError
             Rg_Offline_WebSoc.Open()
+            ' Stored as the start reads it: the link is opened again at the next start.
+            setreg(_ProductName, "RegStart", 1)
+            btnRGStart.Enabled = False
+            btnRGStop.Enabled = True
 
         Catch ex As Exception
 

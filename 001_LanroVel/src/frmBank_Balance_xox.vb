@@ -9,8 +9,8 @@ Public Class frmBank_Balance_xox
     Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         HideAllHeader()
 
-        ' This body runs on a thread-pool thread. Only the calls wrapped in Invoke run on this
-        ' control's UI thread. The main window is taken here: on the worker, Startup would be a new one.
+        ' This body runs on a thread-pool thread. Only the calls wrapped in the main window's Invoke run
+        ' on the UI thread. The main window is taken here: on the worker, Startup would be a new one.
         Dim main = Startup
         Task.Run(Sub()
                      Dim Category As Ribbon.RibbonPageCategory = Nothing, UserbalanceRespage As Ribbon.RibbonPage = Nothing
@@ -22,7 +22,7 @@ Public Class frmBank_Balance_xox
                          Category.Pages.AddRange(New Ribbon.RibbonPage() {UserbalanceRespage})
                          ' The new page is placed in the new category first, so both reach the
                          ' ribbon in a single Add.
-                         Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(Category))
+                         main.Invoke(Sub() main.RibbonControl1.PageCategories.Add(Category))
                      Else
                          Category = main.RibbonControl1.PageCategories.Item(CategoryCaptionAndName(1))
                          UserbalanceRespage = Category.Pages.Item(PageCaptionAndName(1))
@@ -137,7 +137,7 @@ Public Class frmBank_Balance_xox
                                                                          End Sub
                      End If
                      ' The page is selected whether it was just built or reused.
-                     Invoke(Sub() Startup.RibbonControl1.SelectedPage = UserbalanceRespage)
+                     main.Invoke(Sub() main.RibbonControl1.SelectedPage = UserbalanceRespage)
                  End Sub)
 
     End Sub
@@ -159,8 +159,12 @@ Public Class frmBank_Balance_xox
         ' happen before Fill.
         SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" + My.Settings.DrateNex_OfficeConnectionString
 
-        ' Only SqlDataSource1 is filled here. The grid is bound to SqlDataSource2 in the designer.
+        ' The grid is bound to SqlDataSource2, whose filter "[Bank Balance Ledger.identy] = ?Parameter1"
+        ' compares a bank id: the bank of the company's first ledger row (the designer value is 2002).
+        SqlDataSource2.Queries(0).Parameters(0).Value = (From i In New DataClasses1DataContext().Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode Order By i.id Select i.identy).FirstOrDefault()
+        SqlDataSource2.Connection.ConnectionString = SqlDataSource1.Connection.ConnectionString
         SqlDataSource1.Fill()
+        SqlDataSource2.Fill()
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged

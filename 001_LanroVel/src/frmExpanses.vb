@@ -208,10 +208,12 @@ Public Class frmExpanses
     ''' Builds this screen's ribbon page inside a contextual category. Both array arguments are
     ''' {caption, name}. PageCaptionAndName(1) is used both as the page name and as the key for its
     ''' image in SharedImageCollection1. The controls are built on a pool thread, and only the final
-    ''' two steps touch the ribbon, through Me.Invoke.
+    ''' two steps touch the ribbon, through the main window's Invoke (taken before the task: there,
+    ''' Startup would be the worker thread's own new window).
     ''' </summary>
     Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color, ByVal PageCaptionAndName() As String)
         GlobalModule.HideAllHeader()
+        Dim main = Startup
         Task.Run(
             Sub()
                 Dim page As DevExpress.XtraBars.Ribbon.RibbonPage
@@ -573,8 +575,8 @@ Public Class frmExpanses
 
                 ' The ribbon belongs to the UI thread, while this code runs on a pool thread.
                 ' Changes to the ribbon must therefore go through Invoke.
-                Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = page)
-                Me.Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(PropertyCategory))
+                main.Invoke(Sub() main.RibbonControl1.SelectedPage = page)
+                main.Invoke(Sub() main.RibbonControl1.PageCategories.Add(PropertyCategory))
             End Sub)
     End Sub
     ''' <summary>

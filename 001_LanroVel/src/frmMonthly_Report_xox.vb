@@ -45,7 +45,9 @@ Public Class frmMonthly_Report_xox
 	Public Sub CreateOwnPage(CategoryCaptionAndName As String(), CategoryColor As Color, PageCaptionAndName As String())
 		HideAllHeader()
 		' The ribbon objects are built on a worker thread. Only adding the category and selecting
-		' the page is marshalled to the UI thread through Invoke.
+		' the page is marshalled to the UI thread through the main window's Invoke (taken here: on
+		' the worker, Startup would be a new window of its own).
+		Dim main = Startup
 		Dim pageTask As Task = Task.Run(Sub()
 											Dim category As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor)
 											category.Name = CategoryCaptionAndName(1)
@@ -98,8 +100,8 @@ Public Class frmMonthly_Report_xox
 											page.Groups.Add(group)
 											category.Pages.Add(page)
 
-											Me.Invoke(New MethodInvoker(Sub() My.Forms.Startup.RibbonControl1.PageCategories.Add(category)))
-											Me.Invoke(New MethodInvoker(Sub() My.Forms.Startup.RibbonControl1.SelectedPage = page))
+											main.Invoke(New MethodInvoker(Sub() main.RibbonControl1.PageCategories.Add(category)))
+											main.Invoke(New MethodInvoker(Sub() main.RibbonControl1.SelectedPage = page))
 										End Sub)
 	End Sub
 	Public Function GetTotal(gridviewis As GridView, col As DevExpress.XtraGrid.Columns.GridColumn) As Object

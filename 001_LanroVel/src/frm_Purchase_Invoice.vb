@@ -87,10 +87,12 @@ Public Class frm_Purchase_Invoice
 
     ''' <summary>
     ''' Both string arrays hold the caption at index 0 and the Name at index 1, so each needs at
-    ''' least two elements. The ribbon objects are built on a worker task.
+    ''' least two elements. The ribbon objects are built on a worker task; the main window is taken
+    ''' before it (there, Startup would be the worker thread's own new window).
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color, ByVal PageCaptionAndName() As String)
         HideAllHeader()
+        Dim main = Startup
         Task.Run(Sub()
                      Dim oCategory As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True)
                      oCategory.Name = CategoryCaptionAndName(1)
@@ -243,11 +245,11 @@ Public Class frm_Purchase_Invoice
                                                                       End Sub
                      oViewGroup.ItemLinks.Add(checkPixelScrolling)
 
-                     ' Only changes to the live ribbon are sent back through Invoke. The category
+                     ' Only changes to the live ribbon are sent back through its Invoke. The category
                      ' is added before its page is selected, because the page is reached through
                      ' it.
-                     Me.Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(oCategory))
-                     Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = oPage)
+                     main.Invoke(Sub() main.RibbonControl1.PageCategories.Add(oCategory))
+                     main.Invoke(Sub() main.RibbonControl1.SelectedPage = oPage)
                  End Sub)
 
     End Sub
