@@ -16,11 +16,13 @@ Public Class ChartsTests
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Setting"))
         Session.SignInAsAdmin()
         ' The main window's type is made first, as at the program's start: its shared constructor shows the
-        ' splash, which fails while a screen's wait window is up.
+        ' splash, which fails while a screen's wait window is up. It has its window, to which the screens' tasks
+        ' hand their ribbon pages.
         Ui.Do(Sub()
                   WaitStop()
                   Dim main = LanroVel.My.MyProject.Forms.Startup
                   WaitStop()
+                  Assert.NotEqual(IntPtr.Zero, main.Handle)
               End Sub)
     End Sub
 

@@ -23,6 +23,8 @@ Public Class EditorsTests
         End Using
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Setting"))
         If _CompanyCode = 0 Then Session.SignInAsAdmin()
+        ' The main window has its window, as at the program's start: the lists' tasks hand their ribbon pages to it.
+        Ui.Do(Sub() Assert.NotEqual(IntPtr.Zero, MainForm.Handle))
         ' The program's error window (GlobalModule.ErrorMessage) keeps its error with the messages and is closed.
         Ui.Handlers.Add(Function(f)
                             If TypeOf f IsNot Report Then Return False

@@ -419,6 +419,10 @@ Public Class MastersTests
         Assert.Equal(700, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Bank Balance Ledger] WHERE Type = 'Opening' AND identy = " & bank)))
         Dim book = BankBookOpened()
         Assert.Contains("Axis", Ui.Get(Function() New BindingSource(book.SqlDataSource1, "Bank Balance").Cast(Of DataRowView).Select(Function(r) CStr(r("Bank Name"))).ToList()))
+        ' Its ledger grid shows the entries of the company's first bank in the ledger.
+        Dim entries = CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance Ledger] WHERE identy = (SELECT identy FROM [Bank Balance Ledger] WHERE id = (SELECT MIN(id) FROM [Bank Balance Ledger] WHERE [Company Code] = " & _CompanyCode & "))"))
+        Assert.InRange(entries, 1, 100)
+        Assert.Equal(entries, Ui.Get(Function() book.GridView1.DataRowCount))
     End Sub
 
     ' J104: a local expense from the bank book's "Expense": kept under its category, and the amount paid in the chosen

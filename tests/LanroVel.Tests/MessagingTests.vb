@@ -269,6 +269,28 @@ Public Class MessagingTests
         End Using
     End Sub
 
+    ' J154: the main window's "Start Link" logs in with the kept account, keeps the link started for the next start and
+    ' enables "Stop Link", which stops it.
+    <Fact>
+    Public Sub RechargeGridLinkStartsAndStops()
+        Dim log = Path.Combine(Work, "grid.log")
+        Dim port = Hosts.FreePort()
+        Using grid = Hosts.Start("dotnet", $"""{StandIn("RechargeGrid")}"" {port} shop1 KEY-1 ""{log}""")
+            Hosts.WaitForPort(port)
+            Dim main = Ui.Get(Function() LanroVel.My.MyProject.Forms.Startup)
+            Ui.Do(Sub()
+                      setreg(_ProductName, "regURL", $"127.0.0.1:{port}") : setreg(_ProductName, "RegUserName", "shop1") : setreg(_ProductName, "regAPIKey", "KEY-1")
+                      EditorsTests.ClickItem(main.btnRGStart)
+                  End Sub)
+            WaitUntil(Function() File.Exists(log) AndAlso File.ReadAllText(log).Contains("Login accepted for shop1"))
+            Assert.Equal("1", getreg(_ProductName, "RegStart"))
+            Assert.True(Ui.Get(Function() main.btnRGStop.Enabled AndAlso Not main.btnRGStart.Enabled))
+            Ui.Do(Sub() EditorsTests.ClickItem(main.btnRGStop))
+            WaitUntil(Function() File.ReadAllText(log).Contains("Disconnected"))
+            Assert.Equal("0", getreg(_ProductName, "RegStart"))
+        End Using
+    End Sub
+
     ' J155: the connection log shows what the Recharge Grid link wrote, newest first.
     <Fact>
     Public Sub RechargeGridLogIsShown()

@@ -78,7 +78,7 @@ Public Class PosTests
 
     ' The text of the PDF that the cups-pdf queue writing to the folder (under $HOME/PDF) makes of the
     ' next print: waits for a file that was not there before the print and has the given text.
-    Private Shared Function Printed(folder As String, before As String(), text As String) As String
+    Friend Shared Function Printed(folder As String, before As String(), text As String) As String
         Dim until = Now.AddSeconds(60)
         Do
             For Each f In PdfsIn(folder).Except(before)
@@ -90,7 +90,7 @@ Public Class PosTests
         Loop
     End Function
 
-    Private Shared Function PdfsIn(folder As String) As String()
+    Friend Shared Function PdfsIn(folder As String) As String()
         Dim dir = Path.Combine(Environment.GetEnvironmentVariable("HOME"), folder)
         Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), {})
     End Function

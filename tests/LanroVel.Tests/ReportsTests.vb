@@ -16,6 +16,8 @@ Public Class ReportsTests
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Setting"))
         If _CompanyCode = 0 Then Session.SignInAsAdmin()
+        ' The main window has its window, as at the program's start: the screens' tasks hand their ribbon pages to it.
+        Ui.Do(Sub() Assert.NotEqual(IntPtr.Zero, MainForm.Handle))
         Seed()
     End Sub
 
@@ -136,16 +138,23 @@ Public Class ReportsTests
         Return screen
     End Function
 
-    ' J103: the expense list's voucher, a .repx layout on the program's own connection, exported to PDF for the focused expense.
+    ' J103: the expense list, opened from the main window's ribbon, exports the focused expense's voucher (a .repx
+    ' layout on the program's own connection) to PDF from its own ribbon page (the item named btnSMS does it).
     <Fact>
     Public Sub ExpenseVoucher()
-        Dim screen = Open("frmExpanses")
+        Dim screen = FromRibbon("BarButtonItem109", "rcExprenses")
         Dim pdf = Path.Combine(Path.GetTempPath(), "expense" & Guid.NewGuid().ToString("N") & ".pdf")
         BackupTests.AnswerDialogWith(pdf)
         Ui.Do(Sub()
                   Dim view = CType(Part(screen, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView
                   CObj(view).FocusedRowHandle = 0
-                  CObj(screen).Reporting(LanroVel.Reporting.PDF)
+                  For Each page In MainForm.RibbonControl1.PageCategories.Last(Function(p) p.Name = "rcExprenses").Pages
+                      For Each g In page.Groups
+                          For Each l As DevExpress.XtraBars.BarItemLink In g.ItemLinks
+                              If l.Item.Name = "btnSMS" Then EditorsTests.ClickItem(l.Item)
+                          Next
+                      Next
+                  Next
               End Sub)
         Dim until = Now.AddSeconds(60)
         Do Until (File.Exists(pdf) AndAlso New FileInfo(pdf).Length > 0) OrElse Now > until
@@ -250,6 +259,20 @@ Public Class ReportsTests
             Assert.Equal(rows + 1, sheet.LastRowUsed().RowNumber())
             Assert.Equal(total, Enumerable.Range(2, rows).Sum(Function(r) CDbl(sheet.Cell(r, col).GetString())))
         End Using
+    End Sub
+
+    ' J107: the ledger report's "Report" drop-down offers Quick Print, which prints the searched ledger on the default
+    ' printer (a PDF lands from the PDF queue).
+    <Fact>
+    Public Sub LedgerReportQuickPrint()
+        Dim screen = FromRibbon("BarButtonItem238", "ctrLedgerReport")
+        Dim before = PosTests.PdfsIn("PDF")
+        Ui.Do(Sub()
+                  Part(screen, "DateEdit1").EditValue = New Date(2021, 3, 1)
+                  Part(screen, "SimpleButton1").PerformClick()
+              End Sub)
+        EditorsTests.Click("ctrLedgerReport", "Quick Print")
+        PosTests.Printed("PDF", before, "")
     End Sub
 
     ' J121: a double-click on the inventory report's item opens the item's stock ledger with its rows.
