@@ -28,11 +28,12 @@ Public Class AccountTests
         Return {"Debug", "Release"}.Select(Function(c) Path.Combine(repo, "001_LanroVel", "src", "bin", c, "net48")).First(Function(d) File.Exists(Path.Combine(d, "LanroVel.exe")))
     End Function
 
-    ' The main window (not shown: its start-up would run) with its ribbon built.
+    ' The main window (not shown: its start-up would run) with its ribbon built, and its window, to which the
+    ' screens' tasks hand their ribbon pages.
     Private Shared Function Main() As Startup
         WaitStop()
         Dim m = LanroVel.My.MyProject.Forms.Startup
-        Dim h = m.RibbonControl1.Handle
+        Dim h = m.RibbonControl1.Handle, w = m.Handle
         Return m
     End Function
 
