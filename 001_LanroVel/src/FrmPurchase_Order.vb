@@ -104,13 +104,13 @@ Public Class FrmPurchase_Order
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         HideAllHeader()
         ' Ribbon lookup runs on a worker task, and only the page selection and the category add
-        ' are posted to the UI thread. The view toggles are the main window's, taken here: on the task,
-        ' Startup would be a new window of its own.
+        ' are posted to the UI thread. The ribbon and the items are the main window's, taken here: on the
+        ' task, Startup would be a new window of its own.
         Dim main = Startup
         Dim s = Task.Run(
             Sub()
-                Dim pages(Startup.RibbonControl1.Pages.Count - 1) As DevExpress.XtraBars.Ribbon.RibbonPage
-                Startup.RibbonControl1.Pages.CopyTo(pages, 0)
+                Dim pages(main.RibbonControl1.Pages.Count - 1) As DevExpress.XtraBars.Ribbon.RibbonPage
+                main.RibbonControl1.Pages.CopyTo(pages, 0)
                 Dim FirstCategoryFirstPage As DevExpress.XtraBars.Ribbon.RibbonPage
                 ' Falls back to the "Daily" page when no page names are given or the named page is
                 ' not found.
@@ -120,10 +120,10 @@ Public Class FrmPurchase_Order
                     FirstCategoryFirstPage = (From i In pages Where i.Name = PageCaptionAndName(1) Select i).FirstOrDefault
                     If FirstCategoryFirstPage Is Nothing Then FirstCategoryFirstPage = (From i In pages Where i.Name = "Daily" Select i).FirstOrDefault
                 End If
-                Dim sdfds = Startup.RibbonControl1.SelectedPage
-                Dim cp As DevExpress.XtraBars.Ribbon.RibbonPageCategory = (From i In Startup.RibbonControl1.PageCategories Where i.Name = CategoryCaptionAndName(0)).FirstOrDefault
+                Dim sdfds = main.RibbonControl1.SelectedPage
+                Dim cp As DevExpress.XtraBars.Ribbon.RibbonPageCategory = (From i In main.RibbonControl1.PageCategories Where i.Name = CategoryCaptionAndName(0)).FirstOrDefault
                 ' The page to select is looked up in the category of the currently selected page.
-                Dim rp As DevExpress.XtraBars.Ribbon.RibbonPage = (From i In Startup.RibbonControl1.SelectedPage.Category.Pages Where i.Name = PageCaptionAndName(0)).FirstOrDefault
+                Dim rp As DevExpress.XtraBars.Ribbon.RibbonPage = (From i In main.RibbonControl1.SelectedPage.Category.Pages Where i.Name = PageCaptionAndName(0)).FirstOrDefault
                 ' The main ribbon holds no such category or page yet: the category is made here.
                 If cp Is Nothing Then cp = New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.Name = CategoryCaptionAndName(0)}
                 cp.Color = CategoryColor
@@ -132,8 +132,7 @@ Public Class FrmPurchase_Order
                                               Startup.RibbonControl1.SelectedPage = rp
                                           End Sub))
 
-                ' The main window's item: this runs on a task, whose own default Startup would be another window.
-                Dim bei As DevExpress.XtraBars.BarEditItem = (From i In CType(Me.Invoke(New Func(Of Startup)(Function() Startup)), Startup).BarManager1.Items Where i.Name = "edtDeleteOrder" Select i).FirstOrDefault
+                Dim bei As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtDeleteOrder" Select i).FirstOrDefault
                 AddHandler bei.ItemClick, Sub(ByVal sender1 As Object, ByVal e1 As DevExpress.XtraBars.ItemClickEventArgs)
                                               If CheckRow(Me.GridView1) Then
                                                   Dim db As New DataClasses1DataContext
@@ -178,13 +177,13 @@ Public Class FrmPurchase_Order
                 cp.Pages.Add(page100)
                 ' The list's own items on that page: a new order, the focused order made into a
                 ' purchase invoice, and its print (preview or quick print).
-                Dim btnNewOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "New"}
+                Dim btnNewOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = main.RibbonControl1.Manager.GetNewItemId, .Caption = "New"}
                 AddHandler btnNewOrder.ItemClick, Sub() NewRecord()
-                Dim btnOrderToInvoice As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Order To Invoice"}
+                Dim btnOrderToInvoice As New DevExpress.XtraBars.BarButtonItem With {.Id = main.RibbonControl1.Manager.GetNewItemId, .Caption = "Order To Invoice"}
                 AddHandler btnOrderToInvoice.ItemClick, Sub() InvoiceRecord(Mode.ChangeAttenstion)
-                Dim btnPrintOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Print"}
+                Dim btnPrintOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = main.RibbonControl1.Manager.GetNewItemId, .Caption = "Print"}
                 AddHandler btnPrintOrder.ItemClick, Sub() Reporting(LanroVel.Reporting.PRINTSHOW)
-                Dim btnQuickPrintOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Quick Print"}
+                Dim btnQuickPrintOrder As New DevExpress.XtraBars.BarButtonItem With {.Id = main.RibbonControl1.Manager.GetNewItemId, .Caption = "Quick Print"}
                 AddHandler btnQuickPrintOrder.ItemClick, Sub() Reporting(LanroVel.Reporting.QUICKPRINT)
                 Dim OrderGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Order") With {.ShowCaptionButton = False, .AllowTextClipping = False}
                 OrderGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnNewOrder, btnOrderToInvoice, btnPrintOrder, btnQuickPrintOrder})
