@@ -173,7 +173,14 @@ Namespace DevExpress.XtraEditors
         ' the editor itself is validated).
         Private Sub WriteBindings()
             For Each b As Binding In DataBindings
-                If IsValueBinding(b) AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
+                If IsValueBinding(b) AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is FormatException
+                        ' A value the field cannot take (letters for a number) is refused: the editor shows the field's value again.
+                        b.ReadValue()
+                    End Try
+                End If
             Next
         End Sub
 

@@ -117,7 +117,11 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing AndAlso fGrid IsNot Nothing AndAlso fGrid.Parent Is Nothing Then fGrid.Dispose()
+            ' The view is the repository item's, shown again by the next editor: its control leaves the grid first.
+            If disposing AndAlso fGrid IsNot Nothing AndAlso fGrid.Parent Is Nothing Then
+                fGrid.MainView = Nothing
+                fGrid.Dispose()
+            End If
             MyBase.Dispose(disposing)
         End Sub
     End Class

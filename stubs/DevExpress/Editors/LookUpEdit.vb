@@ -109,9 +109,14 @@ Namespace DevExpress.XtraEditors
                                      Dim found As Boolean
                                      Dim key As Object = FocusedKey(list, found)
                                      If Not found Then Return
-                                     ClosePopup()
+                                     ' The value changes while the drop-down is still on the picked row; a BindingSource
+                                     ' given as the data source moves to that row first.
+                                     Dim bs As BindingSource = TryCast(Properties.DataSource, BindingSource)
+                                     Dim i As Integer = Properties.IndexOfKey(key)
+                                     If bs IsNot Nothing AndAlso i >= 0 AndAlso i < bs.Count Then bs.Position = i
                                      EditValue = key
-                                     SelectAll()
+                                     ClosePopup()
+                                     If Not IsDisposed Then SelectAll()
                                  End Sub
             list = CreateListControl(pick)
             If list Is Nothing Then Return Nothing

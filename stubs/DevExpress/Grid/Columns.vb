@@ -236,7 +236,8 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
 
         Public Function AddField(fieldName As String) As GridColumn
-            Dim c As New GridColumn() With {.FieldName = fieldName, .Name = "col" & fieldName}
+            ' A column added by field name stays hidden until it is made visible.
+            Dim c As New GridColumn() With {.FieldName = fieldName, .Name = "col" & fieldName, .Visible = False}
             Add(c)
             Return c
         End Function

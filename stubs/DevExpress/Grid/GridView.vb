@@ -130,8 +130,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             DoubleBuffered = True
         End Sub
 
-        ' The grid handles Enter itself without a KeyDown event: the view's KeyDown sees it first.
+        ' The grid handles Enter itself without a KeyDown event: the view's KeyDown sees it first. Enter in a
+        ' column's editor (a child of the grid) goes to that editor, which posts its value.
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso Not Focused AndAlso ContainsFocus Then Return False
             If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso EnterKeyHook IsNot Nothing AndAlso EnterKeyHook(keyData) Then Return True
             Return MyBase.ProcessDialogKey(keyData)
         End Function
@@ -468,6 +470,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
             ElseIf _dgv.CurrentCell IsNot Nothing Then
                 ci = _dgv.CurrentCell.ColumnIndex
+            End If
+            ' The open editor's value goes to its cell before the focus leaves it.
+            If _editor IsNot Nothing AndAlso (_editorRow <> h OrElse _dgv.Columns(ci).Tag IsNot _editorColumn) Then
+                PostEditor()
+                HideEditor()
             End If
             If _dgv.CurrentCell IsNot Nothing AndAlso _dgv.CurrentCell.RowIndex = h AndAlso _dgv.CurrentCell.ColumnIndex = ci Then Return
             _syncing = True
