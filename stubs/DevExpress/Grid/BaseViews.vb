@@ -437,8 +437,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _refreshing = False
             End Try
             DataChanged(True)
-            If RowCount <> _lastRowCount Then
-                _lastRowCount = RowCount
+            ' The row being added is not counted until it joins its list.
+            If DataRowCount <> _lastRowCount Then
+                _lastRowCount = DataRowCount
                 RaiseEvent RowCountChanged(Me, EventArgs.Empty)
             End If
             If RowCount = 0 Then
@@ -794,7 +795,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>The text a cell shows: the editor's display text, else the column's DisplayFormat.</summary>
         Friend Function FormatCellValue(column As GridColumn, value As Object) As String
-            If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
+            If value Is Nothing OrElse TypeOf value Is DBNull Then Return If(column.ColumnEdit Is Nothing, "", column.ColumnEdit.NullText)
             If column.ColumnEdit IsNot Nothing Then
                 Dim m = column.ColumnEdit.GetType().GetMethod("GetDisplayText", New Type() {GetType(Object)})
                 If m IsNot Nothing AndAlso m.DeclaringType IsNot GetType(DevExpress.XtraEditors.Repository.RepositoryItem) Then

@@ -137,6 +137,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso EnterKeyHook IsNot Nothing AndAlso EnterKeyHook(keyData) Then Return True
             Return MyBase.ProcessDialogKey(keyData)
         End Function
+
+        ' A click whose row went away while the grid handled it (the program deleted the row from the focus events on
+        ' the way) ends there: WinForms would throw on the row.
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Try
+                MyBase.OnMouseDown(e)
+            Catch ex As ArgumentOutOfRangeException
+            End Try
+        End Sub
     End Class
 
     Public Class GridView
@@ -275,10 +284,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                                  RefreshData()
                                              End Sub
             AddHandler clear.Click, Sub() _findBox.Text = ""
+            ' The first editable column is focused before the row is added, so that the row starts with no edit.
             AddHandler _newRowLink.Click, Sub()
-                                                    AddNewRow()
                                                     Dim first = GetVisibleColumnList().FirstOrDefault(Function(c) c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
                                                     If first IsNot Nothing Then FocusedColumn = first
+                                                    AddNewRow()
                                                     _dgv.Focus()
                                                     ShowEditor()
                                                 End Sub
@@ -681,6 +691,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub BestFitColumns(Optional fast As Boolean = False)
             If _dgv Is Nothing OrElse OptionsView.ColumnAutoWidth Then Return
             _dgv.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+            ' Mono does not repaint the resized columns by itself: clicks would land on columns other than those shown.
+            _dgv.Invalidate()
         End Sub
 
         ' ---- editors ----
