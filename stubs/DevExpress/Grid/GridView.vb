@@ -138,6 +138,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
+        Friend Sub EnterAfterEditor()
+            ProcessDialogKey(Keys.Enter)
+        End Sub
+
         ' A click whose row went away while the grid handled it (the program deleted the row from the focus events on
         ' the way) ends there: WinForms would throw on the row.
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
@@ -726,9 +730,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Editor_KeyDown(sender As Object, e As KeyEventArgs)
             If sender IsNot _editor Then Return
             If e.KeyCode = Keys.Enter Then
+                ' The value is posted, then the grid takes the Enter as it does in its own cells (the next row).
                 PostEditor()
                 HideEditor()
                 _dgv.Focus()
+                e.Handled = True
+                _dgv.EnterAfterEditor()
             ElseIf e.KeyCode = Keys.Escape Then
                 HideEditor()
                 _dgv.Focus()
