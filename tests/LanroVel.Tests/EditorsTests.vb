@@ -341,6 +341,47 @@ Public Class EditorsTests
         Assert.Equal(2 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & inv)), 2)
     End Sub
 
+    ' The grid's open in-cell editor, as the user sees it in the focused cell.
+    Private Shared Function CellEditor(view As DevExpress.XtraGrid.Views.Grid.GridView) As DevExpress.XtraEditors.BaseEdit
+        view.ShowEditor()
+        Return CType(GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("_editor", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(view), DevExpress.XtraEditors.BaseEdit)
+    End Function
+
+    ' Picks an item for a new line as a user does: the item cell's look-up is dropped down and the item's row clicked.
+    Private Shared Sub PickItem(view As DevExpress.XtraGrid.Views.Grid.GridView, item As Integer)
+        If Not view.IsNewItemRow(view.FocusedRowHandle) Then view.AddNewRow()
+        view.FocusedColumn = view.Columns("Item")
+        Dim ed = CType(CellEditor(view), DevExpress.XtraEditors.GridLookUpEditBase)
+        ed.Focus()
+        GetType(DevExpress.XtraEditors.PopupBaseEdit).GetMethod("ShowPopup", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ed, Nothing)
+        Dim list = ed.Properties.View
+        Dim h = Enumerable.Range(0, list.RowCount).First(Function(r) CInt(list.GetRowCellValue(r, "id")) = item)
+        Dim click As New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0), h)
+        GetType(DevExpress.XtraEditors.GridLookUpEditBase).GetMethod("ViewRowClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ed, {list, click})
+    End Sub
+
+    <Fact>
+    Public Sub QuotationLinesArePickedThroughTheItemLookUp()
+        ' J55 as a user enters it: each item is picked in the line's look-up (dropped down again for the second
+        ' line), and the second line's quantity is typed and confirmed with Enter.
+        Seed()
+        OpenList(Function() New FrmQuotation, "ctrQuotationChallan")
+        Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
+                                                                                      Pick(f.TextEdit2, CustomerId)
+                                                                                      PickItem(f.GridView1, ItemA)
+                                                                                      PickItem(f.GridView1, ItemB)
+                                                                                      f.GridView1.FocusedRowHandle = 1
+                                                                                      f.GridView1.FocusedColumn = f.GridView1.Columns("Quantity")
+                                                                                      Dim ed = CellEditor(f.GridView1)
+                                                                                      ed.EditValue = 3D
+                                                                                      GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ed, {New KeyEventArgs(Keys.Enter)})
+                                                                                      ClickItem(f.BarButtonItem1)
+                                                                                  End Sub)
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & id)))
+        Assert.Equal(100 * 1.18, CDbl(Db.Scalar("SELECT [Total Amt.] FROM Quotation_List WHERE [Quotation ID] = " & id & " AND Item = '" & ItemA & "'")), 2)
+        Assert.Equal(3 * 50 * 1.05, CDbl(Db.Scalar("SELECT [Total Amt.] FROM Quotation_List WHERE [Quotation ID] = " & id & " AND Item = '" & ItemB & "' AND Quantity = 3")), 2)
+    End Sub
+
     <Fact>
     Public Sub QuotationIsExportedToPdf()
         ' J59: Invoice > Export To > PDF writes the quotation to the file the save dialog names.
