@@ -254,6 +254,28 @@ Public Class MastersTests
         Assert.Equal(5, CInt(Db.Scalar("SELECT Available FROM tblinventoryledger WHERE Type = 'Opening' AND Item = " & item)))
     End Sub
 
+    ' J73 as a user fills the item form: the HSN code is clicked in its drop-down (the third of three).
+    <Fact>
+    Public Sub NewItemWithAnHsnCodePickedFromTheList()
+        Db.Scalar("INSERT INTO HSN (HSN_Code, Description, IGST, SGST, CGST, CESS) VALUES ('1001', 'First', 5, 2.5, 2.5, 0), ('1002', 'Second', 12, 6, 6, 0), ('1003', 'Third', 28, 14, 14, 1)")
+        Dim shown = ""
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      Enter(f.TextEdit1, "Cola")
+                                      Dim any = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                                      GetType(DevExpress.XtraEditors.PopupBaseEdit).GetMethod("ShowPopup", any).Invoke(f.TextEdit2, Nothing)
+                                      Dim list = f.TextEdit2.Properties.View
+                                      Dim h = Enumerable.Range(0, list.RowCount).First(Function(r) CStr(list.GetRowCellValue(r, "HSN_Code")) = "1003")
+                                      Dim click As New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0), h)
+                                      GetType(DevExpress.XtraEditors.GridLookUpEditBase).GetMethod("ViewRowClick", any).Invoke(f.TextEdit2, {list, click})
+                                      shown = f.TextEdit3.Text & " " & f.IGSTTextEdit.Text & " " & f.CESSTextEdit.Text
+                                      f.SimpleButton1.PerformClick()
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
+        Assert.Equal("Third 28 1", shown)
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Cola' AND [HSN/SAC] = '1003'")))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '1003' AND Description = 'Third' AND IGST = 28")))
+    End Sub
+
     ' J85: the table category master adds a category.
     <Fact>
     Public Sub TableCategoryMaster()
