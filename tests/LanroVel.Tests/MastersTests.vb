@@ -276,6 +276,24 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '1003' AND Description = 'Third' AND IGST = 28")))
     End Sub
 
+    ' J144: Allowed Actions (as the Account panel opens it) keeps the actions for the user picked in its look-up.
+    <Fact>
+    Public Sub AllowedActionsAreSavedForThePickedUser()
+        Db.Scalar("INSERT INTO Login (UserName, UserPassword, RoleMode) VALUES ('waiter9', 'pw', 'User')")
+        OnDialog(Of frmAllowedAction)(Sub(f)
+                                          Dim any = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                                          GetType(DevExpress.XtraEditors.PopupBaseEdit).GetMethod("ShowPopup", any).Invoke(f.LookUpEdit1, Nothing)
+                                          Dim list = Ui.Find(Of ListView)(CType(GetType(DevExpress.XtraEditors.PopupBaseEdit).GetField("fPopup", any).GetValue(f.LookUpEdit1), Form), "")
+                                          list.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "waiter9").Selected = True
+                                          GetType(ListView).GetMethod("OnItemActivate", any).Invoke(list, {EventArgs.Empty})
+                                          f.CheckedListBoxControl1.Items(0).CheckState = CheckState.Unchecked
+                                          f.SimpleButton1.PerformClick()
+                                      End Sub)
+        Run(Sub() Child(New frmAllowedAction, False))
+        Assert.Contains("""Expenses"":0", CStr(Db.Scalar("SELECT Json FROM Login WHERE UserName = 'waiter9'")))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Login WHERE UserName = 'admin' AND Json LIKE '%Expenses"":0%'")))
+    End Sub
+
     ' J85: the table category master adds a category.
     <Fact>
     Public Sub TableCategoryMaster()
