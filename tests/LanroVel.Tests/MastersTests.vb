@@ -275,6 +275,46 @@ Public Class MastersTests
         Assert.True(loaded)
     End Sub
 
+    ' J73 as a user fills the item form: the HSN code is clicked in its drop-down (the third of three).
+    <Fact>
+    Public Sub NewItemWithAnHsnCodePickedFromTheList()
+        Db.Scalar("INSERT INTO HSN (HSN_Code, Description, IGST, SGST, CGST, CESS) VALUES ('1001', 'First', 5, 2.5, 2.5, 0), ('1002', 'Second', 12, 6, 6, 0), ('1003', 'Third', 28, 14, 14, 1)")
+        Dim shown = ""
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      Enter(f.TextEdit1, "Cola")
+                                      Dim any = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                                      GetType(DevExpress.XtraEditors.PopupBaseEdit).GetMethod("ShowPopup", any).Invoke(f.TextEdit2, Nothing)
+                                      Dim list = f.TextEdit2.Properties.View
+                                      Dim h = Enumerable.Range(0, list.RowCount).First(Function(r) CStr(list.GetRowCellValue(r, "HSN_Code")) = "1003")
+                                      Dim click As New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0), h)
+                                      GetType(DevExpress.XtraEditors.GridLookUpEditBase).GetMethod("ViewRowClick", any).Invoke(f.TextEdit2, {list, click})
+                                      shown = f.TextEdit3.Text & " " & f.IGSTTextEdit.Text & " " & f.CESSTextEdit.Text
+                                      f.SimpleButton1.PerformClick()
+                                  End Sub)
+        Run(Sub() Child(New Add_New_Item(Mode.NewRow, 0), False))
+        Assert.Equal("Third 28 1", shown)
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Cola' AND [HSN/SAC] = '1003'")))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '1003' AND Description = 'Third' AND IGST = 28")))
+    End Sub
+
+    ' J144: Allowed Actions (as the Account panel opens it) keeps the actions for the user picked in its look-up.
+    <Fact>
+    Public Sub AllowedActionsAreSavedForThePickedUser()
+        Db.Scalar("INSERT INTO Login (UserName, UserPassword, RoleMode) VALUES ('waiter9', 'pw', 'User')")
+        OnDialog(Of frmAllowedAction)(Sub(f)
+                                          Dim any = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                                          GetType(DevExpress.XtraEditors.PopupBaseEdit).GetMethod("ShowPopup", any).Invoke(f.LookUpEdit1, Nothing)
+                                          Dim list = Ui.Find(Of ListView)(CType(GetType(DevExpress.XtraEditors.PopupBaseEdit).GetField("fPopup", any).GetValue(f.LookUpEdit1), Form), "")
+                                          list.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "waiter9").Selected = True
+                                          GetType(ListView).GetMethod("OnItemActivate", any).Invoke(list, {EventArgs.Empty})
+                                          f.CheckedListBoxControl1.Items(0).CheckState = CheckState.Unchecked
+                                          f.SimpleButton1.PerformClick()
+                                      End Sub)
+        Run(Sub() Child(New frmAllowedAction, False))
+        Assert.Contains("""Expenses"":0", CStr(Db.Scalar("SELECT Json FROM Login WHERE UserName = 'waiter9'")))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Login WHERE UserName = 'admin' AND Json LIKE '%Expenses"":0%'")))
+    End Sub
+
     ' J85: the table category master adds a category.
     <Fact>
     Public Sub TableCategoryMaster()

@@ -130,11 +130,26 @@ Namespace DevExpress.XtraGrid.Views.Grid
             DoubleBuffered = True
         End Sub
 
-        ' The grid handles Enter itself without a KeyDown event: the view's KeyDown sees it first.
+        ' The grid handles Enter itself without a KeyDown event: the view's KeyDown sees it first. Enter in a
+        ' column's editor (a child of the grid) goes to that editor, which posts its value.
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso Not Focused AndAlso ContainsFocus Then Return False
             If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso EnterKeyHook IsNot Nothing AndAlso EnterKeyHook(keyData) Then Return True
             Return MyBase.ProcessDialogKey(keyData)
         End Function
+
+        Friend Sub EnterAfterEditor()
+            ProcessDialogKey(Keys.Enter)
+        End Sub
+
+        ' A click whose row went away while the grid handled it (the program deleted the row from the focus events on
+        ' the way) ends there: WinForms would throw on the row.
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Try
+                MyBase.OnMouseDown(e)
+            Catch ex As ArgumentOutOfRangeException
+            End Try
+        End Sub
     End Class
 
     Public Class GridView
@@ -273,10 +288,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                                  RefreshData()
                                              End Sub
             AddHandler clear.Click, Sub() _findBox.Text = ""
+            ' The first editable column is focused before the row is added, so that the row starts with no edit.
             AddHandler _newRowLink.Click, Sub()
-                                                    AddNewRow()
                                                     Dim first = GetVisibleColumnList().FirstOrDefault(Function(c) c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
                                                     If first IsNot Nothing Then FocusedColumn = first
+                                                    AddNewRow()
                                                     _dgv.Focus()
                                                     ShowEditor()
                                                 End Sub
@@ -468,6 +484,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
             ElseIf _dgv.CurrentCell IsNot Nothing Then
                 ci = _dgv.CurrentCell.ColumnIndex
+            End If
+            ' The open editor's value goes to its cell before the focus leaves it.
+            If _editor IsNot Nothing AndAlso (_editorRow <> h OrElse _dgv.Columns(ci).Tag IsNot _editorColumn) Then
+                PostEditor()
+                HideEditor()
             End If
             If _dgv.CurrentCell IsNot Nothing AndAlso _dgv.CurrentCell.RowIndex = h AndAlso _dgv.CurrentCell.ColumnIndex = ci Then Return
             _syncing = True
@@ -674,6 +695,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub BestFitColumns(Optional fast As Boolean = False)
             If _dgv Is Nothing OrElse OptionsView.ColumnAutoWidth Then Return
             _dgv.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+            ' Mono does not repaint the resized columns by itself: clicks would land on columns other than those shown.
+            _dgv.Invalidate()
         End Sub
 
         ' ---- editors ----
@@ -707,9 +730,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Editor_KeyDown(sender As Object, e As KeyEventArgs)
             If sender IsNot _editor Then Return
             If e.KeyCode = Keys.Enter Then
+                ' The value is posted, then the grid takes the Enter as it does in its own cells (the next row).
                 PostEditor()
                 HideEditor()
                 _dgv.Focus()
+                e.Handled = True
+                _dgv.EnterAfterEditor()
             ElseIf e.KeyCode = Keys.Escape Then
                 HideEditor()
                 _dgv.Focus()
