@@ -261,6 +261,32 @@ Public Class AccountTests
         Assert.Equal("admin", Login("admin")("UserPassword"))
     End Sub
 
+    ' J144: a user without the Receipt permission who clicks Receipt is told "Permission Denied!!" (with the alert
+    ' sound) and stays where he was.
+    <Fact>
+    Public Sub ReceiptIsDeniedWithoutThePermission()
+        Dim setJson = Sub(json As String)
+                          Using c As New SqlClient.SqlConnection(GblConectionString)
+                              c.Open()
+                              Dim cmd As New SqlClient.SqlCommand("UPDATE Login SET Json = @j WHERE UserName = 'admin'", c)
+                              cmd.Parameters.AddWithValue("@j", If(json, CObj(DBNull.Value)))
+                              cmd.ExecuteNonQuery()
+                          End Using
+                      End Sub
+        setJson("{""Expenses"":1,""Receipt"":0}")
+        Try
+            Assert.Equal(DialogResult.Yes, Session.SignIn("admin", "admin"))
+            Dim caption As String = Nothing
+            Answer(Of DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog)(Sub(f) caption = Ui.Find(Of Label)(f, "").Text)
+            Ui.Do(Sub() ClickRibbon(Main().BarButtonItem39))
+            Check()
+            Assert.Equal("Permission Denied!!", caption)
+            Assert.Empty(Ui.Get(Function() Main().PanelControl1.Controls.OfType(Of Receipt)().ToList()))
+        Finally
+            setJson(Nothing)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PermissionsAndCompaniesAreKeptPerUser() ' J144
         Answer(Of frmAllowedAction)(Sub(f)

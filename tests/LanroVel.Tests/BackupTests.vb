@@ -262,18 +262,30 @@ Public Class BackupTests
         Assert.True(AdminExists())
     End Sub
 
-    ' J150: "Folder Copy" starts the separate BackupSoftware.exe tool; where it is not installed the
-    ' user is told and the failure is logged in Setting\log.txt beside the program.
+    ' J150: "Folder Copy" starts the folder-copy tool BackupSoftware.exe, which ships beside the program; nothing is
+    ' reported.
     <Fact>
-    Public Sub FolderCopyWithoutTheToolIsReported()
-        Dim log = Path.Combine(Windows.Forms.Application.StartupPath, "Setting", "log.txt")
-        Directory.CreateDirectory(Path.GetDirectoryName(log))
-        Dim before = If(File.Exists(log), File.ReadAllText(log).Length, 0)
+    Public Sub FolderCopyStartsTheTool()
+        Dim tools = Function() Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(id)
+                                Try
+                                    Return File.ReadAllText($"/proc/{id}/cmdline").Contains("BackupSoftware.exe") AndAlso File.ReadAllText($"/proc/{id}/stat").Split(" "c)(3) = Process.GetCurrentProcess().Id.ToString()
+                                Catch ex As Exception
+                                    Return False
+                                End Try
+                            End Function).ToList()
         Using host As New HostOf(Of Backup)
             Ui.Do(Sub() Press(host.Page.DropDownButton5))
         End Using
-        Assert.NotEmpty(Ui.Messages)
-        Assert.Contains("Local Folder Backup", File.ReadAllText(log).Substring(before))
+        Dim until = Now.AddSeconds(20)
+        While tools().Count = 0 AndAlso Now < until
+            Threading.Thread.Sleep(200)
+        End While
+        Dim started = tools()
+        For Each id In started
+            Process.GetProcessById(CInt(id)).Kill()
+        Next
+        Assert.Empty(Ui.Messages)
+        Assert.Single(started)
     End Sub
 
     ' J152: Options keeps the colour and theme chosen (read at the next start) and shows them again.
@@ -303,8 +315,8 @@ Public Class BackupTests
         End Try
     End Sub
 
-    ' J153: Help opens the manual's window (Help_Group, as HelpDialoge makes it) under its title;
-    ' the manual Help\Help.rtf is not shipped, and the window says so.
+    ' J153: Help opens the manual's window (Help_Group, as HelpDialoge makes it) under its title, with the
+    ' manual Help\Help.rtf that ships beside the program.
     <Fact>
     Public Sub HelpShowsTheManual()
         Dim shown = Ui.Get(Function()
@@ -314,7 +326,7 @@ Public Class BackupTests
                                    Return w.Text & "|" & w.RichEditControl1.Text
                                End Using
                            End Function)
-        Assert.Equal("Help - Manual|Manual: this help document is not installed.", shown)
+        Assert.StartsWith("Help - Manual|LanroVel Manual" & vbLf & vbLf & "LanroVel keeps the sales", shown)
     End Sub
 
     ' J156: the font size chosen on the ribbon is the size of the windows opened after it (8 gives 8.5).

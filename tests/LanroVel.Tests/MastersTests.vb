@@ -569,6 +569,31 @@ Public Class MastersTests
         Assert.Equal(2, Shown(list.GridView2, "Item Name").Where(Function(n) n = "Sugar").Count())
     End Sub
 
+    ' J78, J96: "Download" on the item and contact imports saves the template that ships beside the program: a
+    ' workbook whose first sheet holds the header row that the import reads.
+    <Fact>
+    Public Sub ImportTemplatesAreDownloaded()
+        ' The forms read StartupPath & "\\Images\\...": the test host's folder gets the shipped templates.
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Images"))
+        For Each name In {"Import_Item.xlsx", "Import_Business.xlsx"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images", name), Path.Combine(Application.StartupPath, "Images", name), True)
+        Next
+        Dim saved = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
+        BackupTests.AnswerDialogWith(saved)
+        Dim header = Function()
+                         Using z = IO.Compression.ZipFile.OpenRead(saved), r As New StreamReader(z.GetEntry("xl/sharedStrings.xml").Open())
+                             Return String.Join("|", System.Text.RegularExpressions.Regex.Matches(r.ReadToEnd(), "<(?:x:)?t>([^<]*)<").Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) m.Groups(1).Value))
+                         End Using
+                     End Function
+        OnDialog(Of FrmImport_Item)(Sub(f) f.btnDownload.PerformClick())
+        Run(Sub() Child(New FrmImport_Item(), False))
+        Assert.Equal("Item Name|Type|HSN/SAC|HSN/SAC Detail|IGST|SGST|CGST|CESS|SKU/Barcode|Cost|Selling Price|Purchase Price|Measure|Discount|Group|AskWeight", header())
+        File.Delete(saved)
+        OnDialog(Of FrmImport_Contact)(Sub(f) f.btnDownload.PerformClick())
+        Run(Sub() Child(New FrmImport_Contact(), False))
+        Assert.Equal("Business Name|Role|Contact Persone Name|GST Tin|Adhar No|Pan No|Mobile|State|Address|PinCode|City|Email ID|LandLine No|Group", header())
+    End Sub
+
     ' J91, J93: the contact list shows a contact; its "Edit" changes it and "Delete" (after the question) removes it.
     <Fact>
     Public Sub EditAndDeleteAContact()

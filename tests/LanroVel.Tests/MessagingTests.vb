@@ -99,6 +99,23 @@ Public Class MessagingTests
         End Using
     End Sub
 
+    ' J44, J53: without a template written first, the sale invoice's SMS and the receipt's e-mail go out with the
+    ' templates that ship beside the program (here the test host's folder, where no test writes one).
+    <Fact>
+    Public Sub ShippedTemplatesAreSentWithoutWritingOne()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Using sms = StartSmsGateway(), mail = StartMailServer("shop@example.com", "secret")
+            SaveMailSettings("localhost", "shop@example.com", "secret")
+            SendFromList(Function() New Sale_InvoiceWindow, NewSaleInvoice("98765", "buyer@example.com"), LanroVel.Reporting.SMS)
+            WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
+            Assert.Contains($"""text"":""Dear Ravi Traders, your invoice INV-7 of {Date.Today:dd MMM yyyy} comes to Rs 1250.5. {_CompayName}", File.ReadAllText(sms.Folder & "/sms.log"))
+            Dim receipt = Insert("INSERT INTO Receipt ([Receipt Number], [Date], Amount, [Payment Method], [Business Name], [Company Code]) VALUES ('RCP-4', @d, 500, 'Cash', @p0, @c)", NewBusiness("98765", "buyer@example.com"))
+            SendFromList(Function() New Receipt, receipt, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
+            WaitUntil(Function() File.Exists(Path.Combine(mail.Folder, "1.eml")))
+            Assert.Contains("Thank you for your payment of Rs 500 by Cash on " & Date.Today.ToString("dd MMM yyyy") & " (receipt RCP-4).", File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
+        End Using
+    End Sub
+
     ' J29: the POS's current-balance alert sends today's takings by pay type to the company's alert number.
     <Fact>
     Public Sub CurrentBalanceAlertIsSentBySms()

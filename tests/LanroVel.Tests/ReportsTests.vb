@@ -326,6 +326,21 @@ Public Class ReportsTests
         Assert.Equal(shown, saved.Root.Elements("Band").Elements().Sum(Function(e) If(e.Name.LocalName = "Table", e.Elements("Row").Elements("Cell").Count(), 1)))
     End Sub
 
+    ' J129: "Design POS Invoice" and "Design Ledger" open the layouts that ship for them with their fields.
+    <Fact>
+    Public Sub PosInvoiceAndLedgerLayoutsAreDesigned()
+        For Each entry In {("BarButtonItem175", "[Item Name]"), ("BarButtonItem159", "[Closing Balance]")}
+            Dim fields As List(Of String) = Nothing
+            AccountTests.Answer(Of Rpt_Devloper)(Sub(f) fields = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Expression").Value)).ToList())
+            Ui.Do(Sub()
+                      Dim bar = MainForm.RibbonControl1.Items.Cast(Of DevExpress.XtraBars.BarItem).First(Function(i) i.Name = entry.Item1)
+                      bar.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {Nothing, Nothing})
+                  End Sub)
+            AccountTests.Check()
+            Assert.Contains(entry.Item2, fields)
+        Next
+    End Sub
+
     ' The hover help: an editor's help text (GlobalModule.FlyHelp) shows in the FlyOutHelp panel beside
     ' its control while the mouse is over it.
     <Fact>
