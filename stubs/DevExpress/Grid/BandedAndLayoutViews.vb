@@ -1,5 +1,5 @@
-' Stand-in for DevExpress, parts 4 and 5: the banded grid views (shown as a plain grid of their
-' columns; bands are kept as settings), CardView, and LayoutView (one card per row listing its fields).
+' Stand-in for DevExpress, parts 4 and 5: the banded grid views (shown as a plain grid of the columns of
+' their visible bands, band after band), CardView, and LayoutView (one card per row listing its fields).
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
@@ -61,6 +61,12 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Inherits DevExpress.XtraGrid.Views.Grid.GridView
 
         Public ReadOnly Property Bands As New GridBandCollection()
+
+        ' The visible columns of the visible bands, band by band, each band's columns by their row and place in it.
+        Friend Overrides Function GetVisibleColumnList() As List(Of GridColumn)
+            Return Bands.Where(Function(b) b.Visible).OrderBy(Function(b) b.VisibleIndex).SelectMany(
+                Function(b) b.Columns.Where(Function(c) c.VisibleIndex >= 0 AndAlso Columns.Contains(c)).OrderBy(Function(c) c.RowIndex).ThenBy(Function(c) c.ColVIndex)).Cast(Of GridColumn)().ToList()
+        End Function
     End Class
 
     Public Class AdvBandedGridView

@@ -1084,7 +1084,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
-        Friend Function GetVisibleColumnList() As List(Of GridColumn)
+        Friend Overridable Function GetVisibleColumnList() As List(Of GridColumn)
             Return Columns.Where(Function(c) c.Visible AndAlso c.VisibleIndex >= 0).OrderBy(Function(c) c.VisibleIndex).ToList()
         End Function
 

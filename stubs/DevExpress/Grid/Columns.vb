@@ -99,9 +99,9 @@ Namespace DevExpress.XtraGrid.Columns
                 Return _visible
             End Get
             Set(value As Boolean)
-                If _visible = value Then Return
+                If _visible = value AndAlso (Not value OrElse _visibleIndex >= 0) Then Return
                 _visible = value
-                If value AndAlso _visibleIndex < 0 AndAlso View IsNot Nothing Then _visibleIndex = View.Columns.Count
+                If value AndAlso _visibleIndex < 0 Then _visibleIndex = If(View Is Nothing, 0, View.Columns.Count)
                 If Not value Then _visibleIndex = -1
                 Changed()
             End Set

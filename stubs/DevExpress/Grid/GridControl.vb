@@ -139,6 +139,9 @@ Namespace DevExpress.XtraGrid
             If c IsNot Nothing Then
                 c.Dock = DockStyle.Fill
                 Controls.Add(c)
+                ' Mono does not repaint a view's control that comes (back) into the grid once the grid shows (a MainView
+                ' switched at run time): it is repainted once the grid has taken it.
+                If c.IsHandleCreated Then c.BeginInvoke(New MethodInvoker(Sub() c.Invalidate(True)))
                 AddHandler c.Click, AddressOf ChildClick
             End If
         End Sub

@@ -130,6 +130,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             DoubleBuffered = True
         End Sub
 
+        ' The vertical scroll bar: the columns that fill the grid leave its width free while it shows.
+        Friend ReadOnly Property VerticalBar As ScrollBar
+            Get
+                Return VerticalScrollBar
+            End Get
+        End Property
+
         ' The grid handles Enter itself without a KeyDown event: the view's KeyDown sees it first.
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso EnterKeyHook IsNot Nothing AndAlso EnterKeyHook(keyData) Then Return True
@@ -267,6 +274,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _dgv.Scroll, Sub(s, e) PositionAutoFilter()
             AddHandler _dgv.ColumnWidthChanged, Sub(s, e) PositionAutoFilter()
             AddHandler _dgv.Resize, Sub(s, e) PositionAutoFilter()
+            AddHandler _dgv.Resize, Sub(s, e) FitColumns()
+            AddHandler _dgv.VerticalBar.VisibleChanged, Sub(s, e) If _dgv.IsHandleCreated Then _dgv.BeginInvoke(New MethodInvoker(AddressOf FitColumns))
             AddHandler _dgv.Paint, Sub(s, e) PositionAutoFilter()
             AddHandler _findBox.TextChanged, Sub()
                                                  FindFilterText = _findBox.Text.Trim()
@@ -330,14 +339,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _syncing = True
             Try
                 HideEditor()
-                Dim editable = OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
-                _dgv.ReadOnly = Not editable
+                ' A read-only view still opens its columns' in-place editors (their buttons work); its other cells stay read-only.
+                _dgv.ReadOnly = Not OptionsBehavior.Editable
                 _dgv.MultiSelect = OptionsSelection.MultiSelect
                 _dgv.RowHeadersVisible = OptionsView.ShowIndicator
                 _dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
-                _dgv.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
-                If _rowHeight > 0 Then _dgv.RowTemplate.Height = _rowHeight
                 If Appearance.Row.Font IsNot Nothing Then _dgv.DefaultCellStyle.Font = Appearance.Row.Font
+                ' Without a RowHeight a row is as high as its fonts need (Mono draws no text that does not fit its row).
+                Dim fonts = GetVisibleColumnList().Select(Function(c) c.AppearanceCell.Font).Where(Function(f) f IsNot Nothing).Concat({If(Appearance.Row.Font, _dgv.Font)})
+                _dgv.RowTemplate.Height = If(_rowHeight > 0, _rowHeight, Math.Max(22, fonts.Max(Function(f) f.Height) + 8))
                 If Appearance.HeaderPanel.Font IsNot Nothing Then _dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
                 If Not Appearance.Empty.BackColor.IsEmpty Then _dgv.BackgroundColor = Appearance.Empty.BackColor
                 If Not Appearance.FocusedRow.BackColor.IsEmpty Then _dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor
@@ -363,15 +373,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     If col.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending Then dc.HeaderCell.SortGlyphDirection = SortOrder.Ascending
                     If col.SortOrder = DevExpress.Data.ColumnSortOrder.Descending Then dc.HeaderCell.SortGlyphDirection = SortOrder.Descending
                     dc.Width = Math.Max(col.Width, 5)
-                    dc.FillWeight = Math.Max(col.Width, 5)
                     If col.MinWidth > 0 Then dc.MinimumWidth = Math.Max(col.MinWidth, 2)
-                    If col.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
-                    dc.ReadOnly = Not col.OptionsColumn.AllowEdit OrElse col.OptionsColumn.ReadOnly OrElse col.UnboundNode IsNot Nothing
+                    dc.ReadOnly = Not col.OptionsColumn.AllowEdit OrElse col.OptionsColumn.ReadOnly OrElse col.UnboundNode IsNot Nothing OrElse
+                        (OptionsBehavior.ReadOnly AndAlso (col.ColumnEdit Is Nothing OrElse TypeOf dc Is DataGridViewCheckBoxColumn))
                     dc.Frozen = col.Fixed = FixedStyle.Left
                     ApplyAppearance(dc.DefaultCellStyle, col.AppearanceCell)
                     ApplyAppearance(dc.HeaderCell.Style, col.AppearanceHeader)
                     _dgv.Columns.Add(dc)
                 Next
+                FitColumns()
                 EnsureFocusedColumn()
                 BuildAutoFilter()
             Finally
@@ -380,6 +390,23 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
             DataChanged(True)
             SyncFocusToDisplay()
+        End Sub
+
+        ' With ColumnAutoWidth the columns share the grid's width in proportion to their widths; fixed-width columns
+        ' keep theirs. (Mono's own Fill mode throws while it paints.)
+        Private Sub FitColumns()
+            If _dgv Is Nothing OrElse Not OptionsView.ColumnAutoWidth Then Return
+            Dim shown = _dgv.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).ToList()
+            Dim fill = shown.Where(Function(c) Not ColumnOf(c.Index).OptionsColumn.FixedWidth).ToList()
+            Dim space = _dgv.ClientSize.Width - If(_dgv.RowHeadersVisible, _dgv.RowHeadersWidth, 0) - If(_dgv.VerticalBar.Visible, _dgv.VerticalBar.Width, 0) -
+                shown.Except(fill).Sum(Function(c) c.Width)
+            Dim weight = fill.Sum(Function(c) Math.Max(ColumnOf(c.Index).Width, 5))
+            For Each c In fill
+                Dim w = Math.Max(ColumnOf(c.Index).Width, 5)
+                c.Width = Math.Max(c.MinimumWidth, CInt(Math.Max(space, 0) * w / weight))
+                space -= c.Width
+                weight -= w
+            Next
         End Sub
 
         Private Shared Sub ApplyAppearance(style As DataGridViewCellStyle, a As AppearanceObject)
@@ -614,7 +641,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
             Dim a As New AppearanceObject()
             Dim args As New RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, a, e.RowIndex, col, GetRowCellValue(e.RowIndex, col), Convert.ToString(e.FormattedValue))
-            RaiseEvent CustomDrawCell(Me, args)
+            Try
+                RaiseEvent CustomDrawCell(Me, args)
+            Catch ex As Exception
+                ' A handler that fails (frmBank compares an empty balance's text with 0) leaves the cell to the grid's
+                ' own drawing: an exception in the paint would end every window of the program.
+                Return
+            End Try
             If args.Handled Then
                 e.Handled = True
             Else

@@ -505,6 +505,10 @@ Namespace DevExpress.DataAccess.Sql
             Return args
         End Function
 
+        Private Shared Function AsText(value As String) As String
+            Return "CAST(" & value & " AS NVARCHAR(4000))"
+        End Function
+
         Private Shared Function CallToSql(name As String, a As List(Of String)) As String
             Select Case name.ToUpperInvariant()
                 Case "IIF"
@@ -516,9 +520,10 @@ Namespace DevExpress.DataAccess.Sql
                     End While
                     If n < a.Count Then sb.Append(" ELSE ").Append(a(n))
                     Return sb.Append(" END)").ToString()
-                Case "STARTSWITH" : Return "(" & a(0) & " LIKE " & a(1) & " + '%')"
-                Case "ENDSWITH" : Return "(" & a(0) & " LIKE '%' + " & a(1) & ")"
-                Case "CONTAINS" : Return "(" & a(0) & " LIKE '%' + " & a(1) & " + '%')"
+                ' The value is matched as text, whatever its type (a number's digits).
+                Case "STARTSWITH" : Return "(" & a(0) & " LIKE " & AsText(a(1)) & " + '%')"
+                Case "ENDSWITH" : Return "(" & a(0) & " LIKE '%' + " & AsText(a(1)) & ")"
+                Case "CONTAINS" : Return "(" & a(0) & " LIKE '%' + " & AsText(a(1)) & " + '%')"
                 Case "TOSTR" : Return "CAST(" & a(0) & " AS NVARCHAR(4000))"
                 Case "TOINT" : Return "CAST(" & a(0) & " AS INT)"
                 Case "TODOUBLE" : Return "CAST(" & a(0) & " AS FLOAT)"
