@@ -218,6 +218,8 @@ Public Class EditorsTests
         Dim list = OpenSaleList()
         Dim id = NewSaleInvoice(list)
         Focus(list.GridView1, id)
+        ' the right pane lists the focused invoice's items
+        Assert.Equal(2, Ui.Get(Function() list.GridView2.DataRowCount))
         Dim lines = 0
         OnWindow(Of New_Sale_Invoice)(Sub(f)
                                           lines = f.GridView1.DataRowCount

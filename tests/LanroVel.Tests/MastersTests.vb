@@ -373,6 +373,8 @@ Public Class MastersTests
         Dim bank = BankWithDeposit("Indian Bank", 300D)
         Dim list = Panel(Function() New frmBank())
         Ui.Do(Sub() list.AdvBandedGridView2.FocusedRowHandle = RowWith(list.AdvBandedGridView2, "Bank Name", "Indian Bank"))
+        ' the bank list shows the banks' names (its banded view's columns)
+        Assert.Contains(list.colBusinessName, Ui.Get(Function() list.AdvBandedGridView2.VisibleColumns.ToList()))
         Assert.Equal({"Opening"}, Shown(list.GridView1, "Type"))
         Assert.Equal({"Credit: 300", "Debit: 0"}, Ui.Get(Function() list.ChartControl1.Series(0).Points.Select(Function(p) Convert.ToString(p.Argument) & ": " & p.Values(0)).ToArray()))
         Dim pdf = Path.Combine(Path.GetTempPath(), "bank" & Guid.NewGuid().ToString("N") & ".pdf")

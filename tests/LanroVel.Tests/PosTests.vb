@@ -247,6 +247,29 @@ Public Class PosTests
               End Sub)
     End Sub
 
+    ' J21: the Delete cell of a parked order in "View Order" (its in-cell button, double-clicked) drops the park and its lines.
+    <Fact>
+    Public Sub DeleteAParkedOrder()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Ui.Do(Sub()
+                  Click(pos.SimpleButton17)
+                  pos.GridView4.FocusedRowHandle = Enumerable.Range(0, pos.GridView4.DataRowCount).First(Function(r) CStr(pos.GridView4.GetRowCellValue(r, pos.colInvoiceID)) = park)
+                  pos.GridView4.FocusedColumn = pos.GridColumn19
+                  pos.GridView4.ShowEditor()
+                  Dim cell = Editors(pos.GridControl3).Single()
+                  cell.GetType().GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cell, {EventArgs.Empty})
+              End Sub)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park_List where [Invoice Code] = " & park)))
+    End Sub
+
+    ' The editors open in a grid.
+    Private Shared Function Editors(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) If(TypeOf k Is DevExpress.XtraEditors.BaseEdit, {k}, Editors(k)))
+    End Function
+
     ' J22: "View Table" picks the table T1; its order is parked on the table, which turns "Running Table";
     ' picking T1 again brings the order back on the bill.
     <Fact>

@@ -276,7 +276,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _dgv.Resize, Sub(s, e) PositionAutoFilter()
             AddHandler _dgv.Resize, Sub(s, e) FitColumns()
             AddHandler _dgv.VerticalBar.VisibleChanged, Sub(s, e) If _dgv.IsHandleCreated Then _dgv.BeginInvoke(New MethodInvoker(AddressOf FitColumns))
-            AddHandler _dgv.Paint, Sub(s, e) PositionAutoFilter()
             AddHandler _findBox.TextChanged, Sub()
                                                  FindFilterText = _findBox.Text.Trim()
                                                  RefreshData()
