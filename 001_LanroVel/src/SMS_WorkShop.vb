@@ -15,8 +15,9 @@ Public Class SMS_WorkShop
     End Sub
 
     Private Sub SMS_WorkShop_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If IO.File.Exists(TemplateFile) Then
-            RichEditControl1.LoadDocument(TemplateFile)
+        Dim template = TemplateFile.Replace("\", IO.Path.DirectorySeparatorChar)
+        If IO.File.Exists(template) Then
+            RichEditControl1.LoadDocument(template)
         End If
     End Sub
 
