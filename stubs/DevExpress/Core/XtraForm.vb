@@ -101,6 +101,20 @@ Namespace DevExpress.XtraEditors
                 Return cp
             End Get
         End Property
+
+        Private ReadOnly _uiThread As Threading.Thread = Threading.Thread.CurrentThread
+
+        ''' <summary>Runs the method on the thread that made the form and waits for it, as Invoke does on .NET. (Mono's
+        ''' Invoke at times runs it on the calling thread: a form's Load task then filled its grid off the UI thread while
+        ''' the UI thread painted it.)</summary>
+        Public Shadows Function Invoke(method As [Delegate]) As Object
+            Return Invoke(method, Nothing)
+        End Function
+
+        Public Shadows Function Invoke(method As [Delegate], ParamArray args As Object()) As Object
+            If Threading.Thread.CurrentThread Is _uiThread Then Return method.DynamicInvoke(args)
+            Return EndInvoke(BeginInvoke(method, args))
+        End Function
     End Class
 
 End Namespace

@@ -23,6 +23,20 @@ Namespace DevExpress.XtraEditors
                 Return _lookAndFeel
             End Get
         End Property
+
+        Private ReadOnly _uiThread As Threading.Thread = Threading.Thread.CurrentThread
+
+        ''' <summary>Runs the method on the thread that made the control and waits for it, as Invoke does on .NET. (Mono's
+        ''' Invoke at times runs it on the calling thread: a screen's Load task then built its grids off the UI thread, and
+        ''' they were never painted or were rebuilt while the UI thread painted them.)</summary>
+        Public Shadows Function Invoke(method As [Delegate]) As Object
+            Return Invoke(method, Nothing)
+        End Function
+
+        Public Shadows Function Invoke(method As [Delegate], ParamArray args As Object()) As Object
+            If Threading.Thread.CurrentThread Is _uiThread Then Return method.DynamicInvoke(args)
+            Return EndInvoke(BeginInvoke(method, args))
+        End Function
     End Class
 
 End Namespace
