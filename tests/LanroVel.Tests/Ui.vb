@@ -19,6 +19,9 @@ Public Module Ui
             If Holder IsNot Nothing Then Return
             ' The program reads its files (images, reports) relative to its own folder.
             Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+            ' Mono's file dialogs open on the user's desktop folder, which a user's home has and a new CI home lacks
+            ' (the dialog then repeats its "does not exist" message and is never answered).
+            IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
             Dim t As New Thread(Sub()
                                     Application.EnableVisualStyles()
                                     ' An exception the UI thread leaves (a grid's paint) is kept with the messages; Mono's modal error window would stop the thread.
