@@ -56,7 +56,8 @@ Public Class Sale_InvoiceWindow
 
     ''' <summary>
     ''' Ribbon "Remove": deletes the focused invoice, then its item lines (matched on Invoice_Code
-    ''' equal to the invoice id), as the delivery challan list does.
+    ''' equal to the invoice id), as the delivery challan list does. Each line's quantity goes back to
+    ''' stock as a ledger row on the item's newest one, as the purchase delete takes its goods back.
     ''' </summary>
     Private Sub DeleteRecord(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         If CheckRow(GridView1) Then
@@ -66,8 +67,16 @@ Public Class Sale_InvoiceWindow
                 Dim invoice As Sale_Invoice = (From i In dc.Sale_Invoices Where i.id = rowId Select i).FirstOrDefault
                 dc.Sale_Invoices.DeleteOnSubmit(invoice)
                 dc.SubmitChanges()
+                Dim ldb As New NewsDBMLDataContext
                 For Each item In (From i In dc.Sale_Invoice_Item_Lists Where i.Invoice_Code = rowId Select i).ToList
                     dc.Sale_Invoice_Item_Lists.DeleteOnSubmit(item)
+                    Dim itemId As Integer = CInt(Val(item.Item))
+                    Dim qty As Integer = Convert.ToInt32(item.Quantity)
+                    Dim last As tblinventoryledger = (From k In ldb.tblinventoryledgers Where k.Item = itemId Order By k.id Descending Select k).FirstOrDefault
+                    If last IsNot Nothing Then
+                        ldb.tblinventoryledgers.InsertOnSubmit(New tblinventoryledger With {.Date = Now, .Doc_No = invoice.Invoice_ID, .Item = itemId, .Available = Convert.ToInt32(last.Available) + qty, .Type = "Sale Item Return", .Note = "<color=red>" & qty.ToString & " Return (Delete Sale Invoice)", .Counter_Name = GblCounterName, .User_ID = _UserName})
+                        ldb.SubmitChanges()
+                    End If
                 Next
                 dc.SubmitChanges()
                 MessageBox.Show("Delete Record Successfull.....")

@@ -43,7 +43,8 @@ Public Class EditorsTests
         End Get
     End Property
 
-    ' A customer (as New_Business saves one, with its opening ledger row), two items and a salesman, once per class.
+    ' A customer (as New_Business saves one, with its opening ledger row), two items with an opening stock of 100 and
+    ' a salesman, once per class.
     Private Shared Seeded As Boolean
     Private Shared CustomerId, ItemA, ItemB, SalesmanId As Integer
 
@@ -59,6 +60,8 @@ Public Class EditorsTests
         dc.linqItems.InsertOnSubmit(a)
         dc.linqItems.InsertOnSubmit(c)
         dc.SubmitChanges()
+        Db.Scalar("INSERT INTO tblInventory (Item, CreditDebit, [Company Code]) VALUES (" & a.id & ", 0, " & _CompanyCode & "), (" & c.id & ", 0, " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO tblinventoryledger (Item, Purchased, Sold, Available, Type) VALUES (" & a.id & ", 100, 0, 100, 'Opening'), (" & c.id & ", 100, 0, 100, 'Opening')")
         Dim man As New tblSalesMan_Master With {.Saleman_Code = "S0", .Saleman_Name = "Mohan", .Company_ID = _CompanyCode}
         Dim sdc As New NewsDBMLDataContext
         sdc.tblSalesMan_Masters.InsertOnSubmit(man)
@@ -236,15 +239,19 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceIsDeleted()
-        ' J42: the list's Remove, answered Yes, deletes the invoice and its lines.
+        ' J42: the list's Remove, answered Yes, deletes the invoice and its lines and gives their stock back.
         Seed()
         Dim list = OpenSaleList()
+        Dim stock = Function() Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & ItemA) & "/" & Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & ItemB)
+        Dim before = stock()
         Dim id = NewSaleInvoice(list)
+        Assert.NotEqual(before, stock())
         Focus(list.GridView1, id)
         Ui.MessageAnswer = DialogResult.Yes
         Click("ctrinvsale", "Remove")
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice] WHERE id = " & id)))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & id)))
+        Assert.Equal(before, stock())
     End Sub
 
     <Fact>
