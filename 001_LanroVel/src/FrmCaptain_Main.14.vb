@@ -85,14 +85,19 @@ Partial Public Class FrmCaptain_Main
 
     ''' <summary>
     ''' Saves the bill on the screen as a sale: the invoice row with its totals, table, captain and
-    ''' order type, then its lines. The order it came from (the parked lines and the KOT of the
-    ''' lines' order number) is then removed, and the table is marked paid or printed.
+    ''' order type, then its lines. The KOT the lines came from (its parked lines and its KOT rows)
+    ''' is then removed, the parked order only once none of its KOTs is left, and the table is
+    ''' marked paid or printed. With no lines, the invoice row the caller began is dropped.
     ''' </summary>
     Sub Save_Sales()
         Try
-            If GridView5.DataRowCount = 0 Then Exit Sub
-            ' The loaded lines still carry the number of the parked order they came from.
+            If GridView5.DataRowCount = 0 Then
+                SaleInvoiceBindingSource.CancelEdit()
+                Exit Sub
+            End If
+            ' The loaded lines still carry the number of the parked order and the KOT they came from.
             Dim ParkCode As String = Convert.ToString(GridView5.GetRowCellValue(0, colInvoiceCode))
+            Dim KotNo As Integer = CInt(Val(GridView5.GetRowCellValue(0, ColKot_No)))
 
             For i As Integer = 0 To GridView5.DataRowCount - 1
                 GridView5.SetRowCellValue(i, colLastQuantity, GridView5.GetRowCellValue(i, colQuantity))
@@ -133,11 +138,14 @@ Partial Public Class FrmCaptain_Main
 
             Dim db As New DataClasses1DataContext
             If ParkCode <> "" AndAlso ParkCode <> "0" Then
-                db.Parks.DeleteAllOnSubmit(From i In db.Parks Where i.Invoice_ID = ParkCode And i.Company_Code = _CompanyCode Select i)
-                db.Park_List1s.DeleteAllOnSubmit(From i In db.Park_List1s Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Company_Code = _CompanyCode Select i)
-                db.Kot_Entries.DeleteAllOnSubmit(From i In db.Kot_Entries Where i.Invoice_ID = ParkCode And i.Company_Code = _CompanyCode Select i)
-                db.Kot_EntryLists.DeleteAllOnSubmit(From i In db.Kot_EntryLists Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Company_Code = _CompanyCode Select i)
+                db.Park_List1s.DeleteAllOnSubmit(From i In db.Park_List1s Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Kot_No = KotNo And i.Company_Code = _CompanyCode Select i)
+                db.Kot_Entries.DeleteAllOnSubmit(From i In db.Kot_Entries Where i.Invoice_ID = ParkCode And i.KotNo = KotNo And i.Company_Code = _CompanyCode Select i)
+                db.Kot_EntryLists.DeleteAllOnSubmit(From i In db.Kot_EntryLists Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Kot_No = KotNo And i.Company_Code = _CompanyCode Select i)
                 db.SubmitChanges()
+                If Not (From i In db.Park_List1s Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Company_Code = _CompanyCode Select i).Any Then
+                    db.Parks.DeleteAllOnSubmit(From i In db.Parks Where i.Invoice_ID = ParkCode And i.Company_Code = _CompanyCode Select i)
+                    db.SubmitChanges()
+                End If
             End If
 
             If lbltype.Text = "Table" Then

@@ -570,15 +570,19 @@ Public Class PosTests
     End Sub
 
     ' Opens the captain screen as the start does in mode C: frmHandlerCaptain first asks the table or
-    ' order type (FrmTableDisplay, here "Pick Up"), then holds FrmCaptain_Main.
-    Private Function OpenCaptain() As FrmCaptain_Main
+    ' order type (FrmTableDisplay, here "Pick Up", or the given table's tile), then holds FrmCaptain_Main.
+    Private Function OpenCaptain(Optional table As Integer = 0) As FrmCaptain_Main
         Session.SignInAsAdmin()
         SeedItems()
         Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
         Ui.Handlers.Add(Function(f)
                             Dim pick = TryCast(f, FrmTableDisplay)
                             If pick Is Nothing Then Return False
-                            Click(pick.SimpleButton2)
+                            If table = 0 Then
+                                Click(pick.SimpleButton2)
+                            Else
+                                Tap(pick.TileView6, Enumerable.Range(0, pick.TileView6.DataRowCount).First(Function(r) CInt(pick.TileView6.GetRowCellValue(r, pick.colTable_ID)) = table))
+                            End If
                             Return True
                         End Function)
         ' The captain's KOT ticket is printed and then always previewed: the preview is closed.
@@ -659,6 +663,37 @@ Public Class PosTests
                   Click(cap.SimpleButton8)
                   Click(cap.SimpleButton13)
               End Sub, 60)
+        Assert.Equal(before + 2, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+    End Sub
+
+    ' J37: a table's two KOTs billed one at a time as unpaid are two invoices, each of its own KOT's line; "Ok" as
+    ' unpaid with no KOT opened writes no invoice.
+    <Fact>
+    Public Sub BillATablesKotsOneAtATime()
+        Session.SignInAsAdmin()
+        Db.Scalar("insert into Table_Master (Table_Name, [Type], Capacity, Company_ID) values ('T2', 'Blank Table', 4, " & _CompanyCode & ")")
+        Dim cap = OpenCaptain(CInt(Db.Scalar("select max(Table_ID) from Table_Master")))
+        For Each tile In {0, 1}
+            Ui.Do(Sub() Tap(cap.TileView1, tile), 60)
+            Ui.Do(Sub() Click(cap.SimpleButton3), 60)
+        Next
+        Dim kots = Ui.Get(Function() Enumerable.Range(0, cap.TileView3.DataRowCount).Select(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No"))).ToList())
+        Assert.Equal(2, kots.Count)
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        For Each kot In kots
+            Dim item = CStr(Db.Scalar("select Item from Park_List where Kot_No = " & kot))
+            Ui.Do(Sub() Tap(cap.TileView3, Enumerable.Range(0, cap.TileView3.DataRowCount).First(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No")) = kot)), 60)
+            Ui.Do(Sub()
+                      Click(cap.SimpleButton8)
+                      Click(cap.SimpleButton13)
+                      ' with the billed KOT gone, "Ok" again finds no lines on the bill
+                      Click(cap.SimpleButton8)
+                      Click(cap.SimpleButton13)
+                  End Sub, 60)
+            Dim id = Db.Scalar("select max(id) from [Sale Invoice]")
+            Assert.Equal(item, CStr(Db.Scalar("select Item from [Sale Invoice Item List] where [Invoice Code] = " & id)))
+            Assert.Equal(1, CInt(Db.Scalar("select count(*) from [Sale Invoice Item List] where [Invoice Code] = " & id)))
+        Next
         Assert.Equal(before + 2, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
     End Sub
 
