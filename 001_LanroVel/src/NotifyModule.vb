@@ -16,6 +16,7 @@ Module NotifyModule
         Using Conn As New SqlConnection(GblConectionString)
             Dim Comm As New SqlCommand(Query, Conn)
             Comm.Parameters.AddWithValue("@id", id)
+            Comm.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
             Using sda As New SqlDataAdapter(Comm)
                 sda.Fill(dt)
             End Using

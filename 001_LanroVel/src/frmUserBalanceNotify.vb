@@ -11,8 +11,9 @@ Public Class frmUserBalanceNotify
         ' From, To and Current Balance are read by the template but have no grid column.
         FillNotify(dt, "SELECT b.[User ID], b.[Business Name], b.[Mobile], b.[Email ID], b.[Address], c.[CompanyName], " & _
             "(SELECT MIN(l.[Date]) FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id]) AS [From], " & _
-            "(SELECT MAX(l.[Date]) FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id]) AS [To], (SELECT " & _
-            "SUM(bb.[CreditDebit]) FROM [Business Balance] bb WHERE bb.[Business] = b.[id]) AS [Current Balance] " & _
+            "(SELECT MAX(l.[Date]) FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id]) AS [To], (SELECT TOP 1 " & _
+            "l.[Closing Balance] FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id] AND l.[Company Code] = @CompanyCode " & _
+            "ORDER BY l.[id] DESC) AS [Current Balance] " & _
             "FROM [Business] b LEFT JOIN [Company] c ON c.[id] = b.[Company Code] WHERE b.[id] = @id", id)
         GridControl1.DataSource = dt
         publicmode = mode

@@ -130,6 +130,21 @@ Public Class MessagingTests
         End Using
     End Sub
 
+    ' J99: a contact's balance message carries the Closing Balance of its newest ledger row for the company.
+    <Fact>
+    Public Sub BusinessBalanceIsSentBySms()
+        Using sms = StartSmsGateway()
+            Dim business = NewBusiness("98765", "buyer@example.com")
+            Insert("INSERT INTO [Business Balance Ledger] ([Date], [Type], Credit, [Company Code], Identy, [Closing Balance]) VALUES (@d, 'Opening', 700, @c, @p0, 700)", business)
+            Insert("INSERT INTO [Business Balance Ledger] ([Date], [Type], Debit, [Company Code], Identy, [Closing Balance]) VALUES (@d, 'Adjust', 250, @c, @p0, 450)", business)
+            Insert("INSERT INTO [Business Balance Ledger] ([Date], [Type], Credit, [Company Code], Identy, [Closing Balance]) VALUES (@d, 'Opening', 999, @c + 1, @p0, 999)", business)
+            WriteTemplate(New List(Of String), "SMS Business Balance", "Your balance is Rs ", "Current Balance")
+            Ui.Get(Function() Child(New frmUserBalanceNotify(business, NotifyMode.SMS, Nothing), False))
+            WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
+            Assert.Contains("""to"":""98765"",""text"":""Your balance is Rs 450", File.ReadAllText(sms.Folder & "/sms.log"))
+        End Using
+    End Sub
+
     ' A list in a window of its own (the program shows it in its main panel), filled as it loads, with the
     ' document focused; then what its ribbon item runs.
     Private Sub SendFromList(make As Func(Of Object), id As Integer, mode As LanroVel.Reporting)
