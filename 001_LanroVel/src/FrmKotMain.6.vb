@@ -33,6 +33,7 @@ Partial Public Class FrmKotMain
                                        Select i).FirstOrDefault
                 If iw IsNot Nothing Then
                     iw.Status = "Pending"
+                    iw.Kot_EndDate = CDate("1991-01-01")
                 End If
                 db.SubmitChanges()
             End If
@@ -65,6 +66,7 @@ Partial Public Class FrmKotMain
                     i.Quantity_New = 0
                     i.Quantity_Pending = i.Quantity
                     i.Status = "Process"
+                    i.End_date = CDate("1991-01-01")
                 End If
             Next
             Dim iw As Kot_Entry = (From i In db.Kot_Entries

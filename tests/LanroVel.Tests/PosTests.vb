@@ -546,6 +546,37 @@ Public Class PosTests
         Assert.Equal(0, Ui.Get(Function() Enumerable.Range(0, kot.GridView2.DataRowCount).Count(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colInvoiceID)) = park)))
     End Sub
 
+    ' J33: a completed KOT, reopened by Minus on a line in the "Complate" list or by "Kot N Pending", is listed as
+    ' pending with no end time, nor have its lines one.
+    <Fact>
+    Public Sub ReopenAKotInTheKitchen()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Dim kot = OpenKitchen()
+        Dim rows = Function() Enumerable.Range(0, kot.GridView2.DataRowCount).Where(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colInvoiceID)) = park).ToList()
+        ' The KOT's button on its first line, then the list of the given status, searched.
+        Dim toggle = Sub(status As String)
+                         Ui.Do(Sub()
+                                   kot.GridView2.FocusedRowHandle = rows().First()
+                                   Click(kot.SimpleButton9)
+                                   kot.CmbStauts.EditValue = status
+                                   Click(kot.SimpleButton1)
+                                   kot.GridView2.FocusedRowHandle = rows().First()
+                               End Sub)
+                     End Sub
+        toggle("Complate")
+        Ui.Do(Sub()
+                  Press(kot.RepositoryItemButtonEdit6)
+                  kot.CmbStauts.EditValue = "Pending"
+                  Click(kot.SimpleButton1)
+              End Sub)
+        Assert.EndsWith("End Date ", Ui.Get(Function() CStr(kot.GridView2.GetRowCellValue(rows().First(), kot.ColKotNo))))
+        toggle("Complate")
+        toggle("Pending")
+        Assert.Equal({"", ""}, Ui.Get(Function() rows().Select(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.ColEnd_date))).ToArray()))
+    End Sub
+
     ' J34: "Pending Item Report" totals the items still to cook, ordered against done.
     <Fact>
     Public Sub ReportThePendingKotItems()
