@@ -94,6 +94,7 @@ Public Class CustomerProductMatrixMonthWIse
         BarBtn_Export1.AddItems(New BarButtonItem() {BarBtn_Export_Pdf1})
 
         PopupMenu1.ItemLinks.AddRange(New BarItem() {BarBtn_Quick_Print1})
+        BarBtn_Showreport.DropDownControl = PopupMenu1
 
         BarBtn_Export.AddItems(New BarButtonItem() {BarBtn_Export_Pdf})
         RibbonPageGroup3 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action")

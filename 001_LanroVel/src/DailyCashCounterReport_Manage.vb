@@ -62,6 +62,7 @@ Public Class DailyCashCounterReport_Manage
         barbtnreportpdf11.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.False
         Barexportreport11.AddItems(New DevExpress.XtraBars.BarButtonItem() {barbtnreportpdf11})
         PopupMenuprint.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {barbtnreportprint11})
+        barbtnreportshowdesign.DropDownControl = PopupMenuprint
         Barexportreport.AddItems(New DevExpress.XtraBars.BarButtonItem() {barbtnreportpdf})
         Dim groupreport As DevExpress.XtraBars.Ribbon.RibbonPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action")
         groupreport.ShowCaptionButton = False

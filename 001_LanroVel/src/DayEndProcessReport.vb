@@ -63,6 +63,7 @@ Public Class DayEndProcessReport
         ExportToItem.AddItems(New BarButtonItem() {btnExportToPDF})
 
         pops.ItemLinks.AddRange(New BarItem() {btnQuickPrint})
+        barBtnCreateReportNormal.DropDownControl = pops
 
         ''CREATE REPORT
         Dim rgbiReportPrint As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action")

@@ -70,6 +70,7 @@ Public Class Inventory_ClosingBalance_Reprot
 
         exportSubItem.AddItems(New DevExpress.XtraBars.BarButtonItem() {btnPDF})
         pm.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {QuickPrintButtonItem})
+        BarButtonItem1.DropDownControl = pm
 
         Dim grpReview As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action")
         grpReview.ShowCaptionButton = False

@@ -69,6 +69,7 @@ Public Class Inventory_StockConsumptionReport
         Get_Export_standardPrinting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
         Get_ExportTo.AddItems(New BarButtonItem() {Get_Export_standardPrinting})
         Get_Normal_Print.ItemLinks.AddRange(New BarItem() {QuickPrint_Item}) ' Quick Print
+        Print_Item.DropDownControl = Get_Normal_Print
         Dim Report_Group As New RibbonPageGroup("Action")
         With Report_Group
             .ShowCaptionButton = False

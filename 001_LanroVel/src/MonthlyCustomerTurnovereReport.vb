@@ -96,6 +96,7 @@ Public Class MonthlyCustomerTurnovereReport
 
         menuItemExportTo_Grid.AddItems({menuExportToPDFItem_Grid})
         popupMenuReportPreview.ItemLinks.AddRange({btnQuickPrint_Grid})
+        btnQuickReportShowDesigner.DropDownControl = popupMenuReportPreview
 
 
         SubItemExport_Grid.AddItems({btnsubExportPDF_Grid})

@@ -81,6 +81,7 @@ Public Class Purchase_CategoryWise_Report
         BarButton.AllowStubGlyph = DefaultBoolean.[True]
         ExportToMenu.AddItems(New DevExpress.XtraBars.BarButtonItem() {BarButton})
         ReportPopup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {QuickPrint})
+        barButtonItem16.DropDownControl = ReportPopup
 
         ExportTo.AddItems(New DevExpress.XtraBars.BarButtonItem() {btnXpsPrintInpage})
         Dim pg As RibbonPageGroup = New RibbonPageGroup("Action")

@@ -67,6 +67,7 @@ Public Class Purchase_DateWise_Reprot
         Dim bbig_Export2_Print1 As BarButtonItem = bbig2_view
         bbsub_Export_Print1.AddItems(New BarItem() {bbig2_view})
         popupMenuview1.ItemLinks.AddRange({bbig1_view})
+        bbig_Rpt_Print.DropDownControl = popupMenuview1
         bbsub_Export_Print.AddItems(New BarItem() {bbig2})
 
 #Region "Page>>OWN CUSTOM GROUP>>Action"

@@ -77,6 +77,7 @@ Public Class Purchase_ItemWise_Report
 
         RepsendExportTo.AddItems(New BarButtonItem() {RepsendExportToPDF})
         popSendReport.ItemLinks.AddRange(New BarItem() {RepsendQuickPrint})
+        RepQuicKExportTo.DropDownControl = popSendReport
         RepExportTo.AddItems(New BarButtonItem() {RepExportToPDF})
 
 

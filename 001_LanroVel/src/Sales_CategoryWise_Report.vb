@@ -72,6 +72,7 @@ Public Class Sales_CategoryWise_Report
 
         PrintSubItem_With_ExportToRightClick.AddItems(New DevExpress.XtraBars.BarButtonItem() {OtherExportAllTypeItemRightClick})
         RightClickMenuFromGridMasterItem.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {QuickPrintItemRightClick})
+        ReportDesignItem.DropDownControl = RightClickMenuFromGridMasterItem
         PrintSubItem_With_ExportTo.AddItems(New DevExpress.XtraBars.BarButtonItem() {OtherExportAllTypeItem})
 
         Dim leftPageGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action")

@@ -73,6 +73,7 @@ Public Class Sales_DateWise_Reprot
         Dim pdfexport2 = PrintItem
         ExportType2.AddItems(pdfexport2)
         PopUp.ItemLinks.AddRange(New BarItem() {QuickPrint2})
+        report.DropDownControl = PopUp
 
         ExportType.AddItems(pdfexport)
         Dim printAndReport As New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}

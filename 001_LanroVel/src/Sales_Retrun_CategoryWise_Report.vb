@@ -94,6 +94,7 @@ Public Class Sales_Retrun_CategoryWise_Report
         BarButtonItem6.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
         BarSubItem2.AddItems(New DevExpress.XtraBars.BarButtonItem() {BarButtonItem6})
         PopupMenu1.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem2})
+        BarButtonItem17.DropDownControl = PopupMenu1
 
         PopExport.AddItems(New DevExpress.XtraBars.BarButtonItem() {BarButtonItem12})
 

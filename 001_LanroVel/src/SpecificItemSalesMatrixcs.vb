@@ -72,6 +72,7 @@ Public Class SpecificItemSalesMatrixcs
                 }
         btnExportTo2.AddItems(btnPDF2)
         DropDownMenu.ItemLinks.AddRange(New BarItem() {btnQuickPrint2})
+        bar3.DropDownControl = DropDownMenu
         btnExportTo.AddItems(btnPDF)
         Dim GroupAction As DevExpress.XtraBars.Ribbon.RibbonPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False}
         GroupAction.AllowTextClipping = False

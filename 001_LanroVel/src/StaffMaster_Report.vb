@@ -95,6 +95,7 @@ Public Class StaffMaster_Report
         ReportsPopupMenuExportPop.AddItems(New DevExpress.XtraBars.BarButtonItem() {ReportsPopupMenuExportPDF})
 
         ReportsPopupMenu.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {ReportsPopupMenuQuick})
+        ItemReports.DropDownControl = ReportsPopupMenu
 
         ActionsExportPop.AddItems(New DevExpress.XtraBars.BarButtonItem() {ActionsExportPDF})
 

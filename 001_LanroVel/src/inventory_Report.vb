@@ -51,6 +51,7 @@ Public Class inventory_Report
                       .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
             ExporedTo.AddItems(New BarButtonItem() {PDFExport})
             DesignReportsubMenu.ItemLinks.AddRange(New BarItem() {QuickPrint})
+            DesignReport.DropDownControl = DesignReportsubMenu
             Dim ActionGroup As RibbonPageGroup = New RibbonPageGroup("Action")
             ActionGroup.ShowCaptionButton = False
             ActionGroup.AllowTextClipping = False

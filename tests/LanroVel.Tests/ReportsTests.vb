@@ -261,17 +261,21 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' J107: the ledger report's "Report" drop-down offers Quick Print, which prints the searched ledger on the default
-    ' printer (a PDF lands from the PDF queue).
-    <Fact>
-    Public Sub LedgerReportQuickPrint()
-        Dim screen = FromRibbon("BarButtonItem238", "ctrLedgerReport")
+    ' J107, J110, J116, J121: the report's "Report" drop-down offers Quick Print, which prints the searched grid on the
+    ' default printer (a PDF lands from the PDF queue).
+    <Theory>
+    <InlineData("BarButtonItem238", "ctrLedgerReport")>
+    <InlineData("BarButtonItem208", "ctrSalesDateReport")>
+    <InlineData("BarButtonItem214", "ctrpurchaseDateReport")>
+    <InlineData("BarButtonItem232", "ctrInventoryReport")>
+    Public Sub ReportQuickPrint(item As String, category As String)
+        Dim screen = FromRibbon(item, category)
         Dim before = PosTests.PdfsIn("PDF")
         Ui.Do(Sub()
-                  Part(screen, "DateEdit1").EditValue = New Date(2021, 3, 1)
-                  Part(screen, "SimpleButton1").PerformClick()
+                  If Part(screen, "DateEdit1") IsNot Nothing Then Part(screen, "DateEdit1").EditValue = New Date(2021, 3, 1)
+                  Part(screen, "SimpleButton1")?.PerformClick()
               End Sub)
-        EditorsTests.Click("ctrLedgerReport", "Quick Print")
+        EditorsTests.Click(category, "Quick Print")
         PosTests.Printed("PDF", before, "")
     End Sub
 
