@@ -275,6 +275,27 @@ Public Class ReportsTests
         PosTests.Printed("PDF", before, "")
     End Sub
 
+    ' J116: the purchase date-wise report's "Report" preview prints the searched rows under the report's title, every
+    ' figure whole, with the footer's totals under them.
+    <Fact>
+    Public Sub PurchaseDateWisePrinted()
+        Search("Purchase_DateWise_Reprot", 1, "TotGrandTot", 1770.0)
+        Dim before = PosTests.PdfsIn("PDF")
+        Ui.Handlers.Add(Function(f)
+                            If f.Text <> "Print Preview" Then Return False
+                            f.BeginInvoke(New Action(Sub()
+                                                         f.Controls.OfType(Of ToolStrip)().Single().Items(0).PerformClick()
+                                                         f.Close()
+                                                     End Sub))
+                            Return True
+                        End Function)
+        EditorsTests.Click("ctrpurchaseDateReport", "Report")
+        Dim text = PosTests.Printed("PDF", before, "Purchase Date Wise Report")
+        For Each figure In {"1,770.00", "2,100.00"} ' in the row and in the footer
+            Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(text, figure).Count)
+        Next
+    End Sub
+
     ' J121: the inventory report shows the item's stock after its last ledger row, as the inventory does; a
     ' double-click on the item opens its stock ledger with its rows.
     <Fact>

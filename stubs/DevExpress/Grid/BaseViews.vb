@@ -154,13 +154,23 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return New List(Of String())
         End Function
 
+        ''' <summary>The page header the view prints (a grid view's OptionsPrint.RtfPageHeader).</summary>
+        Friend Overridable Function GetPrintHeader() As String
+            Return ""
+        End Function
+
+        ''' <summary>The footer's totals the view prints under its rows, one a column; Nothing without a footer.</summary>
+        Friend Overridable Function GetPrintFooter() As String()
+            Return Nothing
+        End Function
+
         Public Sub Print()
-            Dim p = New DevExpress.XtraGrid.GridPrinter(GetExportTable(), If(Name, ""))
+            Dim p = New DevExpress.XtraGrid.GridPrinter(GetExportTable(), If(Name, ""), GetPrintHeader(), GetPrintFooter())
             p.Print()
         End Sub
 
         Public Sub ShowPrintPreview()
-            Dim p = New DevExpress.XtraGrid.GridPrinter(GetExportTable(), If(Name, ""))
+            Dim p = New DevExpress.XtraGrid.GridPrinter(GetExportTable(), If(Name, ""), GetPrintHeader(), GetPrintFooter())
             p.ShowPreview()
         End Sub
 

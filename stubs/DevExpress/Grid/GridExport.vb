@@ -5,16 +5,27 @@ Namespace DevExpress.XtraGrid
     Friend Class GridPrinter
         Private ReadOnly _table As List(Of String())
         Private ReadOnly _title As String
+        Private ReadOnly _header As String
+        Private ReadOnly _footer As String()
         Private _nextRow As Integer
+        Private _footerDone As Boolean
+        Private _widths As Single()
+        Private _fontSize As Single
 
-        Public Sub New(table As List(Of String()), title As String)
+        Public Sub New(table As List(Of String()), title As String, Optional header As String = "", Optional footer As String() = Nothing)
             _table = table
             _title = title
+            _header = header
+            _footer = footer
         End Sub
 
         Private Function CreateDocument() As Drawing.Printing.PrintDocument
             Dim doc As New Drawing.Printing.PrintDocument() With {.DocumentName = If(String.IsNullOrEmpty(_title), "Grid", _title)}
-            AddHandler doc.BeginPrint, Sub() _nextRow = 1
+            AddHandler doc.BeginPrint, Sub()
+                                           _nextRow = 1
+                                           _footerDone = _footer Is Nothing
+                                           _widths = Nothing
+                                       End Sub
             AddHandler doc.PrintPage, Sub(s, e)
                                           ' Hundredths of an inch as points scaled by 0.72, as the report printer does: on
                                           ' Mono's printer surface text drawn in Display units is clipped away (its preview
@@ -46,42 +57,90 @@ Namespace DevExpress.XtraGrid
             DevExpress.XtraReports.UI.ReportPrintTool.ShowPreviewWindow(pages, AddressOf Print)
         End Sub
 
+        ' Column widths from the widest text; on a page too narrow for them a column gives up width down to its widest
+        ' word (its text wraps), and the font is made smaller where even the words don't fit: every value prints whole.
+        Private Sub LayOut(g As Graphics, width As Single)
+            Dim cols = _table(0).Length
+            Dim rows As IEnumerable(Of String()) = If(_footer Is Nothing, _table, _table.Concat({_footer}))
+            _fontSize = 8
+            Dim least(cols - 1) As Single
+            Do
+                _widths = New Single(cols - 1) {}
+                least = New Single(cols - 1) {}
+                Using bold As New Font("Arial", _fontSize, FontStyle.Bold)
+                    For Each r In rows
+                        For i = 0 To cols - 1
+                            Dim text = If(r(i), "")
+                            _widths(i) = Math.Max(_widths(i), g.MeasureString(text, bold).Width + 6)
+                            For Each word In text.Split({" "c, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+                                least(i) = Math.Max(least(i), g.MeasureString(word, bold).Width + 6)
+                            Next
+                        Next
+                    Next
+                End Using
+                If least.Sum() <= width OrElse _fontSize < 3 Then Exit Do
+                _fontSize *= width / least.Sum()
+            Loop
+            If _widths.Sum() > width Then
+                ' the room left over goes first to the columns that need the least of it to keep their text on one line
+                Dim room = Math.Max(0, width - least.Sum())
+                For Each i In Enumerable.Range(0, cols).OrderBy(Function(c) _widths(c) - least(c)).ToArray()
+                    Dim give = Math.Min(room, _widths(i) - least(i))
+                    room -= give
+                    _widths(i) = least(i) + give
+                Next
+            End If
+        End Sub
+
         Private Sub PrintPage(sender As Object, e As Drawing.Printing.PrintPageEventArgs)
             Dim bounds = e.MarginBounds
             If _table.Count = 0 OrElse _table(0).Length = 0 Then Return
             Dim cols = _table(0).Length
-            Using font As New Font("Arial", 8), bold As New Font("Arial", 8, FontStyle.Bold)
-                ' column widths from the widest text, scaled to the page
-                Dim widths(cols - 1) As Single
-                For Each r In _table.Take(200)
-                    For i = 0 To cols - 1
-                        widths(i) = Math.Max(widths(i), e.Graphics.MeasureString(If(r(i), ""), bold).Width + 6)
-                    Next
-                Next
-                Dim total = widths.Sum()
-                If total > bounds.Width Then
-                    For i = 0 To cols - 1
-                        widths(i) = widths(i) * bounds.Width / total
-                    Next
-                End If
-                Dim lineH = font.GetHeight(e.Graphics) + 4
+            If _widths Is Nothing Then LayOut(e.Graphics, bounds.Width)
+            Using font As New Font("Arial", _fontSize), bold As New Font("Arial", _fontSize, FontStyle.Bold), big As New Font("Arial", 12, FontStyle.Bold)
                 Dim y As Single = bounds.Top
-                Dim drawRow = Sub(cells As String(), f As Font)
+                ' the page header the view sets for printing, on every page
+                If Not String.IsNullOrEmpty(_header) Then
+                    Dim h = e.Graphics.MeasureString(_header, big, bounds.Width).Height
+                    e.Graphics.DrawString(_header, big, Brushes.Black, New RectangleF(bounds.Left, y, bounds.Width, h), New StringFormat With {.Alignment = StringAlignment.Center})
+                    y += h + 8
+                End If
+                ' a row as high as its wrapped text
+                Dim heightOf = Function(cells As String(), f As Font) As Single
+                                   Dim h = font.GetHeight(e.Graphics)
+                                   For i = 0 To cols - 1
+                                       h = Math.Max(h, e.Graphics.MeasureString(If(cells(i), ""), f, CInt(Math.Floor(_widths(i) - 4))).Height)
+                                   Next
+                                   Return h + 4
+                               End Function
+                Dim drawRow = Sub(cells As String(), f As Font, rowH As Single)
                                   Dim x As Single = bounds.Left
                                   For i = 0 To cols - 1
-                                      Dim rect As New RectangleF(x, y, widths(i), lineH)
+                                      Dim rect As New RectangleF(x, y, _widths(i), rowH)
                                       e.Graphics.DrawRectangle(Pens.Gray, rect.X, rect.Y, rect.Width, rect.Height)
                                       e.Graphics.DrawString(If(cells(i), ""), f, Brushes.Black, New RectangleF(rect.X + 2, rect.Y + 2, rect.Width - 4, rect.Height - 2))
-                                      x += widths(i)
+                                      x += _widths(i)
                                   Next
-                                  y += lineH
+                                  y += rowH
                               End Sub
-                drawRow(_table(0), bold)
-                While _nextRow < _table.Count AndAlso y + lineH <= bounds.Bottom
-                    drawRow(_table(_nextRow), font)
+                drawRow(_table(0), bold, heightOf(_table(0), bold))
+                Dim first = True
+                While _nextRow < _table.Count
+                    Dim rowH = heightOf(_table(_nextRow), font)
+                    If y + rowH > bounds.Bottom AndAlso Not first Then Exit While
+                    drawRow(_table(_nextRow), font, rowH)
                     _nextRow += 1
+                    first = False
                 End While
-                e.HasMorePages = _nextRow < _table.Count
+                ' the footer's totals under the last row
+                If _nextRow >= _table.Count AndAlso Not _footerDone Then
+                    Dim rowH = heightOf(_footer, bold)
+                    If y + rowH <= bounds.Bottom OrElse first Then
+                        drawRow(_footer, bold, rowH)
+                        _footerDone = True
+                    End If
+                End If
+                e.HasMorePages = _nextRow < _table.Count OrElse Not _footerDone
             End Using
         End Sub
     End Class

@@ -703,6 +703,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
         End Sub
 
+        ' ---- printing: the page header the code sets and the footer's totals as the screen shows them ----
+
+        Friend Overrides Function GetPrintHeader() As String
+            Return OptionsPrint.RtfPageHeader
+        End Function
+
+        Friend Overrides Function GetPrintFooter() As String()
+            If Not OptionsView.ShowFooter Then Return Nothing
+            Dim cells = GetVisibleColumnList().Select(Function(c) String.Join(" ", c.Summary.Select(Function(s) s.GetDisplayText(s.SummaryValue)))).ToArray()
+            Return If(cells.Any(Function(t) t <> ""), cells, Nothing)
+        End Function
+
         ' ---- selection ----
 
         Public Overrides Function GetSelectedRows() As Integer()
