@@ -261,18 +261,43 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' J107: the ledger report's "Report" drop-down offers Quick Print, which prints the searched ledger on the default
-    ' printer (a PDF lands from the PDF queue).
-    <Fact>
-    Public Sub LedgerReportQuickPrint()
-        Dim screen = FromRibbon("BarButtonItem238", "ctrLedgerReport")
+    ' J107, J110, J116, J121: the report's "Report" drop-down offers Quick Print, which prints the searched grid on the
+    ' default printer (a PDF lands from the PDF queue).
+    <Theory>
+    <InlineData("BarButtonItem238", "ctrLedgerReport")>
+    <InlineData("BarButtonItem208", "ctrSalesDateReport")>
+    <InlineData("BarButtonItem214", "ctrpurchaseDateReport")>
+    <InlineData("BarButtonItem232", "ctrInventoryReport")>
+    Public Sub ReportQuickPrint(item As String, category As String)
+        Dim screen = FromRibbon(item, category)
         Dim before = PosTests.PdfsIn("PDF")
         Ui.Do(Sub()
-                  Part(screen, "DateEdit1").EditValue = New Date(2021, 3, 1)
-                  Part(screen, "SimpleButton1").PerformClick()
+                  If Part(screen, "DateEdit1") IsNot Nothing Then Part(screen, "DateEdit1").EditValue = New Date(2021, 3, 1)
+                  Part(screen, "SimpleButton1")?.PerformClick()
               End Sub)
-        EditorsTests.Click("ctrLedgerReport", "Quick Print")
+        EditorsTests.Click(category, "Quick Print")
         PosTests.Printed("PDF", before, "")
+    End Sub
+
+    ' J116: the purchase date-wise report's "Report" preview prints the searched rows under the report's title, every
+    ' figure whole, with the footer's totals under them.
+    <Fact>
+    Public Sub PurchaseDateWisePrinted()
+        Search("Purchase_DateWise_Reprot", 1, "TotGrandTot", 1770.0)
+        Dim before = PosTests.PdfsIn("PDF")
+        Ui.Handlers.Add(Function(f)
+                            If f.Text <> "Print Preview" Then Return False
+                            f.BeginInvoke(New Action(Sub()
+                                                         f.Controls.OfType(Of ToolStrip)().Single().Items(0).PerformClick()
+                                                         f.Close()
+                                                     End Sub))
+                            Return True
+                        End Function)
+        EditorsTests.Click("ctrpurchaseDateReport", "Report")
+        Dim text = PosTests.Printed("PDF", before, "Purchase Date Wise Report")
+        For Each figure In {"1,770.00", "2,100.00"} ' in the row and in the footer
+            Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(text, figure).Count)
+        Next
     End Sub
 
     ' J121: the inventory report shows the item's stock after its last ledger row, as the inventory does; a
