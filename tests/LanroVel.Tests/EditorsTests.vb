@@ -235,6 +235,31 @@ Public Class EditorsTests
     End Sub
 
     <Fact>
+    Public Sub SaleListPaneFollowsTheFocusedInvoice()
+        ' J39: after a sort, and after the list is reloaded when an edit is saved, the item pane lists the lines of
+        ' the invoice under the focus.
+        Seed()
+        Dim list = OpenSaleList()
+        NewSaleInvoice(list)
+        OnWindow(Of New_Sale_Invoice)(Sub(f)
+                                          Pick(f.TextEdit2, CustomerId)
+                                          AddLine(f.GridView1, ItemA, 1, 100)
+                                          ClickItem(f.BarButtonItem1)
+                                      End Sub)
+        Click("ctrinvsale", "New")
+        Dim last = CInt(Db.Scalar("SELECT MAX(id) FROM [Sale Invoice]"))
+        Dim focusedId = Function() Ui.Get(Function() CInt(list.GridView1.GetFocusedRowCellValue("id")))
+        Dim paneShowsFocused = Sub() Assert.Equal(CInt(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & focusedId())), Ui.Get(Function() list.GridView2.DataRowCount))
+        Focus(list.GridView1, last)
+        Ui.Do(Sub() list.GridView1.Columns("id").SortOrder = DevExpress.Data.ColumnSortOrder.Descending)
+        Assert.Equal(last, focusedId())
+        paneShowsFocused()
+        OnWindow(Of New_Sale_Invoice)(Sub(f) ClickItem(f.BarButtonItem1))
+        Click("ctrinvsale", "Edit")
+        paneShowsFocused()
+    End Sub
+
+    <Fact>
     Public Sub SaleInvoiceIsDeleted()
         ' J42: the list's Remove, answered Yes, deletes the invoice and its lines.
         Seed()
@@ -259,6 +284,34 @@ Public Class EditorsTests
         Click("ctrinvsale", "PDF")
         Assert.StartsWith("%PDF", File.ReadAllText(pdf))
     End Sub
+
+    <Fact>
+    Public Sub ChallanColumnsArePinned()
+        ' Frm_DeliveryChallan1's Fixed Item Left freezes the item column at the grid's left edge; Fixed Total Right
+        ' puts the total column at its right edge.
+        Seed()
+        Dim list = OpenSaleList()
+        Focus(list.GridView1, NewSaleInvoice(list))
+        Dim frozen As String() = Nothing
+        Dim lastColumn = ""
+        OnWindow(Of Frm_DeliveryChallan1)(Sub(f)
+                                              Dim grid = Descendants(f.GridControl1).OfType(Of DataGridView)().First()
+                                              f.BarCheckItem1.Checked = True
+                                              f.BarCheckItem2.Checked = True
+                                              Dim cols = grid.Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(c) c.DisplayIndex).ToList()
+                                              frozen = cols.Where(Function(c) c.Frozen).Select(Function(c) c.HeaderText).ToArray()
+                                              lastColumn = cols.Last().HeaderText
+                                              f.Close()
+                                          End Sub)
+        Click("ctrinvsale", "Invoice To Delivery Challan")
+        Assert.Equal({"Item"}, frozen)
+        Assert.Equal("Total Amt.", lastColumn)
+    End Sub
+
+    ' The controls in a control, as the user sees them on the screen.
+    Friend Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
 
     <Fact>
     Public Sub SaleInvoiceBecomesQuotationAndChallan()

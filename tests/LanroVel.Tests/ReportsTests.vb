@@ -293,6 +293,20 @@ Public Class ReportsTests
         Assert.Equal({0, 0, 100, 20, 10}, sold.ToArray())
     End Sub
 
+    ' J121: "zzz" typed in the inventory report's filter row leaves no row; Clear Filter empties the filter row's
+    ' cells and shows every row again.
+    <Fact>
+    Public Sub ClearFilterEmptiesTheFilterRow()
+        Dim screen = FromRibbon("BarButtonItem232", "ctrInventoryReport")
+        Dim boxes = Ui.Get(Function() EditorsTests.Descendants(CType(Part(screen, "GridControl1"), Control)).OfType(Of TextBox)().Where(Function(b) b.Visible).ToList())
+        Dim rows = Ui.Get(Function() CInt(Part(screen, "GridView1").RowCount))
+        Ui.Do(Sub() boxes(0).Text = "zzz")
+        Assert.Equal(0, Ui.Get(Function() CInt(Part(screen, "GridView1").RowCount)))
+        EditorsTests.Click("ctrInventoryReport", "Clear Filter")
+        Assert.Equal("", Ui.Get(Function() boxes(0).Text))
+        Assert.Equal(rows, Ui.Get(Function() CInt(Part(screen, "GridView1").RowCount)))
+    End Sub
+
     ' J130: the monthly GST view, opened from its ribbon item, for 2021 and March: the month's sales tax on
     ' its grid and pie, and the difference of sales and purchase tax.
     <Fact>

@@ -237,6 +237,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _filterString As String = ""
         Private _filterNode As DevExpress.XtraGrid.CriteriaNode
         Private _focused As Integer = InvalidRowHandle
+        Private _focusedItem As Object
         Private _focusedColumn As GridColumn
         Private _dataSource As Object
         Private _dataMember As String = ""
@@ -442,12 +443,20 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _lastRowCount = DataRowCount
                 RaiseEvent RowCountChanged(Me, EventArgs.Empty)
             End If
+            ' The focus stays on its record wherever the record now is; where the record went away, the row at its
+            ' place is focused and FocusedRowChanged is raised.
+            Dim kept = If(_focusedItem Is Nothing OrElse DataList Is Nothing, InvalidRowHandle, GetRowHandle(DataList.IndexOf(_focusedItem)))
             If RowCount = 0 Then
                 If _focused <> InvalidRowHandle Then SetFocusedRow(InvalidRowHandle, False)
+            ElseIf kept <> InvalidRowHandle Then
+                _focused = kept
+                SyncFocusToDisplay()
             ElseIf _focused < 0 OrElse _focused >= RowCount Then
                 SetFocusedRow(If(_focused >= RowCount, RowCount - 1, 0), False)
             Else
+                _focusedItem = GetRow(_focused)
                 SyncFocusToDisplay()
+                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(_focused, _focused))
             End If
         End Sub
 
@@ -556,6 +565,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Set(value As String)
                 _filterString = If(value, "")
                 _filterNode = DevExpress.XtraGrid.CriteriaParser.TryParse(_filterString)
+                If _filterString = "" Then ClearAutoFilter()
                 RefreshData()
                 RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
             End Set
@@ -567,8 +577,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             For Each c In Columns
                 c.FilterInfo = New ColumnFilterInfo()
             Next
+            ClearAutoFilter()
             RefreshData()
             RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>Empties the auto filter row: its texts are column filters of the view's filter.</summary>
+        Friend Overridable Sub ClearAutoFilter()
+            AutoFilterTexts.Clear()
         End Sub
 
         Public Sub ClearColumnsFilter()
@@ -679,6 +695,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If value = _focused Then Return
             End If
             _focused = value
+            _focusedItem = GetRow(value)
             If TypeOf _dataSource Is BindingSource AndAlso IsValidRowHandle(value) Then
                 Try
                     Dim bs = CType(_dataSource, BindingSource)

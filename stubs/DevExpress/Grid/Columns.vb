@@ -34,6 +34,7 @@ Namespace DevExpress.XtraGrid.Columns
         Private _groupIndex As Integer = -1
         Private _filterInfo As ColumnFilterInfo
         Private _width As Integer = 75
+        Private _fixed As FixedStyle
 
         Public Sub New()
             Summary = New GridColumnSummaryItemCollection(Me)
@@ -49,7 +50,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property ImageAlignment As StringAlignment
         Public Property MinWidth As Integer
         Public Property MaxWidth As Integer
-        Public Property Fixed As FixedStyle
         Public Property UnboundType As DevExpress.Data.UnboundColumnType
         Public Property ColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
         Public ReadOnly Property AppearanceCell As New AppearanceObject()
@@ -114,6 +114,17 @@ Namespace DevExpress.XtraGrid.Columns
             Set(value As Integer)
                 _visibleIndex = value
                 _visible = value >= 0
+                Changed()
+            End Set
+        End Property
+
+        ''' <summary>Pins the column to the view's left or right edge, out of the horizontal scrolling.</summary>
+        Public Property Fixed As FixedStyle
+            Get
+                Return _fixed
+            End Get
+            Set(value As FixedStyle)
+                _fixed = value
                 Changed()
             End Set
         End Property

@@ -125,6 +125,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits DataGridView
 
         Friend EnterKeyHook As Func(Of Keys, Boolean)
+        Friend FixedClick As Func(Of Point, Point)
+        Private _shift As Integer
 
         Public Sub New()
             DoubleBuffered = True
@@ -152,10 +154,29 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ' A click whose row went away while the grid handled it (the program deleted the row from the focus events on
         ' the way) ends there: WinForms would throw on the row.
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _shift = If(FixedClick Is Nothing, 0, FixedClick(e.Location).X - e.X)
             Try
-                MyBase.OnMouseDown(e)
+                MyBase.OnMouseDown(Shifted(e))
             Catch ex As ArgumentOutOfRangeException
             End Try
+        End Sub
+
+        ' A press on a fixed column drawn at the grid's edge goes to that column's own cell, brought into view; so do its
+        ' release and its click.
+        Private Function Shifted(e As MouseEventArgs) As MouseEventArgs
+            Return If(_shift = 0, e, New MouseEventArgs(e.Button, e.Clicks, e.X + _shift, e.Y, e.Delta))
+        End Function
+
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(Shifted(e))
+        End Sub
+
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(Shifted(e))
+        End Sub
+
+        Protected Overrides Sub OnMouseDoubleClick(e As MouseEventArgs)
+            MyBase.OnMouseDoubleClick(Shifted(e))
         End Sub
     End Class
 
@@ -317,6 +338,23 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
             AddHandler _dgv.CellPainting, AddressOf Dgv_CellPainting
             AddHandler _dgv.Paint, AddressOf Dgv_Paint
+            AddHandler _dgv.Paint, Sub(s, e) PaintFixed(e.Graphics)
+            _dgv.FixedClick = Function(p)
+                                  For i = 0 To _dgv.Columns.Count - 1
+                                      Dim b = FixedBounds(i)
+                                      If b.IsEmpty OrElse p.X < b.X OrElse p.X >= b.Right Then Continue For
+                                      Dim row = _dgv.HitTest(p.X, p.Y).RowIndex
+                                      If row < 0 AndAlso _dgv.CurrentCell IsNot Nothing Then row = _dgv.CurrentCell.RowIndex
+                                      If row < 0 Then Return p
+                                      Try
+                                          _dgv.CurrentCell = _dgv(i, row)
+                                      Catch ex As InvalidOperationException
+                                          Return p
+                                      End Try
+                                      Return New Point(_dgv.GetColumnDisplayRectangle(i, True).X + p.X - b.X, p.Y)
+                                  Next
+                                  Return p
+                              End Function
             AddHandler _dgv.Click, Sub(s, e)
                                        RaiseClick(e)
                                        GridControl?.RaiseGridClick(e)
@@ -369,7 +407,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If Not Appearance.FocusedRow.ForeColor.IsEmpty Then _dgv.DefaultCellStyle.SelectionForeColor = Appearance.FocusedRow.ForeColor
                 _dgv.RowCount = 0
                 _dgv.Columns.Clear()
-                For Each col In GetVisibleColumnList()
+                ' Columns fixed at the left come first, those fixed at the right last.
+                For Each col In GetVisibleColumnList().OrderBy(Function(c) If(c.Fixed = FixedStyle.Left, 0, If(c.Fixed = FixedStyle.Right, 2, 1)))
                     Dim t = col.ColumnType
                     Dim u = If(Nullable.GetUnderlyingType(t), t)
                     Dim dc As DataGridViewColumn
@@ -472,6 +511,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 _autoFilterPanel.Controls.Add(tb)
             Next
             PositionAutoFilter()
+        End Sub
+
+        Friend Overrides Sub ClearAutoFilter()
+            MyBase.ClearAutoFilter()
+            For Each b In _autoFilterBoxes.Values
+                b.Text = ""
+            Next
         End Sub
 
         Private Sub PositionAutoFilter()
@@ -690,13 +736,66 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
         End Sub
 
+        ' Where a fixed column is drawn while the grid is scrolled sideways, else Empty: Mono's grid keeps no column out
+        ' of its horizontal scrolling, so the fixed columns are drawn at their edge over the scrolled ones.
+        Private Function FixedBounds(index As Integer) As Rectangle
+            Dim fixedTo = ColumnOf(index).Fixed
+            If fixedTo = FixedStyle.None Then Return Rectangle.Empty
+            Dim left = If(_dgv.RowHeadersVisible, _dgv.RowHeadersWidth, 0)
+            Dim right = _dgv.ClientSize.Width - If(_dgv.VerticalBar.Visible, _dgv.VerticalBar.Width, 0)
+            Dim side = Enumerable.Range(0, _dgv.Columns.Count).Where(Function(i) ColumnOf(i).Fixed = fixedTo).ToList()
+            Dim shown = Function(i As Integer)
+                            Dim r = _dgv.GetColumnDisplayRectangle(i, True)
+                            Return r.Width >= _dgv.Columns(i).Width AndAlso r.X >= left AndAlso r.Right <= right
+                        End Function
+            If side.All(shown) Then Return Rectangle.Empty
+            Dim x = If(fixedTo = FixedStyle.Left, left + side.Where(Function(i) i < index).Sum(Function(i) _dgv.Columns(i).Width),
+                       right - side.Where(Function(i) i >= index).Sum(Function(i) _dgv.Columns(i).Width))
+            Return New Rectangle(x, 0, _dgv.Columns(index).Width, If(_dgv.ColumnHeadersVisible, _dgv.ColumnHeadersHeight, 0))
+        End Function
+
+        Private Sub PaintFixed(g As Graphics)
+            For i = 0 To _dgv.Columns.Count - 1
+                Dim b = FixedBounds(i)
+                If b.IsEmpty Then Continue For
+                Dim dc = _dgv.Columns(i)
+                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis
+                Using grid As New Pen(_dgv.GridColor)
+                    If b.Height > 0 Then
+                        g.FillRectangle(SystemBrushes.Control, b)
+                        g.DrawRectangle(grid, b.X, b.Y, b.Width - 1, b.Height - 1)
+                        TextRenderer.DrawText(g, dc.HeaderText, If(_dgv.ColumnHeadersDefaultCellStyle.Font, _dgv.Font), b, SystemColors.ControlText, flags)
+                    End If
+                    For r = Math.Max(_dgv.FirstDisplayedScrollingRowIndex, 0) To _dgv.RowCount - 1
+                        Dim rr = _dgv.GetRowDisplayRectangle(r, True)
+                        If rr.Height = 0 Then Continue For
+                        If rr.Y >= _dgv.ClientSize.Height Then Exit For
+                        Dim cell As New Rectangle(b.X, rr.Y, b.Width, rr.Height)
+                        Dim style = _dgv.Rows(r).Cells(i).InheritedStyle
+                        Dim selected = (_dgv.Rows.GetRowState(r) And DataGridViewElementStates.Selected) <> 0
+                        Using back As New SolidBrush(If(selected, style.SelectionBackColor, style.BackColor))
+                            g.FillRectangle(back, cell)
+                        End Using
+                        g.DrawRectangle(grid, cell.X, cell.Y, cell.Width - 1, cell.Height - 1)
+                        TextRenderer.DrawText(g, GetRowCellDisplayText(r, ColumnOf(i)), If(style.Font, _dgv.Font), cell, If(selected, style.SelectionForeColor, style.ForeColor), flags)
+                    Next
+                End Using
+            Next
+        End Sub
+
         Private Sub Footer_Paint(sender As Object, e As PaintEventArgs)
             e.Graphics.Clear(SystemColors.Control)
             Dim font = If(Appearance.FooterPanel.Font, _dgv.Font)
+            Dim pinned = Enumerable.Range(0, _dgv.Columns.Count).Select(Function(i) FixedBounds(i)).Where(Function(b) Not b.IsEmpty).ToList()
             For i = 0 To _dgv.Columns.Count - 1
                 Dim col = ColumnOf(i)
                 If col Is Nothing OrElse col.Summary.Count = 0 Then Continue For
-                Dim r = _dgv.GetColumnDisplayRectangle(i, False)
+                Dim r = FixedBounds(i)
+                If r.IsEmpty Then
+                    r = _dgv.GetColumnDisplayRectangle(i, False)
+                    ' a column under a fixed one shows no total
+                    If pinned.Any(Function(b) b.Left < r.Right AndAlso r.Left < b.Right) Then Continue For
+                End If
                 If r.Width <= 0 Then Continue For
                 Dim text = String.Join(" ", col.Summary.Select(Function(s) s.GetDisplayText(s.SummaryValue)))
                 TextRenderer.DrawText(e.Graphics, text, font, New Rectangle(r.X, 2, r.Width, _footer.Height - 4), SystemColors.ControlText, TextFormatFlags.Right Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
