@@ -138,6 +138,27 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '0901'")))
     End Sub
 
+    ' J75: letters typed as a code's IGST in the edit form are refused with the column's message and the form stays
+    ' open; the rate then typed is kept.
+    <Fact>
+    Public Sub HsnCodeRefusesLettersAsARate()
+        Dim retyped = False
+        Ui.Handlers.Add(Function(f)
+                            If retyped OrElse f.GetType() IsNot GetType(Form) OrElse Not Ui.Messages.Any(Function(m) m.Contains("IGST")) Then Return False
+                            retyped = True
+                            OnEditForm(f, "IGST", "5")
+                            Return True
+                        End Function)
+        OnDialog(Of HSN_Code)(Sub(f)
+                                  OnEditForm(f, "HSN_Code", "0903", "IGST", "abc")
+                                  f.SimpleButton1.PerformClick()
+                                  f.SimpleButton4.PerformClick()
+                              End Sub)
+        Run(Sub() Child(Global.LanroVel.My.MyProject.Forms.HSN_Code, False))
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("Exception"))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '0903' AND IGST = 5")))
+    End Sub
+
     ' J92: a new contact saved by New_Business.
     <Fact>
     Public Sub NewContact()

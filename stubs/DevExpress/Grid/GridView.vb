@@ -875,7 +875,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         Dim old = GetRowCellValue(h, kv.Key)
                         If TypeOf kv.Value Is TextBox AndAlso CStr(v) = FormatCellValue(kv.Key, old) Then Continue For
                         If Object.Equals(DevExpress.XtraGrid.CriteriaNode.Norm(old), DevExpress.XtraGrid.CriteriaNode.Norm(v)) Then Continue For
-                        SetRowCellValue(h, kv.Key, If(v, DBNull.Value))
+                        Try
+                            SetRowCellValue(h, kv.Key, If(v, DBNull.Value))
+                        Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is FormatException
+                            ' A value the column cannot take (letters for a number) is refused with its message; the form stays open.
+                            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            kv.Value.Focus()
+                            Return
+                        End Try
                     Next
                     If UpdateCurrentRow() Then f.DialogResult = DialogResult.OK
                 End Sub
