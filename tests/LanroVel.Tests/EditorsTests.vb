@@ -360,8 +360,14 @@ Public Class EditorsTests
         GetType(DevExpress.XtraEditors.PopupBaseEdit).GetMethod("ShowPopup", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ed, Nothing)
         Dim list = ed.Properties.View
         Dim h = Enumerable.Range(0, list.RowCount).First(Function(r) CInt(list.GetRowCellValue(r, "id")) = item)
-        Dim click As New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0), h)
-        GetType(DevExpress.XtraEditors.GridLookUpEditBase).GetMethod("ViewRowClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ed, {list, click})
+        ' The click on the row's first cell: the mouse goes down and up on the drop-down's grid, which it focuses.
+        Dim grid = CType(GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("_dgv", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(list), DataGridView)
+        grid.Focus()
+        Dim cell = grid.GetCellDisplayRectangle(0, h, False)
+        Dim at As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnClick", "OnMouseClick"}
+            GetType(Control).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {at})
+        Next
     End Sub
 
     <Fact>
@@ -384,6 +390,23 @@ Public Class EditorsTests
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & id)))
         Assert.Equal(100 * 1.18, CDbl(Db.Scalar("SELECT [Total Amt.] FROM Quotation_List WHERE [Quotation ID] = " & id & " AND Item = '" & ItemA & "'")), 2)
         Assert.Equal(3 * 50 * 1.05, CDbl(Db.Scalar("SELECT [Total Amt.] FROM Quotation_List WHERE [Quotation ID] = " & id & " AND Item = '" & ItemB & "' AND Quantity = 3")), 2)
+    End Sub
+
+    <Fact>
+    Public Sub KeysTypedAfterALookUpPickGoToTheInvoicesGrid()
+        ' J40: after an item is picked with a click in the line's look-up, the focus (where the next typed keys go) is in
+        ' the invoice's grid, not in the closed drop-down's grid, where the keys renamed the picked item.
+        Seed()
+        OpenSaleList()
+        Dim inGrid As Boolean
+        OnWindow(Of New_Sale_Invoice)(Sub(f)
+                                          Pick(f.TextEdit2, CustomerId)
+                                          PickItem(f.GridView1, ItemA)
+                                          inGrid = f.GridControl1.ContainsFocus
+                                          f.Close()
+                                      End Sub)
+        Click("ctrinvsale", "New")
+        Assert.True(inGrid, String.Join(vbLf, Ui.Messages))
     End Sub
 
     <Fact>

@@ -48,6 +48,7 @@ Namespace DevExpress.XtraEditors
                 AddHandler view.RowClick, AddressOf ViewRowClick
                 AddHandler view.KeyDown, AddressOf ViewKeyDown
             End If
+            view.InDropDown = True
             If fGrid.MainView IsNot view Then fGrid.MainView = view
             fGrid.DataSource = PopupSource()
             Return fGrid

@@ -10,6 +10,7 @@ Namespace DevExpress.XtraEditors
 
         Private fPopup As PopupWindow
         Private fClosedAt As Date
+        Private fPopupParent As Control
 
         Public Sub New()
             MyBase.New()
@@ -52,6 +53,7 @@ Namespace DevExpress.XtraEditors
             Dim content As Control = CreatePopupControl()
             If content Is Nothing Then Return
             fPopup = New PopupWindow(content)
+            fPopupParent = Parent
             AddHandler fPopup.FormClosed, AddressOf PopupClosed
             Dim screenPos As Point = PointToScreen(New Point(0, Height))
             Dim area As Rectangle = Screen.FromControl(Me).WorkingArea
@@ -73,10 +75,18 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub PopupClosed(sender As Object, e As FormClosedEventArgs)
+            Dim hadFocus As Boolean = fPopup.Content.ContainsFocus
             OnPopupClosed(fPopup.Content)
             fPopup = Nothing
             fClosedAt = Date.Now
-            If TextBox.CanFocus Then TextBox.Focus()
+            ' The closed drop-down keeps no focus: it goes back to the editor, or, where the editor went away meanwhile
+            ' (an in-cell editor the grid closed while the pick changed the value), to the control it was in.
+            If TextBox.CanFocus Then
+                TextBox.Focus()
+            ElseIf (hadFocus OrElse IsDisposed) AndAlso fPopupParent IsNot Nothing AndAlso fPopupParent.CanFocus Then
+                fPopupParent.Focus()
+            End If
+            fPopupParent = Nothing
         End Sub
 
         Protected Overrides Sub OnClickButton(e As ButtonPressedEventArgs)

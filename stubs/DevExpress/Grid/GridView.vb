@@ -208,6 +208,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event CustomDrawEmptyForeground As CustomDrawEventHandler
         Public Event ShowingPopupEditForm As ShowingPopupEditFormEventHandler
 
+        ' The view is a grid look-up's drop-down, whose cells are not edited.
+        Friend Property InDropDown As Boolean
+
         Public Property RowHeight As Integer
             Get
                 Return _rowHeight
@@ -355,7 +358,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Try
                 HideEditor()
                 ' A read-only view still opens its columns' in-place editors (their buttons work); its other cells stay read-only.
-                _dgv.ReadOnly = Not OptionsBehavior.Editable
+                _dgv.ReadOnly = Not OptionsBehavior.Editable OrElse InDropDown
                 _dgv.MultiSelect = OptionsSelection.MultiSelect
                 _dgv.RowHeadersVisible = OptionsView.ShowIndicator
                 _dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
