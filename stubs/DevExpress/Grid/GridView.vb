@@ -229,6 +229,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event CustomDrawEmptyForeground As CustomDrawEventHandler
         Public Event ShowingPopupEditForm As ShowingPopupEditFormEventHandler
 
+        ' The view is a grid look-up's drop-down, whose cells are not edited.
+        Friend Property InDropDown As Boolean
+
         Public Property RowHeight As Integer
             Get
                 Return _rowHeight
@@ -393,7 +396,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Try
                 HideEditor()
                 ' A read-only view still opens its columns' in-place editors (their buttons work); its other cells stay read-only.
-                _dgv.ReadOnly = Not OptionsBehavior.Editable
+                _dgv.ReadOnly = Not OptionsBehavior.Editable OrElse InDropDown
                 _dgv.MultiSelect = OptionsSelection.MultiSelect
                 _dgv.RowHeadersVisible = OptionsView.ShowIndicator
                 _dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
@@ -986,7 +989,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         Dim old = GetRowCellValue(h, kv.Key)
                         If TypeOf kv.Value Is TextBox AndAlso CStr(v) = FormatCellValue(kv.Key, old) Then Continue For
                         If Object.Equals(DevExpress.XtraGrid.CriteriaNode.Norm(old), DevExpress.XtraGrid.CriteriaNode.Norm(v)) Then Continue For
-                        SetRowCellValue(h, kv.Key, If(v, DBNull.Value))
+                        Try
+                            SetRowCellValue(h, kv.Key, If(v, DBNull.Value))
+                        Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is FormatException
+                            ' A value the column cannot take (letters for a number) is refused with its message; the form stays open.
+                            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            kv.Value.Focus()
+                            Return
+                        End Try
                     Next
                     If UpdateCurrentRow() Then f.DialogResult = DialogResult.OK
                 End Sub
