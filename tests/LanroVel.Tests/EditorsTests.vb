@@ -200,6 +200,30 @@ Public Class EditorsTests
         Assert.Equal(2 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & id)), 2)
     End Sub
 
+    <Fact>
+    Public Sub SaleInvoicesReverseWindowClosesOnAClickElsewhereAndWithTheInvoice()
+        ' J40: the line's "..." shows the Reverse / Fix Quantity window; a click on the invoice closes it, and
+        ' one left open goes with the invoice.
+        Dim list = OpenSaleList()
+        Dim closedByClick = False
+        Dim beak As Form = Nothing
+        OnWindow(Of New_Sale_Invoice)(Sub(f)
+                                          Dim item = f.RepositoryItemButtonEdit1
+                                          Dim press = Sub() item.GetType().GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {item, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(item.Buttons(0))})
+                                          press()
+                                          Assert.True(f.FlyoutPanel1.Visible)
+                                          Ui.ClickOn(f.GridControl1)
+                                          closedByClick = Not f.FlyoutPanel1.Visible
+                                          press()
+                                          beak = f.FlyoutPanel1.FindForm()
+                                          f.Close()
+                                      End Sub)
+        Click("ctrinvsale", "New")
+        Assert.Equal("", String.Join(" | ", Ui.Messages))
+        Assert.True(closedByClick)
+        Assert.False(Ui.Get(Function() beak.Visible))
+    End Sub
+
     ' Focuses the list's row of the given document, as a click on it does; the list reloads after its editor closed.
     Private Shared Sub Focus(view As DevExpress.XtraGrid.Views.Grid.GridView, id As Integer)
         Dim until = Now.AddSeconds(60)

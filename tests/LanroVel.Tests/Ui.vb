@@ -134,4 +134,18 @@ Public Module Ui
         Next
         Return Nothing
     End Function
+
+    ' A click of the left mouse button on a control, put in the UI thread's message queue as the display sends it,
+    ' and the queue then emptied (on the UI thread).
+    Public Sub ClickOn(c As Control)
+        Dim winforms = GetType(Control).Assembly
+        Dim msg = winforms.GetType("System.Windows.Forms.Msg")
+        Dim post = winforms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        For Each m In {&H201, &H202}
+            post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, m), New IntPtr(1), IntPtr.Zero})
+        Next
+        For i = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
 End Module

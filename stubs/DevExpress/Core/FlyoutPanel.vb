@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.FlyoutPanel, FlyoutPanelControl and
 ' PeekFormButton. The panel stays hidden until shown: ShowPopup shows it over its owner control at the
-' anchor the options name; ShowBeakForm shows it in a small borderless window at a point.
+' anchor the options name; ShowBeakForm shows it in a small borderless window at a point. A click outside closes
+' the beak window always, the panel shown over its owner when Options.CloseOnOuterClick is set.
 Imports DevExpress.XtraEditors.ButtonPanel
 
 Namespace DevExpress.Utils
@@ -44,6 +45,8 @@ Namespace DevExpress.Utils
         Private _homeIndex As Integer
         Private _homeDock As DockStyle
         Private _homeLocation As Point
+        Private _beakOwner As Form
+        Private _outerClick As OuterClickFilter
 
         Public Sub New()
             MyBase.Visible = False
@@ -94,14 +97,68 @@ Namespace DevExpress.Utils
             Location = New Point(Math.Max(0, x), Math.Max(0, y))
             Visible = True
             BringToFront()
+            If _options.CloseOnOuterClick Then WatchOuterClick()
         End Sub
 
         Public Sub HidePopup()
             If _beakForm IsNot Nothing Then
                 HideBeakForm(True)
             Else
+                StopOuterClick()
                 Visible = False
             End If
+        End Sub
+
+        ' A mouse button pressed on a window of the program outside the panel (and outside the beak window
+        ' and the windows it owns, such as a drop-down of an editor in it) closes the panel.
+        Private Class OuterClickFilter
+            Implements IMessageFilter
+
+            Private ReadOnly _panel As FlyoutPanel
+
+            Public Sub New(ByVal panel As FlyoutPanel)
+                _panel = panel
+            End Sub
+
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                Select Case m.Msg
+                    Case &H201, &H204, &H207, &HA1, &HA4, &HA7
+                        Dim c As Control = Control.FromChildHandle(m.HWnd)
+                        If c IsNot Nothing AndAlso _panel.IsOutside(c) Then
+                            c.BeginInvoke(New Action(Sub() _panel.CloseOnOuterClick(Me)))
+                        End If
+                End Select
+                Return False
+            End Function
+        End Class
+
+        Private Function IsOutside(ByVal c As Control) As Boolean
+            If c Is Me OrElse Contains(c) Then Return False
+            If _beakForm Is Nothing Then Return True
+            Dim f As Form = TryCast(c.TopLevelControl, Form)
+            If f Is Nothing Then Return False
+            Do While f IsNot Nothing
+                If f Is _beakForm Then Return False
+                f = f.Owner
+            Loop
+            Return True
+        End Function
+
+        Private Sub WatchOuterClick()
+            StopOuterClick()
+            _outerClick = New OuterClickFilter(Me)
+            Application.AddMessageFilter(_outerClick)
+        End Sub
+
+        Private Sub StopOuterClick()
+            If _outerClick Is Nothing Then Return
+            Application.RemoveMessageFilter(_outerClick)
+            _outerClick = Nothing
+        End Sub
+
+        Private Sub CloseOnOuterClick(ByVal filter As OuterClickFilter)
+            If filter IsNot _outerClick OrElse IsDisposed Then Return
+            HidePopup()
         End Sub
 
         ''' <summary>Shows the panel in a beak window next to the owner control.</summary>
@@ -160,12 +217,20 @@ Namespace DevExpress.Utils
             Dock = DockStyle.Fill
             f.Controls.Add(Me)
             Visible = True
-            AddHandler f.Deactivate, Sub(s, e)
-                                         If _options.CloseOnOuterClick AndAlso _beakForm Is f Then HideBeakForm(True)
-                                     End Sub
             _beakForm = f
             Dim owner As Form = If(OwnerControl IsNot Nothing, OwnerControl.FindForm(), If(_homeParent IsNot Nothing, _homeParent.FindForm(), Nothing))
-            If owner IsNot Nothing AndAlso owner IsNot f Then f.Show(owner) Else f.Show()
+            If owner IsNot Nothing AndAlso owner IsNot f Then
+                _beakOwner = owner
+                AddHandler owner.FormClosed, AddressOf BeakOwnerClosed
+                f.Show(owner)
+            Else
+                f.Show()
+            End If
+            WatchOuterClick()
+        End Sub
+
+        Private Sub BeakOwnerClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+            HideBeakForm(True)
         End Sub
 
         ''' <summary>Closes the beak window and puts the panel back where it was (hidden).</summary>
@@ -173,6 +238,11 @@ Namespace DevExpress.Utils
             Dim f As Form = _beakForm
             If f Is Nothing Then Return
             _beakForm = Nothing
+            StopOuterClick()
+            If _beakOwner IsNot Nothing Then
+                RemoveHandler _beakOwner.FormClosed, AddressOf BeakOwnerClosed
+                _beakOwner = Nothing
+            End If
             Visible = False
             f.Controls.Remove(Me)
             Dock = _homeDock
