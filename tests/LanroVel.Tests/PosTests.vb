@@ -376,6 +376,35 @@ Public Class PosTests
         Assert.Equal("Cash", CStr(Db.Scalar("select PayType from Payment_Option where Invoice_ID = '" & invoice & "'")))
     End Sub
 
+    ' J30: a layout picked in the LayOut list (the Down key picks the next one, as a pick from the drop-down
+    ' does) shows the tile panel of that layout.
+    <Fact>
+    Public Sub TheLayoutPickedShowsItsTiles()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub()
+                  pos.CmbLayout.SelectedIndex = 1
+                  pos.CmbLayout.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pos.CmbLayout, {New KeyEventArgs(Keys.Down)})
+                  Assert.Equal("LayOut3", pos.CmbLayout.Text)
+                  Assert.True(pos.GridControl7.Visible)
+                  Assert.False(pos.GridControl1.Visible)
+              End Sub)
+    End Sub
+
+    ' J30: the print template chosen under "Options" is the one the counter shows (each choice's first word
+    ' beside its circle) and keeps at its next opening.
+    <Fact>
+    Public Sub ThePrintTemplateChosenIsKept()
+        Ui.Do(Sub() setreg(_ProductName, "regposwiprint", "3"))
+        Dim pos = OpenCounter()
+        Ui.Do(Sub()
+                  Assert.Equal(3, pos.RadioGroup1.SelectedIndex)
+                  Assert.Equal("3", getreg(_ProductName, "regposwiprint"))
+                  For Each b In pos.RadioGroup1.Controls(0).Controls.OfType(Of RadioButton)()
+                      Assert.True(b.Width >= TextRenderer.MeasureText(b.Text.Split(" "c)(0), b.Font).Width + 16, b.Text & " is cut")
+                  Next
+              End Sub)
+    End Sub
+
     ' J26: "Last Billing Record" searched by the bill number lists that bill alone; "Cash -> Wallet" turns
     ' its cash payment and receipt into wallet ones and takes the cash off the counter; "Wallet -> Cash" back.
     ' Two bills are paid on the one screen: the second is a bill of its own.

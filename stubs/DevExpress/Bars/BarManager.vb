@@ -235,6 +235,8 @@ Namespace DevExpress.XtraBars
         Public Sub ShowPopup(p As Point)
             HidePopup()
             If Parent IsNot Nothing Then Parent.Controls.Remove(Me)
+            ' The drop-down shows the panel from its top left corner, not where the form had it.
+            Location = Point.Empty
             Visible = True
             fHost = New ToolStripDropDown With {.Padding = Padding.Empty}
             fHost.Items.Add(New ToolStripControlHost(Me) With {.AutoSize = False, .Size = Size, .Margin = Padding.Empty, .Padding = Padding.Empty})

@@ -9,6 +9,7 @@ Namespace DevExpress.XtraEditors
         Inherits PopupBaseEdit
 
         Private fSelectedIndex As Integer = -1
+        Private fPicking As Boolean
 
         Public Event SelectedIndexChanged As EventHandler
 
@@ -68,6 +69,8 @@ Namespace DevExpress.XtraEditors
             Dim i As Integer = Properties.IndexOfValue(EditValue)
             If i <> fSelectedIndex Then
                 fSelectedIndex = i
+                ' A picked item's text is shown selected by the time the handlers look at it.
+                If fPicking Then SelectAll()
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             End If
         End Sub
@@ -87,8 +90,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If Not e.Alt AndAlso (e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down) AndAlso Properties.Items.Count > 0 AndAlso Not Properties.ReadOnly Then
                 Dim i As Integer = fSelectedIndex + If(e.KeyCode = Keys.Down, 1, -1)
-                SelectedIndex = Math.Max(0, Math.Min(Properties.Items.Count - 1, i))
-                SelectAll()
+                Pick(Math.Max(0, Math.Min(Properties.Items.Count - 1, i)))
                 e.Handled = True
                 Return
             End If
@@ -118,10 +120,18 @@ Namespace DevExpress.XtraEditors
         Private Sub PickFrom(list As ListBox)
             Dim i As Integer = list.SelectedIndex
             ClosePopup()
-            If i >= 0 Then
+            If i >= 0 Then Pick(i)
+        End Sub
+
+        ' The user picks an item: its text becomes the editor's, all of it selected.
+        Private Sub Pick(i As Integer)
+            fPicking = True
+            Try
                 SelectedIndex = i
-                SelectAll()
-            End If
+            Finally
+                fPicking = False
+            End Try
+            SelectAll()
         End Sub
     End Class
 

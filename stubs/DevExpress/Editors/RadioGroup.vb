@@ -99,7 +99,8 @@ Namespace DevExpress.XtraEditors
         Private Sub SetSelectedIndex(index As Integer)
             If index = fSelectedIndex Then Return
             fSelectedIndex = index
-            RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+            ' The value the designer code gives the editor is no change.
+            If Not Properties.IsLoading Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
 
         Private Sub RadioCheckedChanged(sender As Object, e As EventArgs)
@@ -136,12 +137,14 @@ Namespace DevExpress.XtraEditors
             LayoutButtons()
         End Sub
 
-        ' Column layout: the items share the width equally (or stack when Properties.Columns is 1);
+        ' Column layout: the items share the width equally in Properties.Columns columns or, where that is 0, in
+        ' as few columns as the items need when the height takes as many rows of text as fit;
         ' flow layout: each item as wide as its text.
         Private Sub LayoutButtons()
             Dim n As Integer = fPanel.Controls.Count
             If n = 0 Then Return
-            Dim cols As Integer = If(Properties.Columns > 0, Math.Min(Properties.Columns, n), n)
+            Dim fit As Integer = Math.Max(1, fPanel.ClientSize.Height \ (fPanel.Controls(0).Font.Height + 4))
+            Dim cols As Integer = If(Properties.Columns > 0, Math.Min(Properties.Columns, n), CInt(Math.Ceiling(n / Math.Min(n, fit))))
             Dim rows As Integer = CInt(Math.Ceiling(n / cols))
             Dim w As Integer = Math.Max(1, fPanel.ClientSize.Width \ cols)
             Dim h As Integer = Math.Max(1, fPanel.ClientSize.Height \ rows)

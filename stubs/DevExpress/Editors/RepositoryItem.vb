@@ -141,10 +141,15 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent DoubleClick(sender, e)
         End Sub
 
+        ' True between BeginInit and EndInit, while the designer code sets the item up.
+        Friend Property IsLoading As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            IsLoading = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            IsLoading = False
             OnPropertiesChanged()
         End Sub
     End Class
