@@ -152,6 +152,23 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE [Business Name] = 'Ravi Traders'")))
     End Sub
 
+    ' J92: the contact form's Save draws its caption beside its image, also at its designed size (as the POS
+    ' counter's "New" shows the form).
+    <Fact>
+    Public Sub ContactFormsSaveShowsItsCaption()
+        Dim dark = 0
+        OnDialog(Of New_Business)(Sub(f)
+                                      Dim b = f.SimpleButton1
+                                      b.Size = New Size(72, 23)
+                                      Using shot As New Bitmap(b.Width, b.Height)
+                                          b.DrawToBitmap(shot, New Rectangle(Point.Empty, shot.Size))
+                                          dark = (From x In Enumerable.Range(4, b.Width - 8) From y In Enumerable.Range(4, b.Height - 8) Where shot.GetPixel(x, y).GetBrightness() < 0.3).Count()
+                                      End Using
+                                  End Sub)
+        Run(Sub() Child(New New_Business(Mode.NewRow, 1), False))
+        Assert.True(dark > 0)
+    End Sub
+
     ' The handle of the grid's first row whose field shows the value (-1: none).
     Private Shared Function RowWith(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String, value As String) As Integer
         For h = 0 To view.DataRowCount - 1

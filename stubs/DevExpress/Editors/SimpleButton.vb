@@ -37,6 +37,28 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ' DevExpress draws the image beside the caption, to its left, unless told where (Mono's overlay layout
+        ' also leaves no room for the caption in a button of a text line's height).
+        Public Shadows Property Image As Image
+            Get
+                Return MyBase.Image
+            End Get
+            Set(value As Image)
+                MyBase.Image = value
+                PlaceImage()
+            End Set
+        End Property
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            PlaceImage()
+        End Sub
+
+        Private Sub PlaceImage()
+            If fImageToTextAlignment <> ImageAlignToText.None OrElse fImageLocation <> ImageLocation.Default Then Return
+            TextImageRelation = If(MyBase.Image IsNot Nothing AndAlso Text <> "", TextImageRelation.ImageBeforeText, TextImageRelation.Overlay)
+        End Sub
+
         Public ReadOnly Property AppearanceHovered As DevExpress.Utils.AppearanceObject
             Get
                 Return fAppearanceHovered
