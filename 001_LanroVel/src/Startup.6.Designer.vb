@@ -2512,6 +2512,8 @@ Partial Class Startup
         '
         'RepositoryItemZoomTrackBar1
         '
+        Me.RepositoryItemZoomTrackBar1.Maximum = 12
+        Me.RepositoryItemZoomTrackBar1.Minimum = 8
         Me.RepositoryItemZoomTrackBar1.Name = "RepositoryItemZoomTrackBar1"
         '
         'RepositoryItemCheckEdit1

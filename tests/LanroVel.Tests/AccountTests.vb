@@ -208,6 +208,41 @@ Public Class AccountTests
     End Sub
 
     <Fact>
+    Public Sub NotificationsCloseOnAClickElsewhere() ' J139
+        Dim m = Ui.Get(Function() Main())
+        Ui.Do(Sub()
+                  ClickRibbon(m.BarButtonItem134)
+                  Dim hidden = False
+                  Dim watch As EventHandler = Sub() hidden = True
+                  AddHandler m.FlyoutPanel3.VisibleChanged, watch
+                  Ui.ClickOn(m.PanelControl1)
+                  RemoveHandler m.FlyoutPanel3.VisibleChanged, watch
+                  Assert.True(hidden)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryFontSizeLeavesTheProgramRunning() ' J156
+        Dim m = Ui.Get(Function() Main())
+        Ui.Do(Sub()
+                  Dim ribbon = m.RibbonControl1
+                  ribbon.SelectedPage = ribbon.Pages.Cast(Of RibbonPage).First(Function(p) p.Groups.Cast(Of RibbonPageGroup).Any(Function(g) g.ItemLinks.Cast(Of BarItemLink).Any(Function(l) l.Item Is m.BarEditItem4)))
+                  ' The font size track bar as the ribbon shows it, once the page is laid out.
+                  Dim bar As TrackBar = Nothing
+                  For i = 1 To 50
+                      Application.DoEvents()
+                      bar = Strips(ribbon).SelectMany(Function(s) s.Items.OfType(Of ToolStripControlHost)).SelectMany(Function(h) h.Control.Controls.OfType(Of DevExpress.XtraEditors.ZoomTrackBarControl)).SelectMany(Function(z) z.Controls.OfType(Of TrackBar)).FirstOrDefault()
+                      If bar IsNot Nothing Then Exit For
+                      Threading.Thread.Sleep(20)
+                  Next
+                  For v = bar.Minimum To bar.Maximum
+                      m.BarEditItem4.EditValue = v
+                  Next
+                  m.BarEditItem4.EditValue = 8
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnotherCompanyCannotBeChosen() ' J141
         Ui.Do(Sub() ClickRibbon(Main().BarButtonItem1))
         Assert.Contains("In this beta version we're not allow you to choose another company", Ui.Messages)

@@ -1,5 +1,6 @@
 ' Stand-in for DevExpress WinForms (part 2, basic editors): ZoomTrackBarControl, hosting a TrackBar whose thumb
-' (dragged, clicked, or moved by the arrow keys and the wheel) sets EditValue, a whole number from 0 to 10.
+' (dragged, clicked, or moved by the arrow keys and the wheel) sets EditValue, a whole number from the item's
+' Minimum to its Maximum (0 to 10 unless set).
 Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
@@ -23,12 +24,25 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Function CreateInnerControl() As Control
-            fBar = New TrackBar With {.AutoSize = False, .TickStyle = TickStyle.None, .Minimum = 0, .Maximum = 10, .LargeChange = 5}
+            fBar = New TrackBar With {.AutoSize = False, .TickStyle = TickStyle.None, .LargeChange = 5}
+            ApplyRange()
             AddHandler fBar.ValueChanged, Sub()
                                               If Not fShowing Then SetEditValueFromInner(fBar.Value)
                                           End Sub
             Return fBar
         End Function
+
+        Protected Overrides Sub OnPropertiesChanged()
+            ApplyRange()
+            MyBase.OnPropertiesChanged()
+        End Sub
+
+        Private Sub ApplyRange()
+            Dim item As RepositoryItemZoomTrackBar = CType(Properties, RepositoryItemZoomTrackBar)
+            fShowing = True
+            fBar.SetRange(item.Minimum, item.Maximum)
+            fShowing = False
+        End Sub
 
         Protected Overrides Sub UpdateInner()
             Dim d As Decimal
@@ -46,6 +60,29 @@ Namespace DevExpress.XtraEditors.Repository
     ' The settings of a zoom track bar.
     Public Class RepositoryItemZoomTrackBar
         Inherits RepositoryItem
+
+        Private fMinimum As Integer
+        Private fMaximum As Integer = 10
+
+        Public Property Minimum As Integer
+            Get
+                Return fMinimum
+            End Get
+            Set(value As Integer)
+                fMinimum = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property Maximum As Integer
+            Get
+                Return fMaximum
+            End Get
+            Set(value As Integer)
+                fMaximum = value
+                OnPropertiesChanged()
+            End Set
+        End Property
 
         Public Overrides Function CreateEditor() As DevExpress.XtraEditors.BaseEdit
             Return New DevExpress.XtraEditors.ZoomTrackBarControl(Me)
