@@ -235,6 +235,32 @@ Public Class EditorsTests
     End Sub
 
     <Fact>
+    Public Sub SaleInvoiceQuantityIsTypedIntoAClickedCell()
+        ' J40 as a user types a line's quantity: a click on the Quantity cell opens its editor with no F2; closed, a digit
+        ' typed on the cell opens it again starting with that digit, and Enter posts it.
+        Seed()
+        OpenSaleList()
+        Dim opened = False
+        Dim started As String = Nothing
+        OnWindow(Of New_Sale_Invoice)(Sub(f)
+                                          Pick(f.TextEdit2, CustomerId)
+                                          AddLine(f.GridView1, ItemA, 2, 100)
+                                          AddLine(f.GridView1, ItemB, 3, 50)
+                                          Ui.ClickCell(f.GridView1, 0, f.GridView1.Columns("Quantity"))
+                                          opened = OpenEditor(f.GridView1) IsNot Nothing
+                                          f.GridView1.HideEditor()
+                                          Ui.TypeOnGrid(f.GridView1, "7"c)
+                                          started = OpenEditor(f.GridView1)?.Text
+                                          PressEnter(OpenEditor(f.GridView1))
+                                          ClickItem(f.BarButtonItem1)
+                                      End Sub)
+        Click("ctrinvsale", "New")
+        Assert.True(opened, String.Join(vbLf, Ui.Messages))
+        Assert.Equal("7", started)
+        Assert.Equal(7.0, CDbl(Db.Scalar("SELECT Quantity FROM [Sale Invoice Item List] WHERE Item = '" & ItemA & "' AND [Invoice Code] = (SELECT MAX(id) FROM [Sale Invoice])")))
+    End Sub
+
+    <Fact>
     Public Sub SaleInvoiceIsDeleted()
         ' J42: the list's Remove, answered Yes, deletes the invoice and its lines.
         Seed()
@@ -348,8 +374,17 @@ Public Class EditorsTests
     ' The grid's open in-cell editor, as the user sees it in the focused cell.
     Private Shared Function CellEditor(view As DevExpress.XtraGrid.Views.Grid.GridView) As DevExpress.XtraEditors.BaseEdit
         view.ShowEditor()
+        Return OpenEditor(view)
+    End Function
+
+    ' The in-cell editor the grid has open, if any.
+    Private Shared Function OpenEditor(view As DevExpress.XtraGrid.Views.Grid.GridView) As DevExpress.XtraEditors.BaseEdit
         Return CType(GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("_editor", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(view), DevExpress.XtraEditors.BaseEdit)
     End Function
+
+    Private Shared Sub PressEnter(editor As Control)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
+    End Sub
 
     ' Picks an item for a new line as a user does: the item cell's look-up is dropped down and the item's row clicked.
     Private Shared Sub PickItem(view As DevExpress.XtraGrid.Views.Grid.GridView, item As Integer)
@@ -378,7 +413,7 @@ Public Class EditorsTests
                                                                                       f.GridView1.FocusedColumn = f.GridView1.Columns("Quantity")
                                                                                       Dim ed = CellEditor(f.GridView1)
                                                                                       ed.EditValue = 3D
-                                                                                      GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ed, {New KeyEventArgs(Keys.Enter)})
+                                                                                      PressEnter(ed)
                                                                                       ClickItem(f.BarButtonItem1)
                                                                                   End Sub)
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & id)))
@@ -433,6 +468,27 @@ Public Class EditorsTests
         Click("ctrDeliveryChallan", "Remove")
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Delivery_Challan WHERE id = " & id)))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Delivery_Challan_List WHERE [Challan ID] = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryChallanLineIsRecalculatedWhenLeftByAClick()
+        ' J60: a quantity typed into a line's Quantity cell and left by a click on the other line shows the line's new
+        ' total at once (BeforeLeaveRow reads the posted quantity) and is saved with it.
+        Seed()
+        OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan")
+        Dim total As Object = Nothing
+        Dim id = NewDocument(Of Frm_DeliveryChallan)("ctrDeliveryChallan", "Delivery_Challan", Sub(f)
+                                                                                                  Pick(f.TextEdit2, CustomerId)
+                                                                                                  AddLine(f.GridView1, ItemA, 2, 100)
+                                                                                                  AddLine(f.GridView1, ItemB, 3, 50)
+                                                                                                  Ui.ClickCell(f.GridView1, 0, f.GridView1.Columns("Quantity"))
+                                                                                                  OpenEditor(f.GridView1).EditValue = 5D
+                                                                                                  Ui.ClickCell(f.GridView1, 1, f.GridView1.Columns("Quantity"))
+                                                                                                  total = f.GridView1.GetRowCellValue(0, "Total Amt_")
+                                                                                                  ClickItem(f.BarButtonItem1)
+                                                                                              End Sub)
+        Assert.Equal(5 * 100 * 1.18, CDbl(total), 2)
+        Assert.Equal(5 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM Delivery_Challan WHERE id = " & id)), 2)
     End Sub
 
     ' ---- sale returns ----

@@ -546,6 +546,22 @@ Public Class PosTests
         Assert.Equal(0, Ui.Get(Function() Enumerable.Range(0, kot.GridView2.DataRowCount).Count(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colInvoiceID)) = park)))
     End Sub
 
+    ' J33 as the cook presses it: one click on the "+1" button of a line's cell, not focused before, makes the line ready.
+    <Fact>
+    Public Sub MarkAKitchenLineReadyWithOneClick()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Dim kot = OpenKitchen()
+        Ui.Do(Sub()
+                  kot.FindForm().Size = New Drawing.Size(1600, 1000)
+                  Dim view = kot.GridView2
+                  Dim tea = Enumerable.Range(0, view.DataRowCount).First(Function(r) CStr(view.GetRowCellValue(r, kot.colInvoiceID)) = park AndAlso CStr(view.GetRowCellValue(r, kot.colItemName)) = "Tea")
+                  Ui.ClickCell(view, tea, view.Columns.First(Function(c) c.ColumnEdit Is kot.RepositoryItemButtonEdit5), True)
+              End Sub)
+        Assert.Equal("Ready", CStr(Db.Scalar("select k.Status from Kot_EntryList k join Item i on i.id = k.Item where i.[Item Name] = 'Tea' and k.[Invoice Code] = " & park)))
+    End Sub
+
     ' J34: "Pending Item Report" totals the items still to cook, ordered against done.
     <Fact>
     Public Sub ReportThePendingKotItems()

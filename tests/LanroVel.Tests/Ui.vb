@@ -125,6 +125,31 @@ Public Module Ui
         Next
     End Sub
 
+    ' A click of the mouse on a cell of a grid view, as the view's grid gets it: near the cell's left edge, or near its
+    ' right edge, where an in-cell editor shows its button.
+    Public Sub ClickCell(view As DevExpress.XtraGrid.Views.Grid.GridView, row As Integer, column As DevExpress.XtraGrid.Columns.GridColumn, Optional onButton As Boolean = False)
+        Dim grid = GridOf(view.GridControl)
+        Dim r = grid.GetCellDisplayRectangle(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is column).Index, row, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, If(onButton, r.Right - 6, r.X + 6), r.Y + r.Height \ 2, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {e})
+        Next
+    End Sub
+
+    ' A key typed on a grid view while its grid has the focus: the key-down and character messages the grid gets.
+    Public Sub TypeOnGrid(view As DevExpress.XtraGrid.Views.Grid.GridView, key As Char)
+        Dim grid = GridOf(view.GridControl)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each m In {Message.Create(grid.Handle, &H100, New IntPtr(AscW(Char.ToUpper(key))), IntPtr.Zero), Message.Create(grid.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)}
+            wndProc.Invoke(grid, {m})
+        Next
+    End Sub
+
+    Private Function GridOf(c As Control) As DataGridView
+        If TypeOf c Is DataGridView Then Return CType(c, DataGridView)
+        Return c.Controls.Cast(Of Control)().Select(AddressOf GridOf).FirstOrDefault(Function(g) g IsNot Nothing)
+    End Function
+
     ' The first control of the given type and name inside a window.
     Public Function Find(Of T As Control)(root As Control, name As String) As T
         If TypeOf root Is T AndAlso root.Name = name Then Return CType(root, T)

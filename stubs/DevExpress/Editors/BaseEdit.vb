@@ -105,6 +105,11 @@ Namespace DevExpress.XtraEditors
             fProperties.RaiseDoubleClick(Me, e)
         End Sub
 
+        ' A double click on a grid cell, whose first click opened this in-cell editor.
+        Friend Sub PerformDoubleClick()
+            OnDoubleClick(EventArgs.Empty)
+        End Sub
+
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
             If fInner IsNot Nothing AndAlso fInner.CanFocus Then fInner.Focus()

@@ -41,6 +41,12 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ' The focus goes on to the text box, not only to the panel that holds it beside the buttons (typed keys would be lost).
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            If TextBox.CanFocus AndAlso Not TextBox.Focused Then TextBox.Focus()
+        End Sub
+
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             If Not fBuilt Then BuildButtons()
@@ -66,7 +72,7 @@ Namespace DevExpress.XtraEditors
                 If Not b.Visible Then Continue For
                 Dim nb As New EditorButtonControl With {.Dock = DockStyle.Right, .TabStop = False,
                                                         .Enabled = b.Enabled, .Tag = b, .Glyph = GlyphFor(b), .GlyphImage = b.Image}
-                nb.Width = If(b.Width > 0, b.Width, Math.Max(20, If(b.Image IsNot Nothing, b.Image.Width + 6, TextRenderer.MeasureText(nb.Glyph, nb.Font).Width + 8)))
+                nb.Width = ButtonWidth(b, nb.Glyph, nb.Font)
                 AddHandler nb.MouseDown, AddressOf NativeButtonMouseDown
                 AddHandler nb.Click, AddressOf NativeButtonClick
                 fButtonPanel.Controls.Add(nb)
@@ -86,6 +92,32 @@ Namespace DevExpress.XtraEditors
                     box.ReadOnly = item.ReadOnly
             End Select
         End Sub
+
+        Private Shared Function ButtonWidth(b As EditorButton, glyph As String, font As Font) As Integer
+            Return If(b.Width > 0, b.Width, Math.Max(20, If(b.Image IsNot Nothing, b.Image.Width + 6, TextRenderer.MeasureText(glyph, font).Width + 8)))
+        End Function
+
+        ' Draws the visible buttons at the right of a grid cell as this editor shows them (the grid's focused cell);
+        ' gives where the buttons begin.
+        Friend Function DrawButtons(g As Graphics, cell As Rectangle) As Integer
+            Properties.EnsureDefaultButton()
+            Dim x As Integer = cell.Right
+            For Each b As EditorButton In Properties.Buttons.Reverse()
+                If Not b.Visible Then Continue For
+                Dim glyph As String = GlyphFor(b)
+                Dim w As Integer = Math.Min(ButtonWidth(b, glyph, Font), x - cell.X)
+                x -= w
+                Dim r As New Rectangle(x, cell.Y, w, cell.Height)
+                ControlPaint.DrawButton(g, r, If(b.Enabled, ButtonState.Normal, ButtonState.Inactive))
+                If b.Image IsNot Nothing Then
+                    g.DrawImage(b.Image, r.X + (r.Width - b.Image.Width) \ 2, r.Y + (r.Height - b.Image.Height) \ 2, b.Image.Width, b.Image.Height)
+                ElseIf glyph <> "" Then
+                    TextRenderer.DrawText(g, glyph, Font, r, If(b.Enabled, SystemColors.ControlText, SystemColors.GrayText),
+                                          TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPadding)
+                End If
+            Next
+            Return x
+        End Function
 
         Private Sub NativeButtonMouseDown(sender As Object, e As MouseEventArgs)
             Dim native As Control = CType(sender, Control)

@@ -44,7 +44,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Friend Overrides Function GlyphFor(b As EditorButton) As String
-            If b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.SpinUp OrElse b.Kind = ButtonPredefines.SpinDown Then Return "▲▼"
+            If b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.SpinUp OrElse b.Kind = ButtonPredefines.SpinDown Then Return "↕"
             Return MyBase.GlyphFor(b)
         End Function
 

@@ -102,6 +102,16 @@ Namespace DevExpress.XtraEditors
             e.Handled = True
         End Sub
 
+        ' The key typed on a grid cell that opened this in-cell editor: it replaces the text, as the box takes a key.
+        Friend Sub StartWithKey(key As Char)
+            Dim e As New KeyPressEventArgs(key)
+            TextBoxKeyPress(fTextBox, e)
+            If Not e.Handled Then OnKeyPress(e)
+            If e.Handled OrElse fTextBox.ReadOnly OrElse Not fTextBox.Visible Then Return
+            fTextBox.Text = key
+            fTextBox.SelectionStart = fTextBox.TextLength
+        End Sub
+
         Private Sub TextBoxLeave(sender As Object, e As EventArgs)
             CommitText()
             ShowPrompt()

@@ -125,6 +125,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits DataGridView
 
         Friend EnterKeyHook As Func(Of Keys, Boolean)
+        Friend EditorTabHook As Func(Of Boolean)
+        Friend BeforeMouseDown As Func(Of MouseEventArgs, Boolean)
+        Friend AfterMouseDown As Action(Of MouseEventArgs)
 
         Public Sub New()
             DoubleBuffered = True
@@ -142,6 +145,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso Not Focused AndAlso ContainsFocus Then Return False
             If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode AndAlso EnterKeyHook IsNot Nothing AndAlso EnterKeyHook(keyData) Then Return True
+            ' Tab in a column's editor closes it and moves to the next cell, as Tab in the grid's own cells does.
+            If (keyData And Keys.KeyCode) = Keys.Tab AndAlso Not IsCurrentCellInEditMode AndAlso Not Focused AndAlso ContainsFocus AndAlso EditorTabHook IsNot Nothing AndAlso Not EditorTabHook() Then Return True
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
@@ -152,10 +157,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ' A click whose row went away while the grid handled it (the program deleted the row from the focus events on
         ' the way) ends there: WinForms would throw on the row.
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            If BeforeMouseDown IsNot Nothing AndAlso Not BeforeMouseDown(e) Then Return
             Try
                 MyBase.OnMouseDown(e)
             Catch ex As ArgumentOutOfRangeException
             End Try
+            AfterMouseDown?.Invoke(e)
         End Sub
     End Class
 
@@ -171,6 +178,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _editor As Control
         Private _editorColumn As GridColumn
         Private _editorRow As Integer
+        Private _pressed As Control
+        Private _clickRow As Integer
+        Private _clickColumn As GridColumn
+        Private ReadOnly _buttonPainters As New Dictionary(Of DevExpress.XtraEditors.Repository.RepositoryItem, DevExpress.XtraEditors.ButtonEdit)
+        Private _openedAt As Date
+        Private _openedPoint As Point
         Private _rowHeight As Integer = -1
         Private _findPanel As Panel
         Private _findBox As TextBox
@@ -311,7 +324,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _dgv.CellEndEdit, AddressOf Dgv_CellEndEdit
             AddHandler _dgv.CurrentCellChanged, AddressOf Dgv_CurrentCellChanged
             AddHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_CurrentCellDirtyStateChanged
-            AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
             AddHandler _dgv.CellMouseClick, AddressOf Dgv_CellMouseClick
             AddHandler _dgv.ColumnHeaderMouseClick, AddressOf Dgv_ColumnHeaderMouseClick
             AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
@@ -334,7 +346,19 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                     RaiseKeyDown(e)
                                     Return e.Handled
                                 End Function
-            AddHandler _dgv.KeyPress, Sub(s, e) RaiseKeyPress(e)
+            AddHandler _dgv.KeyPress, Sub(s, e)
+                                          RaiseKeyPress(e)
+                                          ' The grid opened the cell's editor on the key's way down: the key starts the editor's text.
+                                          Dim te = TryCast(_editor, DevExpress.XtraEditors.TextEdit)
+                                          If Not e.Handled AndAlso te IsNot Nothing AndAlso Not Char.IsControl(e.KeyChar) Then
+                                              te.StartWithKey(e.KeyChar)
+                                              e.Handled = True
+                                          End If
+                                      End Sub
+            _dgv.EditorTabHook = Function() CloseEditorForGrid()
+            _dgv.BeforeMouseDown = AddressOf Dgv_BeforeMouseDown
+            _dgv.AfterMouseDown = AddressOf Dgv_AfterMouseDown
+            AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUpOnButton
             AddHandler _dgv.KeyUp, Sub(s, e) RaiseKeyUp(e)
             AddHandler _dgv.MouseDown, Sub(s, e) RaiseMouseDown(e)
             AddHandler _dgv.MouseUp, Sub(s, e) RaiseMouseUp(e)
@@ -584,6 +608,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 e.Cancel = True
                 Return
             End If
+            ' The cell's editor is open already (the click that opened it reaches the grid too).
+            If _editor IsNot Nothing AndAlso _editorRow = e.RowIndex AndAlso _editorColumn Is col Then
+                e.Cancel = True
+                Return
+            End If
             If Not RaiseShowingEditor() Then
                 e.Cancel = True
                 Return
@@ -602,14 +631,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If _syncing OrElse _building OrElse _dgv.CurrentCell Is Nothing Then Return
             Dim col = ColumnOf(_dgv.CurrentCell.ColumnIndex)
             Dim h = _dgv.CurrentCell.RowIndex
-            If h <> FocusedRowHandle Then SetFocusedRow(h, True)
+            If h <> FocusedRowHandle Then
+                ' As in DevExpress, the editor is closed and BeforeLeaveRow raised while the row left is still the focused
+                ' one (Mono's grid raises no RowValidating); a refused value or row keeps the focus where it was.
+                If IsValidRowHandle(FocusedRowHandle) AndAlso Not (CloseEditorForGrid() AndAlso RaiseBeforeLeaveRow(FocusedRowHandle)) Then
+                    _dgv.BeginInvoke(New MethodInvoker(AddressOf SyncFocusToDisplay))
+                    Return
+                End If
+                If h <> FocusedRowHandle AndAlso IsValidRowHandle(h) Then SetFocusedRow(h, True)
+            End If
             If col IsNot Nothing AndAlso col IsNot FocusedColumn Then SetFocusedColumnFromDisplay(col)
-        End Sub
-
-        Private Sub Dgv_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs)
-            If _syncing OrElse _building Then Return
-            Dim newRow = If(_dgv.CurrentCell Is Nothing, -1, _dgv.CurrentCell.RowIndex)
-            If Not RaiseBeforeLeaveRow(e.RowIndex) Then e.Cancel = True
         End Sub
 
         Private Sub Dgv_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
@@ -656,7 +687,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 e.Handled = True
                 Return
             End If
-            If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then
+                PaintCellButtons(e)
+                Return
+            End If
             Dim col = ColumnOf(e.ColumnIndex)
             If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
             Dim a As New AppearanceObject()
@@ -677,7 +711,39 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     TextRenderer.DrawText(e.Graphics, args.DisplayText, If(e.CellStyle.Font, _dgv.Font), e.CellBounds, If(_dgv.Rows(e.RowIndex).Selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
                     e.Handled = True
                 End If
+                PaintCellButtons(e)
             End If
+        End Sub
+
+        ' The focused cell of a column with a button editor shows the editor's buttons, as DevExpress draws them.
+        Private Sub PaintCellButtons(e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.RowIndex <> FocusedRowHandle Then Return
+            Dim col = ColumnOf(e.ColumnIndex)
+            Dim item = TryCast(If(col Is Nothing, Nothing, col.ColumnEdit), DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+            If item Is Nothing OrElse col IsNot FocusedColumn Then Return
+            Dim painter As DevExpress.XtraEditors.ButtonEdit = Nothing
+            If Not _buttonPainters.TryGetValue(item, painter) Then
+                painter = TryCast(item.CreateEditor(), DevExpress.XtraEditors.ButtonEdit)
+                _buttonPainters(item) = painter
+            End If
+            If painter Is Nothing Then Return
+            Dim r = e.CellBounds
+            Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0
+            If Not e.Handled Then
+                Using b As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor))
+                    e.Graphics.FillRectangle(b, r)
+                End Using
+                e.Paint(e.ClipBounds, DataGridViewPaintParts.Border)
+            End If
+            Dim left = painter.DrawButtons(e.Graphics, New Rectangle(r.X, r.Y, r.Width - 1, r.Height - 1))
+            If Not e.Handled AndAlso item.TextEditStyle <> DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor Then
+                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis
+                Dim a = e.CellStyle.Alignment.ToString()
+                If a.EndsWith("Right") Then flags = flags Or TextFormatFlags.Right Else If a.EndsWith("Center") Then flags = flags Or TextFormatFlags.HorizontalCenter
+                TextRenderer.DrawText(e.Graphics, Convert.ToString(e.FormattedValue), If(e.CellStyle.Font, _dgv.Font), New Rectangle(r.X + 2, r.Y, Math.Max(0, left - r.X - 2), r.Height),
+                                      If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), flags)
+            End If
+            e.Handled = True
         End Sub
 
         Private Sub Dgv_Paint(sender As Object, e As PaintEventArgs)
@@ -756,7 +822,79 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                      _dgv.BeginInvoke(New MethodInvoker(Sub() If _editor Is s Then HideEditor()))
                                  End Sub
             AddHandler ed.KeyDown, AddressOf Editor_KeyDown
+            HookDoubleClick(ed, ed)
             ed.Focus()
+        End Sub
+
+        ' The open editor's value is posted and the editor closed before the grid moves on (its Leave comes after the
+        ' grid has left the row under Mono); False when the column refuses the value.
+        Private Function CloseEditorForGrid() As Boolean
+            If _editor Is Nothing Then Return True
+            If Not PostEditor() Then Return False
+            HideEditor()
+            _dgv.Focus()
+            Return True
+        End Function
+
+        ' The cell under the mouse as the click comes down, before the focus events the click raises change the rows.
+        Private Function Dgv_BeforeMouseDown(e As MouseEventArgs) As Boolean
+            _pressed = Nothing
+            _openedAt = Date.MinValue
+            Dim hit = _dgv.HitTest(e.X, e.Y)
+            _clickRow = If(hit.Type = DataGridViewHitTestType.Cell, hit.RowIndex, InvalidRowHandle)
+            _clickColumn = If(hit.Type = DataGridViewHitTestType.Cell, ColumnOf(hit.ColumnIndex), Nothing)
+            Return _editor Is Nothing OrElse CloseEditorForGrid()
+        End Function
+
+        ' A click on an editable cell opens its editor, as DevExpress does on the mouse down; on a button of the editor
+        ' it presses that button, which is clicked when the mouse comes up on it.
+        Private Sub Dgv_AfterMouseDown(e As MouseEventArgs)
+            If e.Button <> MouseButtons.Left OrElse _clickColumn Is Nothing OrElse _clickColumn IsNot FocusedColumn OrElse _clickRow <> FocusedRowHandle Then Return
+            Dim dc = _dgv.Columns.Cast(Of DataGridViewColumn)().FirstOrDefault(Function(c) c.Tag Is _clickColumn)
+            If dc Is Nothing OrElse TypeOf dc Is DataGridViewCheckBoxColumn OrElse (TypeOf dc Is DataGridViewImageColumn AndAlso _clickColumn.ColumnEdit Is Nothing) Then Return
+            If Not _dgv.ContainsFocus Then _dgv.Focus()
+            If _editor Is Nothing AndAlso Not _dgv.IsCurrentCellInEditMode Then ShowEditor()
+            If _editor Is Nothing Then Return
+            _openedAt = Date.Now
+            _openedPoint = _dgv.PointToScreen(e.Location)
+            Dim be = TryCast(_editor, DevExpress.XtraEditors.ButtonEdit)
+            If be Is Nothing Then Return
+            For Each nb In EditorButtons(be)
+                Dim r = nb.RectangleToScreen(nb.ClientRectangle)
+                If nb.Enabled AndAlso r.Contains(_openedPoint) Then
+                    _pressed = nb
+                    be.OnNativeButtonMouseDown(CType(nb.Tag, DevExpress.XtraEditors.Controls.EditorButton), nb, New MouseEventArgs(e.Button, 1, _openedPoint.X - r.X, _openedPoint.Y - r.Y, 0))
+                End If
+            Next
+        End Sub
+
+        Private Sub Dgv_MouseUpOnButton(sender As Object, e As MouseEventArgs)
+            Dim nb = _pressed
+            _pressed = Nothing
+            Dim be = TryCast(_editor, DevExpress.XtraEditors.ButtonEdit)
+            If nb Is Nothing OrElse be Is Nothing OrElse nb.IsDisposed OrElse Not be.Contains(nb) Then Return
+            If nb.RectangleToScreen(nb.ClientRectangle).Contains(_dgv.PointToScreen(e.Location)) Then be.PerformClick(CType(nb.Tag, DevExpress.XtraEditors.Controls.EditorButton))
+        End Sub
+
+        ' The native controls that show an editor's buttons.
+        Private Shared Function EditorButtons(c As Control) As IEnumerable(Of Control)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(k) If(TypeOf k.Tag Is DevExpress.XtraEditors.Controls.EditorButton, {k}, EditorButtons(k)))
+        End Function
+
+        ' The second click of a double click, on the editor the first click opened, is the editor's double click.
+        Private Sub HookDoubleClick(ed As DevExpress.XtraEditors.BaseEdit, c As Control)
+            AddHandler c.MouseDown, Sub(s, e)
+                                        Dim p = Control.MousePosition
+                                        Dim size = SystemInformation.DoubleClickSize
+                                        If ed IsNot _editor OrElse e.Button <> MouseButtons.Left OrElse (Date.Now - _openedAt).TotalMilliseconds > SystemInformation.DoubleClickTime OrElse
+                                            Math.Abs(p.X - _openedPoint.X) > size.Width OrElse Math.Abs(p.Y - _openedPoint.Y) > size.Height Then Return
+                                        _openedAt = Date.MinValue
+                                        _dgv.BeginInvoke(New MethodInvoker(Sub() If Not ed.IsDisposed Then ed.PerformDoubleClick()))
+                                    End Sub
+            AddHandler c.ControlAdded, Sub(s, e) HookDoubleClick(ed, e.Control)
+            For Each child As Control In c.Controls
+                HookDoubleClick(ed, child)
+            Next
         End Sub
 
         Private Sub Editor_KeyDown(sender As Object, e As KeyEventArgs)
