@@ -130,6 +130,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend EditorTabHook As Func(Of Boolean)
         Friend BeforeMouseDown As Func(Of MouseEventArgs, Boolean)
         Friend AfterMouseDown As Action(Of MouseEventArgs)
+        Friend BeforeMouseUp As Action(Of MouseEventArgs)
 
         Public Sub New()
             DoubleBuffered = True
@@ -165,7 +166,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 MyBase.OnMouseDown(Shifted(e))
             Catch ex As ArgumentOutOfRangeException
             End Try
-            AfterMouseDown?.Invoke(Shifted(e))
+            AfterMouseDown?.Invoke(e)
         End Sub
 
         ' A press on a fixed column drawn at the grid's edge goes to that column's own cell, brought into view; so do its
@@ -175,6 +176,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            BeforeMouseUp?.Invoke(e)
             MyBase.OnMouseUp(Shifted(e))
         End Sub
 
@@ -399,7 +401,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _dgv.EditorTabHook = Function() CloseEditorForGrid()
             _dgv.BeforeMouseDown = AddressOf Dgv_BeforeMouseDown
             _dgv.AfterMouseDown = AddressOf Dgv_AfterMouseDown
-            AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUpOnButton
+            _dgv.BeforeMouseUp = Sub(e) Dgv_MouseUpOnButton(_dgv, e)
             AddHandler _dgv.KeyUp, Sub(s, e) RaiseKeyUp(e)
             AddHandler _dgv.MouseDown, Sub(s, e) RaiseMouseDown(e)
             AddHandler _dgv.MouseUp, Sub(s, e) RaiseMouseUp(e)
@@ -927,6 +929,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _editorColumn = col
             _editorRow = rowIndex
             ed.Bounds = _dgv.GetCellDisplayRectangle(colIndex, rowIndex, False)
+            ' a fixed column drawn at the grid's edge has its editor there, under the mouse that opened it
+            If Not FixedBounds(colIndex).IsEmpty Then ed.Left = FixedBounds(colIndex).X
             _dgv.Controls.Add(ed)
             Dim v = GetRowCellValue(rowIndex, col)
             ed.EditValue = If(TypeOf v Is DBNull, Nothing, v)
