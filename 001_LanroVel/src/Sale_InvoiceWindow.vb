@@ -58,6 +58,7 @@ Public Class Sale_InvoiceWindow
     ''' Ribbon "Remove": deletes the focused invoice, then its item lines (matched on Invoice_Code
     ''' equal to the invoice id), as the delivery challan list does. Each line's quantity goes back to
     ''' stock as a ledger row on the item's newest one, as the purchase delete takes its goods back.
+    ''' The invoice's total is credited back to its customer on the customer's newest balance row.
     ''' </summary>
     Private Sub DeleteRecord(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         If CheckRow(GridView1) Then
@@ -78,6 +79,8 @@ Public Class Sale_InvoiceWindow
                         ldb.SubmitChanges()
                     End If
                 Next
+                Dim bal As Business_Balance_Ledger = (From i In dc.Business_Balance_Ledgers Where i.Identy = Val(invoice.Business_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                If bal IsNot Nothing Then dc.Business_Balance_Ledgers.InsertOnSubmit(New Business_Balance_Ledger With {.Date = invoice.Invoice_Date, .Type = "Sale Invoice Deleted", .Note = Convert.ToDouble(invoice.Grand_Total).ToString & " Credit added via deleted invoice", .Credit = invoice.Grand_Total, .Doc_No = invoice.Invoice_ID, .Company_Code = _CompanyCode, .Identy = CInt(Val(invoice.Business_Name)), .Closing_Balance = Convert.ToDouble(bal.Closing_Balance) + Convert.ToDouble(invoice.Grand_Total)})
                 dc.SubmitChanges()
                 MessageBox.Show("Delete Record Successfull.....")
                 refresh()

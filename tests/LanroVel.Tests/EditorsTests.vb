@@ -288,10 +288,12 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceIsDeleted()
-        ' J42: the list's Remove, answered Yes, deletes the invoice and its lines and gives their stock back.
+        ' J42: the list's Remove, answered Yes, deletes the invoice and its lines and gives their stock back, and
+        ' credits its total back to the customer's balance.
         Seed()
         Dim list = OpenSaleList()
-        Dim stock = Function() Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & ItemA) & "/" & Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & ItemB)
+        Dim stock = Function() Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & ItemA) & "/" & Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & ItemB) &
+                              "/" & Db.Scalar("SELECT TOP 1 [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = " & CustomerId & " ORDER BY id DESC")
         Dim before = stock()
         Dim id = NewSaleInvoice(list)
         Assert.NotEqual(before, stock())
@@ -301,6 +303,7 @@ Public Class EditorsTests
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice] WHERE id = " & id)))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & id)))
         Assert.Equal(before, stock())
+        Assert.Equal("Sale Invoice Deleted", Db.Scalar("SELECT TOP 1 Type FROM [Business Balance Ledger] WHERE Identy = " & CustomerId & " ORDER BY id DESC"))
     End Sub
 
     <Fact>
