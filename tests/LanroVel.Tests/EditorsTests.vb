@@ -263,8 +263,8 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleListPaneFollowsTheFocusedInvoice()
-        ' J39: after a sort, and after the list is reloaded when an edit is saved, the item pane lists the lines of
-        ' the invoice under the focus.
+        ' J39: after a sort, after the list is reloaded when an edit is saved, and after a find-panel search, the item
+        ' pane lists the lines of the invoice under the focus, and the header's BindingSource is on that invoice.
         Seed()
         Dim list = OpenSaleList()
         NewSaleInvoice(list)
@@ -276,13 +276,23 @@ Public Class EditorsTests
         Click("ctrinvsale", "New")
         Dim last = CInt(Db.Scalar("SELECT MAX(id) FROM [Sale Invoice]"))
         Dim focusedId = Function() Ui.Get(Function() CInt(list.GridView1.GetFocusedRowCellValue("id")))
-        Dim paneShowsFocused = Sub() Assert.Equal(CInt(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & focusedId())), Ui.Get(Function() list.GridView2.DataRowCount))
+        Dim paneShowsFocused = Sub()
+                                   Assert.Equal(CInt(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & focusedId())), Ui.Get(Function() list.GridView2.DataRowCount))
+                                   Assert.Equal(focusedId(), Ui.Get(Function() CInt(list.BindingSource1.Current("id"))))
+                               End Sub
         Focus(list.GridView1, last)
         Ui.Do(Sub() list.GridView1.Columns("id").SortOrder = DevExpress.Data.ColumnSortOrder.Descending)
         Assert.Equal(last, focusedId())
         paneShowsFocused()
         OnWindow(Of New_Sale_Invoice)(Sub(f) ClickItem(f.BarButtonItem1))
         Click("ctrinvsale", "Edit")
+        paneShowsFocused()
+        ' the search hides the focused first row: the one it leaves is focused
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = 0)
+        Dim other = Ui.Get(Function() CInt(list.GridView1.GetRowCellValue(1, "id")))
+        Dim find = Ui.Get(Function() Descendants(list.GridControl1).OfType(Of TextBox)().Single(Function(b) b.Visible))
+        Ui.Do(Sub() find.Text = CStr(Db.Scalar("SELECT [Invoice ID] FROM [Sale Invoice] WHERE id = " & other)))
+        Assert.Equal(other, focusedId())
         paneShowsFocused()
     End Sub
 

@@ -318,16 +318,20 @@ Public Class ReportsTests
         Assert.Equal({0, 0, 100, 20, 10}, sold.ToArray())
     End Sub
 
-    ' J121: "zzz" typed in the inventory report's filter row leaves no row; Clear Filter empties the filter row's
-    ' cells and shows every row again.
-    <Fact>
-    Public Sub ClearFilterEmptiesTheFilterRow()
-        Dim screen = FromRibbon("BarButtonItem232", "ctrInventoryReport")
+    ' J121, J128: "zzz" typed key by key in the report's filter row stays in its cell and leaves no row; Clear Filter
+    ' empties the filter row's cells and shows every row again.
+    <Theory>
+    <InlineData("BarButtonItem232", "ctrInventoryReport")>
+    <InlineData("BarButtonItem194", "ctrStaff")>
+    Public Sub ClearFilterEmptiesTheFilterRow(item As String, category As String)
+        Dim screen = FromRibbon(item, category)
         Dim boxes = Ui.Get(Function() EditorsTests.Descendants(CType(Part(screen, "GridControl1"), Control)).OfType(Of TextBox)().Where(Function(b) b.Visible).ToList())
         Dim rows = Ui.Get(Function() CInt(Part(screen, "GridView1").RowCount))
-        Ui.Do(Sub() boxes(0).Text = "zzz")
+        Ui.Do(Sub() boxes(0).Text = "z")
+        Ui.Do(Sub() boxes(0).Text &= "zz")
+        Assert.False(Ui.Get(Function() boxes(0).IsDisposed))
         Assert.Equal(0, Ui.Get(Function() CInt(Part(screen, "GridView1").RowCount)))
-        EditorsTests.Click("ctrInventoryReport", "Clear Filter")
+        EditorsTests.Click(category, "Clear Filter")
         Assert.Equal("", Ui.Get(Function() boxes(0).Text))
         Assert.Equal(rows, Ui.Get(Function() CInt(Part(screen, "GridView1").RowCount)))
     End Sub

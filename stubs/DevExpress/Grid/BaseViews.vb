@@ -465,6 +465,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 SetFocusedRow(If(_focused >= RowCount, RowCount - 1, 0), False)
             Else
                 _focusedItem = GetRow(_focused)
+                SyncPosition(_focused)
                 SyncFocusToDisplay()
                 RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(_focused, _focused))
             End If
@@ -706,6 +707,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             _focused = value
             _focusedItem = GetRow(value)
+            SyncPosition(value)
+            SyncFocusToDisplay()
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, value))
+        End Sub
+
+        ''' <summary>Moves the BindingSource to the focused row, so that the controls bound to it show that record.</summary>
+        Private Sub SyncPosition(value As Integer)
             If TypeOf _dataSource Is BindingSource AndAlso IsValidRowHandle(value) Then
                 Try
                     Dim bs = CType(_dataSource, BindingSource)
@@ -713,8 +721,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Catch ex As Exception
                 End Try
             End If
-            SyncFocusToDisplay()
-            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, value))
         End Sub
 
         ''' <summary>Shows the focused row and column in the display control.</summary>

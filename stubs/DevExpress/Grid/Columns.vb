@@ -420,6 +420,8 @@ Namespace DevExpress.XtraGrid
                 Return _summaryType
             End Get
             Set(value As DevExpress.Data.SummaryItemType)
+                ' the same type again changes nothing and lays nothing out anew (a RowCountChanged handler may set it each time)
+                If value = _summaryType Then Return
                 _summaryType = value
                 Column?.View?.ColumnsChanged()
             End Set
