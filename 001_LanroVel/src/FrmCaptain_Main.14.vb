@@ -138,6 +138,23 @@ Partial Public Class FrmCaptain_Main
 
             Dim db As New DataClasses1DataContext
             If ParkCode <> "" AndAlso ParkCode <> "0" Then
+                ' The billed lines' amounts come off the parked order's totals, as an edited line's difference goes on them.
+                For Each Settle As Park In (From i In db.Parks Where i.Invoice_ID = ParkCode And i.Company_Code = _CompanyCode Select i).ToList
+                    For Each ParkList As Park_List1 In (From i In db.Park_List1s Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Kot_No = KotNo And i.Company_Code = _CompanyCode Select i).ToList
+                        With Settle
+                            .Total_Invoice = Settle.Total_Invoice - ParkList.Total_Amt_
+                            .Total_Discount = Settle.Total_Discount - ParkList.Total_Discount
+                            .Total_Taxable = Settle.Total_Taxable - ParkList.Taxable_Values
+                            .Total_Tax = Settle.Total_Tax - (ParkList.IGST_Amt_ + ParkList.CGST_Amt_ + ParkList.CESS_Amt_ + ParkList.SGST_Amt_)
+                            .Total_IGST = Settle.Total_IGST - ParkList.IGST_Amt_
+                            .Total_CGST = Settle.Total_CGST - ParkList.CGST_Amt_
+                            .Total_CESS = Settle.Total_CESS - ParkList.CESS_Amt_
+                            .Total_SGST = Settle.Total_SGST - ParkList.SGST_Amt_
+                            .Grand_Total = Settle.Grand_Total - ParkList.Total_Amt_
+                            .POSfinalpayment = Settle.POSfinalpayment - (ParkList.IGST_Amt_ + ParkList.CGST_Amt_ + ParkList.CESS_Amt_ + ParkList.SGST_Amt_ + ParkList.Total_Amt_)
+                        End With
+                    Next
+                Next
                 db.Park_List1s.DeleteAllOnSubmit(From i In db.Park_List1s Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Kot_No = KotNo And i.Company_Code = _CompanyCode Select i)
                 db.Kot_Entries.DeleteAllOnSubmit(From i In db.Kot_Entries Where i.Invoice_ID = ParkCode And i.KotNo = KotNo And i.Company_Code = _CompanyCode Select i)
                 db.Kot_EntryLists.DeleteAllOnSubmit(From i In db.Kot_EntryLists Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Kot_No = KotNo And i.Company_Code = _CompanyCode Select i)

@@ -24,6 +24,7 @@ Partial Public Class FrmKotMain
                     c.Quantity_New = pp
                     c.Quantity_Pending = GetRowValue(GridView2, colQuantity) - pp
                     c.Status = "Process"
+                    c.End_date = CDate("1991-01-01")
                 End If
                 Dim iw As Kot_Entry = (From i In db.Kot_Entries
                                        Where i.Invoice_ID = GetRowValue(GridView2, colInvoiceID).ToString _

@@ -601,6 +601,7 @@ Public Class PosTests
                   Click(kot.SimpleButton1)
               End Sub)
         Assert.EndsWith("End Date ", Ui.Get(Function() CStr(kot.GridView2.GetRowCellValue(rows().First(), kot.ColKotNo))))
+        Assert.Equal("", Ui.Get(Function() CStr(kot.GridView2.GetRowCellValue(rows().First(), kot.ColEnd_date))))
         toggle("Complate")
         toggle("Pending")
         Assert.Equal({"", ""}, Ui.Get(Function() rows().Select(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.ColEnd_date))).ToArray()))
@@ -726,8 +727,8 @@ Public Class PosTests
         Assert.Equal(before + 2, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
     End Sub
 
-    ' J37: a table's two KOTs billed one at a time as unpaid are two invoices, each of its own KOT's line; "Ok" as
-    ' unpaid with no KOT opened writes no invoice.
+    ' J37: a table's two KOTs billed one at a time as unpaid are two invoices, each of its own KOT's line, and the
+    ' parked order's total keeps only the open KOT's; "Ok" as unpaid with no KOT opened writes no invoice.
     <Fact>
     Public Sub BillATablesKotsOneAtATime()
         Session.SignInAsAdmin()
@@ -740,6 +741,7 @@ Public Class PosTests
         Dim kots = Ui.Get(Function() Enumerable.Range(0, cap.TileView3.DataRowCount).Select(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No"))).ToList())
         Assert.Equal(2, kots.Count)
         Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Dim park = CStr(Db.Scalar("select [Invoice Code] from Park_List where Kot_No = " & kots(0)))
         For Each kot In kots
             Dim item = CStr(Db.Scalar("select Item from Park_List where Kot_No = " & kot))
             Ui.Do(Sub() Tap(cap.TileView3, Enumerable.Range(0, cap.TileView3.DataRowCount).First(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No")) = kot)), 60)
@@ -753,6 +755,8 @@ Public Class PosTests
             Dim id = Db.Scalar("select max(id) from [Sale Invoice]")
             Assert.Equal(item, CStr(Db.Scalar("select Item from [Sale Invoice Item List] where [Invoice Code] = " & id)))
             Assert.Equal(1, CInt(Db.Scalar("select count(*) from [Sale Invoice Item List] where [Invoice Code] = " & id)))
+            ' the order's parked total is what is left open
+            Assert.Equal(CDbl(Db.Scalar("select isnull(sum([Total Amt.]), 0) from Park_List where [Invoice Code] = " & park)), CDbl(Db.Scalar("select isnull(sum([Grand Total]), 0) from Park where [Invoice ID] = '" & park & "'")), 2)
         Next
         Assert.Equal(before + 2, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
     End Sub
