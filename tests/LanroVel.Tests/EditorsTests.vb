@@ -572,6 +572,28 @@ Public Class EditorsTests
         Assert.Equal(5 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM Delivery_Challan WHERE id = " & id)), 2)
     End Sub
 
+    <Fact>
+    Public Sub DeliveryChallanDescriptionTypedInItsDropDownIsKeptByAClickOnTheGrid()
+        ' J61: text typed into a line's Description drop-down, then a click on the grid (which closes the cell's editor):
+        ' the drop-down closes first, keeping the text, and the line is saved with it.
+        Seed()
+        OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan")
+        Dim popup As Form = Nothing
+        Dim id = NewDocument(Of Frm_DeliveryChallan)("ctrDeliveryChallan", "Delivery_Challan", Sub(f)
+                                                                                                  Pick(f.TextEdit2, CustomerId)
+                                                                                                  AddLine(f.GridView1, ItemA, 2, 100)
+                                                                                                  f.GridView1.FocusedColumn = f.GridView1.Columns("Description")
+                                                                                                  Dim ed = CellEditor(f.GridView1)
+                                                                                                  GetType(DevExpress.XtraEditors.PopupBaseEdit).GetMethod("ShowPopup", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ed, Nothing)
+                                                                                                  popup = f.OwnedForms.Last()
+                                                                                                  Ui.Find(Of TextBox)(popup, "").Text = "fragile"
+                                                                                                  Ui.ClickOn(CType(GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("_dgv", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.GridView1), Control))
+                                                                                                  ClickItem(f.BarButtonItem1)
+                                                                                              End Sub)
+        Assert.False(Ui.Get(Function() popup.Visible))
+        Assert.Equal("fragile", CStr(Db.Scalar("SELECT Description FROM Delivery_Challan_List WHERE [Challan ID] = " & id)))
+    End Sub
+
     ' ---- sale returns ----
 
     <Fact>

@@ -109,44 +109,19 @@ Namespace DevExpress.Utils
             End If
         End Sub
 
-        ' A mouse button pressed on a window of the program outside the panel (and outside the beak window
-        ' and the windows it owns, such as a drop-down of an editor in it) closes the panel.
-        Private Class OuterClickFilter
-            Implements IMessageFilter
-
-            Private ReadOnly _panel As FlyoutPanel
-
-            Public Sub New(ByVal panel As FlyoutPanel)
-                _panel = panel
-            End Sub
-
-            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
-                Select Case m.Msg
-                    Case &H201, &H204, &H207, &HA1, &HA4, &HA7
-                        Dim c As Control = Control.FromChildHandle(m.HWnd)
-                        If c IsNot Nothing AndAlso _panel.IsOutside(c) Then
-                            c.BeginInvoke(New Action(Sub() _panel.CloseOnOuterClick(Me)))
-                        End If
-                End Select
-                Return False
-            End Function
-        End Class
-
         Private Function IsOutside(ByVal c As Control) As Boolean
             If c Is Me OrElse Contains(c) Then Return False
             If _beakForm Is Nothing Then Return True
             Dim f As Form = TryCast(c.TopLevelControl, Form)
             If f Is Nothing Then Return False
-            Do While f IsNot Nothing
-                If f Is _beakForm Then Return False
-                f = f.Owner
-            Loop
-            Return True
+            Return Not OuterClickFilter.Owns(_beakForm, f)
         End Function
 
         Private Sub WatchOuterClick()
             StopOuterClick()
-            _outerClick = New OuterClickFilter(Me)
+            Dim filter As OuterClickFilter = Nothing
+            filter = New OuterClickFilter(AddressOf IsOutside, Sub(c) c.BeginInvoke(New Action(Sub() CloseOnOuterClick(filter))))
+            _outerClick = filter
             Application.AddMessageFilter(_outerClick)
         End Sub
 
@@ -264,6 +239,39 @@ Namespace DevExpress.Utils
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+    End Class
+
+    ' A mouse button pressed on a window of the program outside a shown window (a flyout panel, its beak window and the
+    ' windows they own, such as a drop-down of an editor in them; an editor's drop-down) calls back with the control
+    ' under the mouse before that control gets the press.
+    Friend Class OuterClickFilter
+        Implements IMessageFilter
+
+        Private ReadOnly _isOutside As Func(Of Control, Boolean)
+        Private ReadOnly _onOuterClick As Action(Of Control)
+
+        Public Sub New(ByVal isOutside As Func(Of Control, Boolean), ByVal onOuterClick As Action(Of Control))
+            _isOutside = isOutside
+            _onOuterClick = onOuterClick
+        End Sub
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Select Case m.Msg
+                Case &H201, &H204, &H207, &HA1, &HA4, &HA7
+                    Dim c As Control = Control.FromChildHandle(m.HWnd)
+                    If c IsNot Nothing AndAlso _isOutside(c) Then _onOuterClick(c)
+            End Select
+            Return False
+        End Function
+
+        ' True where the form is the window or a window it owns, at any depth.
+        Friend Shared Function Owns(ByVal window As Form, ByVal f As Form) As Boolean
+            Do While f IsNot Nothing
+                If f Is window Then Return True
+                f = f.Owner
+            Loop
+            Return False
+        End Function
     End Class
 
     ''' <summary>The content panel inside a FlyoutPanel.</summary>

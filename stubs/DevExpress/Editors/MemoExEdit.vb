@@ -45,6 +45,11 @@ Namespace DevExpress.XtraEditors
             Return host
         End Function
 
+        ' A click outside the drop-down keeps its text, as OK does.
+        Friend Overrides Sub AcceptPopup(content As Control)
+            EditValue = CType(content.Tag, TextBox).Text
+        End Sub
+
         Friend Overrides Sub OnPopupShown(content As Control)
             Dim box As TextBox = CType(content.Tag, TextBox)
             box.Focus()

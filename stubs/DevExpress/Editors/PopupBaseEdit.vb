@@ -11,6 +11,8 @@ Namespace DevExpress.XtraEditors
         Private fPopup As PopupWindow
         Private fClosedAt As Date
         Private fPopupParent As Control
+        Private fPopupOwner As Form
+        Private fOuterClick As DevExpress.Utils.OuterClickFilter
 
         Public Sub New()
             MyBase.New()
@@ -60,13 +62,40 @@ Namespace DevExpress.XtraEditors
             If screenPos.Y + fPopup.Height > area.Bottom Then screenPos.Y = Math.Max(area.Top, PointToScreen(Point.Empty).Y - fPopup.Height)
             If screenPos.X + fPopup.Width > area.Right Then screenPos.X = Math.Max(area.Left, area.Right - fPopup.Width)
             fPopup.Location = screenPos
-            fPopup.Show(FindForm())
+            fPopupOwner = FindForm()
+            If fPopupOwner IsNot Nothing Then AddHandler fPopupOwner.FormClosed, AddressOf PopupOwnerClosed
+            fOuterClick = New DevExpress.Utils.OuterClickFilter(AddressOf IsOutsidePopup, AddressOf CloseOnOuterClick)
+            Application.AddMessageFilter(fOuterClick)
+            fPopup.Show(fPopupOwner)
             fPopup.Activate()
             OnPopupShown(content)
         End Sub
 
         Friend Sub ClosePopup()
             If fPopup IsNot Nothing Then fPopup.Close()
+        End Sub
+
+        ' Outside the drop-down: a window other than it and those it owns, but for the editor's own drop-down button,
+        ' whose click closes it.
+        Private Function IsOutsidePopup(c As Control) As Boolean
+            Dim b As EditorButton = TryCast(c.Tag, EditorButton)
+            If b IsNot Nothing AndAlso (b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.DropDown) AndAlso Contains(c) Then Return False
+            Return Not DevExpress.Utils.OuterClickFilter.Owns(fPopup, TryCast(c.TopLevelControl, Form))
+        End Function
+
+        ' A press outside the drop-down closes it before the press lands, keeping what the editor keeps on such a close
+        ' (a memo's text), as DevExpress does: a grid click that closes the in-cell editor then posts that value.
+        Private Sub CloseOnOuterClick(c As Control)
+            If Not IsPopupOpen Then Return
+            AcceptPopup(fPopup.Content)
+            ClosePopup()
+        End Sub
+
+        Friend Overridable Sub AcceptPopup(content As Control)
+        End Sub
+
+        Private Sub PopupOwnerClosed(sender As Object, e As FormClosedEventArgs)
+            ClosePopup()
         End Sub
 
         ' The drop-down window gave back its content: dispose of it unless the editor keeps it.
@@ -76,6 +105,9 @@ Namespace DevExpress.XtraEditors
 
         Private Sub PopupClosed(sender As Object, e As FormClosedEventArgs)
             Dim hadFocus As Boolean = fPopup.Content.ContainsFocus
+            Application.RemoveMessageFilter(fOuterClick)
+            If fPopupOwner IsNot Nothing Then RemoveHandler fPopupOwner.FormClosed, AddressOf PopupOwnerClosed
+            fPopupOwner = Nothing
             OnPopupClosed(fPopup.Content)
             fPopup = Nothing
             fClosedAt = Date.Now
@@ -112,7 +144,8 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ' The drop-down window: a borderless window under the editor that closes when it loses focus or on Escape.
+    ' The drop-down window: a borderless window under the editor that closes when it loses focus, on a click outside it,
+    ' with its editor's form or on Escape.
     Friend Class PopupWindow
         Inherits Form
 
