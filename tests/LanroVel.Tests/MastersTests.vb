@@ -246,6 +246,25 @@ Public Class MastersTests
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Green Tea'")))
     End Sub
 
+    ' J74: an item edited from Manage Items and saved without its Tax tab shown keeps its HSN code's description.
+    <Fact>
+    Public Sub EditedItemKeepsItsHsnDescription()
+        Db.Scalar("INSERT INTO HSN (HSN_Code, Description, IGST, SGST, CGST, CESS) VALUES ('1701', 'Cane sugar', 5, 2.5, 2.5, 0)")
+        Db.Scalar("INSERT INTO Item ([Item Name], Type, [Company Code], [HSN/SAC], [HSN/SAC Detail], IGST, SGST, CGST, CESS) VALUES ('Sugar', 'Goods', " & _CompanyCode & ", '1701', 'Cane sugar', 5, 2.5, 2.5, 0)")
+        OnDialog(Of Add_New_Item)(Sub(f)
+                                      f.TabbedControlGroup1.SelectedTabPageIndex = 3
+                                      Enter(f.TextEdit7, 48D)
+                                      f.SimpleButton1.PerformClick()
+                                  End Sub)
+        Dim list = Panel(Function() New frmManageItem())
+        Run(Sub()
+                list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Item Name", "Sugar")
+                list.SimpleButton2.PerformClick()
+            End Sub)
+        Assert.Equal(48, CInt(Db.Scalar("SELECT [Selling Price] FROM Item WHERE [Item Name] = 'Sugar'")))
+        Assert.Equal("Cane sugar", Db.Scalar("SELECT Description FROM HSN WHERE HSN_Code = '1701'"))
+    End Sub
+
     ' J87: the waiter master adds a waiter once (a second one of the same name is not added).
     <Fact>
     Public Sub WaiterMaster()
@@ -726,6 +745,19 @@ Public Class MastersTests
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE id = " & business)))
         ' The delete-mode form closed itself and could not be shown: the window of the list takes clicks again.
         Assert.True(Ui.Get(Function() list.FindForm().Enabled))
+    End Sub
+
+    ' J91: the contact list's side panel shows a long name whole: its name label wraps it at its width and grows to hold it.
+    <Fact>
+    Public Sub ContactsSidePanelNameGrowsToHoldALongName()
+        Contact("Krishna Agro Industries Private Limited")
+        Dim list = CType(EditorsTests.OpenList(Function() New frmBusiness(), "rcbusiness"), frmBusiness)
+        Ui.Do(Sub()
+                  list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Business Name", "Krishna Agro Industries Private Limited")
+                  Dim name = list.LabelControl11
+                  Assert.Equal("Krishna Agro Industries Private Limited", name.Text)
+                  Assert.True(name.Height >= TextRenderer.MeasureText(name.Text, name.Font, New Size(name.Width, Integer.MaxValue), TextFormatFlags.WordBreak).Height)
+              End Sub)
     End Sub
 
     ' J91: the contact list's "Print", and the print button of its "Print Preview", put the contacts' text on the default printer.

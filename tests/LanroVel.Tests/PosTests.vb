@@ -851,17 +851,20 @@ Public Class PosTests
     End Sub
 
     ' J25: "Receipt" takes 50 in cash from the customer: the Receipt row, the counter's cash row, and the
-    ' receipt printed with its number.
+    ' receipt printed with its number. Saved empty first, it marks the customer box on the visible form (no scroll bar).
     <Fact>
     Public Sub TakeACustomerPayment()
         Dim pos = OpenCounter()
         Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
         Dim customer = CInt(Db.Scalar("select top 1 id from Business where [Business Name] = 'Visitor'"))
         Dim number As String = Nothing
+        Dim scrolls = True
         Ui.Handlers.Add(Function(f)
                             Dim receipt = TryCast(f, PosReceipt)
                             If receipt Is Nothing Then Return False
                             If number IsNot Nothing Then Return True
+                            Click(receipt.SimpleButton1)
+                            scrolls = receipt.DataLayoutControl1.HorizontalScroll.Visible
                             receipt.LookUpEdit1.EditValue = customer
                             receipt.AmountSpinEdit.EditValue = 50
                             receipt.ImageComboBoxEdit1.EditValue = "Cash"
@@ -877,6 +880,7 @@ Public Class PosTests
         Assert.Equal(customer, CInt(Db.Scalar("select top 1 [Business Name] from Receipt where [Receipt Number] = '" & number & "' order by id desc")))
         Assert.Equal("Cash Receipt", CStr(Db.Scalar("select top 1 [Type] from Staff_Master where Doc_No = '" & number & "' order by id desc")))
         Assert.Contains(number, Shown(New XtraReport1(number)))
+        Assert.False(scrolls)
     End Sub
 
     ' J28 and J31: after a paid bill, "Today Sales", "Cash Counter", "Daily Cash Counter" and "DashBorad"

@@ -112,6 +112,13 @@ Namespace DevExpress.XtraEditors.DXErrorProvider
             Dim rule As ValidationRuleBase = Nothing
             If control Is Nothing OrElse Not fRules.TryGetValue(control, rule) Then Return True
             Dim valid As Boolean = rule.Validate(control, ValueOf(control))
+            ' The mark is drawn inside the editor, at the right end of its text (left of its buttons), over the editor.
+            Dim box = control.Controls.Cast(Of Control)().FirstOrDefault(Function(c) c.Dock = DockStyle.Fill)
+            Dim text = box?.Controls.Cast(Of Control)().FirstOrDefault(Function(c) c.Dock = DockStyle.Fill)
+            Dim right = If(box Is Nothing, control.Width, box.Left + If(text Is Nothing, box.Width, text.Right))
+            Dim before = control.Parent?.Controls.Cast(Of Control)().ToList()
+            fErrors.SetIconPadding(control, right - control.Width - fErrors.Icon.Width - 2)
+            If before IsNot Nothing Then control.Parent.Controls.Cast(Of Control)().Except(before).ToList().ForEach(Sub(m) m.BringToFront())
             fErrors.SetError(control, If(valid, "", If(String.IsNullOrEmpty(rule.ErrorText), "Invalid value", rule.ErrorText)))
             Return valid
         End Function

@@ -75,8 +75,31 @@ Namespace DevExpress.XtraEditors
             Set(value As LabelAutoSizeMode)
                 fAutoSizeMode = value
                 AutoSize = (value = LabelAutoSizeMode.Default OrElse value = LabelAutoSizeMode.Horizontal)
+                FitHeight()
             End Set
         End Property
+
+        ' Vertical: the text wraps at the label's width and the height follows it.
+        Private Sub FitHeight()
+            If fAutoSizeMode <> LabelAutoSizeMode.Vertical Then Return
+            Dim sz As Size = TextRenderer.MeasureText(If(fAllowHtmlString, StripHtml(Text), Text), Font, New Size(Math.Max(1, Width - Padding.Horizontal), Integer.MaxValue), TextFormatFlags.WordBreak)
+            Height = Math.Max(sz.Height, FontHeight) + Padding.Vertical
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            FitHeight()
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            FitHeight()
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            FitHeight()
+        End Sub
 
         ' The text without its HTML tags.
         Friend Shared Function StripHtml(text As String) As String

@@ -314,6 +314,16 @@ Namespace DevExpress.XtraLayout
             EndInit()
         End Sub
 
+        ' Every item's control is made and bound with the form, whichever tab shows it: a control on a page not shown
+        ' yet gets its handle once the form's bindings are set, which reads its bound value (as showing the page would).
+        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            If Not IsHandleCreated Then Return
+            For Each c In _tabs.Values.SelectMany(Function(t) t.TabPages.Cast(Of TabPage)).SelectMany(Function(p) p.Controls.Cast(Of Control))
+                If Not c.IsHandleCreated Then c.Handle.ToString()
+            Next
+        End Sub
+
         ''' <summary>Places every item's control and caption; hidden items' controls are hidden.</summary>
         Friend Sub Arrange()
             If _initCount > 0 OrElse _arranging OrElse _root Is Nothing Then Return
