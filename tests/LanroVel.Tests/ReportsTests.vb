@@ -261,14 +261,15 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' J107, J110, J116, J121: the report's "Report" drop-down offers Quick Print, which prints the searched grid on the
-    ' default printer (a PDF lands from the PDF queue).
+    ' J107, J110, J116, J121, J128: the report's "Report" drop-down offers Quick Print, which prints the searched grid on
+    ' the default printer (a PDF lands from the PDF queue); the Counter Cash Report's page starts with its title.
     <Theory>
     <InlineData("BarButtonItem238", "ctrLedgerReport")>
     <InlineData("BarButtonItem208", "ctrSalesDateReport")>
     <InlineData("BarButtonItem214", "ctrpurchaseDateReport")>
     <InlineData("BarButtonItem232", "ctrInventoryReport")>
-    Public Sub ReportQuickPrint(item As String, category As String)
+    <InlineData("BarButtonItem194", "ctrStaff", "Counter Cash Report")>
+    Public Sub ReportQuickPrint(item As String, category As String, Optional title As String = "")
         Dim screen = FromRibbon(item, category)
         Dim before = PosTests.PdfsIn("PDF")
         Ui.Do(Sub()
@@ -276,7 +277,7 @@ Public Class ReportsTests
                   Part(screen, "SimpleButton1")?.PerformClick()
               End Sub)
         EditorsTests.Click(category, "Quick Print")
-        PosTests.Printed("PDF", before, "")
+        Assert.StartsWith(title, PosTests.Printed("PDF", before, title).Trim())
     End Sub
 
     ' J116: the purchase date-wise report's "Report" preview prints the searched rows under the report's title, every
