@@ -88,7 +88,7 @@ Module NotifyModule
         End If
         _msg.Subject = Name & ": " & _CompayName
         If MEM IsNot Nothing Then
-            ' The first column holds the document's number, which names the PDF.
+            ' The first column holds the document's number (a balance notice's: the contact's name), which names the PDF.
             _msg.Attachments.Add(New Attachment(MEM, row(0).ToString & ".pdf", System.Net.Mime.MediaTypeNames.Application.Pdf))
         End If
         Dim EmailExporter As New RichEditMailMessageExporter(richcontrol, _msg)

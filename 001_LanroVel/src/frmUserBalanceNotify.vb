@@ -8,8 +8,8 @@ Public Class frmUserBalanceNotify
 
     Public Sub New(ByVal id As Integer, ByVal mode As NotifyMode, ByVal MEM As MemoryStream)
         InitializeComponent()
-        ' From, To and Current Balance are read by the template but have no grid column.
-        FillNotify(dt, "SELECT b.[User ID], b.[Business Name], b.[Mobile], b.[Email ID], b.[Address], c.[CompanyName], " & _
+        ' From, To and Current Balance are read by the template but have no grid column. The first column names the mailed PDF.
+        FillNotify(dt, "SELECT b.[Business Name], b.[User ID], b.[Mobile], b.[Email ID], b.[Address], c.[CompanyName], " & _
             "(SELECT MIN(l.[Date]) FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id]) AS [From], " & _
             "(SELECT MAX(l.[Date]) FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id]) AS [To], (SELECT TOP 1 " & _
             "l.[Closing Balance] FROM [Business Balance Ledger] l WHERE l.[Identy] = b.[id] AND l.[Company Code] = @CompanyCode " & _

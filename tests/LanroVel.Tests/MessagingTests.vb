@@ -130,10 +130,11 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J99: a contact's balance message carries the Closing Balance of its newest ledger row for the company.
+    ' J99: a contact's balance message carries the Closing Balance of its newest ledger row for the company; its
+    ' mail's PDF is named after the contact.
     <Fact>
-    Public Sub BusinessBalanceIsSentBySms()
-        Using sms = StartSmsGateway()
+    Public Sub BusinessBalanceIsSentBySmsAndMail()
+        Using sms = StartSmsGateway(), mail = StartMailServer("shop@example.com", "secret")
             Dim business = NewBusiness("98765", "buyer@example.com")
             Insert("INSERT INTO [Business Balance Ledger] ([Date], [Type], Credit, [Company Code], Identy, [Closing Balance]) VALUES (@d, 'Opening', 700, @c, @p0, 700)", business)
             Insert("INSERT INTO [Business Balance Ledger] ([Date], [Type], Debit, [Company Code], Identy, [Closing Balance]) VALUES (@d, 'Adjust', 250, @c, @p0, 450)", business)
@@ -142,6 +143,10 @@ Public Class MessagingTests
             Ui.Get(Function() Child(New frmUserBalanceNotify(business, NotifyMode.SMS, Nothing), False))
             WaitUntil(Function() File.Exists(sms.Folder & "/sms.log"))
             Assert.Contains("""to"":""98765"",""text"":""Your balance is Rs 450", File.ReadAllText(sms.Folder & "/sms.log"))
+            SaveMailSettings("localhost", "shop@example.com", "secret")
+            Ui.Get(Function() Child(New frmUserBalanceNotify(business, NotifyMode.Email, New MemoryStream(Text.Encoding.ASCII.GetBytes("%PDF-1.4"))), False))
+            WaitUntil(Function() File.Exists(Path.Combine(mail.Folder, "1.eml")))
+            Assert.True(File.Exists(Path.Combine(mail.Folder, "1", "Ravi Traders.pdf")))
         End Using
     End Sub
 
