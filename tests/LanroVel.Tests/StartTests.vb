@@ -144,6 +144,29 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TheRememberedConnectionIsUsedAtTheNextStart() ' J02
+        ' Connect To Master takes a PC name without a port: the SQL Server stand-in on its usual one.
+        Dim data = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sql" & Guid.NewGuid().ToString("N"))).FullName
+        Using server = Hosts.Start("dotnet", $"""{MessagingTests.StandIn("SqlServer")}"" --port 1433 --data ""{data}"" --user sa --password Secret1")
+            Hosts.WaitForPort(1433)
+            ' The start applies the schema beside itself, here beside the test host.
+            Dim beside = Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Database")).FullName
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Schema.sql"), Path.Combine(beside, "Schema.sql"), True)
+            ' Two starts with a user settings folder of their own, in domains named as the program's (Mono keeps the
+            ' user settings by that name too).
+            Dim config = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LanroVel.exe.config")
+            Dim saved = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", data)
+            Try
+                Assert.True(OwnDomain.Make(config, "LanroVel.exe").StartThroughConnectToMaster(True))
+                Assert.True(OwnDomain.Make(config, "LanroVel.exe").StartThroughConnectToMaster(False))
+            Finally
+                Environment.SetEnvironmentVariable("XDG_DATA_HOME", saved)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ASecondStartFindsTheDatabaseInPlace() ' J09
         ' The fixture's database had its first start; the program reads the script beside itself.
         Dim beside = Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Database")).FullName
@@ -220,10 +243,10 @@ Public Class OwnDomain
 
     Friend Shared ReadOnly Keys As String() = {"Speech1", "Speech1Seen", "Speech1Key"}
 
-    Friend Shared Function Make(config As String) As OwnDomain
+    Friend Shared Function Make(config As String, Optional name As String = Nothing) As OwnDomain
         Dim setup As New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory,
             .ConfigurationFile = If(config, AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)}
-        Dim domain = AppDomain.CreateDomain("licence" & Guid.NewGuid().ToString("N"), Nothing, setup)
+        Dim domain = AppDomain.CreateDomain(If(name, "licence" & Guid.NewGuid().ToString("N")), Nothing, setup)
         Return CType(domain.CreateInstanceAndUnwrap(GetType(OwnDomain).Assembly.FullName, GetType(OwnDomain).FullName), OwnDomain)
     End Function
 
@@ -345,6 +368,57 @@ Public Class OwnDomain
                        End If
                    End Sub)
         Return {CStr(connects), CStr(shown)}
+    End Function
+
+    ' J02: the program run from its entry point (Mono saves its settings with the entry assembly's configuration) on
+    ' a master PC's registry of this domain's own. With fill, Connect To Master gets the PC name and login typed,
+    ' "Remember everything always" ticked and Connect pressed; without, it is left to its Load and closed if it
+    ' shows. Welcome and What's New are passed; "What you want?"'s Close ends the program. Returns whether the
+    ' start got there.
+    Public Function StartThroughConnectToMaster(fill As Boolean) As Boolean
+        Environment.CurrentDirectory = AccountTests.ProgramFolder()
+        Dim store = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "reg" & Guid.NewGuid().ToString("N"))).FullName
+        GetType(Microsoft.Win32.Registry).Assembly.GetType("Microsoft.Win32.KeyHandler").GetField("user_store", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, store)
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Brasatix Software System", "OnlyForMasterPC", "1")
+        Dim connected = False
+        Dim seen As New HashSet(Of Form)
+        Dim done As New Threading.ManualResetEvent(False)
+        Dim t As New Threading.Thread(Sub()
+                                          Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+                                          AddHandler timer.Tick, Sub()
+                                                                     For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso seen.Add(x)).ToList()
+                                                                         Dim act = Sub(a As Action) f.BeginInvoke(a)
+                                                                         Dim form = TryCast(f, frmConnectionAdmine)
+                                                                         If form IsNot Nothing AndAlso fill Then
+                                                                             form.ButtonEdit1.Text = "127.0.0.1"
+                                                                             form.TextEdit1.Text = "sa"
+                                                                             form.TextEdit2.Text = "Secret1"
+                                                                             form.CheckEdit1.Checked = True
+                                                                             ' A click as the mouse gives it (PerformClick is refused while the form is not yet active).
+                                                                             act(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.SimpleButton2, {EventArgs.Empty}))
+                                                                         ElseIf form IsNot Nothing AndAlso form.DialogResult = DialogResult.None Then
+                                                                             act(AddressOf f.Close)
+                                                                             done.Set()
+                                                                         ElseIf TypeOf f Is frmWelcome Then
+                                                                             act(AddressOf CType(f, frmWelcome).SimpleButton1.PerformClick)
+                                                                         ElseIf TypeOf f Is frmWhats_New Then
+                                                                             act(AddressOf CType(f, frmWhats_New).SimpleButton1.PerformClick)
+                                                                         ElseIf TypeOf f Is SelectMode Then
+                                                                             connected = True
+                                                                             act(AddressOf CType(f, SelectMode).SimpleButton3.PerformClick)
+                                                                             done.Set()
+                                                                         End If
+                                                                     Next
+                                                                 End Sub
+                                          timer.Start()
+                                          AppDomain.CurrentDomain.ExecuteAssembly(GetType(frmConnectionAdmine).Assembly.Location)
+                                      End Sub)
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ' Awaited up to "What you want?" or Connect To Master closed: after Application.Exit, Mono may keep the thread's loop.
+        If Not done.WaitOne(120000) Then Throw New TimeoutException("the start did not get past Connect To Master")
+        Return connected
     End Function
 
     ' J05 and J06 in a registry store of this domain's own: the first run 16 days back, past the start's 15
