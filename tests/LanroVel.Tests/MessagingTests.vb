@@ -470,11 +470,12 @@ Public Class MessagingTests
         If Not known Then
             File.Copy(Path.Combine(folder, "server.pfx"), Path.Combine(keep, "server.pfx"))
             File.Copy(Path.Combine(folder, "ca.pem"), Path.Combine(keep, "ca.pem"))
-            Using p = Process.Start(New ProcessStartInfo("cert-sync", $"--user ""{Path.Combine(keep, "ca.pem")}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                p.StandardOutput.ReadToEnd()
-                p.WaitForExit(60000)
-            End Using
         End If
+        ' trusted in this user's store also where the kept CA was made under another home
+        Using p = Process.Start(New ProcessStartInfo("cert-sync", $"--user ""{Path.Combine(keep, "ca.pem")}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            p.StandardOutput.ReadToEnd()
+            p.WaitForExit(60000)
+        End Using
         Return New MailHost With {.Server = server, .Folder = folder}
     End Function
 
