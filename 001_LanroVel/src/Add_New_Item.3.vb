@@ -40,6 +40,7 @@ Partial Public Class Add_New_Item
             Dim path2 As String = Application.StartupPath & "\\Aikawns\\" & Replace(TextEdit1.Text.Trim, " ", "").Substring(0, 1) & ".png"
             pic = Image.FromFile(path2)
             pic.Save(memoryStream2, ImageFormat.Png)
+            pic.Dispose()
             Dim arrImage2 As Byte() = memoryStream2.ToArray()
             SetCurrentRowValueViaBinding(ItemBindingSource, "Image", arrImage2)
 
@@ -57,6 +58,7 @@ Partial Public Class Add_New_Item
                 Dim path As String = Application.StartupPath & "\\Aikawns\\" & Convert.ToChar(x) & ".png"
                 Dim pic1 As Image = Image.FromFile(path)
                 Exists = AreSameImage(pic2, pic1)
+                pic1.Dispose()
                 If Exists Then
                     Exit For
                 End If
@@ -73,6 +75,7 @@ Partial Public Class Add_New_Item
             Dim path2 As String = Application.StartupPath & "\\Aikawns\\" & Replace(TextEdit1.Text.Trim, " ", "").Substring(0, 1) & ".png"
             pic = Image.FromFile(path2)
             pic.Save(memoryStream2, ImageFormat.Png)
+            pic.Dispose()
             Dim arrImage2 As Byte() = memoryStream2.ToArray()
             SetCurrentRowValueViaBinding(ItemBindingSource, "Image", arrImage2)
         End If
@@ -93,6 +96,7 @@ Partial Public Class Add_New_Item
             End If
         Catch exp As Exception
             ErrorMessage(exp)
+            Exit Sub
         End Try
 
 
