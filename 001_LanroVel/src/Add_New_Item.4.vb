@@ -7,7 +7,7 @@ Partial Public Class Add_New_Item
 
     ''' <summary>
     ''' The rate is split evenly, so 18 gives 9 and 9. Empty or non-numeric text makes CDbl throw,
-    ''' and the two halves keep their previous values.
+    ''' and the two halves are cleared.
     ''' </summary>
     Private Sub IGSTTextEdit_EditValueChanged(sender As Object, e As EventArgs) Handles IGSTTextEdit.EditValueChanged
         Try
@@ -15,6 +15,8 @@ Partial Public Class Add_New_Item
             CGSTTextEdit.Text = CDbl(IGSTTextEdit.Text) / 2
 
         Catch ex As Exception
+            SGSTTextEdit.Text = ""
+            CGSTTextEdit.Text = ""
         End Try
     End Sub
 
@@ -188,12 +190,16 @@ Partial Public Class Add_New_Item
     End Sub
 
     Private Sub TypeTextEdit_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TypeTextEdit.SelectedIndexChanged
+        Dim oldImage As Image = TypeTextEdit.Properties.ContextImage
         If TypeTextEdit.SelectedIndex = 0 Then
             ' The relative path resolves against the current directory, and New Bitmap throws if
             ' the file is missing. Indexes other than 0 and 1 leave the image unchanged.
             TypeTextEdit.Properties.ContextImage = New Bitmap("Images\G.png")
         ElseIf TypeTextEdit.SelectedIndex = 1 Then
             TypeTextEdit.Properties.ContextImage = New Bitmap("Images\S.png")
+        End If
+        If oldImage IsNot Nothing AndAlso oldImage IsNot TypeTextEdit.Properties.ContextImage Then
+            oldImage.Dispose()
         End If
     End Sub
 
