@@ -102,8 +102,9 @@ Partial Class Add_Users
         Me.colUserPassword.Caption = "Password"
         Me.colUserPassword.FieldName = "UserPassword"
         Me.colUserPassword.Name = "colUserPassword"
-        Me.colUserPassword.Visible = True
-        Me.colUserPassword.VisibleIndex = 1
+        Me.colUserPassword.OptionsEditForm.Visible = DevExpress.Utils.DefaultBoolean.[True]
+        Me.colUserPassword.Visible = False
+        Me.colUserPassword.VisibleIndex = -1
         '
         'colRoleMode
         '

@@ -1069,7 +1069,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub ShowEditForm()
             Dim h = FocusedRowHandle
             If Not IsValidRowHandle(h) Then Return
-            Dim cols = GetVisibleColumnList().Where(Function(c) c.OptionsEditForm.Visible <> DefaultBoolean.False AndAlso c.UnboundNode Is Nothing).ToList()
+            ' A hidden column whose OptionsEditForm.Visible is True has its editor in the form too.
+            Dim shown = GetVisibleColumnList()
+            Dim cols = shown.Concat(Columns.Cast(Of GridColumn)().Where(Function(c) c.OptionsEditForm.Visible = DefaultBoolean.True AndAlso Not shown.Contains(c))).Where(Function(c) c.OptionsEditForm.Visible <> DefaultBoolean.False AndAlso c.UnboundNode Is Nothing).ToList()
             Dim f As New Form() With {.Text = "Edit", .Width = Math.Max(200, OptionsEditForm.PopupEditFormWidth), .StartPosition = FormStartPosition.CenterParent, .ShowInTaskbar = False}
             Dim table As New TableLayoutPanel() With {.Dock = DockStyle.Fill, .AutoScroll = True, .Padding = New System.Windows.Forms.Padding(8)}
             Dim perRow = Math.Max(1, OptionsEditForm.EditFormColumnCount)
