@@ -55,7 +55,7 @@ Public Class Add_Users
     Private Sub gridView1_ValidatingEditor(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles GridView1.ValidatingEditor
         Try
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = sender
-            Dim column As DevExpress.XtraGrid.Columns.GridColumn = (TryCast(e, DevExpress.XtraGrid.Views.Grid.EditFormValidateEditorEventArgs)).Column
+            Dim column As DevExpress.XtraGrid.Columns.GridColumn = If(TypeOf e Is DevExpress.XtraGrid.Views.Grid.EditFormValidateEditorEventArgs, DirectCast(e, DevExpress.XtraGrid.Views.Grid.EditFormValidateEditorEventArgs).Column, Nothing)
 
             column = If(column, view.FocusedColumn)
 
@@ -68,8 +68,8 @@ Public Class Add_Users
                 Dim idx As Integer = 0
                 rHandle = GridView1.GetVisibleRowHandle(idx)
                 Do While (rHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle)
-                    Dim myVal As String = CStr(GridView1.GetRowCellValue(rHandle, "UserName"))
-                    If myVal.ToUpper = Convert.ToString(e.Value).ToUpper Then
+                    Dim myVal As String = Convert.ToString(GridView1.GetRowCellValue(rHandle, "UserName"))
+                    If rHandle <> GridView1.FocusedRowHandle AndAlso myVal.ToUpper = Convert.ToString(e.Value).ToUpper Then
                         e.Valid = False
                         e.ErrorText = "Duplicated value"
                         Exit Do
