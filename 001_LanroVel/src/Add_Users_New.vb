@@ -7,6 +7,7 @@ Public Class Add_Users_New
                 Dim Db As New NewsDBMLDataContext()
                 Dim Login As TblLogin = (From i In Db.TblLogins Where i.UserName = TextEdit1.Text Order By i.UserName Descending Select i).FirstOrDefault
                 If Login IsNot Nothing Then
+                    XtraMessageBox.Show("User Name Already Exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Else
                     LoginBindingSource.AddNew()
                     SetCurrentRowValueViaBinding(LoginBindingSource, "UserName", TextEdit1.Text)
@@ -117,6 +118,7 @@ Public Class Add_Users_New
             GridView1.OptionsView.ShowHorizontalLines = DevExpress.Utils.DefaultBoolean.False
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Add User Load " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
 
