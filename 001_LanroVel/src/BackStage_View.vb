@@ -26,9 +26,9 @@ Public Class BackStage_View
                 TransitionManager1.StartTransition(BackstageViewClientControl2)
                 ' All three panels are emptied and a new page is built on every press, so nothing
                 ' typed into an earlier page is kept.
-                BackstageViewClientControl2.Controls.Clear()
-                BackstageViewClientControl4.Controls.Clear()
-                BackstageViewClientControl1.Controls.Clear()
+                ClearPanel(BackstageViewClientControl2)
+                ClearPanel(BackstageViewClientControl4)
+                ClearPanel(BackstageViewClientControl1)
                 BackstageViewClientControl2.Controls.Add(New Backup With {
                     .Top = 0,
                     .Left = 0
@@ -36,9 +36,9 @@ Public Class BackStage_View
                 TransitionManager1.EndTransition()
             Case "Account"
                 TransitionManager1.StartTransition(BackstageViewClientControl4)
-                BackstageViewClientControl2.Controls.Clear()
-                BackstageViewClientControl4.Controls.Clear()
-                BackstageViewClientControl1.Controls.Clear()
+                ClearPanel(BackstageViewClientControl2)
+                ClearPanel(BackstageViewClientControl4)
+                ClearPanel(BackstageViewClientControl1)
                 BackstageViewClientControl4.Controls.Add(New Acount With {
                     .Top = 0,
                     .Left = 0
@@ -46,9 +46,9 @@ Public Class BackStage_View
                 TransitionManager1.EndTransition()
             Case "Info"
                 TransitionManager1.StartTransition(BackstageViewClientControl1)
-                BackstageViewClientControl2.Controls.Clear()
-                BackstageViewClientControl4.Controls.Clear()
-                BackstageViewClientControl1.Controls.Clear()
+                ClearPanel(BackstageViewClientControl2)
+                ClearPanel(BackstageViewClientControl4)
+                ClearPanel(BackstageViewClientControl1)
                 BackstageViewClientControl1.Controls.Add(New Info With {
                     .Top = 0,
                     .Left = 0
@@ -60,6 +60,14 @@ Public Class BackStage_View
             Case "Help"
                 HelpDialoge("Manual", "Help")
         End Select
+    End Sub
+
+    Private Sub ClearPanel(ByVal panel As System.Windows.Forms.Control)
+        While panel.Controls.Count > 0
+            Dim old As System.Windows.Forms.Control = panel.Controls(0)
+            panel.Controls.RemoveAt(0)
+            old.Dispose()
+        End While
     End Sub
 
     Private Sub BackstageViewControl1_Shown(sender As Object, e As EventArgs) Handles BackstageViewControl1.Shown
