@@ -49,7 +49,8 @@ Public Class Backup
 
             If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If .FileName = "" Then Exit Sub
-                Dim cn As New SqlConnection(conn)
+                Try
+                Using cn As New SqlConnection(conn)
 
                 cn.Open()
                 ' The database is addressed by its .mdf file path, so a startup folder of
@@ -60,15 +61,19 @@ Public Class Backup
                 sd.Parameters.AddWithValue("@BackupFile", .FileName)
                 sd.ExecuteNonQuery()
                 cn.Close()
+                End Using
+                Catch ex As Exception
+                    Msg(ex.Message)
+                End Try
             End If
 
         End With
 
     End Sub
     Public Sub BackUp(ByVal path As String, ByVal connectionString As String)
+        Dim serverConnection As ServerConnection = Nothing
         Try
 
-            Dim serverConnection As ServerConnection
             serverConnection = New ServerConnection(connectionString)
             serverConnection.Connect()
             Dim server As New Server(serverConnection)
@@ -90,6 +95,8 @@ Public Class Backup
 
             System.IO.File.AppendAllText(a, Environment.NewLine & "Local Restore " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             MessageBox.Show(ex.ToString, "Error Message")
+        Finally
+            If serverConnection IsNot Nothing AndAlso serverConnection.IsOpen Then serverConnection.Disconnect()
         End Try
 
     End Sub
@@ -120,7 +127,7 @@ Public Class Backup
 
                 If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
                     If .FileName = "" Then Exit Sub
-                    Dim cn As New SqlConnection(conn)
+                    Using cn As New SqlConnection(conn)
 
                     cn.Open()
                     ' Same path rule as the local backup: strip the build folder so the database
@@ -138,6 +145,7 @@ Public Class Backup
                     sd.ExecuteNonQuery()
                     MessageBox.Show("Restore Database Successfully.....", "Error Message")
                     cn.Close()
+                    End Using
                 End If
 
             End With

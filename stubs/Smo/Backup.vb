@@ -16,6 +16,16 @@ Namespace Microsoft.SqlServer.Management.Common
             If SqlConnectionObject.State <> ConnectionState.Open Then SqlConnectionObject.Open()
         End Sub
 
+        Public ReadOnly Property IsOpen As Boolean
+            Get
+                Return SqlConnectionObject.State = ConnectionState.Open
+            End Get
+        End Property
+
+        Public Sub Disconnect()
+            SqlConnectionObject.Close()
+        End Sub
+
     End Class
 
 End Namespace
