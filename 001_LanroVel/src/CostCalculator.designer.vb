@@ -121,6 +121,7 @@ Partial Class CostCalculator
         Me.PanelControl3.Controls.Add(Me.vImageBaseAmt)
         Me.PanelControl3.Controls.Add(Me.LabelControl2)
         Me.PanelControl3.Controls.Add(Me.GroupControl11)
+        Me.PanelControl3.Controls.Add(Me.GroupControl12)
         Me.PanelControl3.Location = New System.Drawing.Point(12, 12)
         Me.PanelControl3.Name = "PanelControl3"
         Me.PanelControl3.Size = New System.Drawing.Size(892, 290)
