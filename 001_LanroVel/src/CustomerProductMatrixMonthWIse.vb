@@ -45,12 +45,12 @@ Public Class CustomerProductMatrixMonthWIse
 
         RibbonPage1.Name = PageCaptionAndName(1)
         For Each c As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If (c.Name Is RibbonPageCategory001.Name) Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory001)
+            If (c.Name = RibbonPageCategory001.Name) Then
+                Startup.RibbonControl1.PageCategories.Remove(c)
                 Startup.RibbonControl1.Pages.Remove(RibbonPage1)
+                Exit For
             End If
         Next c
-        Startup.RibbonControl1.SelectedPage = RibbonPage1
         RibbonPageCategory001.Pages.Add(RibbonPage1)
 
         BarBtn_Quick_Print = New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
@@ -212,6 +212,7 @@ Public Class CustomerProductMatrixMonthWIse
         ' Groups appear in this order: Action, Refresh, Export To Excel, View, Additional.
         RibbonPage1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {RibbonPageGroup3, RibbonPageGroup2, RibbonPageGroup1, RibbonPageGroup7_1, RibbonPageGroup7_0})
         Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory001)
+        Startup.RibbonControl1.SelectedPage = RibbonPage1
     End Sub
 
     ''' <summary>
@@ -277,10 +278,16 @@ Public Class CustomerProductMatrixMonthWIse
             ' The task is never awaited, so errors inside it do not reach this Catch.
             Dim thd = Task.Run(Sub()
                                    Me.Invoke(Sub()
-                                                 Me.BusinessTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Business, GlobalModule._CompanyCode)
-                                                 Me.CreateOwnPage({"InventoryReport", "ctrInventoryReport"}, Color.FromArgb(146, 200, 152), {"Inventory Report", "pagesforInventoryReport"})
-                                                 refresh()
-                                                 GlobalModule.StopAnimation()
+                                                 Try
+                                                     Me.BusinessTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Business, GlobalModule._CompanyCode)
+                                                     Me.CreateOwnPage({"InventoryReport", "ctrInventoryReport"}, Color.FromArgb(146, 200, 152), {"Inventory Report", "pagesforInventoryReport"})
+                                                     refresh()
+                                                 Catch ex As Exception
+                                                     Dim strb As String = System.Environment.NewLine + "INVENTORY REPORT LOAD" + System.Environment.NewLine + ex.ToString()
+                                                     System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", strb)
+                                                 Finally
+                                                     GlobalModule.StopAnimation()
+                                                 End Try
                                              End Sub)
                                End Sub)
 
