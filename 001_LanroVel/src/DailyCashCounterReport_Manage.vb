@@ -22,13 +22,12 @@ Public Class DailyCashCounterReport_Manage
         Dim tab1 As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         tab1.Name = PageCaptionAndName(1)
         For Each itmf As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If itmf.Name Is NewgroupCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(NewgroupCategory) : Startup.RibbonControl1.Pages.Remove(tab1)
+            If itmf.Name = NewgroupCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(itmf) : Exit For
             End If
         Next
-        ' The page is selected before it is placed in a category. The category joins the ribbon
-        ' only at the end, after every group is built.
-        Startup.RibbonControl1.SelectedPage = tab1
+        ' The page is placed in a category here. The category joins the ribbon only at the end,
+        ' after every group is built, and the page is selected then.
         NewgroupCategory.Pages.Add(tab1)
         Dim barbtnreportprint As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         ' Every item takes its Id from the ribbon manager so it does not collide with items
@@ -151,6 +150,7 @@ Public Class DailyCashCounterReport_Manage
         roup2.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnshowfooter, btnfixedgroup, btnslider})
         tab1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {groupreport, groupeditdelete1, group8, roup2, group3})
         Startup.RibbonControl1.PageCategories.Add(NewgroupCategory)
+        Startup.RibbonControl1.SelectedPage = tab1
     End Sub
 #End Region
 #Region "Export To Excel Code"
@@ -215,10 +215,10 @@ Public Class DailyCashCounterReport_Manage
         Try
             ' Task.Run returns at once and the Invoke marshals the whole block back onto the UI
             ' thread, so the work runs there anyway. This Try only covers starting the task: an
-            ' exception inside the block ends up on the unobserved task and never reaches this
-            ' Catch.
+            ' exception inside the block is logged by the Catch inside the block.
             Dim task121 = System.Threading.Tasks.Task.Run(Sub()
                                                               Me.Invoke(Sub()
+                                                                            Try
                                                                             DateEdit1.DateTime = Now.Date.AddMonths(-1)
                                                                             DateEdit2.DateTime = Now.Date
                                                                             CreateOwnPage({"DailyCashCounterReport", "ctrDailyCashCounterReport"}, Color.FromArgb(146, 200, 152), {"Daily Cash Counter Report", "pagesforDailyCashCounterReport"})
@@ -228,6 +228,11 @@ Public Class DailyCashCounterReport_Manage
                                                                             refresh()
                                                                             FillCounter()
                                                                             StopAnimation()
+                                                                            Catch exLoad As Exception
+                                                                                StopAnimation()
+                                                                                Dim pathLoad As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+                                                                                File.AppendAllText(pathLoad, Environment.NewLine & "DAILY CASH COUNTER REPORT LOAD" & Environment.NewLine & exLoad.ToString & exLoad.StackTrace.Substring(exLoad.StackTrace.LastIndexOf("c")))
+                                                                            End Try
                                                                         End Sub)
                                                           End Sub)
         Catch ex As Exception
@@ -251,7 +256,9 @@ Public Class DailyCashCounterReport_Manage
         Try
             GridView1.ShowPrintPreview()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Print", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Dim path As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+            File.AppendAllText(path, Environment.NewLine & "DAILY CASH COUNTER REPORT PRINT" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 #End Region
