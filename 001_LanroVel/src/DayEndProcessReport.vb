@@ -23,13 +23,13 @@ Public Class DayEndProcessReport
         Dim newPage As DevExpress.XtraBars.Ribbon.RibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         newPage.Name = PageCaptionAndName(1)
         For Each pageCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If pageCategory.Name Is newCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(newCategory)
+            If pageCategory.Name = newCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(pageCategory)
                 Startup.RibbonControl1.Pages.Remove(newPage)
+                Exit For
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = newPage
         newCategory.Pages.Add(newPage)
 
         '' CREATE REPORT
@@ -62,7 +62,7 @@ Public Class DayEndProcessReport
         btnExportToPDF.AllowStubGlyph = DefaultBoolean.True
         ExportToItem.AddItems(New BarButtonItem() {btnExportToPDF})
 
-        pops.ItemLinks.AddRange(New BarItem() {btnQuickPrint})
+        pops.ItemLinks.AddRange(New BarItem() {btnQuickPrint, ExportToItem})
         barBtnCreateReportNormal.DropDownControl = pops
 
         ''CREATE REPORT
@@ -208,6 +208,7 @@ Public Class DayEndProcessReport
         newPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {rgbiReportPrint, rgbiRefresh, rgbiExportToExcel, rgbiView, rgbiAdditional})
         ' Added only after every group is built, so the category appears complete.
         Startup.RibbonControl1.PageCategories.Add(newCategory)
+        Startup.RibbonControl1.SelectedPage = newPage
 
     End Sub
 
@@ -233,6 +234,7 @@ Public Class DayEndProcessReport
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' AppendAllText creates log.txt but not the Setting folder. If that folder is missing,
             ' the handler itself throws.
             Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
@@ -278,14 +280,20 @@ Public Class DayEndProcessReport
             ' covers today only, and StopAnimation runs only after both fills return.
             Dim p As System.Threading.Tasks.Task = Task.Run(Sub()
                                                                 Me.Invoke(Sub()
-                                                                              DateEdit1.DateTime = Now.Date
-                                                                              DateEdit2.DateTime = Now.Date
-                                                                              CreateOwnPage(New String() {"DayEndProcessReport", "ctrDayEndProcessReport"}, Color.FromArgb(146, 200, 152), {"Day End Process Report", "pagesforDayEndProcessReport"})
-                                                                              ' Runs before FillCounter, so the first query goes
-                                                                              ' out with an empty counter text.
-                                                                              refresh()
-                                                                              FillCounter()
-                                                                              GlobalModule.StopAnimation()
+                                                                              Try
+                                                                                  DateEdit1.DateTime = Now.Date
+                                                                                  DateEdit2.DateTime = Now.Date
+                                                                                  CreateOwnPage(New String() {"DayEndProcessReport", "ctrDayEndProcessReport"}, Color.FromArgb(146, 200, 152), {"Day End Process Report", "pagesforDayEndProcessReport"})
+                                                                                  ' Runs before FillCounter, so the first query goes
+                                                                                  ' out with an empty counter text.
+                                                                                  refresh()
+                                                                                  FillCounter()
+                                                                                  GlobalModule.StopAnimation()
+                                                                              Catch loadEx As Exception
+                                                                                  GlobalModule.StopAnimation()
+                                                                                  Dim loadLogFile As String = Application.StartupPath & "\\Setting\\log.txt"
+                                                                                  File.AppendAllText(loadLogFile, Environment.NewLine & " DAY END PROCESS REPORT LOAD" & Environment.NewLine & loadEx.ToString + loadEx.StackTrace.Substring(loadEx.StackTrace.LastIndexOf("c")))
+                                                                              End Try
                                                                           End Sub)
                                                             End Sub)
         Catch ex As Exception
