@@ -136,6 +136,8 @@ Partial Class DeliveryChallan
         Me.GridView1.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 14.25!)
         Me.GridView1.Appearance.Row.Options.UseFont = True
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colBusinessName, Me.colChallanID, Me.colChallanDate, Me.colDueDate, Me.colBillingAddress, Me.colShippingAddress, Me.colTotalDiscount, Me.colTotalTaxable, Me.colGrandTotal, Me.colid, Me.colGroupName})
+        GridFormatRule1.ApplyToRow = True
+        GridFormatRule1.Column = Me.colDueDate
         GridFormatRule1.Name = "Format0"
         FormatConditionRuleDateOccuring1.DateType = CType((DevExpress.XtraEditors.FilterDateType.Today Or DevExpress.XtraEditors.FilterDateType.Yesterday), DevExpress.XtraEditors.FilterDateType)
         FormatConditionRuleDateOccuring1.PredefinedName = "Red Text"
