@@ -34,9 +34,9 @@ Public Class DeliveryChallan
         Dim page As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
         Dim g As RibbonPageCategory
         HideAllHeader()
-        For Each g In Startup.RibbonControl1.TotalPageCategory.Collection
-            If g.Name Is Category.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(Category)
+        For Each g In Startup.RibbonControl1.TotalPageCategory.Collection.Cast(Of RibbonPageCategory)().ToList()
+            If g.Name = Category.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(g)
                 Startup.RibbonControl1.Pages.Remove(page)
             End If
         Next
@@ -66,7 +66,7 @@ Public Class DeliveryChallan
                                                        dc.SubmitChanges()
                                                        ' Items are matched on the challan's id, the same
                                                        ' key the item grid filters on.
-                                                       Dim items = From i In dc.Delivery_Challan_Lists.AsEnumerable Where i.Challan_ID = rowId Select i
+                                                       Dim items = (From i In dc.Delivery_Challan_Lists.AsEnumerable Where i.Challan_ID = rowId Select i).ToList
                                                        If items IsNot Nothing Then
                                                            For Each item In items
                                                                dc.Delivery_Challan_Lists.DeleteOnSubmit(item)
@@ -242,6 +242,7 @@ Public Class DeliveryChallan
                     ' that challan.
                     xtr.FilterString = "id=" & rowid.ToString()
                 End If
+                WaitStop()
 
 
                 Select Case Mode
@@ -255,8 +256,7 @@ Public Class DeliveryChallan
                         Dim tool As New DevExpress.XtraReports.UI.ReportPrintTool(xtr)
                         WaitStop()
                         tool.ShowPreviewDialog()
-                    Case LanroVel.Reporting.MAIL_RECEIPT
-                    Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                    Case LanroVel.Reporting.MAIL_RECEIPT, LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim stream As New IO.MemoryStream
                         xtr.ExportToPdf(stream)
                         ' Rewinding puts the reader at the first byte of the PDF. The stream is
@@ -308,6 +308,7 @@ Public Class DeliveryChallan
             Else : Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            WaitStop()
             ' Visual Basic does not escape backslashes, so the path contains doubled separators,
             ' which Windows file calls accept. The Setting folder must already exist, or
             ' AppendAllText throws out of this handler.
@@ -350,7 +351,7 @@ Public Class DeliveryChallan
             ' "System.Nullable`1[System.DateTime]" and gets no clock icon.
             If column.ColumnType.ToString = "System.DateTime" Then navItem.SmallImage = ImageCollection1.Images("Time_16x16.png")
             Select Case column.FieldName.ToLower
-                Case "id", "Company Code" : Continue For
+                Case "id", "company code" : Continue For
             End Select
 
             navGroupSortAsc.ItemLinks.Add(navItem)
