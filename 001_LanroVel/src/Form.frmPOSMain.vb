@@ -157,6 +157,7 @@ Partial Public Class frmPOSMain
             Me.txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(c))
             Me.cmbBank.Visible = False
             Me.CmbWallet.Visible = False
+            Me.txtDetail.Visible = True
 
             lbltype.Text = "CASH"
             PnlDetail.Visible = True
@@ -191,7 +192,7 @@ Partial Public Class frmPOSMain
             ' The Save button is enabled only when the paid rows add up to exactly the bill total.
             ' A sum above or below the total leaves the button as it was, and nothing here
             ' disables it again.
-            If totalamt = CDbl(LabelControl10.Text) Then
+            If CDec(totalamt) = CDec(CDbl(LabelControl10.Text)) Then
                 SimpleButton15.Enabled = True
             End If
             Clear()
@@ -296,6 +297,7 @@ Partial Public Class frmPOSMain
             Me.PnlDetail.Visible = True
             Me.Panel4.Visible = False
             Me.Panel5.Visible = False
+            Me.txtDetail.Visible = True
             lbltype.Text = "ONAC"
             PnlDetail.Visible = True
             txtAmount.Focus()
@@ -318,7 +320,7 @@ Partial Public Class frmPOSMain
 
             Dim totalamt As Double = Convert.ToDouble(dtDetail.Compute("SUM(Amount)", ""))
 
-            If totalamt = CDbl(LabelControl10.Text) Then
+            If CDec(totalamt) = CDec(CDbl(LabelControl10.Text)) Then
                 SimpleButton15.Enabled = True
             End If
         Catch ex As Exception

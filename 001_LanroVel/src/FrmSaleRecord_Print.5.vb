@@ -164,6 +164,7 @@ Partial Public Class FrmSaleRecord_Print
             txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(vGGtotal))
             cmbBank.Visible = False
             CmbWallet.Visible = False
+            txtDetail.Visible = True
             lbltype.Text = "CASH"
 
             PnlDetail.Visible = True
@@ -198,7 +199,7 @@ Partial Public Class FrmSaleRecord_Print
             Dim Paidamount As Double = Convert.ToDouble(dtDetail.Compute("SUM(Amount)", ""))
             ' Printing is enabled only on an exact match with the grand total. An underpaid or
             ' overpaid total leaves the button as it was, and nothing here disables it again.
-            If Paidamount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal)) Then
+            If CDec(Paidamount) = CDec(Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))) Then
                 SimpleButton15.Enabled = True
             End If
             ' This is reached only when the line was added, so a rejected entry stays on screen

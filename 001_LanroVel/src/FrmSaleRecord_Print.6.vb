@@ -24,6 +24,7 @@ Partial Public Class FrmSaleRecord_Print
             PnlDetail.Visible = True
             Panel4.Visible = False
             Panel5.Visible = False
+            txtDetail.Visible = True
             lbltype.Text = "ONAC"
             PnlDetail.Visible = True
             txtAmount.Focus()
@@ -49,7 +50,7 @@ Partial Public Class FrmSaleRecord_Print
             Dim g_val1 As Double = Convert.ToDouble(dtDetail.Compute("SUM(Amount)", ""))
             ' Completion is enabled only on an exact match with the grand total. Nothing here
             ' turns it off again.
-            If g_val1 = Convert.ToDouble(GetRowValue(Me.GridView1, colGrandTotal)) Then
+            If CDec(g_val1) = CDec(Convert.ToDouble(GetRowValue(Me.GridView1, colGrandTotal))) Then
                 SimpleButton4.Enabled = True
             End If
 
