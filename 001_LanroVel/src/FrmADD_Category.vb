@@ -19,7 +19,7 @@ Public Class FrmADD_Category
             Me.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
