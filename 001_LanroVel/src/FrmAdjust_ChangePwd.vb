@@ -47,6 +47,12 @@ Public Class FrmAdjust_ChangePwd
             If blogin Is Nothing Then
                 MessageBox.Show("Password is incorrect")
             Else
+                Dim rowIndex As Integer = LoginBindingSource.Find("id", _UserName)
+                If rowIndex < 0 Then
+                    MessageBox.Show("Password is incorrect")
+                    Exit Sub
+                End If
+                LoginBindingSource.Position = rowIndex
                 SetCurrentRowValueViaBinding(LoginBindingSource, "id", _UserName)
                 SetCurrentRowValueViaBinding(LoginBindingSource, "Adjust_Pwd", txtNewPwd.Text)
                 Validate()
