@@ -6,7 +6,7 @@ Public Class FrmBusinessAssignPriceList
         Try
             ' Convert.ToInt32 turns an empty (Nothing) selection into 0, so an empty lookup fails
             ' this test. Both sides are always evaluated because And does not short-circuit.
-            If Not (Convert.ToInt32(LookUpEdit1.EditValue) = 0) And Not (Convert.ToInt32(LookUpEdit2.EditValue) = 0) Then
+            If Convert.ToInt32(LookUpEdit1.EditValue) > 0 And Convert.ToInt32(LookUpEdit2.EditValue) > 0 Then
                 Dim ServerConnection As DataClasses1DataContext = New DataClasses1DataContext
                 Dim NewBusiness_PriceList As Business_PriceList = New Business_PriceList
                 ' Any stored row for this business blocks a new link, whatever price list it
@@ -40,6 +40,7 @@ Public Class FrmBusinessAssignPriceList
                 MessageBox.Show("Please Select Category or Price List", "Warring", MessageBoxButtons.OK)
             End If
         Catch ex As Exception
+            MessageBox.Show("Price List could not be saved." & Environment.NewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & " Business Price List Save" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 
@@ -81,6 +82,8 @@ Public Class FrmBusinessAssignPriceList
             End If
 
         Catch ex As Exception
+            Me.DrateNex_OfficeDataSet.Business_PriceList.RejectChanges()
+            XtraMessageBox.Show("Record could not be deleted." & Environment.NewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & " Business Price List DoubleClick " & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
