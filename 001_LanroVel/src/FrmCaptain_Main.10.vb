@@ -48,15 +48,8 @@ Partial Public Class FrmCaptain_Main
                     .POSfinalpayment = Settle.POSfinalpayment + (GetRowValue(GridView5, colIGSTAmt_) + GetRowValue(GridView5, colSGSTAmt_) + GetRowValue(GridView5, colCGSTAmt_) + GetRowValue(GridView5, colCESSAmt_) + GetRowValue(GridView5, colTotalAmt_)) - (ParkList.IGST_Amt_ + ParkList.CGST_Amt_ + ParkList.CESS_Amt_ + ParkList.SGST_Amt_ + ParkList.Total_Amt_)
                 End With
 
-                ' A failed save here is only logged. The line is still updated, and the next
-                ' SubmitChanges on the same context sends whatever is still pending.
-                Try
-                    Db.SubmitChanges()
-                Catch ex As Exception
-                    Dim filepath = Application.StartupPath & "\\Setting\\log.txt"
-                    File.AppendAllText(filepath, Environment.NewLine & "POS Minus Park Update" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
-                End Try
-
+                ' The bill is saved together with the line below, in one SubmitChanges, so both
+                ' are stored or neither is.
                 With ParkList
                     ' Saving is filled from the same column as WithoutGSTRate_New.
                     .Saving = Convert.ToDouble(GetRowValue(GridView5, colWithoutGSTRate_New))
