@@ -62,6 +62,7 @@ Partial Public Class FrmCaptain_Main
             ' Subtracts one from the focused row's quantity and then rebuilds the display weight
             ' the same way as btnPlus.
             I = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity) - 1
+            If I < 1 Then Exit Sub
 
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, I)
 
@@ -386,7 +387,8 @@ Partial Public Class FrmCaptain_Main
 
 
         Catch ex As Exception
-
+            System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "POS Load Park List" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            XtraMessageBox.Show("Parked items could not be loaded completely.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
 
@@ -397,9 +399,9 @@ Partial Public Class FrmCaptain_Main
         Try
 
 
-            ' Nothing happens unless text is selected in CmbType. The value saved below is
+            ' Nothing happens unless CmbType has text. The value saved below is
             ' CmbType.Text, not SelectedText.
-            If Not CmbType.SelectedText = "" Then
+            If Not CmbType.Text = "" Then
                 If GblTableId Then
 
 
@@ -421,14 +423,14 @@ Partial Public Class FrmCaptain_Main
 
                         Try
 
-                            ' If SubmitChanges fails, the empty Catch swallows it. No success
+                            ' If SubmitChanges fails, the Catch shows the error. No success
                             ' message is shown and CmbType keeps its text.
                             db.SubmitChanges()
 
                             XtraMessageBox.Show("SuccessFull Edit Type", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             CmbType.SelectedText = ""
-                        Catch
-
+                        Catch ex As Exception
+                            XtraMessageBox.Show("Type could not be saved." & Environment.NewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
 
                     End If

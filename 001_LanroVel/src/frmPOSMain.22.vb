@@ -184,8 +184,9 @@ Partial Public Class frmPOSMain
     Private Sub btnMinus_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles btnMinus.ButtonClick
         Try
 
-            ' Nothing here stops the quantity at zero: 1 becomes 0, and 0 becomes -1.
+            ' The quantity stops at 1: a line of 1 is left as it is.
             Dim value As Integer = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity) - 1
+            If value < 1 Then Exit Sub
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, value)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, value.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
             ' Same posting sequence as the plus button, and it needs at least three visible
