@@ -74,6 +74,7 @@ Partial Public Class FrmCaptain_Main
                 Panel1.Visible = False
 
             Catch ex As Exception
+                DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
             End Try
         End If
 
@@ -130,6 +131,7 @@ Partial Public Class FrmCaptain_Main
             Panel2.Visible = False
 
         Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
         End Try
 
     End Sub

@@ -13,6 +13,10 @@ Namespace DevExpress.XtraEditors
             Return System.Text.RegularExpressions.Regex.Replace(text.Replace("<br>", vbCrLf), "<[^>]+>", "")
         End Function
 
+        Public Shared Function Show(ByVal text As String) As DialogResult
+            Return MessageBox.Show(PlainText(text))
+        End Function
+
         Public Shared Function Show(ByVal text As String, ByVal caption As String) As DialogResult
             Return MessageBox.Show(PlainText(text), PlainText(caption))
         End Function
