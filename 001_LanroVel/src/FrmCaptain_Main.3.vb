@@ -288,13 +288,13 @@ Partial Public Class FrmCaptain_Main
                 ' handler below only logs, and catches failures raised while handling the inner
                 ' one.
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Park 2" _
-                                                & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(Math.Max(0, ex.StackTrace.LastIndexOf("c"))))
                 ErrorMessage(ex)
             End Try
 
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Park " _
-                                            & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                            & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(Math.Max(0, ex.StackTrace.LastIndexOf("c"))))
         End Try
 
     End Sub
