@@ -214,9 +214,9 @@ Partial Public Class FrmCaptain_Main
                 For l = 0 To (GridView5.DataRowCount - 1)
                     Dim itemID As Integer = CInt(GridView5.GetRowCellValue(l, colItem))
                     ' Quantity is read before the filter, so every row, including ones already
-                    ' saved, must convert to Integer. CInt rounds half to even, so 2.5 becomes 2
-                    ' and 3.5 becomes 4.
-                    Dim Quantity As Integer = CInt(GridView5.GetRowCellValue(l, colQuantity))
+                    ' saved, must convert to a number. It is kept as a Double, so fractional
+                    ' quantities are stored as shown.
+                    Dim Quantity As Double = Convert.ToDouble(GridView5.GetRowCellValue(l, colQuantity))
 
                     ' Only rows whose invoice code reads "0" are new and saved here. Rows from
                     ' earlier rounds are skipped, and an empty cell converts to "" and is skipped

@@ -19,8 +19,9 @@ Partial Public Class FrmCaptain_Main
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Public Sub save_Park()
+        Dim db As DataClasses1DataContext = Nothing
         Try
-            Dim db As New DataClasses1DataContext
+            db = New DataClasses1DataContext
             Try
                 ' The KOT counter is advanced from the label value and committed before any park
                 ' row. It stays advanced even if the rest of the save fails.
@@ -31,9 +32,11 @@ Partial Public Class FrmCaptain_Main
             Catch ex As Exception
                 ' A failure here is logged and shown, but the save still goes on.
                 IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt",
-                                          Environment.NewLine + "Pos Save1" + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                          Environment.NewLine + "Pos Save1" + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(Math.Max(0, ex.StackTrace.LastIndexOf("c"))))
                 ErrorMessage(ex)
             End Try
+            db.Connection.Open()
+            db.Transaction = db.Connection.BeginTransaction()
             Dim Value As Integer
             ' This takes the newest park record, by highest id, for this table, order type and
             ' company.
@@ -136,9 +139,8 @@ Partial Public Class FrmCaptain_Main
             Dim kotnumber As Integer = 0
             For i = 0 To GridView5.DataRowCount - 1
                 Dim item As Integer = CInt(GridView5.GetRowCellValue(i, colItem))
-                ' CInt rounds the quantity to a whole number with banker's rounding before it is
-                ' stored as a Double. For example, 1.5 becomes 2 and 2.5 becomes 2.
-                Dim qty As Integer = CInt(GridView5.GetRowCellValue(i, colQuantity))
+                ' The quantity is kept as a Double, so fractional quantities are stored as shown.
+                Dim qty As Double = Convert.ToDouble(GridView5.GetRowCellValue(i, colQuantity))
                 ' Only rows whose invoice code is "0" are inserted. Rows with any other code are
                 ' skipped, as they are on every later save.
                 If Convert.ToString(GridView5.GetRowCellValue(i, colInvoiceCode)) = "0" Then
@@ -218,13 +220,15 @@ Partial Public Class FrmCaptain_Main
 
                     End With
                     db.Park_List1s.InsertOnSubmit(isDataadd)
-                    ' Each line is committed on its own. A failure partway leaves the earlier
-                    ' lines and the park totals saved, and skips the ticket and the table status.
+                    ' Each line is sent on its own inside the save's transaction. A failure partway
+                    ' rolls back the park and its lines, and skips the ticket and the table status.
                     db.SubmitChanges()
 
                 End If
 
             Next
+            db.Transaction.Commit()
+            db.Connection.Close()
 
             If ChkKotPrint.Checked = True Then
 
@@ -243,19 +247,21 @@ Partial Public Class FrmCaptain_Main
                     .Type = "Running Table"
                 End With
 
-                ' A failure to mark the table as running is ignored without any log or message.
+                ' A failure to mark the table as running is shown to the user.
                 Try
                     dbss.SubmitChanges()
                 Catch ex As Exception
-
+                    ErrorMessage(ex)
                 End Try
             End If
 
         Catch ex As Exception
-            ' The outer handler only writes to the log file. No message is shown, and the caller
-            ' is not told that the save stopped partway.
+            ' The outer handler rolls back any uncommitted park rows, writes to the log file and
+            ' shows the error.
+            If db IsNot Nothing Then db.Connection.Close()
             IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt",
-                                Environment.NewLine + "Pos Save Park " + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                Environment.NewLine + "Pos Save Park " + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(Math.Max(0, ex.StackTrace.LastIndexOf("c"))))
+            ErrorMessage(ex)
         End Try
 
     End Sub

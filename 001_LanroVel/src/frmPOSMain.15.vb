@@ -74,14 +74,14 @@ Partial Public Class frmPOSMain
                     End If
                     Dim bol As Integer = 0
                     Dim Item As Integer = 0
-                    Dim Quantity As Integer = 0
+                    Dim Quantity As Double = 0
 
                     ' DataRowCount counts the rows the view currently shows, so rows hidden by a
                     ' grid filter are not saved.
                     For i As Integer = 0 To GridView5.DataRowCount - 1
                         Item = GridView5.GetRowCellValue(i, colItem)
-                        ' Assigning to an Integer rounds a fractional quantity to a whole number.
-                        ' The rounded value is stored in Quantity and Quantity_Pending.
+                        ' The quantity is kept as a Double, so a fractional quantity is stored as
+                        ' shown in Quantity and Quantity_Pending.
                         Quantity = GridView5.GetRowCellValue(i, colQuantity)
                         Dim checkTemp As String = Convert.ToString(GridView5.GetRowCellValue(i, colInvoiceCode))
                         ' This string test has to match the RowFilter above, or the header totals
@@ -187,7 +187,7 @@ Partial Public Class frmPOSMain
                     db.SubmitChanges()
                     Dim bol As Integer = 0
                     Dim Item As Integer = 0
-                    Dim Quantity As Integer = 0
+                    Dim Quantity As Double = 0
 
                     Dim Kot_No As Integer = 0
                     For i As Integer = 0 To GridView5.DataRowCount - 1

@@ -97,9 +97,9 @@ Partial Public Class frmPOSMain
 
                     For i As Integer = 0 To GridView5.DataRowCount - 1
                         Dim Item_Code As Integer = GridView5.GetRowCellValue(i, colItem)
-                        ' The implicit conversion to Integer rounds a fractional quantity, so 2.5
-                        ' becomes 2.
-                        Dim Item_Quantity As Integer = GridView5.GetRowCellValue(i, colQuantity)
+                        ' The quantity is kept as a Double, so fractional quantities are stored as
+                        ' shown.
+                        Dim Item_Quantity As Double = GridView5.GetRowCellValue(i, colQuantity)
                         Dim InvoiceCode As String = Convert.ToString(GridView5.GetRowCellValue(i, colInvoiceCode))
                         ' Only rows with invoice code "0" are inserted. Rows with any other code
                         ' are skipped by this save.
@@ -226,7 +226,7 @@ Partial Public Class frmPOSMain
                     Dim Kot_no As Integer = 0
                     For i As Integer = 0 To GridView5.DataRowCount - 1
                         Dim Item_Code As Integer = GridView5.GetRowCellValue(i, colItem)
-                        Dim Item_Quantity As Integer = GridView5.GetRowCellValue(i, colQuantity)
+                        Dim Item_Quantity As Double = GridView5.GetRowCellValue(i, colQuantity)
                         Dim InvoiceCode As String = Convert.ToString(GridView5.GetRowCellValue(i, colInvoiceCode))
                         If InvoiceCode = "0" Then
                             Kot_no = CInt(GridView5.GetRowCellValue(i, ColKot_No))
