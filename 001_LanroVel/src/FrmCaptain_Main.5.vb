@@ -68,11 +68,11 @@ Partial Public Class FrmCaptain_Main
 
                 If File.Exists(walletasfilepath) Then
 
-                    KitchenContent = File.ReadAllText(walletasfilepath)
+                    KitchenContent = File.ReadAllText(walletasfilepath).Trim()
 
                 End If
-                ' The whole file content is used as the printer name, so any stray line break or
-                ' space in it becomes part of the name.
+                ' The whole file content, without leading or trailing line breaks and spaces, is
+                ' used as the printer name.
                 rr.PrinterSettings.PrinterName = KitchenContent
 
                 rr.Print()
@@ -96,8 +96,8 @@ Partial Public Class FrmCaptain_Main
     ''' equals the sixth; otherwise it discards all six and starts again.
     ''' </summary>
     Private Function serialtohere()
+        Dim Port As System.IO.Ports.SerialPort = Nothing
         Try
-            Dim Port As System.IO.Ports.SerialPort = Nothing
             Dim i As Integer
             Dim Num(6) As Integer
             i = -1
@@ -138,6 +138,9 @@ Partial Public Class FrmCaptain_Main
             ' Callers see only this message; the details are in the log.
             Throw New Exception("No")
         Finally
+            If Port IsNot Nothing Then
+                Port.Close()
+            End If
 
         End Try
 

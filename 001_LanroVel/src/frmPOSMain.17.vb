@@ -33,7 +33,7 @@ Partial Public Class frmPOSMain
                 Dim filePAth As String
                 filePAth = path & "\KitchenPrinter.txt"
                 If IO.File.Exists(filePAth) Then
-                    st = IO.File.ReadAllText(filePAth)
+                    st = IO.File.ReadAllText(filePAth).Trim()
                 End If
                 printTool.PrinterSettings.PrinterName = st
                 printTool.Print()
