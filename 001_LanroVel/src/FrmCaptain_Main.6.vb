@@ -189,10 +189,6 @@ Partial Public Class FrmCaptain_Main
             SetRowValue(GridView5, stablerate, ItemPrice)
         End Try
 
-        ' For weighed items the rate is divided by 1000. For example, 500 becomes 0.5.
-        If GetRowValue(GridView5, colweightfrommachine) = True Then
-            SetRowValue(GridView5, GridColumn2, GetRowValue(GridView5, GridColumn2) / 1000)
-        End If
         SetRowValue(GridView5, GridColumn3, GetRowValue(TileView1, colDiscount))
 
         SetRowValue(GridView5, colDescription, GetRowValue(TileView1, colDescription1))

@@ -169,14 +169,6 @@ Partial Public Class FrmCaptain_Main
             SetRowValue(GridView5, stablerate, itemrate)
         End Try
 
-        ' For weighed rows the rate is divided by 1000, e.g. 500 becomes 0.5.
-        If GetRowValue(GridView5, colweightfrommachine) = True Then
-
-
-            SetRowValue(GridView5, GridColumn2, GetRowValue(GridView5, GridColumn2) / 1000)
-
-        End If
-
 
         SetRowValue(GridView5, GridColumn3, GetRowValue(TileView4, TileViewColumn53))
         SetRowValue(GridView5, colDescription, GetRowValue(TileView4, TileViewColumn54))
