@@ -21,15 +21,16 @@ Partial Public Class FrmCaptain_Main
             Dim User = (From cust In dc.Parks Where ((cust.Invoice_ID = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString()) And cust.Company_Code = _CompanyCode)).ToList()(0)
 
             ' The item is matched by park id, invoice code and KOT number within the company. If
-            ' no row matches, indexing (0) throws.
+            ' no row matches, User1 is Nothing.
             Dim User1 = (From cust In dc.Park_List1s Where CDbl(cust.id) = Val((GetRowValue(Me.GridView5, Me.ColParkId))) And
                              CDbl(cust.Invoice_Code) = Val((GetRowValue(Me.GridView5, colInvoiceCode))) And
                              CDbl(cust.Kot_No) = Val((GetRowValue(Me.GridView5, Me.ColKot_No))) And
-                             cust.Company_Code = _CompanyCode).ToList()(0)
+                             cust.Company_Code = _CompanyCode).FirstOrDefault()
 
 
             ' User2 is the same tracked object as User, so these assignments change the parked
             ' order that SubmitChanges saves. Setting User2 to Nothing below does not undo them.
+            If User1 IsNot Nothing Then
             Dim User2 = User
             User2.Total_Invoice = User.Total_Invoice - User1.Total_Amt_
             User2.Total_Discount = User.Total_Discount - User1.Total_Discount
@@ -57,6 +58,7 @@ Partial Public Class FrmCaptain_Main
                 dc.SubmitChanges()
             Catch
             End Try
+            End If
             If Not User1 Is Nothing Then
                 dc.Park_List1s.DeleteOnSubmit(User1)
                 dc.SubmitChanges()
