@@ -142,6 +142,7 @@ Partial Public Class FrmCaptain_Main
             End If
 
         Catch ex As Exception
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Quantity" & Environment.NewLine & ex.ToString)
 
 
         End Try
@@ -281,7 +282,7 @@ Partial Public Class FrmCaptain_Main
                     If jb IsNot Nothing Then
                         ' The filter goes to the tile view that belongs to the visible layout,
                         ' matching the choice made in CmbLayout_SelectedIndexChanged.
-                        If CmbLayout.SelectedText = "LayOut1" Then
+                        If CmbLayout.Text = "LayOut1" Then
                             Me.TileView4.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(jb.id)
                         Else
                             Me.TileView1.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(jb.id)
@@ -302,7 +303,7 @@ Partial Public Class FrmCaptain_Main
 
     Private Sub CmbLayout_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbLayout.SelectedIndexChanged
         Try
-            If Me.CmbLayout.SelectedText = "LayOut1" Then
+            If Me.CmbLayout.Text = "LayOut1" Then
                 Me.GridControl7.Visible = True
                 Me.GridControl1.Visible = False
             Else

@@ -64,13 +64,13 @@ Partial Public Class frmPOSMain
         If e.KeyCode = Keys.Enter Then
             ' Enter picks the search for the chosen layout, and any layout other than 2 to 4 uses
             ' jigar. Focus returns to the lookup for the next search.
-            If CmbLayout.SelectedText = "LayOut2" Then
+            If CmbLayout.Text = "LayOut2" Then
                 jigar1()
                 GridLookUpEdit1.Focus()
-            ElseIf CmbLayout.SelectedText = "LayOut3" Then
+            ElseIf CmbLayout.Text = "LayOut3" Then
                 jigar2()
                 GridLookUpEdit1.Focus()
-            ElseIf CmbLayout.SelectedText = "LayOut4" Then
+            ElseIf CmbLayout.Text = "LayOut4" Then
                 jigar3()
                 GridLookUpEdit1.Focus()
             Else

@@ -149,11 +149,11 @@ Partial Public Class frmPOSMain
                     ' as it is.
                     Dim q = (From i In db.Tbl_ItemGroups Where i.GroupName = f2.boh And i.CompanyCode = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
                     If q IsNot Nothing Then
-                        If CmbLayout.SelectedText = "LayOut2" Then
+                        If CmbLayout.Text = "LayOut2" Then
                             TileView3.Columns("Group").FilterInfo = New ColumnFilterInfo(q.id)
-                        ElseIf CmbLayout.SelectedText = "LayOut3" Then
+                        ElseIf CmbLayout.Text = "LayOut3" Then
                             TileView4.Columns("Group").FilterInfo = New ColumnFilterInfo(q.id)
-                        ElseIf CmbLayout.SelectedText = "LayOut4" Then
+                        ElseIf CmbLayout.Text = "LayOut4" Then
                             TileView5.Columns("Group").FilterInfo = New ColumnFilterInfo(q.id)
                         Else
                             TileView1.Columns("Group").FilterInfo = New ColumnFilterInfo(q.id)

@@ -40,17 +40,17 @@ Partial Public Class frmPOSMain
         Try
             ' Exactly one of the four item grids is visible at a time. Any text other than
             ' LayOut2, LayOut3 or LayOut4 shows GridControl1.
-            If (CmbLayout.SelectedText = "LayOut2") Then
+            If (CmbLayout.Text = "LayOut2") Then
                 GridControl6.Visible = True
                 GridControl1.Visible = False
                 GridControl7.Visible = False
                 GridControl8.Visible = False
-            ElseIf (CmbLayout.SelectedText = "LayOut3") Then
+            ElseIf (CmbLayout.Text = "LayOut3") Then
                 GridControl7.Visible = True
                 GridControl6.Visible = False
                 GridControl1.Visible = False
                 GridControl8.Visible = False
-            ElseIf (CmbLayout.SelectedText = "LayOut4") Then
+            ElseIf (CmbLayout.Text = "LayOut4") Then
                 GridControl8.Visible = True
                 GridControl7.Visible = False
                 GridControl6.Visible = False
