@@ -55,10 +55,12 @@ Public Class FrmDayEndProcess
                     .Cr_Dr = "DR"
                     .Closing_Amount = [Convert].ToDouble(lblDiffAmt.Text)
                 End If
-                ' This needs an earlier ledger row for this user on this counter, whose closing
-                ' becomes the new opening.
-                .Opening_Amount = [Convert].ToDouble(singleStaffInfo.Closing_Amount)
-                .Sift_No = singleStaffInfo.Sift_No
+                ' An earlier ledger row for this user on this counter, when present, gives its
+                ' closing as the new opening.
+                If singleStaffInfo IsNot Nothing Then
+                    .Opening_Amount = [Convert].ToDouble(singleStaffInfo.Closing_Amount)
+                    .Sift_No = singleStaffInfo.Sift_No
+                End If
                 .Remark = "Day End Process"
                 .Doc_No = ""
                 .Company_Code = GlobalModule._CompanyCode
@@ -67,6 +69,7 @@ Public Class FrmDayEndProcess
             db.SubmitChanges()
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "---DAY END PROCESS SAVE STAFF ---" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            XtraMessageBox.Show("Day end was saved, but the staff ledger entry could not be saved.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
 
@@ -97,7 +100,7 @@ Public Class FrmDayEndProcess
             Me.DayEndProcessBindingSource.EndEdit()
             Me.DayEndProcessTableAdapter.Update(Me.DrateNex_OfficeDataSet.DayEndProcess)
             ' The ledger entry is written only after the closing row is stored. Save_StaffMaster
-            ' logs its own exceptions, so the form still closes even if that insert fails.
+            ' logs its own exceptions and warns the user, so the form still closes even if that insert fails.
             Save_StaffMaster()
             Me.Close()
         Catch ex As Exception

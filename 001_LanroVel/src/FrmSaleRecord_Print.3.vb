@@ -37,14 +37,15 @@ Partial Public Class FrmSaleRecord_Print
                     .Type = "BUY"
                     .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                     .Cr_Dr = "CR"
-                    ' RowQMasters is the latest entry for this user, company and counter, and its
-                    ' closing amount opens the new entry. With no such entry this line throws, and
-                    ' the catch only logs it, so nothing is saved.
-                    .Opening_Amount = Convert.ToDouble(RowQMasters.Closing_Amount)
+                    ' RowQMasters is the latest entry for this user, company and counter; when
+                    ' present, its closing amount opens the new entry.
+                    If RowQMasters IsNot Nothing Then
+                        .Opening_Amount = Convert.ToDouble(RowQMasters.Closing_Amount)
+                        .Sift_No = RowQMasters.Sift_No
+                    End If
                     ' The running balance carries forward. For example, a previous closing of 500
                     ' plus a grand total of 120 gives an opening of 500 and a closing of 620.
-                    .Closing_Amount = Convert.ToDouble(RowQMasters.Closing_Amount) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal)) 'Use For Closing Balnce
-                    .Sift_No = RowQMasters.Sift_No
+                    .Closing_Amount = Convert.ToDouble(.Opening_Amount) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal)) 'Use For Closing Balnce
                     .Remark = ""
                     .Doc_No = GetRowValue(GridView1, colInvoiceID)
                     .Company_Code = _CompanyCode

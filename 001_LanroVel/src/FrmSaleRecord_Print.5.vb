@@ -17,9 +17,8 @@ Partial Public Class FrmSaleRecord_Print
             Dim DC As New DataClasses1DataContext
 
 
-            ' The latest ledger row for this user, company and counter supplies the opening
-            ' balance and Sift_No. If no such row exists, vMAx1 is Nothing and the first CASH row
-            ' throws. The exception is logged and no row is saved.
+            ' The latest ledger row for this user, company and counter, when present, supplies the
+            ' opening balance and Sift_No.
             Dim vMAx1 As Tbl_StaffMaster = (From i In DC.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
             ' Stripping the release build folder lets a development run find BillingCounter.txt at
             ' the project root. An installed copy reads it from its own folder.
@@ -59,9 +58,11 @@ Partial Public Class FrmSaleRecord_Print
                         ' cash of 120 give Opening_Amount 500 and Closing_Amount 620.
                         .Amount = Convert.ToDouble(Row("Amount"))
                         .Cr_Dr = "CR"
-                        .Opening_Amount = Convert.ToDouble(vMAx1.Closing_Amount)
-                        .Closing_Amount = Convert.ToDouble(vMAx1.Closing_Amount) + Convert.ToDouble(Row("Amount"))
-                        .Sift_No = vMAx1.Sift_No
+                        If vMAx1 IsNot Nothing Then
+                            .Opening_Amount = Convert.ToDouble(vMAx1.Closing_Amount)
+                            .Sift_No = vMAx1.Sift_No
+                        End If
+                        .Closing_Amount = Convert.ToDouble(.Opening_Amount) + Convert.ToDouble(Row("Amount"))
                         .Remark = ""
                         .Doc_No = GetRowValue(GridView1, colInvoiceID)
                         .Company_Code = _CompanyCode

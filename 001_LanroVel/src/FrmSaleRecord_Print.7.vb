@@ -44,9 +44,7 @@ Partial Public Class FrmSaleRecord_Print
                         Try
                             Dim db As New DataClasses1DataContext
                             ' Latest ledger row for this user, company and counter. Its
-                            ' Closing_Amount becomes the new Opening_Amount. If no row matches,
-                            ' reading it below throws, the catch logs it, and no ledger row is
-                            ' written. The payment switch in the next Try still runs.
+                            ' Closing_Amount, when present, becomes the new Opening_Amount.
                             Dim chkcustalreadyexist As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
                                                                     Where i.UserName = _UserName _
                                                             And i.Company_Code = _CompanyCode _
@@ -92,11 +90,13 @@ Partial Public Class FrmSaleRecord_Print
                                 .Type = "Adjust"
                                 .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                                 .Cr_Dr = "DR"
-                                .Opening_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount)
+                                If chkcustalreadyexist IsNot Nothing Then
+                                    .Opening_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount)
+                                    .Sift_No = chkcustalreadyexist.Sift_No
+                                End If
                                 ' DR lowers the staff cash balance, e.g. closing 5000 and grand
                                 ' total 1200 give 3800.
-                                .Closing_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount) - Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
-                                .Sift_No = chkcustalreadyexist.Sift_No
+                                .Closing_Amount = Convert.ToDouble(.Opening_Amount) - Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                                 .Remark = "Cash To Wallet"
                                 ' Doc_No ties the ledger entry to the invoice being converted.
                                 .Doc_No = GetRowValue(GridView1, colInvoiceID)
@@ -207,11 +207,13 @@ Partial Public Class FrmSaleRecord_Print
                                 .Type = "BUY"
                                 .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                                 .Cr_Dr = "CR"
-                                .Opening_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount)
+                                If chkcustalreadyexist IsNot Nothing Then
+                                    .Opening_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount)
+                                    .Sift_No = chkcustalreadyexist.Sift_No
+                                End If
                                 ' CR raises the staff cash balance, e.g. closing 5000 and grand
                                 ' total 1200 give 6200.
-                                .Closing_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
-                                .Sift_No = chkcustalreadyexist.Sift_No
+                                .Closing_Amount = Convert.ToDouble(.Opening_Amount) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                                 .Remark = "Wallet To Cash"
                                 .Doc_No = GetRowValue(GridView1, colInvoiceID)
                                 .Company_Code = _CompanyCode
