@@ -36,13 +36,14 @@ Public Class FrmFinishProduction
             txtUnititem.Enabled = False
 
             Dim dt As New DataTable
-            Dim cnn As New SqlConnection(con)
+            Using cnn As New SqlConnection(con)
             cnn.Open()
             Dim comm As New SqlCommand("SELECT [id],[Item Name],[Type],[Cost] FROM [dbo].[Item] WHERE  id in (select  P_ItemID  from [dbo].[Finished_Production_Master] where Company_ID=" & _CompanyCode & " AND ID=" & EditRecordID & ")", cnn)
             ' In read-only mode the lookup lists only the item of the saved batch, so setting
             ' EditValue below raises cmdPItem_EditValueChanged, which loads the saved detail.
             Using AP As New SqlDataAdapter(comm)
                 AP.Fill(dt)
+            End Using
             End Using
 
             cmdPItem.Properties.DataSource = dt
@@ -78,25 +79,26 @@ Public Class FrmFinishProduction
     Private Sub ItemFill()
         Try
             Dim DT As New DataTable
-            Dim cnn As New SqlConnection(con)
+            Using cnn As New SqlConnection(con)
             cnn.Open()
             ' Only items that have a recipe in Producttion_Master for this company can be picked.
             Dim comm As New SqlCommand("select [Item Name],id from Item where id in(select Distinct P_ItemID  from [dbo].[Producttion_Master] where Company_ID=" & _CompanyCode & ")", cnn)
             Using da As New SqlDataAdapter(comm)
                 da.Fill(DT)
             End Using
+            End Using
             cmdPItem.Properties.DataSource = DT
             cmdPItem.Properties.DisplayMember = "Item Name"
             cmdPItem.Properties.ValueMember = "id"
         Catch ex As Exception
+            ErrorMessage(ex)
 
         End Try
     End Sub
     Private Sub CountTotal()
         Try
 
-            ' An empty table leaves both labels unchanged, which is why saving resets them to 0 by
-            ' hand.
+            ' An empty table sets both labels to 0.
             If GblProRowTable.Rows.Count > 0 Then
                 Dim Toatl As Double = 0
                 Dim c As Double = 0
@@ -114,6 +116,9 @@ Public Class FrmFinishProduction
                 End If
                 LabelControl9.Text = Math.Round(Toatl, 2).ToString()
                 LabelControl11.Text = Math.Round(c, 2).ToString()
+            Else
+                LabelControl9.Text = "0"
+                LabelControl11.Text = "0"
             End If
         Catch ex As Exception
         End Try
@@ -121,13 +126,14 @@ Public Class FrmFinishProduction
 
     Private Sub GetID()
         Dim DT As New DataTable
-        Dim cnn As New SqlConnection(con)
+        Using cnn As New SqlConnection(con)
         cnn.Open()
         ' Shows the highest existing ID, or 0 when the table is empty, not the ID the next save
         ' will get.
         Dim comm As New SqlCommand("Select case when (MAX(ID) is null) then 0 else MAX(ID) end from Finished_Production_Master", cnn)
         Using da As New SqlDataAdapter(comm)
             da.Fill(DT)
+        End Using
         End Using
 
         If DT.Rows.Count > 0 Then
@@ -157,12 +163,13 @@ Public Class FrmFinishProduction
             If txtUnititem.Text <> "0" Then
                 If globamode = Mode.NewRow Then
                     GblProRowTable.Rows.Clear()
+                    CountTotal()
                     ' Convert.ToInt32 of an empty selection gives 0, so clearing the item empties
                     ' the grid and resets ID.
                     If Convert.ToInt32(cmdPItem.EditValue) <> 0 Then
 
                         Dim dt As New DataTable
-                        Dim cnn As New SqlConnection(con)
+                        Using cnn As New SqlConnection(con)
                         cnn.Open()
                         Dim comm As New SqlCommand("select * from [dbo].[Producttion_Master]  where Company_ID = " & _CompanyCode & " and P_ItemID = " & Convert.ToInt32(cmdPItem.EditValue) & "", cnn)
                         Using da As New SqlDataAdapter(comm)
@@ -237,6 +244,7 @@ Public Class FrmFinishProduction
                         Else
                             ID = -1
                         End If
+                        End Using
                     Else
                         ID = -1
                     End If
@@ -251,10 +259,11 @@ Public Class FrmFinishProduction
         Try
             If globamode = Mode.NewRow Then
                 GblProRowTable.Rows.Clear()
+                CountTotal()
                 If Convert.ToInt32(cmdPItem.EditValue) <> 0 Then
 
                     Dim dt As New DataTable
-                    Dim cnn As New SqlConnection(con)
+                    Using cnn As New SqlConnection(con)
                     cnn.Open()
                     Dim comm As New SqlCommand("select * from [dbo].[Producttion_Master]  where Company_ID = " & _CompanyCode & " and P_ItemID = " & Convert.ToInt32(cmdPItem.EditValue) & "", cnn)
                     Using da As New SqlDataAdapter(comm)
@@ -316,6 +325,7 @@ Public Class FrmFinishProduction
                     Else
                         ID = -1
                     End If
+                    End Using
                 Else
                     ID = -1
                 End If
@@ -325,7 +335,7 @@ Public Class FrmFinishProduction
                 GblProRowTable.Rows.Clear()
                 If Convert.ToInt32(cmdPItem.EditValue) <> 0 Then
                     Dim dt As New DataTable
-                    Dim cnn As New SqlConnection(con)
+                    Using cnn As New SqlConnection(con)
                     cnn.Open()
                     Dim comm As New SqlCommand("SELECT * FROM Finished_Production_Master WHERE ID = " & EditRecordID & "", cnn)
                     Using da As New SqlDataAdapter(comm)
@@ -370,6 +380,7 @@ Public Class FrmFinishProduction
                             CountTotal()
                         Next
                     End If
+                    End Using
                 End If
             End If
 
@@ -382,17 +393,18 @@ Public Class FrmFinishProduction
                 ' Nothing is written unless ingredients are listed and an item is selected.
                 If (GblProRowTable.Rows.Count > 0) Then
                     If Convert.ToInt32(cmdPItem.EditValue) <> 0 Then
-                        Dim cnn As New SqlConnection(con)
+                        Using cnn As New SqlConnection(con)
                         cnn.Open()
+                        Dim tran As SqlTransaction = cnn.BeginTransaction()
                         ' The quantity is inserted as an integer. The editor's "d" numeric mask
                         ' keeps it whole.
-                        Dim comm As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,FP_Date,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & "," & Convert.ToInt32(_CompanyCode) & "," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,@FP_Date,@Counter_Name,@User_ID)", cnn)
+                        Dim comm As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,FP_Date,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & "," & Convert.ToInt32(_CompanyCode) & "," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,@FP_Date,@Counter_Name,@User_ID); SELECT CAST(SCOPE_IDENTITY() AS INT)", cnn, tran)
                         comm.Parameters.AddWithValue("@Unit_Measurement", lblpItem.Text.ToString())
                         ' The date is sent as an MM/dd/yyyy string, not as a DateTime value.
                         comm.Parameters.AddWithValue("@FP_Date", txtdate.DateTime.Date.ToString("MM/dd/yyyy"))
                         comm.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                         comm.Parameters.AddWithValue("@User_ID", _UserName)
-                        Dim iii As Integer = comm.ExecuteNonQuery()
+                        Dim iii As Integer = Convert.ToInt32(comm.ExecuteScalar())
 
                         If iii > 0 Then
                             Dim result As String = "0"
@@ -400,7 +412,7 @@ Public Class FrmFinishProduction
                             Dim a1 As Integer = 0
                             Try
                                 Dim dtBlocks As New DataTable()
-                                Dim cmnd As New SqlCommand("Select CreditDebit,id from tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(cmdPItem.EditValue) & " ", cnn)
+                                Dim cmnd As New SqlCommand("Select CreditDebit,id from tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(cmdPItem.EditValue) & " ", cnn, tran)
                                 Using ds As New SqlDataAdapter(cmnd)
                                     ds.Fill(dtBlocks)
                                 End Using
@@ -412,10 +424,10 @@ Public Class FrmFinishProduction
                                     ' 40 on hand plus a batch of 10 gives 50, which is also
                                     ' written as Available in the ledger.
                                     Dim a2 As Double = Convert.ToDouble(dtBlocks.Rows(0)("CreditDebit").ToString()) + Convert.ToDouble(txtUnititem.Text.ToString().Trim())
-                                    Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & a2 & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dtBlocks.Rows(0)("id").ToString()) & " ", cnn)
+                                    Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & a2 & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dtBlocks.Rows(0)("id").ToString()) & " ", cnn, tran)
                                     A = comm2.ExecuteNonQuery()
 
-                                    Dim Co = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & a2 & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & iii & ",@Note ,@Counter_Name,@User_ID)", cnn)
+                                    Dim Co = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & a2 & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & iii & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
                                     Co.Parameters.AddWithValue("@Sold", txtUnititem.Text)
                                     Co.Parameters.AddWithValue("@Note", "<color=gray> " & txtUnititem.Text & " Item Sold")
                                     Co.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
@@ -434,9 +446,10 @@ Public Class FrmFinishProduction
                             End Try
                             Dim M1 As Integer = 0
                             Dim dtFP As New DataTable
-                            ' The detail rows are tied to the master through the highest ID read
-                            ' straight after the insert.
-                            Dim cmnd1 As New SqlCommand("Select MAX(ID) as ID from Finished_Production_Master", cnn)
+                            ' The detail rows are tied to the master through the ID returned by the
+                            ' insert.
+                            Dim cmnd1 As New SqlCommand("Select ID from Finished_Production_Master WHERE ID = @ID", cnn, tran)
+                            cmnd1.Parameters.AddWithValue("@ID", iii)
                             Using ds As New SqlDataAdapter(cmnd1)
                                 ds.Fill(dtFP)
                             End Using
@@ -448,12 +461,12 @@ Public Class FrmFinishProduction
                             For Each Row As DataRow In GblProRowTable.Rows
                                 ' One raw-detail row is written per grid row, with the unit count
                                 ' as shown in the grid, including any user edits.
-                                Dim comm1 As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Raw_Detail] ([Finish_PID],[P_ItemID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (" & M1 & "," & Row("P_ItemID").ToString() & "," & _CompanyCode & "," & Row("Unit").ToString() & ",@Unit_Measurement)", cnn)
+                                Dim comm1 As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Raw_Detail] ([Finish_PID],[P_ItemID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (" & M1 & "," & Row("P_ItemID").ToString() & "," & _CompanyCode & "," & Row("Unit").ToString() & ",@Unit_Measurement)", cnn, tran)
                                 comm1.Parameters.AddWithValue("@Unit_Measurement", Row("Unit_Measurement").ToString())
                                 Dim i As Integer = comm1.ExecuteNonQuery()
                                 Dim b As Double
                                 Dim dt As New DataTable
-                                Dim cmnd As New SqlCommand("SELECT CreditDebit,id FROM tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(Row("P_ItemID")) & "", cnn)
+                                Dim cmnd As New SqlCommand("SELECT CreditDebit,id FROM tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(Row("P_ItemID")) & "", cnn, tran)
                                 Using ds As New SqlDataAdapter(cmnd)
                                     ds.Fill(dt)
                                 End Using
@@ -464,14 +477,14 @@ Public Class FrmFinishProduction
                                     ' 30 on hand less 5 gives 25, logged with Sold -5 and
                                     ' Available 25.
                                     b = Convert.ToDouble(dt.Rows(0)("CreditDebit").ToString()) - Convert.ToDouble(Row("Unit"))
-                                    Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & b & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dt.Rows(0)("id").ToString()) & " ", cnn)
+                                    Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & b & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dt.Rows(0)("id").ToString()) & " ", cnn, tran)
                                     A = comm2.ExecuteNonQuery()
-                                    Dim ci = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(Row("P_ItemID")) & "," & Convert.ToInt32(Row("Unit")) * -1 & "," & b & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & iii & ",@Note ,@Counter_Name,@User_ID)", cnn)
+                                    Dim ci = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(Row("P_ItemID")) & "," & Convert.ToInt32(Row("Unit")) * -1 & "," & b & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & iii & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
                                     ci.Parameters.AddWithValue("@Note", "<color=gray> " & Row("Unit").ToString() & " Item Sold")
                                     ci.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                                     ci.Parameters.AddWithValue("@User_ID", _UserName)
                                     a1 = ci.ExecuteNonQuery()
-                                    If A > 0 AndAlso a1 > 0 Then
+                                    If result <> "2" AndAlso A > 0 AndAlso a1 > 0 Then
                                         result = "1"
                                     Else
                                         result = "2"
@@ -479,6 +492,10 @@ Public Class FrmFinishProduction
                                 End If
                             Next
 
+                            If result <> "1" Then
+                                Throw New InvalidOperationException("Stock could not be updated.")
+                            End If
+                            tran.Commit()
                             MessageBox.Show("Save SuccessFully......")
                             ' The form is reset for the next batch. Setting the item to 0 raises
                             ' cmdPItem_EditValueChanged, which clears the rows and sets ID back to
@@ -491,10 +508,12 @@ Public Class FrmFinishProduction
                             LabelControl11.Text = 0
                             GblProRowTable.Rows.Clear()
                         End If
+                        End Using
                     End If
                 End If
             End If
         Catch ex As Exception
+            ErrorMessage(ex)
         End Try
     End Sub
 
@@ -511,13 +530,14 @@ Public Class FrmFinishProduction
                 If e.Column.FieldName = "Unit" Then
                     Dim ItemCost As Double = 0
                     Dim dtcast As New DataTable
-                    Dim cnn As New SqlConnection(con)
+                    Using cnn As New SqlConnection(con)
                     cnn.Open()
                     ' The cost is looked up again from Item for the edited row, so the new line
                     ' cost is the new unit count times the current item cost.
                     Dim com As New SqlCommand("Select Cost from [Item] where [id] = " & GetRowValue(GridView1, ColP_ID) & "", cnn)
                     Using das As New SqlDataAdapter(com)
                         das.Fill(dtcast)
+                    End Using
                     End Using
                     If dtcast.Rows.Count > 0 Then
                         If dtcast.Rows(0)("Cost").ToString() <> "" Then
@@ -545,7 +565,7 @@ Public Class FrmFinishProduction
         Try
             ' KeyPreview is set on the form, so Ctrl+S and Ctrl+X reach it even when a child
             ' control has focus. Ctrl+S goes through the same confirmation as the button.
-            If e.Control = True AndAlso e.KeyCode = Keys.S Then
+            If e.Control = True AndAlso e.KeyCode = Keys.S AndAlso globamode = Mode.NewRow Then
                 BtnSave_Click(Nothing, Nothing)
             ElseIf e.Control = True AndAlso e.KeyCode = Keys.X Then
                 Me.Close()
