@@ -33,6 +33,7 @@ Public Class FrmImport_Contact
                     Dim file As New IO.FileInfo(dialog.FileName)
                     Dim strExcel As String = dialog.FileName
                     TextBox1.Text = dialog.FileName
+                    btnSave.Enabled = False
                     excel = file.FullName
                     ' Verify and Save read this DataSet, not the grid. The grid is filled
                     ' separately from ExcelDataSource1, so both must point at the same file and at
@@ -62,7 +63,7 @@ Public Class FrmImport_Contact
                 ' The template is copied from the local Images folder. DownloadFile accepts a file
                 ' path as the source.
                 Dim remoteUri As String = Application.StartupPath & "\\Images\\Import_Business.xlsx "
-                My.Computer.Network.DownloadFile(remoteUri, SaveFileDialog1.FileName)
+                My.Computer.Network.DownloadFile(remoteUri, SaveFileDialog1.FileName, "", "", False, 100000, True)
             End If
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Import Excel File Download" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -59,6 +59,7 @@ Public Class FrmImport_Item
 
                     Dim name51 As String = open.FileName
                     TextBox1.Text = open.FileName
+                    btnSave.Enabled = False
                     excel = exc_file.FullName
                     ' Needs the ACE OLE DB 12.0 provider. With no HDR setting, the first sheet row
                     ' is taken as headers, which lets rows be read by names such as "Item Name".
@@ -97,7 +98,7 @@ Public Class FrmImport_Item
                     ' The template ships with the application under Images and is copied to the
                     ' chosen location.
                     filepath = Application.StartupPath & "\\Images\\Import_Item.xlsx "
-                    My.Computer.Network.DownloadFile(filepath, SaveFileDialog1.FileName)
+                    My.Computer.Network.DownloadFile(filepath, SaveFileDialog1.FileName, "", "", False, 100000, True)
 
 
                 End If
