@@ -60,7 +60,7 @@ Public Class FrmKitchenPrint_Master
                 CmdPrint.Focus()
                 CmdPrint.SelectAll()
             Catch ex As Exception
-
+                Throw
             End Try
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Waiter Master Load " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -107,7 +107,8 @@ Public Class FrmKitchenPrint_Master
             End If
 
         Catch ex As Exception
-
+            ErrorMessage(ex)
+            File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Kitchen Printer Save " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 
     End Sub
