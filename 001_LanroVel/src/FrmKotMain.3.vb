@@ -70,14 +70,14 @@ Partial Public Class FrmKotMain
                             Try
                                 db.SubmitChanges()
                             Catch ex As Exception
-
+                                XtraMessageBox.Show(ex.Message)
                             End Try
 
                         End If
                     End If
 
                 Catch ex As Exception
-
+                    XtraMessageBox.Show(ex.Message)
                 End Try
             End If
 
