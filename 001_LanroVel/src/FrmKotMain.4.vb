@@ -38,6 +38,10 @@ Partial Public Class FrmKotMain
                 If qur.Count > 0 Then
                     k = qur(0)
                 End If
+                If k Is Nothing Then
+                    Call Fill()
+                    Exit Sub
+                End If
                 With k
                     .Quantity_New = GetRowValue(GridView2, colQuantity_New)
                     .Status = "Ready"
@@ -46,7 +50,10 @@ Partial Public Class FrmKotMain
 
                 Try
                     dbDataContext1.SubmitChanges()
-                Catch
+                Catch ex As Exception
+                    DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
+                    Call Fill()
+                    Exit Sub
                 End Try
 
                 ' Runs after the item is submitted, so the item just saved as Ready no longer
@@ -69,7 +76,7 @@ Partial Public Class FrmKotMain
                         Try
                             dbDataContext1.SubmitChanges()
                         Catch ex As Exception
-
+                            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
                         End Try
                     End If
 
@@ -98,6 +105,10 @@ Partial Public Class FrmKotMain
 
                 Dim qur = (From cust In dbDataContext1.Kot_EntryLists Where cust.id = GetRowValue(GridView2, colid).ToString() Select (cust)).ToList()
 
+                If qur.Count = 0 Then
+                    Call Fill()
+                    Exit Sub
+                End If
                 Dim k As Kot_EntryList = qur(0)
 
                 With k
@@ -111,7 +122,10 @@ Partial Public Class FrmKotMain
 
                 Try
                     dbDataContext1.SubmitChanges()
-                Catch
+                Catch ex As Exception
+                    DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
+                    Call Fill()
+                    Exit Sub
                 End Try
 
                 Dim db2 = (From i In dbDataContext1.Kot_EntryLists Where i.Invoice_Code = Val(GetRowValue(GridView2, colInvoiceID)) And i.Company_Code = _CompanyCode And i.Status = "Process" And i.Kot_No = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
@@ -130,7 +144,7 @@ Partial Public Class FrmKotMain
                         Try
                             dbDataContext1.SubmitChanges()
                         Catch ex As Exception
-
+                            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
                         End Try
                     End If
 
