@@ -8,10 +8,10 @@ Partial Public Class FrmKotMain
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         Try
 
-            ' Any exception while opening the report is discarded without notice.
+            ' Any exception while opening the report is shown to the user.
             Call Child(New RptPendingKotItem, False)
         Catch ex As Exception
-
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
