@@ -11,6 +11,7 @@ Public Class frmMultiPrice
                 MessageBox.Show("Please Select Category")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Dim path As String = Application.StartupPath & "\\Setting\\log.txt"
             File.AppendAllText(path, Environment.NewLine + " Multi Price Update " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -22,6 +23,7 @@ Public Class frmMultiPrice
             ' Only categories for the current company code are loaded.
             Me.Master_CategoryTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Master_Category, _CompanyCode)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Dim path As String = Application.StartupPath & "\\Setting\\log.txt"
             File.AppendAllText(path, Environment.NewLine + " Multi Price Load " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
