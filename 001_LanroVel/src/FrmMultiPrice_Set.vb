@@ -111,8 +111,8 @@ Public Class FrmMultiPrice_Set
     End Sub
 
     ''' <summary>
-    ''' Same calculation as BeforeLeaveRow, so the figures refresh on every cell move; keep both
-    ''' blocks in step.
+    ''' Same calculation as BeforeLeaveRow, so the figures refresh on every cell move, except that
+    ''' Price is kept here while Selling Price is zero; keep both blocks otherwise in step.
     ''' </summary>
     Private Sub GridView1_FocusedColumnChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventArgs) Handles GridView1.FocusedColumnChanged
 
@@ -120,7 +120,6 @@ Public Class FrmMultiPrice_Set
         If GetRowValue(GridView1, colSellingPrice) = 0 Then
             SetRowValue(GridView1, colPer, 0)
             SetRowValue(GridView1, colDifferent, 0 - GetRowValue(GridView1, colPrice))
-            SetRowValue(GridView1, colPrice, 0)
         Else
 
             SetRowValue(GridView1, colPer, ((GetRowValue(GridView1, colPrice) / (GetRowValue(GridView1, colSellingPrice))) * 100))
@@ -169,7 +168,7 @@ Public Class FrmMultiPrice_Set
                 End If
                 ' Each update commits on its own, so a failure part way through keeps the earlier
                 ' rows saved.
-                Dim conn As New SqlConnection(con)
+                Using conn As New SqlConnection(con)
                 conn.Open()
                 Dim Update2 As String = "UPDATE [dbo].[Multi_PriceMaster] SET [Selling Price] = @SellingPrice" & _
                     ",[Sell Include Tax] = @SellIncludeTax" & _
@@ -186,6 +185,7 @@ Public Class FrmMultiPrice_Set
                 cmd1.Parameters.AddWithValue("@ID", Convert.ToInt32(row1("ID").ToString()))
                 cmd1.ExecuteNonQuery()
                 conn.Close()
+                End Using
             Next
             Dim InsertDT As DataTable = dtDetail.Copy()
             ' New rows with a zero price are never inserted.
