@@ -129,7 +129,7 @@ Partial Public Class FrmNewPurchase_Order
                 GridView1.AddNewRow()
             Else
                 ' Validation failed: the lookup is reset and nothing is written to the row.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                GridView1.HideEditor()
                 GlobalModule.Msg("Fill Data")
             End If
         Catch ex As Exception
@@ -176,14 +176,14 @@ Partial Public Class FrmNewPurchase_Order
         Else
             Dim VarDeleteVal As DeletedList
             Dim Order_ID As Integer
-            If GridView1.GetFocusedRowCellValue(ColOrder_Id).ToString = "" Then
+            If Convert.ToString(GridView1.GetFocusedRowCellValue(ColOrder_Id)) = "" Then
                 Order_ID = 0
             Else
                 Order_ID = CInt(GridView1.GetFocusedRowCellValue(ColOrder_Id))
             End If
             Dim obj As DeletedList = New DeletedList()
-            obj.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem))
-            obj.ItemQuantity = CInt(GridView1.GetFocusedRowCellValue(colQuantity))
+            obj.ItemID = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colItem)) = "", 0, CInt(GridView1.GetFocusedRowCellValue(colItem)))
+            obj.ItemQuantity = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colQuantity)) = "", 0, CInt(GridView1.GetFocusedRowCellValue(colQuantity)))
             obj.OrderID = Order_ID
             VarDeleteVal = obj
             ' Only rows already carrying an order id are queued in the deleted list; rows without
@@ -378,7 +378,7 @@ Partial Public Class FrmNewPurchase_Order
                 System.Windows.Forms.MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            GlobalModule.Msg("Error")
         End Try
     End Sub
 End Class

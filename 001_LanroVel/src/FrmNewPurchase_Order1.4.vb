@@ -184,7 +184,7 @@ Partial Public Class FrmNewPurchase_Order1
 
             Else
 
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                GridView1.HideEditor()
                 Msg("Fill Data")
             End If
         Catch ex As Exception
@@ -243,7 +243,7 @@ Partial Public Class FrmNewPurchase_Order1
 
         Dim OrderId As Integer
         ' A missing order id is treated as 0.
-        If GridView1.GetFocusedRowCellValue(ColOrder_Id) = Nothing Then
+        If Convert.ToString(GridView1.GetFocusedRowCellValue(ColOrder_Id)) = "" Then
             OrderId = 0
         Else
             OrderId = GridView1.GetFocusedRowCellValue(ColOrder_Id)
@@ -251,8 +251,8 @@ Partial Public Class FrmNewPurchase_Order1
         End If
 
         Dim DeleteItem = New DeletedList With {
-               .ItemID = GridView1.GetFocusedRowCellValue(colItem),
-               .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity),
+               .ItemID = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colItem)) = "", 0, GridView1.GetFocusedRowCellValue(colItem)),
+               .ItemQuantity = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colQuantity)) = "", 0, GridView1.GetFocusedRowCellValue(colQuantity)),
                 .OrderID = OrderId
                }
         ' Only rows that already carry an order id are recorded in iDeletedDictionary. Rows that

@@ -165,7 +165,7 @@ Partial Public Class FrmNewPurchase_Order1
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
