@@ -39,10 +39,10 @@ Partial Public Class FrmNewPurchase_Order
                     ' by zero.
                     If qty <> 0 Then
                         Dim _ToTaldiscount As Double = 0.0, _Total As Double = 0.0
-                        ' The percentage is taken of the unit rate alone. Example: rate 250, 10%
-                        ' and qty 4 give a total discount of 25.00, a taxable value of 975.00 and
-                        ' 6.25 per unit.
-                        _ToTaldiscount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString()) / (100))), 2)
+                        ' The percentage is taken of the line amount (rate times quantity). Example:
+                        ' rate 250, 10% and qty 4 give a total discount of 100.00, a taxable value
+                        ' of 900.00 and 25.00 per unit.
+                        _ToTaldiscount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString()) / (100))), 2)
                         SetRowValue(GridView1, colTotalDiscount, _ToTaldiscount.ToString())
 
                         Dim _taxableValue As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - _ToTaldiscount), 2)

@@ -202,10 +202,10 @@ Partial Public Class FrmNewPurchase_Order1
                     If Not qty = "0" Then
                         Dim d, b As Double
                         d = 0 : b = 0
-                        ' The percentage is taken of one unit's rate and stored as the line's
-                        ' total discount. Example: rate 250, qty 4 at 10% gives a total of 25,
-                        ' taxable 975 and a per-unit discount of 6.25.
-                        d = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(TextEdit13.Text.ToString)) / 100, 2)
+                        ' The percentage is taken of the line amount (rate times quantity). Example:
+                        ' rate 250, qty 4 at 10% gives a total of 100, taxable 900 and a per-unit
+                        ' discount of 25.
+                        d = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * (Convert.ToDouble(TextEdit13.Text.ToString)) / 100, 2)
 
                         SetRowValue(GridView1, colTotalDiscount, d.ToString)
                         b = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - d, 2)
