@@ -103,7 +103,7 @@ Partial Public Class FrmNewPurchase_Order
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
@@ -118,7 +118,7 @@ Partial Public Class FrmNewPurchase_Order
         Try
             ' Both boxes must be filled and not exactly "0". A zero quantity would divide by zero
             ' in the discount step.
-            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" Then
+            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim()) <> 0 Then
                 ' Despite its name, this is the gross line value before discount, quantity times
                 ' unit rate.
                 Dim salesrate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)

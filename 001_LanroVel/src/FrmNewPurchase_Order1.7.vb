@@ -128,7 +128,7 @@ Partial Public Class FrmNewPurchase_Order1
         Try
             ' Zero is rejected as well as blank, because the quantity is the divisor for the
             ' per-unit discount.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' This uses the row's existing 1/Rate, read before any cell in the row is changed.
                 Dim nettotal As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
