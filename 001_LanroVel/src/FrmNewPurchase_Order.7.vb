@@ -45,6 +45,10 @@ Partial Public Class FrmNewPurchase_Order
                 ' An empty quantity cell converts to 0 here, which skips the whole recompute
                 ' below.
                 Dim dblquantity As Int32 = CType(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"), Int32)
+                ' Both entries are read before any cell is written, so text that is no number
+                ' leaves the row as it was.
+                Dim enteredBillAmt As Double = Convert.ToDouble(txtBillAmt.Text.ToString())
+                Dim enteredRate As Double = Convert.ToDouble(txtRate.Text.ToString())
 
                 ' Quantity is forced to 1 so the entered bill amount stands for the whole row.
                 If dblquantity <> "0" Then
@@ -52,7 +56,7 @@ Partial Public Class FrmNewPurchase_Order
                     SetRowValue(GridView1, colQuantity, "1")
 
                     'set total amount
-                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredBillAmt, 2))
 
                     'Carry out the taxable value 
                     Dim dblTaxableValue As Double = 0
@@ -63,7 +67,7 @@ Partial Public Class FrmNewPurchase_Order
 
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(dblTaxableValue).ToString("F"))
 
-                    SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2))
+                    SetRowValue(GridView1, col1rate, Math.Round(enteredRate, 2))
                     ' Discount is the entered rate minus the taxable value read back from the row,
                     ' so the rate and taxable value must be written first, e.g. rate 110 and
                     ' taxable 100 give a discount of 10.
@@ -159,14 +163,15 @@ Partial Public Class FrmNewPurchase_Order
             End If
 
         Catch ex As Exception
+            MessageBox.Show("Please Enter valid values.")
         End Try
     End Sub
 
     Private Sub txtBorcode_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBorcode.KeyDown
         Try
-            ' Validation must pass before Enter is handled; on failure the lookup value is reset
-            ' and the user is asked to fill data.
-            If DxValidationProvider1.Validate Then
+            ' Validation must pass before Enter is handled; on failure the user is asked to fill
+            ' data.
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate Then
                 If e.KeyCode = Keys.Enter Then
                     Dim db As New NewsDBMLDataContext
 
@@ -311,7 +316,6 @@ Partial Public Class FrmNewPurchase_Order
                     End If
                 End If
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Fill Data")
             End If
         Catch ex As Exception
