@@ -47,14 +47,15 @@ Partial Public Class FrmNewPurchase_Order
         End Try
 
 
-        ' Each step has its own Try, so a failed company or header update does not stop the later
-        ' steps.
+        ' Each step has its own Try. A failed company update does not stop the later steps; a failed
+        ' header update is reported, and the lines below are not saved.
         Try
             Me.Validate()
             Purchase_Invoice_OrderBindingSource.EndEdit()
             Purchase_Invoice_OrderTableAdapter.Update(Me.DrateNex_OfficeDataSet.Purchase_Invoice_Order)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
 
         ' The header is written before its id is read, so the lines are stamped with the id the

@@ -81,8 +81,9 @@ Partial Public Class FrmNewPurchase_Order1
             Purchase_Invoice_OrderTableAdapter.Update(DrateNex_OfficeDataSet.Purchase_Invoice_Order)
 
         Catch ex As Exception
-            ' A failed header save is only reported, and the item lines below are still inserted.
+            ' A failed header save is reported, and the item lines below are not inserted.
             ErrorMessage(ex)
+            Exit Sub
         End Try
 
 
