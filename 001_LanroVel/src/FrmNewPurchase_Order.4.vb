@@ -143,7 +143,7 @@ Partial Public Class FrmNewPurchase_Order
     ''' </summary>
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
         Dim row As Integer = 0
-        For row = 0 To GridView1.RowCount - 1
+        For row = GridView1.RowCount - 1 To 0 Step -1
             If GridView1.GetRowCellDisplayText(row, colItem) = "No Item" Then
                 GridView1.DeleteRow(row)
             End If

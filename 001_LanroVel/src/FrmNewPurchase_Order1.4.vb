@@ -202,7 +202,7 @@ Partial Public Class FrmNewPurchase_Order1
     ''' every row-count change.
     ''' </summary>
     Private Sub GridView1_RowCountChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.RowCountChanged
-        For i = 0 To GridView1.RowCount - 1
+        For i = GridView1.RowCount - 1 To 0 Step -1
             If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
                 GridView1.DeleteRow(i)
             End If
