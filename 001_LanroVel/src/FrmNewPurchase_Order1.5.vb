@@ -119,7 +119,7 @@ Partial Public Class FrmNewPurchase_Order1
 
                 Try
 
-                    Dim sgstRate As Integer
+                    Dim sgstRate As Double
                     sgstRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
                     If Not sgstRate = "0" Then
 
