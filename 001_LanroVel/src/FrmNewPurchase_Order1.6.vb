@@ -16,9 +16,9 @@ Partial Public Class FrmNewPurchase_Order1
                 ' Only a focused "1/Discount" or "Total Discount" column changes the discount
                 ' fields. With any other column focused, the tax and total steps below still run.
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    ' Qty is an Integer, so a fractional quantity that rounds to 0 skips the
-                    ' discount step. The check keeps the per-unit divisions off a zero quantity.
-                    Dim Qty As Integer = GetRowValue(GridView1, colQuantity)
+                    ' Qty is a Double, so a fractional quantity still gets the discount step.
+                    ' The check keeps the per-unit divisions off a zero quantity.
+                    Dim Qty As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity))
                     If Qty <> Convert.ToDouble("0") Then
                         Dim A, B, C, D As Double
                         D = 0
@@ -39,7 +39,7 @@ Partial Public Class FrmNewPurchase_Order1
                         SetRowValue(GridView1, col1rate, A)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    Dim Qty As Integer = GetRowValue(GridView1, colQuantity)
+                    Dim Qty As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity))
                     If Qty <> Convert.ToDouble("0") Then
                         Dim A, B, C, D As Double
                         D = 0
@@ -129,7 +129,7 @@ Partial Public Class FrmNewPurchase_Order1
             If TextEdit7.Text.ToString.Trim <> "" Then
                 Dim v As GridView = DirectCast(GridControl1.FocusedView, GridView)
                 Dim dr As DataRowView = DirectCast(v.GetRow(v.FocusedRowHandle), DataRowView)
-                Dim Qty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim Qty As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
 
                 If Qty <> Convert.ToDouble("0") Then
                     Dim A, B, getcesss As Double
@@ -217,6 +217,7 @@ Partial Public Class FrmNewPurchase_Order1
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
