@@ -123,9 +123,10 @@ Partial Public Class FrmNewPurchase_Order
                 ' unit rate.
                 Dim salesrate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 ' Quantity is written first because the line-discount step reads it back from the
-                ' grid.
+                ' grid. The total is read before it, so a total that is no number writes nothing.
+                Dim enteredTotal As Double = Convert.ToDouble(TextEdit8.Text.ToString())
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredTotal, 2))
 
                 Dim taxableAmt As Double = 0
                 Dim totaldiscount As Double = 0
@@ -211,6 +212,7 @@ Partial Public Class FrmNewPurchase_Order
             TextEdit8.Text = ""
             TextEdit9.Text = ""
             FlyoutPanel1.HideBeakForm(True)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region

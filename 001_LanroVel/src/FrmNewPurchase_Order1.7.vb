@@ -10,6 +10,8 @@ Partial Public Class FrmNewPurchase_Order1
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
                 Dim Quantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim enteredBillAmt As Double = Convert.ToDouble(txtBillAmt.Text.ToString)
+                Dim enteredRate As Double = Convert.ToDouble(txtRate.Text.ToString)
 
                 If Quantity <> "0" Then
                     ' Quantity is forced to 1, so the whole bill counts as one unit. That is why
@@ -17,7 +19,7 @@ Partial Public Class FrmNewPurchase_Order1
                     SetRowValue(GridView1, colQuantity, "1")
                     ' This provisional total stays in the row if the recomputation at the end
                     ' fails.
-                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredBillAmt, 2))
                     Dim TotalTaxAmt As Double = 0.0
                     Dim Totallnamt As Double = 0.0
                     ' The bill amount is taken as tax-inclusive, so the taxable value is backed
@@ -25,7 +27,7 @@ Partial Public Class FrmNewPurchase_Order1
                     ' with rates totalling 18 gives 1180 / 1.18 = 1000.
                     TotalTaxAmt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TotalTaxAmt).ToString("F"))
-                    SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
+                    SetRowValue(GridView1, col1rate, Math.Round(enteredRate, 2))
                     ' The discount is the entered rate minus the taxable value just stored. For
                     ' example, a rate of 1200 against a taxable value of 1000 gives 200.
                     Totallnamt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
@@ -117,6 +119,7 @@ Partial Public Class FrmNewPurchase_Order1
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -132,8 +135,9 @@ Partial Public Class FrmNewPurchase_Order1
                 ' This uses the row's existing 1/Rate, read before any cell in the row is changed.
                 Dim nettotal As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
+                Dim enteredTotal As Double = Convert.ToDouble(TextEdit8.Text.ToString)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredTotal, 2))
                 Dim TotalTaxAmt As Double = 0.0
                 Dim Totallnamt As Double = 0.0
                 ' The taxable value is backed out of the tax-inclusive total and rounded to two
@@ -223,6 +227,7 @@ Partial Public Class FrmNewPurchase_Order1
             TextEdit8.Text = ""
             TextEdit9.Text = ""
             FlyoutPanel1.HideBeakForm(True)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
