@@ -7,9 +7,10 @@ Public Class FrmOrder_Type
             If T_ID = 0 Then
                 Dim db As New NewsDBMLDataContext
                 ' Duplicate check is per company and matches the name exactly. On a match the save
-                ' quits without a message, and the caller still clears the entry.
+                ' quits with a warning, and the caller still clears the entry.
                 Dim found = (From p In db.tblOrder_Types Where p.Ordertype_name = txtordertype.Text And p.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.Ordertype_name).Select(Function(i) i).FirstOrDefault
                 If Not found Is Nothing Then
+                    XtraMessageBox.Show("Order Type Already Exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
 
@@ -27,6 +28,7 @@ Public Class FrmOrder_Type
                 ' unchanged name is not refused.
                 Dim found = (From p In db.tblOrder_Types Where p.Ordertype_name = txtordertype.Text And p.OrderType_ID <> T_ID And p.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.Ordertype_name).Select(Function(i) i).FirstOrDefault
                 If Not found Is Nothing Then
+                    XtraMessageBox.Show("Order Type Already Exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
 
