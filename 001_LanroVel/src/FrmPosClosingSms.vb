@@ -34,11 +34,16 @@ Public Class FrmPosClosingSms
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-    Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' Senditnow runs on a worker thread so the form can paint its progress bar while sending.
-        ' It reads the grid, sets DialogResult and closes the form from that thread, which works
-        ' only because Load disables cross-thread checks.
-        Task.Run(Sub() Senditnow(publicmode))
+    Private Async Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' Senditnow runs on a worker thread so the form can paint its progress bar during the query.
+        ' It reads the grid, sets DialogResult and closes the form on the UI thread. The task is
+        ' awaited, so a failure is shown and the form closes.
+        Try
+            Await Task.Run(Sub() Senditnow(publicmode))
+        Catch ex As Exception
+            GlobalModule.ErrorMessage(ex)
+            If Not Me.IsDisposed Then Me.Close()
+        End Try
     End Sub
 
 
@@ -128,7 +133,7 @@ Public Class FrmPosClosingSms
             Dim From = New MailAddress(GlobalModule._From, friendlyName)
             Dim [To] = New MailAddress(GetRowValue(GridView1, colAlert_Email), GetRowValue(GridView1, colCompanyName))
 
-            Dim mail = New MailMessage(From, [To])
+            Using mail = New MailMessage(From, [To])
             If GlobalModule._SendInvoiceCopyToMe = True Then mail.To.Add("sales@mailhost.example")
             mail.Subject = "Closing Balance: " + _CompayName
 
@@ -136,7 +141,7 @@ Public Class FrmPosClosingSms
             ' Copies the filled rich-text document into the message body.
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, mail)
             exporter.Export()
-            Dim client = New SmtpClient(GlobalModule._EmailHost)
+            Using client = New SmtpClient(GlobalModule._EmailHost)
             client.Port = 587
             Dim newv As String
             newv = IIf(GlobalModule._EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", GlobalModule._EmailPassword)
@@ -145,6 +150,8 @@ Public Class FrmPosClosingSms
             client.EnableSsl = True
 
             client.Send(mail)
+            End Using
+            End Using
             ' The caller sees OK only when SMTP accepted the message; failures set No.
             Me.DialogResult = Windows.Forms.DialogResult.OK
 
@@ -165,7 +172,7 @@ Public Class FrmPosClosingSms
     End Sub
 
     Public Sub Senditnow(Mode As NotifyMode)
-
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             richcontrol.LoadDocument("EMAIL\Email Alert Close Balance.rtf")
             richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
@@ -180,6 +187,7 @@ Public Class FrmPosClosingSms
         Replace("CompanyName", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
 
         Dim Sql As String = ""
         Dim str As String = ""
@@ -220,9 +228,14 @@ Public Class FrmPosClosingSms
         cmd.Parameters.AddWithValue("@InvoiceDate", Now.Date.ToString("yyyy-MM-dd"))
         cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
 
-        Using adp As New SqlClient.SqlDataAdapter(cmd)
-            adp.Fill(dt)
-        End Using
+        Try
+            Using adp As New SqlClient.SqlDataAdapter(cmd)
+                adp.Fill(dt)
+            End Using
+        Finally
+            cmd.Dispose()
+            cn.Close()
+        End Try
 
         str = ""
         Dim TEXTFORSMSTOTAL As String = ""
@@ -237,25 +250,26 @@ Public Class FrmPosClosingSms
         Dim totamt As Double = 0.0
 
         ' With no rows, counter cash stays 0.
-        If dt.Rows.Count > 0 Then counter = dt.Rows(0)("CounterCash").ToString
+        If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)("CounterCash")) Then counter = dt.Rows(0)("CounterCash").ToString
 
         str = "Counter Cash = " + counter.ToString + vbCrLf
         For Each dr In dt.Rows
             str = str & dr("Paytype") & " = " & dr("Amount") & "/- " & vbCrLf
             INVDATE = dr("Invoice Date").ToString
             totalinvoice = dr("CountInvoice").ToString
-            counter = dr("CounterCash").ToString
+            If Not IsDBNull(dr("CounterCash")) Then counter = dr("CounterCash").ToString
             totamt = dr("totinvoice").ToString
 
         Next
 
         ' Grand Tot sums only the listed pay types, while Tot Amt sums every invoice's Grand
         ' Total. Example: CASH 300 and CARD 200 give Grand Tot = 500.
-        tot = Convert.ToDouble(dt.Compute("SUM(Amount)", ""))
+        tot = If(dt.Rows.Count > 0, Convert.ToDouble(dt.Compute("SUM(Amount)", "")), 0)
 
         str = str & "Grand Tot = " & tot & vbCrLf & "Tot Invoice = " & totalinvoice & vbCrLf & "Tot Amt =" & totamt
 
 
+        Me.Invoke(New MethodInvoker(Sub()
         Replace("Paytype", IIf(str.ToString <> "0", str, "[" + "Paytype".ToString + " Empty]"))
         Replace("Invoice Date", IIf(INVDATE.ToString <> "0", INVDATE, "[" + "Invoice Date".ToString + " Empty]"))
 
@@ -264,6 +278,7 @@ Public Class FrmPosClosingSms
 
         'close at final
         Me.Close()
+        End Sub))
 
     End Sub
 

@@ -28,6 +28,7 @@ Public Class FrmPosCurrentSms
     End Sub
 
     Sub Senditnow(ByVal Mode As NotifyMode)
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             ' The template must be loaded before any Replace call, since Replace edits the loaded
             ' document. Email gets two trailing line breaks and SMS gets one.
@@ -47,6 +48,7 @@ Public Class FrmPosCurrentSms
         Replace("CompanyName", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
 
         Dim Query As String
 
@@ -88,9 +90,14 @@ Public Class FrmPosCurrentSms
         Conn.Open()
         Comm = New SqlCommand(Query, Conn)
         Comm.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-        Using sda As SqlDataAdapter = New SqlDataAdapter(Comm)
-            sda.Fill(dt)
-        End Using
+        Try
+            Using sda As SqlDataAdapter = New SqlDataAdapter(Comm)
+                sda.Fill(dt)
+            End Using
+        Finally
+            Comm.Dispose()
+            Conn.Close()
+        End Try
 
 
         Dim Pay As String = ""
@@ -100,7 +107,7 @@ Public Class FrmPosCurrentSms
         Dim CounterCash As Double = 0
         Dim Totinvoice As Double = 0
         ' With no rows, Counter Cash stays 0.
-        If dt.Rows.Count > 0 Then
+        If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt(0)("CounterCash")) Then
             CounterCash = dt(0)("CounterCash").ToString
         End If
         Pay = "Counter Cash = " + CounterCash.ToString + vbCrLf
@@ -112,15 +119,16 @@ Public Class FrmPosCurrentSms
             ' The same values repeat on each row, so taking them from the last row gives the first
             ' row's values.
             Countinvoice = CInt(row("CountInvoice").ToString)
-            CounterCash = CDbl(row("CounterCash").ToString)
+            If Not IsDBNull(row("CounterCash")) Then CounterCash = CDbl(row("CounterCash").ToString)
             Totinvoice = CDbl(row("totinvoice").ToString)
         Next
 
-        Dim ds1 As Double = Convert.ToDouble(dt.Compute("SUM(Amount)", ""))
+        Dim ds1 As Double = If(dt.Rows.Count > 0, Convert.ToDouble(dt.Compute("SUM(Amount)", "")), 0)
 
         ' Grand Total is the sum of the listed pay-type lines, while Tot Amt is the sum of invoice
         ' grand totals. With CASH 100 and CARD 50, Grand Total is 150.
         Pay = Pay + "Grand Total =  " + CStr(ds1) + vbCrLf + "Tot Invoice = " + CStr(Countinvoice) + vbCrLf + "Tot Amt =" + CStr(Totinvoice)
+        Me.Invoke(New MethodInvoker(Sub()
         Replace("Paytype", IIf(Pay.ToString <> "0", Pay, "[" + "Paytype".ToString + " Empty]"))
         Replace("Invoice Date", IIf(Invoice_Date.ToString <> "0", Invoice_Date, "[" + "Invoice Date".ToString + " Empty]"))
 
@@ -131,6 +139,7 @@ Public Class FrmPosCurrentSms
             FinalEMAILSend(PublicMEM)
         End If
         Me.Close()
+        End Sub))
     End Sub
 #End Region
 
@@ -147,10 +156,16 @@ Public Class FrmPosCurrentSms
 
 #Region " FORM EVENTS "
 
-    Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' Runs on a background task so the form can show the marquee while sending. The task is
-        ' not awaited, and Senditnow closes the form itself.
+    Private Async Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' Runs on a background task so the form can show the marquee during the query. The task is
+        ' awaited, and Senditnow closes the form itself.
         Dim Work = Task.Run(Sub() Senditnow(Me.publicmode))
+        Try
+            Await Work
+        Catch ex As Exception
+            ErrorMessage(ex)
+            If Not Me.IsDisposed Then Me.Close()
+        End Try
     End Sub
 
 #End Region
@@ -236,6 +251,7 @@ Public Class FrmPosCurrentSms
                 Dim SendTo As New MailAddress(CStr(GetRowValue(Me.GridView1, Me.colAlert_Email)), CStr(GetRowValue(Me.GridView1, Me.colCompanyName)))
                 Dim _msg As System.Net.Mail.MailMessage
                 _msg = New System.Net.Mail.MailMessage(SendFrom, SendTo)
+                Using _msg
                 If _SendInvoiceCopyToMe Then
                     _msg.To.Add("sales@vendor.example")
                 End If
@@ -245,7 +261,7 @@ Public Class FrmPosCurrentSms
                 Dim EmailExporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(CType(richcontrol, DevExpress.XtraRichEdit.RichEditControl), _msg)
                 EmailExporter.Export()
 
-                Dim emailClient As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient(_EmailHost)
+                Using emailClient As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient(_EmailHost)
                 ' Only the host comes from settings; port 587 and SSL are fixed.
                 emailClient.Port = 587
 
@@ -257,6 +273,8 @@ Public Class FrmPosCurrentSms
                 ' Send the message
 
                 emailClient.Send(_msg)
+                End Using
+                End Using
                 ' The dialog result reports the outcome to the caller: OK on success, No on
                 ' failure.
                 DialogResult = System.Windows.Forms.DialogResult.OK
