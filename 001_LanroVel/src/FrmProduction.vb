@@ -17,7 +17,7 @@ Public Class FrmProduction
     ''' Opens the focused production item in the given mode, then reloads the list.
     ''' </summary>
     Public Sub EditRecord(ByVal action As Mode)
-        If GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) >= 0 Then
+        If GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) IsNot Nothing AndAlso GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) >= 0 Then
             ' The ID is read from colID even though colID is hidden; it is still bound to the ID
             ' field.
             EditRecordID = Convert.ToInt32(GetRowValue(GridView1, colID))
@@ -50,12 +50,15 @@ Public Class FrmProduction
         Dim tabPage As New RibbonPage(PageCaptionAndName(0))
         tabPage.Name = PageCaptionAndName(1)
 
+        Dim oldCategory As RibbonPageCategory = Nothing
         For Each ctrCat As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If ctrCat.Name Is ctrCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(ctrCategory)
-                Startup.RibbonControl1.Pages.Remove(tabPage)
+            If ctrCat.Name = ctrCategory.Name Then
+                oldCategory = ctrCat
             End If
         Next
+        If oldCategory IsNot Nothing Then
+            Startup.RibbonControl1.PageCategories.Remove(oldCategory)
+        End If
         Startup.RibbonControl1.SelectedPage = tabPage
         ctrCategory.Pages.Add(tabPage)
 
@@ -274,6 +277,7 @@ Public Class FrmProduction
         Task.Run(Sub()
                      'do some work
                      Invoke(Sub()
+                                Try
                                 GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                 GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
                                 ' These GridView2 settings come after GridMajorProperty, so they
@@ -290,7 +294,11 @@ Public Class FrmProduction
                                 ' The master grid is filled only after the columns, nav bars and
                                 ' ribbon exist.
                                 refresh()
+                                Catch ex As Exception
+                                    MessageBox.Show(ex.Message)
+                                Finally
                                 StopAnimation()
+                                End Try
                             End Sub)
 
                  End Sub)
@@ -337,7 +345,7 @@ Public Class FrmProduction
                 navItem.SmallImage = ImageCollection1.Images("Time_16x16")
             End If
             Select Case CurrentCol.FieldName.ToLower()
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     grpSorting.ItemLinks.Add(navItem)
                     grpSortDesc.ItemLinks.Add(navItem)
@@ -377,7 +385,7 @@ Public Class FrmProduction
                 Dim MoneyReciveID As String = GetRowValue(GridView1, colID).ToString()
                 Dim DM1 As New DataClasses1DataContext
                 Dim ID As Integer = Convert.ToInt32(GetRowValue(GridView1, colID))
-                Dim sqlCon As New SqlConnection(con)
+                Using sqlCon As New SqlConnection(con)
                 sqlCon.Open()
                 ' Company_ID in the WHERE clause limits the delete to the current company. The
                 ' master row goes first, and its detail rows are removed only when that delete hit
@@ -392,16 +400,14 @@ Public Class FrmProduction
                     SQLReaderEDecord12.Parameters.AddWithValue("@ID", ID)
                     SQLReaderEDecord12.Parameters.AddWithValue("@CompanyID", _CompanyCode)
                     Dim REaderID12 As Integer = SQLReaderEDecord12.ExecuteNonQuery()
-                    ' The success message and the reload come only when detail rows were also
-                    ' deleted. A master item with no ingredients is removed, but the list is not
-                    ' reloaded.
-                    If REaderID12 > 0 Then
-                        MessageBox.Show("Delete Record Successfull.....")
-                        refresh()
-                    End If
+                    ' The success message and the reload follow the master delete, whether or not
+                    ' the item had ingredient rows.
+                    MessageBox.Show("Delete Record Successfull.....")
+                    refresh()
 
 
                 End If
+                End Using
 
             End If
 
