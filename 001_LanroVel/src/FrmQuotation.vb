@@ -63,8 +63,9 @@ Public Class FrmQuotation
         ' Categories are compared by Name only; the caption plays no part.
         For Each cate As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
             If cate.Name = categorypage.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(categorypage)
+                Startup.RibbonControl1.PageCategories.Remove(cate)
                 Startup.RibbonControl1.Pages.Remove(othertab)
+                Exit For
             End If
         Next
 
@@ -331,6 +332,7 @@ Public Class FrmQuotation
     End Sub
 
     Public Function Reporting(Mode As Reporting)
+        Dim waiting As Boolean = False
         Try
             Dim active As Integer = 0
             ' GetFocusedRowCellValue gives Nothing when no row is focused, and CType turns that
@@ -339,6 +341,7 @@ Public Class FrmQuotation
             active = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("id")
             If active > 0 Then
                 WaitStart()
+                waiting = True
                 Dim xtraRpt2 As DevExpress.XtraReports.UI.XtraReport
 
                 ' SMS only needs the quotation id, so the report file is not loaded for it.
@@ -350,6 +353,10 @@ Public Class FrmQuotation
                     xtraRpt2.FilterString = "id=" & active.ToString
 
                 End If
+                If Mode <> LanroVel.Reporting.QUICKPRINT AndAlso Mode <> LanroVel.Reporting.PRINTSHOW Then
+                    WaitStop()
+                    waiting = False
+                End If
 
                 Select Case Mode
                     Case LanroVel.Reporting.QUICKPRINT
@@ -357,10 +364,12 @@ Public Class FrmQuotation
                         ' The wait indicator is stopped before the blocking print call, so it is
                         ' not left over the print dialog.
                         WaitStop()
+                        waiting = False
                         printTool.Print()
                     Case LanroVel.Reporting.PRINTSHOW
                         Dim preview As New DevExpress.XtraReports.UI.ReportPrintTool(xtraRpt2)
                         WaitStop()
+                        waiting = False
                         preview.ShowPreviewDialog()
                     Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim ms As New MemoryStream
@@ -413,6 +422,7 @@ Public Class FrmQuotation
             End If
 
         Catch ex As Exception
+            If waiting Then WaitStop()
             ' Errors are appended to Setting\log.txt under the startup folder and are not shown to
             ' the user.
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -464,7 +474,7 @@ Public Class FrmQuotation
             ' Skipped columns still get a NavBarItem in Items but no link, so they never show in
             ' any group.
             Select Case col.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                     Continue For
                 Case Else
                     groupa.ItemLinks.Add(Navitem)
@@ -515,7 +525,7 @@ Public Class FrmQuotation
                 context.SubmitChanges()
                 ' AsEnumerable makes the Where run in memory over the Quotation_List rows fetched
                 ' from the table.
-                Dim items = From i In context.Quotation_Lists.AsEnumerable Where i.Quotation_ID = recordId Select i
+                Dim items = (From i In context.Quotation_Lists.AsEnumerable Where i.Quotation_ID = recordId Select i).ToList
                 If items Is Nothing Then Exit Sub
                 For Each item In items
                     context.Quotation_Lists.DeleteOnSubmit(item)
