@@ -11,7 +11,7 @@ Partial Class FrmSaleInvoice_Return
 
             ' Enter is handled only when the form validates. Otherwise the lookup value is reset
             ' and the user is told why.
-            If DxValidationProvider1.Validate = True Then 'validation
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate = True Then 'validation
 
                 If e.KeyCode = Keys.Enter Then
 
