@@ -43,6 +43,7 @@ Partial Public Class FrmSaleInvoice_Return
             Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
             Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
+            ErrorMessage(ex)
         End Try
 
         Try
@@ -51,6 +52,7 @@ Partial Public Class FrmSaleInvoice_Return
             Me.Sale_Invoice_ReturnTableAdapter1.Update(Me.DrateNex_OfficeDataSet.Sale_Invoice_Return)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
 
         ' The id is read only after the header row is saved, and each item line below stores it as
