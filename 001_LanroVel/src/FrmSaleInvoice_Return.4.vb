@@ -65,18 +65,20 @@ Partial Public Class FrmSaleInvoice_Return
                         If GridView1.GetRowCellValue(i, colQuantity) < GridView1.GetRowCellValue(i, colLastQuantity) Then
                             .Type = "Sale Item Return"
                             .Note = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity))).ToString + "Item Returned"
-                            ' Quantity went down. For example, LastQuantity 5 and Quantity 3 add 2
-                            ' to Available and record Sold -2.
-                            .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
-                            .Sold = -Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            ' Quantity went down. For example, LastQuantity 5 and Quantity 3 take 2
+                            ' from Available and record Sold 2.
+                            .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            .Sold = Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            .Counter_Name = GblCounterName
+                            .User_ID = _UserName
                         Else
                             .Type = "Sale Item Return"
                             .Sold = -Convert.ToInt32(Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)) - Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity)))
                             ' Sold must be assigned before this line and the next, because both
                             ' read it back. For example, LastQuantity 3 and Quantity 5 give Sold
-                            ' -2, so Available drops by 2.
+                            ' -2, so Available rises by 2.
                             .Note = "<color=Red>" + Invetoryreturn.Sold.ToString + " Item sale from Edit"
-                            .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(Invetoryreturn.Sold)
+                            .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(Invetoryreturn.Sold)
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         End If
