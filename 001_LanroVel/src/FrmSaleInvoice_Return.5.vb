@@ -10,7 +10,7 @@ Partial Public Class FrmSaleInvoice_Return
 
     ''' <summary>
     ''' Every remaining grid line is added to iDeletedDictionary, on top of lines removed earlier
-    ''' with the delete button. Each entry then puts its quantity back into stock.
+    ''' with the delete button. Each entry then takes its quantity out of stock.
     ''' </summary>
     Sub deletinginventoryoperation()
         For i As Integer = 0 To GridView1.DataRowCount - 1
@@ -22,14 +22,14 @@ Partial Public Class FrmSaleInvoice_Return
         Next
 
         Dim dc As New NewsDBMLDataContext
-        ' An item that has no ledger row yet is skipped, so its quantity is never put back.
+        ' An item that has no ledger row yet is skipped, so its quantity is never taken out.
         For Each obji As DeletedList In iDeletedDictionary
             Dim id As Integer = obji.ItemID
             Dim iq As Integer = obji.ItemQuantity
 
             ' The newest ledger row for the item, by highest id, holds the running stock. The new
-            ' row carries that figure plus the returned quantity, so 10 available and 3 returned
-            ' gives 13.
+            ' row carries that figure minus the returned quantity, so 10 available and 3 returned
+            ' gives 7.
             Dim _tblinventoryledger = (From i As tblinventoryledger In dc.tblinventoryledgers
                                        Where i.Item = Val(id)
                                        Order By i.id Descending
@@ -45,7 +45,7 @@ Partial Public Class FrmSaleInvoice_Return
                                 .Date = Now,
                                 .Doc_No = TextEdit1.Text,
                                 .Item = Val(id),
-                                .Available = Convert.ToInt32(_Available) + iq,
+                                .Available = Convert.ToInt32(_Available) - iq,
                                 .Type = "Sale Item Return",
                                 .Note = "<color=red>" + iq.ToString + " Return (Delete Sale Invoice)",
                                 .Counter_Name = GblCounterName,
@@ -53,7 +53,7 @@ Partial Public Class FrmSaleInvoice_Return
     }
                 dc.tblinventoryledgers.InsertOnSubmit(obj)
                 ' Submitting inside the loop lets a second line for the same item read the row
-                ' just written. Two lines of 3 and 2 on stock 10 give 13, then 15. A failure
+                ' just written. Two lines of 3 and 2 on stock 10 give 7, then 5. A failure
                 ' partway leaves the earlier rows committed.
                 dc.SubmitChanges()
             End If

@@ -59,8 +59,8 @@ Partial Public Class FrmSaleInvoice_Return1
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemid)
                     ' A null Available is read as 0 here. Example: last Available 10 and a
-                    ' returned quantity of 3 gives a new row with 13.
-                    .Available = Convert.ToInt32(newavailableforshirt) + itempurchase
+                    ' returned quantity of 3 gives a new row with 7.
+                    .Available = Convert.ToInt32(newavailableforshirt) - itempurchase
                     .Type = "Sale Item Return"
                     .Note = "<color=red>" & itempurchase.ToString & " Return (Delete Sale Invoice)"
                     .Counter_Name = GlobalModule.GblCounterName
@@ -68,7 +68,7 @@ Partial Public Class FrmSaleInvoice_Return1
                 End With
                 db.tblinventoryledgers.InsertOnSubmit(addinventoryledger)
                 ' Each item is submitted on its own. A later row for the same item then reads the
-                ' row just written, so repeated items add up (10+3+2 gives 15, not 12).
+                ' row just written, so repeated items add up (10-3-2 gives 5, not 8).
                 db.SubmitChanges()
 
             End If
