@@ -9,8 +9,7 @@ Partial Class FrmSaleInvoice_Return
         Try
 
 
-            ' Enter is handled only when the form validates. Otherwise the lookup value is reset
-            ' and the user is told why.
+            ' Enter is handled only when the form validates. Otherwise the user is told why.
             If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate = True Then 'validation
 
                 If e.KeyCode = Keys.Enter Then
@@ -172,7 +171,6 @@ Partial Class FrmSaleInvoice_Return
 
                 End If
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Business Name not available")
             End If
         Catch ex As Exception

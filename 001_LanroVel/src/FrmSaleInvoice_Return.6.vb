@@ -138,8 +138,9 @@ Partial Public Class FrmSaleInvoice_Return
             ' The filled row is committed before AddNewRow, so the next pick lands in a new row.
             GridView1.UpdateCurrentRow()
             GridView1.AddNewRow()
-        Else
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+        ElseIf CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue IsNot Nothing Then
+            ' Clearing the pick raises this handler again, without a value: that call tells nothing.
+            CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue = Nothing
             GlobalModule.Msg("Business Name not available")
         End If
     End Sub
@@ -148,11 +149,18 @@ Partial Public Class FrmSaleInvoice_Return
     ''' footer, and this is redone on every change in row count.
     ''' </summary>
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
-        For i As Integer = 0 To GridView1.RowCount - 1
-            If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
-                GridView1.DeleteRow(i)
-            End If
-        Next
+        If Not deletingPlaceholders Then
+            deletingPlaceholders = True
+            Try
+                For i As Integer = GridView1.RowCount - 1 To 0 Step -1
+                    If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
+                        GridView1.DeleteRow(i)
+                    End If
+                Next
+            Finally
+                deletingPlaceholders = False
+            End Try
+        End If
         For Each column As GridColumn In GridView1.Columns
             If column.ColumnType.ToString() = "System.DateTime" Then
                 column.DisplayFormat.FormatType = FormatType.DateTime
@@ -273,11 +281,11 @@ Partial Public Class FrmSaleInvoice_Return
                 'here i use try catch for if user enter vs type value small than total tax then this tax recalculate with new enter value 
                 Try
 
-                    Dim resultIGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    Dim resultIGST As Double = Math.Round(FocusedCellAsDouble("IGST"), 2)
                     If Not resultIGST = 0 Then
                         ' Cells are read by field name. "Taxable Values", "IGST Amt_" and the
                         ' others must match the data column names exactly.
-                        GlobalModule.SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
+                        GlobalModule.SetRowValue(GridView1, colIGSTAmt_, Math.Round(FocusedCellAsDouble("Taxable Values") * FocusedCellAsDouble("IGST") / 100, 2))
                     End If
 
                 Catch ex As Exception
@@ -287,10 +295,10 @@ Partial Public Class FrmSaleInvoice_Return
 
                 Try
 
-                    Dim resultCGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    Dim resultCGST As Double = Math.Round(FocusedCellAsDouble("CGST"), 2)
 
                     If Not resultCGST = 0 Then
-                        GlobalModule.SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
+                        GlobalModule.SetRowValue(GridView1, colCGSTAmt_, Math.Round(FocusedCellAsDouble("Taxable Values") * FocusedCellAsDouble("CGST") / 100, 2))
                     End If
 
                 Catch ex As Exception
@@ -298,9 +306,9 @@ Partial Public Class FrmSaleInvoice_Return
                 End Try
                 Try
 
-                    Dim resultSGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    Dim resultSGST As Double = Math.Round(FocusedCellAsDouble("SGST"), 2)
                     If Not resultSGST = 0 Then
-                        GlobalModule.SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
+                        GlobalModule.SetRowValue(GridView1, colSGSTAmt_, Math.Round(FocusedCellAsDouble("Taxable Values") * FocusedCellAsDouble("SGST") / 100, 2))
                     End If
 
                 Catch ex As Exception
@@ -309,10 +317,10 @@ Partial Public Class FrmSaleInvoice_Return
 
                 Try
 
-                    Dim resultCESS As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    Dim resultCESS As Double = Math.Round(FocusedCellAsDouble("CESS"), 2)
                     If Not resultCESS = 0 Then
 
-                        GlobalModule.SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
+                        GlobalModule.SetRowValue(GridView1, colCESSAmt_, Math.Round(FocusedCellAsDouble("Taxable Values") * FocusedCellAsDouble("CESS") / 100, 2))
                     End If
 
                 Catch ex As Exception
@@ -322,7 +330,7 @@ Partial Public Class FrmSaleInvoice_Return
                 'sum of all tax+ taxable value
                 Try
 
-                    Dim resultAFTERCALCULATION = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_"))) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_"))) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_"))) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_"))), 2)
+                    Dim resultAFTERCALCULATION = Math.Round(FocusedCellAsDouble("Taxable Values") + FocusedCellAsDouble("CGST Amt_") + FocusedCellAsDouble("SGST Amt_") + FocusedCellAsDouble("IGST Amt_") + FocusedCellAsDouble("CESS Amt_"), 2)
                     GlobalModule.SetRowValue(GridView1, colTotalAmt_, resultAFTERCALCULATION)
 
                 Catch ex As Exception
@@ -338,4 +346,13 @@ Partial Public Class FrmSaleInvoice_Return
             MessageBox.Show("Please Enter some value.")
         End If
     End Sub
+
+    Private deletingPlaceholders As Boolean
+
+    ' Reads a cell of the focused row as a number; an empty cell counts as zero.
+    Private Function FocusedCellAsDouble(fieldName As String) As Double
+        Dim cell As Object = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, fieldName)
+        If cell Is Nothing OrElse IsDBNull(cell) OrElse cell.ToString().Trim() = "" Then Return 0
+        Return Convert.ToDouble(cell)
+    End Function
 End Class

@@ -130,7 +130,7 @@ h:
         Else
             ' When form validation fails, nothing is filled into the row and the user is told to
             ' pick a business.
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             Msg("Business Name not available")
         End If
     End Sub

@@ -112,7 +112,7 @@ Partial Public Class New_Sale_Invoice1
         If DxValidationProvider1.Validate Then
 
         Else
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             Msg("Business Name not available")
             Exit Sub
         End If
