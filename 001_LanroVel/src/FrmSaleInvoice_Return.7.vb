@@ -27,7 +27,7 @@ Partial Public Class FrmSaleInvoice_Return
         Try
             ' Amount and quantity must both be non-blank and not the literal text "0"; otherwise
             ' nothing in the row is changed.
-            If (Not TextEdit8.Text.Trim() = "") And (Not TextEdit9.Text.Trim() = "") And (Not (TextEdit8.Text.Trim() = "0")) And (Not (TextEdit9.Text.Trim() = "0")) Then
+            If (Not TextEdit8.Text.Trim() = "") And (Not TextEdit9.Text.Trim() = "") And (Not (TextEdit8.Text.Trim() = "0")) And (Not (TextEdit9.Text.Trim() = "0")) AndAlso (Convert.ToDouble(TextEdit9.Text.Trim()) <> 0) Then
                 Dim AMt As Double = 0
                 Dim DisAllamt As Double = 0
                 Dim OTaxable As Double = 0
@@ -37,6 +37,7 @@ Partial Public Class FrmSaleInvoice_Return
                 ' rounded to two places.
                 AMt = System.Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
+                Dim EnteredAmt As Double = Convert.ToDouble(TextEdit8.Text.ToString)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString) ''Rounding For Total Amounts
                 ' This total is only provisional. It is overwritten below by the sum of the
                 ' taxable value and the rounded tax amounts, which can differ by a paisa from the
@@ -131,6 +132,7 @@ Partial Public Class FrmSaleInvoice_Return
         Catch ex As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -151,6 +153,8 @@ Partial Public Class FrmSaleInvoice_Return
                     Dim AMt As Double
                     Dim OTaxable As Double
                     Dim TaxablAMt As Double
+                    Dim EnteredAmt As Double = Convert.ToDouble(txtBillAmt.Text.ToString)
+                    Dim EnteredRate As Double = Convert.ToDouble(txtRate.Text.ToString)
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2)) ''= CGst + SGst + IGst + Taxable Value
                     TaxablAMt = 0
@@ -243,6 +247,7 @@ Partial Public Class FrmSaleInvoice_Return
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -250,15 +255,18 @@ Partial Public Class FrmSaleInvoice_Return
     ''' 130 - 118 = 18. Otherwise, if a discount is present, it fills amount = rate - discount.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
-        If Not txtBillAmt.Text.ToString.Trim() = "" Then
-            If Not txtRate.Text.ToString.Trim() = "" Then
-                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+        Try
+            If Not txtBillAmt.Text.ToString.Trim() = "" Then
+                If Not txtRate.Text.ToString.Trim() = "" Then
+                    txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+                End If
+            ElseIf Not txtDis.Text.ToString.Trim() = "" Then
+                If Not txtRate.Text.ToString.Trim() = "" Then
+                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
             End If
-        ElseIf Not txtDis.Text.ToString.Trim() = "" Then
-            If Not txtRate.Text.ToString.Trim() = "" Then
-                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
-        End If
+        Catch ex As FormatException
+        End Try
 
     End Sub
     ''' <summary>
@@ -267,15 +275,18 @@ Partial Public Class FrmSaleInvoice_Return
     ''' boxes consistent.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
-        If Not txtBillAmt.Text.ToString.Trim() = "" Then
-            If Not txtDis.Text.ToString.Trim() = "" Then
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+        Try
+            If Not txtBillAmt.Text.ToString.Trim() = "" Then
+                If Not txtDis.Text.ToString.Trim() = "" Then
+                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
+            ElseIf Not txtDis.Text.ToString.Trim() = "" Then
+                If Not txtRate.Text.ToString.Trim() = "" Then
+                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
             End If
-        ElseIf Not txtDis.Text.ToString.Trim() = "" Then
-            If Not txtRate.Text.ToString.Trim() = "" Then
-                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
-        End If
+        Catch ex As FormatException
+        End Try
     End Sub
 
 End Class
