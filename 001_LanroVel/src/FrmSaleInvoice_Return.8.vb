@@ -42,7 +42,7 @@ Partial Public Class FrmSaleInvoice_Return
                     Dim discountR As Double = 0
                     Dim i As Double = 0
 
-                    discountR = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    discountR = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, discountR.ToString)
                     ' Here the discount is taken off the line value once, not per unit.
                     Dim txrate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - discountR, 2)

@@ -244,11 +244,11 @@ Partial Public Class New_Purchase_Invoice1
 
                         Dim total As Double = 0
                         Dim taxable As Double = 0
-                        total = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                        total = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                         SetRowValue(GridView1, colTotalDiscount, total.ToString)
-                        ' The percentage is taken from one unit's rate, not from quantity times
-                        ' rate. For example, rate 100, 10 % and quantity 10 give a total discount
-                        ' of 10, a taxable value of 990 and a per-unit discount of 1.
+                        ' The percentage is taken from quantity times rate. For example, rate 100,
+                        ' 10 % and quantity 10 give a total discount of 100, a taxable value of 900
+                        ' and a per-unit discount of 10.
                         taxable = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - total, 2)
                         SetRowValue(GridView1, colTaxableValues, taxable)
                         Dim one As Double = Math.Round(total / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)

@@ -218,10 +218,9 @@ Partial Public Class New_Sale_Invoice
                     Dim xoTotalDIS, xoTaxableValue, xoDis1 As Double
                     xoTotalDIS = 0
                     xoTaxableValue = 0
-                    ' The percentage is taken of one unit's rate, not of rate × quantity. For
-                    ' example, rate 200, 10% and quantity 3 give a total discount of 20, taxable
-                    ' 580, and 6.67 per unit.
-                    xoTotalDIS = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(Me.TextEdit13.Text.ToString) / 100, 2)
+                    ' The percentage is taken of rate × quantity. For example, rate 200, 10% and
+                    ' quantity 3 give a total discount of 60, taxable 540, and 20 per unit.
+                    xoTotalDIS = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(Me.TextEdit13.Text.ToString) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, xoTotalDIS.ToString)
                     xoTaxableValue = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) - xoTotalDIS, 2)
                     SetRowValue(GridView1, colTaxableValues, xoTaxableValue)

@@ -46,11 +46,11 @@ Partial Public Class New_Sale_Invoice1
                 If singleqty <> "0" Then
                     Dim TotalRounded As Double = 0
                     Dim SingleRounded As Double = 0
-                    ' The percentage is taken of col1rate and written as the total discount.
+                    ' The percentage is taken of rate × quantity and written as the total discount.
                     ' Taxable becomes rate × quantity minus it, and the per-unit discount is that
-                    ' total over quantity. Rate 200, quantity 3 and 10% give 20, taxable 580 and
-                    ' per-unit 6.67.
-                    TotalRounded = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    ' total over quantity. Rate 200, quantity 3 and 10% give 60, taxable 540 and
+                    ' per-unit 20.
+                    TotalRounded = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, TotalRounded.ToString)
 
                     SingleRounded = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - TotalRounded, 2)
