@@ -49,13 +49,13 @@ Partial Public Class FrmSaleInvoice_Return
                 End If
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
     ''' <summary>
     ''' This runs on every change to the value, so each keystroke or pick queries the database. A
-    ''' partial number that matches nothing leaves the earlier invoice's details on screen.
+    ''' partial number that matches nothing clears the earlier invoice's details from the screen.
     ''' </summary>
     Private Sub TextEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles TextEdit1.EditValueChanged
         Try
@@ -85,9 +85,18 @@ Partial Public Class FrmSaleInvoice_Return
 
                 'This line of code loads data into the 'DrateNex_OfficeDataSet.Sale_Invoice_Item_List' table. You can move, or remove it, as needed.
                 Me.Sale_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, Ent.id)
+            Else
+                TextEdit2.Text = ""
+                ReferenceTextEdit.Text = ""
+                AdvanceTextEdit.EditValue = Nothing
+                TextEdit6.Text = ""
+                TextEdit5.Text = ""
+                TextEdit4.Text = ""
+                TextEdit3.Text = ""
+                Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
