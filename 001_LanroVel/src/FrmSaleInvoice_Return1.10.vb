@@ -22,7 +22,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
 
             ' Scanning only proceeds when the form's validation rules pass.
-            If DxValidationProvider1.Validate Then
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate Then
 
 
                 If e.KeyCode = Keys.Enter Then
