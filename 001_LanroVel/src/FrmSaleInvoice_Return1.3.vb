@@ -35,6 +35,7 @@ Partial Public Class FrmSaleInvoice_Return1
             Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
             CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
+            ErrorMessage(ex)
         End Try
         Try
             Validate()
@@ -44,6 +45,7 @@ Partial Public Class FrmSaleInvoice_Return1
             Sale_Invoice_ReturnTableAdapter1.Update(Me.DrateNex_OfficeDataSet.Sale_Invoice_Return)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         Dim invoiceId = GetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "id")
         For index As Integer = 0 To GridView1.DataRowCount - 1
@@ -121,6 +123,9 @@ Partial Public Class FrmSaleInvoice_Return1
                     Dim Total = GetTotal(colTotalAmt_) - OldValue
                     .Closing_Balance = _Closing_Balance.Closing_Balance + Total
                 End If
+            Else
+                .Credit = GetTotal(colTotalAmt_)
+                .Closing_Balance = _Closing_Balance.Closing_Balance + GetTotal(colTotalAmt_)
             End If
         End With
         _Dbdatacontext.Business_Balance_Ledgers.InsertOnSubmit(NewBusiness_Balance_Ledger)
