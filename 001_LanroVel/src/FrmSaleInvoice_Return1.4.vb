@@ -55,7 +55,7 @@ Partial Public Class FrmSaleInvoice_Return1
                         .Item = Val(itemidcode)
                         .Type = "Sale Item Return Again"
                         .Available = Convert.ToInt32(lastquantity) + Convert.ToInt32(GridView1.GetRowCellValue(ix, colQuantity))
-                        .Type = "Sale Item "
+                        .Type = "Sale Item Return Again"
                         .Sold = Convert.ToInt32(GridView1.GetRowCellValue(ix, colQuantity))
                         .Note = "<color=gray>" & GridView1.GetRowCellValue(ix, colQuantity).ToString & " Item Sale Return From Edit Invoice"
                         .Counter_Name = GblCounterName
