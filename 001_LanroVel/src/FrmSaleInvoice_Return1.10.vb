@@ -146,7 +146,6 @@ Partial Public Class FrmSaleInvoice_Return1
                 End If
 
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Business Name not available")
 
 

@@ -19,7 +19,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
             ' Only a saved line carries an invoice code. An empty code becomes 0, which marks a
             ' row that was never stored.
-            Dim xItem As DeletedList = New DeletedList With {.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = CInt(GridView1.GetFocusedRowCellValue(colQuantity)), .InvoicrID = If(GridView1.GetFocusedRowCellValue(colInvoiceCode) = Nothing, 0, CInt(GridView1.GetFocusedRowCellValue(colInvoiceCode)))}
+            Dim xItem As DeletedList = New DeletedList With {.ItemID = ToIntOrZero(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = ToIntOrZero(GridView1.GetFocusedRowCellValue(colQuantity)), .InvoicrID = ToIntOrZero(GridView1.GetFocusedRowCellValue(colInvoiceCode))}
             ' Only saved lines go into iDeletedDictionary, so they can be removed later. Unsaved
             ' rows are simply dropped from the grid.
             If xItem.InvoicrID <> 0 Then
@@ -29,6 +29,13 @@ Partial Public Class FrmSaleInvoice_Return1
             GridView1.DeleteSelectedRows()
         End If
     End Sub
+
+    Private Function ToIntOrZero(ByVal v As Object) As Integer
+        If v Is Nothing OrElse IsDBNull(v) OrElse Convert.ToString(v) = "" Then
+            Return 0
+        End If
+        Return CInt(v)
+    End Function
 
     Private Sub RepositoryItemSearchLookUpEdit1_BeforePopup(sender As Object, e As EventArgs)
 
@@ -151,9 +158,9 @@ Partial Public Class FrmSaleInvoice_Return1
             ' Opens a fresh row after every pick, so the user can go on choosing items without
             ' clicking New.
             GridView1.AddNewRow()
-        Else
-
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+        ElseIf CType(sender, BaseEdit).EditValue IsNot Nothing Then
+            ' Clearing the pick raises this handler again, without a value: that call tells nothing.
+            CType(sender, BaseEdit).EditValue = Nothing
             Msg("Business Name not available")
         End If
     End Sub
@@ -162,7 +169,7 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' Rows whose item shows "No Item" are removed each time the row count changes.
     ''' </summary>
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
-        For i = 0 To GridView1.RowCount - 1 Step 1
+        For i = GridView1.RowCount - 1 To 0 Step -1
             If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
                 GridView1.DeleteRow(i)
             End If
