@@ -32,6 +32,12 @@ Partial Public Class FrmSaleInvoice_Return1
 
             Dim RowHandle1 As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
 
+            Dim enteredTotal As Double
+            If Not Double.TryParse(TextEdit7.Text.ToString, enteredTotal) Then
+                MessageBox.Show("Please Enter a valid amount.")
+                Exit Sub
+            End If
+
             SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 
             Dim TaxableVvalue1 As Double = 0
@@ -128,7 +134,13 @@ Partial Public Class FrmSaleInvoice_Return1
         Try
             ' Both fields must be non-blank and not exactly "0". The quantity is used as a divisor
             ' further down.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
+
+                Dim newTotal As Double
+                If Not Double.TryParse(TextEdit8.Text.ToString, newTotal) Then
+                    MessageBox.Show("Please Enter a valid amount.")
+                    Exit Sub
+                End If
 
                 ' The existing 1/Rate is read before the new quantity is written, giving the gross
                 ' at the old unit rate. For example, 2 × 60 = 120.
