@@ -15,6 +15,11 @@ Partial Public Class FrmSaleInvoice_Return1
                 ' the flyout closed further down.
                 If qty = "0" Then
                 Else
+                    Dim parsed As Double
+                    If Not Double.TryParse(txtBillAmt.Text, parsed) OrElse Not Double.TryParse(txtRate.Text, parsed) Then
+                        MessageBox.Show("Please enter a valid number.")
+                        Exit Sub
+                    End If
                     ' Quantity is forced to 1, so the per-unit and total discount below are the
                     ' same figure.
                     SetRowValue(GridView1, colQuantity, "1")
@@ -130,34 +135,40 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' amount, the bill amount is derived as rate - discount instead.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
-        If txtBillAmt.Text.ToString.Trim <> "" Then
-            If txtRate.Text.ToString.Trim <> "" Then
-                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
-            End If
-        Else
-            If txtDis.Text.ToString.Trim <> "" Then
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" Then
                 If txtRate.Text.ToString.Trim <> "" Then
-                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                    txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+                End If
+            Else
+                If txtDis.Text.ToString.Trim <> "" Then
+                    If txtRate.Text.ToString.Trim <> "" Then
+                        txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                    End If
                 End If
             End If
-        End If
+        Catch ex As FormatException
+        End Try
     End Sub
 
     ''' <summary>
     ''' Fills in whichever of rate or bill amount can be derived from the other two fields.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
-        If txtBillAmt.Text.ToString.Trim <> "" Then
-            If txtDis.Text.ToString.Trim <> "" Then
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
-        Else
-            If txtDis.Text.ToString.Trim <> "" Then
-                If txtRate.Text.ToString.Trim <> "" Then
-                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" Then
+                If txtDis.Text.ToString.Trim <> "" Then
+                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
+            Else
+                If txtDis.Text.ToString.Trim <> "" Then
+                    If txtRate.Text.ToString.Trim <> "" Then
+                        txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                    End If
                 End If
             End If
-        End If
+        Catch ex As FormatException
+        End Try
     End Sub
 
     ''' <summary>
@@ -201,7 +212,7 @@ Partial Public Class FrmSaleInvoice_Return1
                     TotalDiscount = 0
                     TaxableValue = 0
 
-                    TotalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    TotalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, TotalDiscount.ToString)
 
                     TaxableValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - (TotalDiscount), 2)
