@@ -183,9 +183,9 @@ Partial Public Class FrmSaleInvoice_Return1
                 TextEdit15.Text = ""
             End Try
             Try
-                ' The SGST rate is converted to Integer before the zero test, so a rate that
-                ' converts to zero skips the update. The amount itself uses the full rate.
-                Dim rateSGST As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                ' The SGST rate is converted to Double before the zero test, so only a zero
+                ' rate skips the update. The amount itself uses the full rate.
+                Dim rateSGST As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
                 If rateSGST <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2))
                 End If
