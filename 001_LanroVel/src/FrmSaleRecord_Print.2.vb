@@ -98,6 +98,7 @@ Partial Public Class FrmSaleRecord_Print
             report.CreateDocument(False)
             tool.Print()
         Catch ex As Exception
+            WaitStop()
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "FrmSaleRecord_Print Reprot" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Function
