@@ -36,6 +36,7 @@ Partial Public Class FrmSaleRecord_Print
             Try
                 db.SubmitChanges()
             Catch
+                Throw
             End Try
             ' These run only after the invoice is marked paid, because any exception stops all
             ' later steps.
@@ -51,6 +52,7 @@ Partial Public Class FrmSaleRecord_Print
 
         Catch ex As Exception
             WaitStop()
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -62,7 +64,7 @@ Partial Public Class FrmSaleRecord_Print
             Dim totalcashamount As Double = Convert.ToDouble(GridView6.Columns("Amount").SummaryItem.SummaryValue)
             ' The split rows must sum exactly to the grand total, for example 60 + 40 for 100.
             ' Otherwise nothing is saved and the panel stays open.
-            If totalcashamount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal)) Then
+            If Convert.ToDecimal(totalcashamount) = Convert.ToDecimal(Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))) Then
                 WaitStart()
                 Dim dbNews As New NewsDBMLDataContext
                 If Convert.ToInt32(GetRowValue(GridView1, ColTable_ID)) <> 0 Then
@@ -85,6 +87,7 @@ Partial Public Class FrmSaleRecord_Print
                 Try
                     db.SubmitChanges()
                 Catch
+                    Throw
                 End Try
                 saveinventory()
                 Save_StaffMaster1()
@@ -126,14 +129,15 @@ Partial Public Class FrmSaleRecord_Print
                                     .Company_Code = _CompanyCode
                                     .Identy = Val(GetRowValue(GridView1, colSaleInvoice_BusinessName))
                                     .Credit = Convert.ToDouble(rowreceipt("Amount"))
-                                    ' Each credit is added to the same latest balance, not to the
-                                    ' previous new row, so a closing balance of 100 with rows of
-                                    ' 30 and 20 gives entries of 130 and 120.
+                                    ' Each credit is added to the balance of the previous row,
+                                    ' so a closing balance of 100 with rows of
+                                    ' 30 and 20 gives entries of 130 and 150.
                                     .Closing_Balance = Convert.ToDouble(ledger.Closing_Balance) + Convert.ToDouble(rowreceipt("Amount"))
 
                                 End With
                                 db.Business_Balance_Ledgers.InsertOnSubmit(obj)
                                 db.SubmitChanges()
+                                ledger = obj
                             End If
                         Next
                     End If
@@ -168,6 +172,7 @@ Partial Public Class FrmSaleRecord_Print
 
         Catch ex As Exception
             WaitStop()
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
