@@ -71,6 +71,8 @@ Partial Public Class FrmSaleRecord_Print
                     ' Each row is committed on its own. A failure partway keeps the rows already
                     ' submitted.
                     DC.SubmitChanges()
+                    vMAx = vStaffMaster
+                    vMAx1 = vStaffMaster
                 End If
             Next
         Catch ex As Exception
@@ -113,11 +115,12 @@ Partial Public Class FrmSaleRecord_Print
     Public Sub FillWallet()
         Try
             Dim dt As New DataTable
-            Dim Con1 As New SqlConnection(Con)
-            Con1.Open()
-            Dim Cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", Con1)
-            Using da As New SqlDataAdapter(Cmd)
-                da.Fill(dt)
+            Using Con1 As New SqlConnection(Con)
+                Con1.Open()
+                Dim Cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", Con1)
+                Using da As New SqlDataAdapter(Cmd)
+                    da.Fill(dt)
+                End Using
             End Using
             ' Clearing first stops repeated button clicks from adding the same wallet names twice.
             CmbWallet.Properties.Items.Clear()
@@ -133,12 +136,13 @@ Partial Public Class FrmSaleRecord_Print
     Public Sub FillCheque()
         Try
             Dim dt As New DataTable
-            Dim Con1 As New SqlConnection(Con)
-            Con1.Open()
-            ' Cheque, credit card and debit card share one bank list.
-            Dim Cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", Con1)
-            Using da As New SqlDataAdapter(Cmd)
-                da.Fill(dt)
+            Using Con1 As New SqlConnection(Con)
+                Con1.Open()
+                ' Cheque, credit card and debit card share one bank list.
+                Dim Cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", Con1)
+                Using da As New SqlDataAdapter(Cmd)
+                    da.Fill(dt)
+                End Using
             End Using
             cmbBank.Properties.Items.Clear()
             For Each dr As DataRow In dt.Rows

@@ -94,6 +94,8 @@ Partial Public Class frmPOSMain
                         ' Each row is submitted on its own, so rows saved before an error stay
                         ' saved.
                         db.SubmitChanges()
+                        sm = stm
+                        itm = stm
                     End If
                 End With
             Next

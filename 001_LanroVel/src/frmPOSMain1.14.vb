@@ -191,7 +191,7 @@ Partial Public Class frmPOSMain1
 
             ' account1 is the latest row on this counter for any user and supplies the running
             ' Sr_No. account is this user's latest row and supplies the balance and shift. Both
-            ' are read once, before the loop.
+            ' are read once, before the loop, and each saved row then takes their place.
             Dim account1 = (From i In db.Tbl_StaffMasters _
                      Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName
                      Order By i.ID Descending
@@ -238,6 +238,8 @@ Partial Public Class frmPOSMain1
                     db.Tbl_StaffMasters.InsertOnSubmit(i)
                     ' Changes are submitted per row, so rows saved before a failure stay saved.
                     db.SubmitChanges()
+                    account1 = i
+                    account = i
                 End If
             Next
 
