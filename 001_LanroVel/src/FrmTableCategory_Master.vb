@@ -11,6 +11,7 @@ Public Class FrmTableCategory_Master
     ''' on the grid.
     ''' </summary>
     Dim T_ID As Integer = 0
+    Dim saveRefused As Boolean = False
     Public Sub save()
         Try
 
@@ -24,9 +25,11 @@ Public Class FrmTableCategory_Master
                             Order By i.Category_Name Descending
                             Select i).FirstOrDefault
 
-                ' A name already used by this company is refused without a message. btnSave_Click
-                ' still calls ClearAll afterwards, so the typed text is lost.
+                ' A name already used by this company is refused with a message, and the typed
+                ' text is kept so it can be corrected.
                 If data IsNot Nothing Then
+                    saveRefused = True
+                    XtraMessageBox.Show("Category Name Already Exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
 
@@ -46,6 +49,8 @@ Public Class FrmTableCategory_Master
                             Select i).FirstOrDefault
 
                 If data IsNot Nothing Then
+                    saveRefused = True
+                    XtraMessageBox.Show("Category Name Already Exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
                 ' Write to the current row, which is the row that was double-clicked. ID is set to
@@ -143,7 +148,11 @@ Public Class FrmTableCategory_Master
         If (DxValidationProvider1.Validate <> True) Then
             Exit Sub
         End If
+        saveRefused = False
         save()
+        If saveRefused Then
+            Exit Sub
+        End If
         ClearAll()
     End Sub
 
