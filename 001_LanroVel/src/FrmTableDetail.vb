@@ -1,9 +1,12 @@
 Public Class FrmTableDetail
     Public Sub New()
         InitializeComponent()
-        ' Fills the grid data before Load runs and outside its Try block, so a failure here
-        ' reaches whoever creates the form instead of the log.
-        Table_MasterTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Table_Master, _CompanyCode)
+        ' Fills the grid data before Load runs; a failure here is written to the log.
+        Try
+            Table_MasterTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Table_Master, _CompanyCode)
+        Catch ex As Exception
+            System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Table Master New " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace)
+        End Try
 
     End Sub
     Private Sub FrmTableMaster_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
