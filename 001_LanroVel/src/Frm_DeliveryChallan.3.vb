@@ -66,6 +66,7 @@ Partial Public Class Frm_DeliveryChallan
             Me.Delivery_ChallanTableAdapter.Update(Me.DrateNex_OfficeDataSet.Delivery_Challan)
         Catch exx As Exception
             ErrorMessage(exx)
+            Exit Sub
         End Try
 
         ' Read after the header update so each line is stamped with the id the saved header row
@@ -196,6 +197,7 @@ Partial Public Class Frm_DeliveryChallan
         GridView1.FocusedColumn = GridView1.VisibleColumns(0)
         If DxValidationProvider1.Validate = False Then Exit Sub
         WaitStart()
+        Try
         ' Only new notes get a fresh number; an edited note keeps its Challan ID.
         If globamode = Mode.NewRow Then
             With New DataClasses1DataContext
@@ -227,7 +229,9 @@ Partial Public Class Frm_DeliveryChallan
         End If
 
         save("")
-        WaitStop()
+        Finally
+            WaitStop()
+        End Try
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
@@ -294,7 +298,7 @@ Partial Public Class Frm_DeliveryChallan
             Dim InvoiceID As Integer
             ' A line without an invoice code belongs to no saved challan, so its ChallanID stays
             ' 0.
-            If GridView1.GetFocusedRowCellValue(colInvoiceCode).ToString = "" Then
+            If Convert.ToString(GridView1.GetFocusedRowCellValue(colInvoiceCode)) = "" Then
                 InvoiceID = Nothing
             Else
                 InvoiceID = GridView1.GetFocusedRowCellValue(colInvoiceCode)

@@ -95,7 +95,7 @@ Partial Public Class Frm_DeliveryChallan1
             Dim InvoiceID As Integer
             ' A line without an invoice code belongs to no saved challan, so its ChallanID stays
             ' 0.
-            If GridView1.GetFocusedRowCellValue(colInvoiceCode).ToString = "" Then
+            If Convert.ToString(GridView1.GetFocusedRowCellValue(colInvoiceCode)) = "" Then
                 InvoiceID = Nothing
             Else
                 InvoiceID = GridView1.GetFocusedRowCellValue(colInvoiceCode)
