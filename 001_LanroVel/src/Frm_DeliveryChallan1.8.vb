@@ -232,8 +232,10 @@ Partial Public Class Frm_DeliveryChallan1
 
         Else
 
-            ' Validation failed, so the lookup is reset and the item is not filled in.
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            ' Validation failed, so the lookup is reset and the item is not filled in. The reset
+            ' comes back here once with no item, which shows nothing.
+            If CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue Is Nothing Then Exit Sub
+            CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue = Nothing
             GlobalModule.Msg("Business Name not available")
 
 
@@ -247,7 +249,7 @@ Partial Public Class Frm_DeliveryChallan1
     ''' </summary>
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
         Dim i As Integer = 0
-        For i = 0 To GridView1.RowCount - 1
+        For i = GridView1.RowCount - 1 To 0 Step -1
             ' Traverse the RowCount
             If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
                 GridView1.DeleteRow(i)
