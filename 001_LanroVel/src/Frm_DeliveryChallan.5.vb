@@ -8,15 +8,15 @@ Partial Public Class Frm_DeliveryChallan
     ''' </summary>
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            ' Only blank text or the exact text "0" is refused here.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            ' Blank text, the exact text "0", or a quantity whose value is zero is refused here.
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 Dim Sales_1_Rate As Double
                 ' Gross value at the list rate, e.g. quantity 2 at a rate of 600 gives 1200.00.
                 Sales_1_Rate = Math.Round((Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate"))), 2)
-                SetRowValue(Me.GridView1, Me.colQuantity, TextEdit9.Text.ToString())
                 ' The entered amount stays as the line total unless the recomputed total below
                 ' succeeds.
                 SetRowValue(Me.GridView1, Me.colTotalAmt_, Math.Round((Convert.ToDouble(TextEdit8.Text.ToString())), 2))
+                SetRowValue(Me.GridView1, Me.colQuantity, TextEdit9.Text.ToString())
                 'Taxable Values
                 Dim AMT, Disc As Double
                 AMT = 0
@@ -91,8 +91,9 @@ Partial Public Class Frm_DeliveryChallan
             ' Reached only when the check above fails, since the success path exits first.
             MessageBox.Show("Please Enter some value or Zero not allow.")
         Catch ex As Exception
-            ' An error outside the inner blocks clears the boxes and may leave the row partly
-            ' updated.
+            ' An error outside the inner blocks is shown, clears the boxes and may leave the row
+            ' partly updated.
+            MessageBox.Show(ex.Message)
             TextEdit8.Text = ""
             TextEdit9.Text = ""
         End Try
@@ -105,15 +106,15 @@ Partial Public Class Frm_DeliveryChallan
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                Dim Qty As Integer
+                Dim Qty As Double
                 Qty = GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Quantity")
                 ' Nothing is recalculated when the row's quantity is zero, but the boxes are still
                 ' cleared below.
                 If Qty <> "0" Then
+                    SetRowValue(Me.GridView1, Me.colTotalAmt_, Math.Round((Convert.ToDouble(txtBillAmt.Text.ToString())), 2))
                     ' With quantity forced to 1, the per-unit and total discount are the same
                     ' value.
                     SetRowValue(Me.GridView1, Me.colQuantity, "1")
-                    SetRowValue(Me.GridView1, Me.colTotalAmt_, Math.Round((Convert.ToDouble(txtBillAmt.Text.ToString())), 2))
                     'Taxable Values
                     Dim AMT, Disc As Double
                     AMT = 0
@@ -190,19 +191,23 @@ Partial Public Class Frm_DeliveryChallan
                 Exit Sub
             End If
             ' Reached only when the bill amount or the rate is blank. Errors elsewhere in this
-            ' method are swallowed by the empty Catch below.
+            ' method are shown by the Catch below, which also clears the boxes.
             MessageBox.Show("Please Enter some value.")
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            txtBillAmt.Text = ""
+            txtRate.Text = ""
+            txtDis.Text = ""
         End Try
     End Sub
 
     ''' <summary>
     ''' Keeps rate = bill amount + discount. A filled bill amount takes precedence and the discount
     ''' is derived from it, e.g. rate 1200 and bill 1100 give 100.00. Otherwise the bill amount is
-    ''' derived from rate and discount. Text must be numeric, since nothing here catches a
-    ''' conversion error.
+    ''' derived from rate and discount. Text that is not numeric is reported in a message.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
+        Try
         If txtBillAmt.Text.ToString.Trim <> "" Then
             If txtRate.Text.ToString.Trim <> "" Then
                 txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
@@ -214,6 +219,9 @@ Partial Public Class Frm_DeliveryChallan
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -222,6 +230,7 @@ Partial Public Class Frm_DeliveryChallan
     ''' rate − discount.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
+        Try
         If txtBillAmt.Text.ToString.Trim <> "" Then
             If txtDis.Text.ToString.Trim <> "" Then
                 txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
@@ -233,5 +242,8 @@ Partial Public Class Frm_DeliveryChallan
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 End Class
