@@ -308,7 +308,7 @@ Partial Public Class Frm_DeliveryChallan
 
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
-            Dim txtquantity As Integer = CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
+            Dim txtquantity As Double = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
             ' A zero quantity skips the whole calculation, because the rate divides by quantity.
             If txtquantity <> "0" Then
                 Dim row1 As Integer = 0

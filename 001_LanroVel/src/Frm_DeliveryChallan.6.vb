@@ -29,10 +29,9 @@ Partial Public Class Frm_DeliveryChallan
             Dim To_Disc_amt As Double = 0.0
             Dim To_TABLE_VALUES As Double = 0.0
             If tmp_FocusedColumn = "1/Discount" Then
-                ' The quantity is rounded to a whole number for this test only, so a quantity that
-                ' rounds to 0 skips the discount. The divisions and products below use the
-                ' unrounded grid value.
-                Dim tmp_Qty As Double = Math.Round(GlobalModule.GetRowValue(GridView1, colQuantity), 0)  ' Quantity
+                ' Only a quantity of 0 skips the discount. The divisions and products below use
+                ' the same grid value.
+                Dim tmp_Qty As Double = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity))  ' Quantity
                 If tmp_Qty <> "0" Then
                     ff = 0 : To_Disc_amt = 0
                     '1/DIscount Calculation
@@ -51,26 +50,25 @@ Partial Public Class Frm_DeliveryChallan
 
 
             ElseIf tmp_FocusedColumn = "Total Discount" Then
-                ' Assigning to Integer rounds the quantity, so a quantity that rounds to 0 skips
-                ' this branch.
-                Dim tmp_Total_Dis As Integer = GlobalModule.GetRowValue(GridView1, colQuantity)
+                ' Only a quantity of 0 skips this branch.
+                Dim tmp_Total_Dis As Double = GlobalModule.GetRowValue(GridView1, colQuantity)
                 If tmp_Total_Dis <> "0" Then
                     Dim Totl_Dis As Double = 0.0
                     Dim I_per_Dis As Double = 0.0
-                    ' Here the percentage is also applied to the unit rate, not to quantity times
-                    ' rate. For example, 250 at 10% gives a total discount of 25.
-                    Totl_Dis = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    ' Here the percentage is applied to quantity times rate. For example, 250 × 4
+                    ' at 10% gives a total discount of 100.
+                    Totl_Dis = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     GlobalModule.SetRowValue(GridView1, colTotalDiscount, Totl_Dis.ToString)
 
                     Dim Total_Valuess As Double = 0.0
-                    ' For example, 250 × 4 − 25 = 975.
+                    ' For example, 250 × 4 − 100 = 900.
                     Total_Valuess = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) - Totl_Dis, 2)
                     GlobalModule.SetRowValue(GridView1, colTaxableValues, Total_Valuess)
 
                     Dim Per_uni_Dis As Double = 0.0
 
-                    ' The total discount is spread back over the quantity. For example, 25 / 4 =
-                    ' 6.25.
+                    ' The total discount is spread back over the quantity. For example, 100 / 4 =
+                    ' 25.
                     Per_uni_Dis = Math.Round(Totl_Dis / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
                     GlobalModule.SetRowValue(GridView1, col1discount, Per_uni_Dis)
                 End If
@@ -80,7 +78,7 @@ Partial Public Class Frm_DeliveryChallan
 
             Try
                 ' Each tax block has its own Try, so a failed conversion leaves that amount column
-                ' as it was and the later blocks still run.
+                ' as it was. The later blocks still run, except after a failed IGST block.
                 Dim igstr As Double = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colIGST)), 2)
                 ' A Double compared with Nothing is compared with 0. A zero IGST rate therefore
                 ' skips the update, and any earlier IGST amount in the row stays.
@@ -90,6 +88,8 @@ Partial Public Class Frm_DeliveryChallan
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             Try
                 Dim cGSTr As Double = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCGST))
@@ -142,7 +142,7 @@ Partial Public Class Frm_DeliveryChallan
         If TextEdit14.Text.ToString.Trim <> "" Then
             Dim tmp_FocusedColumn As String = GridView1.FocusedColumn.FieldName
             If tmp_FocusedColumn = "1/Discount" Then
-                Dim tmp_Qty As Integer = GlobalModule.GetRowValue(GridView1, colQuantity)  'Quantity
+                Dim tmp_Qty As Double = GlobalModule.GetRowValue(GridView1, colQuantity)  'Quantity
                 If tmp_Qty <> "0" Then
                     Dim ff As Double = 0.0
                     Dim To_Disc_amt As Double = 0.0
@@ -167,7 +167,7 @@ Partial Public Class Frm_DeliveryChallan
                 End If
 
             ElseIf tmp_FocusedColumn = "Total Discount" Then
-                Dim tmp_Total_Dis As Integer = GlobalModule.GetRowValue(GridView1, colQuantity)
+                Dim tmp_Total_Dis As Double = GlobalModule.GetRowValue(GridView1, colQuantity)
                 If tmp_Total_Dis <> "0" Then
                     Dim Totl_Dis As Double = 0.0
                     Dim I_per_Dis As Double = 0.0
@@ -244,7 +244,7 @@ Partial Public Class Frm_DeliveryChallan
 
             Dim tmp_FocusedColumn As String = GridView1.FocusedColumn.FieldName
             If tmp_FocusedColumn = "1/Discount" Then
-                Dim tmp_Qty As Double = Math.Round(GlobalModule.GetRowValue(GridView1, colQuantity), 0) ' Quantity
+                Dim tmp_Qty As Double = GlobalModule.GetRowValue(GridView1, colQuantity) ' Quantity
                 If tmp_Qty <> "0" Then
                     ' The entered amount becomes the per-unit discount unchanged, with no
                     ' rounding.
@@ -259,7 +259,7 @@ Partial Public Class Frm_DeliveryChallan
                     GlobalModule.SetRowValue(GridView1, colTotalDiscount, Total_disc)
                 End If
             ElseIf tmp_FocusedColumn = "Total Discount" Then
-                Dim tmp_Total_Dis As Double = Math.Round(GlobalModule.GetRowValue(GridView1, colQuantity), 0) ' Quantity
+                Dim tmp_Total_Dis As Double = GlobalModule.GetRowValue(GridView1, colQuantity) ' Quantity
                 If tmp_Total_Dis <> "0" Then
                     ' The entered amount is the whole line discount, rounded to 2 places before it
                     ' is stored.
@@ -294,9 +294,8 @@ Partial Public Class Frm_DeliveryChallan
                 TextEdit15.Text = ""
             End Try
             Try
-                ' The Integer conversion rounds the rate for this test only, so a rate that rounds
-                ' to 0 skips the update. The amount itself uses the full colSGST value.
-                Dim SGSTr As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                ' A rate of 0 skips the update. The amount itself uses the full colSGST value.
+                Dim SGSTr As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
                 If SGSTr <> 0 Then
                     Dim SGST_ As Double = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colSGST)) / 100, 2)
                     GlobalModule.SetRowValue(GridView1, colSGSTAmt_, SGST_)

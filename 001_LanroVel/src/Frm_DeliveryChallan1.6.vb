@@ -18,7 +18,7 @@ Partial Public Class Frm_DeliveryChallan1
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' A zero quantity skips the discount step, since every value in it divides by
                 ' quantity.
-                Dim MyQty As Integer = GetRowValue(GridView1, colQuantity)
+                Dim MyQty As Double = GetRowValue(GridView1, colQuantity)
                 If MyQty <> "0" Then
                     Dim FinalResult1 As Double = 0
                     Dim FinalResult2 As Double = 0
@@ -36,7 +36,7 @@ Partial Public Class Frm_DeliveryChallan1
                     SetRowValue(GridView1, col1rate, Discounts)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim MyQty1 As Integer = GetRowValue(GridView1, colQuantity)
+                Dim MyQty1 As Double = GetRowValue(GridView1, colQuantity)
                 If MyQty1 <> "0" Then
                     Dim FinalTotalResult1 As Double = 0
                     Dim FinalTotalResult2 As Double = 0
@@ -116,9 +116,8 @@ Partial Public Class Frm_DeliveryChallan1
     Private Sub WindowsUIButtonPanel7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel7.Click
         If TextEdit15.Text.ToString.Trim <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Quantity is rounded to a whole number for the zero test, so a quantity below 0.5
-                ' skips the discount step.
-                Dim MyQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                ' Only a quantity of 0 skips the discount step.
+                Dim MyQty As Double = GetRowValue(GridView1, colQuantity)
                 If MyQty <> 0 Then
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
                     Dim Rates As Double = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
@@ -129,7 +128,7 @@ Partial Public Class Frm_DeliveryChallan1
                     SetRowValue(GridView1, colTotalDiscount, TotalDiscounts)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim MyQty1 As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim MyQty1 As Double = GetRowValue(GridView1, colQuantity)
                 If MyQty1 <> 0 Then
                     ' Example: total discount 100, taxable 1000, quantity 5 gives rate (1000 +
                     ' 100) / 5 = 220 and per-unit discount 20.
@@ -160,9 +159,8 @@ Partial Public Class Frm_DeliveryChallan1
                 TextEdit15.Text = ""
             End Try
             Try
-                ' Here the SGST rate is held as an Integer only for the nonzero test. The amount
-                ' itself uses the full rate from colSGST.
-                Dim _intVal2 As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                ' A rate of 0 skips the update. The amount itself uses the full rate from colSGST.
+                Dim _intVal2 As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
                 If _intVal2 <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If
