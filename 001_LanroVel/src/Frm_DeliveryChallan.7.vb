@@ -23,6 +23,7 @@ Partial Public Class Frm_DeliveryChallan
 
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
+            If e.KeyCode <> Keys.Enter Then Return
             If DxValidationProvider1.Validate = True Then
                 If e.KeyCode = Keys.Enter Then
                     Dim db8 As New NewsDBMLDataContext
@@ -142,7 +143,6 @@ Partial Public Class Frm_DeliveryChallan
             Else
                 ' A failed validation is reported as a missing business name, and nothing is added
                 ' for the scan.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Business Name not available")
             End If
 
