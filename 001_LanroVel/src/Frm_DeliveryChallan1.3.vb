@@ -55,13 +55,14 @@ Partial Public Class Frm_DeliveryChallan1
         Catch ex As Exception
         End Try
 
-        ' If the header update fails, the message is shown but the line inserts below still run.
+        ' If the header update fails, the message is shown and the line inserts below do not run.
         Try
             Me.Validate()
             Delivery_ChallanBindingSource.EndEdit()
             Delivery_ChallanTableAdapter.Update(Me.DrateNex_OfficeDataSet.Delivery_Challan)
         Catch ex As Exception
             ErrorMessage(ex)
+            Return
         Finally
         End Try
 
