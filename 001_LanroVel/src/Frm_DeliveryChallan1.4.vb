@@ -12,7 +12,7 @@ Partial Public Class Frm_DeliveryChallan1
             With CType(GridControl1.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
                 dr = .GetRow(.FocusedRowHandle)
             End With
-            Dim Qty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim Qty As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
             ' A zero quantity skips the whole update, because the rate below divides by the
             ' quantity.
             If Qty <> "0" Then
@@ -91,11 +91,11 @@ Partial Public Class Frm_DeliveryChallan1
     ''' </summary>
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 'set Qty
                 Dim Total = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
 
                 'Amount Calculation 
                 Dim Ass As Double = 0
@@ -165,6 +165,7 @@ Partial Public Class Frm_DeliveryChallan1
         Catch EX As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            System.Windows.Forms.MessageBox.Show("Please Enter a valid value.")
         End Try
     End Sub
 End Class
