@@ -4,13 +4,13 @@ Partial Public Class Frm_DeliveryChallan1
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                Dim chargableQty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim chargableQty As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 If chargableQty <> "0" Then
+                    ' This value is provisional; it is overwritten by the recomputed total.
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
                     ' Quantity is forced to 1 so the bill amount covers the whole line. That is
                     ' why the per-unit and total discount can both take the same value below.
                     SetRowValue(GridView1, colQuantity, "1")
-                    ' This value is provisional; it is overwritten by the recomputed total.
-                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
                     Dim Texts As Double = 0
                     ' Backs the tax-exclusive taxable value out of the tax-inclusive bill amount
                     ' by dividing by dratenex the sum of the four rates. For example, a bill of
@@ -107,6 +107,10 @@ Partial Public Class Frm_DeliveryChallan1
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            txtBillAmt.Text = ""
+            txtRate.Text = ""
+            txtDis.Text = ""
         End Try
     End Sub
 
@@ -115,6 +119,7 @@ Partial Public Class Frm_DeliveryChallan1
     ''' amount = rate - discount.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
+        Try
         If txtBillAmt.Text.ToString.Trim <> "" Then
             If txtRate.Text.ToString.Trim <> "" Then
                 txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
@@ -125,6 +130,9 @@ Partial Public Class Frm_DeliveryChallan1
             End If
         End If
 
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -132,6 +140,7 @@ Partial Public Class Frm_DeliveryChallan1
     ''' = rate - discount.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
+        Try
         If txtBillAmt.Text.ToString.Trim <> "" Then
             If txtDis.Text.ToString.Trim <> "" Then
                 txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
@@ -141,6 +150,9 @@ Partial Public Class Frm_DeliveryChallan1
                 txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -153,8 +165,8 @@ Partial Public Class Frm_DeliveryChallan1
             ' These strings must match the grid columns' FieldName values exactly, or neither
             ' branch runs.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Quantity is rounded to a whole number before the zero check.
-                Dim chargableQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                ' Only a quantity of 0 skips the discount.
+                Dim chargableQty As Double = GetRowValue(GridView1, colQuantity)
                 If chargableQty <> "0" Then
                     Dim discount As Double
                     Dim TaxableValues As Double
@@ -172,17 +184,17 @@ Partial Public Class Frm_DeliveryChallan1
                     SetRowValue(GridView1, colTotalDiscount, td)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim chargableQty As Integer = GetRowValue(GridView1, colQuantity)
+                Dim chargableQty As Double = GetRowValue(GridView1, colQuantity)
                 If chargableQty <> "0" Then
                     Dim td As Double
                     Dim TaxableValues1 As Double
                     td = 0
                     TaxableValues1 = 0
 
-                    ' The total discount is this percentage of the per-unit rate, not of rate
-                    ' times quantity. For example, a rate of 200 at 10% with quantity 3 gives a
-                    ' total discount of 20.00, taxable 580.00 and per-unit 6.67.
-                    td = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
+                    ' The total discount is this percentage of rate times quantity. For example,
+                    ' a rate of 200 at 10% with quantity 3 gives a total discount of 60.00,
+                    ' taxable 540.00 and per-unit 20.00.
+                    td = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
                     SetRowValue(GridView1, colTotalDiscount, td.ToString)
                     TaxableValues1 = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - (td)), 2)
                     SetRowValue(GridView1, colTaxableValues, TaxableValues1)
@@ -207,8 +219,10 @@ Partial Public Class Frm_DeliveryChallan1
                     SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
                 End If
             Catch ex As Exception
-                ' On failure, the percentage is cleared and the remaining steps still run.
+                ' On failure, the percentage is cleared and the remaining steps are skipped.
                 TextEdit13.Text = ""
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
 
             Try
