@@ -12,8 +12,9 @@ Partial Public Class Frm_DeliveryChallan1
 
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
-            ' The lookup runs only when the validation provider passes. Otherwise the search
-            ' lookup is reset and a message is shown.
+            ' The lookup runs only when the validation provider passes. Otherwise a message is
+            ' shown.
+            If e.KeyCode <> Keys.Enter Then Exit Sub
             If DxValidationProvider1.Validate Then
 
 
@@ -149,7 +150,6 @@ Partial Public Class Frm_DeliveryChallan1
 
                 End If
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Business Name not available")
             End If
         Catch ex As Exception
