@@ -301,7 +301,7 @@ Partial Class FrmProduction
         Me.GridView2.GridControl = Me.GridControl2
         Me.GridView2.Name = "GridView2"
         Me.GridView2.OptionsView.ShowPreview = True
-        Me.GridView2.PreviewFieldName = "Production Item List.Item Name"
+        Me.GridView2.PreviewFieldName = "Item Name"
         '
         'GridColumn3
         '
