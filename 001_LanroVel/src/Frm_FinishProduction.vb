@@ -38,9 +38,9 @@ Public Class Frm_FinishProduction
         Dim Page As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         Page.Name = PageCaptionAndName(1)
         For Each ribbonCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If ribbonCategory.Name Is category.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(category)
-                Startup.RibbonControl1.Pages.Remove(Page)
+            If ribbonCategory.Name = category.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(ribbonCategory)
+                Exit For
             End If
         Next
         'Following line used to avoid non removal of ribbon tab from ribbon bar on 'Alt+F4'
@@ -73,7 +73,7 @@ Public Class Frm_FinishProduction
         ' EditRecordID is set before the form is built in show mode, so the form must be able to
         ' read the focused record's ID when it is created.
         AddHandler btnShow.ItemClick, Sub()
-                                          If GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) >= 0 Then
+                                          If GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) IsNot Nothing AndAlso GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) >= 0 Then
                                               GlobalModule.EditRecordID = Convert.ToInt32(GlobalModule.GetRowValue(GridView1, colID))
                                               GlobalModule.Child(New FrmFinishProduction(Mode.show), False)
                                           End If
@@ -279,6 +279,7 @@ Public Class Frm_FinishProduction
     Private Sub FrmProduction_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Task.Run(Sub()
                      Me.Invoke(Sub()
+                                   Try
                                    GlobalModule.GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                    GlobalModule.GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
                                    GridView2.OptionsView.ShowColumnHeaders = False
@@ -287,7 +288,11 @@ Public Class Frm_FinishProduction
                                    CreateOwnPage({"Finish Production", "ctrFinishProduction"}, Color.FromArgb(146, 200, 152), {"Finish Production", "pagesforFinishProdution"})
                                    ApplyingNavBars()
                                    refresh()
+                                   Catch ex As Exception
+                                       MessageBox.Show(ex.Message)
+                                   Finally
                                    GlobalModule.StopAnimation()
+                                   End Try
                                End Sub)
                  End Sub)
     End Sub
@@ -336,7 +341,7 @@ Public Class Frm_FinishProduction
             ' The match is on the lowercased field name, so the ID column is kept out of the
             ' groups.
             Select Case gridCol.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     NavBargroupSort_ZA.ItemLinks.Add(Navitem)
                     NavBargroupSort.ItemLinks.Add(Navitem)
