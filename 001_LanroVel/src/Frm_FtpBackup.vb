@@ -28,11 +28,12 @@ Public Class Frm_FtpBackup
     Sub FillUrl()
         Try
             Dim DT As New DataTable
-            Dim Cnn As New SqlConnection(con)
+            Using Cnn As New SqlConnection(con)
             Cnn.Open()
             Dim Cmd As New SqlCommand("SELECT [FId],[FTP_Url] FROM [dbo].[FTP]", Cnn)
             Using da As New SqlDataAdapter(Cmd)
                 da.Fill(DT)
+            End Using
             End Using
             cmbFtp_URL.Properties.Items.Clear()
             For Each dr As DataRow In DT.Rows
@@ -40,7 +41,7 @@ Public Class Frm_FtpBackup
             Next
 
         Catch ex As Exception
-
+            ErrorMessage(ex)
         End Try
     End Sub
     Sub clear()
@@ -84,7 +85,7 @@ Public Class Frm_FtpBackup
     Private Sub BtnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnSave.Click
         Try
             If Not Validation() Then Return
-            Dim Cnn As New SqlConnection(con)
+            Using Cnn As New SqlConnection(con)
             Dim save As Integer
             If chkSaveInfo.Checked Then save = 1 Else save = 0
             If BtnSave.Text = "Update" Then
@@ -122,6 +123,7 @@ Public Class Frm_FtpBackup
             End If
             clear()
             Cnn.Close()
+            End Using
         Catch ex As Exception
             Dim ErrFile As String = Application.StartupPath + "\\Setting\\" + "log.txt"
             Dim ErrMsg As String = Environment.NewLine + "Ftp " + Environment.NewLine + ex.Message.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
@@ -133,7 +135,7 @@ Public Class Frm_FtpBackup
     Private Sub cmbFtp_URL_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFtp_URL.SelectedIndexChanged
         Try
             If cmbFtp_URL.SelectedIndex >= 0 Then
-                Dim Cnn As New SqlConnection(con)
+                Using Cnn As New SqlConnection(con)
                 Cnn.Open()
                 Dim DT As New DataTable
 
@@ -154,6 +156,7 @@ Public Class Frm_FtpBackup
                     G_URL = CInt(Convert.ToString(DT.Rows(0)(0)))
                 End If
                 BtnSave.Text = "Update"
+                End Using
             End If
         Catch ex As Exception
             Dim ErrFile As String = Application.StartupPath + "\\Setting\\" + "log.txt"
@@ -168,7 +171,7 @@ Public Class Frm_FtpBackup
     Private Sub btnUpload_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUpload.Click
         Try
             If Not Validation() Then Return
-            BackgroundWorker1.RunWorkerAsync()
+            BackgroundWorker1.RunWorkerAsync(New String() {cmbFtp_URL.Text, txt_Username.Text, txt_Password.Text})
             PnlLoading.Visible = True
             PnlLoading.BringToFront()
         Catch ex As Exception
@@ -200,23 +203,29 @@ Public Class Frm_FtpBackup
             comm = New SqlCommand("BACKUP DATABASE @DbName TO DISK = @Disk", conn)
             comm.Parameters.AddWithValue("@DbName", consss1 & "\DATA\Restaurant_POS.mdf")
             comm.Parameters.AddWithValue("@Disk", filetoupload)
-        Catch ex As Exception
-
+            comm.ExecuteNonQuery()
+            conn.Close()
+            Dim args As String() = CType(e.Argument, String())
+            Using wc As New System.Net.WebClient()
+                wc.Credentials = New System.Net.NetworkCredential(args(1), args(2))
+                wc.UploadFile(args(0) & "/" & FileName, "STOR", filetoupload)
+            End Using
+        Finally
+            conn.Close()
         End Try
 
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Try
-            comm.ExecuteNonQuery()
-            conn.Close()
-            Dim wc As New System.Net.WebClient()
-            wc.Credentials = New System.Net.NetworkCredential(txt_Username.Text, txt_Password.Text)
-            wc.UploadFile(cmbFtp_URL.Text & "/" & FileName, "STOR", filetoupload)
             PnlLoading.Visible = False
+            If e.Error IsNot Nothing Then
+                ErrorMessage(e.Error)
+                Return
+            End If
             Me.Close()
         Catch ex As Exception
-
+            ErrorMessage(ex)
         End Try
 
     End Sub
