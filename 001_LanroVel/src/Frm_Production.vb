@@ -25,7 +25,7 @@ Public Class Frm_Production
             cmdPItem.Enabled = False
             BtnSave.Text = "Update"
             Dim dt As New DataTable
-            Dim conn As New SqlConnection(con)
+            Using conn As New SqlConnection(con)
             conn.Open()
             Dim cmd As New SqlCommand("SELECT ID,P_ItemID,Company_ID,Unit,Unit_Measurement FROM dbo.Producttion_Master WHERE ID=@ID AND Company_ID =@Company_ID", conn)
             cmd.Parameters.AddWithValue("@ID", EditRecordID)
@@ -56,11 +56,12 @@ Public Class Frm_Production
                 Dim adddata As Double = 0
                 Try
                     Dim dtt As New DataTable
-                    Dim con1 = New SqlConnection(con)
+                    Using con1 = New SqlConnection(con)
                     con1.Open()
                     Dim cmdItemm As New SqlCommand("Select Cost from [Item] where [id] = " & Convert.ToInt32(dtrow("P_Row_ID")) & "", con1)
                     Using das As New SqlDataAdapter(cmdItemm)
                         das.Fill(dtt)
+                    End Using
                     End Using
                     If dtt.Rows.Count > 0 Then
                         If dtt.Rows(0).Item("Cost").ToString() <> "" Then
@@ -84,6 +85,7 @@ Public Class Frm_Production
                 ' loop ends.
                 Call CountTotal()
             Next
+            End Using
         End If
 
     End Sub
@@ -109,11 +111,12 @@ Public Class Frm_Production
 
     Private Sub ItemFill()
         Dim dt As New DataTable
-        Dim conn As New SqlConnection(con)
+        Using conn As New SqlConnection(con)
         conn.Open()
         Dim cmd As New SqlCommand("SELECT [id],[Item Name],[Type],[Cost] FROM [dbo].[Item]", conn)
         Using da As New SqlDataAdapter(cmd)
             da.Fill(dt)
+        End Using
         End Using
 
         ' Both lookups share one DataTable of every item, not filtered by Type, so any item can be
@@ -143,12 +146,13 @@ Public Class Frm_Production
                     Dim addata As Double = 0
                     Try
                         Dim dt As New DataTable
-                        Dim con1 = New SqlConnection(con)
+                        Using con1 = New SqlConnection(con)
                         con1.Open()
                         Dim cmdItemm As New SqlCommand("Select Cost from [Item] where [id] = @id", con1)
                         cmdItemm.Parameters.AddWithValue("@id", cmdPRow.EditValue)
                         Using da As New SqlDataAdapter(cmdItemm)
                             da.Fill(dt)
+                        End Using
                         End Using
                         If dt.Rows.Count > 0 Then
                             If dt.Rows(0).Item("Cost").ToString() <> "" Then
@@ -217,11 +221,12 @@ Public Class Frm_Production
             ' cleared label stays empty.
             If cmdPItem.EditValue <> 0 Then
                 Dim dt As New DataTable
-                Dim conn As New SqlConnection(con)
+                Using conn As New SqlConnection(con)
                 conn.Open()
                 Dim cmd As New SqlCommand("SELECT id,Measure,Type,[Item Name] FROM [dbo].[Item] WHERE id = " & Convert.ToInt32(cmdPItem.EditValue) & "", conn)
                 Using da As New SqlDataAdapter(cmd)
                     da.Fill(dt)
+                End Using
                 End Using
 
                 If dt.Rows.Count > 0 Then
@@ -241,15 +246,16 @@ Public Class Frm_Production
         Try
             If cmdPRow.EditValue <> 0 Then
                 Dim dt As New DataTable
-                Dim conn As New SqlConnection(con)
+                Using conn As New SqlConnection(con)
                 conn.Open()
                 Dim cmd As New SqlCommand("SELECT id,Measure,Type,[Item Name] FROM [dbo].[Item] WHERE id = " & Convert.ToInt32(cmdPRow.EditValue) & "", conn)
                 Using da As New SqlDataAdapter(cmd)
                     da.Fill(dt)
                 End Using
+                End Using
 
                 If dt.Rows.Count > 0 Then
-                    lblPRowItem.Text = dt.Rows(0).Item("Measure")
+                    lblPRowItem.Text = dt.Rows(0).Item("Measure").ToString()
                 End If
             End If
         Catch ex As Exception
@@ -300,7 +306,7 @@ Public Class Frm_Production
             If globamode = Mode.EditRow Then
                 If GblProRowTable.Rows.Count > 0 Then
                     If cmdPItem.EditValue <> 0 Then
-                        Dim conn As New SqlConnection(con)
+                        Using conn As New SqlConnection(con)
                         conn.Open()
                         Dim cmd As New SqlCommand("SELECT  count(*) FROM [dbo].[Producttion_Master] " & _
                                                            " where P_ItemID = @P_ItemID and Company_ID = @Company_ID", conn)
@@ -353,6 +359,7 @@ Public Class Frm_Production
                         Else
                             MessageBox.Show("No Data Found.")
                         End If
+                        End Using
                     Else
                         MessageBox.Show("Please select proper Production Item.")
                     End If
@@ -365,7 +372,7 @@ Public Class Frm_Production
                 If GblProRowTable.Rows.Count > 0 Then
 
                     If cmdPItem.EditValue <> 0 Then
-                        Dim conn As New SqlConnection(con)
+                        Using conn As New SqlConnection(con)
                         conn.Open()
                         Dim cmdCheck As New SqlCommand("SELECT  count(*) FROM [dbo].[Producttion_Master] " & _
                                                        " where P_ItemID = @P_ItemID and Company_ID = @Company_ID", conn)
@@ -392,9 +399,11 @@ Public Class Frm_Production
                             Dim connt As Integer = cmdinsert1.ExecuteNonQuery()
                             If connt > 0 Then
                                 Dim DtProID As New DataTable
-                                ' The new master ID is taken as the highest ID in the table and
-                                ' becomes P_ItemID of every detail row below.
-                                Dim cmd As New SqlCommand("SELECT MAX(ID) FROM [dbo].[Producttion_Master] ", conn)
+                                ' The new master ID is taken as the highest ID for this product and
+                                ' company and becomes P_ItemID of every detail row below.
+                                Dim cmd As New SqlCommand("SELECT MAX(ID) FROM [dbo].[Producttion_Master] WHERE P_ItemID = @P_ItemID AND Company_ID = @Company_ID", conn)
+                                cmd.Parameters.AddWithValue("@P_ItemID", Convert.ToInt32(cmdPItem.EditValue))
+                                cmd.Parameters.AddWithValue("@Company_ID", Convert.ToInt32(_CompanyCode))
                                 Using da As New SqlDataAdapter(cmd)
                                     da.Fill(DtProID)
                                 End Using
@@ -419,6 +428,7 @@ Public Class Frm_Production
                         Else
                             MessageBox.Show("Already Added.")
                         End If
+                        End Using
                     End If
                 End If
             End If
@@ -440,7 +450,7 @@ Public Class Frm_Production
                     Dim addata As Double = 0
 
 
-                    Dim con1 = New SqlConnection(con)
+                    Using con1 = New SqlConnection(con)
                     con1.Open()
                     Dim cmdItemm As New SqlCommand("Select Cost from [Item] where [id] = @id", con1)
                     cmdItemm.Parameters.AddWithValue("@id", GetRowValue(Me.GridView1, Me.ColP_ID))
@@ -457,6 +467,7 @@ Public Class Frm_Production
                     Else
                         addata = 0
                     End If
+                    End Using
 
                     ' Writing Cost raises CellValueChanged again, but with FieldName "Cost" it
                     ' stops at the check above, so there is no loop.
