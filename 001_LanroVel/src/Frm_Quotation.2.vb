@@ -11,6 +11,7 @@ Partial Public Class Frm_Quotation
     ''' Builds the next quotation code from the company prefix and the company's quotation counter.
     ''' </summary>
     Public Function GETCODE()
+        s.Clear()
         For i As Integer = 1 To _InvoiceLength
             s.Append("0")
         Next
