@@ -53,6 +53,7 @@ Partial Public Class Frm_Quotation
 
         Catch ex As Exception
             ErrorMessage(ex)
+            Return
         End Try
         ' Every line is stamped with the header row's id after the header update. Only then are
         ' the lines written, so the header must be saved before its lines.
@@ -292,7 +293,7 @@ Partial Public Class Frm_Quotation
         Else
             Dim sorderid As Integer
             ' A line with no quotation code is treated as id 0.
-            If GridView1.GetFocusedRowCellValue(colInvoiceCode).ToString = "" Then
+            If Convert.ToString(GridView1.GetFocusedRowCellValue(colInvoiceCode)) = "" Then
                 sorderid = 0
             Else
                 sorderid = GridView1.GetFocusedRowCellValue(colInvoiceCode)
