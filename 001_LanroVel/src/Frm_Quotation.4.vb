@@ -119,7 +119,7 @@ Partial Public Class Frm_Quotation
             GridView1.AddNewRow()
         Else
             ' Reached when the form's validation fails, for example with no business picked.
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             GlobalModule.Msg("Business Name not available")
         End If
 
@@ -128,7 +128,7 @@ Partial Public Class Frm_Quotation
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
         Dim i As Integer = 0
         ' Rows showing "No Item" are removed whenever the row count changes.
-        For i = 0 To GridView1.RowCount - 1
+        For i = GridView1.RowCount - 1 To 0 Step -1
             If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
                 GridView1.DeleteRow(i)
             End If
@@ -255,7 +255,7 @@ Partial Public Class Frm_Quotation
         ' A blank or whitespace-only gross amount is rejected before any conversion.
         If TextEdit7.Text.ToString.Trim <> "" Then
 
-            Dim i As Integer
+            Dim i As Double
             Dim grid As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = CType((grid.GetRow(grid.FocusedRowHandle)), DataRowView)
             i = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")

@@ -130,7 +130,7 @@ Partial Public Class Frm_Quotation
 
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                Dim Qty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim Qty As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
 
                 ' Qty is an Integer compared with the text "0" through VB conversion. With zero
                 ' quantity nothing is recalculated, but the inputs are still cleared below.

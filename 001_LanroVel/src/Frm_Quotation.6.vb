@@ -11,9 +11,7 @@ Partial Public Class Frm_Quotation
             ' Only the focused column chooses the branch. With any other column focused no
             ' discount cell changes, but the taxes and total below are still recalculated.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Rounded to whole units before the zero check, so a quantity below 0.5 is skipped
-                ' along with zero.
-                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 ' The string "0" is converted to a number for this comparison.
                 If quantity <> "0" Then
                     Dim price As Double = 0
@@ -31,9 +29,8 @@ Partial Public Class Frm_Quotation
                     SetRowValue(GridView1, colTotalDiscount, tot)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                ' The Integer conversion rounds the quantity, so below 0.5 it becomes 0 and the
-                ' branch is skipped. This keeps the division by quantity below away from zero.
-                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
+                ' This keeps the division by quantity below away from zero.
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> "0" Then
                     Dim price As Double = 0
                     Dim dis As Double = 0
@@ -115,7 +112,7 @@ Partial Public Class Frm_Quotation
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
         If TextEdit14.Text.ToString().Trim() <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
 
                 If quantity <> "0" Then
                     Dim price As Double = 0
@@ -137,7 +134,7 @@ Partial Public Class Frm_Quotation
                     SetRowValue(GridView1, col1rate, (rate))
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> "0" Then
                     Dim price As Double = 0
                     Dim dis As Double = 0
@@ -213,7 +210,7 @@ Partial Public Class Frm_Quotation
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
         If TextEdit15.Text.ToString().Trim() <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> 0 Then
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString()).ToString())
 
@@ -227,7 +224,7 @@ Partial Public Class Frm_Quotation
                     SetRowValue(GridView1, colTotalDiscount, tot)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> 0 Then
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2).ToString())
 

@@ -12,7 +12,7 @@ Partial Public Class Frm_Quotation1
         If TextEdit7.Text.ToString.Trim <> "" Then
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
-            Dim Quantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim Quantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
             ' Quantity is the divisor in the rate step below, so a zero-quantity line is left
             ' unchanged.
             If Quantity = "0" Then

@@ -12,7 +12,7 @@ Partial Public Class Frm_Quotation1
 
         Try
             If txtBillAmt.Text.ToString().Trim() <> "" And txtRate.Text.ToString().Trim() <> "" Then
-                Dim Quantity As Integer = CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
+                Dim Quantity As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
                 If Quantity <> "0" Then
                     ' Quantity is forced to 1 because the bill amount is taken as the price of a
                     ' single unit. The discount is then written to both the per-unit and total
@@ -154,7 +154,7 @@ Partial Public Class Frm_Quotation1
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
         If TextEdit13.Text.ToString().Trim() <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim Quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim Quantity As Double = GetRowValue(GridView1, colQuantity)
                 If Quantity <> "0" Then
                     Dim Discount As Double = 0
                     Dim Rate As Double = 0

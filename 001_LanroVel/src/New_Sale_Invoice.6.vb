@@ -21,7 +21,7 @@ Partial Public Class New_Sale_Invoice
             ' Any exception in this block, such as non-numeric text in the boxes, is swallowed by
             ' the outer catch, and cells already written stay in the row.
             If txtBillAmt.Text.ToString.Trim() <> "" And txtRate.Text.ToString.Trim() <> "" Then
-                Dim xouantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim xouantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 ' A zero quantity leaves the row untouched, but the lines after this block still
                 ' clear the inputs and close the panel.
                 If xouantity <> "0" Then
@@ -193,7 +193,7 @@ Partial Public Class New_Sale_Invoice
             ' the tax amounts and total are still recomputed from the current taxable value.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 Dim xouantityRound As Double
-                xouantityRound = Math.Round(GetRowValue(Me.GridView1, colQuantity), 0)
+                xouantityRound = GetRowValue(Me.GridView1, colQuantity)
                 If xouantityRound <> "0" Then
                     Dim xodiscount, xoRateDis, xoTaxableValue, xoTotalDIS As Double
                     xoRateDis = 0
@@ -211,7 +211,7 @@ Partial Public Class New_Sale_Invoice
                     SetRowValue(GridView1, colTotalDiscount, xoTotalDIS)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim xouantity As Integer
+                Dim xouantity As Double
                 xouantity = GetRowValue(Me.GridView1, colQuantity)
                 ' This check also keeps the division by quantity below from producing Infinity.
                 If xouantity <> "0" Then

@@ -12,7 +12,7 @@ Partial Public Class New_Sale_Invoice
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' A zero quantity skips the discount step, because every value in it is divided by
                 ' the quantity. The tax and total steps below still run.
-                Dim GridQTy As Integer = GetRowValue(GridView1, colQuantity)
+                Dim GridQTy As Double = GetRowValue(GridView1, colQuantity)
                 If GridQTy <> "0" Then
                     Dim onedis As Double = 0
                     Dim tdis As Double = 0
@@ -28,7 +28,7 @@ Partial Public Class New_Sale_Invoice
                     SetRowValue(GridView1, col1rate, oneRate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim GridQTy As Integer = GetRowValue(GridView1, colQuantity)
+                Dim GridQTy As Double = GetRowValue(GridView1, colQuantity)
                 If GridQTy <> "0" Then
                     Dim onedis As Double = 0
                     Dim tdis As Double = 0
@@ -110,9 +110,7 @@ Partial Public Class New_Sale_Invoice
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
         If TextEdit15.Text.ToString().Trim() <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' The quantity is rounded to a whole number before the zero test. A quantity of
-                ' 0.5 or less counts as zero and skips the discount step.
-                Dim GridQTy As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim GridQTy As Double = GetRowValue(GridView1, colQuantity)
                 If GridQTy <> 0 Then
                     Dim tdis As Double
                     Dim oneRate As Double
@@ -127,7 +125,7 @@ Partial Public Class New_Sale_Invoice
                     SetRowValue(GridView1, colTotalDiscount, tdis)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim GridQTy As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim GridQTy As Double = GetRowValue(GridView1, colQuantity)
                 If GridQTy <> 0 Then
                     Dim tdis As Double
                     Dim oneRate As Double

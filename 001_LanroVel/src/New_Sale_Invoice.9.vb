@@ -171,7 +171,7 @@ Partial Public Class New_Sale_Invoice
             Dim View As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = View.GetRow(View.FocusedRowHandle)
 
-            Dim Qty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim Qty As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
 
             ' A zero quantity leaves the row unchanged, which also avoids dividing by zero when
             ' the rate is worked out.

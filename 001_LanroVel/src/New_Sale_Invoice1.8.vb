@@ -132,7 +132,7 @@ Partial Public Class New_Sale_Invoice1
         Try
 
             If Not txtBillAmt.Text.ToString().Trim() = "" And Not txtRate.Text.ToString().Trim() = "" Then
-                Dim RowCount As Integer
+                Dim RowCount As Double
                 RowCount = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 If Not RowCount = "0" Then
 

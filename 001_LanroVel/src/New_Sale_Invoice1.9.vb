@@ -19,11 +19,9 @@ Partial Public Class New_Sale_Invoice1
             ' column focused, the tax amounts and line total below are still recomputed from the
             ' current taxable value.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Quantity is rounded to a whole number before the zero check, so quantities of
-                ' 0.5 or less count as zero and the discount step is skipped, which keeps the
-                ' later divisions by quantity off zero. The "0" string is converted to a number
-                ' for the comparison.
-                Dim singleqty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                ' A zero quantity skips the discount step, which keeps the later divisions by
+                ' quantity off zero. The "0" string is converted to a number for the comparison.
+                Dim singleqty As Double = GetRowValue(GridView1, colQuantity)
                 If singleqty <> "0" Then
                     Dim totalROunded As Double = 0
                     Dim SingleROunded As Double = 0
@@ -42,7 +40,7 @@ Partial Public Class New_Sale_Invoice1
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim singleqty As Integer = CType(GetRowValue(GridView1, colQuantity), Integer)
+                Dim singleqty As Double = CType(GetRowValue(GridView1, colQuantity), Double)
                 If singleqty <> "0" Then
                     Dim TotalRounded As Double = 0
                     Dim SingleRounded As Double = 0
@@ -133,7 +131,7 @@ Partial Public Class New_Sale_Invoice1
         If TextEdit14.Text.ToString.Trim <> "" Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim singleqty As Integer = CType(GetRowValue(GridView1, colQuantity), Integer)
+                Dim singleqty As Double = CType(GetRowValue(GridView1, colQuantity), Double)
                 If singleqty <> "0" Then
                     Dim totalROunded As Double = 0
                     Dim SingleROunded As Double = 0
@@ -159,7 +157,7 @@ Partial Public Class New_Sale_Invoice1
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim singleqty As Integer = CType(GetRowValue(GridView1, colQuantity), Integer)
+                Dim singleqty As Double = CType(GetRowValue(GridView1, colQuantity), Double)
                 If singleqty <> "0" Then
                     Dim TotalRounded As Double = 0
                     Dim SingleRounded As Double = 0
@@ -241,7 +239,7 @@ Partial Public Class New_Sale_Invoice1
 
         If TextEdit15.Text.ToString.Trim <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim singleqty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim singleqty As Double = GetRowValue(GridView1, colQuantity)
                 If singleqty <> 0 Then
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
 
@@ -259,7 +257,7 @@ Partial Public Class New_Sale_Invoice1
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim singleqty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim singleqty As Double = GetRowValue(GridView1, colQuantity)
                 If singleqty <> 0 Then
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
 
