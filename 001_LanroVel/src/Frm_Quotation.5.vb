@@ -17,8 +17,8 @@ Partial Public Class Frm_Quotation
                 Dim BillAmt As Double = System.Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
 
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, System.Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2)) '' AS  [Total AMT]
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
 
 
                 Dim TaxableValues As Double = 0
@@ -117,6 +117,7 @@ Partial Public Class Frm_Quotation
         Catch ex As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show(ex.Message)
 
 
         End Try
@@ -135,10 +136,10 @@ Partial Public Class Frm_Quotation
                 ' Qty is an Integer compared with the text "0" through VB conversion. With zero
                 ' quantity nothing is recalculated, but the inputs are still cleared below.
                 If Qty <> "0" Then
+                    SetRowValue(GridView1, colTotalAmt_, System.Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2)) '' AS  [Total AMT]
                     ' Quantity is forced to 1, so the entered rate and bill amount cover the whole
                     ' line and the total discount equals the per-unit discount.
                     SetRowValue(GridView1, colQuantity, "1")
-                    SetRowValue(GridView1, colTotalAmt_, System.Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2)) '' AS  [Total AMT]
 
                     Dim Taxable_Values As Double = 0
                     Dim Percentage As Double = 0
@@ -243,6 +244,7 @@ Partial Public Class Frm_Quotation
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -251,6 +253,7 @@ Partial Public Class Frm_Quotation
     ''' Fills whichever of discount or bill amount can be derived from the other two fields.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
+        Try
 
         If txtBillAmt.Text.ToString.Trim <> "" Then
             If txtRate.Text.ToString.Trim <> "" Then
@@ -269,9 +272,13 @@ Partial Public Class Frm_Quotation
 
         End If
 
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
+        Try
 
 
         If txtBillAmt.Text.ToString.Trim <> "" Then
@@ -293,6 +300,9 @@ Partial Public Class Frm_Quotation
         End If
 
 
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
 

@@ -175,6 +175,7 @@ Partial Public Class Frm_Quotation1
         Catch ex As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
