@@ -34,12 +34,12 @@ Partial Public Class Frm_Quotation
                 If quantity <> "0" Then
                     Dim price As Double = 0
                     Dim dis As Double = 0
-                    price = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
+                    price = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, price.ToString())
 
-                    ' In this branch the percentage is taken of one unit's rate, and the result is
-                    ' the discount for the whole line. Rate 200, quantity 3 and 10 percent give
-                    ' total discount 20, taxable value 580 and per-unit discount 6.67.
+                    ' In this branch the percentage is taken of the whole line's value, and the result
+                    ' is the discount for the whole line. Rate 200, quantity 3 and 10 percent give
+                    ' total discount 60, taxable value 540 and per-unit discount 20.
                     dis = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - price, 2)
                     SetRowValue(GridView1, colTaxableValues, dis)
                     Dim disc As Double = Math.Round(price / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
@@ -261,7 +261,7 @@ Partial Public Class Frm_Quotation
 
             Try
                 'SGST = (Amt _with out_tax /100)*%
-                Dim SGSTper As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                Dim SGSTper As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
                 If SGSTper <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If

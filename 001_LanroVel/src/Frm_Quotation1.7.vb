@@ -171,9 +171,7 @@ Partial Public Class Frm_Quotation1
                 TextEdit15.Text = ""
             End Try
             Try
-                ' The Integer conversion means a rate that rounds to zero skips the update. The
-                ' amount itself uses the unrounded SGST column.
-                Dim sgst As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                Dim sgst As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
                 If sgst <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If

@@ -159,7 +159,7 @@ Partial Public Class New_Sale_Invoice
             End Try
 
             Try
-                Dim sgstValue As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                Dim sgstValue As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
                 If sgstValue <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If

@@ -291,9 +291,7 @@ Partial Public Class New_Sale_Invoice1
                 TextEdit15.Text = ""
             End Try
             Try
-                ' The Integer conversion only decides whether to write; the amount still uses the
-                ' unrounded colSGST rate. A rate of 0.5 or less converts to 0 and is skipped.
-                Dim intf3 As Integer = CType(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), Integer)
+                Dim intf3 As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
                 If intf3 <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If
