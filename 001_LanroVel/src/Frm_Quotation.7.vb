@@ -165,8 +165,7 @@ Partial Public Class Frm_Quotation
 
                 End If
             Else
-                ' When validation fails, the lookup's ValueMember is reset and the user is told.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                ' When validation fails, the user is told.
                 Msg("Business Name not available")
             End If
         Catch ex As Exception

@@ -122,8 +122,7 @@ Partial Public Class Frm_Quotation1
                     End If
                 End If
             Else
-                ' When validation fails, the lookup's value member is reset and no row is added.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                ' When validation fails, no row is added.
                 Msg("Business Name not available")
                 Return
             End If
