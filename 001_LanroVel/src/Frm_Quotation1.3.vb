@@ -46,6 +46,8 @@ Partial Public Class Frm_Quotation1
             Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
             Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
+            ErrorMessage(ex)
+            Exit Sub
         End Try
         Try
             Me.Validate()
@@ -53,6 +55,7 @@ Partial Public Class Frm_Quotation1
             Me.QuotationTableAdapter.Update(Me.DrateNex_OfficeDataSet.Quotation)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         ' The id is read only after the quotation Update, and every item row below takes it as its
         ' Quotation_ID.
