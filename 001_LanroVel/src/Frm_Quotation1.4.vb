@@ -261,7 +261,7 @@ Partial Public Class Frm_Quotation1
             GridView1.AddNewRow()
 
         Else
-            Me.RepositoryItemSearchLookUpEdit1.ValueMember = CStr(0)
+            GridView1.HideEditor()
             Msg("Business Name not available")
         End If
     End Sub
@@ -271,7 +271,7 @@ Partial Public Class Frm_Quotation1
     ''' </summary>
     Private Sub GridView1_RowCountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridView1.RowCountChanged
         Dim iRow As Integer = 0
-        For iRow = 0 To GridView1.RowCount - 1
+        For iRow = GridView1.RowCount - 1 To 0 Step -1
             If GridView1.GetRowCellDisplayText(iRow, colItem) = "No Item" Then
                 GridView1.DeleteRow(iRow)
             End If
