@@ -254,6 +254,10 @@ Partial Public Class Frm_Quotation
 
         ' A blank or whitespace-only gross amount is rejected before any conversion.
         If TextEdit7.Text.ToString.Trim <> "" Then
+            If Not Double.TryParse(TextEdit7.Text.ToString(), Nothing) Then
+                MessageBox.Show("Please Enter some value.")
+                Exit Sub
+            End If
 
             Dim i As Double
             Dim grid As GridView = CType(GridControl1.FocusedView, GridView)

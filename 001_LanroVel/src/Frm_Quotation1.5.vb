@@ -10,6 +10,11 @@ Partial Public Class Frm_Quotation1
     ''' </summary>
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         If TextEdit7.Text.ToString.Trim <> "" Then
+            Dim enteredTotal As Double
+            If Not Double.TryParse(TextEdit7.Text.ToString(), enteredTotal) Then
+                MessageBox.Show("Please Enter some value.")
+                Exit Sub
+            End If
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
             Dim Quantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
@@ -99,6 +104,11 @@ Partial Public Class Frm_Quotation1
 
                 ' The gross is built from the rate already on the line and the quantity just
                 ' typed. It is read before the quantity is written to the row.
+                Dim enteredTotal As Double
+                If Not Double.TryParse(TextEdit8.Text.ToString(), enteredTotal) Then
+                    MessageBox.Show("Please Enter some value or Zero not allow.")
+                    Exit Sub
+                End If
                 Dim resultRate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 SetRowValue(Me.GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
