@@ -14,14 +14,14 @@ Partial Public Class Frm_Quotation1
             If txtBillAmt.Text.ToString().Trim() <> "" And txtRate.Text.ToString().Trim() <> "" Then
                 Dim Quantity As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
                 If Quantity <> "0" Then
-                    ' Quantity is forced to 1 because the bill amount is taken as the price of a
-                    ' single unit. The discount is then written to both the per-unit and total
-                    ' columns with the same value.
-                    SetRowValue(GridView1, colQuantity, "1")
                     ' This provisional total is overwritten below by taxable value plus tax
                     ' amounts. Because each part is rounded separately, the result can differ from
                     ' the entered amount by a cent.
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
+                    ' Quantity is forced to 1 because the bill amount is taken as the price of a
+                    ' single unit. The discount is then written to both the per-unit and total
+                    ' columns with the same value.
+                    SetRowValue(GridView1, colQuantity, "1")
 
                     Dim [single] = 0.0
                     Dim all = 0.0
@@ -108,7 +108,8 @@ Partial Public Class Frm_Quotation1
             Else
                 MessageBox.Show("Please Enter some value.")
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -116,6 +117,7 @@ Partial Public Class Frm_Quotation1
     ''' bill 100 give 20. Otherwise, the bill amount is filled as rate minus discount.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
+        Try
         If txtBillAmt.Text.ToString().Trim() <> "" Then
             If txtRate.Text.ToString().Trim() <> "" Then
                 Me.txtDis.Text = (Convert.ToDouble(Me.txtRate.Text) - Convert.ToDouble(Me.txtBillAmt.Text)).ToString("F")
@@ -127,6 +129,9 @@ Partial Public Class Frm_Quotation1
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -134,9 +139,10 @@ Partial Public Class Frm_Quotation1
     ''' handler.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
+        Try
         If txtBillAmt.Text.ToString().Trim() <> "" Then
             If txtDis.Text.ToString().Trim() <> "" Then
-                Me.txtRate.Text = (Convert.ToDouble(Me.txtBillAmt.Text) - Convert.ToDouble(Me.txtDis.Text)).ToString("F")
+                Me.txtRate.Text = (Convert.ToDouble(Me.txtBillAmt.Text) + Convert.ToDouble(Me.txtDis.Text)).ToString("F")
             End If
         Else
             If txtDis.Text.ToString().Trim() <> "" Then
@@ -145,6 +151,9 @@ Partial Public Class Frm_Quotation1
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
     ''' <summary>
     ''' Applies the percentage in TextEdit13 to the focused row. The focused column decides whether
@@ -174,16 +183,16 @@ Partial Public Class Frm_Quotation1
                     SetRowValue(GridView1, colTotalDiscount, All_rate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim Quantity As Integer = CInt(GetRowValue(GridView1, colQuantity))
+                Dim Quantity As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity))
                 If Quantity <> "0" Then
                     Dim Discount As Double = 0
                     Dim Rate As Double = 0
                     Dim All_rate As Double = 0
 
-                    ' The percentage is taken of the unit rate. Rate 200 at 10% with quantity 3
-                    ' gives a total discount of 20 and a taxable value of 580. The per-unit
-                    ' discount becomes 20 / 3 = 6.67 after rounding.
-                    All_rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(Me.TextEdit13.Text.ToString()) / 100, 2)
+                    ' The percentage is taken of the line amount. Rate 200 at 10% with quantity 3
+                    ' gives a total discount of 60 and a taxable value of 540. The per-unit
+                    ' discount becomes 60 / 3 = 20.
+                    All_rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Quantity * Convert.ToDouble(Me.TextEdit13.Text.ToString()) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, All_rate.ToString())
 
                     Rate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - All_rate, 2)
