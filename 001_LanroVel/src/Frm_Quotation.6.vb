@@ -10,7 +10,7 @@ Partial Public Class Frm_Quotation
         If TextEdit13.Text.ToString().Trim() <> "" Then
             ' Only the focused column chooses the branch. With any other column focused no
             ' discount cell changes, but the taxes and total below are still recalculated.
-            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+            If GridView1.FocusedColumn.FieldName = "1/Discount" AndAlso Double.TryParse(TextEdit13.Text.ToString(), Nothing) Then
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 ' The string "0" is converted to a number for this comparison.
                 If quantity <> "0" Then
@@ -28,7 +28,7 @@ Partial Public Class Frm_Quotation
                     Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                     SetRowValue(GridView1, colTotalDiscount, tot)
                 End If
-            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit13.Text.ToString(), Nothing) Then
                 ' This keeps the division by quantity below away from zero.
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> "0" Then
@@ -111,7 +111,7 @@ Partial Public Class Frm_Quotation
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
         If TextEdit14.Text.ToString().Trim() <> "" Then
-            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+            If GridView1.FocusedColumn.FieldName = "1/Discount" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
 
                 If quantity <> "0" Then
@@ -133,7 +133,7 @@ Partial Public Class Frm_Quotation
                     Dim rate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - price) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
                     SetRowValue(GridView1, col1rate, (rate))
                 End If
-            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> "0" Then
                     Dim price As Double = 0
@@ -209,7 +209,7 @@ Partial Public Class Frm_Quotation
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
         If TextEdit15.Text.ToString().Trim() <> "" Then
-            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+            If GridView1.FocusedColumn.FieldName = "1/Discount" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> 0 Then
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString()).ToString())
@@ -223,7 +223,7 @@ Partial Public Class Frm_Quotation
                     Dim tot As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
                     SetRowValue(GridView1, colTotalDiscount, tot)
                 End If
-            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> 0 Then
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2).ToString())

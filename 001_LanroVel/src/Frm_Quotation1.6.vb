@@ -162,7 +162,7 @@ Partial Public Class Frm_Quotation1
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
         If TextEdit13.Text.ToString().Trim() <> "" Then
-            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+            If GridView1.FocusedColumn.FieldName = "1/Discount" AndAlso Double.TryParse(TextEdit13.Text.ToString(), Nothing) Then
                 Dim Quantity As Double = GetRowValue(GridView1, colQuantity)
                 If Quantity <> "0" Then
                     Dim Discount As Double = 0
@@ -182,7 +182,7 @@ Partial Public Class Frm_Quotation1
                     Dim All_rate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                     SetRowValue(GridView1, colTotalDiscount, All_rate)
                 End If
-            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit13.Text.ToString(), Nothing) Then
                 Dim Quantity As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity))
                 If Quantity <> "0" Then
                     Dim Discount As Double = 0

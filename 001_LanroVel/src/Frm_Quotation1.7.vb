@@ -17,11 +17,10 @@ Partial Public Class Frm_Quotation1
         If TextEdit14.Text.ToString().Trim() <> "" Then
             ' With any other column focused, no discount or rate changes, but the tax amounts and
             ' total below are still recalculated.
-            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
+            If GridView1.FocusedColumn.FieldName = "1/Discount" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 ' Guards the divisions below, since Double division by zero gives Infinity or NaN
-                ' instead of throwing. The Integer conversion is only for this test; the divisions
-                ' use the cell value.
+                ' instead of throwing.
                 If quantity <> "0" Then
                     Dim data As Double = 0
                     Dim data2 As Double = 0
@@ -40,9 +39,9 @@ Partial Public Class Frm_Quotation1
                     SetRowValue(GridView1, col1rate, data3)
                 End If
 
-            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
 
-                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> "0" Then
                     Dim data As Double = 0
                     Dim data1 As Double = 0
@@ -118,11 +117,8 @@ Partial Public Class Frm_Quotation1
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
         If TextEdit15.Text.ToString().Trim() <> "" Then
-            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Rounded to whole units only for the zero test. A quantity under 0.5, or exactly
-                ' 0.5 because Math.Round rounds to even, skips the discount update. The divisions
-                ' use the unrounded value.
-                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+            If GridView1.FocusedColumn.FieldName = "1/Discount" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
+                Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> 0 Then
 
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString()).ToString)
@@ -137,8 +133,8 @@ Partial Public Class Frm_Quotation1
                     SetRowValue(GridView1, colTotalDiscount, data1)
 
                 End If
-            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim Quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
+                Dim Quantity As Double = GetRowValue(GridView1, colQuantity)
                 If Quantity <> 0 Then
 
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2).ToString)
