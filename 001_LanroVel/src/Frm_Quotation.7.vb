@@ -23,7 +23,7 @@ Partial Public Class Frm_Quotation
     Private Sub TxtBarcode_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
             ' Nothing is scanned until the form's validation rules pass.
-            If DxValidationProvider1.Validate = True Then
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate = True Then
 
 
                 If e.KeyCode = Keys.Enter Then

@@ -14,7 +14,7 @@ Partial Public Class Frm_Quotation1
         Try
             ' Scanning only works once the form's validation rules pass, and only Enter starts the
             ' lookup.
-            If DxValidationProvider1.Validate = True Then
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate = True Then
                 If e.KeyCode = Keys.Enter Then
                     Dim db As New NewsDBMLDataContext
                     ' The match is on both barcode and company. If a barcode repeats within a
