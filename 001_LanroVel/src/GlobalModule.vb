@@ -350,6 +350,8 @@ Module GlobalModule
         Catch ex As Exception
             ErrorMessage(ex)
 
+        Finally
+            ch.Dispose()
         End Try
 
 
@@ -497,7 +499,7 @@ Module GlobalModule
             End If
         Catch ex As Exception
             Msg("Error")
-            Msg(ex)
+            Msg(ex.Message)
 
         End Try
 
@@ -577,6 +579,9 @@ Module GlobalModule
     Sub FlyHelpClose()
         FlyOutHelp.HideBeakForm()
     End Sub
+    Private Sub FlyHelpOwnerMouseLeave(sender As Object, e As EventArgs)
+        FlyHelpClose()
+    End Sub
     Sub FlyHelp(Owner As Object, Mode As FlyOutMode, location As BeakPanelBeakLocation, txt As String)
 
         Try
@@ -595,7 +600,8 @@ Module GlobalModule
 
             FlyOutHelp.AutoSizeMode = AutoSizeMode.GrowAndShrink
             FlyOutHelp.Options.AnimationType = DevExpress.Utils.Win.PopupToolWindowAnimation.Slide
-            AddHandler DirectCast(Owner, Control).MouseLeave, AddressOf FlyHelpClose
+            RemoveHandler DirectCast(Owner, Control).MouseLeave, AddressOf FlyHelpOwnerMouseLeave
+            AddHandler DirectCast(Owner, Control).MouseLeave, AddressOf FlyHelpOwnerMouseLeave
             If Mode = FlyOutMode.ViaControll Then
                 FlyOutHelp.ShowBeakForm()
             Else
@@ -613,6 +619,10 @@ Module GlobalModule
         Try
             DirectCast(bindingsource.Current, System.Data.DataRowView)(Field.Replace("[", "").Replace("]", "")) = value
         Catch ex As Exception
+            ' A field the row lacks is reported; no current row (the POS totals change before a bill is started) and a
+            ' value the row refuses (the edit forms write a row's read-only id back to it) stay silent.
+            Dim row = TryCast(bindingsource.Current, System.Data.DataRowView)
+            If row IsNot Nothing AndAlso Not row.Row.Table.Columns.Contains(Field.Replace("[", "").Replace("]", "")) Then ErrorMessage(ex)
 
         End Try
 
@@ -708,7 +718,8 @@ Module GlobalModule
             End If
 
         Catch ex As Exception
-            System.IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "======== Globle File========= " + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            System.IO.Directory.CreateDirectory(System.Windows.Forms.Application.StartupPath + "\\Setting")
+            System.IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "======== Globle File========= " + Environment.NewLine + ex.Message.ToString + ex.StackTrace)
         End Try
 
     End Sub
@@ -722,7 +733,9 @@ Module GlobalModule
     End Sub
     Private Sub DrawForGround(ByVal sender As Object, ByVal e As CustomDrawEventArgs)
         Dim pt = New Point(e.Bounds.Width / 2 - 92 / 2, e.Bounds.Height / 2 - 23 / 2)
-        e.Graphics.DrawImage(New Bitmap("Images\0.png"), pt)
+        Using img As New Bitmap("Images\0.png")
+            e.Graphics.DrawImage(img, pt)
+        End Using
 
     End Sub
 #End Region
