@@ -27,9 +27,9 @@ Public Class Inventory_ClosingBalance_Reprot
         OwnPage.Name = PageCaptionAndName(1)
 
         For Each Item As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If Item.Name Is OwnPageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(OwnPageCategory)
-                Startup.RibbonControl1.Pages.Remove(OwnPage)
+            If Item.Name = OwnPageCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(Item)
+                Exit For
             End If
         Next
 
@@ -274,13 +274,19 @@ Public Class Inventory_ClosingBalance_Reprot
         Try
             Dim LoadItem = Task.Run(Sub()
                                         Me.Invoke(Sub()
-                                                      ' Must come before refresh, because refresh reads
-                                                      ' this date.
-                                                      DateEdit1.DateTime = Now.Date
+                                                      Try
+                                                          ' Must come before refresh, because refresh reads
+                                                          ' this date.
+                                                          DateEdit1.DateTime = Now.Date
 
-                                                      Call CreateOwnPage(New String() {"ClosingBalReport", "ctrClosingBalReport"}, Color.FromArgb(146, 200, 152), New String() {"Closing Balance Report", "pagesforClosingBalReport"})
-                                                      Call refresh()
-                                                      Call StopAnimation()
+                                                          Call CreateOwnPage(New String() {"ClosingBalReport", "ctrClosingBalReport"}, Color.FromArgb(146, 200, 152), New String() {"Closing Balance Report", "pagesforClosingBalReport"})
+                                                          Call refresh()
+                                                      Catch LoadEx As Exception
+                                                          Dim LoadErrorLog As String = System.Windows.Forms.Application.StartupPath + "\\" + "Setting" + "\\" + "log.txt"
+                                                          IO.File.AppendAllText(LoadErrorLog, System.Environment.NewLine + "INVENTORY CLOSING BALANCE REPORT LOAD" + System.Environment.NewLine + LoadEx.ToString)
+                                                      Finally
+                                                          Call StopAnimation()
+                                                      End Try
                                                   End Sub)
                                     End Sub)
         Catch Ex As Exception
