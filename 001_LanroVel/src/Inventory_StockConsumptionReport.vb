@@ -25,9 +25,10 @@ Public Class Inventory_StockConsumptionReport
 
         Dim rbcd As RibbonPage = aaw
         For Each dExist As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If dExist.Name Is rpcq.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(rpcq)
+            If dExist.Name = rpcq.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(dExist)
                 Startup.RibbonControl1.Pages.Remove(rbcd)
+                Exit For
 
             End If
         Next
@@ -255,8 +256,9 @@ Public Class Inventory_StockConsumptionReport
 
         Catch ex As Exception
 
-            ' Failures are only appended to Setting\log.txt under the startup folder. The user
-            ' sees no message.
+            ' Failures are shown to the user and appended to Setting\log.txt under the startup
+            ' folder.
+            MessageBox.Show(ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim elf As String = Application.StartupPath & "\\Setting\\" & "log.txt"
             File.AppendAllText(elf, Environment.NewLine & "EXPORT TO STOCK CONSUMPTION " & Environment.NewLine & ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
@@ -296,6 +298,7 @@ Public Class Inventory_StockConsumptionReport
             Task.Run(Sub()
 
                          Invoke(Sub()
+                                    Try
 
                                     ' Both dates are set before refresh is called, so the first
                                     ' query asks for today only, from today to today.
@@ -307,6 +310,11 @@ Public Class Inventory_StockConsumptionReport
                                     refresh()
                                     StopAnimation()
 
+                                    Catch exLoad As Exception
+                                        MessageBox.Show(exLoad.Message, "Stock Consumption Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        Dim elfLoad As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+                                        File.AppendAllText(elfLoad, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT LOAD" & Environment.NewLine & exLoad.ToString())
+                                    End Try
                                 End Sub)
 
                      End Sub)
@@ -342,6 +350,7 @@ Public Class Inventory_StockConsumptionReport
             Me.GridView1.FormatRules.Add(gfssa)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Stock Consumption Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim elf As String = Application.StartupPath & "\\Setting\\" & "log.txt"
             File.AppendAllText(elf, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT SEARCH" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
