@@ -23,14 +23,14 @@ Public Class LedgerReport
         ribbonPage1.Name = PageCaptionAndName(1)
 
         For Each ctx As DevExpress.XtraBars.Ribbon.RibbonPageCategory In DirectCast(Startup.RibbonControl1.TotalPageCategory, DevExpress.XtraBars.Ribbon.RibbonPageCategory).Collection
-            If ctx.Name Is ribbonPageCategory1.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(ribbonPageCategory1)
+            If ctx.Name = ribbonPageCategory1.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(ctx)
                 Startup.RibbonControl1.Pages.Remove(ribbonPage1)
+                Exit For
             End If
         Next
-        ' The page is selected before it joins the category; the category itself is added to the
-        ' ribbon only at the end, once every group is filled.
-        Startup.RibbonControl1.SelectedPage = ribbonPage1
+        ' The page joins the category here; the category itself is added to the ribbon only at
+        ' the end, once every group is filled, and the page is selected after that.
         ribbonPageCategory1.Pages.Add(ribbonPage1)
 
         Dim barButtonItem1 As New BarButtonItem()
@@ -63,7 +63,7 @@ Public Class LedgerReport
 
         barSubItem1.AddItems(New BarButtonItem() {barButtonItem6})
 
-        popupMenu1.ItemLinks.AddRange(New BarItem() {barButtonItem3})
+        popupMenu1.ItemLinks.AddRange(New BarItem() {barButtonItem3, barSubItem1})
         barButtonItem1.DropDownControl = popupMenu1
 
         Dim ribbonPageGroup2 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action")
@@ -188,6 +188,7 @@ Public Class LedgerReport
         ' Groups appear on the page in this array's order, not the order they were created.
         ribbonPage1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {ribbonPageGroup2, ribbonPageGroup5, ribbonPageGroup6, ribbonPageGroup8, ribbonPageGroup7})
         Startup.RibbonControl1.PageCategories.Add(ribbonPageCategory1)
+        Startup.RibbonControl1.SelectedPage = ribbonPage1
     End Sub
 
     Private Sub ExporttoItem()
@@ -216,8 +217,9 @@ Public Class LedgerReport
                 End If
             End If
         Catch ex As Exception
-            ' The Setting folder must already exist under the startup path for the log to be
-            ' written.
+            MessageBox.Show("The file could not be exported." & Environment.NewLine & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' The Setting folder under the startup path is created if it is missing.
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "\\Setting")
             Dim path As String = Application.StartupPath & "\\Setting\\log.txt"
             System.IO.File.AppendAllText(path, Environment.NewLine & "EXPORT TO LEDGER REPROT " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -248,12 +250,18 @@ Public Class LedgerReport
                                             ' Both dates are set before the first refresh, so the
                                             ' initial load covers today only, with the time part
                                             ' zero.
-                                            DateEdit1.DateTime = Now.Date
-                                            DateEdit2.DateTime = Now.Date
-                                            CreateOwnPage(New String() {"LedgerReport", "ctrLedgerReport"}, Color.FromArgb(146, 200, 152), New String() {"Ledger Report", "pagesforLedgerReport"})
-                                            refresh()
-                                            ' Runs only after the first fill has finished.
-                                            StopAnimation()
+                                            Try
+                                                DateEdit1.DateTime = Now.Date
+                                                DateEdit2.DateTime = Now.Date
+                                                CreateOwnPage(New String() {"LedgerReport", "ctrLedgerReport"}, Color.FromArgb(146, 200, 152), New String() {"Ledger Report", "pagesforLedgerReport"})
+                                                refresh()
+                                                ' Runs only after the first fill has finished.
+                                                StopAnimation()
+                                            Catch ex As Exception
+                                                StopAnimation()
+                                                Dim path As String = Application.StartupPath & "\\Setting\\log.txt"
+                                                System.IO.File.AppendAllText(path, Environment.NewLine & "LEDGER REPROT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                            End Try
                                         End Sub)
                              End Sub)
         Catch ex As Exception

@@ -25,9 +25,10 @@ Public Class MonthlyCustomerTurnovereReport
         Dim mppNew As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         mppNew.Name = PageCaptionAndName(1)
         For Each catObj As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If catObj.Name Is rpcNew.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(rpcNew)
+            If catObj.Name = rpcNew.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(catObj)
                 Startup.RibbonControl1.Pages.Remove(mppNew)
+                Exit For
             End If
         Next
 

@@ -28,10 +28,11 @@ Public Class Purchase_CategoryWise_Report
         MyPage.Name = PageCaptionAndName(1)
 
         For Each item As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If item.Name Is MyCategory.Name Then
+            If item.Name = MyCategory.Name Then
 
-                Startup.RibbonControl1.PageCategories.Remove(MyCategory)
+                Startup.RibbonControl1.PageCategories.Remove(item)
                 Startup.RibbonControl1.Pages.Remove(MyPage)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = MyPage

@@ -21,9 +21,10 @@ Public Class Purchase_DateWise_Reprot
 #End Region
 
         For Each item As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If item.Name Is OwnCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(OwnCategory)
+            If item.Name = OwnCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(item)
                 Startup.RibbonControl1.Pages.Remove(OwnRibbonPage)
+                Exit For
             End If
         Next
 

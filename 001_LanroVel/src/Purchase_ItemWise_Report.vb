@@ -29,9 +29,10 @@ Public Class Purchase_ItemWise_Report
         '''''''''>>'STEP 1
 
         For Each ItemofPage As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If ItemofPage.Name Is ReportCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(ReportCategory)
+            If ItemofPage.Name = ReportCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(ItemofPage)
                 Startup.RibbonControl1.Pages.Remove(ReportPage)
+                Exit For
             End If
         Next
         '''''''''>>'STEP 2

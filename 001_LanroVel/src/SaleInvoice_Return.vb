@@ -50,9 +50,10 @@ Public Class SaleInvoice_Return
         Dim RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         RibbonPage1.Name = PageCaptionAndName(1)
         For Each item2 As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If item2.Name Is RibbonPageCategory1.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory1)
+            If item2.Name = RibbonPageCategory1.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(item2)
                 Startup.RibbonControl1.Pages.Remove(RibbonPage1)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = RibbonPage1

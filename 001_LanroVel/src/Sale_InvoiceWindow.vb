@@ -102,9 +102,10 @@ Public Class Sale_InvoiceWindow
         RibbonPage1.Name = PageCaptionAndName(1)
 
         For Each page As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If page.Name Is NewPageCategory1.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(NewPageCategory1)
+            If page.Name = NewPageCategory1.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(page)
                 Startup.RibbonControl1.Pages.Remove(RibbonPage1)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = RibbonPage1

@@ -19,9 +19,10 @@ Public Class SalesManWiseReport
         pagename.Name = PageCaptionAndName(1)
 
         For Each result As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If result.Name Is catname.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(catname)
+            If result.Name = catname.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(result)
                 Startup.RibbonControl1.Pages.Remove(pagename)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = pagename

@@ -22,10 +22,11 @@ Public Class Sales_CategoryWise_Report
         pA.Name = PageCaptionAndName(1)
         ' Looks for a category with the same name already on the ribbon before this one is added.
         For Each item As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If item.Name Is Category.Name Then
+            If item.Name = Category.Name Then
 
-                Startup.RibbonControl1.PageCategories.Remove(Category)
+                Startup.RibbonControl1.PageCategories.Remove(item)
                 Startup.RibbonControl1.Pages.Remove(pA)
+                Exit For
 
             End If
         Next

@@ -18,9 +18,10 @@ Public Class Sales_DateWise_Reprot
         Dim MyNewPage As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
         Dim chk As RibbonPageCategory
         For Each chk In Startup.RibbonControl1.TotalPageCategory
-            If chk.Name Is CategoryPage.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(CategoryPage)
+            If chk.Name = CategoryPage.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(chk)
                 Startup.RibbonControl1.Pages.Remove(MyNewPage)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = MyNewPage

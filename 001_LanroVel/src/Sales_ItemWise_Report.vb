@@ -12,9 +12,10 @@ Public Class Sales_ItemWise_Report
         Dim RibbonPage As DevExpress.XtraBars.Ribbon.RibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         RibbonPage.Name = PageCaptionAndName(1)
         For Each N As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If N.Name Is RibbonPageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory)
+            If N.Name = RibbonPageCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(N)
                 Startup.RibbonControl1.Pages.Remove(RibbonPage)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = RibbonPage

@@ -23,9 +23,10 @@ Public Class Sales_Retrun_CategoryWise_Report
         ' Guards against a category with the same name already being in the ribbon when this page
         ' is created again.
         For Each c As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If c.Name Is Categories.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(Categories)
+            If c.Name = Categories.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(c)
                 Startup.RibbonControl1.Pages.Remove(rp)
+                Exit For
             End If
         Next
         ' The page is selected before it joins the category. The category itself is added to the

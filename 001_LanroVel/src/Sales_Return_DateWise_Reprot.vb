@@ -35,9 +35,10 @@ Public Class Sales_Return_DateWise_Reprot
         ' Looks through the ribbon's categories for one whose Name matches this screen's category,
         ' and removes the category and page.
         For Each pageCategory As RibbonPageCategory In CType(Startup.RibbonControl1.TotalPageCategory.Collection, CollectionBase)
-            If pageCategory.Name Is Rpc.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(Rpc)
+            If pageCategory.Name = Rpc.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(pageCategory)
                 Startup.RibbonControl1.Pages.Remove(Rp)
+                Exit For
             End If
         Next
         ' The page is selected before it joins a category, and the category is added to the ribbon

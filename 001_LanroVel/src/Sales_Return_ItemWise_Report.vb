@@ -41,9 +41,10 @@ Public Class Sales_Return_ItemWise_Report
         ' You can check that the current category is already added to the Ribbon to avoid duplication.
 
         For Each categ As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If categ.Name Is pageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(pageCategory)
+            If categ.Name = pageCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(categ)
                 Startup.RibbonControl1.Pages.Remove(page)
+                Exit For
             End If
 
         Next

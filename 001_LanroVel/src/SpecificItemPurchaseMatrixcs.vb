@@ -21,9 +21,10 @@ Public Class SpecificItemPurchaseMatrixcs
 
         ' Looks for an existing category with the same Name before this one is shown.
         For Each toRemove As DevExpress.XtraBars.Ribbon.RibbonPageCategory In startup.RibbonControl1.TotalPageCategory.Collection
-            If toRemove.Name Is NewCategory.Name Then
-                startup.RibbonControl1.PageCategories.Remove(NewCategory)
+            If toRemove.Name = NewCategory.Name Then
+                startup.RibbonControl1.PageCategories.Remove(toRemove)
                 startup.RibbonControl1.Pages.Remove(newpage)
+                Exit For
             End If
         Next
         startup.RibbonControl1.SelectedPage = newpage

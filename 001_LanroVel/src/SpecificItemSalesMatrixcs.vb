@@ -30,9 +30,10 @@ Public Class SpecificItemSalesMatrixcs
 
 
         For Each i As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If i.Name Is PageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(PageCategory)
+            If i.Name = PageCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(i)
                 Startup.RibbonControl1.Pages.Remove(Page)
+                Exit For
             End If
         Next
 

@@ -41,9 +41,10 @@ Public Class StaffMaster_Report
         objPage.Name = PageCaptionAndName(1)
 
         For Each c As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If c.Name Is objCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(objCategory)
+            If c.Name = objCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(c)
                 Startup.RibbonControl1.Pages.Remove(objPage)
+                Exit For
             End If
         Next
 

@@ -23,9 +23,10 @@ Public Class frmBank
         Dim RibbonPage2 As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         RibbonPage2.Name = PageCaptionAndName(1)
         For Each RC As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If RC.Name Is RibbonPageCategory1.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory1)
+            If RC.Name = RibbonPageCategory1.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(RC)
                 Startup.RibbonControl1.Pages.Remove(RibbonPage2)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = RibbonPage2

@@ -16,9 +16,10 @@ Public Class inventory_Report
             pg.Name = PageCaptionAndName(1)
             Dim ReportOnFly As RibbonPage = pg
             For Each category As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-                If category.Name Is Cat1.Name Then
-                    Startup.RibbonControl1.PageCategories.Remove(Cat1)
+                If category.Name = Cat1.Name Then
+                    Startup.RibbonControl1.PageCategories.Remove(category)
                     Startup.RibbonControl1.Pages.Remove(ReportOnFly)
+                    Exit For
 
                 End If
             Next
