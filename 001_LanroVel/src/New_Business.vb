@@ -49,6 +49,7 @@ Public Class New_Business
             Me.BusinessTableAdapter.Update(Me.DrateNex_OfficeDataSet.Business)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         ' EditRow hides the checkbox, so an opening balance is only ever recorded when a contact
         ' is first added.
