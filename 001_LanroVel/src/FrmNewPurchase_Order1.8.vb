@@ -22,7 +22,7 @@ Partial Public Class FrmNewPurchase_Order1
         Try
 
 
-            If DxValidationProvider1.Validate Then
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate Then
                 ' Only Enter starts the lookup. Other keys just edit the barcode text.
                 If e.KeyCode = Keys.Enter Then
                     Dim db As New NewsDBMLDataContext
@@ -167,7 +167,6 @@ Partial Public Class FrmNewPurchase_Order1
                 End If
             Else
                 ' This runs when validation fails, and no row is added.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Fill Data")
             End If
         Catch ex As Exception

@@ -20,9 +20,9 @@ Partial Public Class New_Purchase_Invoice
 #Region "barcode"
     Private Sub txtBorcode_KeyDown(sender As System.Object, e As KeyEventArgs) Handles txtBorcode.KeyDown
         Try
-            ' Validation runs on every key press, not only on Enter, so no row is added while a
+            ' Validation runs when Enter is pressed, so no row is added while a
             ' required field is still failing.
-            If DxValidationProvider1.Validate Then
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate Then
                 If e.KeyCode = Keys.Enter Then
                     Dim dbstock As New NewsDBMLDataContext
                     ' A barcode matches only within the current company; FirstOrDefault gives
@@ -146,7 +146,6 @@ Partial Public Class New_Purchase_Invoice
                     End If
                 End If
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Fill Data")
             End If
         Catch ex As Exception

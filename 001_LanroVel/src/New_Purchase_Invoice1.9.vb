@@ -24,9 +24,8 @@ Partial Public Class New_Purchase_Invoice1
 
     Private Sub txtBorcode_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBorcode.KeyDown
         Try
-            ' Validation runs before the Enter check, so it happens on every key press in the box.
-            ' When it fails, "Fill Data" is shown instead.
-            If DxValidationProvider1.Validate() Then
+            ' Validation runs when Enter is pressed. When it fails, "Fill Data" is shown instead.
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate() Then
 
                 If e.KeyCode = Keys.Enter Then
 
@@ -195,7 +194,6 @@ Partial Public Class New_Purchase_Invoice1
 
                 End If
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Fill Data")
 
             End If

@@ -53,9 +53,8 @@ Partial Public Class New_Sale_Invoice
 #Region "BarCode"
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
-            ' Validation runs before the key is checked, so it runs on every key press, not just
-            ' Enter.
-            If DxValidationProvider1.Validate() Then
+            ' Validation runs when Enter is pressed.
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate() Then
                 If e.KeyCode = Keys.Enter Then
                     Dim db As New NewsDBMLDataContext()
 
@@ -178,7 +177,6 @@ Partial Public Class New_Sale_Invoice
                 End If
 
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Business Name not available")
             End If
         Catch ex As Exception

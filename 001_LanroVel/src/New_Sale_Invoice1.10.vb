@@ -14,7 +14,7 @@ Partial Public Class New_Sale_Invoice1
 
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
-            If DxValidationProvider1.Validate Then
+            If e.KeyCode <> Keys.Enter OrElse DxValidationProvider1.Validate Then
                 If e.KeyCode = Keys.Enter Then
                     Dim db As New NewsDBMLDataContext
                     ' The match is on both barcode and the current company. If several rows share
@@ -163,8 +163,7 @@ Partial Public Class New_Sale_Invoice1
                 End If
 
             Else
-                ' If validation fails, the business lookup is reset and no item is looked up.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                ' If validation fails, no item is looked up.
                 Msg("Business Name not available")
 
             End If
