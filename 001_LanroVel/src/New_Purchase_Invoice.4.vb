@@ -210,6 +210,7 @@ Partial Public Class New_Purchase_Invoice
         End If
         If DxValidationProvider1.Validate Then
             WaitStart()
+            Try
             ' In edit mode only differences are posted. A new invoice posts full quantities.
             If globamode = Mode.EditRow Then
                 Saveinventoryfor_edit_time()
@@ -219,7 +220,9 @@ Partial Public Class New_Purchase_Invoice
             ' Stock rows are committed before the invoice itself is saved.
             Linq_Management_ForNew()
             save("")
-            WaitStop()
+            Finally
+                WaitStop()
+            End Try
         End If
 
     End Sub
