@@ -250,7 +250,7 @@ Partial Public Class New_Purchase_Invoice
                 GridView1.AddNewRow()
             Else
                 ' When validation fails, no item values are copied into the row.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                GridView1.HideEditor()
                 Msg("Fill Data")
             End If
 
