@@ -111,7 +111,7 @@ Partial Public Class New_Purchase_Invoice
                 End If
             End If
         Catch ex As Exception
-            Msg("Error")
+            GlobalModule.ErrorMessage(ex)
         End Try
 
     End Sub
