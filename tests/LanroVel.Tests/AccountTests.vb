@@ -266,6 +266,26 @@ Public Class AccountTests
         Assert.Equal("adj2", Login("admin")("Adjust_Pwd"))
     End Sub
 
+    ' J142: a user other than the first of the Login table changes his own adjust password; the first one's stays.
+    <Fact>
+    Public Sub TheAdjustPasswordIsChangedInTheUsersOwnRow()
+        Dim admin = Login("admin")("Adjust_Pwd")
+        Using c As New SqlClient.SqlConnection(GblConectionString)
+            c.Open()
+            Call New SqlClient.SqlCommand("INSERT INTO Login (UserName, UserPassword, RoleMode, Adjust_Pwd) VALUES ('waiter', 'pw', 'User', 'w1')", c).ExecuteNonQuery()
+        End Using
+        Assert.Equal(DialogResult.Yes, Session.SignIn("waiter", "pw"))
+        Answer(Of FrmAdjust_ChangePwd)(Sub(f)
+                                           f.txtOldPwd.Text = "w1"
+                                           f.txtNewPwd.Text = "w2"
+                                           f.SimpleButton1.PerformClick()
+                                       End Sub)
+        Ui.Do(Sub() ClickRibbon(Main().BarButtonItem243))
+        Check()
+        Assert.Equal("w2", Login("waiter")("Adjust_Pwd"))
+        Assert.Equal(admin, Login("admin")("Adjust_Pwd"))
+    End Sub
+
     <Fact>
     Public Sub AccountAndInfoShowTheUserAndCompany() ' J145
         Ui.Do(Sub()

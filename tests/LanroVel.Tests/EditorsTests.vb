@@ -204,6 +204,44 @@ Public Class EditorsTests
     End Sub
 
     <Fact>
+    Public Sub SaleInvoicePercentOnTheTotalDiscountIsTakenOfTheLineValue()
+        ' J40: 10% applied on a line's Total Discount is 10% of quantity times rate (2 x 100), which the line is saved with.
+        Seed()
+        OpenSaleList()
+        OnWindow(Of New_Sale_Invoice)(Sub(f)
+                                          Pick(f.TextEdit2, CustomerId)
+                                          AddLine(f.GridView1, ItemA, 2, 100)
+                                          f.GridView1.FocusedRowHandle = 0
+                                          f.GridView1.FocusedColumn = f.GridView1.Columns("Total Discount")
+                                          f.TextEdit13.Text = "10"
+                                          GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.WindowsUIButtonPanel5, {EventArgs.Empty})
+                                          ClickItem(f.BarButtonItem1)
+                                      End Sub)
+        Click("ctrinvsale", "New")
+        Dim id = CInt(Db.Scalar("SELECT MAX(id) FROM [Sale Invoice]"))
+        Assert.Equal(20.0, CDbl(Db.Scalar("SELECT [Total Discount] FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & id)), 2)
+        Assert.Equal(180 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & id)), 2)
+    End Sub
+
+    <Fact>
+    Public Sub SaleItemPickedBeforeTheCustomerIsPickedAgainAfterIt()
+        ' J40: an item picked before the customer is refused; picked again once the customer is in, the line takes
+        ' the item's selling price.
+        Seed()
+        OpenSaleList()
+        OnWindow(Of New_Sale_Invoice)(Sub(f)
+                                          PickItem(f.GridView1, ItemA)
+                                          Pick(f.TextEdit2, CustomerId)
+                                          PickItem(f.GridView1, ItemA)
+                                          ClickItem(f.BarButtonItem1)
+                                      End Sub)
+        Click("ctrinvsale", "New")
+        Dim id = CInt(Db.Scalar("SELECT MAX(id) FROM [Sale Invoice]"))
+        Assert.Equal(1, Ui.Messages.Where(Function(m) m = "Business Name not available").Count())
+        Assert.Equal(100.0, CDbl(Db.Scalar("SELECT [1/Rate] FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & id)), 2)
+    End Sub
+
+    <Fact>
     Public Sub SaleInvoicesReverseWindowClosesOnAClickElsewhereAndWithTheInvoice()
         ' J40: the line's "..." shows the Reverse / Fix Quantity window; a click on the invoice closes it, and
         ' one left open goes with the invoice.
@@ -375,6 +413,27 @@ Public Class EditorsTests
     End Sub
 
 
+    <Fact>
+    Public Sub QuotationRateIsTheBillAmountPlusTheDiscount()
+        ' J45: in the quotation made from an invoice, a bill amount of 118 and a discount of 12 give the rate 130; applied
+        ' to the first line (18 % tax) it keeps the rate 130 and a discount of 30 on the taxable 100.
+        Seed()
+        Dim list = OpenSaleList()
+        Focus(list.GridView1, NewSaleInvoice(list))
+        OnWindow(Of Frm_Quotation1)(Sub(f)
+                                        f.GridView1.FocusedRowHandle = 0
+                                        f.txtBillAmt.Text = "118"
+                                        f.txtDis.Text = "12"
+                                        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txtDis, {EventArgs.Empty})
+                                        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.WindowsUIButtonPanel2, {EventArgs.Empty})
+                                        ClickItem(f.BarButtonItem1)
+                                    End Sub)
+        Click("ctrinvsale", "Invoice To Quotation")
+        Dim q = CInt(Db.Scalar("SELECT MAX(id) FROM Quotation"))
+        Assert.Equal(130.0, CDbl(Db.Scalar("SELECT [1/Rate] FROM Quotation_List WHERE [Quotation ID] = " & q & " AND Item = '" & ItemA & "'")), 2)
+        Assert.Equal(30.0, CDbl(Db.Scalar("SELECT [Total Discount] FROM Quotation_List WHERE [Quotation ID] = " & q & " AND Item = '" & ItemA & "'")), 2)
+    End Sub
+
     Private Function OpenSaleList() As Sale_InvoiceWindow
         Return CType(OpenList(Function() New Sale_InvoiceWindow, "ctrinvsale"), Sale_InvoiceWindow)
     End Function
@@ -413,6 +472,24 @@ Public Class EditorsTests
         Click("ctrQuotationChallan", "Remove")
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation WHERE id = " & id)))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Quotation_List WHERE [Quotation ID] = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub QuotationPercentOnTheTotalDiscountTakesTheWholeLine()
+        ' J55: 10 % given with the line's Total Discount focused takes 10 % of the line (3 at 200), not of one unit.
+        Seed()
+        OpenList(Function() New FrmQuotation, "ctrQuotationChallan")
+        Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
+                                                                                      Pick(f.TextEdit2, CustomerId)
+                                                                                      AddLine(f.GridView1, ItemA, 3, 200)
+                                                                                      f.GridView1.FocusedRowHandle = 0
+                                                                                      f.GridView1.FocusedColumn = f.GridView1.Columns("Total Discount")
+                                                                                      f.TextEdit13.Text = "10"
+                                                                                      GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.WindowsUIButtonPanel5, {EventArgs.Empty})
+                                                                                      ClickItem(f.BarButtonItem1)
+                                                                                  End Sub)
+        Assert.Equal(60.0, CDbl(Db.Scalar("SELECT [Total Discount] FROM Quotation_List WHERE [Quotation ID] = " & id)), 2)
+        Assert.Equal(540 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM Quotation WHERE id = " & id)), 2)
     End Sub
 
     <Fact>
@@ -607,6 +684,41 @@ Public Class EditorsTests
         Assert.Equal("fragile", CStr(Db.Scalar("SELECT Description FROM Delivery_Challan_List WHERE [Challan ID] = " & id)))
     End Sub
 
+    <Fact>
+    Public Sub DeliveryChallanItemPickedBeforeTheBusinessIsRefusedAndThenPickedAgain()
+        ' J60: an item picked before the business is refused with a message; once the business is picked, the same pick
+        ' fills the line, which is saved with its item.
+        Seed()
+        OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan")
+        Dim id = NewDocument(Of Frm_DeliveryChallan)("ctrDeliveryChallan", "Delivery_Challan", Sub(f)
+                                                                                                  PickItem(f.GridView1, ItemA)
+                                                                                                  Pick(f.TextEdit2, CustomerId)
+                                                                                                  PickItem(f.GridView1, ItemA)
+                                                                                                  ClickItem(f.BarButtonItem1)
+                                                                                              End Sub)
+        Assert.Equal({"Business Name not available"}, Ui.Messages.Where(Function(m) m.Contains("Business")).ToArray())
+        Assert.Equal(CStr(ItemA), CStr(Db.Scalar("SELECT Item FROM Delivery_Challan_List WHERE [Challan ID] = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryChallanPercentageTotalDiscountIsTakenOfTheLineValue()
+        ' J60: 10% typed in the discount panel with a line's Total Discount focused takes 10% of the line's value
+        ' (4 x 250), which the line is saved with.
+        Seed()
+        OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan")
+        Dim id = NewDocument(Of Frm_DeliveryChallan)("ctrDeliveryChallan", "Delivery_Challan", Sub(f)
+                                                                                                  Pick(f.TextEdit2, CustomerId)
+                                                                                                  AddLine(f.GridView1, ItemA, 4, 250)
+                                                                                                  f.GridView1.FocusedRowHandle = 0
+                                                                                                  f.GridView1.FocusedColumn = f.GridView1.Columns("Total Discount")
+                                                                                                  f.TextEdit13.Text = "10"
+                                                                                                  GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Descendants(f.WindowsUIButtonPanel5).OfType(Of Button)().First(), {EventArgs.Empty})
+                                                                                                  ClickItem(f.BarButtonItem1)
+                                                                                              End Sub)
+        Assert.Equal(100.0, CDbl(Db.Scalar("SELECT [Total Discount] FROM Delivery_Challan_List WHERE [Challan ID] = " & id)), 2)
+        Assert.Equal(900 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM Delivery_Challan WHERE id = " & id)), 2)
+    End Sub
+
     ' ---- sale returns ----
 
     <Fact>
@@ -633,6 +745,34 @@ Public Class EditorsTests
         BackupTests.AnswerDialogWith(pdf)
         Click("ctrinvsaleReturn", "PDF")
         Assert.StartsWith("%PDF", File.ReadAllText(pdf))
+    End Sub
+
+    <Fact>
+    Public Sub SaleReturnPercentOnTheTotalDiscountIsTakenOfTheLineValue()
+        ' J47, J48: 10% applied on a line's Total Discount is 10% of quantity times rate, in a new return and in its edit.
+        Seed()
+        Dim inv = NewSaleInvoice(OpenSaleList())
+        Dim list = CType(OpenList(Function() New SaleInvoice_Return, "ctrinvsaleReturn"), SaleInvoice_Return)
+        Dim tenPercent = Sub(view As DevExpress.XtraGrid.Views.Grid.GridView, box As DevExpress.XtraEditors.TextEdit, apply As Control, item As Integer)
+                             view.FocusedRowHandle = Enumerable.Range(0, view.DataRowCount).First(Function(r) CInt(view.GetRowCellValue(r, "Item")) = item)
+                             view.FocusedColumn = view.Columns("Total Discount")
+                             box.Text = "10"
+                             GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(apply, {EventArgs.Empty})
+                         End Sub
+        Dim id = NewDocument(Of FrmSaleInvoice_Return)("ctrinvsaleReturn", "Sale_Invoice_Return", Sub(f)
+                                                                                                      Pick(f.TextEdit1, inv)
+                                                                                                      tenPercent(f.GridView1, f.TextEdit13, f.WindowsUIButtonPanel5, ItemA)
+                                                                                                      ClickItem(f.BarButtonItem1)
+                                                                                                  End Sub)
+        Dim discount = Function(item As Integer) CDbl(Db.Scalar("SELECT [Total Discount] FROM Sale_Invoice_ReturnList WHERE [Invoice Code] = " & id & " AND Item = '" & item & "'"))
+        Assert.Equal(2 * 100 * 0.1, discount(ItemA), 2)
+        Focus(list.GridView1, id)
+        OnWindow(Of FrmSaleInvoice_Return1)(Sub(f)
+                                                tenPercent(f.GridView1, f.TextEdit13, f.WindowsUIButtonPanel5, ItemB)
+                                                ClickItem(f.BarButtonItem1)
+                                            End Sub)
+        Click("ctrinvsaleReturn", "Edit")
+        Assert.Equal(3 * 50 * 0.1, discount(ItemB), 2)
     End Sub
 
     ' ---- purchase ----
@@ -667,6 +807,23 @@ Public Class EditorsTests
         Click("ctrinvpurchase", "Change Attention")
         Dim order = CInt(Db.Scalar("SELECT MAX(id) FROM Purchase_Invoice_Order"))
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & order)))
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseItemPickedBeforeTheSupplierIsPickedAgainAfterIt()
+        ' J64: an item picked before the supplier is refused with "Fill Data"; picked again once the supplier is in, the
+        ' line takes the item's purchase price.
+        Seed()
+        OpenList(Function() New frm_Purchase_Invoice, "ctrinvpurchase")
+        Dim id = NewDocument(Of New_Purchase_Invoice)("ctrinvpurchase", "[Purchase Invoice]", Sub(f)
+                                                                                                  Pick(f.TextEdit1, "P-" & Guid.NewGuid().ToString("N").Substring(0, 6))
+                                                                                                  PickItem(f.GridView1, ItemA)
+                                                                                                  Pick(f.TextEdit2, CustomerId)
+                                                                                                  PickItem(f.GridView1, ItemA)
+                                                                                                  ClickItem(f.BarButtonItem1)
+                                                                                              End Sub)
+        Assert.Equal(1, Ui.Messages.Where(Function(m) m = "Fill Data").Count())
+        Assert.Equal(80.0, CDbl(Db.Scalar("SELECT [1/Rate] FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & id & "'")), 2)
     End Sub
 
     <Fact>

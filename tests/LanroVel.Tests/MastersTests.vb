@@ -938,6 +938,40 @@ Public Class MastersTests
         Assert.Equal(9, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
     End Sub
 
+    ' J80: a finished batch, made after an earlier one, is logged in the stock ledger under its own number;
+    ' showing it again and pressing Ctrl+S saves nothing a second time.
+    <Fact>
+    Public Sub FinishedBatchLedgerAndShow()
+        For Each name In {"Lime Soda", "Lime"}
+            Db.Scalar("INSERT INTO Item ([Item Name], Measure, Cost, [Company Code]) VALUES ('" & name & "', 'PCS', 1, " & _CompanyCode & ")")
+        Next
+        Dim product = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Lime Soda'"))
+        Dim raw = CInt(Db.Scalar("SELECT id FROM Item WHERE [Item Name] = 'Lime'"))
+        Db.Scalar("INSERT INTO Producttion_Master (P_ItemID, Company_ID, Unit, Unit_Measurement) VALUES (" & product & ", " & _CompanyCode & ", 1, 'PCS')")
+        Dim recipe = CInt(Db.Scalar("SELECT ID FROM Producttion_Master WHERE P_ItemID = " & product))
+        Db.Scalar("INSERT INTO Production_Row_Detail (P_ItemID, P_Row_ID, Company_ID, Unit, Unit_Measurement) VALUES (" & recipe & ", " & raw & ", " & _CompanyCode & ", 1, 'PCS')")
+        For Each stock In {(product, 0), (raw, 10)}
+            Db.Scalar("INSERT INTO tblInventory (Item, CreditDebit, [Company Code]) VALUES (" & stock.Item1 & ", " & stock.Item2 & ", " & _CompanyCode & ")")
+        Next
+        Db.Scalar("INSERT INTO Finished_Production_Master (P_ItemID, Company_ID, Unit, Unit_Measurement) VALUES (" & raw & ", " & _CompanyCode & ", 1, 'PCS')")
+        Ui.MessageAnswer = DialogResult.Yes
+        OnDialog(Of FrmFinishProduction)(Sub(f)
+                                             f.txtUnititem.Text = "2"
+                                             f.cmdPItem.EditValue = product
+                                             f.BtnSave.PerformClick()
+                                         End Sub)
+        Run(Sub() Child(New FrmFinishProduction(Mode.NewRow), False))
+        Dim batch = CInt(Db.Scalar("SELECT ID FROM Finished_Production_Master WHERE P_ItemID = " & product))
+        For Each item In {product, raw}
+            Assert.Equal(CStr(batch), CStr(Db.Scalar("SELECT [Doc No] FROM tblinventoryledger WHERE Type = 'Consuption' AND Item = " & item)))
+        Next
+        EditRecordID = batch
+        OnDialog(Of FrmFinishProduction)(Sub(f) GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.Control Or Keys.S)}))
+        Run(Sub() Child(New FrmFinishProduction(Mode.show), False))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Finished_Production_Master WHERE P_ItemID = " & product)))
+        Assert.Equal(8, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
+    End Sub
+
     ' J95: the contact list's "Send SMS" sends the typed message to the selected contact through the company's SMS gateway.
     <Fact>
     Public Sub BulkSms()

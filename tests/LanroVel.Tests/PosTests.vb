@@ -505,6 +505,32 @@ Public Class PosTests
         Ui.Do(Sub() pos.ChkPayOption.Checked = False)
     End Sub
 
+    ' J19: a bill paid as 20 and then 15 in cash writes two cash rows in the counter's cash, the second
+    ' numbered after the first and opening with its closing.
+    <Fact>
+    Public Sub TwoCashPaymentsFollowEachOther()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Ui.Do(Sub()
+                  pos.ChkPayOption.Checked = True
+                  pos.ChkISPaid.Checked = True
+                  pos.ChkNoPrint.Checked = True
+                  Click(pos.SimpleButton2)
+                  For Each amount In {"20", "15"}
+                      Click(pos.btn_Cash)
+                      pos.txtAmount.Text = amount
+                      Click(pos.btn_ok)
+                  Next
+                  Click(pos.SimpleButton15)
+                  pos.ChkPayOption.Checked = False
+              End Sub)
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        Dim row = "from Staff_Master where Doc_No = '" & invoice & "' and Amount = "
+        Assert.Equal(CInt(Db.Scalar("select Sr_No " & row & "20")) + 1, CInt(Db.Scalar("select Sr_No " & row & "15")))
+        Assert.Equal(CDbl(Db.Scalar("select Closing_Amount " & row & "20")), CDbl(Db.Scalar("select Opening_Amount " & row & "15")))
+    End Sub
+
     ' J24: "Staff Manage" keeps the counter's cash: a deposit of 100 and a withdrawal of 30 move the
     ' closing cash by 70; an adjustment with a wrong adjust password is refused and adds no row.
     <Fact>
@@ -699,6 +725,26 @@ Public Class PosTests
         Assert.Contains(kotNo, Ui.Get(Function() Enumerable.Range(0, cap.TileView3.DataRowCount).Select(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No"))).ToList()))
     End Sub
 
+    ' J35: a weighed item (no scale here: its weight is typed, 0.5) is ordered at its weight and charged at its rate
+    ' per unit: the parked line keeps 0.5 and 20 x 0.5.
+    <Fact>
+    Public Sub TakeACaptainOrderOfAWeighedItem()
+        Session.SignInAsAdmin()
+        SeedItems()
+        Db.Scalar("update [Item] set AskWeight = 1 where [Item Name] = 'Tea'")
+        Try
+            Dim cap = OpenCaptain()
+            Dim tea = CInt(Db.Scalar("select id from [Item] where [Item Name] = 'Tea'"))
+            AccountTests.Answer(Of DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog)(Sub(f) f.Controls.OfType(Of frmCustomWeightAsk)().Single().TextEdit1.Text = "0.5")
+            Ui.Do(Sub() Tap(cap.TileView1, Enumerable.Range(0, cap.TileView1.DataRowCount).First(Function(r) CInt(cap.TileView1.GetRowCellValue(r, cap.colid1)) = tea)), 60)
+            Ui.Do(Sub() Click(cap.SimpleButton3), 60)
+            Assert.Equal(0.5, CDbl(Db.Scalar("select top 1 Quantity from Park_List order by id desc")))
+            Assert.Equal(10.0, CDbl(Db.Scalar("select top 1 [Total Amt.] from Park_List order by id desc")), 2)
+        Finally
+            Db.Scalar("update [Item] set AskWeight = 0 where [Item Name] = 'Tea'")
+        End Try
+    End Sub
+
     ' J37: the captain opens the KOT, "Print" and "Ok" as unpaid: a Sale Invoice of 35 marked UnPaid; the
     ' parked order and its KOT are gone.
     <Fact>
@@ -818,6 +864,29 @@ Public Class PosTests
               End Sub)
         Assert.Contains(Ui.Messages, Function(m) m.Contains("Today Exists record"))
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from DayEndProcess")))
+    End Sub
+
+    ' J27 at a counter where the user has no ledger row yet: the day end still writes its row to the counter's ledger.
+    <Fact>
+    Public Sub CloseTheDayAtACounterWithoutLedgerRows()
+        Session.SignInAsAdmin()
+        Dim counter = GblCounterName
+        GblCounterName = "Counter 9"
+        Db.Scalar("delete from DayEndProcess")
+        Dim ledger = "select count(*) from Staff_Master where Remark = 'Day End Process' and Amount = 90"
+        Dim rows = CInt(Db.Scalar(ledger))
+        Try
+            Ui.Do(Sub()
+                      Dim dayEnd As New FrmDayEndProcess(100)
+                      dayEnd.Show()
+                      dayEnd.txtCloseAmount.Text = "90"
+                      Click(dayEnd.SimpleButton1)
+                  End Sub)
+        Finally
+            GblCounterName = counter
+            Db.Scalar("delete from DayEndProcess")
+        End Try
+        Assert.Equal(rows + 1, CInt(Db.Scalar(ledger)))
     End Sub
 
     ' J17: the line's sales man button picks a sales man in its flyout, the remark button adds a note;
