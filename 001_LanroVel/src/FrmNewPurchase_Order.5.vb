@@ -11,8 +11,8 @@ Partial Public Class FrmNewPurchase_Order
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
         Try
             ' Blank input shows a message and leaves the flyout open. Non-numeric input throws in
-            ' Convert and is swallowed by the outer Catch, so the row is left as it was and the
-            ' flyout stays open.
+            ' Convert and the outer Catch asks for a valid value, so the row is left as it was and
+            ' the flyout stays open.
             If TextEdit13.Text.ToString.Trim <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                     Dim qty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
@@ -113,7 +113,7 @@ Partial Public Class FrmNewPurchase_Order
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Please Enter a valid value.")
         End Try
     End Sub
 

@@ -291,7 +291,7 @@ Partial Public Class FrmNewPurchase_Order1
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Please Enter a valid value.")
         End Try
     End Sub
 End Class

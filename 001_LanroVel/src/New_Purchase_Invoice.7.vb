@@ -66,7 +66,7 @@ Partial Public Class New_Purchase_Invoice
                     TextEdit15.Text = ""
                 End Try
                 Try
-                    If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
+                    If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, (Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100), 2)))
                     End If
                 Catch ex As Exception
@@ -182,7 +182,7 @@ Partial Public Class New_Purchase_Invoice
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Please Enter a valid value.")
         End Try
     End Sub
 

@@ -169,9 +169,7 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    ' SGST is read as an Integer for the zero test. A rate below 0.5 therefore
-                    ' counts as zero, and its amount is left unchanged.
-                    Dim sgst As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                    Dim sgst As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
                     If sgst <> "0" Then
 
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2))
@@ -312,7 +310,7 @@ Partial Public Class New_Purchase_Invoice1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("Please Enter a valid value.")
         End Try
     End Sub
 End Class
