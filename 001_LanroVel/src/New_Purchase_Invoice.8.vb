@@ -57,9 +57,9 @@ Partial Public Class New_Purchase_Invoice
 
                 Try
                     lblsgstvalue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                    ' Nothing compares as 0 for a Double, so a zero rate skips the write and the
-                    ' amount column keeps its previous value.
-                    If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
+                    ' Nothing compares as 0 for a Double, so a zero rate writes a zero amount
+                    ' instead of keeping the previous value.
+                    If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)) Else SetRowValue(GridView1, colIGSTAmt_, 0.0)
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
@@ -121,6 +121,7 @@ Partial Public Class New_Purchase_Invoice
     ''' unit rate, taxes and total.
     ''' </summary>
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
+        Dim OldTotal As Object = Nothing
         Try
             If TextEdit7.Text.ToString.Trim <> "" Then
                 Dim Qty, i As Integer
@@ -134,6 +135,7 @@ Partial Public Class New_Purchase_Invoice
                     i = GridView1.GetRowHandle(GridView1.DataRowCount)
 
                     ' The typed total is stored first, and the sum further down replaces it.
+                    OldTotal = GetRowValue(GridView1, colTotalAmt_)
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
 
                     Dim TaxableAmt As Double = 0
@@ -159,7 +161,7 @@ Partial Public Class New_Purchase_Invoice
 
                     Try
                         lblsgstvalue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                        If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
+                        If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2)) Else SetRowValue(GridView1, colIGSTAmt_, 0.0)
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
@@ -202,7 +204,8 @@ Partial Public Class New_Purchase_Invoice
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            If OldTotal IsNot Nothing Then SetRowValue(GridView1, colTotalAmt_, OldTotal)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

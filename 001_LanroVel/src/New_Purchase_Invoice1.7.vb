@@ -223,7 +223,7 @@ Partial Public Class New_Purchase_Invoice1
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
