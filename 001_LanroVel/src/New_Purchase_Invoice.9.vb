@@ -12,15 +12,14 @@ Partial Public Class New_Purchase_Invoice
                 ' Gross value of the entered quantity at the row's current per-unit rate. For
                 ' example, 10 × 110 = 1100.00. The rate column is not changed by this handler.
                 rate = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Rate")), 2)
-                Call SetRowValue(Me.GridView1, colQuantity, TextEdit9.Text.ToString)
-
-                Call SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
-
                 Dim dd As Double = 0
                 ' Backs tax out of the tax-inclusive bill amount: bill / (1 + sum of the four tax
                 ' rates / 100). For example, 1180 with CGST 9 and SGST 9 gives 1180 / 1.18 =
                 ' 1000.00.
                 dd = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
+                Call SetRowValue(Me.GridView1, colQuantity, TextEdit9.Text.ToString)
+
+                Call SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(dd).ToString("F"))
                 ' Per-unit discount is the gross value at the current rate minus the taxable
                 ' value, spread over the quantity. For example, (1100 − 1000) / 10 = 10.00.
@@ -89,6 +88,7 @@ Partial Public Class New_Purchase_Invoice
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             TextEdit8.Text = ""
             TextEdit9.Text = ""
             FlyoutPanel1.HideBeakForm(True)
@@ -101,21 +101,20 @@ Partial Public Class New_Purchase_Invoice
             If Not txtBillAmt.Text.ToString.Trim = "" And Not txtRate.Text.ToString.Trim = "" Then
 
                 Dim QTY As Integer
-                ' A cell value that cannot convert to Integer throws. The empty outer Catch then
-                ' leaves the inputs filled and the panel open.
+                ' A cell value that cannot convert to Integer throws. The outer Catch then reports
+                ' the error and leaves the inputs filled and the panel open.
                 QTY = Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Quantity")
                 If Not QTY = "0" Then
-
-                    ' Quantity is forced to 1, so the bill amount and rate describe one unit.
-                    Call SetRowValue(Me.GridView1, colQuantity, "1")
-                    Call SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
 
                     Dim Dis As Double
                     Dim ddd As Double = 0
                     ddd = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))) / 100))
-                    Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(ddd).ToString("F"))
-
                     Call SetRowValue(Me.GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
+
+                    ' Quantity is forced to 1, so the bill amount and rate describe one unit.
+                    Call SetRowValue(Me.GridView1, colQuantity, "1")
+                    Call SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
+                    Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(ddd).ToString("F"))
 
                     Dis = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")), 2)
                     Call SetRowValue(Me.GridView1, col1discount, Dis)
@@ -195,7 +194,7 @@ Partial Public Class New_Purchase_Invoice
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
