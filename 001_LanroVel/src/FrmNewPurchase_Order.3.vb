@@ -299,7 +299,7 @@ Partial Public Class FrmNewPurchase_Order
                 End If
             End If
         Catch ex As Exception
-            Msg("Item Not Found")
+            Msg(ex.ToString)
         End Try
 
     End Sub

@@ -55,7 +55,7 @@ Partial Public Class FrmNewPurchase_Order1
 
             End If
         Catch ex As Exception
-            Msg("Item Not Found")
+            Msg(ex.ToString)
             Exit Sub
         End Try
 

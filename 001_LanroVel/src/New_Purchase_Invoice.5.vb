@@ -73,8 +73,8 @@ Partial Public Class New_Purchase_Invoice
                 End If
             End If
         Catch ex As Exception
-            ' Any failure while recomputing totals or reading the invoice shows this same message.
-            Msg("Item Not Found")
+            ' Any failure while recomputing totals or reading the invoice shows its own details.
+            Msg(ex.ToString)
         End Try
 
     End Sub

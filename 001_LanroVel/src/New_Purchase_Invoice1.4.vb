@@ -169,8 +169,8 @@ Partial Public Class New_Purchase_Invoice1
                 End If
             End If
         Catch ex As Exception
-            ' Any failure here is shown as "Item Not Found", whatever its cause.
-            Msg("Item Not Found")
+            ' Any failure here is shown with its own details.
+            Msg(ex.ToString)
         End Try
     End Sub
 
