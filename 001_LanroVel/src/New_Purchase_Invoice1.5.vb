@@ -120,8 +120,7 @@ Partial Public Class New_Purchase_Invoice1
                 GridView1.UpdateCurrentRow()
                 GridView1.AddNewRow()
             Else
-                Dim row As Int32 = 0
-                RepositoryItemSearchLookUpEdit1.ValueMember = row 'this use for showing item in search only
+                GridView1.HideEditor()
                 Msg("Fill Data")
             End If
         Catch ex As Exception
