@@ -158,7 +158,7 @@ Partial Public Class New_Purchase_Invoice1
                     ' The sum of all four tax percentages is backed out of the target total to get
                     ' the taxable value. For example, 1180 with CGST 9 and SGST 9 gives 1180 /
                     ' 1.18 = 1000.
-                    total5a = (Convert.ToDouble(TextEdit7.Text.ToString) / (1.0 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0))
+                    total5a = (Convert.ToDouble(TextEdit7.Text.ToString) / (1.0 + (RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0))
                     ' The existing unit discount times quantity is added back onto the new taxable
                     ' value. With unit discount 25 and quantity 4, (100 + 1000) / 4 = 275. The
                     ' discount is kept, and only rate and taxable value move.
@@ -226,4 +226,10 @@ Partial Public Class New_Purchase_Invoice1
             MessageBox.Show(ex.Message)
         End Try
     End Sub
+
+    ' A blank tax rate cell counts as a zero rate.
+    Private Function RateOrZero(value As Object) As Double
+        If value Is Nothing OrElse IsDBNull(value) OrElse value.ToString.Trim = "" Then Return 0.0
+        Return Convert.ToDouble(value)
+    End Function
 End Class
