@@ -9,9 +9,9 @@ Partial Public Class Frm_Quotation
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
 
-            ' Only the literal text "0" is refused. An empty or zero entry shows the message and
-            ' leaves the row unchanged.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            ' An empty entry, the literal text "0" or a zero quantity shows the message and leaves
+            ' the row unchanged.
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' Uses the row's rate before anything is changed, so this is the undiscounted
                 ' value at the new quantity.
                 Dim BillAmt As Double = System.Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)

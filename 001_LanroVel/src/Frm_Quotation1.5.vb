@@ -99,8 +99,8 @@ Partial Public Class Frm_Quotation1
     ''' </summary>
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            ' Only the exact text "0" is rejected. Quantity is later a divisor.
-            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" Then
+            ' The exact text "0" and a zero quantity are rejected. Quantity is later a divisor.
+            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim()) <> 0 Then
 
                 ' The gross is built from the rate already on the line and the quantity just
                 ' typed. It is read before the quantity is written to the row.

@@ -5,7 +5,7 @@ Partial Public Class New_Purchase_Invoice
 
         Try
 
-            If Not TextEdit8.Text.Trim = "" And Not TextEdit9.Text.Trim = "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            If Not TextEdit8.Text.Trim = "" And Not TextEdit9.Text.Trim = "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
 
                 Dim rate As Double
                 Dim rated As Double

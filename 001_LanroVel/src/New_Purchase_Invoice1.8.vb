@@ -19,21 +19,21 @@ Partial Public Class New_Purchase_Invoice1
     ''' <summary>
     ''' Works back one line from a typed line total (TextEdit8) and quantity (TextEdit9). It fills
     ''' the taxable value, per-unit and total discount, each tax amount and the line total. Empty
-    ''' input or the literal "0" in either box is rejected.
+    ''' input, the literal "0" in either box, or a zero quantity is rejected.
     ''' </summary>
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' Gross value before discount is quantity times the unit rate, e.g. 2 x 60 =
                 ' 120.00. This is the base the per-unit discount is taken from.
                 Dim tv As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 Dim sub_tot As Double = 0.0
                 Dim rate As Double = 0.0
                 ' Backs tax out of the typed total using the combined rate of all four taxes. For
                 ' example, 118 / (1 + 18 / 100) = 100.00.
                 sub_tot = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(sub_tot).ToString("F"))
                 ' Per-unit discount spreads the gap between gross value and taxable value over the
                 ' quantity, e.g. (120 - 100) / 2 = 10.00. The zero check above keeps this divisor
@@ -119,6 +119,7 @@ Partial Public Class New_Purchase_Invoice1
             TextEdit8.Text = ""
             TextEdit9.Text = ""
             FlyoutPanel1.HideBeakForm(True)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -133,19 +134,20 @@ Partial Public Class New_Purchase_Invoice1
                 If totalqty = "0" Then
 
                 Else
-                    ' Quantity is forced to 1, so the per-unit and total discount below are the
-                    ' same figure.
-                    SetRowValue(GridView1, colQuantity, "1")
-                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
                     Dim sub_tot As Double = 0.0
                     Dim rate As Double = 0.0
                     ' Unlike the quantity path, the taxable value is not rounded here. It is only
                     ' formatted to two decimals when stored. For example, 118 / 1.18 = 100.00.
                     sub_tot = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    Dim rateVal As Double = Convert.ToDouble(txtRate.Text.ToString)
+                    ' Quantity is forced to 1, so the per-unit and total discount below are the
+                    ' same figure.
+                    SetRowValue(GridView1, colQuantity, "1")
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(sub_tot).ToString("F"))
                     ' The typed rate is stored first because the discount below reads it back from
                     ' the row.
-                    SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
+                    SetRowValue(GridView1, col1rate, Math.Round(rateVal, 2))
                     ' Discount is the stored rate minus the stored taxable value, e.g. 110.00 -
                     ' 100.00 = 10.00.
                     Dim totdis As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))), 2)
@@ -232,7 +234,7 @@ Partial Public Class New_Purchase_Invoice1
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
