@@ -191,7 +191,7 @@ Public Class New_Receipt
                 If numbers.ToString = "" Then
                     .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                 Else
-                    .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", numbers.ToString + 1)
+                    .Doc_No = _NewReceiptPrefix & String.Format("{0:" & s.ToString & "}", numbers.ToString + 1)
                 End If
 
                 .Company_Code = _CompanyCode
@@ -277,7 +277,7 @@ Public Class New_Receipt
                 If numbers.ToString = "" Then
                     .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                 Else
-                    .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", numbers.ToString + 1)
+                    .Doc_No = _NewReceiptPrefix & String.Format("{0:" & s.ToString & "}", numbers.ToString + 1)
                 End If
 
                 .Company_Code = _CompanyCode
@@ -367,7 +367,7 @@ Public Class New_Receipt
 
             End If
         Catch ex As Exception
-
+            LblPayment.Text = "0.00"
         End Try
 
 

@@ -227,8 +227,8 @@ Public Class PosReceipt
     Dim OldValue As Double = 0.0
     Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
         Try
-            ' Shows the business's last closing balance, or 0.00 when it has no ledger rows.
-            ' Errors are ignored, leaving the label as it was.
+            ' Shows the business's last closing balance, or 0.00 when it has no ledger rows or the
+            ' business cannot be read, e.g. a cleared pick.
             If LookUpEdit1.EditValue <> 0 Then
                 Dim Db As New DataClasses1DataContext()
                 Dim OldData As Business_Balance_Ledger
@@ -241,7 +241,7 @@ Public Class PosReceipt
                 LblPayment.Text = Convert.ToDouble(OldData.Closing_Balance)
             End If
         Catch ex As Exception
-
+            LblPayment.Text = "0.00"
         End Try
 
     End Sub
