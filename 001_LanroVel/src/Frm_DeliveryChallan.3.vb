@@ -52,12 +52,13 @@ Partial Public Class Frm_DeliveryChallan
         Try
             Me.Validate()
             Me.CompanyBindingSource.EndEdit()
-            ' Persists DeliveryChallnLast set while numbering. Errors here are not reported, and
-            ' the challan save still goes ahead.
+            ' Persists DeliveryChallnLast set while numbering. Errors here are reported, and the
+            ' challan save still goes ahead.
             CompanyTableAdapter.Update(Me.DrateNex_OfficeDataSet.Company)
             Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
             CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
+            ErrorMessage(ex)
         End Try
 
         Try

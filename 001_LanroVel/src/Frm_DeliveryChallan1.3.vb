@@ -45,7 +45,7 @@ Partial Public Class Frm_DeliveryChallan1
         ' DateTime.Month runs 1 to 12, so subtract 1 for the index. March (3) reads entry 2.
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Month", mm(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Year", DateEdit1.DateTime.Year)
-        ' An error while saving the company row is not shown and does not stop the challan save.
+        ' An error while saving the company row is shown and does not stop the challan save.
         Try
             Me.Validate()
             CompanyBindingSource.EndEdit()
@@ -53,6 +53,7 @@ Partial Public Class Frm_DeliveryChallan1
             Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
             CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
+            ErrorMessage(ex)
         End Try
 
         ' If the header update fails, the message is shown and the line inserts below do not run.

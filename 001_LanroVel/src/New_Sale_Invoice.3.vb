@@ -96,8 +96,7 @@ Partial Public Class New_Sale_Invoice
         SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", DateEdit1.DateTime.Year)
 
 
-        ' Exceptions from the company update are caught without a message, and the save goes on to
-        ' the invoice.
+        ' Exceptions from the company update are reported, and the save goes on to the invoice.
         Try
             Me.Validate()
 
@@ -106,6 +105,7 @@ Partial Public Class New_Sale_Invoice
             Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
             CompanyTableAdapter.FillBy(DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As System.Exception
+            ErrorMessage(ex)
         End Try
 
         Try
@@ -115,6 +115,7 @@ Partial Public Class New_Sale_Invoice
 
         Catch ex As System.Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
 
         ' The invoice is written before its lines so that its "id" can be read back here and
