@@ -87,7 +87,8 @@ Partial Public Class New_Sale_Invoice1
         SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Month", month(Me.DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", Me.DateEdit1.DateTime.Year)
 
-        ' Each save step has its own Try, so a failure is reported and the next step still runs.
+        ' Each save step has its own Try, so a failure is reported and the next step still runs,
+        ' except that a failed header update stops the save before the line items.
         Try
             Me.Validate()
             Me.CompanyBindingSource.EndEdit()
@@ -103,6 +104,7 @@ Partial Public Class New_Sale_Invoice1
             Me.Sale_InvoiceTableAdapter.Update(Me.DrateNex_OfficeDataSet.Sale_Invoice)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
 
         ' The line items are linked to the header through this id. The header update above must
