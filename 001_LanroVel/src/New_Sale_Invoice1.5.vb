@@ -97,6 +97,8 @@ Partial Public Class New_Sale_Invoice1
                             .Note = Convert.ToDouble(Convert.ToDouble((GridView1.GetRowCellValue(i, colLastQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)))).ToString & "Item Returned"
 
                             .Available = Convert.ToInt32(b) + Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            .Counter_Name = GblCounterName
+                            .User_ID = _UserName
                         Else
                             ' A higher quantity sells only the difference, e.g. last 3 and now 5
                             ' gives Sold 2 and a balance 2 lower.
