@@ -55,7 +55,8 @@ Partial Public Class New_Sale_Invoice1
 
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
 
-        If TextEdit7.Text.ToString.Trim = "" Then
+        Dim enteredAmt As Double
+        If TextEdit7.Text.ToString.Trim = "" OrElse Not Double.TryParse(TextEdit7.Text.ToString, enteredAmt) Then
 
             MessageBox.Show("Please Enter some value.")
 
@@ -99,14 +100,16 @@ Partial Public Class New_Sale_Invoice1
 
                 Try
                     ' Each tax amount is written only when its rate is non-zero. If a step fails,
-                    ' the entry box is cleared and the later steps still run.
+                    ' a message is shown, the entry box is cleared and no later step runs.
                     If Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2) <> 0 Then
 
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
 
                     End If
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                     TextEdit7.Text = ""
+                    Exit Sub
                 End Try
                 Try
                     If Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2) <> 0 Then
@@ -115,7 +118,9 @@ Partial Public Class New_Sale_Invoice1
 
                     End If
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                     TextEdit7.Text = ""
+                    Exit Sub
                 End Try
 
                 Try
@@ -123,7 +128,9 @@ Partial Public Class New_Sale_Invoice1
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                     TextEdit7.Text = ""
+                    Exit Sub
                 End Try
 
                 Try
@@ -131,7 +138,9 @@ Partial Public Class New_Sale_Invoice1
                         SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                     TextEdit7.Text = ""
+                    Exit Sub
                 End Try
 
 
@@ -142,7 +151,9 @@ Partial Public Class New_Sale_Invoice1
                     Dim TotalSum As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
                     SetRowValue(GridView1, colTotalAmt_, TotalSum)
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                     TextEdit7.Text = ""
+                    Exit Sub
                 End Try
 
                 ' Commits the edited cells to the focused row.
