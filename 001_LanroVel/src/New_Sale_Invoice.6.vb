@@ -141,6 +141,7 @@ Partial Public Class New_Sale_Invoice
     ''' from rate and discount.
     ''' </summary>
     Private Sub txtRate_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRate.Leave
+        Try
         If Me.txtBillAmt.Text.ToString.Trim() <> "" Then
             If Me.txtRate.Text.ToString.Trim() <> "" Then
                 Dim aa As Double
@@ -156,6 +157,9 @@ Partial Public Class New_Sale_Invoice
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
 
@@ -164,6 +168,7 @@ Partial Public Class New_Sale_Invoice
     ''' discount; without one, bill = rate - discount.
     ''' </summary>
     Private Sub txtDis_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDis.Leave
+        Try
         If Me.txtBillAmt.Text.ToString.Trim() <> "" Then
             If Me.txtDis.Text.ToString.Trim() <> "" Then
                 Dim aa As Double
@@ -179,6 +184,9 @@ Partial Public Class New_Sale_Invoice
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
     ''' <summary>

@@ -285,13 +285,13 @@ Partial Public Class New_Sale_Invoice
                 ' Gross value before discount: entered quantity times the unit rate, rounded to 2
                 ' places.
                 Dim rate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 Dim DisGridValue As Double = 0
                 Dim Dis1 As Double = 0
                 ' Strips all tax out of the entered total: total / (1 + sum of the four
                 ' percentages / 100), e.g. 118 / 1.18 = 100.
                 DisGridValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(DisGridValue).ToString("F"))
                 ' Per-unit discount is the gap between gross and taxable value, spread over the
                 ' quantity.
@@ -375,6 +375,7 @@ Partial Public Class New_Sale_Invoice
         Catch ex As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub

@@ -28,13 +28,13 @@ Partial Public Class New_Sale_Invoice1
                 ' Gross value before discount: entered quantity times the unit rate, rounded to 2
                 ' places.
                 Dim rate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 Dim DisGridValue As Double = 0
                 Dim Dis1 As Double = 0
                 ' Strips all tax out of the entered total: total / (1 + sum of the four
                 ' percentages / 100), e.g. 118 / 1.18 = 100.
                 DisGridValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(DisGridValue).ToString("F"))
                 ' Per-unit discount is the gap between gross and taxable value, spread over the
                 ' quantity.
@@ -118,6 +118,7 @@ Partial Public Class New_Sale_Invoice1
         Catch ex As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -125,8 +126,8 @@ Partial Public Class New_Sale_Invoice1
 
     ''' <summary>
     ''' Applies an amount (txtBillAmt) and a rate (txtRate) to the focused row as a single unit.
-    ''' Nothing changes when the row's quantity is 0, but the input boxes are still cleared. Any
-    ''' exception is swallowed without a message.
+    ''' Nothing changes when the row's quantity is 0, but the input boxes are still cleared. An
+    ''' exception outside the tax steps is shown in a message.
     ''' </summary>
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
@@ -136,17 +137,18 @@ Partial Public Class New_Sale_Invoice1
                 RowCount = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 If Not RowCount = "0" Then
 
+                    Dim DisGridValue As Double = 0
+                    Dim Dis1 As Double = 0
+                    ' Not rounded here; the "F" format below writes it with two decimals.
+                    DisGridValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    Dim NewRate As Double = Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2)
                     ' Quantity is forced to 1, so the per-unit and total discount below are the
                     ' same value.
                     SetRowValue(GridView1, colQuantity, CType("1", String))
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
 
-                    Dim DisGridValue As Double = 0
-                    Dim Dis1 As Double = 0
-                    ' Not rounded here; the "F" format below writes it with two decimals.
-                    DisGridValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(DisGridValue).ToString("F"))
-                    SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2))
+                    SetRowValue(GridView1, col1rate, NewRate)
                     ' Discount is rate minus taxable value, e.g. rate 130 and amount 118 at 18%
                     ' give taxable 100 and discount 30. Both are read back from the grid, so the
                     ' two writes above must come first.
@@ -242,7 +244,8 @@ Partial Public Class New_Sale_Invoice1
             Else
                 MessageBox.Show("Please Enter some value.")
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -253,6 +256,7 @@ Partial Public Class New_Sale_Invoice1
     ''' discount set on applying is taken against the taxable value.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
+        Try
         If Not txtBillAmt.Text.ToString().Trim() = "" Then
             If Not txtRate.Text.ToString().Trim() = "" Then
                 txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
@@ -267,18 +271,22 @@ Partial Public Class New_Sale_Invoice1
             End If
 
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 
     ''' <summary>
     ''' Runs when the discount box is left. With an amount present it overwrites the rate; otherwise
-    ''' it fills the amount from rate and discount. Blank boxes are never parsed, but non-numeric
-    ''' text throws, as this handler has no Try.
+    ''' it fills the amount from rate and discount. Blank boxes are never parsed, and non-numeric
+    ''' text is reported in a message.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
+        Try
         If Not txtBillAmt.Text.ToString().Trim() = "" Then
             If Not txtDis.Text.ToString().Trim() = "" Then
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
 
             End If
 
@@ -289,6 +297,9 @@ Partial Public Class New_Sale_Invoice1
                 End If
             End If
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
 End Class
