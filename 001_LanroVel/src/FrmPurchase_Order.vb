@@ -46,7 +46,7 @@ Public Class FrmPurchase_Order
 
                 ' The "id" column still gets an item but is linked into no group.
                 Case "id"
-                Case "Company Code"
+                Case "company code"
                 Case Else
                     groupSortAsce.ItemLinks.Add(item)
                     groupSortDesc.ItemLinks.Add(item)

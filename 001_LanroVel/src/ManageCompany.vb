@@ -47,7 +47,7 @@ Public Class ManageCompany
                 haha.SmallImage = SharedImageCollection1.ImageSource.Images("Time_16x16")
             End If
             Select Case cl.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     Dim ILnkGC As DevExpress.XtraNavBar.NavBarItemLink = gia.ItemLinks.Add(haha)
                     Dim lnkGC As DevExpress.XtraNavBar.NavBarItemLink = giz.ItemLinks.Add(haha)

@@ -103,15 +103,17 @@ Public Class Receipt
 
                                                                                      WaitStop()
                                                                                      pdfpath.Print()
-                                                                                 Case Global.LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                                                                                 Case Global.LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, Global.LanroVel.Reporting.MAIL_RECEIPT
                                                                                      Dim pdfpath = New System.IO.MemoryStream()
                                                                                      xtr.ExportToPdf(pdfpath)
                                                                                      ' The stream is rewound after the export so the
                                                                                      ' notify form reads the PDF from its first byte
                                                                                      ' instead of from the end.
                                                                                      pdfpath.Seek(0, System.IO.SeekOrigin.Begin)
+                                                                                     WaitStop()
                                                                                      Child(New frmReceiptNotify(id, NotifyMode.Email, pdfpath), False)
                                                                                  Case Global.LanroVel.Reporting.SMS
+                                                                                     WaitStop()
                                                                                      Child(New frmReceiptNotify(id, NotifyMode.SMS, Nothing), False)
                                                                                  Case Global.LanroVel.Reporting.CSV
                                                                                      Dim exextension = Global.LanroVel.Reporting.CSV.ToString()
@@ -120,6 +122,7 @@ Public Class Receipt
                                                                                      ' for example a date string followed by "CSV".
                                                                                      Dim pdfpath = GlobalModule.SaveFile(exextension, Now.ToShortDateString & Global.LanroVel.Reporting.CSV.ToString())
                                                                                      xtr.ExportToCsv(pdfpath)
+                                                                                     WaitStop()
                                                                                      alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                                                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
                                                                                          Process.Start(System.IO.Path.GetDirectoryName(pdfpath), System.IO.Path.GetFileName(pdfpath))
@@ -129,6 +132,7 @@ Public Class Receipt
                                                                                      Dim exextension = Global.LanroVel.Reporting.IMAGE.ToString()
                                                                                      Dim pdfpath = GlobalModule.SaveFile(exextension, Now.ToShortDateString & Global.LanroVel.Reporting.IMAGE.ToString())
                                                                                      xtr.ExportToImage(pdfpath)
+                                                                                     WaitStop()
                                                                                      alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                                                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
                                                                                          Process.Start(System.IO.Path.GetDirectoryName(pdfpath), System.IO.Path.GetFileName(pdfpath))
@@ -137,6 +141,7 @@ Public Class Receipt
                                                                                      Dim exextension = Global.LanroVel.Reporting.PDF.ToString()
                                                                                      Dim pdfpath = GlobalModule.SaveFile(exextension, Now.ToShortDateString & Global.LanroVel.Reporting.PDF.ToString())
                                                                                      xtr.ExportToPdf(pdfpath)
+                                                                                     WaitStop()
                                                                                      alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                                                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
                                                                                          Process.Start(System.IO.Path.GetDirectoryName(pdfpath), System.IO.Path.GetFileName(pdfpath))
@@ -145,6 +150,7 @@ Public Class Receipt
                                                                                      Dim exextension = Global.LanroVel.Reporting.WEBPAGE.ToString()
                                                                                      Dim pdfpath = GlobalModule.SaveFile(exextension, Now.ToShortDateString & Global.LanroVel.Reporting.WEBPAGE.ToString())
                                                                                      xtr.ExportToHtml(pdfpath)
+                                                                                     WaitStop()
                                                                                      alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                                                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
                                                                                          Process.Start(System.IO.Path.GetDirectoryName(pdfpath), System.IO.Path.GetFileName(pdfpath))
@@ -187,7 +193,7 @@ Public Class Receipt
             Select Case column.FieldName.ToLower
                 Case "id"
 
-                Case "Company Code"
+                Case "company code"
                 Case Else
 
                     group2.ItemLinks.Add(navBarItem)
@@ -294,18 +300,18 @@ Public Class Receipt
                                                                              AddHandler smsItem.ItemClick, Sub() Reporting(Global.LanroVel.Reporting.SMS)
                                                                              AddHandler mailItem.ItemClick, Sub() Reporting(Global.LanroVel.Reporting.MAIL_RECEIPT)
                                                                              AddHandler mailMessageItem.ItemClick, Sub() Reporting(Global.LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
-                                                                             ' A new popup menu is built each time the caption
-                                                                             ' button is clicked and shown at the current mouse
-                                                                             ' position.
+                                                                             ' One popup menu is built here and shown at the
+                                                                             ' current mouse position each time the caption
+                                                                             ' button is clicked.
+                                                                             Dim mailSettingItem, smsSettingItem As BarButtonItem
+                                                                             Dim settingMenu As New PopupMenu(Startup.RibbonControl1.Manager)
+                                                                             mailSettingItem = New BarButtonItem() With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "Mail Setting"}
+                                                                             smsSettingItem = New BarButtonItem() With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "SMS Setting"}
+                                                                             AddHandler smsSettingItem.ItemClick, Sub() RibbonClass.SMSMMANAGER()
+                                                                             AddHandler mailSettingItem.ItemClick, Sub() Child(Email_Manager, False)
+                                                                             settingMenu.AddItem(mailSettingItem)
+                                                                             settingMenu.AddItem(smsSettingItem)
                                                                              AddHandler rpgNotify.CaptionButtonClick, Sub()
-                                                                                                                          Dim mailSettingItem, smsSettingItem As BarButtonItem
-                                                                                                                          Dim settingMenu As New PopupMenu(Startup.RibbonControl1.Manager)
-                                                                                                                          mailSettingItem = New BarButtonItem() With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "Mail Setting"}
-                                                                                                                          smsSettingItem = New BarButtonItem() With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "SMS Setting"}
-                                                                                                                          AddHandler smsSettingItem.ItemClick, Sub() RibbonClass.SMSMMANAGER()
-                                                                                                                          AddHandler mailSettingItem.ItemClick, Sub() Child(Email_Manager, False)
-                                                                                                                          settingMenu.AddItem(mailSettingItem)
-                                                                                                                          settingMenu.AddItem(smsSettingItem)
                                                                                                                           settingMenu.ShowPopup(Control.MousePosition)
                                                                                                                       End Sub
 
@@ -335,16 +341,15 @@ Public Class Receipt
                                                                              rpHome.Groups.Add(rpgView)
                                                                              rpHome.Groups.Add(rpgNotify)
 
-                                                                             ' The new page is selected before its category is
-                                                                             ' added, and the category is added last, once every
-                                                                             ' handler has been attached.
-                                                                             Startup.RibbonControl1.SelectedPage = rpHome
+                                                                             ' The category is added last, once every handler has
+                                                                             ' been attached, and the new page is selected after
+                                                                             ' it.
                                                                              ' Each check item switches one GridView1 option
                                                                              ' depending on its current EditValue. Keep the test
                                                                              ' and the branch assignments matched if you change
                                                                              ' either one.
                                                                              AddHandler fixedGroupsCheckItem.EditValueChanged, Sub()
-                                                                                                                                   If fixedGroupsCheckItem.EditValue = False Then
+                                                                                                                                   If fixedGroupsCheckItem.EditValue = True Then
                                                                                                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[True]
                                                                                                                                    Else
                                                                                                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[False]
@@ -354,14 +359,14 @@ Public Class Receipt
 
 
                                                                              AddHandler showFooterCheckItem.EditValueChanged, Sub()
-                                                                                                                                  If showFooterCheckItem.EditValue = False Then
+                                                                                                                                  If showFooterCheckItem.EditValue = True Then
                                                                                                                                       GridView1.OptionsView.ShowFooter = True
                                                                                                                                   Else
                                                                                                                                       GridView1.OptionsView.ShowFooter = False
                                                                                                                                   End If
                                                                                                                               End Sub
                                                                              AddHandler pixelScrollingCheckItem.EditValueChanged, Sub()
-                                                                                                                                      If pixelScrollingCheckItem.EditValue = False Then
+                                                                                                                                      If pixelScrollingCheckItem.EditValue = True Then
                                                                                                                                           GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.[True]
                                                                                                                                       Else
                                                                                                                                           GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.[False]
@@ -369,6 +374,7 @@ Public Class Receipt
                                                                                                                                   End Sub
 
                                                                              Startup.RibbonControl1.PageCategories.Add(rpCat)
+                                                                             Startup.RibbonControl1.SelectedPage = rpHome
 
                                                                          End With
                                                                      End Sub))

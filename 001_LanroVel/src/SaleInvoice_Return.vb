@@ -56,7 +56,6 @@ Public Class SaleInvoice_Return
                 Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = RibbonPage1
         RibbonPageCategory1.Pages.Add(RibbonPage1)
 
 
@@ -362,6 +361,7 @@ Public Class SaleInvoice_Return
 
         ' The category is added to the ribbon only once its page holds every group.
         Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory1)
+        Startup.RibbonControl1.SelectedPage = RibbonPage1
     End Sub
     ''' <summary>
     ''' Reloads the list for the current company. This hides Control.Refresh without Overrides, so a

@@ -108,7 +108,6 @@ Public Class Sale_InvoiceWindow
                 Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = RibbonPage1
         NewPageCategory1.Pages.Add(RibbonPage1)
         '
         'Add
@@ -415,8 +414,10 @@ Public Class Sale_InvoiceWindow
 
         ' This order is the left-to-right order of the groups on the page.
         RibbonPage1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {RibbonPageGroup1, RibbonPageGroup7, RibbonPageGroup2, RibbonPageGroup4, RibbonPageGroup5, RibbonPageGroup3, Notify})
-        ' The category is added last, once its page and groups are complete.
+        ' The category is added last, once its page and groups are complete, and its page is then
+        ' selected.
         Startup.RibbonControl1.PageCategories.Add(NewPageCategory1)
+        Startup.RibbonControl1.SelectedPage = RibbonPage1
     End Sub
 
     Public Sub refresh()
@@ -486,7 +487,7 @@ Public Class Sale_InvoiceWindow
                         ' up while the preview is shown.
                         WaitStop()
                         RprtPrintTool.ShowPreviewDialog()
-                    Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                    Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, LanroVel.Reporting.MAIL_RECEIPT
                         Dim msExportedObject As New MemoryStream
                         Report.ExportToPdf(msExportedObject)
                         ' ExportToPdf leaves the stream at its end. Rewinding lets the notify form

@@ -29,7 +29,6 @@ Public Class frmBank
                 Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = RibbonPage2
         RibbonPageCategory1.Pages.Add(RibbonPage2)
         '
         Dim BarButtonItem3 As New DevExpress.XtraBars.BarButtonItem
@@ -275,6 +274,7 @@ Public Class frmBank
         RibbonPage2.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {RibbonPageGroup2, RibbonPageGroup3, RibbonPageGroup4, RibbonPageGroup5, RibbonPageGroup8, RibbonPageGroup7, RibbonPageGroup9})
         ' The category is added only after its page is filled.
         Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory1)
+        Startup.RibbonControl1.SelectedPage = RibbonPage2
     End Sub
     Public Function Reporting(Mode As LanroVel.Reporting)
         Dim X As Integer
@@ -313,6 +313,7 @@ Public Class frmBank
                     Dim FileNameScan = LanroVel.Reporting.PDF.ToString
                     Dim LoctionScan = SaveFile(FileNameScan, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
                     Report.ExportToPdf(LoctionScan)
+                    WaitStop()
                     alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                         ' Starts the folder path as the program, with the file name passed as its
@@ -321,8 +322,7 @@ Public Class frmBank
                     End If
                 Case LanroVel.Reporting.QUICKPRINT
                     Dim PrintForms As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
-                    ' Only the two print branches call WaitStop, and they do it before the print
-                    ' dialog or preview opens.
+                    ' The two print branches call WaitStop before the print dialog or preview opens.
                     WaitStop()
                     PrintForms.Print()
                 Case LanroVel.Reporting.PRINTSHOW
@@ -333,6 +333,7 @@ Public Class frmBank
                     Dim FileNameScan = LanroVel.Reporting.CSV.ToString
                     Dim LoctionScan = SaveFile(FileNameScan, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
                     Report.ExportToCsv(LoctionScan)
+                    WaitStop()
                     alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                         Process.Start(Path.GetDirectoryName(LoctionScan), Path.GetFileName(LoctionScan))
@@ -341,25 +342,28 @@ Public Class frmBank
                     Dim FileNameScan = LanroVel.Reporting.IMAGE.ToString
                     Dim LoctionScan = SaveFile(FileNameScan, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
                     Report.ExportToImage(LoctionScan)
+                    WaitStop()
                     alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                         Process.Start(Path.GetDirectoryName(LoctionScan), Path.GetFileName(LoctionScan))
                     End If
-                Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, LanroVel.Reporting.MAIL_RECEIPT
                     Dim stream As New System.IO.MemoryStream
                     Report.ExportToPdf(stream)
                     ' ExportToPdf leaves the stream position at the end. Rewinding lets the notify
                     ' form read the PDF from its first byte.
                     stream.Seek(0, System.IO.SeekOrigin.Begin)
                     ' The stream is handed to frmUserBalanceNotify and is not disposed here.
+                    WaitStop()
                     Child(New frmUserBalanceNotify(X, NotifyMode.Email, stream), False)
-                Case LanroVel.Reporting.MAIL_RECEIPT
                 Case LanroVel.Reporting.SMS
+                    WaitStop()
                     Child(New frmUserBalanceNotify(X, NotifyMode.SMS, Nothing), False)
                 Case LanroVel.Reporting.WEBPAGE
                     Dim FileNameScan = LanroVel.Reporting.WEBPAGE.ToString
                     Dim LoctionScan = SaveFile(FileNameScan, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
                     Report.ExportToHtml(LoctionScan)
+                    WaitStop()
                     alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                         Process.Start(Path.GetDirectoryName(LoctionScan), Path.GetFileName(LoctionScan))

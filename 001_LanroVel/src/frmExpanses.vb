@@ -65,7 +65,7 @@ Public Class frmExpanses
             ' The id column gets no item in any group, so it cannot be grouped or sorted from the
             ' bar.
             Select Case xColumn.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     ' One item object is linked into all three groups. There is a single item per
                     ' column, and the active group supplies the action.
@@ -160,8 +160,10 @@ Public Class frmExpanses
                                     ' frmExprensesNotify reads the PDF from its first byte rather
                                     ' than from the end.
                                     ms.Seek(0, System.IO.SeekOrigin.Begin)
+                                    GlobalModule.WaitStop()
                                     GlobalModule.Child(New frmExprensesNotify(rowid, NotifyMode.Email, ms), False)
                                 Case LanroVel.Reporting.SMS
+                                    GlobalModule.WaitStop()
                                     GlobalModule.Child(New frmExprensesNotify(rowid, NotifyMode.SMS, Nothing), False)
                                 Case LanroVel.Reporting.CSV
                                     ' The default file name is today's short date followed by the
@@ -169,6 +171,7 @@ Public Class frmExpanses
                                     ' date format.
                                     Dim xSaveItem = SaveFile(LanroVel.Reporting.CSV.ToString, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
                                     repItem.ExportToCsv(xSaveItem)
+                                    GlobalModule.WaitStop()
                                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                                         ' Starts the folder that holds the saved file and passes
@@ -178,6 +181,7 @@ Public Class frmExpanses
                                 Case LanroVel.Reporting.IMAGE
                                     Dim xSaveItem = SaveFile(LanroVel.Reporting.IMAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
                                     repItem.ExportToImage(xSaveItem)
+                                    GlobalModule.WaitStop()
                                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                                         Process.Start(IO.Path.GetDirectoryName(xSaveItem), IO.Path.GetFileName(xSaveItem))
@@ -185,6 +189,7 @@ Public Class frmExpanses
                                 Case LanroVel.Reporting.PDF
                                     Dim xSaveItem = SaveFile(LanroVel.Reporting.PDF.ToString, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
                                     repItem.ExportToPdf(xSaveItem)
+                                    GlobalModule.WaitStop()
                                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                                         Process.Start(IO.Path.GetDirectoryName(xSaveItem), IO.Path.GetFileName(xSaveItem))
@@ -192,6 +197,7 @@ Public Class frmExpanses
                                 Case LanroVel.Reporting.WEBPAGE
                                     Dim xSaveItem = SaveFile(LanroVel.Reporting.WEBPAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
                                     repItem.ExportToHtml(xSaveItem)
+                                    GlobalModule.WaitStop()
                                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                                         Process.Start(IO.Path.GetDirectoryName(xSaveItem), IO.Path.GetFileName(xSaveItem))
@@ -526,7 +532,7 @@ Public Class frmExpanses
                 chkFixedGroups.EditValue = False
                 chkFixedGroups.Name = "chkFixedGroups"
                 AddHandler chkFixedGroups.EditValueChanged, Sub()
-                                                                If chkFixedGroups.EditValue = False Then
+                                                                If chkFixedGroups.EditValue = True Then
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[True]
                                                                 Else
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[False]
@@ -540,7 +546,7 @@ Public Class frmExpanses
                 chkFooter.EditValue = False
                 chkFooter.Name = "chkFooter"
                 AddHandler chkFooter.EditValueChanged, Sub()
-                                                           If chkFooter.EditValue = False Then
+                                                           If chkFooter.EditValue = True Then
                                                                GridView1.OptionsView.ShowFooter = True
                                                            Else
                                                                GridView1.OptionsView.ShowFooter = False
@@ -554,7 +560,7 @@ Public Class frmExpanses
                 chkPixelScroll.EditValue = False
                 chkPixelScroll.Name = "chkPixelScroll"
                 AddHandler chkPixelScroll.EditValueChanged, Sub()
-                                                                If chkPixelScroll.EditValue = False Then
+                                                                If chkPixelScroll.EditValue = True Then
                                                                     GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.[True]
                                                                 Else
                                                                     GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.[False]
@@ -575,8 +581,8 @@ Public Class frmExpanses
 
                 ' The ribbon belongs to the UI thread, while this code runs on a pool thread.
                 ' Changes to the ribbon must therefore go through Invoke.
-                main.Invoke(Sub() main.RibbonControl1.SelectedPage = page)
                 main.Invoke(Sub() main.RibbonControl1.PageCategories.Add(PropertyCategory))
+                main.Invoke(Sub() main.RibbonControl1.SelectedPage = page)
             End Sub)
     End Sub
     ''' <summary>

@@ -42,7 +42,7 @@ Public Class frm_Purchase_Invoice
             ' FieldName is lowercased before comparison, so the id column matches and is left out
             ' of all three panes. Its item is still added to Items.
             Select Case col.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     oSortUpGroup.ItemLinks.Add(oItem)
                     oSortDownGroup.ItemLinks.Add(oItem)
