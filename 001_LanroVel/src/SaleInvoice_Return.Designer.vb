@@ -485,6 +485,7 @@ Partial Class SaleInvoice_Return
         Column14.Expression = ColumnExpression14
         ColumnExpression15.ColumnName = "HSN/SAC"
         ColumnExpression15.Table = Table14
+        Column15.Alias = "HSN/SAC Detail"
         Column15.Expression = ColumnExpression15
         ColumnExpression16.ColumnName = "Total Amt."
         Table15.MetaSerializable = "30|30|125|645"
