@@ -582,7 +582,7 @@ Partial Class Sale_InvoiceWindow
         SelectQuery4.Columns.Add(Column11)
         SelectQuery4.Columns.Add(Column39)
         SelectQuery4.Columns.Add(Column113)
-        SelectQuery4.FilterString = "StartsWith([Sale Invoice Item List.Invoice Code], ?Parameter1)"
+        SelectQuery4.FilterString = "[Sale Invoice Item List.Invoice Code] = ?Parameter1"
         SelectQuery4.GroupFilterString = ""
         SelectQuery4.MetaSerializable = "20|20|100|103"
         SelectQuery4.Name = "Sale Invoice Item List"
