@@ -237,6 +237,7 @@ Public Class CustomerProductMatrixMonthWIse
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim strb As String = System.Environment.NewLine + "Export To " + System.Environment.NewLine + ex.Message.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
             ' AppendAllText creates log.txt if it is missing, but the Setting folder under the
             ' startup path must already exist.

@@ -176,6 +176,7 @@ Public Class DailyCashCounterReport_Manage
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' AppendAllText needs the Setting folder under the startup path to exist, otherwise it
             ' throws inside the Catch.
             Dim path As String = Application.StartupPath & "\\Setting\\" & "log.txt"

@@ -239,6 +239,7 @@ Public Class Inventory_ClosingBalance_Reprot
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' VB strings have no escape sequences, so each "\\" puts two backslashes in the path,
             ' and Windows accepts the doubled separator. AppendAllText creates log.txt but not the
             ' Setting folder, so that folder must already exist.

@@ -276,8 +276,9 @@ Public Class MonthlyCustomerTurnovereReport
             End If
 
         Catch ex As Exception
-            ' Export failures go to the log file under the application's Setting folder and are
-            ' not shown to the user.
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Export failures are shown and go to the log file under the application's Setting
+            ' folder.
             System.IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "Export To " + System.Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub

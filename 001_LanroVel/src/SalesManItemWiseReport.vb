@@ -19,15 +19,13 @@ Public Class SalesManItemWiseReport
 
         For Each Allcategory As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
             If CBool(Allcategory.Name = CategoryPage.Name) = True Then
-                Startup.RibbonControl1.PageCategories.Remove(CategoryPage)
+                Startup.RibbonControl1.PageCategories.Remove(Allcategory)
                 Startup.RibbonControl1.Pages.Remove(RibbonPage)
+                Exit For
             End If
 
 
         Next
-
-        Startup.RibbonControl1.SelectedPage = RibbonPage
-
 
         CategoryPage.Pages.Add(RibbonPage)
 
@@ -204,6 +202,7 @@ Public Class SalesManItemWiseReport
         ' Groups appear on the page in this order.
         RibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {ActionGroupPage, RefreshGroupPage, ImportExcel, ViewGroupPage, AddditionalGroupPage})
         Startup.RibbonControl1.PageCategories.Add(CategoryPage)
+        Startup.RibbonControl1.SelectedPage = RibbonPage
 
 
     End Sub
@@ -236,6 +235,7 @@ Public Class SalesManItemWiseReport
         Catch ex As Exception
             ' AppendAllText creates log.txt if it is missing, but not the Setting folder. An
             ' exception thrown here leaves the Catch and reaches the caller.
+            MessageBox.Show("Export failed: " & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "EXPORT TO SALESMAN ITEM WISE REPORT" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -261,8 +261,8 @@ Public Class SalesManItemWiseReport
 
     ''' <summary>
     ''' Task.Run only hops back to the UI thread through Invoke, so all of this runs on the UI
-    ''' thread. The task is not awaited, so an exception thrown inside the lambda faults the task
-    ''' and never reaches this Catch.
+    ''' thread. The task is not awaited, so exceptions are caught and logged inside the lambda
+    ''' rather than in the outer Catch.
     ''' </summary>
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -270,12 +270,17 @@ Public Class SalesManItemWiseReport
                                             Invoke(Sub()
                                                        ' The dates are set before refresh so the first
                                                        ' query covers today only.
+                                                       Try
                                                        DateEdit1.DateTime = Now.Date
                                                        DateEdit2.DateTime = Now.Date
 
                                                        CreateOwnPage({"SalesManItemWiseReport", "ctrSalesManItemWiseReport"}, (Color.FromArgb(146, 200, 152)), {"Sale's Man Item Wise Report", "pagesforSalesManItemWiseReport"})
                                                        refresh()
-                                                       StopAnimation()
+                                                       Catch ex As Exception
+                                                           File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALESMAN ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                       Finally
+                                                           StopAnimation()
+                                                       End Try
                                                    End Sub)
                                         End Sub)
 

@@ -220,6 +220,7 @@ Public Class SalesManWiseReport
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Appends to Setting\log.txt under the start-up folder. If that folder is missing,
             ' AppendAllText throws from inside this Catch.
             Dim _Path As String = Application.StartupPath & "\\Setting\\" & "log.txt"

@@ -344,6 +344,7 @@ Public Class Sales_Retrun_CategoryWise_Report
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", System.Environment.NewLine + "Export To " & System.Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub

@@ -377,6 +377,7 @@ Public Class SpecificItemPurchaseMatrixcs
             End If
             Exit Sub
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim Str As String
             Str = System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt"
             IO.File.AppendAllText(Str, Environment.NewLine & "Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -193,6 +193,7 @@ Public Class inventory_Report
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim absPath = Application.StartupPath + "\\Setting\\log.txt"
             File.AppendAllText(absPath, Environment.NewLine + " INVENTORY REPORT  Export To " + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
