@@ -7,14 +7,17 @@ Public Class SalesMan_Master
     ''' double-click, and it sends save down the update path.
     ''' </summary>
     Dim SalesmanID As Integer = 0
+    Dim SaveSucceeded As Boolean = False
     Sub save()
         Try
+            SaveSucceeded = False
             If SalesmanID = 0 Then
                 Dim db As New NewsDBMLDataContext
-                ' A name already stored in the database stops the insert without any message. The
+                ' A name already stored in the database stops the insert with a warning. The
                 ' ordering has no effect on whether a match is found.
                 Dim dbSalesMan As tblSalesMan_Master = db.tblSalesMan_Masters.Where(Function(i) i.Saleman_Name = TextEdit1.Text).OrderByDescending(Function(i) i.Saleman_Name).FirstOrDefault
                 If dbSalesMan IsNot Nothing Then
+                    XtraMessageBox.Show("Salesman name already exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
                 ' AddNew makes the new row current, so it must come before the writes below, which
@@ -37,10 +40,12 @@ Public Class SalesMan_Master
                 ' not counted as a duplicate.
                 Dim dbSalesMan As tblSalesMan_Master = db.tblSalesMan_Masters.Where(Function(i) i.Saleman_Name = TextEdit1.Text And i.Salesman_ID <> Me.SalesmanID).OrderByDescending(Function(i) i.Saleman_Name).FirstOrDefault
                 If dbSalesMan IsNot Nothing Then
+                    XtraMessageBox.Show("Salesman name already exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
                 ' These writes go to the binding source's current row. That row must still be the
                 ' one loaded by the double-click.
+                SalesMan_MasterBindingSource.Position = SalesMan_MasterBindingSource.Find("Salesman_ID", SalesmanID)
                 SetCurrentRowValueViaBinding(SalesMan_MasterBindingSource, "Salesman_ID", SalesmanID)
                 SetCurrentRowValueViaBinding(SalesMan_MasterBindingSource, "Saleman_Code", txtSalesCode.Text)
                 SetCurrentRowValueViaBinding(SalesMan_MasterBindingSource, "Saleman_Name", TextEdit1.Text)
@@ -49,10 +54,10 @@ Public Class SalesMan_Master
                 Me.SalesMan_MasterBindingSource.EndEdit()
                 SalesMan_MasterTableAdapter.Update(Me.DrateNex_OfficeDataSet.SalesMan_Master)
             End If
+            SaveSucceeded = True
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "SalesMan Master  Save " & Environment.NewLine + ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
-            ' On any save failure the form closes after logging, so whatever was typed is lost.
-            Me.Close()
+            ' On any save failure the error is logged and shown, and whatever was typed is kept.
             ErrorMessage(ex)
         End Try
     End Sub
@@ -97,9 +102,9 @@ Public Class SalesMan_Master
         ' nothing is saved and the fields keep their text.
         If (Not DxValidationProvider1.Validate()) Then Return
         save()
-        ' This runs even when save exits on a duplicate name, so the entry is discarded and the
-        ' form returns to add mode.
-        ClearAll()
+        ' This runs only when save completed, so the form then returns to add mode; otherwise the
+        ' entry is kept.
+        If SaveSucceeded Then ClearAll()
     End Sub
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         ClearAll()
