@@ -57,6 +57,7 @@ Public Class SelectMode
     End Sub
 
     Private Sub SimpleButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnKot.Click
+        Dim previousState = ManagementState
         Try
             ManagementState = "K"
             Dim dialog As New FlyoutDialog(Me, New Sign_in())
@@ -67,11 +68,13 @@ Public Class SelectMode
                 Me.Close()
             End If
         Catch ex As Exception
-
+            ManagementState = previousState
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub btnCaptain_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCaptain.Click
+        Dim previousState = ManagementState
         Try
             ManagementState = "C"
             Dim dialog As New FlyoutDialog(Me, New Sign_in())
@@ -82,7 +85,8 @@ Public Class SelectMode
                 Me.Close()
             End If
         Catch ex As Exception
-
+            ManagementState = previousState
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
