@@ -45,9 +45,9 @@ Public Class StaffMasterRpt_Pos
             ' not a display caption.
             NavbarItem.Caption = col.FieldName
             If col.ColumnType.ToString = "System.DateTime" Then NavbarItem.SmallImage = ImageCollection1.Images("Time_16x16.png")
-            ' Only the ID column is left out of the three groups.
+            ' Only the ID and company code columns are left out of the three groups.
             Select Case col.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     SortAToZNavBarGroup.ItemLinks.Add(NavbarItem)
                     SortZToANavBarGroup.ItemLinks.Add(NavbarItem)
