@@ -485,9 +485,13 @@ Partial Public Class Startup
 
             End If
         Catch ex As Exception
-            ' Any failure above lands here, and the form stays in whatever state it had reached.
+            ' Any failure above lands here, and the form stays in whatever state it had reached,
+            ' except that a form left hidden ends the program.
             ' Only the message and the tail of the stack trace from its last "c" onward are
             ' written.
+            If Not Me.Visible Then
+                Application.Exit()
+            End If
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
