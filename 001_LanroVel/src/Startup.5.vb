@@ -142,7 +142,9 @@ Partial Public Class Startup
     Private Sub PanelControl2_Paint(sender As Object, e As PaintEventArgs) Handles PanelControl2.Paint
         ' The line sits at Height - 1 because pixel rows run from 0 to Height - 1; a 40-pixel
         ' panel gets its line at y = 39.
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(208, 208, 124), 1), 0, PanelControl2.Height - 1, PanelControl2.Width, PanelControl2.Height - 1)
+        Using linePen As New Pen(Color.FromArgb(208, 208, 124), 1)
+            e.Graphics.DrawLine(linePen, 0, PanelControl2.Height - 1, PanelControl2.Width, PanelControl2.Height - 1)
+        End Using
     End Sub
 
     Private Sub ToolTipController1_BeforeShow_1(sender As Object, e As ToolTipControllerShowEventArgs) Handles ToolTipController1.BeforeShow
@@ -340,7 +342,7 @@ Partial Public Class Startup
         CreateBedger(False, True, False)
     End Sub
     Private Sub ListBoxControl1_ContextButtonClick(sender As Object, e As DevExpress.Utils.ContextItemClickEventArgs) Handles ListBoxControl1.ContextButtonClick
-        ListBoxControl1.Items.Remove(ListBoxControl1.SelectedValue)
+        ListBoxControl1.Items.Remove(e.DataItem)
         CreateBedger(False, False, True)
     End Sub
 
@@ -376,6 +378,7 @@ Partial Public Class Startup
         For Each col As GridColumn In okw.GridView1.Columns
             coln.Add(col.FieldName)
         Next
+        okw.Dispose()
         Child(New SMS_WorkShop(coln, "SMS Sale Invoice"), False)
     End Sub
 
@@ -385,6 +388,7 @@ Partial Public Class Startup
         For Each col As GridColumn In okw.GridView1.Columns
             coln.Add(col.FieldName)
         Next
+        okw.Dispose()
         Child(New Email_WorkShop(coln, "Email Sale Invoice"), False)
     End Sub
 
@@ -424,6 +428,7 @@ Partial Public Class Startup
         For Each col As GridColumn In okw.GridView1.Columns
             coln.Add(col.FieldName)
         Next
+        okw.Dispose()
         ' These three names have no grid column; they are appended after the grid's fields.
         coln.Add("From")
         coln.Add("To")
@@ -437,6 +442,7 @@ Partial Public Class Startup
         For Each col As GridColumn In okw.GridView1.Columns
             coln.Add(col.FieldName)
         Next
+        okw.Dispose()
         ' Same extra names as the SMS business balance list, in the same order.
         coln.Add("From")
         coln.Add("To")
@@ -450,6 +456,7 @@ Partial Public Class Startup
         For Each col As GridColumn In okw.GridView1.Columns
             coln.Add(col.FieldName)
         Next
+        okw.Dispose()
 
         Child(New SMS_WorkShop(coln, "SMS Expenses"), False)
     End Sub
@@ -460,6 +467,7 @@ Partial Public Class Startup
         For Each col As GridColumn In okw.GridView1.Columns
             coln.Add(col.FieldName)
         Next
+        okw.Dispose()
 
         Child(New Email_WorkShop(coln, "Email Expenses"), False)
     End Sub
@@ -470,6 +478,7 @@ Partial Public Class Startup
         For Each col As GridColumn In okw.GridView1.Columns
             coln.Add(col.FieldName)
         Next
+        okw.Dispose()
 
         Child(New SMS_WorkShop(coln, "SMS Receipt"), False)
     End Sub
@@ -480,6 +489,7 @@ Partial Public Class Startup
         For Each col As GridColumn In okw.GridView1.Columns
             coln.Add(col.FieldName)
         Next
+        okw.Dispose()
 
         Child(New Email_WorkShop(coln, "Email Receipt"), False)
     End Sub

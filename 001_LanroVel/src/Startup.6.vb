@@ -133,6 +133,7 @@ Partial Public Class Startup
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
                 lst.Add(item.FieldName)
             Next
+            TheForm.Dispose()
             Child(New SMS_WorkShop(lst, "SMS Alert Current Balance"), False)
         Catch ex As Exception
             ' ex.ToString already holds the stack trace, so the appended part repeats its tail
@@ -153,6 +154,7 @@ Partial Public Class Startup
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
                 lst.Add(item.FieldName)
             Next
+            TheForm.Dispose()
             ' Same column source as the SMS current-balance button. Only the workshop screen and
             ' its title differ.
             Child(New Email_WorkShop(lst, "Email Alert Current Balance"), False)
@@ -171,6 +173,7 @@ Partial Public Class Startup
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
                 lst.Add(item.FieldName)
             Next
+            TheForm.Dispose()
             Child(New SMS_WorkShop(lst, "SMS Alert Closing Balance"), False)
         Catch ex As Exception
             ' This entry is written under the same label as the current-balance SMS button.
@@ -192,6 +195,7 @@ Partial Public Class Startup
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
                 lst.Add(item.FieldName)
             Next
+            TheForm.Dispose()
             Child(New Email_WorkShop(lst, "Email Alert Close Balance"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Closing Alter Email" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -235,6 +239,7 @@ Partial Public Class Startup
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
                 lst.Add(item.FieldName)
             Next
+            TheForm.Dispose()
             Child(New Email_WorkShop(lst, "Email Sales ItemWise Report"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Item Wise Report" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -251,6 +256,7 @@ Partial Public Class Startup
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
                 lst.Add(item.FieldName)
             Next
+            TheForm.Dispose()
             Child(New Email_WorkShop(lst, "Email Sales CategoryWise Report"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Category Wise Report" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -267,6 +273,7 @@ Partial Public Class Startup
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
                 lst.Add(item.FieldName)
             Next
+            TheForm.Dispose()
             Child(New Email_WorkShop(lst, "Email Sales DateWise Report"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Date Wise Report" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

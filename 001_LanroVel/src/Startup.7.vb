@@ -100,6 +100,7 @@ Partial Public Class Startup
             For Each item In frm.GridView1.Columns
                 columns.Add(item.FieldName)
             Next
+            frm.Dispose()
             Child(New Email_WorkShop(columns, "Email Purchase ItemWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Item Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -118,6 +119,7 @@ Partial Public Class Startup
             For Each item In frm.GridView1.Columns
                 columns.Add(item.FieldName)
             Next
+            frm.Dispose()
             Child(New Email_WorkShop(columns, "Email Purchase CategoryWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Item Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -136,6 +138,7 @@ Partial Public Class Startup
             For Each item In frm.GridView1.Columns
                 columns.Add(item.FieldName)
             Next
+            frm.Dispose()
             Child(New Email_WorkShop(columns, "Email Purchase DateWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Item Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -233,6 +236,7 @@ Partial Public Class Startup
             For Each item In frm.GridView1.Columns
                 columns.Add(item.FieldName)
             Next
+            frm.Dispose()
             Child(New Email_WorkShop(columns, "Email Sales Return ItemWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales  Return Item Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -251,6 +255,7 @@ Partial Public Class Startup
             For Each item In frm.GridView1.Columns
                 columns.Add(item.FieldName)
             Next
+            frm.Dispose()
             Child(New Email_WorkShop(columns, "Email Sales Return CategoryWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Return Category Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -269,6 +274,7 @@ Partial Public Class Startup
             For Each item In frm.GridView1.Columns
                 columns.Add(item.FieldName)
             Next
+            frm.Dispose()
             Child(New Email_WorkShop(columns, "Email Sales Return DateWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Return  Date Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
