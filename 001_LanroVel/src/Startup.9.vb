@@ -66,24 +66,33 @@ Partial Public Class Startup
             If Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Connecting Then
                 ' Only errors raised while connecting are logged here. Errors in other states are
                 ' dropped.
-                RgOffline_Log = RgOffline_Log.Insert(0, "Unable to Connect to Recharge Grid-->" & Date.Now & vbCrLf)
+                RgOffline_AddLog("Unable to Connect to Recharge Grid-->" & Date.Now & vbCrLf)
             End If
         Catch ex As Exception
-            RgOffline_Log = RgOffline_Log.Insert(0, Date.Now & "Error IN Rg_Offline_WebSoc :" & ex.Message & ex.StackTrace.ToString & vbCrLf)
-            RgOffline_Log = RgOffline_Log.Insert(0, "=========================================================================================================")
+            RgOffline_AddLog(Date.Now & "Error IN Rg_Offline_WebSoc :" & ex.Message & ex.StackTrace.ToString & vbCrLf)
+            RgOffline_AddLog("=========================================================================================================")
         End Try
+    End Sub
+
+    Private ReadOnly RgOffline_LogLock As New Object
+
+    Private Sub RgOffline_AddLog(ByVal text As String)
+        SyncLock RgOffline_LogLock
+            RgOffline_Log = RgOffline_Log.Insert(0, text)
+        End SyncLock
     End Sub
 
     Private Sub btnRGStop_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnRGStop.ItemClick
         Try
-            Rg_Offline_WebSoc.Close()
             setreg(_ProductName, "RegStart", 0)
             btnRGStart.Enabled = True
             btnRGStop.Enabled = False
             Rg_Offline_Connect = False
             ' Setting this False ends the loop in RgOffline_CheckState.
             Rg_Offline = False
+            Rg_Offline_WebSoc.Close()
         Catch ex As Exception
+            RgOffline_AddLog(Date.Now & "Error IN btnRGStop :" & ex.Message & vbCrLf)
         End Try
     End Sub
 
@@ -92,24 +101,24 @@ Partial Public Class Startup
             Do While Rg_Offline = True
                 If Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Connecting Then
                     ' Entries are inserted at index 0, so the log reads newest first.
-                    RgOffline_Log = RgOffline_Log.Insert(0, " WebSocket Connecting-->" & Date.Now & vbCrLf)
+                    RgOffline_AddLog(" WebSocket Connecting-->" & Date.Now & vbCrLf)
                     Thread.Sleep(3000)
                 ElseIf Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Open Then
-                    RgOffline_Log = RgOffline_Log.Insert(0, " WebSocket Open-->" & Date.Now & vbCrLf)
+                    RgOffline_AddLog(" WebSocket Open-->" & Date.Now & vbCrLf)
 
                     Try
-                        If (DateTime.Now - PingTime).Seconds > PingInterval Then
+                        If (DateTime.Now - PingTime).TotalSeconds > PingInterval Then
 
                             Rg_Offline_WebSoc.Send("PING," & getreg(_ProductName, "RegUserName") & "")
-                            RgOffline_Log = RgOffline_Log.Insert(0, " PING-->" & Date.Now & vbCrLf)
+                            RgOffline_AddLog(" PING-->" & Date.Now & vbCrLf)
                             ' PingTime is set right after sending, so the next ping waits a full
                             ' interval.
                             PingTime = DateTime.Now
                             ' The pong age is checked only on a pass that sends a ping. The socket
                             ' is restarted when no pong has arrived within twice PingInterval;
                             ' with an interval of 30 that is 60.
-                            If (DateTime.Now - PongTime).Seconds > PingInterval + PingInterval Then
-                                RgOffline_Log = RgOffline_Log.Insert(0, " Restarting RgOffline Server -->" & Date.Now & vbCrLf)
+                            If (DateTime.Now - PongTime).TotalSeconds > PingInterval + PingInterval Then
+                                RgOffline_AddLog(" Restarting RgOffline Server -->" & Date.Now & vbCrLf)
 
                                 Rg_Offline_WebSoc.Close()
                                 Thread.Sleep(3000)
@@ -124,10 +133,10 @@ Partial Public Class Startup
                     End Try
                     Thread.Sleep(1000)
                 ElseIf Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Closing Then
-                    RgOffline_Log = RgOffline_Log.Insert(0, " WebSocket Closing-->" & Date.Now & vbCrLf)
+                    RgOffline_AddLog(" WebSocket Closing-->" & Date.Now & vbCrLf)
                     Thread.Sleep(3000)
                 ElseIf Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Closed Then
-                    RgOffline_Log = RgOffline_Log.Insert(0, " WebSocket Closed-->" & Date.Now & vbCrLf)
+                    RgOffline_AddLog(" WebSocket Closed-->" & Date.Now & vbCrLf)
                     Thread.Sleep(3000)
                     ' The state is read again after the 3 second sleep, because it may have moved
                     ' to Connecting meanwhile. Open is called only when it has not.
@@ -138,8 +147,8 @@ Partial Public Class Startup
                 Thread.Sleep(1000)
             Loop
         Catch ex As Exception
-            RgOffline_Log = RgOffline_Log.Insert(0, Date.Now & "Error IN CheckStateRg_Offline :" & ex.Message & ex.StackTrace.ToString & vbCrLf)
-            RgOffline_Log = RgOffline_Log.Insert(0, "=========================================================================================================")
+            RgOffline_AddLog(Date.Now & "Error IN CheckStateRg_Offline :" & ex.Message & ex.StackTrace.ToString & vbCrLf)
+            RgOffline_AddLog("=========================================================================================================")
         End Try
     End Sub
 
