@@ -9,11 +9,13 @@ Public Class XtraForm1
 
 
             Dim Dt As New DataTable
-            Dim Cn As New SqlConnection(con)
+            Using Cn As New SqlConnection(con)
             Cn.Open()
-            Dim Cmd As New SqlCommand("SELECT [id],[Group Name],[Company Code] FROM [dbo].[Item Group]", Cn)
+            Using Cmd As New SqlCommand("SELECT [id],[Group Name],[Company Code] FROM [dbo].[Item Group]", Cn)
             Using Da As New Data.SqlClient.SqlDataAdapter(Cmd)
                 Da.Fill(Dt)
+            End Using
+            End Using
             End Using
 
             For Each dr As DataRow In Dt.Rows
@@ -28,19 +30,19 @@ Public Class XtraForm1
                 x = x + 50
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub XtraForm1_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' If this fill throws, FillUrl is skipped too, since both share one Try.
+            ' If this fill throws, FillUrl still runs, since it sits after the Try.
             ' ClearBeforeFill replaces earlier rows.
             Me.Sale_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, 2151)
-            FillUrl()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
+        FillUrl()
     End Sub
 
 End Class
