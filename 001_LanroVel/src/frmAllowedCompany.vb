@@ -27,7 +27,11 @@ Public Class frmAllowedCompany
     Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
         ' The UserName column holds the login id (ValueMember "id"), so this filter compares ids,
         ' not names.
-        GridView2.ActiveFilterString = "[UserName]=" & LookUpEdit1.EditValue.ToString
+        If LookUpEdit1.EditValue Is Nothing OrElse IsDBNull(LookUpEdit1.EditValue) Then
+            GridView2.ActiveFilterString = "[UserName] Is Null"
+        Else
+            GridView2.ActiveFilterString = "[UserName]=" & LookUpEdit1.EditValue.ToString
+        End If
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
@@ -36,16 +40,28 @@ Public Class frmAllowedCompany
         GridView2.ActiveFilterString = ""
         GridView2.OptionsBehavior.Editable = True
         GridView1.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
-        GridView2.AddNewRow()
-        GridView2.SetFocusedRowCellValue(colUserName, LookUpEdit1.EditValue)
-        GridView2.SetFocusedRowCellValue(colCompany, GridView1.GetFocusedRowCellValue(colid))
-        ' The new assignment is written to the database at once and the table is reloaded from it.
-        Validate()
-        AllowUserForCompanyBindingSource.EndEdit()
-        AllowUserForCompanyTableAdapter.Update(DatasetExtra.AllowUserForCompany)
-        AllowUserForCompanyTableAdapter.Fill(DatasetExtra.AllowUserForCompany)
-        GridView2.OptionsBehavior.Editable = False
-        GridView2.ActiveFilterString = "[UserName]=" & LookUpEdit1.EditValue.ToString
+        Dim newRow As DataRow = Nothing
+        Try
+            GridView2.AddNewRow()
+            GridView2.SetFocusedRowCellValue(colUserName, LookUpEdit1.EditValue)
+            GridView2.SetFocusedRowCellValue(colCompany, GridView1.GetFocusedRowCellValue(colid))
+            newRow = GridView2.GetFocusedDataRow()
+            ' The new assignment is written to the database at once and the table is reloaded from it.
+            Validate()
+            AllowUserForCompanyBindingSource.EndEdit()
+            AllowUserForCompanyTableAdapter.Update(DatasetExtra.AllowUserForCompany)
+            AllowUserForCompanyTableAdapter.Fill(DatasetExtra.AllowUserForCompany)
+        Catch ex As Exception
+            If newRow IsNot Nothing AndAlso newRow.RowState = DataRowState.Added Then
+                newRow.RejectChanges()
+            Else
+                AllowUserForCompanyBindingSource.CancelEdit()
+            End If
+            ErrorMessage(ex)
+        Finally
+            GridView2.OptionsBehavior.Editable = False
+            LookUpEdit1_EditValueChanged(Nothing, Nothing)
+        End Try
 
     End Sub
 
