@@ -46,6 +46,7 @@ Public Class FrmBackupDatabase
 
         Catch ex As Exception
 
+            XtraMessageBox.Show("Backup path could not be saved." & Environment.NewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim Str_LogFileName As String = Application.StartupPath & "\\Setting\\log.txt"
             File.AppendAllText(Str_LogFileName, Environment.NewLine & "Database Backup Path Set Save" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
