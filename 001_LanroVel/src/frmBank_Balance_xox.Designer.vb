@@ -104,7 +104,7 @@ Partial Class frmBank_Balance_xox
         Me.SqlDataSource1.ConnectionName = "LanroVel.Settings.DrateNex_OfficeConnectionString"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         Column1.[Alias] = "Expr"
-        CustomExpression1.Expression = "IIF([Bank Balance.Clossing Balance]<0, REPLACE(TOSTR([Bank Balance.Clossing Balance]), '-', '')+' Debit', REPLACE(TOSTR([Bank Balance.Clossing Balance]), '-', '')+' Cebit')" & Global.Microsoft.VisualBasic.ChrW(10)
+        CustomExpression1.Expression = "IIF([Bank Balance.Clossing Balance]<0, REPLACE(TOSTR([Bank Balance.Clossing Balance]), '-', '')+' Debit', REPLACE(TOSTR([Bank Balance.Clossing Balance]), '-', '')+' Credit')" & Global.Microsoft.VisualBasic.ChrW(10)
         Column1.Expression = CustomExpression1
         ColumnExpression1.ColumnName = "Bank Name"
         Table1.MetaSerializable = "185|30|125|132"
