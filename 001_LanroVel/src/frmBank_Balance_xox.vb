@@ -30,13 +30,13 @@ Public Class frmBank_Balance_xox
                          ' screen created the category. In that case only the page is added.
                          If UserbalanceRespage Is Nothing Then
                              UserbalanceRespage = New Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
-                             Category.Pages.Add(UserbalanceRespage)
+                             main.Invoke(Sub() Category.Pages.Add(UserbalanceRespage))
                          End If
                      End If
 
-                     ' Groups and buttons are built only when the page is empty. Reopening the
-                     ' screen reuses the existing buttons and their handlers rather than adding a
-                     ' second set.
+                     ' Any groups left from an earlier opening are removed, so the buttons are
+                     ' built again and their handlers act on this instance rather than a closed one.
+                     main.Invoke(Sub() UserbalanceRespage.Groups.Clear())
                      If UserbalanceRespage.Groups.Count = 0 Then
                          Dim UserLedgerRibbonPageGroup As Ribbon.RibbonPageGroup = New Ribbon.RibbonPageGroup("Business Ledger")
 
@@ -81,8 +81,6 @@ Public Class frmBank_Balance_xox
 
                          Dim ViewRibbonPageGroup As Ribbon.RibbonPageGroup = New Ribbon.RibbonPageGroup("View")
 
-                         UserbalanceRespage.Groups.AddRange(New Ribbon.RibbonPageGroup() {UserLedgerRibbonPageGroup, UserLedgerRibbonPageGroup1, ViewRibbonPageGroup})
-
                          UserLedgerRibbonPageGroup.ItemLinks.Add(NewBankLedger)
                          UserLedgerRibbonPageGroup.ItemLinks.Add(NewExpencePurchase)
                          UserLedgerRibbonPageGroup.ItemLinks.Add(NewExpance)
@@ -98,6 +96,8 @@ Public Class frmBank_Balance_xox
                          ViewRibbonPageGroup.ItemLinks.Add(FixedGroupsItem)
                          ViewRibbonPageGroup.ItemLinks.Add(FooterItem)
                          ViewRibbonPageGroup.ItemLinks.Add(PixelScrollingItem)
+
+                         main.Invoke(Sub() UserbalanceRespage.Groups.AddRange(New Ribbon.RibbonPageGroup() {UserLedgerRibbonPageGroup, UserLedgerRibbonPageGroup1, ViewRibbonPageGroup}))
 
                          ' The four ledger buttons use Shared handlers, so they do not depend on
                          ' which instance of this screen built the page.
@@ -115,21 +115,21 @@ Public Class frmBank_Balance_xox
                          AddHandler ClearFilterButton.ItemClick, AddressOf ClearFilter_ItemClick
 
                          AddHandler FixedGroupsItem.EditValueChanged, Sub()
-                                                                          If FixedGroupsItem.EditValue = False Then
+                                                                          If FixedGroupsItem.EditValue = True Then
                                                                               GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                           Else
                                                                               GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                                           End If
                                                                       End Sub
                          AddHandler FooterItem.EditValueChanged, Sub()
-                                                                     If FooterItem.EditValue = False Then
+                                                                     If FooterItem.EditValue = True Then
                                                                          GridView1.OptionsView.ShowFooter = True
                                                                      Else
                                                                          GridView1.OptionsView.ShowFooter = False
                                                                      End If
                                                                  End Sub
                          AddHandler PixelScrollingItem.EditValueChanged, Sub()
-                                                                             If PixelScrollingItem.EditValue = False Then
+                                                                             If PixelScrollingItem.EditValue = True Then
                                                                                  GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True
                                                                              Else
                                                                                  GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.False
