@@ -197,7 +197,8 @@ Public Class frmBusiness
                                                                    Try
                                                                        If View.GetRowCellDisplayText(SelectedRows(Row), colMobile).ToString() = "0" Then
                                                                            Msg("Mobile Number not available")
-                                                                           Return
+                                                                           FailCount += 1
+                                                                           Continue For
                                                                        End If
                                                                        ' The SMS URL comes from the _SMSAPI template.
                                                                        ' <MOBNO> is replaced by the mobile number as the
@@ -205,7 +206,7 @@ Public Class frmBusiness
                                                                        ' stripped, so "(98) 765-43210" becomes "98
                                                                        ' 76543210". <MSG> is replaced by the message text
                                                                        ' as typed.
-                                                                       Dim Url As String = _SMSAPI.Replace("<MOBNO>", View.GetRowCellDisplayText(SelectedRows(Row), colMobile).ToString().Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Message)
+                                                                       Dim Url As String = _SMSAPI.Replace("<MOBNO>", View.GetRowCellDisplayText(SelectedRows(Row), colMobile).ToString().Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(Message))
                                                                        Dim Request As HttpWebRequest = CType(WebRequest.Create(Url), HttpWebRequest)
                                                                        ' 60000 ms is a 60 second limit for each number. The
                                                                        ' numbers are sent one after another while the wait
@@ -214,9 +215,9 @@ Public Class frmBusiness
                                                                        Request.AllowAutoRedirect = True
                                                                        Request.PreAuthenticate = True
                                                                        Request.KeepAlive = False
-                                                                       Dim Response As HttpWebResponse = CType(Request.GetResponse(), HttpWebResponse)
+                                                                       Using Response As HttpWebResponse = CType(Request.GetResponse(), HttpWebResponse)
                                                                        Dim ResponseStream As Stream = Response.GetResponseStream()
-                                                                       Dim Reader As New StreamReader(ResponseStream)
+                                                                       Using Reader As New StreamReader(ResponseStream)
                                                                        Dim ResponseText As String = Reader.ReadToEnd()
                                                                        ' A send counts as a success only if the response
                                                                        ' body contains _SMSRESPONSE, compared
@@ -230,6 +231,8 @@ Public Class frmBusiness
                                                                            FailCount += 1
                                                                        End If
                                                                        Reader.Close()
+                                                                       End Using
+                                                                       End Using
                                                                    Catch ex As Exception
                                                                        ExceptionCount += 1
                                                                    End Try
@@ -247,7 +250,7 @@ Public Class frmBusiness
 
                      Dim FixedGroupsCheck As New DevExpress.XtraBars.BarEditItem With {.Caption = "Fixed Groups", .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit(), .EditValue = False}
                      AddHandler FixedGroupsCheck.EditValueChanged, Sub()
-                                                                       If FixedGroupsCheck.EditValue = False Then
+                                                                       If FixedGroupsCheck.EditValue = True Then
                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                        Else
                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -257,7 +260,7 @@ Public Class frmBusiness
 
                      Dim FooterCheck As New DevExpress.XtraBars.BarEditItem With {.Caption = "Footer", .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit(), .EditValue = False}
                      AddHandler FooterCheck.EditValueChanged, Sub()
-                                                                  If FooterCheck.EditValue = False Then
+                                                                  If FooterCheck.EditValue = True Then
                                                                       GridView1.OptionsView.ShowFooter = True
                                                                   Else
                                                                       GridView1.OptionsView.ShowFooter = False
@@ -267,7 +270,7 @@ Public Class frmBusiness
 
                      Dim PixelScrollingCheck As New DevExpress.XtraBars.BarEditItem With {.Caption = "Pixel Scrolling", .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit(), .EditValue = False}
                      AddHandler PixelScrollingCheck.EditValueChanged, Sub()
-                                                                          If PixelScrollingCheck.EditValue = False Then
+                                                                          If PixelScrollingCheck.EditValue = True Then
                                                                               GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True
                                                                           Else
                                                                               GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.False
@@ -311,7 +314,7 @@ Public Class frmBusiness
             End If
             Dim fname As String = col.FieldName.ToLower()
             Select Case fname
-                Case "Company Code"
+                Case "company code"
                 Case Else
                     navBarGroup1.ItemLinks.Add(i)
                     navBarGroup.ItemLinks.Add(i)

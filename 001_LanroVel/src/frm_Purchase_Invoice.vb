@@ -213,11 +213,11 @@ Public Class frm_Purchase_Invoice
                                                            End Sub
                      oViewGroup.ItemLinks.Add(itemClearFilter)
 
-                     ' Each check item sets its grid option from the opposite of EditValue: False
-                     ' switches the option on and True switches it off.
+                     ' Each check item sets its grid option from its EditValue: True switches the
+                     ' option on and False switches it off.
                      Dim checkFixedGroups As New BarEditItem() With {.Caption = "Fixed Groups", .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit(), .EditValue = False}
                      AddHandler checkFixedGroups.EditValueChanged, Sub()
-                                                                       If checkFixedGroups.EditValue = False Then
+                                                                       If checkFixedGroups.EditValue = True Then
                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
                                                                        Else
                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False
@@ -227,7 +227,7 @@ Public Class frm_Purchase_Invoice
 
                      Dim checkFooter As New BarEditItem() With {.Caption = "Footer", .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit(), .EditValue = False}
                      AddHandler checkFooter.EditValueChanged, Sub()
-                                                                  If checkFooter.EditValue = False Then
+                                                                  If checkFooter.EditValue = True Then
                                                                       GridView1.OptionsView.ShowFooter = True
                                                                   Else
                                                                       GridView1.OptionsView.ShowFooter = False
@@ -237,7 +237,7 @@ Public Class frm_Purchase_Invoice
 
                      Dim checkPixelScrolling As New BarEditItem() With {.Caption = "Pixel Scrolling", .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit(), .EditValue = False}
                      AddHandler checkPixelScrolling.EditValueChanged, Sub()
-                                                                          If checkPixelScrolling.EditValue = False Then
+                                                                          If checkPixelScrolling.EditValue = True Then
                                                                               GridView1.OptionsBehavior.AllowPixelScrolling = DefaultBoolean.True
                                                                           Else
                                                                               GridView1.OptionsBehavior.AllowPixelScrolling = DefaultBoolean.False
