@@ -41,7 +41,7 @@ Public Class frmBusiness_Group
                 ' Handlers are called with Nothing for sender and args, so they must not read
                 ' either.
                 SimpleButton4_Click(Nothing, Nothing)
-            ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+            ElseIf e.Control AndAlso e.KeyCode = Keys.X AndAlso Not Me.GridView1.IsEditing Then
                 Me.Close()
             ElseIf e.Control AndAlso e.KeyCode = Keys.A Then
                 SimpleButton1_Click(Nothing, Nothing)

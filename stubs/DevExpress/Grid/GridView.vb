@@ -1065,6 +1065,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             HideEditor()
         End Sub
 
+        ''' <summary>True while a cell's editor is open.</summary>
+        Public ReadOnly Property IsEditing As Boolean
+            Get
+                Return _editor IsNot Nothing OrElse (_dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode)
+            End Get
+        End Property
+
         ''' <summary>Shows the focused row's fields in a dialog; Update writes them to the row.</summary>
         Public Sub ShowEditForm()
             Dim h = FocusedRowHandle
