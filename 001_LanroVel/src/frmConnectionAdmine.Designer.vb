@@ -41,7 +41,6 @@ Partial Class frmConnectionAdmine
         '
         'SimpleButton2
         '
-        Me.SimpleButton2.AllowFocus = False
         Me.SimpleButton2.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
         Me.SimpleButton2.Appearance.Image = My.Resources.Resources.TrustCenter
         Me.SimpleButton2.Appearance.Options.UseFont = True
@@ -175,7 +174,7 @@ Partial Class frmConnectionAdmine
         '
         'frmConnectionAdmine
         '
-        Me.AcceptButton = Me.SimpleButton1
+        Me.AcceptButton = Me.SimpleButton2
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(541, 231)
