@@ -13,12 +13,14 @@ Public Class frmConnectionAdmine
                     Me.SimpleButton1.Image = My.Resources.Resources.Exclamation_Mark_11px
                     Msg("We can't find the master PC")
                     SimpleButton2.Enabled = True
+                    WaitStop()
                     Exit Sub
                 End If
             Catch ex As Exception
                 Msg("Exception while pinging..")
                 ErrorMessage(ex)
                 SimpleButton2.Enabled = True
+                WaitStop()
                 Exit Sub
             End Try
         End If
@@ -28,7 +30,8 @@ Public Class frmConnectionAdmine
             If ButtonEdit1.Text = "." Then
                 My.Settings.Item("DrateNex_OfficeConnectionString") = String.Format("Data Source={0};Initial Catalog=DrateNex Office;Trusted_Connection=True", ".")
             Else
-                My.Settings.Item("DrateNex_OfficeConnectionString") = String.Format("Data Source={0};Initial Catalog=DrateNex Office;Persist Security Info=True;User ID={1};Password={2}", bn, TextEdit1.Text, TextEdit2.Text)
+                Dim csb As New SqlConnectionStringBuilder With {.DataSource = bn, .InitialCatalog = "DrateNex Office", .PersistSecurityInfo = True, .UserID = TextEdit1.Text, .Password = TextEdit2.Text}
+                My.Settings.Item("DrateNex_OfficeConnectionString") = csb.ConnectionString
             End If
 
             Using conn As New System.Data.SqlClient.SqlConnection
@@ -72,10 +75,10 @@ Public Class frmConnectionAdmine
         Me.Text = "Connect To Master"
 
         If My.Settings.rea = True Then
-            CheckEdit1.Checked = True
             ButtonEdit1.Text = My.Settings.ip
             TextEdit1.Text = My.Settings.uname
             TextEdit2.Text = My.Settings.password
+            CheckEdit1.Checked = True
             SimpleButton2_Click(Nothing, Nothing)
 
         End If
