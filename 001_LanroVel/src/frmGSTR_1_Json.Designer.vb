@@ -438,6 +438,7 @@ Partial Class frmGSTR_1_Json
         selectQuery2.Columns.Add(column16)
         selectQuery2.Columns.Add(column17)
         selectQuery2.Columns.Add(column18)
+        selectQuery2.FilterString = "StartsWith([Sale Invoice.Month], ?month) And [Sale Invoice.Year] = ?year And [Sale Invoice.Company Code] = ?ccode"
         selectQuery2.GroupFilterString = ""
         columnExpression20.ColumnName = "Tin"
         columnExpression20.Table = table3
