@@ -131,6 +131,12 @@ Public Class frmGSTR_1_Json
     Private DataClass As New DataClasses1DataContext
     Dim workbook As New Workbook()
     Dim worksheet As Worksheet
+    Private Function B2clSheet() As Worksheet
+        Do While workbook.Worksheets.Count < 3
+            workbook.Worksheets.Add()
+        Loop
+        Return workbook.Worksheets(2)
+    End Function
     ''' <summary>
     ''' Any exception returns 0, so a missing row or column reads the same as a zero value.
     ''' </summary>
@@ -264,6 +270,7 @@ Public Class frmGSTR_1_Json
         PictureEdit1.Image = Image.FromFile("Images\GSTR_1\" & FileNames & ".gif")
         Dim task = System.Threading.Tasks.Task.Run(
            Sub()
+               Try
                ProgressBarControl1.Invoke(New Action(Sub() ProgressBarControl1.EditValue = 20))
                ProgressBarControl1.Invoke(New Action(Sub() ProgressBarControl1.EditValue = 30))
                Me.Invoke(New Action(
@@ -290,7 +297,7 @@ Public Class frmGSTR_1_Json
 
                ' Worksheets is zero-based, so index 2 is the third sheet, the same one
                ' function_b2cl_excel writes to.
-               worksheet = workbook.Worksheets(2)
+               worksheet = B2clSheet()
                function_b2cl_excel()
                ' .xlsx takes the whole workbook; the .zip holds that sheet as CSV.
                If EditRecordInvoiceID = "csv" Then
@@ -314,6 +321,9 @@ Public Class frmGSTR_1_Json
                    SimpleButton1.Text = "OK"
                    My.Computer.Audio.Play("Agore\complete.wav", AudioPlayMode.Background)
                End Sub))
+               Catch ex As Exception
+                   Me.Invoke(New Action(Sub() ErrorMessage(ex)))
+               End Try
            End Sub)
 
     End Sub
@@ -323,14 +333,14 @@ Public Class frmGSTR_1_Json
     ''' </summary>
     Public Function function_b2cl_excel()
         Dim iRow = 4
-        ' Grouping covers every invoice of the month, not only those above 250000, so a state with
-        ' no large invoice still yields a B2cl entry with an empty Inv list.
+        ' Grouping covers only invoices above 250000, so every state yields a B2cl entry with at
+        ' least one invoice.
         Dim list = From i In DataClass.Sale_Invoices
                    Join o In DataClass.linqBusinesses
                    On i.Business_Name Equals o.id
                    Join S In DataClass.Stbltates
                    On o.State Equals S.State
-                   Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth
+                   Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth And i.Total_Taxable > 250000
                    Group By GroupState = S.Tin Into GroupStateCount = Group, Count()
 
         Dim b2clList As New List(Of B2cl)
@@ -353,10 +363,10 @@ Public Class frmGSTR_1_Json
                           Select i
 
                 Dim itmlList As New List(Of itml)
-                Dim k = 1
+                Dim k = 0
                 Dim ss As Double = 0
                 For Each op In itm
-                    k = 1
+                    k += 1
                     ' rt is the sum of the item's four rate fields, so an item with SGST 9 and
                     ' CGST 9 gets 18, and an item with IGST 18 also gets 18.
                     itmlList.Add(New itml With {.num = k,
@@ -373,7 +383,7 @@ Public Class frmGSTR_1_Json
                 ' iRow starts at 4 and is raised before writing, so the first invoice lands on row
                 ' 5 and rows 1 to 4 are left as they are.
                 iRow += 1
-                worksheet = workbook.Worksheets(2)
+                worksheet = B2clSheet()
                 worksheet.Cells("A" & iRow.ToString).Value = dc.Sale_Invoices.Invoice_ID
                 worksheet.Cells("B" & iRow.ToString).Value = dc.Sale_Invoices.Invoice_Date.ToString
 
@@ -410,7 +420,7 @@ Public Class frmGSTR_1_Json
                    On i.Business_Name Equals o.id
                    Join S In DataClass.Stbltates
                    On o.State Equals S.State
-                   Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth
+                   Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth And i.Total_Taxable > 250000
                    Group By GroupState = S.Tin Into GroupStateCount = Group, Count()
 
         Dim b2clList As New List(Of B2cl)
@@ -431,9 +441,9 @@ Public Class frmGSTR_1_Json
                           Select i
 
                 Dim itmlList As New List(Of itml)
-                Dim k = 1
+                Dim k = 0
                 For Each op In itm
-                    k = 1
+                    k += 1
                     itmlList.Add(New itml With {.num = k,
                                                   .itm_det = New Itm_Det1 With {
                                                       .txval = op.Taxable_Values,

@@ -56,6 +56,16 @@ Namespace DevExpress.Spreadsheet
                 Return New SheetAdapter(_book.Worksheet(index + 1))
             End Get
         End Property
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _book.Worksheets.Count
+            End Get
+        End Property
+
+        Public Function Add() As Worksheet
+            Return New SheetAdapter(_book.Worksheets.Add("Sheet" & (_book.Worksheets.Count + 1)))
+        End Function
     End Class
 
     Public Class Workbook
