@@ -240,7 +240,9 @@ Public Class frmGSTR_1_Json
 
                     PictureEdit1.Invoke(New Action(
                     Sub()
+                        Dim oldImage As Image = PictureEdit1.Image
                         PictureEdit1.Image = Image.FromFile("Images\ok\ok.gif")
+                        If oldImage IsNot Nothing Then oldImage.Dispose()
                         ProgressBarControl1.EditValue = 100
                         SimpleButton1.Enabled = True
                         SimpleButton1.Text = "OK"
@@ -315,7 +317,9 @@ Public Class frmGSTR_1_Json
 
                PictureEdit1.Invoke(New Action(
                Sub()
+                   Dim oldImage As Image = PictureEdit1.Image
                    PictureEdit1.Image = Image.FromFile("Images\ok\ok.gif")
+                   If oldImage IsNot Nothing Then oldImage.Dispose()
                    ProgressBarControl1.EditValue = 100
                    SimpleButton1.Enabled = True
                    SimpleButton1.Text = "OK"

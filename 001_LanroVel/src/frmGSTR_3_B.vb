@@ -78,12 +78,18 @@ Public Class frmGSTR_3_B
                                                      End Sub)
                                            Me.Invoke(Sub()
                                                          Try
+                                                             Dim oldImage As Image = PictureEdit1.Image
                                                              PictureEdit1.Image = Image.FromFile("Images\ok\ok.gif")
+                                                             If oldImage IsNot Nothing Then oldImage.Dispose()
                                                              ProgressBarControl1.EditValue = 100
                                                              SimpleButton1.Enabled = True
                                                              SimpleButton1.Text = "OK"
                                                              My.Computer.Audio.Play("Agore\complete.wav", AudioPlayMode.Background)
                                                          Catch ex As Exception
+                                                             ProgressBarControl1.EditValue = 100
+                                                             SimpleButton1.Enabled = True
+                                                             SimpleButton1.Text = "OK"
+                                                             ErrorMessage(ex)
                                                          End Try
                                                      End Sub)
                                        Catch ex As Exception
