@@ -60,6 +60,8 @@ Public Class frmHandler
                 sm.Company_Code = GlobalModule._CompanyCode
                 db.Tbl_StaffMasters.InsertOnSubmit(sm)
                 db.SubmitChanges()
+            Else
+                Application.Exit()
             End If
         Else
             Dim dr As Integer
