@@ -9,10 +9,15 @@ Public Class frmMain
     Private Sub btnRgOffStart_Click(sender As Object, e As EventArgs) Handles btnRgOffStart.Click
         Try
             If txtRgOffUser.Text <> "" And txtRgOffUrl.Text <> "" And txtRgOffKey.Text <> "" Then
-                Rg_Offline_WebSoc = New WebSocket4Net.WebSocket("ws://" & txtRgOffUrl.Text.Trim() & "/wsclient")
-                If Rg_Offline_WebSoc.State = WebSocketState.Open Then
-                    Rg_Offline_WebSoc.Close()
+                If Rg_Offline_WebSoc IsNot Nothing Then
+                    RemoveHandler Rg_Offline_WebSoc.Opened, AddressOf RgOffline_WebSocloggedIn
+                    RemoveHandler Rg_Offline_WebSoc.MessageReceived, AddressOf RgOffline_MessageReceived
+                    RemoveHandler Rg_Offline_WebSoc.Error, AddressOf RgOffline_WebSocError
+                    If Rg_Offline_WebSoc.State = WebSocketState.Open Then
+                        Rg_Offline_WebSoc.Close()
+                    End If
                 End If
+                Rg_Offline_WebSoc = New WebSocket4Net.WebSocket("ws://" & txtRgOffUrl.Text.Trim() & "/wsclient")
                 AddHandler Rg_Offline_WebSoc.Opened, AddressOf RgOffline_WebSocloggedIn
                 AddHandler Rg_Offline_WebSoc.MessageReceived, AddressOf RgOffline_MessageReceived
                 AddHandler Rg_Offline_WebSoc.Error, AddressOf RgOffline_WebSocError
@@ -25,8 +30,9 @@ Public Class frmMain
 
     Private Sub RgOffline_WebSocloggedIn(sender As Object, e As EventArgs)
         Try
+            Dim account As String = CStr(Me.Invoke(Function() txtRgOffUser.Text & "," & txtRgOffKey.Text))
             Dim valuelist As New ArrayList From {
-               New With {.[to] = "", .[from] = "", .errormsg = txtRgOffUser.Text & "," & txtRgOffKey.Text, .status = "", .message = "", .reqid = "", .type = "LOGIN"}
+               New With {.[to] = "", .[from] = "", .errormsg = account, .status = "", .message = "", .reqid = "", .type = "LOGIN"}
            }
             Rg_Offline_WebSoc.Send(Newtonsoft.Json.JsonConvert.SerializeObject(valuelist))
         Catch ex As Exception
@@ -59,9 +65,11 @@ Public Class frmMain
 
                 If type = "LOGIN_RESPONSE" Then
                     If errormsg = "LOGIN_SUCCESS" Then
-                        setreg(_ProductName, "RegUserName", txtRgOffUser.Text)
-                        setreg(_ProductName, "regAPIKey", txtRgOffKey.Text)
-                        setreg(_ProductName, "regURL", txtRgOffUrl.Text)
+                        Me.Invoke(Sub()
+                                      setreg(_ProductName, "RegUserName", txtRgOffUser.Text)
+                                      setreg(_ProductName, "regAPIKey", txtRgOffKey.Text)
+                                      setreg(_ProductName, "regURL", txtRgOffUrl.Text)
+                                  End Sub)
                     End If
                     Dim rcdata = New ArrayList From {
                         New With {.[to] = toid, .[from] = fromid, .errormsg = "", .status = "", .message = data, .reqid = reqid, .type = "RECHARGE_RESPONSE"}
@@ -80,6 +88,8 @@ Public Class frmMain
         Try
             If Rg_Offline_WebSoc.State = WebSocketState.Connecting Then
                 RgOffline_Log = RgOffline_Log.Insert(0, "Unable to Connect to Recharge Grid-->" & DateTime.Now & vbNewLine)
+            Else
+                RgOffline_Log = RgOffline_Log.Insert(0, "Recharge Grid Connection Error-->" & DateTime.Now & vbNewLine)
             End If
         Catch ex As Exception
             RgOffline_Log = RgOffline_Log.Insert(0, DateTime.Now & "Error IN Rg_Offline_WebSoc :" & ex.Message & ex.StackTrace.ToString() & vbNewLine)
