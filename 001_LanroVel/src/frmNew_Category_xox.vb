@@ -46,10 +46,15 @@ Public Class frmNew_Category_xox
             Case Mode.Adjust
             Case Mode.DeleteRow
                 Me.TblExpensesCategoryxoxoTableAdapter.FillBy(Me.DatasetExtra.tblExpensesCategoryxoxo, EditRecordInvoiceID, _CompanyCode)
-                For i = 0 To GridView1.DataRowCount - 1
+                For i = GridView1.DataRowCount - 1 To 0 Step -1
                     GridView1.DeleteRow(i)
-                    SimpleButton1.PerformClick()
                 Next
+                Try
+                    TblExpensesCategoryxoxoBindingSource.EndEdit()
+                    TblExpensesCategoryxoxoTableAdapter.Update(Me.DatasetExtra.tblExpensesCategoryxoxo)
+                Catch ex As Exception
+                    ErrorMessage(ex)
+                End Try
             Case Mode.NewRow
 
         End Select
