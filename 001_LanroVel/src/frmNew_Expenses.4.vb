@@ -36,6 +36,7 @@ Partial Public Class frmNew_Expenses
 
             ' The extra debit row is written only when the box is ticked.
             If CheckEdit1.Checked = True Then
+                Dim firstRow = VBi
                 VBi = New Bank_Balance_Ledger
                 With VBi
                     .Date = DateDateEdit.DateTime
@@ -44,10 +45,9 @@ Partial Public Class frmNew_Expenses
                     .Doc_No = GetCurrentRowValueViaBinding(TblExpensesBindingSource, "Expense ID")
                     .Company_Code = _CompanyCode
                     .identy = Val(LookUpEdit1.EditValue)
-                    .Credit = Val(AmountSpinEdit.EditValue)
-                    ' This is still based on the row read before the first insert, not on the row
-                    ' just saved. For example, 1000 - 200 = 800 while the row above holds 1200.
-                    .Closing_Balance = System.Convert.ToDouble(item.Closing_Balance) + Val(-AmountSpinEdit.EditValue)
+                    .Debit = Val(AmountSpinEdit.EditValue)
+                    ' This is based on the row just saved above. For example, 1200 - 200 = 1000.
+                    .Closing_Balance = System.Convert.ToDouble(firstRow.Closing_Balance) + Val(-AmountSpinEdit.EditValue)
 
                 End With
 
@@ -84,6 +84,7 @@ Partial Public Class frmNew_Expenses
             dbx.SubmitChanges()
 
             If CheckEdit1.Checked = True Then
+                Dim firstRow = VBi
                 VBi = New Business_Balance_Ledger
                 With VBi
                     .Date = DateDateEdit.DateTime
@@ -92,8 +93,8 @@ Partial Public Class frmNew_Expenses
                     .Doc_No = GetCurrentRowValueViaBinding(TblExpensesBindingSource, "Expense ID")
                     .Company_Code = _CompanyCode
                     .Identy = Val(TextEdit1.Text)
-                    .Credit = Val(AmountSpinEdit.EditValue)
-                    .Closing_Balance = System.Convert.ToDouble(item.Closing_Balance) + Val(-AmountSpinEdit.EditValue)
+                    .Debit = Val(AmountSpinEdit.EditValue)
+                    .Closing_Balance = System.Convert.ToDouble(firstRow.Closing_Balance) + Val(-AmountSpinEdit.EditValue)
 
                 End With
 
