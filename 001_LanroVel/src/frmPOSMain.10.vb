@@ -237,7 +237,7 @@ Partial Public Class frmPOSMain
         Try
             ' If the expiry date is missing or cannot be read, the warning is skipped and the sale
             ' goes ahead.
-            If Now >= Convert.ToDateTime(colType, GetRowValue(TileView5, TileViewColumn92)) Then
+            If Now >= Convert.ToDateTime(GetRowValue(TileView5, TileViewColumn92)) Then
                 Msg("W:Keep in mind that item date has been expired!")
             End If
         Catch ex As Exception

@@ -207,7 +207,7 @@ Partial Public Class frmPOSMain
         Try
             ' Expired items are still added, and only a warning is shown. If the expiry value
             ' cannot be converted, no warning appears.
-            If Now >= Convert.ToDateTime(colType, GetRowValue(TileView1, colExpireDate)) Then
+            If Now >= Convert.ToDateTime(GetRowValue(TileView1, colExpireDate)) Then
                 Msg("W:Keep in mind that item date has been expired!")
             End If
         Catch ex As Exception

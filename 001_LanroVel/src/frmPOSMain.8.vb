@@ -253,7 +253,7 @@ asdd:
         GridView5.SetFocusedRowCellValue(colmesure, IIf(GetRowValue(TileView4, TileViewColumn52).ToString = "0", "", GetRowValue(TileView4, TileViewColumn52)))
         Try
             ' Any failure to read the expiry date is ignored. The warning does not block the sale.
-            If Now >= Convert.ToDateTime(colType, GetRowValue(TileView4, TileViewColumn56)) Then
+            If Now >= Convert.ToDateTime(GetRowValue(TileView4, TileViewColumn56)) Then
                 Msg("W:Keep in mind that item date has been expired!")
             End If
         Catch ex As Exception

@@ -195,7 +195,7 @@ Partial Public Class frmPOSMain
         ' A measure of "0" is stored as empty, so no unit is shown beside the quantity.
         GridView5.SetFocusedRowCellValue(colmesure, IIf(GetRowValue(TileView3, TileViewColumn16).ToString = "0", "", GetRowValue(TileView3, TileViewColumn16)))
         Try
-            If Now >= Convert.ToDateTime(colType, GetRowValue(TileView3, TileViewColumn20)) Then
+            If Now >= Convert.ToDateTime(GetRowValue(TileView3, TileViewColumn20)) Then
                 Msg("W:Keep in mind that item date has been expired!")
             End If
         Catch ex As Exception
