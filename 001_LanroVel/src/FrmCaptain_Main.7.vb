@@ -234,8 +234,8 @@ Partial Public Class FrmCaptain_Main
     End Function
 
     Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
-        ' Acts only while globalchangenames is True, and only when the customer's state differs
-        ' from the state last applied, which is kept in Tag.
+        ' Acts only while globalchangenames is True. The tax columns change only when the
+        ' customer's state differs from the state last applied, which is kept in Tag.
         If globalchangenames = True Then
             If LookUpColumn(sender, "State") <> Tag Then
                 ' A customer in the company's state uses CGST and SGST, and the existing rows are
@@ -270,14 +270,12 @@ Partial Public Class FrmCaptain_Main
                     colCGSTAmt_.Tag = False
                 End If
 
-
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
-
                 ' Tag is recorded last. Choosing another customer in the same state then leaves
                 ' the rows and tax columns as they are.
                 Tag = LookUpColumn(sender, "State")
             End If
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
 
         End If
     End Sub

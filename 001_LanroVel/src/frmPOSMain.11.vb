@@ -68,12 +68,12 @@ Partial Public Class frmPOSMain
                     colCGST.Tag = False
                     colCGSTAmt_.Tag = False
                 End If
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
                 ' This is stored only after the columns are switched, so the next change compares
                 ' against the state now in effect.
                 Me.Tag = LookUpColumn(sender, "State")
             End If
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
 
             Try
                 Dim ctx As New DataClasses1DataContext()

@@ -49,8 +49,9 @@ Partial Public Class frmPOSMain1
         If globalchangenames = True Then
 
 
-            ' The control's Tag holds the state of the last chosen customer, so the GST columns,
-            ' tax number and role are reset only when the state changes, not on every pick.
+            ' The control's Tag holds the state of the last chosen customer, so the GST columns
+            ' are reset only when the state changes, not on every pick. The tax number and role
+            ' follow every pick.
             If LookUpColumn(bok, "State") <> Tag Then
 
 
@@ -80,11 +81,10 @@ Partial Public Class frmPOSMain1
 
                 End If
 
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(bok, "GST Tin"))
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(bok, "Role"))
-
                 Tag = LookUpColumn(bok, "State")
             End If
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(bok, "GST Tin"))
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(bok, "Role"))
         End If
         
 
