@@ -154,7 +154,7 @@ Partial Public Class frmPOSMain
         End Try
 
         Try
-            LabelControl10.Text = Convert.ToInt32(IIf((txttotaldata - txtdiscountdata).ToString().Contains("."), (txttotaldata - txtdiscountdata).ToString(), (txttotaldata - txtdiscountdata).ToString() + ".00")).ToString
+            LabelControl10.Text = Convert.ToInt32(Convert.ToDouble(IIf((txttotaldata - txtdiscountdata).ToString().Contains("."), (txttotaldata - txtdiscountdata).ToString(), (txttotaldata - txtdiscountdata).ToString() + ".00"))).ToString
         Catch ex As Exception
 
         End Try
@@ -318,13 +318,10 @@ Partial Public Class frmPOSMain
             TileView3.ActiveFilterString = ""
             TileView4.ActiveFilterString = ""
             TileView5.ActiveFilterString = ""
-            If TextEdit1.Text = "" Then
-
-                Me.TileView1.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                Me.TileView3.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                Me.TileView4.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                Me.TileView5.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-            End If
+            Me.TileView1.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            Me.TileView3.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            Me.TileView4.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            Me.TileView5.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
 
         Catch ex As Exception
 
@@ -340,7 +337,7 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Public Sub belvivex()
         Dim BParameter = TileView1.ActiveFilterString
-        TileView1.ActiveFilterString = "StartsWith([id], " + (CType(GridLookUpEdit1.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View).GetFocusedRowCellValue("id").ToString + ")"
+        TileView1.ActiveFilterString = "[id] = " + (CType(GridLookUpEdit1.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View).GetFocusedRowCellValue("id").ToString
         If TileView1.DataRowCount = 0 Then
             Msg("First enter search criteria")
         Else
@@ -356,7 +353,7 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Public Sub belvivex1()
         Dim BParameter = TileView3.ActiveFilterString
-        TileView3.ActiveFilterString = "StartsWith([id], " + (CType(GridLookUpEdit1.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View).GetFocusedRowCellValue("id").ToString + ")"
+        TileView3.ActiveFilterString = "[id] = " + (CType(GridLookUpEdit1.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View).GetFocusedRowCellValue("id").ToString
         If TileView3.DataRowCount = 0 Then
             Msg("First enter search criteria")
         Else

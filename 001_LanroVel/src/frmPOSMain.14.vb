@@ -29,7 +29,7 @@ Partial Public Class frmPOSMain
         ' The current filter is saved and put back at the end, in both branches, so the search by
         ' id does not stay on the tiles.
         Dim ck As String = TileView4.ActiveFilterString
-        TileView4.ActiveFilterString = "StartsWith([id], " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString & ")"
+        TileView4.ActiveFilterString = "[id] = " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString
 
         If TileView4.DataRowCount = 0 Then
             Msg("First enter search criteria")
@@ -47,7 +47,7 @@ Partial Public Class frmPOSMain
 
     Public Sub jigar3()
         Dim ck As String = TileView5.ActiveFilterString
-        TileView5.ActiveFilterString = "StartsWith([id], " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString & ")"
+        TileView5.ActiveFilterString = "[id] = " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString
 
         If TileView5.DataRowCount = 0 Then
             Msg("First enter search criteria")

@@ -75,7 +75,7 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Friend Shared Sub jigar(TileView1 As TileView, GridLookUpEdit1 As GridLookUpEdit, TileView1_ItemClick As Action, TextEdit2 As TextEdit)
         Dim ck As String = TileView1.ActiveFilterString
-        TileView1.ActiveFilterString = "StartsWith([id], " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString & ")"
+        TileView1.ActiveFilterString = "[id] = " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString
 
         If TileView1.DataRowCount = 0 Then
             Msg("First enter search criteria")

@@ -67,7 +67,7 @@ Partial Public Class frmPOSMain1
         End Try
 
         Try
-            LabelControl10.Text = Convert.ToInt32(IIf((TOTALTAXAMT - OVERALLDISC).ToString.Contains("."), (TOTALTAXAMT - OVERALLDISC).ToString, (TOTALTAXAMT - OVERALLDISC).ToString & ".00")).ToString
+            LabelControl10.Text = Convert.ToInt32(Convert.ToDouble(IIf((TOTALTAXAMT - OVERALLDISC).ToString.Contains("."), (TOTALTAXAMT - OVERALLDISC).ToString, (TOTALTAXAMT - OVERALLDISC).ToString & ".00"))).ToString
         Catch ex As Exception
 
         End Try
@@ -250,12 +250,10 @@ Partial Public Class frmPOSMain1
             TileView3.ActiveFilterString = ""
             TileView4.ActiveFilterString = ""
             TileView5.ActiveFilterString = ""
-            If TextEdit1.Text = "" Then
-                TileView1.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" + TextEdit1.Text + "%'")
-                TileView3.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" + TextEdit1.Text + "%'")
-                TileView4.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" + TextEdit1.Text + "%'")
-                TileView5.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" + TextEdit1.Text + "%'")
-            End If
+            TileView1.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" + TextEdit1.Text + "%'")
+            TileView3.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" + TextEdit1.Text + "%'")
+            TileView4.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" + TextEdit1.Text + "%'")
+            TileView5.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" + TextEdit1.Text + "%'")
         Catch ex As Exception
 
         End Try
@@ -267,7 +265,7 @@ Partial Public Class frmPOSMain1
     ''' </summary>
     Sub belvivex()
         Dim currentfilter As String = TileView1.ActiveFilterString
-        TileView1.ActiveFilterString = "StartsWith([id], " + GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString() + ")"
+        TileView1.ActiveFilterString = "[id] = " + GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString()
 
         If TileView1.DataRowCount = 0 Then
             Msg("First enter search criteria")
@@ -281,7 +279,7 @@ Partial Public Class frmPOSMain1
 
     Sub belvivex1()
         Dim currentfilter As String = TileView3.ActiveFilterString
-        TileView3.ActiveFilterString = "StartsWith([id], " + GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString() + ")"
+        TileView3.ActiveFilterString = "[id] = " + GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString()
 
         If TileView3.DataRowCount = 0 Then
             Msg("First enter search criteria")
@@ -295,7 +293,7 @@ Partial Public Class frmPOSMain1
 
     Sub belvivex2()
         Dim currentfilter As String = TileView4.ActiveFilterString
-        TileView4.ActiveFilterString = "StartsWith([id], " + GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString() + ")"
+        TileView4.ActiveFilterString = "[id] = " + GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString()
 
         If TileView4.DataRowCount = 0 Then
             Msg("First enter search criteria")
