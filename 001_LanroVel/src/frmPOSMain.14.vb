@@ -238,10 +238,10 @@ Partial Public Class frmPOSMain
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
             Try
                 GridLookUpEdit2.Text = ""
-                TileView1.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView3.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView4.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView5.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
+                TileView1.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Brand] LIKE %''%")
+                TileView3.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Brand] LIKE %''%")
+                TileView4.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Brand] LIKE %''%")
+                TileView5.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Brand] LIKE %''%")
             Catch ex As Exception
 
             End Try
