@@ -157,13 +157,13 @@ Partial Public Class frmPOSMain
                             End With
 
                             db.Park_List1s.InsertOnSubmit(L_Park_List)
-                            ' Each line is submitted on its own. If a later row fails, the lines
-                            ' already submitted stay saved and the remaining rows are not written.
-                            db.SubmitChanges()
+                            ' Lines are queued here and submitted together after the loop, so
+                            ' either all new lines are saved or none are.
 
 
                         End If
                     Next
+                    db.SubmitChanges()
                     If ChkKotPrint.Checked Then
                         ' The kitchen ticket is printed for the KOT number taken from the last new
                         ' row.
@@ -279,11 +279,11 @@ Partial Public Class frmPOSMain
                             End With
 
                             db.Park_List1s.InsertOnSubmit(L_Park_List)
-                            db.SubmitChanges()
 
 
                         End If
                     Next
+                    db.SubmitChanges()
                     ' Prints for the KOT number of the last new row, or 0 if no row had invoice
                     ' code "0".
                     If ChkKotPrint.Checked Then
@@ -306,12 +306,12 @@ Partial Public Class frmPOSMain
                             ' This status marks the table as occupied.
                             .Type = "Running Table"
                         End With
-                        ' A failure while saving the table status is not reported, and the table
-                        ' list is still refilled.
+                        ' A failure while saving the table status is passed to the catch below,
+                        ' and the table list is not refilled.
                         Try
                             table_2.SubmitChanges()
                         Catch
-
+                            Throw
                         End Try
 
                         ' Reloads the company's table list so the form reflects the new status.

@@ -228,7 +228,7 @@ Partial Public Class frmPOSMain1
 
                 A.Parks.InsertOnSubmit(newJVMails)
                 ' The header is committed on its own before any line, so a failure in the loop
-                ' leaves the header and the earlier lines saved.
+                ' leaves the header saved.
                 A.SubmitChanges()
                 '<-----------------------------------SECOND TABLE BILL LIST--------------------------------------------------------->
                 For i As Integer = 0 To Me.GridView5.DataRowCount - 1
@@ -261,11 +261,11 @@ Partial Public Class frmPOSMain1
 
                     End With
                     A.Park_List1s.InsertOnSubmit(w)
-                    ' Each line is submitted separately, so lines are stored one by one in grid
-                    ' order.
-                    A.SubmitChanges()
+                    ' Lines are queued here and submitted together after the loop, so either all
+                    ' lines are saved or none are.
 
                 Next
+                A.SubmitChanges()
 
             Catch ex As Exception
                 System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "Pos Save Park 2" & System.Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
