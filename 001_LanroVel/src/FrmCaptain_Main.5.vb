@@ -86,6 +86,7 @@ Partial Public Class FrmCaptain_Main
             rr.ShowPreviewDialog()
 
         Catch ex As Exception
+            WaitStop()
             Dim DayTime As String = Application.StartupPath & "\\Setting\\log.txt"
             File.AppendAllText(DayTime, Environment.NewLine & "Pos  Reprot Kitchen1 Reprot" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

@@ -42,6 +42,7 @@ Partial Public Class frmPOSMain
                 IO.File.AppendAllText(File, Environment.NewLine & "Pos Reprot Kitchen Print" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             End Try
         Catch ex As Exception
+            Call WaitStop()
             Dim File As String = Application.StartupPath & "\\Setting\\log.txt"
             IO.File.AppendAllText(File, Environment.NewLine & "Pos  Reprot Kitchen1 Reprot" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -161,9 +162,9 @@ Partial Public Class frmPOSMain
         PnlPaymentOption.Top = (Me.Size.Height / 2) - (PnlPaymentOption.Size.Height / 2) - 20
         PnlShortcut.Left = (Me.Size.Width / 2) - (PnlShortcut.Size.Width / 2)
         PnlShortcut.Top = (Me.Size.Height / 2) - (PnlShortcut.Size.Height / 2) - 20
-        ' PnlTableType is placed using PnlShortcut's size, not its own.
-        PnlTableType.Left = (Me.Size.Width / 2) - (PnlShortcut.Size.Width / 2)
-        PnlTableType.Top = (Me.Size.Height / 2) - (PnlShortcut.Size.Height / 2) - 20
+        ' PnlTableType is placed using its own size.
+        PnlTableType.Left = (Me.Size.Width / 2) - (PnlTableType.Size.Width / 2)
+        PnlTableType.Top = (Me.Size.Height / 2) - (PnlTableType.Size.Height / 2) - 20
     End Sub
 
     ''' <summary>
