@@ -108,6 +108,7 @@ Partial Public Class frmPOSMain
                         ' are still written below.
                         If query Is Nothing Then
                         Else
+                            Dim runningBalance As Double = Convert.ToDouble(query.Closing_Balance)
                             For Each row12 As DataRow In dtDetail.Rows
                                 Dim insert As New Business_Balance_Ledger
                                 ' ONAC and LAY OFF payments get no ledger credit and no receipt.
@@ -129,7 +130,8 @@ Partial Public Class frmPOSMain
                                         .Credit = Convert.ToDouble(row12("Amount"))
                                         ' New balance is the previous closing balance plus this
                                         ' payment. For example, 500 plus 200 gives 700.
-                                        .Closing_Balance = Convert.ToDouble(query.Closing_Balance) + Convert.ToDouble(row12("Amount"))
+                                        runningBalance = runningBalance + Convert.ToDouble(row12("Amount"))
+                                        .Closing_Balance = runningBalance
 
                                     End With
                                     db1.Business_Balance_Ledgers.InsertOnSubmit(insert)

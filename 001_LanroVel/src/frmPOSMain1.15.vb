@@ -110,6 +110,7 @@ Partial Public Class frmPOSMain1
                                     End With
                                     db1.Business_Balance_Ledgers.InsertOnSubmit(glt)
                                     db1.SubmitChanges()
+                                    bb = glt
                                 End If
 
                             Next
