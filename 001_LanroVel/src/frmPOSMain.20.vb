@@ -54,9 +54,8 @@ Partial Public Class frmPOSMain
             ' months(2).
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Month", months(Date.Now.Month - 1))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", DateTime.Now.Year)
-            ' Each save step has its own Try, so a failure is logged and shown but the later steps
-            ' still run. For example, the items are still written even if the invoice update
-            ' failed.
+            ' Each save step has its own Try, so a failure is logged and shown. If the invoice
+            ' update fails, the later steps are skipped so no items are written against it.
             Try
                 Me.Validate()
                 Me.CompanyBindingSource.EndEdit()
@@ -76,6 +75,7 @@ Partial Public Class frmPOSMain
             Catch ex As Exception
                 IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Exit Sub
 
             End Try
             ' The id is read only after the invoice row has gone through its update, and it is
@@ -116,7 +116,7 @@ Partial Public Class frmPOSMain
                                 i.Company_Code = _CompanyCode Select i
 
                     If Not rc2 Is Nothing Then
-                        For Each rec In rc2
+                        For Each rec In rc2.ToList()
                             db.Park_List1s.DeleteOnSubmit(rec)
                             ' Changes are submitted after each row, so rows deleted before a
                             ' failure stay deleted.
@@ -138,7 +138,7 @@ Partial Public Class frmPOSMain
                                 i.Company_Code = _CompanyCode Select i
 
                     If Not rc3 Is Nothing Then
-                        For Each rec In rc3
+                        For Each rec In rc3.ToList()
                             db.Kot_EntryLists.DeleteOnSubmit(rec)
                             db.SubmitChanges()
                         Next
@@ -156,12 +156,13 @@ Partial Public Class frmPOSMain
     Public Sub FillCheque()
         Try
             Dim dt As New DataTable
-            Dim nCon As New SqlClient.SqlConnection(con)
-            nCon.Open()
-            Dim selectCMD As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", nCon)
+            Using nCon As New SqlClient.SqlConnection(con)
+                nCon.Open()
+                Dim selectCMD As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", nCon)
 
-            Using SDA As SqlDataAdapter = New SqlDataAdapter(selectCMD)
-                SDA.Fill(dt)
+                Using SDA As SqlDataAdapter = New SqlDataAdapter(selectCMD)
+                    SDA.Fill(dt)
+                End Using
             End Using
             ' The list is cleared first so repeated calls do not duplicate entries. DISTINCT keeps
             ' each Detail once even when several pay types share it.
@@ -177,12 +178,13 @@ Partial Public Class frmPOSMain
     Public Sub FillWallet()
         Try
             Dim dt As New DataTable
-            Dim nCon As New SqlClient.SqlConnection(con)
-            nCon.Open()
-            Dim selectCMD As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", nCon)
+            Using nCon As New SqlClient.SqlConnection(con)
+                nCon.Open()
+                Dim selectCMD As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", nCon)
 
-            Using SDA As SqlDataAdapter = New SqlDataAdapter(selectCMD)
-                SDA.Fill(dt)
+                Using SDA As SqlDataAdapter = New SqlDataAdapter(selectCMD)
+                    SDA.Fill(dt)
+                End Using
             End Using
             ' The list is cleared first so repeated calls do not add duplicate wallet names.
             CmbWallet.Properties.Items.Clear()

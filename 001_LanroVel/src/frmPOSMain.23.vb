@@ -212,7 +212,7 @@ Partial Public Class frmPOSMain
                                              Where i.Company_Code = _CompanyCode
                                              Select i
             If AC IsNot Nothing Then
-                For Each ParkRow As Park In AC
+                For Each ParkRow As Park In AC.ToList()
                     T.Parks.DeleteOnSubmit(ParkRow)
                     ' Each deletion is submitted on its own. A failure partway leaves earlier rows
                     ' deleted, skips the remaining tables, and skips Get_KotNo.
@@ -223,7 +223,7 @@ Partial Public Class frmPOSMain
                                                     Where (i.Company_Code = _CompanyCode)
                                                     Select i
             If ABc IsNot Nothing Then
-                For Each ListRow As Park_List1 In ABc
+                For Each ListRow As Park_List1 In ABc.ToList()
                     T.Park_List1s.DeleteOnSubmit(ListRow)
                     T.SubmitChanges()
                 Next
@@ -233,7 +233,7 @@ Partial Public Class frmPOSMain
                                                    Where (i.Company_Code = _CompanyCode)
                                                    Select i)
             If Not Fa Is Nothing Then
-                For Each KotRow As Kot_Entry In Fa
+                For Each KotRow As Kot_Entry In Fa.ToList()
                     T.Kot_Entries.DeleteOnSubmit(KotRow)
                     T.SubmitChanges()
                 Next
@@ -243,7 +243,7 @@ Partial Public Class frmPOSMain
                                                         Where (i.Company_Code = _CompanyCode)
                                                         Select i)
             If Not Aba Is Nothing Then
-                For Each KotListRow As Kot_EntryList In Aba
+                For Each KotListRow As Kot_EntryList In Aba.ToList()
                     T.Kot_EntryLists.DeleteOnSubmit(KotListRow)
                     T.SubmitChanges()
                 Next

@@ -154,7 +154,7 @@ Partial Public Class frmPOSMain
                     If Not mb Is Nothing Then
                         ' Each deletion is submitted on its own. A failure partway leaves the
                         ' earlier rows deleted, and the handler below ignores the error.
-                        For Each i21 In mb
+                        For Each i21 In mb.ToList()
                             db3dratenexx.Park_List1s.DeleteOnSubmit(i21)
                             db3dratenexx.SubmitChanges()
                         Next
@@ -172,7 +172,7 @@ Partial Public Class frmPOSMain
                     Dim mbz = From i In db3dratenexx.Kot_EntryLists.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
 
                     If Not mbz Is Nothing Then
-                        For Each i21 In mbz
+                        For Each i21 In mbz.ToList()
                             db3dratenexx.Kot_EntryLists.DeleteOnSubmit(i21)
                             db3dratenexx.SubmitChanges()
                         Next

@@ -220,6 +220,7 @@ Partial Public Class frmPOSMain1
             Catch ex As Exception
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Exit Sub
             End Try
             ' Item rows are stamped with the id of the invoice just updated. The invoice must
             ' therefore be saved before the items.
@@ -244,11 +245,12 @@ Partial Public Class frmPOSMain1
     Sub FillCheque()
         Try
             Dim Dt As New DataTable
-            Dim conn As New SqlConnection(con)
-            conn.Open()
-            Dim cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", conn)
-            Using adp As New SqlDataAdapter(cmd)
-                adp.Fill(Dt)
+            Using conn As New SqlConnection(con)
+                conn.Open()
+                Dim cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", conn)
+                Using adp As New SqlDataAdapter(cmd)
+                    adp.Fill(Dt)
+                End Using
             End Using
             ' The list is cleared first so repeated calls do not duplicate entries. Bank names
             ' come from every company's cheque and card payments.

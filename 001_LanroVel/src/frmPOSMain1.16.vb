@@ -13,11 +13,12 @@ Partial Public Class frmPOSMain1
     Public Sub FillWallet()
         Try
             Dim dtWallet As New DataTable
-            Dim SqlConn As New SqlConnection(con)
-            SqlConn.Open()
-            Dim SqlCmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", SqlConn)
-            Using da As New SqlDataAdapter(SqlCmd)
-                da.Fill(dtWallet)
+            Using SqlConn As New SqlConnection(con)
+                SqlConn.Open()
+                Dim SqlCmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", SqlConn)
+                Using da As New SqlDataAdapter(SqlCmd)
+                    da.Fill(dtWallet)
+                End Using
             End Using
 
             ' Clearing first keeps repeated calls from stacking duplicate wallets. DISTINCT
