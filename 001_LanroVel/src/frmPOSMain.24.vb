@@ -57,10 +57,11 @@ Partial Public Class frmPOSMain
                 If GblType.ToLower = "table" Then
 
                     Dim s As New DataClasses1DataContext
-                    ' When no held order matches this table, order type and company, Item(0)
-                    ' throws. The inner Catch logs it and the grid is left as it was. Table_ID is
+                    ' When no held order matches this table, order type and company, myobj is
+                    ' Nothing: a held order loaded before is taken off the bill, items entered
+                    ' for the new order stay, and the order type is set. Table_ID is
                     ' cast to Double? so it can be compared with Val of the lookup value.
-                    Dim myobj As Park = (From i In s.Parks Where ((CType(i.Table_ID, Double?) = Val(Me.cmdTable.EditValue)) And i.OrderType = GblType And i.Company_Code = _CompanyCode) Select i).ToList.Item(0)
+                    Dim myobj As Park = (From i In s.Parks Where ((CType(i.Table_ID, Double?) = Val(Me.cmdTable.EditValue)) And i.OrderType = GblType And i.Company_Code = _CompanyCode) Select i).FirstOrDefault
                     If myobj IsNot Nothing Then
                         Invoice_No1 = myobj.Invoice_ID
                         Dim dtNew = From i As Park_List1 In s.Park_List1s
@@ -122,6 +123,12 @@ Partial Public Class frmPOSMain
                         Me.LookUpEdit1.EditValue = myobj.Business_Name
 
                         Exit Sub
+                    Else
+                        If Invoice_No1 <> "" Then
+                            Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
+                            Invoice_No1 = ""
+                        End If
+                        Me.CmbOrderType.Text = GblType
                     End If
 
                 Else
