@@ -43,8 +43,8 @@ Partial Public Class frmPOSMain
                             .Type = Me.ComboBoxEdit3.Text
 
                         End With
-                        ' A failed SubmitChanges is swallowed here: the panel stays open,
-                        ' lblOldType keeps its text, and nothing is logged.
+                        ' A failed SubmitChanges is logged and reported here: the panel stays open
+                        ' and lblOldType keeps its text.
                         Try
 
                             db.SubmitChanges()
@@ -53,7 +53,9 @@ Partial Public Class frmPOSMain
 
                             PnlTableType.Visible = False
                             lblOldType.Text = ""
-                        Catch
+                        Catch ex As Exception
+                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS  SimpleButton31_Click SubmitChanges" & Environment.NewLine & ex.Message.ToString & ex.StackTrace)
+                            XtraMessageBox.Show("Could not save the table type." & Environment.NewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
 
                     End If
