@@ -53,9 +53,9 @@ Partial Public Class frmPOSMain
     Private Sub Fill_SaleAmt()
         Try
             Dim dt As New DataTable
-            Dim Sqlcon As New SqlConnection(con)
+            Using Sqlcon As New SqlConnection(con)
             Sqlcon.Open()
-            Dim cmd As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code],Counter_Name from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate and [Company Code]=@CompanyCode group by [Invoice Date],[Company Code],Counter_Name", Sqlcon)
+            Dim cmd As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code] from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate and [Company Code]=@CompanyCode group by [Invoice Date],[Company Code]", Sqlcon)
             ' The fixed yyyy-MM-dd format keeps the date text independent of the machine's
             ' culture.
             cmd.Parameters.AddWithValue("@InvoiceDate", Date.Now.Date.ToString("yyyy-MM-dd"))
@@ -63,7 +63,7 @@ Partial Public Class frmPOSMain
             Using da = New Data.SqlClient.SqlDataAdapter(cmd)
                 da.Fill(dt)
             End Using
-            ' The grouping gives one row per counter, and the caption takes row 0. With no
+            ' The grouping gives one row for the day, and the caption takes row 0. With no
             ' invoices today there are no rows, and the caption keeps its old text.
             If dt.Rows.Count > 0 Then
                 ' Convert.ToInt32 rounds to whole rupees, with halves going to the even number:
@@ -91,6 +91,7 @@ Partial Public Class frmPOSMain
                 GblCashAmount = Convert.ToDouble(dt.Rows(0).Item("Closing_Amount"))
             End If
             Sqlcon.Close()
+            End Using
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\" + "log.txt",
                                Environment.NewLine + "POS Fill Sale Amt" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -23,11 +23,11 @@ Partial Public Class frmPOSMain1
         Try
             Dim dt As New DataTable
 
-            Dim cn As New SqlConnection(con)
+            Using cn As New SqlConnection(con)
             cn.Open()
-            ' Grouping by date, company and counter can return several rows; only the first one
-            ' reaches the button caption.
-            Dim dacc As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code],Counter_Name from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate group by [Invoice Date],[Company Code],Counter_Name", cn)
+            ' Grouping by date and company gives one row for the day's sales of each company; only
+            ' the first one reaches the button caption.
+            Dim dacc As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code] from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate group by [Invoice Date],[Company Code]", cn)
             ' The date goes in as yyyy-MM-dd text, so the match does not depend on the client
             ' culture.
             dacc.Parameters.AddWithValue("@InvoiceDate", Date.Now.Date.ToString("yyyy-MM-dd"))
@@ -60,6 +60,7 @@ Partial Public Class frmPOSMain1
             End If
 
             cn.Close()
+            End Using
         Catch ex As Exception
             ' Any failure above ends the method here, so both captions keep their earlier text.
             ' The error is appended to the log file and not raised again.
