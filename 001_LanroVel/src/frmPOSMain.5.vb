@@ -66,8 +66,8 @@ Partial Public Class frmPOSMain
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", Date.Now.Year)
 
 
-            ' Each database step has its own handler that logs the error and shows it, then
-            ' carries on. A failed step does not stop the later ones.
+            ' Each database step has its own handler that logs the error and shows it. A failed
+            ' invoice header update stops the save; other failed steps do not stop the later ones.
             Try
                 Me.Validate()
                 Me.CompanyBindingSource.EndEdit()
@@ -92,6 +92,7 @@ Partial Public Class frmPOSMain
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
                 ErrorMessage(ex)
+                Exit Sub
             End Try
 
 
@@ -116,7 +117,7 @@ Partial Public Class frmPOSMain
             If CmbOrderType.Text = "Table" Then
                 Dim dbx As New NewsDBMLDataContext
                 ' The table must exist in tblTable_Masters. With no match, indexing the empty list
-                ' throws, and the outer handler logs it and skips the cleanup and printing.
+                ' throws, and the outer handler logs and shows it and skips the cleanup and printing.
                 Dim abcx As tblTable_Master = (From i In dbx.tblTable_Masters Where i.Table_Name = GblTableName And i.Table_ID = Convert.ToInt32(GblTableId)).ToList()(0)
 
                 If ChkISPaid.Checked Then
@@ -131,7 +132,9 @@ Partial Public Class frmPOSMain
                 Try
                     dbx.SubmitChanges()
 
-                Catch
+                Catch ex As Exception
+                    File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Table" & Environment.NewLine & ex.ToString())
+                    ErrorMessage(ex)
                 End Try
             End If
             Try
@@ -153,7 +156,7 @@ Partial Public Class frmPOSMain
 
                     If Not mb Is Nothing Then
                         ' Each deletion is submitted on its own. A failure partway leaves the
-                        ' earlier rows deleted, and the handler below ignores the error.
+                        ' earlier rows deleted, and the handler below logs the error and shows it.
                         For Each i21 In mb.ToList()
                             db3dratenexx.Park_List1s.DeleteOnSubmit(i21)
                             db3dratenexx.SubmitChanges()
@@ -181,7 +184,8 @@ Partial Public Class frmPOSMain
 
                 End If
             Catch ex As Exception
-
+                File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Park" & Environment.NewLine & ex.ToString())
+                ErrorMessage(ex)
             End Try
 
 
@@ -193,6 +197,7 @@ Partial Public Class frmPOSMain
             End If
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
 
         End Try
 
@@ -205,6 +210,7 @@ Partial Public Class frmPOSMain
 
             WaitStart()
             Dim rpt As Object
+            Try
 
 
             ' The receipt layout comes from the "regposwiprint" setting, "0" to "6". Any other
@@ -228,6 +234,10 @@ Partial Public Class frmPOSMain
             Else
                 rpt = New POS_Sale_Report(id)
             End If
+            Catch
+                WaitStop()
+                Throw
+            End Try
 
             Dim printTool As New ReportPrintTool(rpt)
 

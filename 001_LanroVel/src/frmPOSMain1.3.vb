@@ -90,8 +90,8 @@ Partial Public Class frmPOSMain1
             ' The array is zero-based, so March (3) reads index 2.
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Month", month(DateTime.Now.Month - 1))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", DateTime.Now.Year)
-            ' Each save stage has its own Try. A failure is logged and shown, and the next stage
-            ' still runs.
+            ' Each save stage has its own Try. A failure is logged and shown. A failed invoice
+            ' update stops the save; after other failures the next stage still runs.
             Try
                 Me.Validate()
                 Me.CompanyBindingSource.EndEdit()
@@ -111,6 +111,7 @@ Partial Public Class frmPOSMain1
             Catch ex As Exception
                 File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Pos Save2" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Exit Sub
             End Try
 
             ' The id is read only after the Sale_Invoice update above, so every item row gets the
@@ -135,8 +136,9 @@ Partial Public Class frmPOSMain1
                 Msg("Successfully Saved....")
             End If
         Catch ex As Exception
-            ' Errors reaching this handler are only written to the log. No message is shown.
+            ' Errors reaching this handler are written to the log and shown.
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Pos Save" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
 
         End Try
 
@@ -146,6 +148,7 @@ Partial Public Class frmPOSMain1
         Try
             WaitStart()
             Dim report
+            Try
             ' The template comes from the value getreg returns. Values other than "0" to "5" use
             ' POS_Sale_Report.
             Dim wr = getreg(_ProductName, "regposwiprint")
@@ -164,6 +167,10 @@ Partial Public Class frmPOSMain1
             Else
                 report = New POS_Sale_Report(id)
             End If
+            Catch
+                WaitStop()
+                Throw
+            End Try
             Dim tool As New ReportPrintTool(report)
             WaitStop()
             Try
