@@ -488,8 +488,8 @@ Partial Class FrmCaptain_Main
         Me.GridColumn9.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
         Me.GridColumn9.FieldName = "GridColumn9"
         Me.GridColumn9.Name = "GridColumn9"
-        Me.GridColumn9.UnboundExpression = "ToInt([CESS] + [CGST] + [IGST] + [SGST])"
-        Me.GridColumn9.UnboundType = DevExpress.Data.UnboundColumnType.[String]
+        Me.GridColumn9.UnboundExpression = "[CESS] + [CGST] + [IGST] + [SGST]"
+        Me.GridColumn9.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
         Me.GridColumn9.Width = 68
         '
         'colwithoutGSTTotal

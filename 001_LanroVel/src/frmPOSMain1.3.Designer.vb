@@ -686,8 +686,8 @@ Partial Class frmPOSMain1
         Me.GridColumn9.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
         Me.GridColumn9.FieldName = "GridColumn9"
         Me.GridColumn9.Name = "GridColumn9"
-        Me.GridColumn9.UnboundExpression = "ToInt([CESS] + [CGST] + [IGST] + [SGST])"
-        Me.GridColumn9.UnboundType = DevExpress.Data.UnboundColumnType.[String]
+        Me.GridColumn9.UnboundExpression = "[CESS] + [CGST] + [IGST] + [SGST]"
+        Me.GridColumn9.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
         Me.GridColumn9.Visible = True
         Me.GridColumn9.VisibleIndex = 6
         Me.GridColumn9.Width = 117
