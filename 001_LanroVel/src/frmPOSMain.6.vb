@@ -28,11 +28,11 @@ Partial Public Class frmPOSMain
         Dim rrrResult = GetRowValue(GridView5, colTaxableValues)
 
         SetRowValue(GridView5, colwithoutGSTTotal, (GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTotalDiscount))
-        SetRowValue(GridView5, colWithoutGSTDiscount, (GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTaxableValues))
         SetRowValue(GridView5, stablerate, GetRowValue(GridView5, colWithoutGSTRate_New))
         ' Taxable value is the rate times quantity, less the line discount. For example, rate 100,
         ' quantity 2 and discount 10 give 190.
         SetRowValue(GridView5, colTaxableValues, (GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTotalDiscount))
+        SetRowValue(GridView5, colWithoutGSTDiscount, (GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTaxableValues))
 
 
         Dim TotalTaxPercent = GetRowValue(GridView5, colIGST) + GetRowValue(GridView5, colCGST) + GetRowValue(GridView5, colSGST) + GetRowValue(GridView5, colCESS)

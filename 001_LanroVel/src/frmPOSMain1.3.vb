@@ -206,13 +206,13 @@ Partial Public Class frmPOSMain1
         Dim afterdis4 As Object = GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)
         Dim afterdis3 As Object = GetRowValue(GridView5, colTaxableValues)
         SetRowValue(GridView5, colwithoutGSTTotal, GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity) - GetRowValue(GridView5, colTotalDiscount))
-        SetRowValue(GridView5, colWithoutGSTDiscount, GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity) - GetRowValue(GridView5, colTaxableValues))
 
         SetRowValue(GridView5, stablerate, GetRowValue(GridView5, colWithoutGSTRate_New))
 
         ' stablerate is set just above from the rate without GST, so taxable is that rate times
         ' quantity minus the total discount. For example, 100 × 3 − 15 = 285.
         SetRowValue(GridView5, colTaxableValues, GetRowValue(GridView5, stablerate) * GetRowValue(GridView5, colQuantity) - GetRowValue(GridView5, colTotalDiscount))
+        SetRowValue(GridView5, colWithoutGSTDiscount, GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity) - GetRowValue(GridView5, colTaxableValues))
 
         Dim gstper As Object = GetRowValue(GridView5, colIGST) + GetRowValue(GridView5, colCGST) + GetRowValue(GridView5, colSGST) + GetRowValue(GridView5, colCESS)
         ' Backs the tax out of a tax-inclusive amount: rate 118 × quantity 1, no discount, 18%
