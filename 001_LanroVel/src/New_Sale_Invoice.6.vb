@@ -18,30 +18,31 @@ Partial Public Class New_Sale_Invoice
 
     Private Sub WindowsUIButtonPanel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
-            ' Any exception in this block, such as non-numeric text in the boxes, is swallowed by
-            ' the outer catch, and cells already written stay in the row.
+            ' Any exception in this block, such as non-numeric text in the boxes, is shown by the
+            ' outer catch. The boxes are read before the first cell is written.
             If txtBillAmt.Text.ToString.Trim() <> "" And txtRate.Text.ToString.Trim() <> "" Then
                 Dim xouantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 ' A zero quantity leaves the row untouched, but the lines after this block still
                 ' clear the inputs and close the panel.
                 If xouantity <> "0" Then
-                    SetRowValue(GridView1, colQuantity, "1")
-                    ' This is a provisional total. The recomputed sum further down overwrites it,
-                    ' and this value stays only if that step throws.
-                    SetRowValue(GridView1, colTotalAmt_, Math.Round(System.Convert.ToDouble(Me.txtBillAmt.Text.ToString), 2))
-
                     Dim xodiscount As Double
                     Dim Ototal As Double = 0
                     Dim x1TotalDIS As Double = 0
                     'count total 
                     Ototal = System.Convert.ToDouble(Me.txtBillAmt.Text.ToString) / (1 + (((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")))) / 100))
+                    Dim xoRate As Double = Math.Round(System.Convert.ToDouble(Me.txtRate.Text.ToString), 2)
+
+                    SetRowValue(GridView1, colQuantity, "1")
+                    ' This is a provisional total. The recomputed sum further down overwrites it,
+                    ' and this value stays only if that step throws.
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(System.Convert.ToDouble(Me.txtBillAmt.Text.ToString), 2))
 
                     ' Ototal removes tax from the bill: bill / (1 + sum of the four rates / 100).
                     ' For example, 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100. It is stored
                     ' as a two-decimal string, so the tax amounts below use the rounded value.
                     SetRowValue(GridView1, colTaxableValues, System.Convert.ToDouble(Ototal).ToString("F"))
 
-                    SetRowValue(GridView1, col1rate, Math.Round(System.Convert.ToDouble(Me.txtRate.Text.ToString), 2))
+                    SetRowValue(GridView1, col1rate, xoRate)
                     ' The discount is the amount by which the rate exceeds the pre-tax value, e.g.
                     ' rate 120 and taxable 100 give 20. Both cells are read back from the row, so
                     ' they must be written above first.
@@ -130,7 +131,7 @@ Partial Public Class New_Sale_Invoice
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
