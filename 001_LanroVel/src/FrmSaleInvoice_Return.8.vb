@@ -6,7 +6,7 @@ Partial Public Class FrmSaleInvoice_Return
     ''' which discount cell is taken as entered: the unit discount or the total discount.
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
-        If TextEdit13.Text.ToString.Trim <> "" Then
+        If TextEdit13.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, Nothing) Then
             ' With any other column focused, no discount cell is rewritten, but the tax amounts
             ' and line total below are still recalculated.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
@@ -124,7 +124,7 @@ Partial Public Class FrmSaleInvoice_Return
     ''' the gross, and the amount net of that percentage is split out.
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
-        If TextEdit14.Text.ToString.Trim <> "" Then
+        If TextEdit14.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString, Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 Dim str As Integer = GetRowValue(GridView1, colQuantity)
 
@@ -231,7 +231,7 @@ Partial Public Class FrmSaleInvoice_Return
     ''' so that rate minus unit discount returns the same taxable value per unit.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
-        If TextEdit15.Text.ToString.Trim <> "" Then
+        If TextEdit15.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit15.Text.ToString, Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 Dim Str As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
 

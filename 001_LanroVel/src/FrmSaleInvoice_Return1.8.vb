@@ -176,7 +176,7 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' decides whether it is a per-unit or a total discount.
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
-        If TextEdit13.Text.ToString.Trim <> "" Then
+        If TextEdit13.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, Nothing) Then
             Dim TaxableValue, TotalDiscount, Discount As Double
 
             ' Per-unit discount. Example: rate 200, 10% and qty 3 give discount 20, taxable 540

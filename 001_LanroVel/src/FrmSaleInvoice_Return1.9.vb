@@ -16,7 +16,7 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' recalculated from the unchanged taxable value.
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
-        If Not TextEdit14.Text.ToString().Trim() = "" Then
+        If Not TextEdit14.Text.ToString().Trim() = "" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 Dim qty As Integer = GetRowValue(GridView1, colQuantity)
                 ' A zero quantity skips the discount step, which divides by it. Tax and totals
@@ -123,7 +123,7 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' column. Tax and total recalculation follows as in the percentage handler.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
-        If Not TextEdit15.Text.ToString().Trim() = "" Then
+        If Not TextEdit15.Text.ToString().Trim() = "" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 Dim res_amt As Double
                 Dim oneDisAmt As Double

@@ -18,9 +18,8 @@ Partial Public Class Frm_DeliveryChallan
     'Change in single form and complete form
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
 
-        ' Only blank input is rejected here. The text must also parse as a number for the
-        ' conversions in the branches below.
-        If TextEdit13.Text.ToString.Trim <> "" Then
+        ' Blank or non-numeric input is rejected here and asks for a value.
+        If TextEdit13.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, Nothing) Then
             ' The focused column decides what the entered percentage drives. With any other column
             ' focused, no discount is applied and only the tax and total recalculation below runs.
             Dim tmp_FocusedColumn As String = GridView1.FocusedColumn.FieldName
@@ -139,7 +138,7 @@ Partial Public Class Frm_DeliveryChallan
 
     End Sub
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
-        If TextEdit14.Text.ToString.Trim <> "" Then
+        If TextEdit14.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString, Nothing) Then
             Dim tmp_FocusedColumn As String = GridView1.FocusedColumn.FieldName
             If tmp_FocusedColumn = "1/Discount" Then
                 Dim tmp_Qty As Double = GlobalModule.GetRowValue(GridView1, colQuantity)  'Quantity
@@ -240,7 +239,7 @@ Partial Public Class Frm_DeliveryChallan
 
     End Sub
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
-        If TextEdit15.Text.ToString.Trim <> "" Then
+        If TextEdit15.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit15.Text.ToString, Nothing) Then
 
             Dim tmp_FocusedColumn As String = GridView1.FocusedColumn.FieldName
             If tmp_FocusedColumn = "1/Discount" Then

@@ -160,7 +160,7 @@ Partial Public Class Frm_DeliveryChallan1
     ''' recomputes the taxes and the total for the focused row.
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
-        If TextEdit13.Text.ToString.Trim <> "" Then
+        If TextEdit13.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, Nothing) Then
 
             ' These strings must match the grid columns' FieldName values exactly, or neither
             ' branch runs.

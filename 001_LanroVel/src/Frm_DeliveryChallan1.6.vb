@@ -11,7 +11,7 @@ Partial Public Class Frm_DeliveryChallan1
     ''' 10%, quantity 5 gives FinalResult1 1000, per-unit discount 20, total discount 100, rate 240.
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel6.Click
-        If TextEdit14.Text.ToString.Trim <> "" Then
+        If TextEdit14.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString, Nothing) Then
             ' The focused grid column picks which discount field the input fills. With any other
             ' column focused, no discount is written, but the tax amounts and total below are
             ' still recalculated and the box is cleared.
@@ -114,7 +114,7 @@ Partial Public Class Frm_DeliveryChallan1
     ''' discount 20 gives rate 220 and total discount 100.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel7.Click
-        If TextEdit15.Text.ToString.Trim <> "" Then
+        If TextEdit15.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit15.Text.ToString, Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' Only a quantity of 0 skips the discount step.
                 Dim MyQty As Double = GetRowValue(GridView1, colQuantity)

@@ -196,7 +196,7 @@ Partial Public Class New_Sale_Invoice
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel5.Click
 
-        If Me.TextEdit13.Text.ToString.Trim() <> "" Then
+        If Me.TextEdit13.Text.ToString.Trim() <> "" AndAlso Double.TryParse(Me.TextEdit13.Text.ToString, Nothing) Then
 
             ' When the focused column is neither discount column, the percentage is ignored, but
             ' the tax amounts and total are still recomputed from the current taxable value.

@@ -6,7 +6,7 @@ Partial Public Class New_Sale_Invoice
     ''' rate, the discount columns, the tax amounts and the line total, and closes the popup.
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
-        If TextEdit14.Text.ToString().Trim() <> "" Then
+        If TextEdit14.Text.ToString().Trim() <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
             ' Only the per-unit and total discount columns are recalculated. With any other column
             ' focused, the code goes straight to the tax steps.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
@@ -108,7 +108,7 @@ Partial Public Class New_Sale_Invoice
     ''' whether the amount is per unit or for the whole line.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
-        If TextEdit15.Text.ToString().Trim() <> "" Then
+        If TextEdit15.Text.ToString().Trim() <> "" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 Dim GridQTy As Double = GetRowValue(GridView1, colQuantity)
                 If GridQTy <> 0 Then

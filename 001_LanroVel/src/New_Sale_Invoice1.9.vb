@@ -13,7 +13,7 @@ Partial Public Class New_Sale_Invoice1
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
 
 
-        If TextEdit13.Text.ToString.Trim <> "" Then
+        If TextEdit13.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, Nothing) Then
 
             ' Only the "1/Discount" and "Total Discount" columns take a discount. With any other
             ' column focused, the tax amounts and line total below are still recomputed from the
@@ -128,7 +128,7 @@ Partial Public Class New_Sale_Invoice1
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
 
-        If TextEdit14.Text.ToString.Trim <> "" Then
+        If TextEdit14.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString, Nothing) Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 Dim singleqty As Double = CType(GetRowValue(GridView1, colQuantity), Double)
@@ -237,7 +237,7 @@ Partial Public Class New_Sale_Invoice1
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
 
 
-        If TextEdit15.Text.ToString.Trim <> "" Then
+        If TextEdit15.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit15.Text.ToString, Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 Dim singleqty As Double = GetRowValue(GridView1, colQuantity)
                 If singleqty <> 0 Then
