@@ -130,7 +130,7 @@ Partial Public Class New_Purchase_Invoice1
     End Sub
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
         ' Rows whose item shows "No Item" are removed each time the row count changes.
-        For i = 0 To GridView1.RowCount - 1 'check row value set but not showing in rowcount delete it.
+        For i = GridView1.RowCount - 1 To 0 Step -1 'check row value set but not showing in rowcount delete it.
             If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
                 GridView1.DeleteRow(i)
             End If

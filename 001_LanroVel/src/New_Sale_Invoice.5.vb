@@ -145,7 +145,7 @@ h:
     End Sub
 
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
-        For colm = 0 To GridView1.RowCount - 1
+        For colm = GridView1.RowCount - 1 To 0 Step -1
 
             ' Rows showing "No Item" are dropped whenever the row count changes.
             If GridView1.GetRowCellDisplayText(colm, colItem) = "No Item" Then

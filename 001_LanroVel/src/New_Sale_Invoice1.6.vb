@@ -218,7 +218,7 @@ Partial Public Class New_Sale_Invoice1
     Private Sub GridView1_RowCountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridView1.RowCountChanged
         Dim i As Integer
         ' Placeholder rows showing "No Item" are removed whenever the row count changes.
-        For i = 0 To GridView1.RowCount - 1
+        For i = GridView1.RowCount - 1 To 0 Step -1
             If (GridView1.GetRowCellDisplayText(i, colItem)) = "No Item" Then
                 GridView1.DeleteRow(i)
             End If
