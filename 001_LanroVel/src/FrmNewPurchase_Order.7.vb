@@ -319,10 +319,11 @@ Partial Public Class FrmNewPurchase_Order
                 Msg("Fill Data")
             End If
         Catch ex As Exception
-            ' Errors are appended to log.txt in the Setting folder under the startup path instead
-            ' of being shown.
+            ' Errors are appended to log.txt in the Setting folder under the startup path and
+            ' shown.
             Dim path1 As String = Application.StartupPath & "\\Setting\\" & "log.txt"
             File.AppendAllText(path1, Environment.NewLine & " New Purchase  Order txtborcode.KeyDown " & Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 

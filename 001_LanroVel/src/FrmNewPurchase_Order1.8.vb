@@ -170,9 +170,10 @@ Partial Public Class FrmNewPurchase_Order1
                 Msg("Fill Data")
             End If
         Catch ex As Exception
-            ' Errors are appended to Setting\log.txt instead of being shown. That folder must
-            ' already exist for the write to succeed.
+            ' Errors are appended to Setting\log.txt and shown. That folder must already exist
+            ' for the write to succeed.
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + " New Purchase Order1 txtborcode.KeyDown " + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
 
 

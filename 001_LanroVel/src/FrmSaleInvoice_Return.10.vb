@@ -174,9 +174,10 @@ Partial Class FrmSaleInvoice_Return
                 Msg("Business Name not available")
             End If
         Catch ex As Exception
-            ' Errors are appended to the settings log instead of being shown, so a failed scan
-            ' leaves the form open.
+            ' Errors are appended to the settings log and shown, and a failed scan leaves the
+            ' form open.
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sale Invoice Retrun BarCode" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 

@@ -151,10 +151,11 @@ Partial Public Class FrmSaleInvoice_Return1
 
             End If
         Catch ex As Exception
-            ' Errors are appended to Setting\log.txt under the startup folder, and the key press
-            ' is otherwise dropped without a message.
+            ' Errors are appended to Setting\log.txt under the startup folder and shown in a
+            ' message.
             Dim text As String = Application.StartupPath & "\\Setting\\" & "log.txt"
             File.AppendAllText(text, Environment.NewLine & "Sale Invoice Return1 BarCode" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 

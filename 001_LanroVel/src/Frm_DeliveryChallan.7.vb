@@ -150,6 +150,7 @@ Partial Public Class Frm_DeliveryChallan
             ' Errors are appended to Setting\log.txt under the startup folder; that folder must
             ' exist for the write to succeed.
             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "Delivery Challan BarCode" + System.Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
     Private Sub Frm_DeliveryChallan_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown

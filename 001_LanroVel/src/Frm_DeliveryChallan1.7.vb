@@ -156,6 +156,7 @@ Partial Public Class Frm_DeliveryChallan1
 
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine &
                                               "Delivery Challan1 BarCode" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 

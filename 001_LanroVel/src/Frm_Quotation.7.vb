@@ -169,8 +169,9 @@ Partial Public Class Frm_Quotation
                 Msg("Business Name not available")
             End If
         Catch ex As Exception
-            ' Errors are appended to the log file under Setting rather than shown to the user.
+            ' Errors are appended to the log file under Setting and shown to the user.
             IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Quotation BarCode" + Environment.NewLine + ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 

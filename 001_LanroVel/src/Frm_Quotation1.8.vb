@@ -127,9 +127,10 @@ Partial Public Class Frm_Quotation1
                 Return
             End If
         Catch ex As Exception
-            ' Errors are appended to Setting\log.txt under the startup folder instead of being
+            ' Errors are appended to Setting\log.txt under the startup folder and also
             ' shown.
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine() + "Quotation1 BarCode" + Environment.NewLine() & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 

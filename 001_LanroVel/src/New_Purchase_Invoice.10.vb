@@ -149,8 +149,9 @@ Partial Public Class New_Purchase_Invoice
                 Msg("Fill Data")
             End If
         Catch ex As Exception
-            ' Errors are appended to the log file under the startup folder instead of being shown.
+            ' Errors are appended to the log file under the startup folder and shown.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & " New Purchase txtborcode.KeyDown " & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 #End Region

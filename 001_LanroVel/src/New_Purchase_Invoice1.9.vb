@@ -198,9 +198,9 @@ Partial Public Class New_Purchase_Invoice1
 
             End If
         Catch ex As Exception
-            ' Errors are only appended to Setting\log.txt under the startup folder, and the key
-            ' press is otherwise ignored.
+            ' Errors are appended to Setting\log.txt under the startup folder and shown.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & " New Purchase txtborcode.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 

@@ -158,7 +158,7 @@ Partial Public Class New_Sale_Invoice
 
                         ' Opening the editor on the third and then the first visible column, and
                         ' then calling UpdateCurrentRow, commits the new row. With fewer than
-                        ' three visible columns this throws and is logged.
+                        ' three visible columns this throws, is logged and shown.
                         GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
                         GridView1.FocusedColumn = GridView1.VisibleColumns(2)
                         Me.GridView1.ShowEditor()
@@ -186,6 +186,7 @@ Partial Public Class New_Sale_Invoice
        Environment.NewLine + "Sale Invoice BarCode" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
             ' Appends to the log file, creating the file if it is missing.
             System.IO.File.AppendAllText(_path, text)
+            Msg(ex.Message)
         End Try
     End Sub
 #End Region

@@ -169,10 +169,11 @@ Partial Public Class New_Sale_Invoice1
             End If
 
         Catch ex As Exception
-            ' Errors are appended to Setting\log.txt under the application folder rather than
+            ' Errors are appended to Setting\log.txt under the application folder and also
             ' shown to the user.
             Dim theDirectory As String = Application.StartupPath & "\\Setting\\log.txt"
             IO.File.AppendAllText(theDirectory, Environment.NewLine & "Sale Invoice1 BarCode" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
         End Try
     End Sub
 
