@@ -383,6 +383,7 @@ Public Class SaleInvoice_Return
         ' stays blocked until it finishes.
         Dim t As Task = Task.Run(Sub()
                                      Me.Invoke(Sub()
+                                                   Try
                                                    GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                                    GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
                                                    ' These GridView2 settings come after
@@ -396,7 +397,11 @@ Public Class SaleInvoice_Return
                                                    ' because each call adds three more groups.
                                                    ApplyingNavBars()
                                                    refresh()
-                                                   StopAnimation()
+                                                   Catch ex As Exception
+                                                       Msg(ex.Message)
+                                                   Finally
+                                                       StopAnimation()
+                                                   End Try
                                                End Sub)
                                  End Sub)
     End Sub
@@ -406,12 +411,14 @@ Public Class SaleInvoice_Return
     ''' non-numeric cell value throws and lands in the Catch.
     ''' </summary>
     Function Reporting(Mode As Reporting)
+        Dim waiting As Boolean = False
         Try
             Dim id As Integer = 0
             id = CType(CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("id"), Integer)
 
             If id > 0 Then
                 WaitStart()
+                waiting = True
                 Dim report As XtraReport
                 ' The SMS path does not use the report, so the file is not loaded for it.
                 If Mode <> LanroVel.Reporting.SMS Then
@@ -425,10 +432,12 @@ Public Class SaleInvoice_Return
                         Dim prt As New ReportPrintTool(report)
                         ' WaitStop runs before printing so the wait indicator is closed before the
                         ' print or preview dialog takes over.
+                        waiting = False
                         WaitStop()
                         prt.Print()
                     Case LanroVel.Reporting.PRINTSHOW
                         Dim prt As New ReportPrintTool(report)
+                        waiting = False
                         WaitStop()
                         prt.ShowPreviewDialog()
                     Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
@@ -486,13 +495,17 @@ Public Class SaleInvoice_Return
             ' appended again.
             File.AppendAllText(errrr, Environment.NewLine & "Sale Invoice" & Environment.NewLine _
                                              & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        Finally
+            If waiting Then
+                WaitStop()
+            End If
         End Try
     End Function
 
     ''' <summary>
     ''' Reloads the item list for the newly focused return. Its id fills Parameter1, which is
-    ''' matched against Invoice Code. Any failure is swallowed, leaving the previous item rows on
-    ''' screen.
+    ''' matched against Invoice Code. Any failure is reported to the user, as the previous item rows
+    ''' stay on screen.
     ''' </summary>
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         Try
@@ -500,7 +513,7 @@ Public Class SaleInvoice_Return
             SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(GridView1, colid)
             SqlDataSource1.Fill()
         Catch ex As Exception
-
+            Msg(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -537,7 +550,7 @@ Public Class SaleInvoice_Return
             ' The item is created before this check, so the id column still gets an item, just no
             ' link in any group.
             Select Case item.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                     Continue For
             End Select
 

@@ -437,6 +437,7 @@ Public Class Sale_InvoiceWindow
         ' ribbon setup therefore runs on the UI thread once it is free after Load.
         Dim LoadingThread As Task = Task.Run(Sub()
                                                  Invoke(Sub()
+                                                            Try
                                                             '*** GridControl
                                                             GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                                             GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
@@ -452,7 +453,11 @@ Public Class Sale_InvoiceWindow
                                                             CreateOwnPage({"Invoice", "ctrinvsale"}, Color.FromArgb(146, 200, 152), {"Sale", "pagesforsale"})
                                                             ApplyingNavBars()
                                                             refresh()
-                                                            StopAnimation()
+                                                            Catch ex As Exception
+                                                                Msg(ex.Message)
+                                                            Finally
+                                                                StopAnimation()
+                                                            End Try
                                                         End Sub)
                                              End Sub)
     End Sub
@@ -543,12 +548,12 @@ Public Class Sale_InvoiceWindow
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         Try
             SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
-            ' The focused invoice's id becomes Parameter1 of the item query. Any error is ignored,
-            ' so a failed load shows no message.
+            ' The focused invoice's id becomes Parameter1 of the item query. Any error is reported
+            ' to the user, as the previous item rows stay on screen.
             SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(GridView1, colid)
             SqlDataSource1.Fill()
         Catch ex As Exception
-
+            Msg(ex.Message)
         End Try
     End Sub
 
