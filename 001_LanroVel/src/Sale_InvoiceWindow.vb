@@ -498,11 +498,14 @@ Public Class Sale_InvoiceWindow
                         ' ExportToPdf leaves the stream at its end. Rewinding lets the notify form
                         ' read the PDF from its first byte.
                         msExportedObject.Seek(0, SeekOrigin.Begin)
+                        WaitStop()
                         Child(New frmsaleinvoicenotify(FocusedId, NotifyMode.Email, msExportedObject), False)
                     Case LanroVel.Reporting.SMS
+                        WaitStop()
                         Child(New frmsaleinvoicenotify(FocusedId, NotifyMode.SMS, Nothing), False)
 
                     Case LanroVel.Reporting.CSV
+                        WaitStop()
                         ' The suggested file name is the short date text followed directly by the
                         ' mode name.
                         Dim PathName = SaveFile(LanroVel.Reporting.CSV.ToString, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
@@ -512,18 +515,21 @@ Public Class Sale_InvoiceWindow
                         If Not Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then Exit Function
                         Process.Start(IO.Path.GetDirectoryName(PathName), IO.Path.GetFileName(PathName))
                     Case LanroVel.Reporting.IMAGE
+                        WaitStop()
                         Dim PathName = SaveFile(LanroVel.Reporting.IMAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
                         Report.ExportToImage(PathName)
                         alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Not Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then Exit Function
                         Process.Start(IO.Path.GetDirectoryName(PathName), IO.Path.GetFileName(PathName))
                     Case LanroVel.Reporting.PDF
+                        WaitStop()
                         Dim PathName = SaveFile(LanroVel.Reporting.PDF.ToString, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
                         Report.ExportToPdf(PathName)
                         alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Not Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then Exit Function
                         Process.Start(IO.Path.GetDirectoryName(PathName), IO.Path.GetFileName(PathName))
                     Case LanroVel.Reporting.WEBPAGE
+                        WaitStop()
                         Dim PathName = SaveFile(LanroVel.Reporting.WEBPAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
                         Report.ExportToHtml(PathName)
                         alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -534,9 +540,11 @@ Public Class Sale_InvoiceWindow
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
-            ' Failures while reporting go to Setting\log.txt under the startup folder instead of
-            ' to the user. AppendAllText creates the file but not the Setting folder.
+            ' Failures while reporting are shown to the user and also go to Setting\log.txt under
+            ' the startup folder. AppendAllText creates the file; the Setting folder is created here.
+            Msg(ex.Message)
             Dim Path = Application.StartupPath & "\\Setting\\log.txt"
+            Directory.CreateDirectory(IO.Path.GetDirectoryName(Path))
             File.AppendAllText(Path, Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
         Return Nothing
@@ -579,7 +587,7 @@ Public Class Sale_InvoiceWindow
             Select Case Fld.FieldName.ToLower
                 ' The "id" column still gets an item but no links, so it cannot be grouped or
                 ' sorted from the nav bar.
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     NavBarGroupG2.ItemLinks.Add(NavBarItemI)
                     NavBarGroupG3.ItemLinks.Add(NavBarItemI)
