@@ -34,7 +34,6 @@ Public Class Inventory_ClosingBalance_Reprot
         Next
 
 
-        Startup.RibbonControl1.SelectedPage = OwnPage
         OwnPageCategory.Pages.Add(OwnPage)
 
         Dim BarButtonItem1 As New DevExpress.XtraBars.BarButtonItem()
@@ -210,6 +209,7 @@ Public Class Inventory_ClosingBalance_Reprot
 
         ' The category joins the ribbon only after its page and groups are filled.
         Startup.RibbonControl1.PageCategories.Add(OwnPageCategory)
+        Startup.RibbonControl1.SelectedPage = OwnPage
 
     End Sub
 

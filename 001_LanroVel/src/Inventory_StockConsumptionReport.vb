@@ -32,7 +32,6 @@ Public Class Inventory_StockConsumptionReport
 
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = rbcd
 
         'Creating Category
 
@@ -221,6 +220,7 @@ Public Class Inventory_StockConsumptionReport
         rbcd.Groups.AddRange(New RibbonPageGroup() {Report_Group, Refresh_Group, Export_Group, ViewGroup, OtherGroup})
         ' The category is added to the ribbon only after all its groups are filled.
         Startup.RibbonControl1.PageCategories.Add(rpcq)
+        Startup.RibbonControl1.SelectedPage = rbcd
 
     End Sub
     Private Sub ExporttoItem()
@@ -311,6 +311,7 @@ Public Class Inventory_StockConsumptionReport
                                     StopAnimation()
 
                                     Catch exLoad As Exception
+                                        StopAnimation()
                                         MessageBox.Show(exLoad.Message, "Stock Consumption Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                         Dim elfLoad As String = Application.StartupPath & "\\Setting\\" & "log.txt"
                                         File.AppendAllText(elfLoad, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT LOAD" & Environment.NewLine & exLoad.ToString())

@@ -32,7 +32,6 @@ Public Class MonthlyCustomerTurnovereReport
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = mppNew
         rpcNew.Pages.Add(mppNew)
 
         Dim btnQuickPrint_Grid As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
@@ -246,6 +245,7 @@ Public Class MonthlyCustomerTurnovereReport
         mppNew.Groups.AddRange({groupAction, groupViewcrdentials, ExportToExcelGrp, groupView, groupAdditional})
         ' The category is added to the ribbon only after the page and all its groups are complete.
         Startup.RibbonControl1.PageCategories.Add(rpcNew)
+        Startup.RibbonControl1.SelectedPage = mppNew
     End Sub
 
     ''' <summary>
@@ -308,27 +308,30 @@ Public Class MonthlyCustomerTurnovereReport
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
 
-            ' The task is not awaited, so an exception thrown inside it stays on the task and
-            ' never reaches this Catch. Invoke moves the whole body back onto the UI thread, where
-            ' the controls and the ribbon must be touched.
+            ' The task is not awaited, so an exception thrown inside it is logged by the Catch
+            ' inside it and never reaches this one. Invoke moves the whole body back onto the UI
+            ' thread, where the controls and the ribbon must be touched.
             Dim load As Task = Task.Run(Sub()
                                             Me.Invoke(New Action(Sub()
-
-                                                                     Me.DateEdit1.DateTime = DateTime.Now.ToString("MM-yyyy")
-                                                                     ' ClearBeforeFill is set in the designer, so each
-                                                                     ' fill replaces the Item rows for the current
-                                                                     ' company.
-                                                                     ItemTableAdapter.Fill(DrateNex_OfficeDataSet.Item, GlobalModule._CompanyCode)
-                                                                     ' The ribbon page must exist before refresh, because
-                                                                     ' its Refresh button calls refresh. The category
-                                                                     ' name here is what CreateOwnPage compares against
-                                                                     ' existing categories.
-                                                                     CreateOwnPage({"MonthlyTurnoverReport", "ctrMonthlyTurnoverReport"}, System.Drawing.Color.FromArgb(146, 200, 152), {"Monthly Turnover Report", "pagesforMonthlyTurnoverReport"})
-                                                                     refresh()
-
-                                                                     ' The animation is stopped only after the data and
-                                                                     ' the ribbon are ready.
-                                                                     GlobalModule.StopAnimation()
+                                                                     Try
+                                                                         Me.DateEdit1.DateTime = DateTime.Now.ToString("MM-yyyy")
+                                                                         ' ClearBeforeFill is set in the designer, so each
+                                                                         ' fill replaces the Item rows for the current
+                                                                         ' company.
+                                                                         ItemTableAdapter.Fill(DrateNex_OfficeDataSet.Item, GlobalModule._CompanyCode)
+                                                                         ' The ribbon page must exist before refresh, because
+                                                                         ' its Refresh button calls refresh. The category
+                                                                         ' name here is what CreateOwnPage compares against
+                                                                         ' existing categories.
+                                                                         CreateOwnPage({"MonthlyTurnoverReport", "ctrMonthlyTurnoverReport"}, System.Drawing.Color.FromArgb(146, 200, 152), {"Monthly Turnover Report", "pagesforMonthlyTurnoverReport"})
+                                                                         refresh()
+                                                                     Catch ex As Exception
+                                                                         System.IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "MONTHLY TURNOVER REPORT LOAD" + System.Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                                     Finally
+                                                                         ' The animation is stopped only after the data and
+                                                                         ' the ribbon are ready, or a failure is logged.
+                                                                         GlobalModule.StopAnimation()
+                                                                     End Try
                                                                  End Sub))
                                         End Sub)
 

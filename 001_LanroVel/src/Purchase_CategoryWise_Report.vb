@@ -35,7 +35,6 @@ Public Class Purchase_CategoryWise_Report
                 Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = MyPage
 
         MyCategory.Pages.Add(MyPage)
 
@@ -282,6 +281,7 @@ Public Class Purchase_CategoryWise_Report
         MyPage.Groups.AddRange(New RibbonPageGroup() {pg, pgReports_pg, pgExport, pgView, pgAdditional, pgNotify})
         '---- Home Group Item---------- '
         Startup.RibbonControl1.PageCategories.Add(MyCategory)
+        Startup.RibbonControl1.SelectedPage = MyPage
     End Sub
     ''' <summary>
     ''' Writes the visible grid rows to a legacy .xls file. It does nothing when the grid has no
@@ -411,16 +411,21 @@ Public Class Purchase_CategoryWise_Report
             Task.Run(Sub()
 
                          Me.Invoke(Sub()
-                                       ' Both editors default to today, so the first load shows
-                                       ' only today's range.
-                                       DateEdit2.DateTime = Now.Date
-                                       DateEdit1.DateTime = Now.Date
-                                       ' Each array holds the caption first and the name second.
-                                       CreateOwnPage(New String(1) {"PurchaseCategoryWiseReport", "ctrPurchaseCatReport"}, Color.FromArgb(146, 200, 152), New String(1) {"Purchase Category Wise Report", "pagesforPurchaseCatReport"})
-                                       refresh()
-                                       ' The animation is stopped only after the first data load
-                                       ' has finished.
-                                       StopAnimation()
+                                       Try
+                                           ' Both editors default to today, so the first load shows
+                                           ' only today's range.
+                                           DateEdit2.DateTime = Now.Date
+                                           DateEdit1.DateTime = Now.Date
+                                           ' Each array holds the caption first and the name second.
+                                           CreateOwnPage(New String(1) {"PurchaseCategoryWiseReport", "ctrPurchaseCatReport"}, Color.FromArgb(146, 200, 152), New String(1) {"Purchase Category Wise Report", "pagesforPurchaseCatReport"})
+                                           refresh()
+                                       Catch ex As Exception
+                                           File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine & "PURCHASE CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                       Finally
+                                           ' The animation is stopped only after the first data load
+                                           ' has finished.
+                                           StopAnimation()
+                                       End Try
                                    End Sub)
 
                      End Sub)

@@ -28,7 +28,6 @@ Public Class Purchase_DateWise_Reprot
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = OwnRibbonPage
         OwnCategory.Pages.Add(OwnRibbonPage)
 
 #Region "Page >> OWN CUSTOM GROUP "
@@ -246,6 +245,7 @@ Public Class Purchase_DateWise_Reprot
 
         ' The category is added only after its page and groups are complete.
         Startup.RibbonControl1.PageCategories.Add(OwnCategory)
+        Startup.RibbonControl1.SelectedPage = OwnRibbonPage
     End Sub
 
     Private Sub ExporttoItem()
@@ -389,23 +389,26 @@ Public Class Purchase_DateWise_Reprot
             ' ribbon items and fills the grid's data source.
             Dim STK As Task = Task.Run(Sub()
                                            Me.Invoke(Sub()
+                                                         Try
+                                                             ' The dates must be set before refresh, which reads
+                                                             ' them as query parameters. Both are today, so the
+                                                             ' first load covers a single day.
+                                                             Me.DateEdit2.DateTime = Now.Date
+                                                             Me.DateEdit1.DateTime = Now.Date
 
-
-                                                         ' The dates must be set before refresh, which reads
-                                                         ' them as query parameters. Both are today, so the
-                                                         ' first load covers a single day.
-                                                         Me.DateEdit2.DateTime = Now.Date
-                                                         Me.DateEdit1.DateTime = Now.Date
-
-                                                         ' The first array holds the category caption and
-                                                         ' then its name; the second holds the page caption
-                                                         ' and then its name. Each needs at least two
-                                                         ' entries.
-                                                         CreateOwnPage({"PurchaseDateWiseReport", "ctrpurchaseDateReport"}, Color.FromArgb(146, 200, 152), {"Purchase Date Wise Report", "pagesforPurchaseDateReport"})
-                                                         refresh()
-                                                         ' The animation stops only after the first fill has
-                                                         ' finished.
-                                                         StopAnimation()
+                                                             ' The first array holds the category caption and
+                                                             ' then its name; the second holds the page caption
+                                                             ' and then its name. Each needs at least two
+                                                             ' entries.
+                                                             CreateOwnPage({"PurchaseDateWiseReport", "ctrpurchaseDateReport"}, Color.FromArgb(146, 200, 152), {"Purchase Date Wise Report", "pagesforPurchaseDateReport"})
+                                                             refresh()
+                                                         Catch ex As Exception
+                                                             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "PURCHASE DATE WISE REPORT LOAD" & Environment.NewLine + ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                         Finally
+                                                             ' The animation stops only after the first fill has
+                                                             ' finished.
+                                                             StopAnimation()
+                                                         End Try
                                                      End Sub)
 
 

@@ -36,7 +36,6 @@ Public Class Purchase_ItemWise_Report
             End If
         Next
         '''''''''>>'STEP 2
-        Startup.RibbonControl1.SelectedPage = ReportPage
         ReportCategory.Pages.Add(ReportPage)
 
 
@@ -249,6 +248,7 @@ Public Class Purchase_ItemWise_Report
         ' category is added to the ribbon only after its page is filled.
         ReportPage.Groups.AddRange(New RibbonPageGroup() {RepActionGroup, RepRefreshGroup, RepDataGroup, ViewGroup, RepAdditionalGroup, RepNotifyGroup})
         Startup.RibbonControl1.PageCategories.Add(ReportCategory)
+        Startup.RibbonControl1.SelectedPage = ReportPage
     End Sub
 
     ''' <summary>
@@ -390,17 +390,22 @@ Public Class Purchase_ItemWise_Report
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' All the work is marshalled back to the UI thread with Invoke, so the pool thread
-            ' only waits. This Try covers only starting the task. Errors inside the delegate stay
-            ' on the task and never reach this Catch.
+            ' only waits. This Try covers only starting the task. Errors inside the delegate are
+            ' logged by its own Catch and never reach this Catch.
             Dim bgTask As Task = Task.Run(Sub()
                                               Me.Invoke(Sub()
-                                                            ' Both dates are set to today before the first
-                                                            ' refresh, so the first load covers a single day.
-                                                            DateEdit2.DateTime = Now.Date
-                                                            DateEdit1.DateTime = Now.Date
-                                                            CreateOwnPage({"PurchaseItemWiseReport", "ctrPurchaseItemReport"}, Color.FromArgb(146, 200, 152), {"Purchase Item Wise Report", "pagesforPurchaseItemReport"})
-                                                            refresh()
-                                                            GlobalModule.StopAnimation()
+                                                            Try
+                                                                ' Both dates are set to today before the first
+                                                                ' refresh, so the first load covers a single day.
+                                                                DateEdit2.DateTime = Now.Date
+                                                                DateEdit1.DateTime = Now.Date
+                                                                CreateOwnPage({"PurchaseItemWiseReport", "ctrPurchaseItemReport"}, Color.FromArgb(146, 200, 152), {"Purchase Item Wise Report", "pagesforPurchaseItemReport"})
+                                                                refresh()
+                                                            Catch ex As Exception
+                                                                IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "PURCHASE ITEM WISE REPORT LOAD" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                            Finally
+                                                                GlobalModule.StopAnimation()
+                                                            End Try
                                                         End Sub)
                                           End Sub)
         Catch ex As Exception

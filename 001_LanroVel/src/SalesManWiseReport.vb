@@ -25,7 +25,6 @@ Public Class SalesManWiseReport
                 Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = pagename
         catname.Pages.Add(pagename)
 
         Dim CB_ReportBuilder As New DevExpress.XtraBars.BarButtonItem
@@ -195,6 +194,7 @@ Public Class SalesManWiseReport
         pagename.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {RibbonPageGroup1, RibbonPageGroup4, RibbonPageGroup12, RibbonPageGroup10, RibbonPageGroup3})
         ' The category is added only after its page and all groups are built.
         Startup.RibbonControl1.PageCategories.Add(catname)
+        Startup.RibbonControl1.SelectedPage = pagename
     End Sub
 
     Private Sub ExporttoItem()
@@ -264,23 +264,28 @@ Public Class SalesManWiseReport
             ' The Load handler returns before this work runs, so the control shows first and its
             ' ribbon page and data follow. Invoke moves all the work back onto the UI thread,
             ' which the controls and the shared ribbon require. Exceptions thrown inside the
-            ' queued work are not caught by this Try.
+            ' queued work are caught and logged there, not by this Try.
             Task.Run(Sub()
                          Me.Invoke(Sub()
-                                       ' Both dates start at today, so the first load covers a
-                                       ' single day.
-                                       DateEdit1.DateTime = Now.Date
-                                       DateEdit2.DateTime = Now.Date
-                                       CreateOwnPage({"SalesManWiseReport",
-                                                             "ctrSalesManWiseReport"}, Color.FromArgb(146, 200, 152),
-                                                             {"Sale's Man Wise Report", "pagesforSalesManWiseReport"}
-                                                            )
+                                       Try
+                                           ' Both dates start at today, so the first load covers a
+                                           ' single day.
+                                           DateEdit1.DateTime = Now.Date
+                                           DateEdit2.DateTime = Now.Date
+                                           CreateOwnPage({"SalesManWiseReport",
+                                                                 "ctrSalesManWiseReport"}, Color.FromArgb(146, 200, 152),
+                                                                 {"Sale's Man Wise Report", "pagesforSalesManWiseReport"}
+                                                                )
 
-                                       refresh()
-
-                                       ' Called after refresh, so the loading animation stays up
-                                       ' until the first fill has finished.
-                                       GlobalModule.StopAnimation()
+                                           refresh()
+                                       Catch ex As Exception
+                                           Dim _Path As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+                                           IO.File.AppendAllText(_Path, System.Environment.NewLine + "SALES MAN WISE REPORT LOAD" + System.Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                       Finally
+                                           ' Called after refresh, so the loading animation stays up
+                                           ' until the first fill has finished, or has failed.
+                                           GlobalModule.StopAnimation()
+                                       End Try
                                    End Sub)
                      End Sub)
 

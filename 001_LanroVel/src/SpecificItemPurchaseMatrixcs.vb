@@ -27,7 +27,6 @@ Public Class SpecificItemPurchaseMatrixcs
                 Exit For
             End If
         Next
-        startup.RibbonControl1.SelectedPage = newpage
         NewCategory.Pages.Add(newpage)
 
         '' Print
@@ -258,6 +257,7 @@ Public Class SpecificItemPurchaseMatrixcs
 
         'Add the page to the PageCategories collection of the RibbonControl
         startup.RibbonControl1.PageCategories.Add(NewCategory)
+        startup.RibbonControl1.SelectedPage = newpage
 
     End Sub
 
@@ -403,20 +403,25 @@ Public Class SpecificItemPurchaseMatrixcs
         Try
             ' The task only defers the work until after Load returns. Invoke marshals everything
             ' back to the UI thread and blocks the task thread until it finishes. The Try here
-            ' covers only starting the task, so errors thrown inside it are not caught or logged.
+            ' covers only starting the task; errors thrown inside it are logged by its own Catch.
             Dim TaskLoad = System.Threading.Tasks.Task.Run(Sub()
 
                                                                Me.Invoke(Sub()
-                                                                             ' The item list is filled before refresh so the
-                                                                             ' lookup has rows to display.
-                                                                             Me.ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)
+                                                                             Try
+                                                                                 ' The item list is filled before refresh so the
+                                                                                 ' lookup has rows to display.
+                                                                                 Me.ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)
 
-                                                                             ' The category Name is fixed here, so the check in
-                                                                             ' CreateOwnPage always compares against this same
-                                                                             ' Name.
-                                                                             CreateOwnPage({"PurchaseItemMatrixReport", "ctrPurchaseMatrixReport"}, Color.FromArgb(146, 200, 152), {"Purchase Item Matrix Report", "pagesforPurchaseMatrixReport"})
-                                                                             refresh()
-                                                                             StopAnimation()
+                                                                                 ' The category Name is fixed here, so the check in
+                                                                                 ' CreateOwnPage always compares against this same
+                                                                                 ' Name.
+                                                                                 CreateOwnPage({"PurchaseItemMatrixReport", "ctrPurchaseMatrixReport"}, Color.FromArgb(146, 200, 152), {"Purchase Item Matrix Report", "pagesforPurchaseMatrixReport"})
+                                                                                 refresh()
+                                                                             Catch ex As Exception
+                                                                                 IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "PURCHASE ITEM MATRIX REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                                             Finally
+                                                                                 StopAnimation()
+                                                                             End Try
                                                                          End Sub)
 
                                                            End Sub)

@@ -20,10 +20,15 @@ Public Class StaffMasterRpt_Pos
                 ' Invoke runs this work on the UI thread, which owns the grid and nav bar
                 ' controls.
                 Invoke(Sub()
-                           GlobalModule.GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
-                           ApplyingNavBars()
-                           refresh()
-                           StopAnimation()
+                           Try
+                               GlobalModule.GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
+                               ApplyingNavBars()
+                               refresh()
+                           Catch ex As Exception
+                               IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "STAFF REPORT LOAD" & Environment.NewLine & ex.ToString)
+                           Finally
+                               StopAnimation()
+                           End Try
                        End Sub)
             End Sub)
     End Sub

@@ -24,7 +24,6 @@ Public Class inventory_Report
                 End If
             Next
 
-            Startup.RibbonControl1.SelectedPage = ReportOnFly
             Cat1.Pages.Add(ReportOnFly)
             Dim DesignReport As BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
             DesignReport.Caption = "Report"
@@ -162,6 +161,7 @@ Public Class inventory_Report
             ' The category is added last, so an exception earlier in this method leaves the ribbon
             ' without it.
             Startup.RibbonControl1.PageCategories.Add(ReportOnFlyCategory)
+            Startup.RibbonControl1.SelectedPage = ReportOnFly
         Catch ex As Exception
             Dim absPath = Application.StartupPath + "\\Setting\\log.txt"
             ' ex.ToString already holds the stack trace. Only the part of the trace after its last
@@ -216,13 +216,18 @@ Public Class inventory_Report
     Private Sub Sales_ItemWise_Report_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             ' The task only calls Invoke, so page creation, the database fill and StopAnimation
-            ' all run on the UI thread after Load returns. The Try here covers starting the task,
-            ' not anything that fails inside it.
+            ' all run on the UI thread after Load returns. The Try here covers starting the task;
+            ' anything that fails inside it is logged by the Catch inside it.
             Dim Fillinventorydetail As Task = Task.Run(Sub()
                                                            Me.Invoke(Sub()
-                                                                         Me.CreateOwnPage(New String() {"InventoryReport", "ctrInventoryReport"}, Color.FromArgb(146, 200, 152), New String() {"Inventory Report", "pagesforInventoryReport"})
-                                                                         refresh()
-                                                                         StopAnimation()
+                                                                         Try
+                                                                             Me.CreateOwnPage(New String() {"InventoryReport", "ctrInventoryReport"}, Color.FromArgb(146, 200, 152), New String() {"Inventory Report", "pagesforInventoryReport"})
+                                                                             refresh()
+                                                                         Catch ex As Exception
+                                                                             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "INVENTORY REPORT LOAD" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                                         Finally
+                                                                             StopAnimation()
+                                                                         End Try
                                                                      End Sub)
                                                        End Sub)
         Catch ex As Exception
