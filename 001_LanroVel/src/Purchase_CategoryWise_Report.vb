@@ -308,6 +308,7 @@ Public Class Purchase_CategoryWise_Report
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Errors are appended to Setting\log.txt under the startup folder. That folder must
             ' already exist or the logging call throws.
             Dim MyString1 As String = Application.StartupPath + "\\Setting\\log.txt"
@@ -335,6 +336,8 @@ Public Class Purchase_CategoryWise_Report
                 ' grid rows. Grid sorting and filtering do not change its content.
                 xrRpt = New Rpt_PurchaseCatgoryWise(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
             End If
+            ' The wait indicator covers building the report only, not the dialogs below.
+            WaitStop()
             Select Case Mode
                 Case LanroVel.Reporting.QUICKPRINT
                     Dim printTool As ReportPrintTool = New ReportPrintTool(xrRpt)
@@ -384,6 +387,7 @@ Public Class Purchase_CategoryWise_Report
                 Case LanroVel.Reporting.SMS
             End Select
         Catch ex As Exception
+            WaitStop()
             Dim MyString1 As String = Application.StartupPath + "\\Setting\\log.txt"
             File.AppendAllText(MyString1, Environment.NewLine & "Purchase Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 

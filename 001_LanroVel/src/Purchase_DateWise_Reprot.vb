@@ -271,6 +271,7 @@ Public Class Purchase_DateWise_Reprot
 
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Every handler here appends to the same log.txt under Setting in the startup folder.
             ' AppendAllText creates the file but not the folder.
             Dim path As String = Application.StartupPath & "\\Setting\\log.txt"
@@ -298,6 +299,8 @@ Public Class Purchase_DateWise_Reprot
                     ' rows, so the grid's sort, group and filter do not shape it.
                     Report = New Rpt_PurchaseDateWise(_CompanyCode, Me.DateEdit1.DateTime, Me.DateEdit2.DateTime)
                 End If
+                ' The wait indicator covers building the report only, not the dialogs below.
+                WaitStop()
                 Select Case Mode
                     Case Global.LanroVel.Reporting.QUICKPRINT
                         Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
@@ -358,6 +361,7 @@ Public Class Purchase_DateWise_Reprot
             ' This is reached only when the focused row has no invoice date.
             Msg("Please select one row after do action")
         Catch ex As Exception
+            WaitStop()
             Dim path As String = Application.StartupPath & "\\Setting\\log.txt"
             System.IO.File.AppendAllText(path, Environment.NewLine + "Purchase Invoice" & Environment.NewLine + ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

@@ -267,6 +267,8 @@ Public Class Purchase_ItemWise_Report
                 If Mode <> LanroVel.Reporting.SMS Then
                     Xreport = New Rpt_PurchaseItemWise(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
                 End If
+                ' The wait indicator covers building the report only, not the dialogs below.
+                GlobalModule.WaitStop()
                 Select Case Mode
                     Case LanroVel.Reporting.QUICKPRINT
                         ' Each print case calls WaitStop before Print or ShowPreviewDialog, so the
@@ -329,6 +331,7 @@ Public Class Purchase_ItemWise_Report
                 GlobalModule.Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            GlobalModule.WaitStop()
             ' Errors are only appended to Setting\log.txt under the startup folder, and nothing is
             ' shown to the user.
             Dim WriteText As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
@@ -364,6 +367,7 @@ Public Class Purchase_ItemWise_Report
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim WriteText As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
             IO.File.AppendAllText(WriteText, System.Environment.NewLine & "Export To " & System.Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

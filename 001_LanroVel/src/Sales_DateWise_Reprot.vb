@@ -24,7 +24,6 @@ Public Class Sales_DateWise_Reprot
                 Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = MyNewPage
         CategoryPage.Pages.Add(MyNewPage) '...and add it to the PageCategory
         ' Items are created on the ribbon's Manager and get their Id from GetNewItemId, so each Id
         ' is unique within that manager.
@@ -194,6 +193,7 @@ Public Class Sales_DateWise_Reprot
         ' The order of this array is the left-to-right order of the groups on the page.
         MyNewPage.Groups.AddRange({printAndReport, refresh_meth, ExportToExcel, _View_, additionaloption, Notifypag})
         Startup.RibbonControl1.PageCategories.Add(CategoryPage)
+        Startup.RibbonControl1.SelectedPage = MyNewPage
 
 
     End Sub
@@ -223,6 +223,7 @@ Public Class Sales_DateWise_Reprot
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             ' VB does not escape backslashes, so the path really contains doubled separators, and
             ' Windows treats them as one. The Setting folder must already exist, or AppendAllText
@@ -248,6 +249,8 @@ Public Class Sales_DateWise_Reprot
                     report = New XtraReport4(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
 
                 End If
+                ' The wait indicator covers building the report only, not the dialogs below.
+                WaitStop()
 
                 Select Case Mode
                     Case LanroVel.Reporting.QUICKPRINT
@@ -315,6 +318,7 @@ Public Class Sales_DateWise_Reprot
             End If
 
         Catch ex As Exception
+            WaitStop()
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Sale Invoice" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
@@ -339,19 +343,24 @@ Public Class Sales_DateWise_Reprot
         Try
             ' Task.Run returns at once and the delegate marshals everything back with Invoke, so
             ' Load finishes before the page is built. All control and ribbon work still happens on
-            ' the UI thread. The Catch below sees only errors from starting the task, not from
-            ' inside the delegate.
+            ' the UI thread. The Catch below sees only errors from starting the task; errors
+            ' inside the delegate are logged by its own Catch.
             Dim t As Task = Task.Run(Sub()
                                          Invoke(Sub()
-                                                    ' Both dates default to today, so the first fill
-                                                    ' shows only today's sales.
-                                                    DateEdit2.DateTime = Now.Date
-                                                    DateEdit1.DateTime = Now.Date
-                                                    ' The ribbon page is built before the first fill, so
-                                                    ' it exists even if the query fails.
-                                                    CreateOwnPage({"SaleDateWiseReport", "ctrSalesDateReport"}, Color.FromArgb(146, 200, 152), {"Sale Date Wise Report", "pagesforSalesDateReport"})
-                                                    refresh()
-                                                    StopAnimation()
+                                                    Try
+                                                        ' Both dates default to today, so the first fill
+                                                        ' shows only today's sales.
+                                                        DateEdit2.DateTime = Now.Date
+                                                        DateEdit1.DateTime = Now.Date
+                                                        ' The ribbon page is built before the first fill, so
+                                                        ' it exists even if the query fails.
+                                                        CreateOwnPage({"SaleDateWiseReport", "ctrSalesDateReport"}, Color.FromArgb(146, 200, 152), {"Sale Date Wise Report", "pagesforSalesDateReport"})
+                                                        refresh()
+                                                    Catch ex As Exception
+                                                        File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "SALES Date WISE REPORT LOAD" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                    Finally
+                                                        StopAnimation()
+                                                    End Try
                                                 End Sub)
                                      End Sub)
         Catch ex As Exception
