@@ -18,7 +18,6 @@ Public Class Sales_ItemWise_Report
                 Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = RibbonPage
         RibbonPageCategory.Pages.Add(RibbonPage)
         Dim QuickPrint As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         QuickPrint.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -175,6 +174,7 @@ Public Class Sales_ItemWise_Report
         RibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Action, MasterData, ExportToItem, MessagePage, Additional, Notify})
         ' The category is added to the ribbon only after its page and groups are complete.
         Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory)
+        Startup.RibbonControl1.SelectedPage = RibbonPage
     End Sub
     Public Function Reporting(ByVal Mode As Reporting) As Object
         Try
@@ -193,6 +193,8 @@ Public Class Sales_ItemWise_Report
             If Mode <> LanroVel.Reporting.SMS Then
                 Report = New XtraReport2(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
             End If
+            ' The wait indicator covers building the report only, not the dialogs below.
+            WaitStop()
             Select Case Mode
                 Case LanroVel.Reporting.QUICKPRINT
                     Dim Printer As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
@@ -244,6 +246,7 @@ Public Class Sales_ItemWise_Report
                 Case LanroVel.Reporting.SMS
             End Select
         Catch ex As Exception
+            WaitStop()
             ' Errors are appended to Setting\log.txt under the application folder and are not
             ' shown to the user. AppendAllText throws if that folder does not exist.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -274,6 +277,7 @@ Public Class Sales_ItemWise_Report
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -296,17 +300,22 @@ Public Class Sales_ItemWise_Report
         Try
             ' Task.Run only delays the work until after Load has returned. Invoke puts the whole
             ' body back on the UI thread, which is needed because it touches controls and the
-            ' ribbon. This Try covers only the scheduling of the task, so errors raised inside the
-            ' lambda are not written to the log.
+            ' ribbon. This Try covers only the scheduling of the task; errors raised inside the
+            ' lambda are logged by the Try within it.
             Task.Run(Sub()
                          Invoke(Sub()
-                                    ' Both dates are set before refresh, because refresh passes
-                                    ' them straight into the query parameters.
-                                    DateEdit2.DateTime = Now.Date
-                                    DateEdit1.DateTime = Now.Date
-                                    CreateOwnPage({"SaleItemWiseReport", "ctrSalesItemReport"}, Color.FromArgb(146, 200, 152), {"Sale Item Wise Report", "pagesforSalesItemReport"})
-                                    refresh()
-                                    StopAnimation()
+                                    Try
+                                        ' Both dates are set before refresh, because refresh passes
+                                        ' them straight into the query parameters.
+                                        DateEdit2.DateTime = Now.Date
+                                        DateEdit1.DateTime = Now.Date
+                                        CreateOwnPage({"SaleItemWiseReport", "ctrSalesItemReport"}, Color.FromArgb(146, 200, 152), {"Sale Item Wise Report", "pagesforSalesItemReport"})
+                                        refresh()
+                                    Catch ex As Exception
+                                        File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALES ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                    Finally
+                                        StopAnimation()
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception
