@@ -31,7 +31,6 @@ Public Class Sales_CategoryWise_Report
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = pA
         Category.Pages.Add(pA)
 
 #Region "Actions"
@@ -169,16 +168,16 @@ Public Class Sales_CategoryWise_Report
                                                         End Sub
 
         Dim ShowFooter As New DevExpress.XtraBars.BarEditItem()
-        ' The designer leaves ShowFooter True, so starting this box unchecked matches a visible
+        ' The designer leaves ShowFooter True, so starting this box checked matches a visible
         ' footer.
-        ShowFooter.EditValue = False
+        ShowFooter.EditValue = True
         ShowFooter.EditWidth = 110
         ShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         ShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         ShowFooter.Edit.Appearance.BackColor = Color.Transparent
         AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                         ' The mapping is inverted. Unchecked shows the
-                                                         ' footer and checked hides it.
+                                                         ' EditValue still holds the value from before the
+                                                         ' click, so False means the box has just been checked.
                                                          If ShowFooter.EditValue = False Then
                                                              GridView1.OptionsView.ShowFooter = True
                                                          Else
@@ -280,6 +279,7 @@ Public Class Sales_CategoryWise_Report
 
         ' The category is added to the ribbon only here, after its page holds every group.
         Startup.RibbonControl1.PageCategories.Add(Category)
+        Startup.RibbonControl1.SelectedPage = pA
 
 
 #End Region
@@ -309,6 +309,7 @@ Public Class Sales_CategoryWise_Report
 
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' The log line ends with the stack trace's tail, starting from its last letter c.
             Dim Text As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
             System.IO.File.AppendAllText(Text, Environment.NewLine & "Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -328,7 +329,8 @@ Public Class Sales_CategoryWise_Report
             ' the message.
             If RowName <> "" Then
                 Call WaitStart()
-                ' For SMS no report is built, and no Case below matches SMS.
+                ' For SMS no report is built, and no Case below matches SMS, so only the wait
+                ' indicator is stopped.
                 If Mode <> LanroVel.Reporting.SMS Then
 
                     ' The report covers the company code and the whole date range, not the
@@ -336,6 +338,8 @@ Public Class Sales_CategoryWise_Report
                     xtraReport = New XtraReport3(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
 
                 End If
+                ' The wait indicator covers building the report only, not the dialogs below.
+                WaitStop()
                 Select Case Mode
                     Case LanroVel.Reporting.QUICKPRINT
 
@@ -404,6 +408,7 @@ Public Class Sales_CategoryWise_Report
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            WaitStop()
             Dim Text As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
             System.IO.File.AppendAllText(Text, Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -429,21 +434,27 @@ Public Class Sales_CategoryWise_Report
     ''' returned, so the control appears before the ribbon page is built and the query runs.
     ''' </summary>
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' This Try covers only starting the task. An exception thrown inside the delegate is not
-        ' logged here.
+        ' This Try covers only starting the task. An exception thrown inside the delegate is
+        ' logged by the delegate's own Catch.
         Try
             Task.Run(Sub()
                          Invoke(Sub()
-                                    DateEdit2.DateTime = Now.Date
-                                    DateEdit1.DateTime = Now.Date
-                                    ' Both dates are set first, so the first query runs for
-                                    ' today's date. The ribbon page is built before the data
-                                    ' loads.
-                                    CreateOwnPage({"SaleCategoryWiseReport", "ctrSalesCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Category Wise Report", "pagesforSalesCatReport"})
-                                    refresh()
-                                    ' StopAnimation comes after Fill, so the loading animation
-                                    ' stays up for the whole first query.
-                                    StopAnimation()
+                                    Try
+                                        DateEdit2.DateTime = Now.Date
+                                        DateEdit1.DateTime = Now.Date
+                                        ' Both dates are set first, so the first query runs for
+                                        ' today's date. The ribbon page is built before the data
+                                        ' loads.
+                                        CreateOwnPage({"SaleCategoryWiseReport", "ctrSalesCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Category Wise Report", "pagesforSalesCatReport"})
+                                        refresh()
+                                    Catch ex As Exception
+                                        Dim Text As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
+                                        System.IO.File.AppendAllText(Text, Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                    Finally
+                                        ' StopAnimation comes after Fill, so the loading animation
+                                        ' stays up for the whole first query.
+                                        StopAnimation()
+                                    End Try
                                 End Sub)
 
                      End Sub)
