@@ -258,19 +258,20 @@ Public Class Purchase_CategoryWise_Report
         Dim pgNotify As RibbonPageGroup = New RibbonPageGroup("Notify")
         pgNotify.ShowCaptionButton = True
         pgNotify.AllowTextClipping = False
-        ' A new popup is built on every caption button click and shown at the mouse position.
+        ' The popup is built once here and shown at the mouse position on every caption button
+        ' click.
+        Dim SettingPopup As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+        Dim MailSetting As BarButtonItem = New BarButtonItem()
+        MailSetting.AllowStubGlyph = DefaultBoolean.[True]
+        MailSetting.Caption = "Mail Setting"
+        Dim SmsSetting As BarButtonItem = New BarButtonItem()
+        SmsSetting.AllowStubGlyph = DefaultBoolean.[True]
+        SmsSetting.Caption = "SMS Setting"
+        AddHandler SmsSetting.ItemClick, Sub() RibbonClass.SMSMMANAGER()
+        AddHandler MailSetting.ItemClick, Sub() Child(Email_Manager, False)
+        SettingPopup.AddItem(MailSetting)
+        SettingPopup.AddItem(SmsSetting)
         AddHandler pgNotify.CaptionButtonClick, Sub()
-                                                    Dim SettingPopup As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
-                                                    Dim MailSetting As BarButtonItem = New BarButtonItem()
-                                                    MailSetting.AllowStubGlyph = DefaultBoolean.[True]
-                                                    MailSetting.Caption = "Mail Setting"
-                                                    Dim SmsSetting As BarButtonItem = New BarButtonItem()
-                                                    SmsSetting.AllowStubGlyph = DefaultBoolean.[True]
-                                                    SmsSetting.Caption = "SMS Setting"
-                                                    AddHandler SmsSetting.ItemClick, Sub() RibbonClass.SMSMMANAGER()
-                                                    AddHandler MailSetting.ItemClick, Sub() Child(Email_Manager, False)
-                                                    SettingPopup.AddItem(MailSetting)
-                                                    SettingPopup.AddItem(SmsSetting)
                                                     SettingPopup.ShowPopup(Control.MousePosition)
                                                 End Sub
 

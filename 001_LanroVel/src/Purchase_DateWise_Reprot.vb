@@ -487,11 +487,16 @@ Public Class Purchase_DateWise_Reprot
         Me.Reporting(Global.LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
     End Sub
 
+    Private Shared NotifyPopup As DevExpress.XtraBars.PopupMenu
     ''' <summary>
-    ''' This is Shared, so it uses no instance state. A new popup is built on each click and shown
-    ''' at the mouse position.
+    ''' This is Shared, so it uses no instance state. The popup is built on the first click and
+    ''' shown at the mouse position on each click.
     ''' </summary>
     Private Shared Sub RibbonPageGroup1_CaptionButtonClick(sender As Object, e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs)
+        If NotifyPopup IsNot Nothing Then
+            NotifyPopup.ShowPopup(System.Windows.Forms.Control.MousePosition)
+            Return
+        End If
         Dim popupMenu1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
 
         Dim MailSetting As New DevExpress.XtraBars.BarButtonItem()
@@ -511,6 +516,7 @@ Public Class Purchase_DateWise_Reprot
 
         popupMenu1.AddItem(MailSetting)
         popupMenu1.AddItem(SMSSetting)
+        NotifyPopup = popupMenu1
         popupMenu1.ShowPopup(System.Windows.Forms.Control.MousePosition)
     End Sub
 

@@ -476,11 +476,16 @@ Public Class Purchase_ItemWise_Report
     Private Sub RepNotifyEmailBothMessageAndReceipt_ItemClick(sender As Object, e As ItemClickEventArgs)
         Reporting(LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
     End Sub
+    Private Shared NotifyPopup As PopupMenu
     ''' <summary>
-    ''' Shared, because it uses only Startup and global members. A new popup with fresh items is
-    ''' built on every click and shown at the mouse position.
+    ''' Shared, because it uses only Startup and global members. The popup and its items are built
+    ''' on the first click and shown at the mouse position on every click.
     ''' </summary>
     Private Shared Sub RepNotifyGroup_CaptionButtonClick(sender As Object, e As Ribbon.RibbonPageGroupEventArgs)
+        If NotifyPopup IsNot Nothing Then
+            NotifyPopup.ShowPopup(Control.MousePosition)
+            Return
+        End If
         Dim popupSubMenu As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
         Dim MailSetting As New BarButtonItem
         MailSetting.AllowStubGlyph = DefaultBoolean.True
@@ -492,6 +497,7 @@ Public Class Purchase_ItemWise_Report
         AddHandler MailSetting.ItemClick, AddressOf MailSetting_ItemClick
         popupSubMenu.AddItem(MailSetting)
         popupSubMenu.AddItem(SmsSetting)
+        NotifyPopup = popupSubMenu
         popupSubMenu.ShowPopup(Control.MousePosition)
     End Sub
     Private Shared Sub SmsSetting_ItemClick(sender As Object, e As ItemClickEventArgs)

@@ -248,25 +248,23 @@ Public Class Sales_CategoryWise_Report
         WithMessage.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
 
         Dim leftNotifyGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify")
-        ' Only the Notify group shows a caption button. Its click builds a new popup every time
-        ' and opens it at the mouse position.
+        ' Only the Notify group shows a caption button. Its click opens the popup built below at
+        ' the mouse position.
         leftNotifyGroup.ShowCaptionButton = True
         leftNotifyGroup.AllowTextClipping = False
+        Dim RightClickMenu_CollectionViewItem As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+
+        Dim MailItem_Setting As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
+        MailItem_Setting.Caption = "Mail Setting"
+
+        Dim SMSItem_Setting As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
+        SMSItem_Setting.Caption = "SMS Setting"
+        AddHandler SMSItem_Setting.ItemClick, Sub() RibbonClass.SMSMMANAGER()
+        AddHandler MailItem_Setting.ItemClick, Sub() Child(Email_Manager, False)
+
+        RightClickMenu_CollectionViewItem.AddItem(MailItem_Setting)
+        RightClickMenu_CollectionViewItem.AddItem(SMSItem_Setting)
         AddHandler leftNotifyGroup.CaptionButtonClick, Sub()
-                                                           Dim RightClickMenu_CollectionViewItem As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
-
-                                                           Dim MailItem_Setting As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
-                                                           MailItem_Setting.Caption = "Mail Setting"
-
-                                                           Dim SMSItem_Setting As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
-                                                           SMSItem_Setting.Caption = "SMS Setting"
-                                                           AddHandler SMSItem_Setting.ItemClick, Sub() RibbonClass.SMSMMANAGER()
-                                                           AddHandler MailItem_Setting.ItemClick, Sub() Child(Email_Manager, False)
-
-                                                           RightClickMenu_CollectionViewItem.AddItem(MailItem_Setting)
-                                                           RightClickMenu_CollectionViewItem.AddItem(SMSItem_Setting)
-
-
                                                            RightClickMenu_CollectionViewItem.ShowPopup(MousePosition)
                                                        End Sub
 

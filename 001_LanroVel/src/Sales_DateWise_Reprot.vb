@@ -442,11 +442,16 @@ Public Class Sales_DateWise_Reprot
         Reporting(LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
 
     End Sub
+    Private Shared NotifyPopup As PopupMenu
     ''' <summary>
-    ''' Shared, because it uses only Startup and the cursor position. A new popup and two new items
-    ''' are built on every click and shown at the mouse position.
+    ''' Shared, because it uses only Startup and the cursor position. The popup and its two items
+    ''' are built on the first click and shown at the mouse position on every click.
     ''' </summary>
     Private Shared Sub Notifypg_CaptionButtonClick(sender As Object, e As RibbonPageGroupEventArgs)
+        If NotifyPopup IsNot Nothing Then
+            NotifyPopup.ShowPopup(MousePosition)
+            Return
+        End If
         Dim pop = New PopupMenu(Startup.RibbonControl1.Manager)
         Dim MailSetting = New BarButtonItem With
         {
@@ -462,6 +467,7 @@ Public Class Sales_DateWise_Reprot
         AddHandler MailSetting.ItemClick, AddressOf MailSetting_item_Click
         pop.AddItem(MailSetting)
         pop.AddItem(SMSSetting)
+        NotifyPopup = pop
         pop.ShowPopup(MousePosition)
     End Sub
     Private Shared Sub SMSSetting_ItemClick(sender As Object, e As ItemClickEventArgs)

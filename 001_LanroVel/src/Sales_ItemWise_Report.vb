@@ -384,11 +384,17 @@ Public Class Sales_ItemWise_Report
         Reporting(LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
     End Sub
 
+    Private Shared NotifyPopup As DevExpress.XtraBars.PopupMenu
     ''' <summary>
-    ''' Builds a new popup on every click and shows it at the current mouse position in screen
-    ''' coordinates. It is Shared because it uses only Startup and the setting handlers.
+    ''' Builds the popup on the first click and shows it at the current mouse position in screen
+    ''' coordinates on every click. It is Shared because it uses only Startup and the setting
+    ''' handlers.
     ''' </summary>
     Private Shared Sub Notify_CaptionButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs)
+        If NotifyPopup IsNot Nothing Then
+            NotifyPopup.ShowPopup(MousePosition)
+            Return
+        End If
         Dim PopupMenu1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
         Dim Mail As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "Mail Setting"}
         Dim SMS As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "SMS Setting"}
@@ -396,6 +402,7 @@ Public Class Sales_ItemWise_Report
         AddHandler Mail.ItemClick, AddressOf MailSetting_ItemClick
         PopupMenu1.AddItem(Mail)
         PopupMenu1.AddItem(SMS)
+        NotifyPopup = PopupMenu1
         PopupMenu1.ShowPopup(MousePosition)
     End Sub
 

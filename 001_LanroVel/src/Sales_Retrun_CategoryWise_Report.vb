@@ -29,9 +29,8 @@ Public Class Sales_Retrun_CategoryWise_Report
                 Exit For
             End If
         Next
-        ' The page is selected before it joins the category. The category itself is added to the
-        ' ribbon only at the end of this method.
-        Startup.RibbonControl1.SelectedPage = rp
+        ' The page joins the category here. The category is added to the ribbon, and the page
+        ' selected, only at the end of this method.
         Categories.Pages.Add(rp)
 
         '///////////BAR BUTTON AND SUB ITEM
@@ -291,20 +290,20 @@ Public Class Sales_Retrun_CategoryWise_Report
         PgNotify.ShowCaptionButton = True
         PgNotify.AllowTextClipping = False
 
-        ' A new popup and new items are built on every click and shown at the mouse position.
+        ' The popup and its items are built once and shown at the mouse position on every click.
+        Dim MailSettingItem, SmsSettingItem As DevExpress.XtraBars.BarButtonItem
+        Dim MailPopup As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+        MailSettingItem = New DevExpress.XtraBars.BarButtonItem()
+        MailSettingItem.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+        MailSettingItem.Caption = "Mail Setting"
+        SmsSettingItem = New DevExpress.XtraBars.BarButtonItem()
+        SmsSettingItem.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+        SmsSettingItem.Caption = "SMS Setting"
+        AddHandler SmsSettingItem.ItemClick, Sub() RibbonClass.SMSMMANAGER()
+        AddHandler MailSettingItem.ItemClick, Sub() GlobalModule.Child(Email_Manager, False)
+        MailPopup.AddItem(MailSettingItem)
+        MailPopup.AddItem(SmsSettingItem)
         AddHandler PgNotify.CaptionButtonClick, Sub()
-                                                    Dim MailSettingItem, SmsSettingItem As DevExpress.XtraBars.BarButtonItem
-                                                    Dim MailPopup As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
-                                                    MailSettingItem = New DevExpress.XtraBars.BarButtonItem()
-                                                    MailSettingItem.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-                                                    MailSettingItem.Caption = "Mail Setting"
-                                                    SmsSettingItem = New DevExpress.XtraBars.BarButtonItem()
-                                                    SmsSettingItem.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-                                                    SmsSettingItem.Caption = "SMS Setting"
-                                                    AddHandler SmsSettingItem.ItemClick, Sub() RibbonClass.SMSMMANAGER()
-                                                    AddHandler MailSettingItem.ItemClick, Sub() GlobalModule.Child(Email_Manager, False)
-                                                    MailPopup.AddItem(MailSettingItem)
-                                                    MailPopup.AddItem(SmsSettingItem)
                                                     MailPopup.ShowPopup(Control.MousePosition)
                                                 End Sub
 
@@ -317,6 +316,7 @@ Public Class Sales_Retrun_CategoryWise_Report
         rp.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {PgAction, PgRefresh, RpExportToExcel, PgView, Additional, PgNotify})
 
         Startup.RibbonControl1.PageCategories.Add(Categories)
+        Startup.RibbonControl1.SelectedPage = rp
     End Sub
 
 
@@ -369,6 +369,8 @@ Public Class Sales_Retrun_CategoryWise_Report
                 ' Report stays Nothing for SMS, so no branch reachable with SMS may use it.
                 ' DateEdit1 supplies the start of the range and DateEdit2 the end.
                 If Mode <> LanroVel.Reporting.SMS Then Report = New Rpt_SaleReturn_CategoryWise(GlobalModule._CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
+                ' The wait indicator covers building the report only, not the dialogs below.
+                GlobalModule.WaitStop()
                 Select Case Mode
                     Case LanroVel.Reporting.QUICKPRINT
                         Dim ReportTool As DevExpress.XtraReports.UI.ReportPrintTool = New DevExpress.XtraReports.UI.ReportPrintTool(Report)
@@ -435,6 +437,7 @@ Public Class Sales_Retrun_CategoryWise_Report
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            GlobalModule.WaitStop()
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", System.Environment.NewLine + "Sale Invoice" & System.Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Function
@@ -458,19 +461,24 @@ Public Class Sales_Retrun_CategoryWise_Report
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The background task only hands the work back to the UI thread. Everything inside
-            ' Invoke, including the query, runs on the UI thread.
+            ' Invoke, including the query, runs on the UI thread, and its errors are logged there.
             Dim t As Task = Task.Run(Sub()
                                          Me.Invoke(New MethodInvoker(Sub()
-                                                                         ' Both dates are set to today before refresh, so the
-                                                                         ' first load shows only today's returns.
-                                                                         DateEdit2.DateTime = Now.Date
-                                                                         DateEdit1.DateTime = Now.Date
-                                                                         ' The ribbon page is built before the first refresh.
-                                                                         ' StopAnimation is called only after the data has
-                                                                         ' been filled.
-                                                                         CreateOwnPage({"SaleReturnCategoryWiseReport", "ctrSalesreturnCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Return Category Wise Report", "pagesforSalesreturnCatReport"})
-                                                                         refresh()
-                                                                         GlobalModule.StopAnimation()
+                                                                         Try
+                                                                             ' Both dates are set to today before refresh, so the
+                                                                             ' first load shows only today's returns.
+                                                                             DateEdit2.DateTime = Now.Date
+                                                                             DateEdit1.DateTime = Now.Date
+                                                                             ' The ribbon page is built before the first refresh.
+                                                                             ' StopAnimation is called after the data has been
+                                                                             ' filled, or after a failure has been logged.
+                                                                             CreateOwnPage({"SaleReturnCategoryWiseReport", "ctrSalesreturnCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Return Category Wise Report", "pagesforSalesreturnCatReport"})
+                                                                             refresh()
+                                                                         Catch ex As Exception
+                                                                             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", System.Environment.NewLine + "SALES CATEGORY WISE REPORT LOAD" & System.Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                                         Finally
+                                                                             GlobalModule.StopAnimation()
+                                                                         End Try
                                                                      End Sub))
                                      End Sub)
         Catch ex As Exception

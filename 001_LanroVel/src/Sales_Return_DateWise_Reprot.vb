@@ -221,20 +221,20 @@ Public Class Sales_Return_DateWise_Reprot
         BrNotify.ShowCaptionButton = True
         BrNotify.AllowTextClipping = False
 
-        ' The settings menu is built fresh on every caption button click and opens at the mouse
-        ' position.
+        ' The settings menu is built once here and opens at the mouse position on every caption
+        ' button click.
+        Dim notifyMenu As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
+        Dim backstageButtonItem1 As BarButtonItem = New BarButtonItem()
+        backstageButtonItem1.AllowStubGlyph = DefaultBoolean.[True]
+        backstageButtonItem1.Caption = "Mail Setting"
+        Dim BackstageButtonItem2 As BarButtonItem = New BarButtonItem()
+        BackstageButtonItem2.AllowStubGlyph = DefaultBoolean.[True]
+        BackstageButtonItem2.Caption = "SMS Setting"
+        AddHandler BackstageButtonItem2.ItemClick, Sub() RibbonClass.SMSMMANAGER()
+        AddHandler backstageButtonItem1.ItemClick, Sub() Child(Email_Manager, False)
+        notifyMenu.AddItem(backstageButtonItem1)
+        notifyMenu.AddItem(BackstageButtonItem2)
         AddHandler BrNotify.CaptionButtonClick, Sub()
-                                                    Dim notifyMenu As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
-                                                    Dim backstageButtonItem1 As BarButtonItem = New BarButtonItem()
-                                                    backstageButtonItem1.AllowStubGlyph = DefaultBoolean.[True]
-                                                    backstageButtonItem1.Caption = "Mail Setting"
-                                                    Dim BackstageButtonItem2 As BarButtonItem = New BarButtonItem()
-                                                    BackstageButtonItem2.AllowStubGlyph = DefaultBoolean.[True]
-                                                    BackstageButtonItem2.Caption = "SMS Setting"
-                                                    AddHandler BackstageButtonItem2.ItemClick, Sub() RibbonClass.SMSMMANAGER()
-                                                    AddHandler backstageButtonItem1.ItemClick, Sub() Child(Email_Manager, False)
-                                                    notifyMenu.AddItem(backstageButtonItem1)
-                                                    notifyMenu.AddItem(BackstageButtonItem2)
                                                     notifyMenu.ShowPopup(MousePosition)
                                                 End Sub
 
