@@ -41,9 +41,8 @@ Public Class Sales_Return_DateWise_Reprot
                 Exit For
             End If
         Next
-        ' The page is selected before it joins a category, and the category is added to the ribbon
-        ' last, after all groups are in place.
-        Startup.RibbonControl1.SelectedPage = Rp
+        ' The category is added to the ribbon last, after all groups are in place, and the page is
+        ' selected once it belongs to the ribbon.
         Rpc.Pages.Add(Rp)
 
         Dim bquick As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
@@ -244,6 +243,7 @@ Public Class Sales_Return_DateWise_Reprot
         Rp.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {BrGroup, brRefresh, brExport, BrView, BrClear, BrNotify})
 
         Startup.RibbonControl1.PageCategories.Add(Rpc)
+        Startup.RibbonControl1.SelectedPage = Rp
     End Sub
 
 #End Region
@@ -273,8 +273,8 @@ Public Class Sales_Return_DateWise_Reprot
                 End If
             End If
         Catch ex As Exception
-            ' Errors are appended to Setting\log.txt under the startup folder instead of being
-            ' shown to the user.
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Errors are shown and appended to Setting\log.txt under the startup folder.
             Dim aFilePath As String = Application.StartupPath & "\\Setting\\log.txt"
             Dim aLineToWrite As String = Environment.NewLine + "Sales Return Date Wise   Export To " + Environment.NewLine + ex.Message.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
             IO.File.AppendAllText(aFilePath, aLineToWrite)
@@ -303,6 +303,8 @@ Public Class Sales_Return_DateWise_Reprot
                     ' TempReport.
                     TempReport = New Rpt_SaleReturn_DateWise(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
                 End If
+                ' The wait indicator covers building the report only, not the dialogs below.
+                WaitStop()
                 Select Case Mode
                     Case LanroVel.Reporting.QUICKPRINT
                         Dim PrintTool = New DevExpress.XtraReports.UI.ReportPrintTool(TempReport)
@@ -360,6 +362,7 @@ Public Class Sales_Return_DateWise_Reprot
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            WaitStop()
             Dim aFilePath As String = Application.StartupPath & "\\Setting\\log.txt"
             Dim aLineToWrite As String = Environment.NewLine + "Sale Return Invoice" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
             IO.File.AppendAllText(aFilePath, aLineToWrite)
@@ -394,21 +397,27 @@ Public Class Sales_Return_DateWise_Reprot
     Private Sub Sales_CategoryWise_Report_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             ' Task.Run hops straight back through Invoke, so all of this runs on the UI thread.
-            ' The Try only covers starting the task; an exception inside the invoked block
-            ' surfaces on the task and is not caught here.
+            ' The outer Try only covers starting the task; the invoked block catches and logs
+            ' its own exceptions.
             Dim oThread = Task.Run(Sub() Me.Invoke(Sub()
-                                                       ' Both dates are set before refresh so the first
-                                                       ' load queries today only.
-                                                       DateEdit2.DateTime = Now.Date
-                                                       DateEdit1.DateTime = Now.Date
-                                                       CreateOwnPage({"SaleReturnDateWiseReport",
-                                                                      "ctrSalesReturnDateReport"},
-                                                                     Color.FromArgb(146, 200, 152),
-                                                                     {"Sale Return Date Wise Report",
-                                                                      "pagesforSalesReturnDateReport"})
-                                                       refresh()
-
-                                                       StopAnimation()
+                                                       Try
+                                                           ' Both dates are set before refresh so the first
+                                                           ' load queries today only.
+                                                           DateEdit2.DateTime = Now.Date
+                                                           DateEdit1.DateTime = Now.Date
+                                                           CreateOwnPage({"SaleReturnDateWiseReport",
+                                                                          "ctrSalesReturnDateReport"},
+                                                                         Color.FromArgb(146, 200, 152),
+                                                                         {"Sale Return Date Wise Report",
+                                                                          "pagesforSalesReturnDateReport"})
+                                                           refresh()
+                                                       Catch ex As Exception
+                                                           Dim aFilePath As String = Application.StartupPath & "\\Setting\\log.txt"
+                                                           Dim aLineToWrite As String = Environment.NewLine + "SALES Return Date WISE REPORT LOAD" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
+                                                           IO.File.AppendAllText(aFilePath, aLineToWrite)
+                                                       Finally
+                                                           StopAnimation()
+                                                       End Try
                                                    End Sub))
 
         Catch ex As Exception
