@@ -49,7 +49,6 @@ Public Class Sales_Return_ItemWise_Report
 
         Next
 
-        Startup.RibbonControl1.SelectedPage = page
         pageCategory.Pages.Add(page)
 
         'Create groups And add them to the appropriate page.
@@ -177,8 +176,8 @@ Public Class Sales_Return_ItemWise_Report
         rbiFixedGroup.Edit.Appearance.BackColor = Color.Transparent
         AddHandler rbiFixedGroup.Edit.EditValueChanged, Sub()
                                                             Dim OneItem As New f(Sub()
-                                                                                     ' The mapping is inverted: an unchecked box turns
-                                                                                     ' fixed groups on and a checked box turns them off.
+                                                                                     ' EditValue still holds the value from before the
+                                                                                     ' click, so False means the box has just been checked.
                                                                                      If rbiFixedGroup.EditValue = False Then
                                                                                          Me.GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                                      Else
@@ -189,9 +188,8 @@ Public Class Sales_Return_ItemWise_Report
                                                         End Sub
 
         Dim ShowFooterbareditem As New BarEditItem
-        ' Unchecked at start, which matches the designer's ShowFooter = True, because unchecked
-        ' means the footer is shown.
-        ShowFooterbareditem.EditValue = False
+        ' Checked at start, which matches the designer's ShowFooter = True.
+        ShowFooterbareditem.EditValue = True
         ShowFooterbareditem.EditWidth = 110
         ShowFooterbareditem.Id = Startup.RibbonControl1.Manager.GetNewItemId
         Dim ShowFooterEdit As New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
@@ -204,7 +202,8 @@ Public Class Sales_Return_ItemWise_Report
         rbiShowFooter.Edit.Appearance.BackColor = Color.Transparent
         AddHandler rbiShowFooter.Edit.EditValueChanged, Sub()
                                                             Dim OneItem As New f(Sub()
-                                                                                     ' Unchecked shows the footer and checked hides it.
+                                                                                     ' False is the value from before the click: the box
+                                                                                     ' has just been checked, so the footer is shown.
                                                                                      If rbiShowFooter.EditValue = False Then
                                                                                          Me.GridView1.OptionsView.ShowFooter = True
                                                                                      Else
@@ -227,8 +226,8 @@ Public Class Sales_Return_ItemWise_Report
         rbiSmoothScrolling.Edit.Appearance.BackColor = Color.Transparent
         AddHandler rbiSmoothScrolling.Edit.EditValueChanged, Sub()
                                                                  Dim OneItem As New f(Sub()
-                                                                                          ' Unchecked turns pixel scrolling on and checked
-                                                                                          ' turns it off. The box starts checked.
+                                                                                          ' False is the value from before the click: the box
+                                                                                          ' has just been checked. The box starts checked.
                                                                                           If rbiSmoothScrolling.EditValue = False Then
                                                                                               Me.GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True
                                                                                           Else
@@ -290,6 +289,7 @@ Public Class Sales_Return_ItemWise_Report
                                                    pg_additionalGroup, pg_MailExcel})
 
         Startup.RibbonControl1.PageCategories.Add(pageCategory)
+        Startup.RibbonControl1.SelectedPage = page
 
     End Sub
     ''' <summary>
@@ -310,6 +310,8 @@ Public Class Sales_Return_ItemWise_Report
                 If Mode <> LanroVel.Reporting.SMS Then
                     PrtRpt = New Rpt_SaleReturn_ItemWIse(GlobalModule._CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
                 End If
+                ' The wait indicator covers building the report only, not the dialogs below.
+                GlobalModule.WaitStop()
 
                 Select Case Mode
                     Case LanroVel.Reporting.QUICKPRINT
@@ -374,6 +376,7 @@ Public Class Sales_Return_ItemWise_Report
                 GlobalModule.Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            GlobalModule.WaitStop()
             ' Errors are appended to Setting\log.txt under the startup folder and are not
             ' rethrown, so callers and the user see no failure.
             Dim file = Application.StartupPath & "\\Setting\\log.txt"
@@ -410,6 +413,7 @@ Public Class Sales_Return_ItemWise_Report
 
             End If
         Catch ex As Exception
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim file = Application.StartupPath & "\\Setting\\log.txt"
             System.IO.File.AppendAllText(file, Environment.NewLine & " SALES RETURN ITEM WISE REPORT  Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -434,7 +438,7 @@ Public Class Sales_Return_ItemWise_Report
     Private Sub Sales_ItemWise_Report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The task is not awaited, so this Try only covers starting it. Anything thrown inside
-            ' the task body stays on the task and never reaches the Catch below.
+            ' the task body is caught and logged inside the task and never reaches the Catch below.
             Dim t = Task.Run(
            Sub()
 
@@ -446,14 +450,19 @@ Public Class Sales_Return_ItemWise_Report
                              ' The dates must be set before refresh reads them as query
                              ' parameters. Both are today at midnight, so the first load covers a
                              ' single day, as far as the query's date comparison allows.
-                             DateEdit2.DateTime = Now.Date
-                             DateEdit1.DateTime = Now.Date
+                             Try
+                                 DateEdit2.DateTime = Now.Date
+                                 DateEdit1.DateTime = Now.Date
 
-                             CreateOwnPage(New String(1) {"SaleReturnItemWiseReport", "ctrSalesReturnItemReport"}, Color.FromArgb(146, 200, 152), New String(1) {"Sale Return Item Wise Report", "pagesforSalesReturnItemReport"})
-                             refresh()
-
-                             ' Runs only after the page is built and the first fill has returned.
-                             StopAnimation()
+                                 CreateOwnPage(New String(1) {"SaleReturnItemWiseReport", "ctrSalesReturnItemReport"}, Color.FromArgb(146, 200, 152), New String(1) {"Sale Return Item Wise Report", "pagesforSalesReturnItemReport"})
+                                 refresh()
+                             Catch ex As Exception
+                                 Dim file = Application.StartupPath & "\\Setting\\log.txt"
+                                 System.IO.File.AppendAllText(file, Environment.NewLine & "SALES RETURN ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                             Finally
+                                 ' Runs after the page is built and the first fill has returned, or after either fails.
+                                 StopAnimation()
+                             End Try
                          End Sub))
            End Sub)
         Catch ex As Exception
@@ -601,12 +610,16 @@ Public Class Sales_Return_ItemWise_Report
 
     End Sub
     ''' <summary>
-    ''' A new popup and new items are built on every click and shown at the mouse position. It is
-    ''' Shared because it uses no instance state.
+    ''' The popup and its items are built on the first click and shown at the mouse position on
+    ''' every click. It is Shared because it uses no instance state.
     ''' </summary>
     Private Shared Sub BarButtonItemMail_Setting(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs)
         Dim OneItem As New f(
             Sub()
+                If mailSettingPopup IsNot Nothing Then
+                    mailSettingPopup.ShowPopup(Control.MousePosition)
+                    Return
+                End If
                 Dim pop As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
                 Dim pgi16 As New DevExpress.XtraBars.BarButtonItem
                 pgi16.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
@@ -622,11 +635,13 @@ Public Class Sales_Return_ItemWise_Report
 
                 pop.AddItem(pgi16)
                 pop.AddItem(pgi15)
+                mailSettingPopup = pop
                 pop.ShowPopup(Control.MousePosition)
             End Sub)
         OneItem.Invoke()
 
     End Sub
+    Private Shared mailSettingPopup As DevExpress.XtraBars.PopupMenu
     Private Shared Sub bbiMobile_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim OneItem As New f(AddressOf RibbonClass.SMSMMANAGER)
         OneItem.Invoke()
