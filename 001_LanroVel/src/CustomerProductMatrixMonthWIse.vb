@@ -178,9 +178,8 @@ Public Class CustomerProductMatrixMonthWIse
 
         Dim FooterGroup = New DevExpress.XtraBars.BarEditItem
 
-        ' False matches the designer's ShowFooter = True under the inverted mapping in
-        ' Footer_Changed.
-        FooterGroup.EditValue = False
+        ' True matches the designer's ShowFooter = True.
+        FooterGroup.EditValue = True
         FooterGroup.EditWidth = 110
         FooterGroup.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         FooterGroup.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.[Default], .Caption = "Show Footer", .AllowFocused = False}

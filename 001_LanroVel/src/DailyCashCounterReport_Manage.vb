@@ -117,7 +117,7 @@ Public Class DailyCashCounterReport_Manage
                                                                   End Sub, Action).Invoke()
                                                         End Sub
         Dim ShowFooterItem As DevExpress.XtraBars.BarEditItem = New DevExpress.XtraBars.BarEditItem
-        ShowFooterItem.EditValue = False : ShowFooterItem.EditWidth = 110 : ShowFooterItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        ShowFooterItem.EditValue = True : ShowFooterItem.EditWidth = 110 : ShowFooterItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         ShowFooterItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         Dim btnshowfooter As DevExpress.XtraBars.BarEditItem = ShowFooterItem
         btnshowfooter.Edit.Appearance.BackColor = Color.Transparent

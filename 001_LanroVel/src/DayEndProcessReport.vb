@@ -154,10 +154,10 @@ Public Class DayEndProcessReport
                                                                 End If
                                                             End Sub
 
-        ' Starts unchecked although the designer already turns ShowFooter on. The grid follows
+        ' Starts checked, as the designer already turns ShowFooter on. The grid follows
         ' this box only once its value changes.
         Dim FooterVisible As BarEditItem = New BarEditItem With
-                {.EditValue = False,
+                {.EditValue = True,
                  .EditWidth = 110,
                   .Id = Startup.RibbonControl1.Manager.GetNewItemId}
 

@@ -171,7 +171,7 @@ Public Class Inventory_StockConsumptionReport
 
         OtherEditItem = New BarEditItem
         With OtherEditItem
-            .EditValue = False
+            .EditValue = True
             .EditWidth = 110
             .Id = Startup.RibbonControl1.Manager.GetNewItemId
             .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {

@@ -151,7 +151,7 @@ Public Class LedgerReport
 
 
         Dim QuickedtThickness1 As New DevExpress.XtraBars.BarEditItem
-        QuickedtThickness1.EditValue = False
+        QuickedtThickness1.EditValue = True
         QuickedtThickness1.EditWidth = 110
         QuickedtThickness1.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         QuickedtThickness1.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}

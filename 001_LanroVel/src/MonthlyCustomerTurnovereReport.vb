@@ -197,7 +197,7 @@ Public Class MonthlyCustomerTurnovereReport
 
 
         Dim btnShowFooter As New BarEditItem
-        btnShowFooter.EditValue = False
+        btnShowFooter.EditValue = True
         btnShowFooter.EditWidth = 110
         btnShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         btnShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {

@@ -178,7 +178,7 @@ Public Class Purchase_CategoryWise_Report
                                                              End Sub
 
         Dim biShowFooter As DevExpress.XtraBars.BarEditItem = New DevExpress.XtraBars.BarEditItem()
-        biShowFooter.EditValue = False
+        biShowFooter.EditValue = True
         biShowFooter.EditWidth = 110
         biShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
 

@@ -157,7 +157,7 @@ Public Class Purchase_DateWise_Reprot
                                                End Sub
 
 
-        Dim bei3 As New BarEditItem With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
+        Dim bei3 As New BarEditItem With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
 
         Dim riCheck3 As New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
         riCheck3.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default

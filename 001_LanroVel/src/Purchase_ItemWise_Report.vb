@@ -157,10 +157,9 @@ Public Class Purchase_ItemWise_Report
                                                       End Sub
 
 
-        ' Same inverted mapping. False shows the footer, which agrees with the designer's
-        ' ShowFooter = True at startup.
+        ' True agrees with the designer's ShowFooter = True at startup.
         Dim ShowFooter As New BarEditItem() With {
-            .EditValue = False,
+            .EditValue = True,
             .EditWidth = 110,
             .Id = Startup.RibbonControl1.Manager.GetNewItemId,
             .Edit = New RepositoryItemCheckEdit With {

@@ -160,9 +160,8 @@ Public Class SalesManItemWiseReport
 
         Dim CheckEditFooter As New BarEditItem()
 
-        ' The designer sets ShowFooter to True, so the footer shows at first even though this box
-        ' starts unchecked.
-        CheckEditFooter.EditValue = False   ' initialized values
+        ' The designer sets ShowFooter to True, so this box starts checked.
+        CheckEditFooter.EditValue = True   ' initialized values
 
         CheckEditFooter.EditWidth = 110
         CheckEditFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()

@@ -146,9 +146,9 @@ Public Class SalesManWiseReport
                                                                      End Sub
 
         Dim BarEditItem2 As New DevExpress.XtraBars.BarEditItem()
-        ' ShowFooter is already True from the designer. This unchecked state is not applied to the
+        ' ShowFooter is already True from the designer. This checked state is not applied to the
         ' grid until it changes.
-        BarEditItem2.EditValue = False
+        BarEditItem2.EditValue = True
         BarEditItem2.EditWidth = 110
         BarEditItem2.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         Dim BarCheckItem_ShowPanel As DevExpress.XtraBars.BarEditItem = BarEditItem2

@@ -139,7 +139,7 @@ Public Class Sales_DateWise_Reprot
                                                            End Sub
         Dim ShowFooter As New BarEditItem()
         With ShowFooter
-            .EditValue = False
+            .EditValue = True
             .EditWidth = 110
             .Id = Startup.RibbonControl1.Manager.GetNewItemId
             .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}

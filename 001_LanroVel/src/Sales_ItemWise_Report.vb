@@ -113,7 +113,7 @@ Public Class Sales_ItemWise_Report
                                                           End Sub
 
         Dim ShowFooterItem = New DevExpress.XtraBars.BarEditItem()
-        ShowFooterItem.EditValue = False
+        ShowFooterItem.EditValue = True
         ShowFooterItem.EditWidth = 110
         ShowFooterItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         ShowFooterItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}

@@ -207,9 +207,8 @@ Public Class Sales_Retrun_CategoryWise_Report
 
         'SHOW FOOTER
         RibbonPage6EditItem2 = New DevExpress.XtraBars.BarEditItem()
-        ' Starts False while the designer sets ShowFooter True. Under the inverted mapping, False
-        ' means the footer is shown, so the box and the grid agree at load.
-        RibbonPage6EditItem2.EditValue = False
+        ' Starts True as the designer sets ShowFooter True, so the box and the grid agree at load.
+        RibbonPage6EditItem2.EditValue = True
         RibbonPage6EditItem2.EditWidth = 110
         RibbonPage6EditItem2.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         With RibbonPage6EditItem2

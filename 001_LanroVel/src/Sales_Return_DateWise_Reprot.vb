@@ -160,8 +160,8 @@ Public Class Sales_Return_DateWise_Reprot
                                                           End If
                                                       End Sub
         Dim bShowFooter As New BarEditItem
-        ' False here pairs with ShowFooter = True in the designer.
-        bShowFooter.EditValue = False
+        ' True here pairs with ShowFooter = True in the designer.
+        bShowFooter.EditValue = True
         bShowFooter.EditWidth = 110
         bShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         Dim RepositoryItemCheckEdit11 As New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}

@@ -201,7 +201,7 @@ Public Class SpecificItemPurchaseMatrixcs
                                                             End Sub
 
         BarEditItemSwitch17 = New DevExpress.XtraBars.BarEditItem()
-        BarEditItemSwitch17.EditValue = False
+        BarEditItemSwitch17.EditValue = True
         BarEditItemSwitch17.EditWidth = 110
         BarEditItemSwitch17.Id = startup.RibbonControl1.Manager.GetNewItemId()
         barEdit = BarEditItemSwitch17

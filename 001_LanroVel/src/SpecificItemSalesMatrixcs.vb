@@ -37,7 +37,6 @@ Public Class SpecificItemSalesMatrixcs
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = Page
         PageCategory.Pages.Add(Page)
 
 
@@ -141,9 +140,9 @@ Public Class SpecificItemSalesMatrixcs
                                                                 GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                             End If
                                                         End Sub
-        ' This starts unchecked, while the designer sets ShowFooter to True on the grid. The
+        ' This starts checked, matching the designer setting of ShowFooter to True on the grid. The
         ' footer carries the Quantity sum.
-        Dim ShowFooter = New DevExpress.XtraBars.BarEditItem With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId()}
+        Dim ShowFooter = New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId()}
         ShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
         .GlyphAlignment = DevExpress.Utils.HorzAlignment.Default,
         .Caption = "Show Footer",
@@ -187,6 +186,7 @@ Public Class SpecificItemSalesMatrixcs
 
         ' The category is added last, once the page and all its groups are in place.
         Startup.RibbonControl1.PageCategories.Add(PageCategory)
+        Startup.RibbonControl1.SelectedPage = Page
     End Sub
     ''' <summary>
     ''' Acts only when the focused row's Item_Code is above zero. In any other case it shows a
@@ -308,7 +308,7 @@ Public Class SpecificItemSalesMatrixcs
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim log As String = Application.StartupPath & "\\Setting\\log.txt"
             IO.File.AppendAllText(log, Environment.NewLine & "Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -341,14 +341,20 @@ Public Class SpecificItemSalesMatrixcs
             ' the query all run there. The task only lets Load return before they start.
             Task.Run(Sub()
                          Me.Invoke(Sub()
-                                       ' The item list must be filled before the first refresh, so
-                                       ' that the lookup has values for the company.
-                                       ItemTableAdapter.Fill(DrateNex_OfficeDataSet.Item, _CompanyCode)
-                                       ' Each array holds the caption at index 0 and the control
-                                       ' name at index 1.
-                                       CreateOwnPage({"SaleItemMatrixReport", "ctrSalesMatrixReport"}, Color.FromArgb(146, 200, 152), {"Sale Item Matrix Report", "pagesforSalesMatrixReport"})
-                                       refresh()
-                                       StopAnimation()
+                                       Try
+                                           ' The item list must be filled before the first refresh, so
+                                           ' that the lookup has values for the company.
+                                           ItemTableAdapter.Fill(DrateNex_OfficeDataSet.Item, _CompanyCode)
+                                           ' Each array holds the caption at index 0 and the control
+                                           ' name at index 1.
+                                           CreateOwnPage({"SaleItemMatrixReport", "ctrSalesMatrixReport"}, Color.FromArgb(146, 200, 152), {"Sale Item Matrix Report", "pagesforSalesMatrixReport"})
+                                           refresh()
+                                       Catch ex As Exception
+                                           Dim log As String = Application.StartupPath & "\\Setting\\log.txt"
+                                           IO.File.AppendAllText(log, Environment.NewLine & "Sale Item Matrix Report LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                       Finally
+                                           StopAnimation()
+                                       End Try
                                    End Sub)
                      End Sub)
         Catch ex As Exception

@@ -122,10 +122,10 @@ Public Class inventory_Report
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                                 End If
                                                             End Sub
-            ' Starts unchecked, which matches the designer setting ShowFooter = True. The handler
+            ' Starts checked, which matches the designer setting ShowFooter = True. The handler
             ' only runs on a change, so the grid keeps its designer settings until the first
             ' toggle.
-            Dim edVertFixedGroup_BarEditItem As New BarEditItem() With {.EditValue = False,
+            Dim edVertFixedGroup_BarEditItem As New BarEditItem() With {.EditValue = True,
                                                 .EditWidth = 110,
                                                  .Id = Startup.RibbonControl1.Manager.GetNewItemId(),
                                                 .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
