@@ -48,7 +48,6 @@ Public Class StaffMaster_Report
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = objPage
         objCategory.Pages.Add(objPage)
 
         ItemQuickPrint = New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
@@ -223,6 +222,7 @@ Public Class StaffMaster_Report
         objPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {ActionsRibbonPageGroup, RefreshRibbonPageGroup1, RibbonPageGroup2, RibbonPageGroup1})
         ' The category is added to the ribbon only after its page and groups are filled in.
         Startup.RibbonControl1.PageCategories.Add(objCategory)
+        Startup.RibbonControl1.SelectedPage = objPage
 
     End Sub
 
@@ -246,15 +246,21 @@ Public Class StaffMaster_Report
     ''' <summary>
     ''' The whole body runs on the UI thread through Invoke, after Load has returned. The pool
     ''' thread only posts the work and waits for it. The order matters: the ribbon page exists
-    ''' before the first refresh, and StopAnimation runs last, once the data is filled.
+    ''' before the first refresh, and StopAnimation runs last, once the data is filled or a
+    ''' failure is logged.
     ''' </summary>
     Private Sub Sale_Invoice_Load(sender As Object, e As EventArgs) Handles Me.Load
         Task.Run(Sub() Me.Invoke(Sub()
-                                     GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
-                                     CreateOwnPage({"Staff", "ctrStaff"}, Color.FromArgb(146, 200, 152), {"Staff", "pagesforStaff"})
-                                     ApplyingNavBars()
-                                     refresh()
-                                     StopAnimation()
+                                     Try
+                                         GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
+                                         CreateOwnPage({"Staff", "ctrStaff"}, Color.FromArgb(146, 200, 152), {"Staff", "pagesforStaff"})
+                                         ApplyingNavBars()
+                                         refresh()
+                                     Catch ex As Exception
+                                         IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "STAFF REPORT LOAD" & Environment.NewLine & ex.ToString)
+                                     Finally
+                                         StopAnimation()
+                                     End Try
                                  End Sub))
     End Sub
 
@@ -289,10 +295,10 @@ Public Class StaffMaster_Report
             If col.ColumnType.ToString = "System.DateTime" Then
                 navBarItem.SmallImage = ImageCollection1.Images("Time_16x16.png")
             End If
-            ' FieldName is lowercased, so "ID" matches "id". The ID item is still created but is
-            ' linked to no group.
+            ' FieldName is lowercased, so "ID" matches "id". The ID and company code items are
+            ' still created but are linked to no group.
             Select Case col.FieldName.ToLower()
-                Case "id", "Company Code"
+                Case "id", "company code"
 
                 Case Else
                     ' One item is linked into all three groups. A click is told apart only by the
