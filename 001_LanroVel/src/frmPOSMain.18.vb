@@ -74,11 +74,11 @@ Partial Public Class frmPOSMain
                             .Type = "BUY"
                             .Amount = Convert.ToDouble(dtDetail.Rows(I).Item("Amount"))
                             .Cr_Dr = "CR"
-                            .Opening_Amount = Convert.ToDouble(itm.Closing_Amount)
+                            .Opening_Amount = If(itm IsNot Nothing, Convert.ToDouble(itm.Closing_Amount), 0)
                             ' Closing is the previous closing plus this payment, e.g. 500 + 120 =
-                            ' 620.
-                            .Closing_Amount = Convert.ToDouble(itm.Closing_Amount) + Convert.ToDouble(dtDetail.Rows(I).Item("Amount"))
-                            .Sift_No = itm.Sift_No
+                            ' 620. With no earlier entry of this user, it opens at 0.
+                            .Closing_Amount = If(itm IsNot Nothing, Convert.ToDouble(itm.Closing_Amount), 0) + Convert.ToDouble(dtDetail.Rows(I).Item("Amount"))
+                            .Sift_No = If(itm IsNot Nothing, itm.Sift_No, Nothing)
                             .Remark = ""
                             If Invoice_ID.ToString = "" Then
                                 .Doc_No = CStr(GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]"))

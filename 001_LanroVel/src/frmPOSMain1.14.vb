@@ -215,13 +215,13 @@ Partial Public Class frmPOSMain1
                         .Type = "BUY"
                         .Amount = Convert.ToDouble(drr("Amount"))
                         .Cr_Dr = "CR"
-                        ' If the user has no row on this counter, account is Nothing. This line
-                        ' then throws, and the error is only logged.
-                        .Opening_Amount = Convert.ToDouble(account.Closing_Amount)
+                        ' If the user has no row on this counter, account is Nothing and the
+                        ' row opens at 0.
+                        .Opening_Amount = If(account IsNot Nothing, Convert.ToDouble(account.Closing_Amount), 0)
                         ' For example, a previous closing of 1000 plus 250 cash gives an opening
                         ' of 1000 and a closing of 1250.
-                        .Closing_Amount = Convert.ToDouble(account.Closing_Amount) + Convert.ToDouble(drr("Amount"))
-                        .Sift_No = account.Sift_No
+                        .Closing_Amount = If(account IsNot Nothing, Convert.ToDouble(account.Closing_Amount), 0) + Convert.ToDouble(drr("Amount"))
+                        .Sift_No = If(account IsNot Nothing, account.Sift_No, Nothing)
                         .Remark = ""
                         If Invoice_ID.ToString = "" Then
                             .Doc_No = CType(GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]"), String)
