@@ -10,14 +10,14 @@ Partial Public Class frmPOSMain
 
             ' Only the exact texts "Ascending" and "Descending" sort. Any other value clears the
             ' sort on all four views.
-            If CmbOrder.SelectedText = "Ascending" Then
+            If CmbOrder.Text = "Ascending" Then
                 ' The views are set in order. If one of them lacks an "Item Name" column, the
                 ' exception skips the views after it, and those keep their previous sort.
                 TileView1.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView3.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView4.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView5.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
-            ElseIf CmbOrder.SelectedText = "Descending" Then
+            ElseIf CmbOrder.Text = "Descending" Then
 
                 TileView1.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
                 TileView3.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Descending

@@ -47,11 +47,11 @@ Partial Public Class frmPOSMain1
                         ' The layout names match CmbLayout_SelectedIndexChanged, and any other
                         ' text falls to TileView1. Only the current layout's view gets the new
                         ' filter, so the other views keep their earlier group filter.
-                        If CmbLayout.SelectedText = "LayOut2" Then
+                        If CmbLayout.Text = "LayOut2" Then
                             TileView3.Columns("Group").FilterInfo = New ColumnFilterInfo(BOVOBJ.id)
-                        ElseIf CmbLayout.SelectedText = "LayOut3" Then
+                        ElseIf CmbLayout.Text = "LayOut3" Then
                             TileView4.Columns("Group").FilterInfo = New ColumnFilterInfo(BOVOBJ.id)
-                        ElseIf CmbLayout.SelectedText = "LayOut4" Then
+                        ElseIf CmbLayout.Text = "LayOut4" Then
                             TileView5.Columns("Group").FilterInfo = New ColumnFilterInfo(BOVOBJ.id)
                         Else
                             TileView1.Columns("Group").FilterInfo = New ColumnFilterInfo(BOVOBJ.id)
@@ -72,13 +72,13 @@ Partial Public Class frmPOSMain1
         Try
             ' All four views are sorted together so the order holds when the layout is switched.
             ' Any text other than the two names clears the sort.
-            If CmbOrder.SelectedText = "Ascending" Then
+            If CmbOrder.Text = "Ascending" Then
                 TileView1.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView3.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView4.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView5.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
 
-            ElseIf CmbOrder.SelectedText = "Descending" Then
+            ElseIf CmbOrder.Text = "Descending" Then
                 TileView1.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
                 TileView3.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
                 TileView4.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
@@ -98,17 +98,17 @@ Partial Public Class frmPOSMain1
         Try
             ' Exactly one of the four grids is left visible. Unknown layout text shows
             ' GridControl1.
-            If CmbLayout.SelectedText = "LayOut2" Then
+            If CmbLayout.Text = "LayOut2" Then
                 GridControl6.Visible = True
                 GridControl1.Visible = False
                 GridControl7.Visible = False
                 GridControl8.Visible = False
-            ElseIf CmbLayout.SelectedText = "LayOut3" Then
+            ElseIf CmbLayout.Text = "LayOut3" Then
                 GridControl7.Visible = True
                 GridControl6.Visible = False
                 GridControl1.Visible = False
                 GridControl8.Visible = False
-            ElseIf CmbLayout.SelectedText = "LayOut4" Then
+            ElseIf CmbLayout.Text = "LayOut4" Then
                 GridControl8.Visible = True
                 GridControl7.Visible = False
                 GridControl6.Visible = False
@@ -209,6 +209,7 @@ Partial Public Class frmPOSMain1
         Try
             ' Same steps as btnPlus_ButtonClick, with the quantity reduced by one instead.
             Dim Qty As Integer = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, Me.colQuantity) - 1
+            If Qty < 1 Then Exit Sub
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, Me.colQuantity, Qty)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, Me.colposweight, Qty.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
 
