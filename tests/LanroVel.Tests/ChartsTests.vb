@@ -143,6 +143,32 @@ Public Class ChartsTests
         Assert.Equal({"B1", "354000", "54000"}, {CStr(inv("inum")), CStr(inv("val")), CStr(inv("itms")(0)("itm_det")("iamt"))})
     End Sub
 
+    ' J133: "GSTR-1 Json" for November 2019, with a large sale of two lines to Goa and a small sale to Karnataka (no tax in
+    ' the invoices' totals, so the year's pies stay as they are): one B2CL entry, Goa's, its lines numbered 1 and 2.
+    <Fact>
+    Public Sub Gstr1JsonNumbersTheLinesOfALargeSale()
+        Dim c = _CompanyCode
+        Db.Scalar($"INSERT INTO Business ([Business Name], [User Name], State, [Company Code]) VALUES ('Goa Traders', 'Goa Traders', 'Goa', {c}), ('Mysore Silks', 'Mysore Silks', 'Karnataka', {c})")
+        Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Business Name], [Total Taxable], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('N1', '2019-11-12', {c}, (SELECT id FROM Business WHERE [Business Name] = 'Goa Traders'), 400000, 0, 0, 0, 0, 0, 400000, 'November', 2019), ('N2', '2019-11-14', {c}, (SELECT id FROM Business WHERE [Business Name] = 'Mysore Silks'), 1000, 0, 0, 0, 0, 0, 1000, 'November', 2019)")
+        Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([HSN/SAC], [Quantity], [Taxable Values], [IGST], [IGST Amt.], [CGST], [SGST], [CESS], [CESS Amt.], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('5208', 1, 200000, 0, 0, 0, 0, 0, 0, 200000, (SELECT id FROM [Sale Invoice] WHERE [Invoice ID] = 'N1'), {c}), ('5209', 1, 200000, 0, 0, 0, 0, 0, 0, 200000, (SELECT id FROM [Sale Invoice] WHERE [Invoice ID] = 'N1'), {c})")
+        Dim screen = CType(EditorsTests.OpenList(Function() New frmMonthly_Report_xox, "rctaxreturn"), frmMonthly_Report_xox)
+        Ui.Do(Sub()
+                  Dim month = Descendants(screen.NavBarControl1).OfType(Of LinkLabel).First(Function(l) l.Text = "November")
+                  GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(month, {New LinkLabelLinkClickedEventArgs(month.Links(0))})
+              End Sub)
+        Ui.Handlers.Add(Function(f)
+                            Dim turnover = TryCast(f, frmTurnOver)
+                            If turnover Is Nothing Then Return False
+                            turnover.SpinEdit1.Value = 2500000
+                            turnover.SimpleButton1.PerformClick()
+                            Return True
+                        End Function)
+        Dim done = Export(Of frmGSTR_1_Json)("GSTR-1 Json", ".json", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Dim b2cl = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(done.File))("b2cl").Single()
+        Assert.Equal("30", CStr(b2cl("pos")))
+        Assert.Equal({1, 2}, b2cl("Inv").Single()("itms").Select(Function(i) CInt(i("num"))).ToArray())
+    End Sub
+
     ' J134: the view's "GSTR-3B" writes the month's sales by state (the inter-state one's taxable and IGST) to
     ' the file asked for and sums the month's purchases.
     <Fact>

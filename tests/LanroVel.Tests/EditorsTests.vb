@@ -224,6 +224,29 @@ Public Class EditorsTests
     End Sub
 
     <Fact>
+    Public Sub SaleInvoicePercentTypedWithItsSignAsksForAValue()
+        ' J40: "10%" typed in the line's percentage box, with its Total Discount focused, is refused with a message,
+        ' and the invoice is then saved with the line as it was.
+        Seed()
+        OpenSaleList()
+        Dim before = CInt(Db.Scalar("SELECT COALESCE(MAX(id), 0) FROM [Sale Invoice]"))
+        OnWindow(Of New_Sale_Invoice)(Sub(f)
+                                          Pick(f.TextEdit2, CustomerId)
+                                          AddLine(f.GridView1, ItemA, 2, 100)
+                                          f.GridView1.FocusedRowHandle = 0
+                                          f.GridView1.FocusedColumn = f.GridView1.Columns("Total Discount")
+                                          f.TextEdit14.Text = "10%"
+                                          GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.WindowsUIButtonPanel6, {EventArgs.Empty})
+                                          ClickItem(f.BarButtonItem1)
+                                      End Sub)
+        Click("ctrinvsale", "New")
+        Dim id = CInt(Db.Scalar("SELECT MAX(id) FROM [Sale Invoice]"))
+        Assert.True(id > before, String.Join(vbLf, Ui.Messages))
+        Assert.Contains("Please Enter some value.", Ui.Messages)
+        Assert.Equal(2 * 100 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & id)), 2)
+    End Sub
+
+    <Fact>
     Public Sub SaleItemPickedBeforeTheCustomerIsPickedAgainAfterIt()
         ' J40: an item picked before the customer is refused; picked again once the customer is in, the line takes
         ' the item's selling price.
@@ -517,6 +540,33 @@ Public Class EditorsTests
         Assert.True(inv > before, String.Join(vbLf, Ui.Messages))
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & inv)))
         Assert.Equal(2 * 100 * 1.18 + 3 * 50 * 1.18, CDbl(Db.Scalar("SELECT [Grand Total] FROM [Sale Invoice] WHERE id = " & inv)), 2)
+    End Sub
+
+    <Fact>
+    Public Sub QuotationInvoiceRateIsTheBillAmountPlusTheDiscount()
+        ' J58: in the invoice made from a quotation, a bill amount of 118 and a discount of 12 give the rate 130; applied
+        ' to the line (18 % tax) it keeps the rate 130 and a discount of 30 on the taxable 100.
+        Seed()
+        Dim list = CType(OpenList(Function() New FrmQuotation, "ctrQuotationChallan"), FrmQuotation)
+        Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
+                                                                                      Pick(f.TextEdit2, CustomerId)
+                                                                                      AddLine(f.GridView1, ItemA, 2, 100)
+                                                                                      ClickItem(f.BarButtonItem1)
+                                                                                  End Sub)
+        Focus(list.GridView1, id)
+        OnWindow(Of New_Sale_Invoice1)(Sub(f)
+                                           f.GridView1.SetRowCellValue(0, f.ColSalesman_ID, SalesmanId)
+                                           f.GridView1.FocusedRowHandle = 0
+                                           f.txtBillAmt.Text = "118"
+                                           f.txtDis.Text = "12"
+                                           GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txtDis, {EventArgs.Empty})
+                                           GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.WindowsUIButtonPanel2, {EventArgs.Empty})
+                                           ClickItem(f.BarButtonItem1)
+                                       End Sub)
+        Click("ctrQuotationChallan", "Quotation To Invoice")
+        Dim inv = CInt(Db.Scalar("SELECT MAX(id) FROM [Sale Invoice]"))
+        Assert.Equal(130.0, CDbl(Db.Scalar("SELECT [1/Rate] FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & inv & " AND Item = '" & ItemA & "'")), 2)
+        Assert.Equal(30.0, CDbl(Db.Scalar("SELECT [Total Discount] FROM [Sale Invoice Item List] WHERE [Invoice Code] = " & inv & " AND Item = '" & ItemA & "'")), 2)
     End Sub
 
     ' The grid's open in-cell editor, as the user sees it in the focused cell.
@@ -827,6 +877,30 @@ Public Class EditorsTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseLineKeepsItsQuantityWhenItsTotalAndQuantityAreRefused()
+        ' J64: in the line's total-and-quantity flyout, a quantity of 0.0 and a total that is no number are each refused
+        ' with a message, and the line keeps its quantity.
+        Seed()
+        OpenList(Function() New frm_Purchase_Invoice, "ctrinvpurchase")
+        Dim apply = Sub(f As New_Purchase_Invoice, total As String, qty As String)
+                        f.GridView1.FocusedRowHandle = 0
+                        f.TextEdit8.Text = total
+                        f.TextEdit9.Text = qty
+                        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.WindowsUIButtonPanel4, {EventArgs.Empty})
+                    End Sub
+        Dim id = NewDocument(Of New_Purchase_Invoice)("ctrinvpurchase", "[Purchase Invoice]", Sub(f)
+                                                                                                  Pick(f.TextEdit1, "P-" & Guid.NewGuid().ToString("N").Substring(0, 6))
+                                                                                                  Pick(f.TextEdit2, CustomerId)
+                                                                                                  AddLine(f.GridView1, ItemA, 2, 80)
+                                                                                                  apply(f, "100", "0.0")
+                                                                                                  apply(f, "abc", "5")
+                                                                                                  ClickItem(f.BarButtonItem1)
+                                                                                              End Sub)
+        Assert.Contains("Please Enter some value or Zero not allow.", Ui.Messages)
+        Assert.Equal(2.0, CDbl(Db.Scalar("SELECT Quantity FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & id & "'")), 2)
+    End Sub
+
+    <Fact>
     Public Sub PurchaseInvoiceInTheLedgerIsNotDeleted()
         ' J67: Delete refuses an invoice that the supplier's ledger holds.
         Seed()
@@ -891,6 +965,33 @@ Public Class EditorsTests
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
     End Sub
 
+    <Fact>
+    Public Sub OrderToInvoiceItemPickedWithoutAnInvoiceNumberIsPickedAgainAfterIt()
+        ' J71: in the invoice made from an order, an item picked while the invoice number is cleared is refused with
+        ' "Fill Data"; picked again once a number is in, it is saved as a third line.
+        Seed()
+        Dim list = CType(OpenList(Function() New FrmPurchase_Order, "PurchaseOrder"), FrmPurchase_Order)
+        Dim id = NewDocument(Of FrmNewPurchase_Order)("PurchaseOrder", "Purchase_Invoice_Order", Sub(f)
+                                                                                                   Pick(f.TextEdit1, "O-2")
+                                                                                                   Pick(f.TextEdit2, CustomerId)
+                                                                                                   AddLine(f.GridView1, ItemA, 2, 80)
+                                                                                                   AddLine(f.GridView1, ItemB, 3, 40)
+                                                                                                   ClickItem(f.BarButtonItem1)
+                                                                                               End Sub)
+        Focus(list.GridView1, id)
+        OnWindow(Of New_Purchase_Invoice1)(Sub(f)
+                                               Pick(f.TextEdit1, "")
+                                               PickItem(f.GridView1, ItemA)
+                                               Pick(f.TextEdit1, "P-" & Guid.NewGuid().ToString("N").Substring(0, 6))
+                                               PickItem(f.GridView1, ItemA)
+                                               ClickItem(f.BarButtonItem1)
+                                           End Sub)
+        Click("PurchaseOrder", "Order To Invoice")
+        Dim inv = CInt(Db.Scalar("SELECT MAX(id) FROM [Purchase Invoice]"))
+        Assert.Equal(1, Ui.Messages.Where(Function(m) m = "Fill Data").Count())
+        Assert.Equal(3L, CLng(Db.Scalar("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = '" & inv & "'")))
+    End Sub
+
     ' ---- receipts ----
 
     <Fact>
@@ -930,6 +1031,27 @@ Public Class EditorsTests
         Assert.True(Ui.Get(Function() list.FindForm().Enabled))
     End Sub
 
+    <Fact>
+    Public Sub ReceiptIsPostedUnderItsOwnNumber()
+        ' J51: a receipt saved after earlier ones takes the next receipt number; its customer's and its bank's ledger
+        ' entries carry that number.
+        Seed()
+        Db.Scalar("INSERT INTO Receipt ([Receipt Number], [Date], Amount, [Company Code]) VALUES ('RC00041', '2019-06-10', 10, " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO [Bank Balance Ledger] ([Type], [Company Code], identy, [Closing Balance]) VALUES ('Opening', " & _CompanyCode & ", 4100, 500)")
+        OpenList(Function() New Receipt, "ctrpayment")
+        OnWindow(Of New_Receipt)(Sub(f)
+                                     Pick(f.LookUpEdit1, CustomerId)
+                                     Pick(f.LookUpEdit2, 4100)
+                                     Pick(f.AmountSpinEdit, 120)
+                                     f.SimpleButton1.PerformClick()
+                                 End Sub)
+        Click("ctrpayment", "New")
+        Dim number = CStr(Db.Scalar("SELECT [Receipt Number] FROM Receipt WHERE id = (SELECT MAX(id) FROM Receipt)"))
+        Assert.Equal("RC00042", number)
+        Assert.Equal(number, CStr(Db.Scalar("SELECT [Doc No] FROM [Business Balance Ledger] WHERE id = (SELECT MAX(id) FROM [Business Balance Ledger] WHERE Identy = " & CustomerId & ")")))
+        Assert.Equal(number, CStr(Db.Scalar("SELECT [Doc No] FROM [Bank Balance Ledger] WHERE id = (SELECT MAX(id) FROM [Bank Balance Ledger] WHERE identy = 4100)")))
+    End Sub
+
     ' ---- salesmen ----
 
     <Fact>
@@ -944,6 +1066,29 @@ Public Class EditorsTests
                                      End Sub)
         Ui.Do(Sub() ClickItem(MainForm.BarButtonItem239))
         Assert.Equal("9000000001", CStr(Db.Scalar("SELECT Moblie_No FROM SalesMan_Master WHERE Saleman_Name = 'Ravi'")))
+    End Sub
+
+    <Fact>
+    Public Sub SalesmanLoadedForEditIsSavedInItsOwnRow()
+        ' J54: a salesman loaded by a double-click on its row is saved over that row, even when another row was clicked
+        ' before Save.
+        Db.Scalar("INSERT INTO SalesMan_Master (Saleman_Code, Saleman_Name, Moblie_No, Company_ID) VALUES ('E1', 'Kiran', '9000000011', " & _CompanyCode & "), ('E2', 'Lata', '9000000012', " & _CompanyCode & ")")
+        Dim kiran = CInt(Db.Scalar("SELECT Salesman_ID FROM SalesMan_Master WHERE Saleman_Name = 'Kiran'"))
+        Dim lata = CInt(Db.Scalar("SELECT Salesman_ID FROM SalesMan_Master WHERE Saleman_Name = 'Lata'"))
+        OnWindow(Of SalesMan_Master)(Sub(f)
+                                         Dim v = f.GridView1
+                                         Dim rowOf = Function(id As Integer) Enumerable.Range(0, v.RowCount).First(Function(r) CInt(v.GetRowCellValue(r, "Salesman_ID")) = id)
+                                         v.FocusedRowHandle = rowOf(kiran)
+                                         GetType(SalesMan_Master).GetMethod("GridView1_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {v, EventArgs.Empty})
+                                         v.FocusedRowHandle = rowOf(lata)
+                                         f.txtMobileNo.Text = "9000000099"
+                                         f.btnSave.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Ui.Do(Sub() ClickItem(MainForm.BarButtonItem239))
+        Assert.Equal("", String.Join(vbLf, Ui.Messages))
+        Assert.Equal("9000000099", CStr(Db.Scalar("SELECT Moblie_No FROM SalesMan_Master WHERE Salesman_ID = " & kiran)))
+        Assert.Equal("9000000012", CStr(Db.Scalar("SELECT Moblie_No FROM SalesMan_Master WHERE Salesman_ID = " & lata)))
     End Sub
 
     <Fact>

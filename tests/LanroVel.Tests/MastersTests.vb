@@ -570,6 +570,31 @@ Public Class MastersTests
         Assert.Equal(1250, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Expenses' AND Identy = " & business)))
     End Sub
 
+    ' J104: a local expense with "debited also" ticked: the second ledger row is a debit that follows the row saved
+    ' just before it, so the contact's balance ends where it began.
+    <Fact>
+    Public Sub LocalExpenseDebitedAlso()
+        Dim business = Contact("Rao Caterers")
+        Db.Scalar("INSERT INTO [Business Balance Ledger] (Identy, [Closing Balance], [Company Code]) VALUES (" & business & ", 1000, " & _CompanyCode & ")")
+        Db.Scalar("INSERT INTO tblExpensesCategoryxoxo (CategoryName, SubCategory, [Company Code]) VALUES ('Office', 'Tea', " & _CompanyCode & ")")
+        Dim category = CInt(Db.Scalar("SELECT id FROM tblExpensesCategoryxoxo WHERE SubCategory = 'Tea'"))
+        OnDialog(Of frmNew_Expenses)(Sub(f)
+                                         Dim until = Now.AddSeconds(15)
+                                         Do While f.BindingSource2.Count = 0 AndAlso Now < until
+                                             Application.DoEvents()
+                                         Loop
+                                         PickInList(f.GridLookUpEdit1, business)
+                                         Enter(f.CategoryGridLookUpEdit, category)
+                                         Enter(f.AmountSpinEdit, 250D)
+                                         f.CheckEdit1.Checked = True
+                                         SaveThrough(f, f.BarButtonItem1)
+                                     End Sub)
+        Run(Sub() Child(New frmNew_Expenses(""), False))
+        Dim last = "FROM [Business Balance Ledger] WHERE id = (SELECT MAX(id) FROM [Business Balance Ledger] WHERE Identy = " & business & ")"
+        Assert.Equal(250, CInt(Db.Scalar("SELECT Debit " & last)))
+        Assert.Equal(1000, CInt(Db.Scalar("SELECT [Closing Balance] " & last)))
+    End Sub
+
     ' J104: a purchase expense from the main ribbon: the amount is the picked purchase invoice's grand total, kept as paid
     ' against that purchase under the chosen GST kind.
     <Fact>
@@ -992,5 +1017,34 @@ Public Class MastersTests
         End Using
         Assert.Contains(Ui.Messages, Function(m) m.Contains("SUCCESS =  1"))
         Assert.Contains("9811111111", File.ReadAllText(Path.Combine(folder, "sms.log")))
+    End Sub
+
+    ' J95: "Send SMS" to two selected contacts, one without a number: the other one still gets the whole message
+    ' (its "&" and "#" included), and the counts are reported.
+    <Fact>
+    Public Sub BulkSmsPastAContactWithoutANumber()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sms" & Guid.NewGuid().ToString("N"))).FullName
+        Dim port = Hosts.FreePort()
+        Using gateway = Hosts.Start("dotnet", $"""{MessagingTests.StandIn("SmsGateway")}"" {port} SENT-OK ""{folder}""")
+            Hosts.WaitForPort(port)
+            _SMSAPI = $"http://127.0.0.1:{port}/sms?to=<MOBNO>&text=<MSG>"
+            _SMSRESPONSE = "SENT-OK"
+            Db.Scalar("UPDATE Business SET Mobile = '0' WHERE id = " & Contact("Arora Sons"))
+            Db.Scalar("UPDATE Business SET Mobile = '9822222222' WHERE id = " & Contact("Bedi Mart"))
+            Dim list = CType(EditorsTests.OpenList(Function() New frmBusiness(), "rcbusiness"), frmBusiness)
+            Ui.Do(Sub()
+                      list.GridView1.ClearSelection()
+                      list.GridView1.SelectRow(RowWith(list.GridView1, "Business Name", "Arora Sons"))
+                      list.GridView1.SelectRow(RowWith(list.GridView1, "Business Name", "Bedi Mart"))
+                  End Sub)
+            OnDialogWhere(Function(f) f.Text = "Message", Sub(f)
+                                                              f.Controls.OfType(Of TextBox).Single().Text = "Rice & Dal #1"
+                                                              f.Controls.OfType(Of Button).Single(Function(b) b.Text = "OK").PerformClick()
+                                                          End Sub)
+            EditorsTests.Click("rcbusiness", "Send SMS")
+        End Using
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("SUCCESS =  1") AndAlso m.Contains("FAIL =  1"))
+        Dim sent = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllLines(Path.Combine(folder, "sms.log")).Single())
+        Assert.Equal({"9822222222", "Rice & Dal #1"}, {CStr(sent("to")), CStr(sent("text"))})
     End Sub
 End Class

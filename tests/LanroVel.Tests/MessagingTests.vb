@@ -99,6 +99,20 @@ Public Class MessagingTests
         End Using
     End Sub
 
+    ' J53: the receipt list's plain Mail (the receipt only) mails the picked receipt to its customer.
+    <Fact>
+    Public Sub ReceiptIsMailedFromThePlainMailButton()
+        Using mail = StartMailServer("shop@example.com", "secret")
+            SaveMailSettings("localhost", "shop@example.com", "secret")
+            Dim receipt = Insert("INSERT INTO Receipt ([Receipt Number], [Date], Amount, [Payment Method], [Business Name], [Company Code]) VALUES ('RCP-5', @d, 700, 'Cash', @p0, @c)", NewBusiness("98765", "buyer@example.com"))
+            WriteTemplate(New List(Of String), "Email Receipt", "Received with thanks Rs ", "Amount")
+            SendFromList(Function() New Receipt, receipt, LanroVel.Reporting.MAIL_RECEIPT)
+            WaitUntil(Function() File.Exists(Path.Combine(mail.Folder, "1.eml")), 30)
+            Assert.Contains("X-Envelope-To: buyer@example.com", File.ReadAllText(Path.Combine(mail.Folder, "1.eml")))
+            Assert.Contains("Received with thanks Rs 700", File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
+        End Using
+    End Sub
+
     ' J44, J53: without a template written first, the sale invoice's SMS and the receipt's e-mail go out with the
     ' templates that ship beside the program (here the test host's folder, where no test writes one).
     <Fact>

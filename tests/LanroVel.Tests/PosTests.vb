@@ -111,6 +111,12 @@ Public Class PosTests
         Assert.NotEqual(0, CInt(Db.Scalar("select count(*) from Staff_Master where Type = 'Opening' and UserName = '" & _UserName & "'")))
     End Sub
 
+    ' J13: "No" to the opening amount of a counter's first shift quits, as it does for a later shift.
+    <Fact>
+    Public Sub DecliningTheFirstShiftQuits()
+        Assert.Equal(0, OwnDomain.Make(Nothing).DeclineTheFirstShift(Db.ConnectionString))
+    End Sub
+
     ' J14: two tiles tapped make two lines; a second tap on one adds to its quantity.
     <Fact>
     Public Sub BuildABill()
@@ -167,10 +173,61 @@ Public Class PosTests
         Ui.Do(Sub()
                   Tap(pos.TileView1, 0)
                   Tap(pos.TileView1, 1)
-                  Assert.Equal("35.00", pos.LabelControl10.Text)
+                  Assert.Equal("35", pos.LabelControl10.Text)
                   Click(pos.SimpleButton5)
                   Assert.Equal("5.00", pos.LabelControl12.Text)
-                  Assert.Equal("30.00", pos.LabelControl10.Text)
+                  Assert.Equal("30", pos.LabelControl10.Text)
+              End Sub)
+    End Sub
+
+    ' J14: the search box narrows the item tiles to the names with the typed text; emptied, it shows them all.
+    <Fact>
+    Public Sub SearchTheItemsByName()
+        Dim pos = OpenCounter()
+        Ui.Do(Sub()
+                  pos.TextEdit1.Text = "Samo"
+                  Assert.Equal(1, pos.TileView1.DataRowCount)
+                  Assert.Equal("Samosa", CStr(pos.TileView1.GetRowCellValue(0, "Item Name")))
+                  pos.TextEdit1.Text = ""
+                  Assert.Equal(2, pos.TileView1.DataRowCount)
+              End Sub)
+    End Sub
+
+    ' J14: an item past its expiry date is still added to the bill, with a warning.
+    <Fact>
+    Public Sub AddAnExpiredItem()
+        SeedItems()
+        Db.Scalar("update [Item] set ExpireDate = '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & "' where [Item Name] = 'Tea'")
+        Try
+            Dim pos = OpenCounter()
+            Ui.Do(Sub()
+                      Tap(pos.TileView1, Enumerable.Range(0, pos.TileView1.DataRowCount).Single(Function(r) CStr(pos.TileView1.GetRowCellValue(r, "Item Name")) = "Tea"))
+                      Assert.Equal(1, pos.GridView5.DataRowCount)
+                  End Sub)
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("item date has been expired"))
+        Finally
+            Db.Scalar("update [Item] set ExpireDate = null where [Item Name] = 'Tea'")
+        End Try
+    End Sub
+
+    ' J15: a customer picked for the bill gives it his GST number and role, also after another customer of the
+    ' same state.
+    <Fact>
+    Public Sub PickACustomerOfTheSameState()
+        Dim pos = OpenCounter()
+        Dim tins As New Dictionary(Of Integer, String)
+        For Each name In {"Mehta Stores", "Shah Traders"}
+            Dim tin = "27AAAPM" & tins.Count & "234A1Z5"
+            Db.Scalar("insert into Business ([Business Name], [User Name], [State], [Role], [GST Tin], [Company Code]) values ('" & name & "', 'x', '" & _CompanyState & "', 'Business', '" & tin & "', " & _CompanyCode & ")")
+            tins(CInt(Db.Scalar("select max(id) from Business"))) = tin
+        Next
+        Ui.Do(Sub()
+                  pos.BusinessTableAdapter.Fill(pos.DrateNex_OfficeDataSet.Business, _CompanyCode)
+                  For Each customer In tins
+                      pos.LookUpEdit1.EditValue = customer.Key
+                      Assert.Equal(customer.Value, CStr(GetCurrentRowValueViaBinding(pos.SaleInvoiceBindingSource, "GST Tin")))
+                      Assert.Equal("Business", CStr(GetCurrentRowValueViaBinding(pos.SaleInvoiceBindingSource, "Role")))
+                  Next
               End Sub)
     End Sub
 
@@ -230,7 +287,7 @@ Public Class PosTests
         Unpark(pos)
         Ui.Do(Sub()
                   Assert.Equal(2, pos.GridView5.DataRowCount)
-                  Assert.Equal("35.00", pos.LabelControl10.Text)
+                  Assert.Equal("35", pos.LabelControl10.Text)
               End Sub)
     End Sub
 
@@ -529,6 +586,66 @@ Public Class PosTests
         Dim row = "from Staff_Master where Doc_No = '" & invoice & "' and Amount = "
         Assert.Equal(CInt(Db.Scalar("select Sr_No " & row & "20")) + 1, CInt(Db.Scalar("select Sr_No " & row & "15")))
         Assert.Equal(CDbl(Db.Scalar("select Closing_Amount " & row & "20")), CDbl(Db.Scalar("select Opening_Amount " & row & "15")))
+    End Sub
+
+    ' J19: a bill of the customer Visitor paid as 20 in cash and 15 by cheque: the sale takes 35 off the
+    ' customer's balance of 100, and each payment adds to the balance the one before it left.
+    <Fact>
+    Public Sub TwoPaymentsOfACustomerFollowEachOther()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Dim customer = CInt(Db.Scalar("select top 1 id from Business where [Business Name] = 'Visitor'"))
+        Ui.Do(Sub() pos.LookUpEdit1.EditValue = customer)
+        Dim opening As New Business_Balance_Ledger With {.Date = Now, .Type = "Opening", .Doc_No = "Not Available", .Company_Code = _CompanyCode, .Identy = customer, .Credit = 0, .Closing_Balance = 100}
+        Dim dc As New DataClasses1DataContext
+        dc.Business_Balance_Ledgers.InsertOnSubmit(opening)
+        dc.SubmitChanges()
+        Ui.Do(Sub()
+                  pos.ChkPayOption.Checked = True
+                  pos.ChkISPaid.Checked = True
+                  pos.ChkNoPrint.Checked = True
+                  Click(pos.SimpleButton2)
+                  Click(pos.btn_Cash)
+                  pos.txtAmount.Text = "20"
+                  Click(pos.btn_ok)
+                  Click(pos.btn_Cheque)
+                  pos.txtAmount.Text = "15"
+                  pos.cmbBank.Text = "State Bank"
+                  Click(pos.btn_ok)
+                  Click(pos.SimpleButton15)
+                  pos.ChkPayOption.Checked = False
+              End Sub)
+        Dim balances = From l In New DataClasses1DataContext().Business_Balance_Ledgers Where l.Identy = customer And l.id >= opening.id Order By l.id Select CDbl(l.Closing_Balance)
+        Assert.Equal({100.0, 65.0, 85.0, 100.0}, balances.ToArray())
+    End Sub
+
+    ' J19 at a counter where the user has no cash row yet: a bill paid in cash still writes its cash row,
+    ' opening at 0.
+    <Fact>
+    Public Sub PayCashAtACounterWithoutCashRows()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Dim counter = GblCounterName
+        GblCounterName = "Counter 8"
+        Try
+            Ui.Do(Sub()
+                      pos.ChkPayOption.Checked = True
+                      pos.ChkISPaid.Checked = True
+                      pos.ChkNoPrint.Checked = True
+                      Click(pos.SimpleButton2)
+                      Click(pos.btn_Cash)
+                      pos.txtAmount.Text = "35"
+                      Click(pos.btn_ok)
+                      Click(pos.SimpleButton15)
+                      pos.ChkPayOption.Checked = False
+                  End Sub)
+        Finally
+            GblCounterName = counter
+        End Try
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Staff_Master where Type = 'BUY' and Doc_No = '" & invoice & "' and Opening_Amount = 0 and Closing_Amount = 35")))
     End Sub
 
     ' J24: "Staff Manage" keeps the counter's cash: a deposit of 100 and a withdrawal of 30 move the

@@ -188,6 +188,22 @@ Public Class ReportsTests
         Assert.InRange(text.IndexOf(_CompayName), 0, text.IndexOf("Qty")) ' the report header above the page header
     End Sub
 
+    ' J110, J111, J114: the period report's export, its file dialog cancelled, leaves no wait window over the program.
+    <Theory>
+    <InlineData("Sales_DateWise_Reprot", 2, "TotGrandTot", 1416.0)>
+    <InlineData("Sales_Return_ItemWise_Report", 1, "Qty", 5.0)>
+    <InlineData("Purchase_ItemWise_Report", 1, "TotCost", 1500.0)>
+    Public Sub CancelledExportLeavesNoWaitWindow(name As String, rows As Integer, column As String, total As Double)
+        Dim screen = Search(name, rows, column, total)
+        Ui.Handlers.Add(Function(f)
+                            If f.GetType().Name <> "DialogForm" Then Return False
+                            f.DialogResult = DialogResult.Cancel
+                            Return True
+                        End Function)
+        Ui.Do(Sub() screen.Reporting(LanroVel.Reporting.PDF))
+        Assert.False(Ui.Get(Function() DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible))
+    End Sub
+
     ' The screen a ribbon item of the main window puts into its panel, in a window of its own (the main
     ' window is not shown here), once its Load has built its ribbon page and filled it. The Load's return
     ' from its task to the UI thread is lost when the screen's window handle is made anew in the move: the

@@ -167,6 +167,36 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub EnterInConnectToMasterConnects() ' J02
+        ' The PC name without a port: the SQL Server stand-in on its usual one. The settings the connection saves
+        ' are kept apart, as for the remembered connection.
+        Dim data = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sql" & Guid.NewGuid().ToString("N"))).FullName
+        Dim saved = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+        Dim result = DialogResult.None
+        Using server = Hosts.Start("dotnet", $"""{MessagingTests.StandIn("SqlServer")}"" --port 1433 --data ""{data}"" --user sa --password Secret1")
+            Hosts.WaitForPort(1433)
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", data)
+            Try
+                AccountTests.Answer(Of frmConnectionAdmine)(Sub(f)
+                                                               f.ButtonEdit1.Text = "127.0.0.1"
+                                                               f.TextEdit1.Text = "sa"
+                                                               f.TextEdit2.Text = "Secret1"
+                                                               ' Enter, as the form takes it from the password box.
+                                                               GetType(Form).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Keys.Enter})
+                                                               result = f.DialogResult
+                                                           End Sub)
+                Ui.Do(Sub() Child(New frmConnectionAdmine, False))
+            Finally
+                Environment.SetEnvironmentVariable("XDG_DATA_HOME", saved)
+                LanroVel.My.Settings("DrateNex_OfficeConnectionString") = Db.ConnectionString
+                GblConectionString = Db.ConnectionString
+            End Try
+        End Using
+        AccountTests.Check()
+        Assert.Equal(DialogResult.Yes, result)
+    End Sub
+
+    <Fact>
     Public Sub ASecondStartFindsTheDatabaseInPlace() ' J09
         ' The fixture's database had its first start; the program reads the script beside itself.
         Dim beside = Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Database")).FullName
@@ -318,6 +348,27 @@ Public Class OwnDomain
                        If TypeOf f Is SelectMode Then f.BeginInvoke(New Action(AddressOf CType(f, SelectMode).SimpleButton3.PerformClick))
                    End Sub)
         Return {CStr(left), CStr(gone)}
+    End Function
+
+    ' J13: the counter's first shift, its opening amount of 0 answered No. Returns the windows left open.
+    Public Function DeclineTheFirstShift(connection As String) As Integer
+        Environment.CurrentDirectory = AccountTests.ProgramFolder()
+        LanroVel.My.Settings("DrateNex_OfficeConnectionString") = connection
+        GblConectionString = connection
+        Dim left = -1
+        OnUiThread(Sub()
+                       WaitStop()
+                       Try
+                           Call New frmHandler().ShowDialog()
+                       Catch ex As ObjectDisposedException
+                           ' Application.Exit in its Load has closed it before it shows.
+                       End Try
+                       left = Application.OpenForms.Cast(Of Form).Count(Function(f) f.Visible)
+                   End Sub,
+                   Sub(f)
+                       If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.No
+                   End Sub)
+        Return left
     End Function
 
     ' J11: the start as Startup runs it on a master PC's registry of this domain's own, in POS mode, and the counter's
