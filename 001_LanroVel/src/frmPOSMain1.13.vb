@@ -302,9 +302,9 @@ Partial Public Class frmPOSMain1
             ' Paid amount is the sum of every payment row plus the discount label. For example,
             ' payments 500 and 200 with discount 50 give 750.
             amtpaid = Convert.ToDouble(dtDetail.Compute("SUM(Amount)", "")) + Convert.ToDouble(lblDiscount.Text)
-            ' The match must be exact, so overpaying or a fractional difference leaves
-            ' SimpleButton15 disabled.
-            If amtpaid = CDbl(LabelControl10.Text) Then
+            ' Both sides are rounded to two decimals, so paying the bill to the cent enables
+            ' SimpleButton15.
+            If Math.Round(amtpaid, 2) = Math.Round(CDbl(LabelControl10.Text), 2) Then
                 SimpleButton15.Enabled = True
             End If
             ' The entry fields are reset and the detail panel is hidden after each payment, so the
