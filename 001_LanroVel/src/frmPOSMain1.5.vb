@@ -48,7 +48,8 @@ Partial Public Class frmPOSMain1
 
 
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message)
+                        Exit Sub
                     End Try
                 End If
 
@@ -75,7 +76,8 @@ Partial Public Class frmPOSMain1
                         End If
                         index = index + fd.ComboBoxEdit2.Text
                         ' The typed weight is stored as it is, without the divide by 1000 used for
-                        ' the scale reading.
+                        ' the scale reading. An empty or non-numeric entry leaves the row as it was.
+                        If Not IsNumeric(fd.TextEdit1.Text) Then Exit Sub
                         weightfromm = fd.TextEdit1.Text
 
                     End Try
@@ -164,6 +166,8 @@ Partial Public Class frmPOSMain1
 
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
         Else
             price = GetRowValue(TileView1, colSellingPrice)
@@ -209,13 +213,13 @@ Partial Public Class frmPOSMain1
                 flyout.Properties.Style = WindowsUI.FlyoutStyle.Popup
 
                 flyout.ShowDialog()
-                If fd.ComboBoxEdit1.Text > 0 Then
-                    index = 1000 * fd.ComboBoxEdit1.Text
+                If ParseNumber(fd.ComboBoxEdit1.Text) > 0 Then
+                    index = 1000 * ParseNumber(fd.ComboBoxEdit1.Text)
                 Else
                     index = 0
                 End If
-                index = index + fd.ComboBoxEdit2.Text
-                weightfromm = fd.TextEdit1.Text
+                index = index + ParseNumber(fd.ComboBoxEdit2.Text)
+                weightfromm = ParseNumber(fd.TextEdit1.Text)
 
             End Try
 
@@ -263,7 +267,10 @@ Partial Public Class frmPOSMain1
 
             flyout.ShowDialog()
 
-            price = frm.TextEdit1.Text
+            Dim typedPrice As Double
+            If Double.TryParse(frm.TextEdit1.Text, typedPrice) Then
+                price = typedPrice
+            End If
 
         End If
         SetRowValue(GridView5, colWithoutGSTRate, price)
@@ -336,5 +343,11 @@ Partial Public Class frmPOSMain1
 
 
     End Sub
+
+    Private Function ParseNumber(text As String) As Double
+        Dim value As Double
+        Double.TryParse(text, value)
+        Return value
+    End Function
 
 End Class
