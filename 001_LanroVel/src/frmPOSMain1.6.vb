@@ -36,6 +36,8 @@ Partial Class frmPOSMain1
                             Return
                         End If
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
+                        Return
                     End Try
 
                 End If
@@ -61,6 +63,7 @@ Partial Class frmPOSMain1
                             nu = 0
                         End If
                         nu = nu + CType(frm.ComboBoxEdit2.Text, Double)
+                        If Not IsNumeric(frm.TextEdit1.Text) Then Return
                         Qty = CType(frm.TextEdit1.Text, Double)
                     End Try
                     GridView5.SetRowCellValue(i, colQuantity, Qty)
@@ -103,6 +106,8 @@ Partial Class frmPOSMain1
                     Return
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Return
             End Try
         Else
             Rate1 = GetRowValue(TileView4, TileViewColumn50)
@@ -140,7 +145,7 @@ Partial Class frmPOSMain1
                     nu = 0
                 End If
                 nu = nu + CType(frm.ComboBoxEdit2.Text, Double)
-                Qty = CType(frm.TextEdit1.Text, Double)
+                If IsNumeric(frm.TextEdit1.Text) Then Qty = CType(frm.TextEdit1.Text, Double)
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, Qty)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
@@ -149,7 +154,7 @@ Partial Class frmPOSMain1
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, CType("1", Object) + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", CType(" ", Object) + GridView5.GetFocusedRowCellValue(colmesure), ""))
         End If
-        ' Items flagged on the tile ask for the price, and the typed value replaces even a
+        ' Items flagged on the tile ask for the price, and a typed number replaces even a
         ' price-list price.
         If GetRowValue(TileView4, TileViewColumn70) Then
             Dim f As New ItemQuantity
@@ -158,7 +163,7 @@ Partial Class frmPOSMain1
             Dim ff1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, f)
             ff1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
             ff1.ShowDialog()
-            Rate1 = f.TextEdit1.Text
+            If IsNumeric(f.TextEdit1.Text) Then Rate1 = f.TextEdit1.Text
         End If
         SetRowValue(GridView5, colWithoutGSTRate, Rate1)
         SetRowValue(GridView5, colWithoutGSTRate_New, Rate1)
