@@ -57,8 +57,9 @@ Partial Public Class frmPOSMain1
                         End If
 
                         grm = CType(grm + CType((frmaskweightffm.ComboBoxEdit2.Text), Double), Integer)
-                        ' Only TextEdit1 becomes the weight. Non-numeric text throws here, inside
-                        ' the Catch, and the handler ends with no change to the row.
+                        ' Only TextEdit1 becomes the weight. Non-numeric text ends the handler with
+                        ' no change to the row.
+                        If Not IsNumeric(frmaskweightffm.TextEdit1.Text) Then Exit Sub
                         weightfm = CType(frmaskweightffm.TextEdit1.Text, Double)
                     End Try
 
@@ -149,7 +150,7 @@ Partial Public Class frmPOSMain1
                     grm = 0
                 End If
                 grm = CType(grm + CType((frmaskweightffm.ComboBoxEdit2.Text), Double), Integer)
-                weightfm = CType(frmaskweightffm.TextEdit1.Text, Double)
+                If IsNumeric(frmaskweightffm.TextEdit1.Text) Then weightfm = CType(frmaskweightffm.TextEdit1.Text, Double)
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weightfm)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
@@ -159,8 +160,8 @@ Partial Public Class frmPOSMain1
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
         End If
 
-        ' These items ask for a price, prefilled with the current one. Non-numeric input throws
-        ' here.
+        ' These items ask for a price, prefilled with the current one. Non-numeric input keeps
+        ' the current price.
         If CType(GetRowValue(Me.TileView3, TileViewColumn34), Boolean) = True Then
             Dim od As New ItemQuantity
             od.TextEdit1.Text = (Price)
@@ -168,7 +169,8 @@ Partial Public Class frmPOSMain1
             Dim fd As New FlyoutDialog(FindForm, od)
             fd.Properties.Style = FlyoutStyle.Popup
             fd.ShowDialog()
-            Price = CType(od.TextEdit1.Text, Double)
+            Dim typedPrice As Double
+            If Double.TryParse(od.TextEdit1.Text, typedPrice) Then Price = typedPrice
         End If
 
         SetRowValue(GridView5, colWithoutGSTRate, Price)
