@@ -82,6 +82,19 @@ Partial Public Class frmPOSMain1
                 End If
 
                 Tag = LookUpColumn(bok, "State")
+                ' Moving to the company's state keeps the rows, with the item's CGST and SGST in
+                ' place of IGST.
+                If Tag = _CompanyState Then
+                    For r As Integer = 0 To GridView5.DataRowCount - 1
+                        Dim itm = DrateNex_OfficeDataSet.Item.FindByid(GridView5.GetRowCellValue(r, colItem))
+                        If itm Is Nothing Then Continue For
+                        GridView5.SetRowCellValue(r, colIGST, 0)
+                        GridView5.SetRowCellValue(r, colCGST, itm("CGST"))
+                        GridView5.SetRowCellValue(r, colSGST, itm("SGST"))
+                        GridView5.FocusedRowHandle = r
+                        LeaveOrEditvalueEvent()
+                    Next
+                End If
             End If
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(bok, "GST Tin"))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(bok, "Role"))
