@@ -45,7 +45,7 @@ Public Class frmProductType
             Me.Product_TypeTableAdapter.Update(Me.DrateNex_OfficeDataSet.Product_Type)
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show("The delete could not be saved: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -59,7 +59,7 @@ Public Class frmProductType
             Me.Product_TypeTableAdapter.Update(Me.DrateNex_OfficeDataSet.Product_Type)
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show("The product type could not be saved: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
