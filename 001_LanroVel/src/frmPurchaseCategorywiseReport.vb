@@ -35,29 +35,41 @@ Public Class frmPurchaseCategorywiseReport
     End Sub
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        ' Runs off the UI thread so the marquee keeps moving. Load has turned off cross-thread
-        ' checks for the controls this task touches.
-        Dim tslogin As Task = Task.Run(Sub() Me.Senditnow(publicmode))
+        ' Runs off the UI thread so the marquee keeps moving while the query and mail run; the
+        ' template, the grid, the messages and Close are reached through Invoke. A failure comes
+        ' back to the UI thread, which reports it and closes the form.
+        Dim tslogin As Task = Task.Run(Sub()
+                                           Try
+                                               Me.Senditnow(publicmode)
+                                           Catch ex As Exception
+                                               Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                                    Me.DialogResult = DialogResult.No
+                                                                                    ErrorMessage(ex)
+                                                                                    Me.Close()
+                                                                                End Sub))
+                                           End Try
+                                       End Sub)
     End Sub
 
-    Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
+    Private Function FinalEMAILSend(ByVal MEM As MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
         If Not My.Computer.Network.IsAvailable Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
         End If
 
         ' The e-mail address comes from the focused grid row, which the constructor's Fill
         ' supplies, not from dt. A value of "0" means the company has no business address.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+        If AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
 
         Try
 
             Dim from As MailAddress = New MailAddress(_From, _EmailDisplayName)
-            Dim [to] As MailAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
-            Dim message As New MailMessage(from, [to])
+            Dim [to] As MailAddress = New MailAddress(AlertEmail)
+            Using message As New MailMessage(from, [to])
             If _SendInvoiceCopyToMe = True Then message.To.Add("copy@mail.example")
             message.Subject = "Purchase Category Wise Report: " & _CompayName
 
@@ -66,22 +78,24 @@ Public Class frmPurchaseCategorywiseReport
             message.Attachments.Add(attachmentPdf)
 
             Dim exporter As New RichEditMailMessageExporter(richcontrol, message)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(AddressOf exporter.Export))
 
             ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
-            Dim client As New SmtpClient(_EmailHost) With {.Port = 587}
+            Using client As New SmtpClient(_EmailHost) With {.Port = 587}
             Dim Pass As String = IIf(_EmailPassword = "123%Hidden%123", "<EMAIL_PASSWORD>", _EmailPassword)
             client.Credentials = New System.Net.NetworkCredential(_From, Pass)
             client.EnableSsl = True
             client.Send(message)
+            End Using
+            End Using
             ' The caller reads the outcome from DialogResult: OK when sent, No on any failure.
-            Me.DialogResult = DialogResult.OK
+            FinalEMAILSend = DialogResult.OK
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
 
-    End Sub
+    End Function
 
 
     Sub Replace(tag As String, value As String)
@@ -90,6 +104,7 @@ Public Class frmPurchaseCategorywiseReport
     End Sub
 
     Sub Senditnow(Mode As NotifyMode)
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             ' The relative path resolves against the working directory. Two line breaks are
             ' appended after the loaded text.
@@ -103,6 +118,7 @@ Public Class frmPurchaseCategorywiseReport
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
 
         Dim sqlstr As String = ""
         Dim constr As String = ""
@@ -160,15 +176,19 @@ Public Class frmPurchaseCategorywiseReport
                      " ) as tt group by [Group Name],CompanyName,Alert_Email) as Tblmain " &
                      "group by [Group Name],CompanyName,Alert_Email"
 
-        contemp.Open()
-        stmt = New SqlClient.SqlCommand(sqlstr, contemp)
-        stmt.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-        ' Date drops the time part, and BETWEEN includes both bounds.
-        stmt.Parameters.AddWithValue("@Date1", G_date1.Date)
-        stmt.Parameters.AddWithValue("@Date2", G_date2.Date)
-        Using da As New SqlClient.SqlDataAdapter(stmt)
-            da.Fill(dt)
-        End Using
+        Try
+            contemp.Open()
+            stmt = New SqlClient.SqlCommand(sqlstr, contemp)
+            stmt.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+            ' Date drops the time part, and BETWEEN includes both bounds.
+            stmt.Parameters.AddWithValue("@Date1", G_date1.Date)
+            stmt.Parameters.AddWithValue("@Date2", G_date2.Date)
+            Using da As New SqlClient.SqlDataAdapter(stmt)
+                da.Fill(dt)
+            End Using
+        Finally
+            contemp.Dispose()
+        End Try
 
         Dim ProductionDate As String = ""
 
@@ -188,6 +208,7 @@ Public Class frmPurchaseCategorywiseReport
 
         End If
 
+        Me.Invoke(New MethodInvoker(Sub()
         ' A zero total is shown as "[Qty Empty]" rather than 0. That text no longer matches the
         ' "[Qty]" tag.
         Replace("Qty", IIf(TotalQty <> "0", TotalQty, "[" & "Qty".ToString & " Empty]"))
@@ -196,12 +217,18 @@ Public Class frmPurchaseCategorywiseReport
         Replace("Sales", IIf(TotalSales <> "0", TotalSales, "[" & "Sales".ToString & " Empty]"))
         Replace("Profit", IIf(TotalProfit <> "0", TotalProfit, "[" & "Profit".ToString & " Empty]"))
         ' Only Email mode sends, but the form closes in every mode.
-        If Mode = NotifyMode.Email Then FinalEMAILSend(PublicMEM)
-        Me.Close()
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
+        If Mode = NotifyMode.Email Then Sent = FinalEMAILSend(PublicMEM)
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
     End Sub
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         richcontrol = New RichEditControl
+        ' Left off as before; Senditnow reaches the controls only through Invoke.
         CheckForIllegalCrossThreadCalls = False
     End Sub
 
