@@ -19,7 +19,7 @@ Public Class frmPurchaseItemwiseReport
     End Sub
     Public Sub Senditnow(Mode As NotifyMode)
 
-
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             ' A relative path, so it resolves against the current working directory.
             richcontrol.LoadDocument("EMAIL\Email Purchase ItemWise Report.rtf")
@@ -33,6 +33,7 @@ Public Class frmPurchaseItemwiseReport
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
 
         Dim strSQL As String = ""
         Dim CnString As String = ""
@@ -70,6 +71,7 @@ Public Class frmPurchaseItemwiseReport
 
 
         Cn.Open()
+        Try
         Cmd = New SqlCommand(strSQL, Cn)
         Cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
         ' Both bounds are midnight, and BETWEEN includes both ends.
@@ -80,6 +82,10 @@ Public Class frmPurchaseItemwiseReport
             adp.Fill(dt)
 
         End Using
+        Finally
+            Cmd.Dispose()
+            Cn.Dispose()
+        End Try
 
         Dim _CustomerOpenBalanceType As String = ""
         Dim Qty As Double = 0.0
@@ -97,6 +103,7 @@ Public Class frmPurchaseItemwiseReport
             Profit = Convert.ToDouble(dt.Compute("SUM(Profit)", ""))
 
         End If
+        Me.Invoke(New MethodInvoker(Sub()
         ' A zero total, including when no rows came back, prints "[Qty Empty]" in place of the
         ' number.
         Replace("Qty", IIf(Qty <> "0", Qty, "[" & "Qty".ToString & " Empty]"))
@@ -106,10 +113,15 @@ Public Class frmPurchaseItemwiseReport
         Replace("Profit", IIf(Profit <> "0", Profit, "[" & "Profit".ToString & " Empty]"))
         Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
 
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
         If Mode = NotifyMode.Email Then
-            FinalEMAILSend(PublicMEM)
+            Sent = FinalEMAILSend(PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
 
 
     End Sub
@@ -139,37 +151,47 @@ Public Class frmPurchaseItemwiseReport
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Sending runs off the UI thread so the form can show the marquee while the query and mail
-        ' run.
+        ' run; the template, the grid, the messages and Close are reached through Invoke. A failure
+        ' comes back to the UI thread, which reports it and closes the form.
         Task.Run(Sub()
-                     Senditnow(publicmode)
+                     Try
+                         Senditnow(publicmode)
+                     Catch ex As Exception
+                         Me.BeginInvoke(New MethodInvoker(Sub()
+                                                              Me.DialogResult = System.Windows.Forms.DialogResult.No
+                                                              ErrorMessage(ex)
+                                                              Me.Close()
+                                                          End Sub))
+                     End Try
                  End Sub)
 
     End Sub
     Sub FinalMAILSend()
 
     End Sub
-    Private Sub FinalEMAILSend(MEM As IO.MemoryStream)
+    Private Function FinalEMAILSend(MEM As IO.MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
 
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
         End If
 
         ' The address comes from the designer data source, not from dt; "0" is treated as no
         ' address.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+        If AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
 
         Try
 
 
             Dim fromAddress As New MailAddress(_From, _EmailDisplayName)
-            Dim toaddress As New MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim toaddress As New MailAddress(AlertEmail)
 
 
-            Dim msgMail As New MailMessage(fromAddress, toaddress)
+            Using msgMail As New MailMessage(fromAddress, toaddress)
             If _SendInvoiceCopyToMe = True Then
                 msgMail.To.Add("sales@vendor.example")
             End If
@@ -179,9 +201,9 @@ Public Class frmPurchaseItemwiseReport
             msgMail.Attachments.Add(attachPDF)
 
             Dim exporter As New RichEditMailMessageExporter(richcontrol, msgMail)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(AddressOf exporter.Export))
 
-            Dim SMPT As New System.Net.Mail.SmtpClient(_EmailHost)
+            Using SMPT As New System.Net.Mail.SmtpClient(_EmailHost)
             ' With EnableSsl, SmtpClient upgrades the connection on this port with STARTTLS.
             SMPT.Port = 587
 
@@ -189,14 +211,16 @@ Public Class frmPurchaseItemwiseReport
             SMPT.Credentials = New System.Net.NetworkCredential(_From, pwd)
             SMPT.EnableSsl = True
             SMPT.Send(msgMail)
-            Me.DialogResult = System.Windows.Forms.DialogResult.OK 'Returning DialogResult.OK to parent form
+            End Using
+            End Using
+            FinalEMAILSend = System.Windows.Forms.DialogResult.OK 'Returning DialogResult.OK to parent form
 
         Catch ex As Exception
-            Me.DialogResult = System.Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = System.Windows.Forms.DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
 
         End Try
-    End Sub
+    End Function
 
 
 
@@ -204,8 +228,7 @@ Public Class frmPurchaseItemwiseReport
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Created in Load so it exists before Shown starts Senditnow on a worker thread.
         richcontrol = New RichEditControl
-        ' Senditnow runs off the UI thread and touches controls and Me.Close; with this check off,
-        ' those calls raise no cross-thread exception.
+        ' Left off as before; Senditnow reaches the controls only through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
 
     End Sub
