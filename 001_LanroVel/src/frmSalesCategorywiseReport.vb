@@ -27,6 +27,7 @@ Public Class frmSalesCategorywiseReport
     End Sub
 
     Sub Senditnow(Mode As NotifyMode)
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             ' The path is relative to the working directory. Only Email mode loads a template.
             richcontrol.LoadDocument("EMAIL\Email Sales CategoryWise Report.rtf")
@@ -41,6 +42,7 @@ Public Class frmSalesCategorywiseReport
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
 
         Dim CS As String = ""
         Dim sqlcnctn As String = ""
@@ -84,6 +86,7 @@ Public Class frmSalesCategorywiseReport
                         " WHERE [Sale Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) ) as tt" & _
                         " group by [Group Name],CompanyName,Alert_Email) as Tblmain group by [Group Name],CompanyName,Alert_Email"
 
+        Using sqlce
         sqlce.Open()
         Sqnew = New SqlClient.SqlCommand(CS, sqlce)
         Sqnew.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -93,6 +96,7 @@ Public Class frmSalesCategorywiseReport
         Dim DtAdp As New SqlClient.SqlDataAdapter(Sqnew)
         Using DtAdp
             DtAdp.Fill(dt)
+        End Using
         End Using
 
 
@@ -106,6 +110,7 @@ Public Class frmSalesCategorywiseReport
             Totalprofit = Convert.ToDouble(dt.Compute("SUM(Profit)", ""))
 
         End If
+        Me.Invoke(New MethodInvoker(Sub()
         ' A zero total shows as "[Qty Empty]" instead of 0. The brackets keep "[Cost]" from
         ' matching inside "[TotCost]".
         Replace("Qty", IIf(TotalQty <> "0", TotalQty, "[" + "Qty".ToString() + " Empty]"))
@@ -115,11 +120,16 @@ Public Class frmSalesCategorywiseReport
         Replace("Profit", IIf(Totalprofit <> "0", Totalprofit, "[" + "Profit".ToString() + " Empty]"))
 
 
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
         If Mode = NotifyMode.Email Then
-            FinalEMAILSend(PublicMEM)
+            Sent = FinalEMAILSend(PublicMEM)
         End If
 
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
 
     End Sub
 
@@ -143,29 +153,41 @@ Public Class frmSalesCategorywiseReport
     End Sub
 
     ''' <summary>
-    ''' Runs after the window is on screen so the "Sending..." marquee is visible. The task is not
-    ''' awaited, and the form closes itself at the end of Senditnow.
+    ''' Runs after the window is on screen so the "Sending..." marquee is visible. A failure comes
+    ''' back to the UI thread, which reports it and closes the form; otherwise the form closes itself
+    ''' at the end of Senditnow.
     ''' </summary>
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        Dim TaskRunAsync As Task = Task.Run(Sub() Senditnow(publicmode))
+        Dim TaskRunAsync As Task = Task.Run(Sub()
+                                                Try
+                                                    Senditnow(publicmode)
+                                                Catch ex As Exception
+                                                    Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                                         Me.DialogResult = DialogResult.No
+                                                                                         ErrorMessage(ex)
+                                                                                         Me.Close()
+                                                                                     End Sub))
+                                                End Try
+                                            End Sub)
     End Sub
 
-    Private Sub FinalEMAILSend(MEM As System.IO.MemoryStream)
+    Private Function FinalEMAILSend(MEM As System.IO.MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
         End If
         ' A value of "0" in the grid's alert e-mail column counts as no address.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+        If AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
 
 
         Try
             Dim fromAddress = New MailAddress(_From, _EmailDisplayName)
-            Dim toAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
-            Dim mail As MailMessage = New MailMessage(fromAddress, toAddress)
+            Dim toAddress = New MailAddress(AlertEmail)
+            Using mail As MailMessage = New MailMessage(fromAddress, toAddress)
             If _SendInvoiceCopyToMe Then
                 mail.To.Add("sales.copy@mail.example")
             End If
@@ -175,26 +197,28 @@ Public Class frmSalesCategorywiseReport
             Dim oAttachedFile As Attachment = New Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", System.Net.Mime.MediaTypeNames.Application.Pdf)
             mail.Attachments.Add(oAttachedFile)
             Dim exporter As New RichEditMailMessageExporter(richcontrol, mail)
-            exporter.Export()
-            Dim smtp As SmtpClient = New SmtpClient(_EmailHost)
+            Me.Invoke(New MethodInvoker(AddressOf exporter.Export))
+            Using smtp As SmtpClient = New SmtpClient(_EmailHost)
             ' Port 587 with EnableSsl means STARTTLS.
             smtp.Port = 587
             Dim _epass As String = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
             smtp.Credentials = New NetworkCredential(_From, _epass)
             smtp.EnableSsl = True
             smtp.Send(mail)
-            Me.DialogResult = DialogResult.OK
+            FinalEMAILSend = DialogResult.OK
+            End Using
+            End Using
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
-    End Sub
+    End Function
 
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         richcontrol = New RichEditControl()
-        ' Turned off so that Senditnow, which runs on a Task thread, can read the grid and close
-        ' this form.
+        ' Left off as before; Senditnow, which runs on a Task thread, reaches the controls of this
+        ' form only through Invoke.
         CheckForIllegalCrossThreadCalls = False
 
 
