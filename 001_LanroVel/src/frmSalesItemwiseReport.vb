@@ -19,6 +19,7 @@ Public Class frmSalesItemwiseReport
         Call richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
     End Sub
     Public Sub Senditnow(ByVal Mode As NotifyMode)
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             ' The template is loaded only in Email mode; otherwise the replacements run on an
             ' empty document.
@@ -32,6 +33,7 @@ Public Class frmSalesItemwiseReport
         Replace("Company Name", GlobalModule._CompayName)
         Replace("Company State", GlobalModule._CompanyState)
         Replace("Company Address", GlobalModule._CompanyAddress)
+        End Sub))
 
         Dim query As String = ""
         Dim connectionString As String = ""
@@ -48,13 +50,17 @@ Public Class frmSalesItemwiseReport
         ' TotCost 30, Sales 45.68, Profit 15.68.
         query = "SELECT item.[id] as Item_Code,item.[Item Name],[Item Group].[Group Name], SUM([Sale Invoice Item List].Quantity) AS Qty, isnull( Item.Cost,0) as Cost, (SUM([Sale Invoice Item List].Quantity) *  isnull( Item.Cost,0)) AS TotCost, ROUND( SUM([Sale Invoice Item List].[Taxable Values]),2) AS Sales , ROUND( SUM([Sale Invoice Item List].[Taxable Values]),2)  - (SUM([Sale Invoice Item List].Quantity) *  isnull( Item.Cost,0)) AS Profit, Company.CompanyName,Company.Alert_Email FROM  [dbo].[Sale Invoice] left join [dbo].[Sale Invoice Item List] ON [Sale Invoice].id=[Sale Invoice Item List].[Invoice Code] left join Company ON [Sale Invoice].[Company Code]=Company.id left join Item ON [Sale Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id WHERE [Sale Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) GROUP BY item.[id],item.[Item Name] ,Item.Cost,[Item Group].[Group Name], Company.CompanyName,Company.Alert_Email"
 
+        Using con
         con.Open()
         cmd = New SqlCommand(query, con)
+        Using cmd
         cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
         cmd.Parameters.AddWithValue("@Date1", G_date1.Date)
         cmd.Parameters.AddWithValue("@Date2", G_date2.Date)
         Using adapter = New SqlDataAdapter(cmd)
             adapter.Fill(dt)
+        End Using
+        End Using
         End Using
 
         Dim CompanyName As String = ""
@@ -73,6 +79,7 @@ Public Class frmSalesItemwiseReport
             SumProfit = Convert.ToDouble(dt.Compute("SUM(Profit)", ""))
 
         End If
+        Me.Invoke(New MethodInvoker(Sub()
         ' A total of 0 is shown as "[Qty Empty]" rather than 0; IIf evaluates both branches before
         ' choosing.
         Replace("Qty", IIf(SumQty <> "0", SumQty, "[" & "Qty".ToString & " Empty]"))
@@ -84,10 +91,15 @@ Public Class frmSalesItemwiseReport
         ' Reads the grid that SQLExpenses.Fill loaded in the constructor, not dt.
         Replace("Customer Name", CStr(GlobalModule.GetRowDisplayText(GridView1, colCompanyName)))
 
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
         If Mode = NotifyMode.Email Then
-            FinalEMAILSend(PublicMEM)
+            Sent = FinalEMAILSend(PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
 
     End Sub
     Public Function GetTotal(ByVal col As DevExpress.XtraGrid.Columns.GridColumn) As Object
@@ -116,27 +128,40 @@ Public Class frmSalesItemwiseReport
 
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' Runs off the UI thread so the marquee keeps moving; the task is not awaited.
-        Dim ProcessTask1 As Task = Task.Run(Sub() Senditnow(publicmode))
+        ' Runs off the UI thread so the marquee keeps moving while the query and mail run; the
+        ' template, the grid, the messages and Close are reached through Invoke. A failure comes
+        ' back to the UI thread, which reports it and closes the form.
+        Dim ProcessTask1 As Task = Task.Run(Sub()
+                                                Try
+                                                    Senditnow(publicmode)
+                                                Catch ex As Exception
+                                                    Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                                         DialogResult = DialogResult.No
+                                                                                         ErrorMessage(ex)
+                                                                                         Me.Close()
+                                                                                     End Sub))
+                                                End Try
+                                            End Sub)
     End Sub
 
     Public Sub FinalMAILSend()
     End Sub
-    Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
+    Private Function FinalEMAILSend(ByVal MEM As MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
         ' These early exits leave DialogResult unset.
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
-        ElseIf GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
+        ElseIf AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
 
         Try
 
             Dim FromEmail As New MailAddress(_From, _EmailDisplayName)
-            Dim ToEmail As New MailAddress(CStr(GetRowValue(GridView1, colAlert_Email)))
-            Dim mail As New MailMessage(FromEmail, ToEmail)
+            Dim ToEmail As New MailAddress(AlertEmail)
+            Using mail As New MailMessage(FromEmail, ToEmail)
 
             If _SendInvoiceCopyToMe Then
                 mail.To.Add("sales.copy@mailhost.example")
@@ -147,26 +172,27 @@ Public Class frmSalesItemwiseReport
             mail.Attachments.Add(attachment)
 
             Dim exporter As New RichEditMailMessageExporter(richcontrol, mail)
-            exporter.Export()
-            Dim SMTP As New SmtpClient(_EmailHost)
+            Me.Invoke(New MethodInvoker(AddressOf exporter.Export))
+            Using SMTP As New SmtpClient(_EmailHost)
             ' Port 587 with EnableSsl uses STARTTLS.
             SMTP.Port = 587
             Dim pwd As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)
             SMTP.Credentials = New System.Net.NetworkCredential(_From, pwd)
             SMTP.EnableSsl = True
             SMTP.Send(mail)
+            End Using
+            End Using
             ' The caller reads OK for sent and No for a failed send.
-            DialogResult = DialogResult.OK
+            FinalEMAILSend = DialogResult.OK
         Catch ex As Exception
-            DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
-    End Sub
+    End Function
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
         richcontrol = New RichEditControl()
-        ' Senditnow runs on a pool thread and closes the form and sets DialogResult from there, so
-        ' the cross-thread check is turned off here.
+        ' Left off as before; Senditnow reaches the controls only through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
