@@ -19,6 +19,7 @@ Public Class frmSalesReturnCategorywiseReport
 
     Dim PublicMEM As MemoryStream = Nothing
     Sub Senditnow(ByVal Mode As NotifyMode)
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             richcontrol.LoadDocument("EMAIL\Email Sales Return CategoryWise Report.rtf")
             richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
@@ -31,6 +32,7 @@ Public Class frmSalesReturnCategorywiseReport
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
         Dim Qry As String = ""
         Dim FilePath As String = ""
         Dim SqlConnectionObj As New SqlClient.SqlConnection()
@@ -73,6 +75,7 @@ Public Class frmSalesReturnCategorywiseReport
       "left join [Item Group] ON Item.[Group]=[Item Group].id	      " & "" &
       "WHERE [Sale_Invoice_Return].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2)  	  " & "" &
       ") as tt group by [Group Name],CompanyName,Alert_Email) as Tblmain group by [Group Name],CompanyName,Alert_Email "
+        Try
         SqlConnectionObj.Open()
         SqlCommandObj = New SqlClient.SqlCommand(Qry, SqlConnectionObj)
         SqlCommandObj.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -82,6 +85,10 @@ Public Class frmSalesReturnCategorywiseReport
         Using sqlDa As New SqlClient.SqlDataAdapter(SqlCommandObj)
             sqlDa.Fill(dt)
         End Using
+        Finally
+            SqlCommandObj.Dispose()
+            SqlConnectionObj.Dispose()
+        End Try
 
         Dim _CompanyName As String = ""
         Dim _Qty As Double = 0
@@ -98,6 +105,7 @@ Public Class frmSalesReturnCategorywiseReport
             _Profit = Convert.ToDouble(dt.Compute("SUM(Profit)", ""))
         End If
 
+        Me.Invoke(New MethodInvoker(Sub()
         ' A zero total is written as "[Qty Empty]" and so on instead of the number. The brackets
         ' stop WholeWord matching of [Cost] inside [TotCost].
         Replace("Qty", IIf(_Qty <> CDbl("0"), _Qty, "[" & "Qty".ToString & " Empty]"))
@@ -106,11 +114,16 @@ Public Class frmSalesReturnCategorywiseReport
         Replace("Sales", IIf(_Sales <> CDbl("0"), _Sales, "[" & "Sales".ToString & " Empty]"))
         Replace("Profit", IIf(_Profit <> CDbl("0"), _Profit, "[" & "Profit".ToString & " Empty]"))
 
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
         If Mode = NotifyMode.Email Then
-            FinalEMAILSend(PublicMEM)
+            Sent = FinalEMAILSend(PublicMEM)
         End If
         ' The form closes whether or not the mail was sent.
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
     End Sub
 
     Public Sub New(ByVal id As Integer, ByVal date1 As Date, ByVal date2 As Date, ByVal mode As NotifyMode, ByVal MEM As MemoryStream)
@@ -139,28 +152,40 @@ Public Class frmSalesReturnCategorywiseReport
     End Sub
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' Senditnow runs on a worker thread, so the template, the grid and Close are all reached
-        ' off the UI thread.
-        Dim sendTask As Task = Task.Run(Sub() Senditnow(publicmode))
+        ' Senditnow runs on a worker thread so the marquee keeps moving while the query and mail
+        ' run; the template, the grid, the messages and Close are reached through Invoke. A failure
+        ' comes back to the UI thread, which reports it and closes the form.
+        Dim sendTask As Task = Task.Run(Sub()
+                                            Try
+                                                Senditnow(publicmode)
+                                            Catch ex As Exception
+                                                Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                                     DialogResult = System.Windows.Forms.DialogResult.No
+                                                                                     ErrorMessage(ex)
+                                                                                     Me.Close()
+                                                                                 End Sub))
+                                            End Try
+                                        End Sub)
     End Sub
 
-    Private Sub FinalEMAILSend(MEM As MemoryStream)
+    Private Function FinalEMAILSend(MEM As MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
 
         If Not My.Computer.Network.IsAvailable Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
         End If
         ' An address of "0" counts as none and stops before any message is built.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+        If AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
 
         Try
             Dim ss As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
-            Dim test As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim test As New System.Net.Mail.MailAddress(AlertEmail)
 
-            Dim newmsg As New System.Net.Mail.MailMessage(ss, test)
+            Using newmsg As New System.Net.Mail.MailMessage(ss, test)
 
 
 
@@ -180,10 +205,10 @@ Public Class frmSalesReturnCategorywiseReport
             ' The export must follow every Replace call, because it copies the document as it
             ' stands into the message body.
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, newmsg)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(AddressOf exporter.Export))
 
 
-            Dim smt As New System.Net.Mail.SmtpClient(_EmailHost)
+            Using smt As New System.Net.Mail.SmtpClient(_EmailHost)
 
             ' Port 587 with EnableSsl upgrades the connection with STARTTLS.
             smt.Port = 587
@@ -192,18 +217,19 @@ Public Class frmSalesReturnCategorywiseReport
 
             smt.EnableSsl = True
             smt.Send(newmsg)
+            End Using
             ' OK only after Send returns; any failure in building or sending sets No.
-            DialogResult = System.Windows.Forms.DialogResult.OK
+            FinalEMAILSend = System.Windows.Forms.DialogResult.OK
+            End Using
         Catch ex As Exception
-            DialogResult = System.Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = System.Windows.Forms.DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
-    End Sub
+    End Function
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         richcontrol = New RichEditControl()
-        ' This stops WinForms from raising on the control calls made by the worker thread started
-        ' in Shown.
+        ' Left off as before; Senditnow reaches the controls only through Invoke.
         CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class
