@@ -10,6 +10,7 @@ Public Class frmSalesReturnDatewiseReport
         richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)
     End Sub
     Public Sub Senditnow(ByVal Mode As NotifyMode)
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             ' The template is only loaded in Email mode. In any other mode the replacements below
             ' work on an empty document.
@@ -22,6 +23,7 @@ Public Class frmSalesReturnDatewiseReport
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
 
         Dim Con As SqlClient.SqlConnection
         Dim Cmd As SqlClient.SqlCommand
@@ -41,7 +43,7 @@ Public Class frmSalesReturnDatewiseReport
                     "SELECT  [Invoice Date],Sum([Sale_Invoice_ReturnList].Quantity) AS Qty," & _
                     "Sum([Sale_Invoice_ReturnList].[Total Discount]) AS  TotDisount,   " & vbTab & vbTab & _
                     "Sum([Sale_Invoice_ReturnList].[Taxable Values]) as TotTaxbleValue,   " & vbTab & vbTab & _
-                    "Sum([Total Tax]) AS TotTax,Sum([Sale_Invoice_ReturnList].[CGST Amt.]) AS TotIGST,Sum([Sale_Invoice_ReturnList].[SGST Amt.]) AS TotSGST,Sum([Sale_Invoice_ReturnList].[IGST Amt.]) AS TotCGST" & _
+                    "Sum([Total Tax]) AS TotTax,Sum([Sale_Invoice_ReturnList].[IGST Amt.]) AS TotIGST,Sum([Sale_Invoice_ReturnList].[SGST Amt.]) AS TotSGST,Sum([Sale_Invoice_ReturnList].[CGST Amt.]) AS TotCGST" & _
                     "   " & vbTab & vbTab & ",Sum([Sale_Invoice_ReturnList].[CESS Amt.]) AS TotCESS,Sum([Sale_Invoice_ReturnList].[Total Amt.]) AS TotGrandTot," & _
                     "Sum(Cost) AS Cost,0 As TotCost, ROUND( SUM([Sale_Invoice_ReturnList].[Taxable Values]),2) AS Sales ,Company.CompanyName,Company.Alert_Email    " & vbTab & _
                     "FROM  [dbo].[Sale_Invoice_Return]   " & vbTab & _
@@ -62,6 +64,7 @@ Public Class frmSalesReturnDatewiseReport
                     "WHERE [Sale_Invoice_Return].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2)   " & vbTab & _
                     ") As TblSub GROUP BY [Invoice Date],CompanyName,Alert_Email ) AS TblMain GROUP BY CompanyName,Alert_Email,[Invoice Date] "
 
+        Using Con
         Con.Open()
         Cmd = New SqlClient.SqlCommand(Str, Con)
         Cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -73,6 +76,7 @@ Public Class frmSalesReturnDatewiseReport
             da.Fill(dt)
 
 
+        End Using
         End Using
         Dim Qty As String = ""
         Dim InvoiceDate1 As String = ""
@@ -106,6 +110,7 @@ Public Class frmSalesReturnDatewiseReport
             Profite = dt.Compute("SUM(Profite)", "")
         End If
         InvoiceDate1 = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
+        Me.Invoke(New MethodInvoker(Sub()
         ' VB converts "0" to a Double before comparing, and IIf evaluates both branches. Totals
         ' are rounded to 2 places, so 1234.567 becomes 1234.57.
         Replace("Qty", IIf(Not TotQty = "0", TotQty, 0))
@@ -130,12 +135,17 @@ Public Class frmSalesReturnDatewiseReport
         ' from dt.
         Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
 
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
         If Mode = NotifyMode.Email Then
-            FinalEMAILSend(PublicMEM)
+            Sent = FinalEMAILSend(PublicMEM)
         End If
 
         ' Closes the form whatever the send outcome was.
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
     End Sub
     ''' <summary>
     ''' The id is only passed to the SQLExpenses query. Senditnow's own query filters by
@@ -157,31 +167,44 @@ Public Class frmSalesReturnDatewiseReport
 
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' Runs on a thread-pool thread and is never awaited, so an exception thrown outside
-        ' FinalEMAILSend's Try stays inside the task.
-        Dim test = Task.Run(Sub() Senditnow(publicmode))
+        ' Runs on a thread-pool thread so the marquee keeps moving while the query and mail run; the
+        ' template, the grid, the messages and Close are reached through Invoke. An exception thrown
+        ' outside FinalEMAILSend's Try comes back to the UI thread, which reports it and closes the
+        ' form.
+        Dim test = Task.Run(Sub()
+                                Try
+                                    Senditnow(publicmode)
+                                Catch ex As Exception
+                                    Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                         Me.DialogResult = Windows.Forms.DialogResult.No
+                                                                         ErrorMessage(ex)
+                                                                         Me.Close()
+                                                                     End Sub))
+                                End Try
+                            End Sub)
     End Sub
     Dim PublicMEM As System.IO.MemoryStream = Nothing
-    Private Sub FinalEMAILSend(ByVal MEM As System.IO.MemoryStream)
+    Private Function FinalEMAILSend(ByVal MEM As System.IO.MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
 
 
         ' Exits before any mail is built, so DialogResult stays at its default.
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
         End If
         ' A value of "0" means the company has no alert address. The form exits without sending
         ' and leaves DialogResult unchanged.
-        If GlobalModule.GetRowValue(Me.GridView1, Me.colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+        If AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
         Try
 
             Dim senderAddress As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
-            Dim receiverAddress As New System.Net.Mail.MailAddress(GetRowValue(Me.GridView1, Me.colAlert_Email))
+            Dim receiverAddress As New System.Net.Mail.MailAddress(AlertEmail)
 
-            Dim mailMessage As New System.Net.Mail.MailMessage(senderAddress, receiverAddress)
+            Using mailMessage As New System.Net.Mail.MailMessage(senderAddress, receiverAddress)
             If _SendInvoiceCopyToMe = True Then
                 mailMessage.To.Add("reports@mailbox.example")
             End If
@@ -193,8 +216,8 @@ Public Class frmSalesReturnDatewiseReport
             mailMessage.Attachments.Add(Att)
 
             Dim emailExport As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, mailMessage)
-            emailExport.Export()
-            Dim smtpClient As New System.Net.Mail.SmtpClient(_EmailHost)
+            Me.Invoke(New MethodInvoker(AddressOf emailExport.Export))
+            Using smtpClient As New System.Net.Mail.SmtpClient(_EmailHost)
             ' Port 587 with EnableSsl means the connection is upgraded to TLS with STARTTLS.
             smtpClient.Port = 587
 
@@ -203,21 +226,22 @@ Public Class frmSalesReturnDatewiseReport
             smtpClient.Credentials = New System.Net.NetworkCredential(_From, Pwd)
             smtpClient.EnableSsl = True
             smtpClient.Send(mailMessage)
+            End Using
+            End Using
             ' OK only after Send returns. Any failure sets No and reports the error.
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            FinalEMAILSend = Windows.Forms.DialogResult.OK
         Catch ex As Exception
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = Windows.Forms.DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
-    End Sub
+    End Function
     Dim richcontrol As Object
     Dim publicmode As NotifyMode
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Created in Load, which runs before Shown, so the control exists when Senditnow starts.
         ' It is declared As Object, so its calls are late-bound.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        ' Lets Senditnow read the grid, change DialogResult and call Close from the worker thread
-        ' without a cross-thread exception.
+        ' Left off as before; Senditnow reaches the controls only through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
