@@ -17,6 +17,7 @@ Public Class frmSalesReturnItemwiseReport
         richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
     End Sub
     Public Sub Senditnow(Mode As NotifyMode)
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             richcontrol.LoadDocument("EMAIL\Email Sales Return ItemWise Report.rtf")
             richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
@@ -27,6 +28,7 @@ Public Class frmSalesReturnItemwiseReport
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
         Dim sql As String = "", connstring As String = ""
         Dim conn As New SqlConnection, command As New SqlCommand, adapter As SqlDataAdapter
         Dim folder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
@@ -50,8 +52,10 @@ Public Class frmSalesReturnItemwiseReport
         command.Parameters.AddWithValue("@Date1", G_date1.Date)
         command.Parameters.AddWithValue("@Date2", G_date2.Date)
         adapter = New SqlDataAdapter(command)
-        Using adapter
-            adapter.Fill(dt)
+        Using conn
+            Using adapter
+                adapter.Fill(dt)
+            End Using
         End Using
         Dim G1 As String = ""
         G1 = ""
@@ -63,6 +67,7 @@ Public Class frmSalesReturnItemwiseReport
             Sales = Convert.ToDouble(dt.Compute("SUM(Sales)", ""))
             Profit = Convert.ToDouble(dt.Compute("SUM(Profit)", ""))
         End If
+        Me.Invoke(New MethodInvoker(Sub()
         ' A zero total is shown in the mail as the text "[Qty Empty]" (and likewise for each
         ' total) instead of the number, so a missing figure is visible.
         Replace("Qty", IIf(CountQty <> "0", CountQty, "[" & "Qty".ToString & " Empty]"))
@@ -73,9 +78,14 @@ Public Class frmSalesReturnItemwiseReport
         ' The company name and alert address come from the grid's current row, which SQLExpenses
         ' fills in the constructor, not from dt.
         Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
-        If Mode = NotifyMode.Email Then FinalEMAILSend(PublicMEM)
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
+        If Mode = NotifyMode.Email Then Sent = FinalEMAILSend(PublicMEM)
         ' The form closes whether or not the mail went out; DialogResult reports the outcome.
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
     End Sub
     Public Function GetTotal(ByVal col As DevExpress.XtraGrid.Columns.GridColumn)
         Return CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
@@ -100,27 +110,39 @@ Public Class frmSalesReturnItemwiseReport
 
     End Sub
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' The send runs on a worker thread so the marquee keeps moving, and it touches controls
-        ' off the UI thread, which the Load handler allows by turning off the cross-thread check.
-        Dim task As Task = Task.Run(Sub() Senditnow(publicmode))
+        ' The send runs on a worker thread so the marquee keeps moving while the query and mail run;
+        ' the template, the grid, the messages and Close are reached through Invoke. A failure comes
+        ' back to the UI thread, which reports it and closes the form.
+        Dim task As Task = Task.Run(Sub()
+                                        Try
+                                            Senditnow(publicmode)
+                                        Catch ex As Exception
+                                            Me.BeginInvoke(Sub()
+                                                               Me.DialogResult = DialogResult.No
+                                                               ErrorMessage(ex)
+                                                               Me.Close()
+                                                           End Sub)
+                                        End Try
+                                    End Sub)
     End Sub
     Sub FinalMAILSend()
     End Sub
-    Private Sub FinalEMAILSend(MEM As MemoryStream)
+    Private Function FinalEMAILSend(MEM As MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
         End If
         ' An alert address of "0" counts as none and stops the send.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+        If AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
         Try
             Dim filename As String = ""
             Dim fromAddress As New MailAddress(_From, _EmailDisplayName)
-            Dim toAddress As New MailAddress(GetRowValue(GridView1, colAlert_Email))
-            Dim MailMsg As New MailMessage(fromAddress, toAddress)
+            Dim toAddress As New MailAddress(AlertEmail)
+            Using MailMsg As New MailMessage(fromAddress, toAddress)
             If _SendInvoiceCopyToMe = True Then MailMsg.To.Add("invoicecopy@mail.example")
             MailMsg.Subject = "Sale Return Item Wise Report: " & _CompayName
             ' The attachment is named by today's date, not by the report's date range.
@@ -131,24 +153,27 @@ Public Class frmSalesReturnItemwiseReport
             ' The exporter builds the mail body from the document, so every Replace must happen
             ' before this call.
             Dim IService As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, MailMsg)
-            IService.Export()
-            Dim client As New SmtpClient(_EmailHost)
+            Me.Invoke(New MethodInvoker(AddressOf IService.Export))
+            Using client As New SmtpClient(_EmailHost)
             Dim basicAuthenticationInfo As New System.Net.NetworkCredential(_From, CStr(IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)))
             client.Port = 587
             client.Credentials = basicAuthenticationInfo
             client.EnableSsl = True
             client.Send(MailMsg)
-            Me.DialogResult = DialogResult.OK
+            End Using
+            End Using
+            FinalEMAILSend = DialogResult.OK
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
-    End Sub
+    End Function
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Created in Load, which runs before Shown, so the document exists before Senditnow uses
         ' it.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
+        ' Left off as before; Senditnow reaches the controls only through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class
