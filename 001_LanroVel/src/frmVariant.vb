@@ -18,7 +18,7 @@ Public Class frmVariant
             ' Reached only when Update did not throw, so a failed save leaves the window open.
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
