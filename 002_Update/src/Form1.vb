@@ -86,13 +86,13 @@ Public Class Form1
         End Try
 
         Dim bytesTotal As Integer, Total As Integer
+        Dim remoteStream As Stream = Nothing
+        Dim FS As Stream = Nothing
 
         Try
             log("try request : ")
 
             Dim fsize As String
-            Dim remoteStream As Stream
-            Dim FS As Stream
             Dim ftpRequest2 As System.Net.FtpWebRequest = DirectCast(System.Net.FtpWebRequest.Create(ftp_path), System.Net.FtpWebRequest)
 
             ' Logon to the server
@@ -109,7 +109,8 @@ Public Class Form1
                 If (bytesTotal > 0) Then
                     FS.Write(buffer, 0, bytesTotal)
                     Total += bytesTotal
-                    lblFileSize.Text = Convert.ToInt32((Total / 1024) / 1024).ToString + " MB / <B>" + totalfilesize + "</B>"
+                    Dim sizeText As String = Convert.ToInt32((Total / 1024) / 1024).ToString + " MB / <B>" + totalfilesize + "</B>"
+                    Me.Invoke(New MethodInvoker(Sub() lblFileSize.Text = sizeText))
                     If (size > 0) Then
 
                         Dim percent As Integer = CInt((Total / size) * 100)
@@ -121,11 +122,18 @@ Public Class Form1
 
             FS.Close()
             remoteStream.Close()
-            SimpleButton1.Enabled = False
-            lblFileSize.Text = "Decompressing..."
+            Me.Invoke(New MethodInvoker(Sub()
+                                            SimpleButton1.Enabled = False
+                                            lblFileSize.Text = "Decompressing..."
+                                        End Sub))
         Catch ex As Exception
             log("request failed : " + ex.Message)
             str.Append(ex.Message + " , ")
+            result = "Update failed, Please try again after some time" + vbCr + vbLf + "Error: " + str.ToString()
+            Return
+        Finally
+            If FS IsNot Nothing Then FS.Close()
+            If remoteStream IsNot Nothing Then remoteStream.Close()
         End Try
 
         Dim ZipToUnpack As String = System.IO.Path.GetTempPath + "\Update.zip"
@@ -149,6 +157,9 @@ Public Class Form1
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            result = "Update failed, Try again after sometimes" + vbCr + vbLf + "Error: " + e.Error.Message
+        End If
         If result = "" Then
             result = "Update failed, Try again after sometimes"
         End If
