@@ -25,12 +25,13 @@ Partial Public Class frmPOSMain1
 
             Using cn As New SqlConnection(con)
             cn.Open()
-            ' Grouping by date and company gives one row for the day's sales of each company; only
-            ' the first one reaches the button caption.
-            Dim dacc As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code] from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate group by [Invoice Date],[Company Code]", cn)
+            ' The rows are limited to this company, so grouping by date and company gives at most
+            ' one row, the day's sales, for the button caption.
+            Dim dacc As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code] from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate and [Company Code]=@CompanyCode group by [Invoice Date],[Company Code]", cn)
             ' The date goes in as yyyy-MM-dd text, so the match does not depend on the client
             ' culture.
             dacc.Parameters.AddWithValue("@InvoiceDate", Date.Now.Date.ToString("yyyy-MM-dd"))
+            dacc.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
 
             Using da As SqlDataAdapter = New SqlDataAdapter(dacc)
                 da.Fill(dt)
