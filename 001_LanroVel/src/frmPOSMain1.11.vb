@@ -58,9 +58,9 @@ Partial Public Class frmPOSMain1
         Dim asdf As String
         Try
             ' The two characters after the point become RoundUpValue. For "1099.75" that is 75,
-            ' and for "1100.00" it is 0. With one decimal digit, Substring throws and RoundUpValue
-            ' is left unchanged.
-            asdf = LabelControl10.Text.Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
+            ' and for "1100.00" it is 0. With one decimal digit, a trailing 0 is added, so "1180.5"
+            ' gives 50.
+            asdf = (LabelControl10.Text & "0").Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(asdf))
         Catch ex As Exception
 
@@ -356,8 +356,8 @@ Partial Public Class frmPOSMain1
     ''' line is logged and rethrown as Exception("No").
     ''' </summary>
     Private Function serialtohere()
+        Dim Serial As IO.Ports.SerialPort = Nothing
         Try
-            Dim Serial As IO.Ports.SerialPort = Nothing
             Dim serialData As String
             Dim count As Integer
             ' VB bounds are inclusive, so this holds indices 0..6. Only 0..5 are used, because
@@ -399,6 +399,7 @@ Partial Public Class frmPOSMain1
             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Throw New Exception("No")
         Finally
+            If Serial IsNot Nothing Then Serial.Close()
         End Try
     End Function
 
