@@ -183,11 +183,14 @@ Partial Public Class frmPOSMain1
     End Sub
 
 
+    Private parkSaved As Boolean
+
     Sub save_Park()
+        parkSaved = False
         Try
+            Dim A As New DataClasses1DataContext
             Try
 
-                Dim A As New DataClasses1DataContext
                 Dim InvoiceCode As Integer
                 ' One code links the Park header and all its Park_List1 lines, so it is taken
                 ' before either is written.
@@ -226,9 +229,11 @@ Partial Public Class frmPOSMain1
 
                 End With
 
+                A.Connection.Open()
+                A.Transaction = A.Connection.BeginTransaction()
                 A.Parks.InsertOnSubmit(newJVMails)
-                ' The header is committed on its own before any line, so a failure in the loop
-                ' leaves the header saved.
+                ' The header is submitted on its own before any line, inside one transaction
+                ' that is committed only after the last line.
                 A.SubmitChanges()
                 '<-----------------------------------SECOND TABLE BILL LIST--------------------------------------------------------->
                 For i As Integer = 0 To Me.GridView5.DataRowCount - 1
@@ -266,10 +271,14 @@ Partial Public Class frmPOSMain1
 
                 Next
                 A.SubmitChanges()
+                A.Transaction.Commit()
+                parkSaved = True
 
             Catch ex As Exception
                 System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "Pos Save Park 2" & System.Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+            Finally
+                A.Connection.Close()
             End Try
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "Pos Save Park " & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -296,9 +305,11 @@ Partial Public Class frmPOSMain1
 
                 globalchangenames = True
                 ' The current bill is emptied only after save_Park returns. save_Park handles its
-                ' own errors, so the bill is cleared even if saving failed.
-                Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-                rr()
+                ' own errors, so the bill is cleared only if saving succeeded.
+                If parkSaved Then
+                    Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
+                    rr()
+                End If
 
                 ' The name is reset so it does not carry into the next bill.
                 CustomerNm = ""
