@@ -113,9 +113,9 @@ Partial Public Class frmPOSMain1
     Private Sub btn_LAYOFF_Click(sender As Object, e As EventArgs) Handles btn_LAYOFF.Click
         Try
             Dim paymentobj As Object = GridView6.Columns("Amount").SummaryItem.SummaryValue
-            ' Lay-off takes the whole remainder as one row. For example, a total of 500 with 320
-            ' already in the grid adds a LAY OFF row of 180.
-            Dim paid As Double = Convert.ToDouble(LabelControl10.Text) - Convert.ToDouble(paymentobj)
+            ' Lay-off takes the remainder after the discount as one row. For example, a total of
+            ' 500 with 320 already in the grid adds a LAY OFF row of 180.
+            Dim paid As Double = Convert.ToDouble(LabelControl10.Text) - Convert.ToDouble(paymentobj) - Convert.ToDouble(lblDiscount.Text)
 
             ' Values follow dtDetail's column order: amount, pay type, two blank text fields,
             ' user, company. _UserName must be numeric or the conversion throws.
@@ -124,9 +124,9 @@ Partial Public Class frmPOSMain1
             Dim gblPaidAmount = Convert.ToDouble(Me.dtDetail.Compute("SUM(Amount)", ""))
             Dim x = Convert.ToDouble(gblPaidAmount) + Convert.ToDouble(lblDiscount.Text)
 
-            ' Save is enabled only when payments plus discount exactly equal the total. Nothing
+            ' Save is enabled only when payments plus discount equal the total to the cent. Nothing
             ' here disables it again.
-            If x = CDbl(LabelControl10.Text) Then
+            If Math.Round(x, 2) = Math.Round(CDbl(LabelControl10.Text), 2) Then
                 SimpleButton15.Enabled = True
             End If
 
@@ -248,6 +248,7 @@ Partial Public Class frmPOSMain1
         Catch ex As Exception
             Dim StrError As String = Application.StartupPath & "\\Setting\\log.txt"
             System.IO.File.AppendAllText(StrError, Environment.NewLine & "---Pos Seve Staff Master---" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            MessageBox.Show("Staff cash ledger entry was not saved." & Environment.NewLine & ex.Message)
 
         End Try
     End Sub
