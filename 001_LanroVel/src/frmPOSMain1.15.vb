@@ -20,9 +20,9 @@ Partial Public Class frmPOSMain1
             Else
                 ' The payment rows plus the discount must equal the amount due in LabelControl10.
                 ' For example, 450 paid plus 50 discount matches 500. Otherwise nothing is saved.
-                Dim Total As Double = Convert.ToDouble(GridView6.Columns("Amount").SummaryItem.SummaryValue) + Convert.ToDouble(lblDiscount.Text)
-                ' The label text is converted to Double, and the two values must match exactly.
-                If Total = LabelControl10.Text Then
+                Dim Total As Decimal = Convert.ToDecimal(GridView6.Columns("Amount").SummaryItem.SummaryValue) + Convert.ToDecimal(lblDiscount.Text)
+                ' The label text is converted to Decimal, and the two values must match exactly.
+                If Total = Convert.ToDecimal(LabelControl10.Text) Then
                     ' This stays False only while the saves run and is set back to True before
                     ' Linq_Management_ForNew.
                     globalchangenames = False
@@ -148,9 +148,11 @@ Partial Public Class frmPOSMain1
 
 
         Catch ex As Exception
-            ' Errors are appended to Setting\log.txt under the startup folder and not shown to the
+            ' Errors are appended to Setting\log.txt under the startup folder and shown to the
             ' user.
+            globalchangenames = True
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Submit" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
 
@@ -201,8 +203,8 @@ Partial Public Class frmPOSMain1
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Month", Monthname(DateTime.Now.Month - 1))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", DateTime.Now.Year)
             ' The Company row holds "New Sale Last" and is saved first, then reloaded for this
-            ' company. Each save has its own Try, so one failure is logged and the next save still
-            ' runs.
+            ' company. Each save has its own Try, so a failed Company or item save is logged and
+            ' the next save still runs; a failed invoice save stops save1 and reaches the caller.
             Try
                 Me.Validate()
                 Me.CompanyBindingSource.EndEdit()
@@ -220,7 +222,7 @@ Partial Public Class frmPOSMain1
             Catch ex As Exception
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
-                Exit Sub
+                Throw
             End Try
             ' Item rows are stamped with the id of the invoice just updated. The invoice must
             ' therefore be saved before the items.
@@ -239,6 +241,7 @@ Partial Public Class frmPOSMain1
 
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
     End Sub
 
