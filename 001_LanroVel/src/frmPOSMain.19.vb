@@ -28,17 +28,17 @@ Partial Public Class frmPOSMain
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     ''' <summary>
-    ''' Confirms the bill only when the order grid has rows and the payment lines add up exactly to
-    ''' the bill total. Otherwise nothing is stored.
+    ''' Confirms the bill only when the order grid has rows and the payment lines add up to the bill
+    ''' total to the cent. Otherwise nothing is stored.
     ''' </summary>
     Private Sub SimpleButton15_Click_1(sender As Object, e As EventArgs) Handles SimpleButton15.Click
         Try
             If GridView5.DataRowCount <> 0 Then
                 Dim cd As Double
                 ' Compares the payment grid's Amount summary with the total shown on the label.
-                ' Doubles are compared exactly, so the totals must match to the last digit.
+                ' Both are rounded to two decimals, so the totals must match to the cent.
                 cd = Convert.ToDouble(GridView6.Columns("Amount").SummaryItem.SummaryValue)
-                If cd = Convert.ToDouble(LabelControl10.Text) Then
+                If Math.Round(cd, 2) = Math.Round(Convert.ToDouble(LabelControl10.Text), 2) Then
                     globalchangenames = False
                     Dim db As New DataClasses1DataContext()
                     ' Takes this company's most recent sale; the next invoice number is built from
@@ -201,10 +201,12 @@ Partial Public Class frmPOSMain
             End If
 
         Catch ex As Exception
-            ' Any failure stops the remaining steps and is logged to the Setting folder. Records
-            ' already submitted are not rolled back.
+            ' Any failure, a failed invoice save in save1 too, stops the remaining steps and is
+            ' logged to the Setting folder and shown. Records already submitted are not rolled back.
+            globalchangenames = True
             Dim sMessage As String = Application.StartupPath & "\\Setting\\log.txt"
             File.AppendAllText(sMessage, Environment.NewLine & "POS Submit" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
 
