@@ -55,7 +55,8 @@ Partial Public Class frmPOSMain
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Month", months(Date.Now.Month - 1))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", DateTime.Now.Year)
             ' Each save step has its own Try, so a failure is logged and shown. If the invoice
-            ' update fails, the later steps are skipped so no items are written against it.
+            ' update fails, the later steps are skipped so no items are written against it, and
+            ' the failure reaches the caller, which then writes no payments and prints nothing.
             Try
                 Me.Validate()
                 Me.CompanyBindingSource.EndEdit()
@@ -74,8 +75,7 @@ Partial Public Class frmPOSMain
                 Me.Sale_InvoiceTableAdapter.Update(DrateNex_OfficeDataSet.Sale_Invoice)
             Catch ex As Exception
                 IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
-                ErrorMessage(ex)
-                Exit Sub
+                Throw
 
             End Try
             ' The id is read only after the invoice row has gone through its update, and it is
@@ -151,6 +151,7 @@ Partial Public Class frmPOSMain
             End Try
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
     End Sub
     Public Sub FillCheque()
