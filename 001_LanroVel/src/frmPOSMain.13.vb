@@ -145,9 +145,9 @@ Partial Public Class frmPOSMain
         Try
             Dim str As String
             ' The two digits after the point are stored as RoundUpValue, so 1200.56 stores 56 and
-            ' "1200.00" stores 0. With only one decimal digit, Substring throws and RoundUpValue
-            ' is left as it was.
-            str = LabelControl10.Text.Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
+            ' "1200.00" stores 0. With only one decimal digit a trailing 0 is added, so 1200.5
+            ' stores 50.
+            str = (LabelControl10.Text & "0").Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(str))
         Catch ex As Exception
 
