@@ -22,8 +22,8 @@ Partial Public Class frmPOSMain
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     ''' <summary>
-    ''' Writes one CR ledger entry for each CASH payment row in dtDetail. Errors are only logged, so
-    ''' the caller is never told of a failure.
+    ''' Writes one CR ledger entry for each CASH payment row in dtDetail. Errors are logged and
+    ''' shown, and the sale goes on.
     ''' </summary>
     Sub Save_StaffMaster1()
         Try
@@ -101,6 +101,7 @@ Partial Public Class frmPOSMain
             Next
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "---Pos Seve Staff Master---" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
 
