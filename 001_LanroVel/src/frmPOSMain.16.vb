@@ -18,18 +18,21 @@ Imports LanroVel.GlobalModule
 Partial Public Class frmPOSMain
     Inherits DevExpress.XtraEditors.XtraUserControl
 
+    Private parkSaved As Boolean
+
     ''' <summary>
     ''' Holds the open order as a parked bill. If Invoice_No1 is set, the new grid lines go onto
     ''' that held bill; otherwise a new Park is created. Only grid rows with invoice code "0" are
     ''' written as lines. Marking the table as running happens only if no exception has escaped
-    ''' before that point.
+    ''' before that point. parkSaved tells the caller whether the lines were saved.
     ''' </summary>
     Public Sub save_Park()
+        parkSaved = False
         ' The outer Try exists to catch exceptions thrown by the inner Catch block while it logs
         ' or shows the error.
         Try
+            Dim db As New DataClasses1DataContext
             Try
-                Dim db As New DataClasses1DataContext
                 ' An empty Invoice_No1 means no held bill is loaded, so the Else branch creates
                 ' one.
                 If Not Invoice_No1 = "" Then
@@ -164,6 +167,7 @@ Partial Public Class frmPOSMain
                         End If
                     Next
                     db.SubmitChanges()
+                    parkSaved = True
                     If ChkKotPrint.Checked Then
                         ' The kitchen ticket is printed for the KOT number taken from the last new
                         ' row.
@@ -216,8 +220,11 @@ Partial Public Class frmPOSMain
                     End With
 
 
-                    ' The header is saved before any line. If this submit throws, no lines are
+                    ' The header is saved before any line, in one transaction with the lines that
+                    ' is committed only after the last line. If this submit throws, no lines are
                     ' written and the catch at the end of the method handles it.
+                    db.Connection.Open()
+                    db.Transaction = db.Connection.BeginTransaction()
                     db.Parks.InsertOnSubmit(L_Park)
                     db.SubmitChanges()
 
@@ -284,6 +291,8 @@ Partial Public Class frmPOSMain
                         End If
                     Next
                     db.SubmitChanges()
+                    db.Transaction.Commit()
+                    parkSaved = True
                     ' Prints for the KOT number of the last new row, or 0 if no row had invoice
                     ' code "0".
                     If ChkKotPrint.Checked Then
@@ -324,6 +333,8 @@ Partial Public Class frmPOSMain
                 ' handles it.
                 File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Pos Save Park 2" + Environment.NewLine + ex.Message.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+            Finally
+                db.Connection.Close()
             End Try
         Catch ex1 As Exception
             ' This catch only logs and shows no message. It uses the full exception text rather
