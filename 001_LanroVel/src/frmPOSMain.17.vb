@@ -68,20 +68,23 @@ Partial Public Class frmPOSMain
                             Save_KOTEntry()
                             save_Park()
                             globalchangenames = True
-                            Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-                            rr()
-                            CustomerNm = ""
-                            cmbSales.EditValue = 0
-                            cmdTable.EditValue = 0
-                            CmbType.SelectedIndex = -1
-                            CmbCaptain.EditValue = 0
-                            CmbWaiter.EditValue = 0
-                            CmbOrderType.SelectedIndex = 0
-                            Invoice_No1 = ""
-                            SetParkNo = 0
-                            ' The next KOT number is fetched only after the grid and selections
-                            ' are cleared.
-                            Call Get_KotNo()
+                            ' The bill is cleared only if its lines were parked.
+                            If parkSaved Then
+                                Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
+                                rr()
+                                CustomerNm = ""
+                                cmbSales.EditValue = 0
+                                cmdTable.EditValue = 0
+                                CmbType.SelectedIndex = -1
+                                CmbCaptain.EditValue = 0
+                                CmbWaiter.EditValue = 0
+                                CmbOrderType.SelectedIndex = 0
+                                Invoice_No1 = ""
+                                SetParkNo = 0
+                                ' The next KOT number is fetched only after the grid and selections
+                                ' are cleared.
+                                Call Get_KotNo()
+                            End If
                         Else
                             XtraMessageBox.Show("Frist Select Table!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             cmdTable.Focus()
@@ -95,18 +98,20 @@ Partial Public Class frmPOSMain
                         Save_KOTEntry()
                         save_Park()
                         globalchangenames = True
-                        Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-                        rr()
-                        Call Get_KotNo()
-                        CustomerNm = ""
-                        cmbSales.EditValue = 0
-                        cmdTable.EditValue = 0
-                        CmbType.SelectedIndex = -1
-                        CmbCaptain.EditValue = 0
-                        CmbWaiter.EditValue = 0
-                        CmbOrderType.SelectedIndex = 0
-                        SetParkNo = 0
-                        Invoice_No1 = ""
+                        If parkSaved Then
+                            Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
+                            rr()
+                            Call Get_KotNo()
+                            CustomerNm = ""
+                            cmbSales.EditValue = 0
+                            cmdTable.EditValue = 0
+                            CmbType.SelectedIndex = -1
+                            CmbCaptain.EditValue = 0
+                            CmbWaiter.EditValue = 0
+                            CmbOrderType.SelectedIndex = 0
+                            SetParkNo = 0
+                            Invoice_No1 = ""
+                        End If
                     End If
                     Call WaitStop()
                 Else
