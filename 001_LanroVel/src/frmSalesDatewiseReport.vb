@@ -37,6 +37,7 @@ Public Class frmSalesDatewiseReport
     Dim PublicMEM As MemoryStream = Nothing
     Sub Senditnow(Mode As NotifyMode)
 
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             ' The relative path resolves against the process's current directory.
             richcontrol.LoadDocument("EMAIL\Email Sales DateWise Report.rtf")
@@ -50,6 +51,7 @@ Public Class frmSalesDatewiseReport
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
 
         Dim sql As String = ""
         Dim con As SqlConnection
@@ -69,8 +71,9 @@ Public Class frmSalesDatewiseReport
         ' with TotCost 0. The second carries cost (quantity times item cost, nulls counted as 0)
         ' with the sales columns 0. The outer GROUP BY merges them, so Profite = Sales - TotCost
         ' per date. For example, taxable value 1000 and cost 600 give Profite 400.
-        sql = " select	[Invoice Date],SUM(Qty) AS Qty ,SUM(TotDisount) AS TotDisount,SUM(TotTaxbleValue) as TotTaxbleValue,SUM(TotTax) as TotTax,SUM(TotIGST) as TotIGST ,SUM(TotSGST) as TotSGST,SUM(TotCGST)as TotCGST ,SUM(TotCESS) as TotCESS,   SUM(TotGrandTot) as TotGrandTot,SUM(Cost) as Cost,(SUM(TotCost)) As TotCost,SUM(Sales)Sales,SUM(Sales)-SUM(TotCost) as Profite,CompanyName,Alert_Email    FROM(SELECT  [Invoice Date],Sum([Sale Invoice Item List].Quantity) AS Qty,Sum([Sale Invoice Item List].[Total Discount]) AS  TotDisount, 		Sum([Sale Invoice Item List].[Taxable Values]) as TotTaxbleValue, 		Sum([Total Tax]) AS TotTax,Sum([Sale Invoice Item List].[CGST Amt.]) AS TotIGST,Sum([Sale Invoice Item List].[SGST Amt.]) AS TotSGST,Sum([Sale Invoice Item List].[IGST Amt.]) AS TotCGST 		,Sum([Sale Invoice Item List].[CESS Amt.]) AS TotCESS,Sum([Sale Invoice Item List].[Total Amt.]) AS TotGrandTot,Sum(Cost) AS Cost,0 As TotCost, ROUND( SUM([Sale Invoice Item List].[Taxable Values]),2) AS Sales ,Company.CompanyName,Company.Alert_Email  	FROM  [dbo].[Sale Invoice] 	left join Company ON [Sale Invoice].[Company Code]=Company.id left join [dbo].[Sale Invoice Item List] ON [Sale Invoice].id=[Sale Invoice Item List].[Invoice Code] left join Item ON [Sale Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id   WHERE [Sale Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) 	GROUP BY Company.CompanyName,Company.Alert_Email,[Invoice Date]  union All 	select  [Invoice Date], 0 AS Qty,0 AS  TotDisount,0 as TotTaxbleValue,0 AS TotTax,0 AS TotIGST,0 AS TotSGST,0 AS TotCGST,0 AS TotCESS,0 AS TotGrandTot,0 AS Cost,Sum(Cost) AS TotCost ,0 AS Sales ,CompanyName,Alert_Email FROM (SELECT  [Invoice Date],	0 AS Qty,0 AS  TotDisount,0 as TotTaxbleValue,0 AS TotTax,0 AS TotIGST,0 AS TotSGST,0 AS TotCGST,0 AS TotCESS,0 AS TotGrandTot, 		    isnull([Sale Invoice Item List].Quantity,0) * isnull(Item.Cost,0) AS Cost, 0 AS Sales ,Company.CompanyName,Company.Alert_Email FROM  [dbo].[Sale Invoice] 	left join Company ON [Sale Invoice].[Company Code]=Company.id left join [dbo].[Sale Invoice Item List] ON [Sale Invoice].id=[Sale Invoice Item List].[Invoice Code] left join Item ON [Sale Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id   WHERE [Sale Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) 	) As TblSub GROUP BY [Invoice Date],CompanyName,Alert_Email ) AS TblMain GROUP BY CompanyName,Alert_Email,[Invoice Date] "
+        sql = " select	[Invoice Date],SUM(Qty) AS Qty ,SUM(TotDisount) AS TotDisount,SUM(TotTaxbleValue) as TotTaxbleValue,SUM(TotTax) as TotTax,SUM(TotIGST) as TotIGST ,SUM(TotSGST) as TotSGST,SUM(TotCGST)as TotCGST ,SUM(TotCESS) as TotCESS,   SUM(TotGrandTot) as TotGrandTot,SUM(Cost) as Cost,(SUM(TotCost)) As TotCost,SUM(Sales)Sales,SUM(Sales)-SUM(TotCost) as Profite,CompanyName,Alert_Email    FROM(SELECT  [Invoice Date],Sum([Sale Invoice Item List].Quantity) AS Qty,Sum([Sale Invoice Item List].[Total Discount]) AS  TotDisount, 		Sum([Sale Invoice Item List].[Taxable Values]) as TotTaxbleValue, 		Sum([Total Tax]) AS TotTax,Sum([Sale Invoice Item List].[IGST Amt.]) AS TotIGST,Sum([Sale Invoice Item List].[SGST Amt.]) AS TotSGST,Sum([Sale Invoice Item List].[CGST Amt.]) AS TotCGST 		,Sum([Sale Invoice Item List].[CESS Amt.]) AS TotCESS,Sum([Sale Invoice Item List].[Total Amt.]) AS TotGrandTot,Sum(Cost) AS Cost,0 As TotCost, ROUND( SUM([Sale Invoice Item List].[Taxable Values]),2) AS Sales ,Company.CompanyName,Company.Alert_Email  	FROM  [dbo].[Sale Invoice] 	left join Company ON [Sale Invoice].[Company Code]=Company.id left join [dbo].[Sale Invoice Item List] ON [Sale Invoice].id=[Sale Invoice Item List].[Invoice Code] left join Item ON [Sale Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id   WHERE [Sale Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) 	GROUP BY Company.CompanyName,Company.Alert_Email,[Invoice Date]  union All 	select  [Invoice Date], 0 AS Qty,0 AS  TotDisount,0 as TotTaxbleValue,0 AS TotTax,0 AS TotIGST,0 AS TotSGST,0 AS TotCGST,0 AS TotCESS,0 AS TotGrandTot,0 AS Cost,Sum(Cost) AS TotCost ,0 AS Sales ,CompanyName,Alert_Email FROM (SELECT  [Invoice Date],	0 AS Qty,0 AS  TotDisount,0 as TotTaxbleValue,0 AS TotTax,0 AS TotIGST,0 AS TotSGST,0 AS TotCGST,0 AS TotCESS,0 AS TotGrandTot, 		    isnull([Sale Invoice Item List].Quantity,0) * isnull(Item.Cost,0) AS Cost, 0 AS Sales ,Company.CompanyName,Company.Alert_Email FROM  [dbo].[Sale Invoice] 	left join Company ON [Sale Invoice].[Company Code]=Company.id left join [dbo].[Sale Invoice Item List] ON [Sale Invoice].id=[Sale Invoice Item List].[Invoice Code] left join Item ON [Sale Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id   WHERE [Sale Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) 	) As TblSub GROUP BY [Invoice Date],CompanyName,Alert_Email ) AS TblMain GROUP BY CompanyName,Alert_Email,[Invoice Date] "
 
+        Using con
         con.Open()
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -78,6 +81,7 @@ Public Class frmSalesDatewiseReport
         cmd.Parameters.AddWithValue("@Date2", G_date2.ToString("yyyy-MM-dd"))
         Using da As SqlDataAdapter = New SqlDataAdapter(cmd)
             da.Fill(dt)
+        End Using
         End Using
 
         Dim LedgerName As String = ""
@@ -114,6 +118,7 @@ Public Class frmSalesDatewiseReport
         D2 = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
 
 
+        Me.Invoke(New MethodInvoker(Sub()
         ' Quantity goes in unrounded; the money values below are rounded to two decimals.
         Replace("Qty", IIf(CLQty <> "0", CLQty, 0))
         Replace("TotTax", IIf(TotTax_Tot <> "0", Math.Round(TotTax_Tot, 2), 0))
@@ -136,10 +141,15 @@ Public Class frmSalesDatewiseReport
 
         Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
 
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
         If Mode = NotifyMode.Email Then
-            FinalEMAILSend(PublicMEM)
+            Sent = FinalEMAILSend(PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
     End Sub
 
     Sub New(id As Integer, date1 As Date, date2 As Date, mode As NotifyMode, MEM As MemoryStream)
@@ -166,31 +176,41 @@ Public Class frmSalesDatewiseReport
 
     End Sub
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        ' Runs off the UI thread so the marquee keeps moving while the query and mail run. The
-        ' task is not awaited.
+        ' Runs off the UI thread so the marquee keeps moving while the query and mail run; the
+        ' template, the grid, the messages and Close are reached through Invoke. A failure comes
+        ' back to the UI thread, which reports it and closes the form.
         Dim tasks As Task = Task.Run(Sub()
-                                         Senditnow(publicmode)
+                                         Try
+                                             Senditnow(publicmode)
+                                         Catch ex As Exception
+                                             Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                                  Me.DialogResult = DialogResult.No
+                                                                                  ErrorMessage(ex)
+                                                                                  Me.Close()
+                                                                              End Sub))
+                                         End Try
                                      End Sub)
     End Sub
-    Private Sub FinalEMAILSend(MEM As MemoryStream)
+    Private Function FinalEMAILSend(MEM As MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
         End If
 
         ' A value of "0" marks a company with no alert address; no mail is sent.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+        If AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
 
 
         Try
             Dim EmailaddressFrom As New MailAddress(_From, _EmailDisplayName)
 
-            Dim emailaddressTo As New MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim emailaddressTo As New MailAddress(AlertEmail)
 
-            Dim mailmessage As New MailMessage(EmailaddressFrom, emailaddressTo)
+            Using mailmessage As New MailMessage(EmailaddressFrom, emailaddressTo)
 
             If _SendInvoiceCopyToMe Then
                 mailmessage.To.Add("copies@mailhost.example")
@@ -208,10 +228,10 @@ Public Class frmSalesDatewiseReport
 
 
             Dim exporter As New RichEditMailMessageExporter(richcontrol, mailmessage)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(AddressOf exporter.Export))
 
 
-            Dim smtp As New System.Net.Mail.SmtpClient(_EmailHost)
+            Using smtp As New System.Net.Mail.SmtpClient(_EmailHost)
             ' SmtpClient with EnableSsl on port 587 upgrades the connection with STARTTLS.
             smtp.Port = 587
 
@@ -222,21 +242,23 @@ Public Class frmSalesDatewiseReport
 
             smtp.EnableSsl = True
             smtp.Send(mailmessage)
+            End Using
+            End Using
 
 
             ' Tells the caller whether the mail went out: OK on success, No on failure.
-            Me.DialogResult = DialogResult.OK
+            FinalEMAILSend = DialogResult.OK
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
-    End Sub
+    End Function
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Created in Load, which precedes Shown, so it exists before Senditnow starts. It is never
         ' added to the form's controls.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl()
-        ' Senditnow runs on a worker thread and reads the grid and closes the form from there.
+        ' Left off as before; Senditnow reaches the controls only through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class
