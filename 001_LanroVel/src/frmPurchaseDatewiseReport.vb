@@ -47,6 +47,7 @@ Public Class frmPurchaseDatewiseReport
     ''' </summary>
     Public Sub Senditnow(Mode As NotifyMode)
 
+        Me.Invoke(New MethodInvoker(Sub()
         If Mode = NotifyMode.Email Then
             richcontrol.LoadDocument("EMAIL\Email Purchase DateWise Report.rtf")
             richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf + vbCrLf)
@@ -60,6 +61,7 @@ Public Class frmPurchaseDatewiseReport
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
+        End Sub))
 
 
         Dim sqlQuery As String = ""
@@ -99,6 +101,7 @@ Public Class frmPurchaseDatewiseReport
               "left join Item ON [Purchase Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id   WHERE [Purchase Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) " & _
               "	) As TblSub GROUP BY [Invoice Date],CompanyName,Alert_Email ) AS TblMain GROUP BY CompanyName,Alert_Email,[Invoice Date] "
 
+        Using sqlConnection
         sqlConnection.Open()
 
         sqlCommand = New SqlCommand(sqlQuery, sqlConnection)
@@ -111,6 +114,7 @@ Public Class frmPurchaseDatewiseReport
             ' dt is a class field and is never cleared, so Fill appends; a second run on the same
             ' form would count every row twice.
             da.Fill(dt)
+        End Using
         End Using
 
 
@@ -149,6 +153,7 @@ Public Class frmPurchaseDatewiseReport
 
         ' The range text reads start To end, both in yyyy-MM-dd.
         Date2 = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
+        Me.Invoke(New MethodInvoker(Sub()
 
         Replace("Qty", IIf(D1 <> "0", D1, 0))
         ' Math.Round rounds midpoints to the even digit.
@@ -170,10 +175,15 @@ Public Class frmPurchaseDatewiseReport
         ' filled in the constructor, not from dt.
         Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
 
+        End Sub))
+        Dim Sent As DialogResult = DialogResult.None
         If Mode = NotifyMode.Email Then
-            FinalEMAILSend(PublicMEM)
+            Sent = FinalEMAILSend(PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.DialogResult = Sent
+                                        Me.Close()
+                                    End Sub))
     End Sub
 
     ''' <summary>
@@ -201,27 +211,40 @@ Public Class frmPurchaseDatewiseReport
     End Sub
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        ' Sending runs off the UI thread so the marquee keeps moving; the task is not awaited.
-        Dim t As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() Senditnow(publicmode))
+        ' Sending runs off the UI thread so the marquee keeps moving while the query and mail run;
+        ' the template, the grid, the messages and Close are reached through Invoke. A failure comes
+        ' back to the UI thread, which reports it and closes the form.
+        Dim t As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub()
+                                                                     Try
+                                                                         Senditnow(publicmode)
+                                                                     Catch ex As Exception
+                                                                         Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                              Me.DialogResult = DialogResult.No
+                                                                                                              ErrorMessage(ex)
+                                                                                                              Me.Close()
+                                                                                                          End Sub))
+                                                                     End Try
+                                                                 End Sub)
     End Sub
-    Private Sub FinalEMAILSend(MEM As System.IO.MemoryStream)
+    Private Function FinalEMAILSend(MEM As System.IO.MemoryStream) As DialogResult
+        Dim AlertEmail As Object = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))
 
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
-            Exit Sub
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
+            Exit Function
         End If
 
         ' An alert email of "0" counts as no address. Exiting here leaves DialogResult unset.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
-            Msg("Business Email address not available.")
-            Exit Sub
+        If AlertEmail.ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
+            Exit Function
         End If
 
         Try
             Dim frommail As New MailAddress(_From, _EmailDisplayName)
-            Dim tomail As New MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim tomail As New MailAddress(AlertEmail)
 
-            Dim Msg As New MailMessage(frommail, tomail)
+            Using Msg As New MailMessage(frommail, tomail)
 
             If _SendInvoiceCopyToMe = True Then
                 Msg.To.Add("copy@sales.example")
@@ -235,9 +258,9 @@ Public Class frmPurchaseDatewiseReport
 
             ' The mail body is built from the filled template.
             Dim exporter As New RichEditMailMessageExporter(richcontrol, Msg)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(AddressOf exporter.Export))
 
-            Dim SmtpMail As New System.Net.Mail.SmtpClient(_EmailHost)
+            Using SmtpMail As New System.Net.Mail.SmtpClient(_EmailHost)
             ' Port 587 with EnableSsl upgrades the connection with STARTTLS.
             SmtpMail.Port = 587
             Dim passard As String
@@ -247,20 +270,23 @@ Public Class frmPurchaseDatewiseReport
 
             SmtpMail.EnableSsl = True
             SmtpMail.Send(Msg)
+            End Using
+            End Using
 
             ' OK only after Send returns; any exception sets No.
-            Me.DialogResult = DialogResult.OK
+            FinalEMAILSend = DialogResult.OK
         Catch ex As Exception
 
-            Me.DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            FinalEMAILSend = DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
 
         End Try
-    End Sub
+    End Function
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' richcontrol is declared without a type, so its members bind at run time. It exists
         ' before Shown starts Senditnow.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
+        ' Left off as before; Senditnow reaches the controls only through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class
