@@ -82,7 +82,7 @@ Module NotifyModule
         End If
 
         If row("Email ID").ToString = "" Then Return "Email address not available."
-        Dim _msg As New MailMessage(New MailAddress(_From, _EmailDisplayName), New MailAddress(row("Email ID").ToString, row("Business Name").ToString))
+        Using _msg As New MailMessage(New MailAddress(_From, _EmailDisplayName), New MailAddress(row("Email ID").ToString, row("Business Name").ToString))
         If _SendInvoiceCopyToMe Then
             _msg.Bcc.Add(_From)
         End If
@@ -94,11 +94,13 @@ Module NotifyModule
         Dim EmailExporter As New RichEditMailMessageExporter(richcontrol, _msg)
         EmailExporter.Export()
 
-        Dim emailClient As New SmtpClient(_EmailHost)
+        Using emailClient As New SmtpClient(_EmailHost)
         emailClient.Port = 587
         emailClient.Credentials = New NetworkCredential(_From, _EmailPassword)
         emailClient.EnableSsl = True
         emailClient.Send(_msg)
+        End Using
+        End Using
         Return Nothing
     End Function
 
