@@ -30,7 +30,8 @@ Partial Public Class frmPOSMain
                             Exit Sub
                         End If
                     Catch ex As Exception
-
+                        Msg(ex.Message)
+                        Exit Sub
                     End Try
                 End If
                 Dim Weight2 As Double = 0
@@ -41,6 +42,9 @@ Partial Public Class frmPOSMain
                         ' instead.
                         Weight2 = serialtohere()
                         Weight2 = Weight2 / 1000
+                        GridView5.SetRowCellValue(i, colQuantity, Weight2)
+                        GridView5.SetRowCellValue(i, colweightfrommachine, True)
+                        GridView5.SetRowCellValue(i, colposweight, (Weight2.ToString() + " ") + GridView5.GetRowCellValue(i, colmesure))
 
                     Catch ex As Exception
                         ' When strarr has two entries and the second is not empty, that text
@@ -59,9 +63,9 @@ Partial Public Class frmPOSMain
                                     Multiple = 0
                                 End If
                                 Multiple = Multiple + frm.ComboBoxEdit2.Text
-                                ' An empty weight entry cancels the whole tap, and the row keeps
-                                ' its old quantity.
-                                If frm.TextEdit1.Text.ToString() = "" Then Exit Sub
+                                ' An empty or non-numeric weight entry cancels the whole tap, and
+                                ' the row keeps its old quantity.
+                                If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
                                 Weight2 = Convert.ToDouble(frm.TextEdit1.Text)
                                 ' A weighed item's quantity is replaced by the new weight, not
                                 ' added to it.
@@ -84,7 +88,7 @@ Partial Public Class frmPOSMain
                                 Multiple = 0
                             End If
                             Multiple = Multiple + frm.ComboBoxEdit2.Text
-                            If frm.TextEdit1.Text.ToString() = "" Then Exit Sub
+                            If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
                             Weight2 = Convert.ToDouble(frm.TextEdit1.Text)
                             GridView5.SetRowCellValue(i, colQuantity, Weight2)
                             GridView5.SetRowCellValue(i, colweightfrommachine, True)
@@ -141,7 +145,8 @@ Partial Public Class frmPOSMain
                     Exit Sub
                 End If
             Catch ex As Exception
-
+                Msg(ex.Message)
+                Exit Sub
             End Try
         Else
             saleprice = GetRowValue(TileView1, colSellingPrice)
@@ -171,8 +176,9 @@ Partial Public Class frmPOSMain
                             Multiple = 0
                         End If
                         Multiple = Multiple + frm.ComboBoxEdit2.Text
-                        ' An empty weight entry cancels the tap before the new row is created.
-                        If frm.TextEdit1.Text.ToString() = "" Then Exit Sub
+                        ' An empty or non-numeric weight entry cancels the tap before the new
+                        ' row is created.
+                        If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
                         Weight = Convert.ToDouble(frm.TextEdit1.Text)
                     End If
                 Else
@@ -187,7 +193,7 @@ Partial Public Class frmPOSMain
                         Multiple = 0
                     End If
                     Multiple = Multiple + frm.ComboBoxEdit2.Text
-                    If frm.TextEdit1.Text.ToString() = "" Then Exit Sub
+                    If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
                     Weight = Convert.ToDouble(frm.TextEdit1.Text)
                 End If
             End Try
@@ -245,7 +251,7 @@ Partial Public Class frmPOSMain
         End If
 
         ' For rate-editable items, the price typed in the dialog replaces saleprice, including any
-        ' category price.
+        ' category price. Text that is not a number keeps saleprice.
         If CBool(GetRowValue(TileView1, colRateEditable)) = True Then
             Dim c As New ItemQuantity()
             c.TextEdit1.Text = saleprice
@@ -253,7 +259,7 @@ Partial Public Class frmPOSMain
             Dim b1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), c)
             b1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
             b1.ShowDialog()
-            saleprice = c.TextEdit1.Text
+            If IsNumeric(c.TextEdit1.Text) Then saleprice = c.TextEdit1.Text
         End If
 
         ' Both columns keep the rate as entered, before any tax is taken out.
