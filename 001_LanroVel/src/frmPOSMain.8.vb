@@ -23,16 +23,16 @@ Partial Public Class frmPOSMain
                     Try
                         Dim plu As New DataClasses1DataContext
                         ' With CheckEdit1 on, the price comes from the selected category and
-                        ' company, and the highest ID wins. If no price is found, the tap is
-                        ' refused. If the query throws, the error is swallowed and the merge goes
-                        ' on.
+                        ' company, and the highest ID wins. If no price is found, or the query
+                        ' throws, the tap is refused.
                         Dim findprice = (From j In plu.Multi_PriceMasters Where j.Item = Convert.ToInt32(GetRowValue(TileView4, TileViewColumn37)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode Order By j.ID Descending Select j).FirstOrDefault
                         If findprice Is Nothing Then
                             DevExpress.XtraEditors.XtraMessageBox.Show("Please Frist Add To Price In This Item!", "Warning", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Warning)
                             Exit Sub
                         End If
                     Catch ex As Exception
-
+                        Msg(ex.Message)
+                        Exit Sub
                     End Try
                 End If
                 Dim weight As Double = 0, Category As String
@@ -44,6 +44,9 @@ Partial Public Class frmPOSMain
                     Try
                         weight = serialtohere()
                         weight = weight / 1000
+                        GridView5.SetRowCellValue(r, colQuantity, weight)
+                        GridView5.SetRowCellValue(r, colweightfrommachine, True)
+                        GridView5.SetRowCellValue(r, colposweight, weight.ToString + " " + GridView5.GetRowCellValue(r, colmesure))
                         GoTo asdd
                     Catch ex As Exception
                         ' When strarr holds two entries and the second is not empty, that text is
@@ -53,7 +56,8 @@ Partial Public Class frmPOSMain
                             If Category = "" Then
 
                                 ' The weight prompt shows the tile's unit. If TextEdit1 is left
-                                ' empty, the tap is abandoned and the row is left as it was.
+                                ' empty or not a number, the tap is abandoned and the row is left
+                                ' as it was.
                                 Dim frm As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
                                 Dim flyout As New FlyoutDialog(Me.FindForm, frm)
                                 flyout.Properties.Style = FlyoutStyle.Popup
@@ -67,7 +71,7 @@ Partial Public Class frmPOSMain
                                     sd = 0
                                 End If
                                 sd = sd + CType(frm.ComboBoxEdit2, TextEdit).Text
-                                If frm.TextEdit1.Text.ToString = "" Then
+                                If Not IsNumeric(frm.TextEdit1.Text) Then
                                     Exit Sub
                                 Else
                                     weight = Convert.ToDouble(frm.TextEdit1.Text)
@@ -98,7 +102,7 @@ Partial Public Class frmPOSMain
                                 sd = 0
                             End If
                             sd = sd + CType(frm.ComboBoxEdit2, TextEdit).Text
-                            If frm.TextEdit1.Text.ToString = "" Then
+                            If Not IsNumeric(frm.TextEdit1.Text) Then
                                 Exit Sub
                             Else
                                 weight = Convert.ToDouble(frm.TextEdit1.Text)
@@ -167,7 +171,8 @@ asdd:
                 End If
 
             Catch ex As Exception
-
+                Msg(ex.Message)
+                Exit Sub
             End Try
 
         Else
@@ -200,7 +205,7 @@ asdd:
                             sd = 0
                         End If
                         sd = sd + CType(frm.ComboBoxEdit2, TextEdit).Text
-                        If frm.TextEdit1.Text.ToString = "" Then
+                        If Not IsNumeric(frm.TextEdit1.Text) Then
                             Exit Sub
                         Else
                             weight1 = Convert.ToDouble(frm.TextEdit1.Text)
@@ -221,7 +226,7 @@ asdd:
                         sd = 0
                     End If
                     sd = sd + CType(frm.ComboBoxEdit2, TextEdit).Text
-                    If frm.TextEdit1.Text.ToString = "" Then
+                    If Not IsNumeric(frm.TextEdit1.Text) Then
                         Exit Sub
                     Else
                         weight1 = Convert.ToDouble(frm.TextEdit1.Text)
@@ -293,8 +298,8 @@ asdd:
         End If
 
 
-        ' TileViewColumn70 asks for the price, pre-filled with the current rate. Whatever text is
-        ' entered replaces Rate.
+        ' TileViewColumn70 asks for the price, pre-filled with the current rate. A number that is
+        ' entered replaces Rate; an empty field or other text keeps it.
         If GetRowValue(TileView4, TileViewColumn70) Then
             Dim frm As New ItemQuantity
             frm.TextEdit1.Text = Rate
@@ -304,7 +309,7 @@ asdd:
 
             fff.ShowDialog()
 
-            Rate = frm.TextEdit1.Text
+            If IsNumeric(frm.TextEdit1.Text) Then Rate = frm.TextEdit1.Text
         End If
 
 
