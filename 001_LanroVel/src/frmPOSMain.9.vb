@@ -33,6 +33,8 @@ Partial Public Class frmPOSMain
                             Exit Sub
                         End If
                     Catch ex As Exception
+                        Msg(ex.Message)
+                        Exit Sub
                     End Try
                 End If
                 ' For weighed items the scale reading is divided by 1000, so 1250 becomes 1.25.
@@ -40,6 +42,9 @@ Partial Public Class frmPOSMain
                     Try
                         sr = CDbl(serialtohere())
                         sr = sr / 1000
+                        GridView5.SetRowCellValue(i, colQuantity, sr)
+                        GridView5.SetRowCellValue(i, colweightfrommachine, True)
+                        GridView5.SetRowCellValue(i, colposweight, sr.ToString & " " + GridView5.GetRowCellValue(i, colmesure))
                     Catch ex As Exception
                         ' When strarr has exactly two elements and the second is not empty, that
                         ' value is used as the quantity instead of any weight or increment.
@@ -57,7 +62,7 @@ Partial Public Class frmPOSMain
                                     mstm1 = 0
                                 End If
                                 mstm1 = CInt(mstm1 + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
-                                If frmCustomWeight.TextEdit1.Text.ToString = "" Then
+                                If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                                     Exit Sub
                                 End If
                                 sr = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
@@ -82,7 +87,7 @@ Partial Public Class frmPOSMain
                                 mstm1 = 0
                             End If
                             mstm1 = CInt(mstm1 + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
-                            If frmCustomWeight.TextEdit1.Text.ToString = "" Then
+                            If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                                 Exit Sub
                             End If
                             sr = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
@@ -128,7 +133,7 @@ Partial Public Class frmPOSMain
                 Dim dbPrice As New DataClasses1DataContext()
                 ' The new row's price comes from the newest category price. With no such price the
                 ' tap is refused before any row is added.
-                Dim itmPrice = (From i In dbPrice.Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView3, TileViewColumn2)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i).FirstOrDefault
+                Dim itmPrice = (From i In dbPrice.Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView3, TileViewColumn1)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i).FirstOrDefault
                 If itmPrice IsNot Nothing Then
                     item_Price = itmPrice.Price
                 Else
@@ -136,6 +141,8 @@ Partial Public Class frmPOSMain
                     Exit Sub
                 End If
             Catch ex As Exception
+                Msg(ex.Message)
+                Exit Sub
             End Try
         Else
             item_Price = GetRowValue(TileView3, TileViewColumn14)
@@ -161,7 +168,7 @@ Partial Public Class frmPOSMain
                             mstm1 = 0
                         End If
                         mstm1 = CInt(mstm1 + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
-                        If frmCustomWeight.TextEdit1.Text.ToString = "" Then
+                        If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                             Exit Sub
                         End If
                         sr = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
@@ -178,7 +185,7 @@ Partial Public Class frmPOSMain
                         mstm1 = 0
                     End If
                     mstm1 = CInt(mstm1 + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
-                    If frmCustomWeight.TextEdit1.Text.ToString = "" Then
+                    If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                         Exit Sub
                     End If
                     sr = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
@@ -226,8 +233,8 @@ Partial Public Class frmPOSMain
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
         End If
-        ' Items flagged for open pricing ask for the price in a popup. The typed text replaces
-        ' item_Price, so it must convert to a number.
+        ' Items flagged for open pricing ask for the price in a popup. A typed number replaces
+        ' item_Price; other text keeps it.
         If GetRowValue(TileView3, TileViewColumn34) = True Then
             Dim frm As New ItemQuantity
             frm.TextEdit1.Text = item_Price
@@ -235,7 +242,7 @@ Partial Public Class frmPOSMain
             Dim displayControl As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
             displayControl.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
             displayControl.ShowDialog()
-            item_Price = frm.TextEdit1.Text
+            If IsNumeric(frm.TextEdit1.Text) Then item_Price = frm.TextEdit1.Text
         End If
         ' Both without-GST columns start with the same price.
         SetRowValue(GridView5, colWithoutGSTRate, item_Price)
