@@ -42,8 +42,9 @@ Partial Public Class FrmCaptain_Main
                             espkg = 0
                         End If
                         espkg = espkg + CDbl(customWeight.ComboBoxEdit2.Text)
-                        ' The typed text is converted to Double implicitly, so non-numeric text
-                        ' throws here.
+                        ' An empty or non-numeric entry (the dialog closed) leaves the row as it
+                        ' was.
+                        If Not IsNumeric(customWeight.TextEdit1.Text) Then Exit Sub
                         qnty = customWeight.TextEdit1.Text
                     End Try
                     GridView5.SetRowCellValue(i, colQuantity, qnty)
@@ -134,7 +135,8 @@ Partial Public Class FrmCaptain_Main
                     espkg = 0
                 End If
                 espkg = espkg + CDbl(customWeight.ComboBoxEdit2.Text)
-                qnty = customWeight.TextEdit1.Text
+                ' The row is already added: an empty or non-numeric entry gives it weight 0.
+                If IsNumeric(customWeight.TextEdit1.Text) Then qnty = customWeight.TextEdit1.Text
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, qnty)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
@@ -154,8 +156,8 @@ Partial Public Class FrmCaptain_Main
                 GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString = "0", "", " " + GridView5.GetFocusedRowCellValue(colmesure)))
             End If
         End If
-        ' The tile price pre-fills the dialog, and whatever text is confirmed replaces it before
-        ' the tax split. Non-numeric text throws.
+        ' The tile price pre-fills the dialog, and a number confirmed replaces it before the tax
+        ' split. Other text keeps the tile price.
         If GetRowValue(TileView1, colRateEditable) Then
 
             Dim Editqty = New ItemQuantity
@@ -165,7 +167,7 @@ Partial Public Class FrmCaptain_Main
             ff.Properties.Style = FlyoutStyle.MessageBox
             ff.ShowDialog()
 
-            ItemPrice = Editqty.TextEdit1.Text
+            If IsNumeric(Editqty.TextEdit1.Text) Then ItemPrice = Editqty.TextEdit1.Text
 
         End If
 
