@@ -47,6 +47,9 @@ Partial Public Class FrmCaptain_Main
                         sxy.ShowDialog()
                         If qty.ComboBoxEdit1.Text > 0 Then gramval = 1000 * qty.ComboBoxEdit1.Text
                         gramval = gramval + qty.ComboBoxEdit2.Text
+                        ' An empty or non-numeric entry (the dialog closed) leaves the row as it
+                        ' was.
+                        If Not IsNumeric(qty.TextEdit1.Text) Then Exit Sub
                         itemqty = qty.TextEdit1.Text
                     End Try
 
@@ -123,7 +126,8 @@ Partial Public Class FrmCaptain_Main
                 sxy.ShowDialog()
                 If qty.ComboBoxEdit1.Text > 0 Then gramval = 1000 * qty.ComboBoxEdit1.Text
                 gramval = gramval + qty.ComboBoxEdit2.Text
-                itemqty1 = qty.TextEdit1.Text
+                ' The row is already added: an empty or non-numeric entry gives it weight 0.
+                If IsNumeric(qty.TextEdit1.Text) Then itemqty1 = qty.TextEdit1.Text
             End Try
 
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, itemqty1)
@@ -136,7 +140,7 @@ Partial Public Class FrmCaptain_Main
 
 
         ' Tiles flagged with TileViewColumn70 ask for the price. The tile rate is the default, and
-        ' the entered text replaces it.
+        ' an entered number replaces it.
         If GetRowValue(TileView4, TileViewColumn70) Then
             Dim dt As New ItemQuantity
 
@@ -148,7 +152,7 @@ Partial Public Class FrmCaptain_Main
             sx.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
             sx.ShowDialog()
 
-            itemrate = dt.TextEdit1.Text
+            If IsNumeric(dt.TextEdit1.Text) Then itemrate = dt.TextEdit1.Text
         End If
         SetRowValue(GridView5, colWithoutGSTRate, itemrate)
         SetRowValue(GridView5, colWithoutGSTRate_New, itemrate)
@@ -239,7 +243,7 @@ Partial Public Class FrmCaptain_Main
         If globalchangenames = True Then
             If LookUpColumn(sender, "State") <> Tag Then
                 ' A customer in the company's state uses CGST and SGST, and the existing rows are
-                ' kept.
+                ' kept with the item's CGST and SGST in place of IGST (below).
                 If LookUpColumn(sender, "State") = _CompanyState Then
 
                     colIGST.Tag = False
@@ -273,6 +277,17 @@ Partial Public Class FrmCaptain_Main
                 ' Tag is recorded last. Choosing another customer in the same state then leaves
                 ' the rows and tax columns as they are.
                 Tag = LookUpColumn(sender, "State")
+                If Tag = _CompanyState Then
+                    For r As Integer = 0 To GridView5.DataRowCount - 1
+                        Dim itm = DrateNex_OfficeDataSet.Item.FindByid(GridView5.GetRowCellValue(r, colItem))
+                        If itm Is Nothing Then Continue For
+                        GridView5.SetRowCellValue(r, colIGST, 0)
+                        GridView5.SetRowCellValue(r, colCGST, itm("CGST"))
+                        GridView5.SetRowCellValue(r, colSGST, itm("SGST"))
+                        GridView5.FocusedRowHandle = r
+                        LeaveOrEditvalueEvent()
+                    Next
+                End If
             End If
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
