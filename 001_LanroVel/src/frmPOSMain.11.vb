@@ -57,7 +57,7 @@ Partial Public Class frmPOSMain
                 Else
                     ' Moving to an inter-state customer clears every row, so no row keeps
                     ' CGST/SGST values beside IGST. Moving back to an intra-state customer keeps
-                    ' the rows.
+                    ' the rows, with the item's CGST and SGST in place of IGST (below).
                     GridView5.SelectAll()
                     GridView5.DeleteSelectedRows()
                     rr()
@@ -71,6 +71,17 @@ Partial Public Class frmPOSMain
                 ' This is stored only after the columns are switched, so the next change compares
                 ' against the state now in effect.
                 Me.Tag = LookUpColumn(sender, "State")
+                If Me.Tag = _CompanyState Then
+                    For r As Integer = 0 To GridView5.DataRowCount - 1
+                        Dim itm = DrateNex_OfficeDataSet.Item.FindByid(GridView5.GetRowCellValue(r, colItem))
+                        If itm Is Nothing Then Continue For
+                        GridView5.SetRowCellValue(r, colIGST, 0)
+                        GridView5.SetRowCellValue(r, colCGST, itm("CGST"))
+                        GridView5.SetRowCellValue(r, colSGST, itm("SGST"))
+                        GridView5.FocusedRowHandle = r
+                        LeaveOrEditvalueEvent()
+                    Next
+                End If
             End If
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
