@@ -290,6 +290,33 @@ Public Class MessagingTests
         End Using
     End Sub
 
+    ' J108-J116: a date-wise report's mailed IGST total is the sum of its lines' IGST, not of their CGST.
+    <Theory>
+    <InlineData("frmSalesDatewiseReport", "Sales DateWise", "Sale Invoice", "Sale Invoice Item List")>
+    <InlineData("frmSalesReturnDatewiseReport", "Sales Return DateWise", "Sale_Invoice_Return", "Sale_Invoice_ReturnList")>
+    Public Sub DateWiseReportMailsItsIgstTotal(form As String, template As String, document As String, lines As String)
+        Dim day = Date.Today.AddDays(-20)
+        Using mail = StartMailServer("shop@example.com", "secret")
+            SaveMailSettings("localhost", "shop@example.com", "secret")
+            SetCompany("Alert_Email", "owner@example.com")
+            Dim doc = Insert($"INSERT INTO [{document}] ([Invoice ID], [Invoice Date], [Company Code]) VALUES ('D-20', @p0, @c)", day)
+            Insert($"INSERT INTO [{lines}] (Quantity, [IGST Amt.], [CGST Amt.], [Invoice Code], [Company Code]) VALUES (1, 7, 2, @p0, @c)", doc.ToString())
+            WriteTemplate(New List(Of String), "Email " & template & " Report", "IGST: ", "TotIGST")
+            Ui.Get(Function() Child(Activator.CreateInstance(GetType(Startup).Assembly.GetType("LanroVel." & form), _CompanyCode, day, day, NotifyMode.Email, New MemoryStream(Text.Encoding.ASCII.GetBytes("%PDF-1.4"))), False))
+            WaitUntil(Function() File.Exists(Path.Combine(mail.Folder, "1", "body.txt")))
+            Assert.Contains("IGST: 7", File.ReadAllText(Path.Combine(mail.Folder, "1", "body.txt")))
+        End Using
+    End Sub
+
+    ' J108-J116: a report mail that fails (here its template is missing) shows the error and closes its window.
+    <Fact>
+    Public Sub FailedReportMailShowsTheErrorAndCloses()
+        Environment.CurrentDirectory = Work
+        Ui.MessageAnswer = DialogResult.Cancel
+        Ui.Get(Function() Child(New frmPurchaseItemwiseReport(_CompanyCode, Date.Today, Date.Today, NotifyMode.Email, New MemoryStream()), False))
+        Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
+    End Sub
+
     ' J154: the API setting form logs in to the Recharge Grid and keeps the account in the registry.
     <Fact>
     Public Sub RechargeGridLogInKeepsTheAccount()

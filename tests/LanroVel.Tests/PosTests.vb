@@ -210,6 +210,31 @@ Public Class PosTests
         End Try
     End Sub
 
+    ' J15: a line taken for a customer of another state is charged CGST and SGST once a customer of the
+    ' company's state is picked instead.
+    <Fact>
+    Public Sub PickACustomerOfTheSameStateAfterOneOfAnother()
+        Session.SignInAsAdmin()
+        SeedItems()
+        Db.Scalar("update [Item] set IGST = 18, CGST = 9, SGST = 9 where [Item Name] = 'Tea'")
+        Db.Scalar("insert into Business ([Business Name], [User Name], [State], [Company Code]) values ('Far Traders', 'x', 'Elsewhere', " & _CompanyCode & ")")
+        Try
+            Dim pos = OpenCounter()
+            Dim far = CInt(Db.Scalar("select max(id) from Business where [Business Name] = 'Far Traders'"))
+            Dim visitor = CInt(Db.Scalar("select id from Business where [Business Name] = 'Visitor'"))
+            Ui.Do(Sub()
+                      pos.LookUpEdit1.EditValue = far
+                      Tap(pos.TileView1, Enumerable.Range(0, pos.TileView1.DataRowCount).Single(Function(r) CStr(pos.TileView1.GetRowCellValue(r, "Item Name")) = "Tea"))
+                      pos.LookUpEdit1.EditValue = visitor
+                      Assert.Equal(1, pos.GridView5.DataRowCount)
+                      Assert.Equal(0.0, CDbl(pos.GridView5.GetRowCellValue(0, pos.colIGST)))
+                      Assert.Equal(1.8, CDbl(pos.GridView5.GetRowCellValue(0, pos.colCGSTAmt_)), 2)
+                  End Sub, 60)
+        Finally
+            Db.Scalar("update [Item] set IGST = 0, CGST = 0, SGST = 0 where [Item Name] = 'Tea'")
+        End Try
+    End Sub
+
     ' J15: a customer picked for the bill gives it his GST number and role, also after another customer of the
     ' same state.
     <Fact>
@@ -229,6 +254,27 @@ Public Class PosTests
                       Assert.Equal("Business", CStr(GetCurrentRowValueViaBinding(pos.SaleInvoiceBindingSource, "Role")))
                   Next
               End Sub)
+    End Sub
+
+    ' J14: with a price category on, a tile of the second layout bills the item at the category's price.
+    <Fact>
+    Public Sub BillAtTheCategoryPriceOnTheSecondLayout()
+        Session.SignInAsAdmin()
+        SeedItems()
+        Dim tea = CInt(Db.Scalar("select id from [Item] where [Item Name] = 'Tea'"))
+        Db.Scalar("insert into Multi_PriceMaster (Item_ID, Category_ID, Price, Compny_ID) values (" & tea & ", 7, 25, " & _CompanyCode & ")")
+        Try
+            Dim pos = OpenCounter()
+            Ui.Do(Sub()
+                      pos.CmbLayout.SelectedIndex = 1
+                      pos.LookUpEdit2.EditValue = 7
+                      pos.CheckEdit1.Checked = True
+                      Tap(pos.TileView3, Enumerable.Range(0, pos.TileView3.DataRowCount).Single(Function(r) CInt(pos.TileView3.GetRowCellValue(r, pos.TileViewColumn1)) = tea))
+                      Assert.Equal("25.00", pos.LabelControl8.Text)
+                  End Sub)
+        Finally
+            Db.Scalar("delete from Multi_PriceMaster")
+        End Try
     End Sub
 
     ' J23: "Reset Kot No" sets the company's KOT number back to 0 and drops its parked orders and KOTs.
@@ -562,6 +608,31 @@ Public Class PosTests
         Ui.Do(Sub() pos.ChkPayOption.Checked = False)
     End Sub
 
+    ' J19: a bill of 35 paid as 0.1, 32.2 and 2.7 is paid to the cent (the sum in Double is
+    ' 35.00000000000001): "Submit" saves the sale and says no "Amount Not Same".
+    <Fact>
+    Public Sub PayInCentsThatAddUpToTheBill()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Dim before = CInt(Db.Scalar("select count(*) from [Sale Invoice]"))
+        Ui.Do(Sub()
+                  pos.ChkPayOption.Checked = True
+                  pos.ChkISPaid.Checked = True
+                  pos.ChkNoPrint.Checked = True
+                  Click(pos.SimpleButton2)
+                  For Each amount In {"0.1", "32.2", "2.7"}
+                      Click(pos.btn_Cash)
+                      pos.txtAmount.Text = amount
+                      Click(pos.btn_ok)
+                  Next
+                  Click(pos.SimpleButton15)
+                  pos.ChkPayOption.Checked = False
+              End Sub)
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("Amount Not Same"))
+        Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
+    End Sub
+
     ' J19: a bill paid as 20 and then 15 in cash writes two cash rows in the counter's cash, the second
     ' numbered after the first and opening with its closing.
     <Fact>
@@ -859,6 +930,70 @@ Public Class PosTests
             Assert.Equal(10.0, CDbl(Db.Scalar("select top 1 [Total Amt.] from Park_List order by id desc")), 2)
         Finally
             Db.Scalar("update [Item] set AskWeight = 0 where [Item Name] = 'Tea'")
+        End Try
+    End Sub
+
+    ' J35: a second tap on a weighed item whose weight dialog is closed with no weight leaves its line as it was.
+    <Fact>
+    Public Sub CloseTheWeightDialogOfACaptainsWeighedItem()
+        Session.SignInAsAdmin()
+        SeedItems()
+        Db.Scalar("update [Item] set AskWeight = 1 where [Item Name] = 'Tea'")
+        Try
+            Dim cap = OpenCaptain()
+            Dim tea = CInt(Db.Scalar("select id from [Item] where [Item Name] = 'Tea'"))
+            Dim row = Ui.Get(Function() Enumerable.Range(0, cap.TileView1.DataRowCount).First(Function(r) CInt(cap.TileView1.GetRowCellValue(r, cap.colid1)) = tea))
+            For Each weight In {"0.5", ""}
+                AccountTests.Answer(Of DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog)(Sub(f) f.Controls.OfType(Of frmCustomWeightAsk)().Single().TextEdit1.Text = weight)
+                Ui.Do(Sub() Tap(cap.TileView1, row), 60)
+            Next
+            Assert.Equal(0.5, Ui.Get(Function() CDbl(cap.GridView5.GetRowCellValue(0, cap.colQuantity))))
+        Finally
+            Db.Scalar("update [Item] set AskWeight = 0 where [Item Name] = 'Tea'")
+        End Try
+    End Sub
+
+    ' J35: a line taken for a customer of another state is charged CGST and SGST once the customer of the
+    ' company's state is picked instead.
+    <Fact>
+    Public Sub PickACaptainsCustomerOfTheSameStateAfterOneOfAnother()
+        Session.SignInAsAdmin()
+        SeedItems()
+        Db.Scalar("update [Item] set IGST = 18, CGST = 9, SGST = 9 where [Item Name] = 'Tea'")
+        Db.Scalar("insert into Business ([Business Name], [User Name], [State], [Company Code]) values ('Far Traders', 'x', 'Elsewhere', " & _CompanyCode & ")")
+        Try
+            Dim cap = OpenCaptain()
+            Dim tea = CInt(Db.Scalar("select id from [Item] where [Item Name] = 'Tea'"))
+            Dim far = CInt(Db.Scalar("select max(id) from Business where [Business Name] = 'Far Traders'"))
+            Dim visitor = CInt(Db.Scalar("select id from Business where [Business Name] = 'Visitor'"))
+            Ui.Do(Sub()
+                      cap.LookUpEdit1.EditValue = far
+                      Tap(cap.TileView1, Enumerable.Range(0, cap.TileView1.DataRowCount).First(Function(r) CInt(cap.TileView1.GetRowCellValue(r, cap.colid1)) = tea))
+                      cap.LookUpEdit1.EditValue = visitor
+                      Assert.Equal(1, cap.GridView5.DataRowCount)
+                      Assert.Equal(0.0, CDbl(cap.GridView5.GetRowCellValue(0, cap.colIGST)))
+                      Assert.Equal(1.8, CDbl(cap.GridView5.GetRowCellValue(0, cap.colCGSTAmt_)), 2)
+                  End Sub, 60)
+        Finally
+            Db.Scalar("update [Item] set IGST = 0, CGST = 0, SGST = 0 where [Item Name] = 'Tea'")
+        End Try
+    End Sub
+
+    ' J14: an item priced at the counter whose price prompt is closed empty is billed at its own price.
+    <Fact>
+    Public Sub CloseThePricePromptEmpty()
+        Session.SignInAsAdmin()
+        SeedItems()
+        Db.Scalar("update [Item] set RateEditable = 1 where [Item Name] = 'Tea'")
+        Try
+            Dim pos = OpenCounter()
+            AccountTests.Answer(Of DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog)(Sub(f) f.Controls.OfType(Of ItemQuantity)().Single().TextEdit1.Text = "")
+            Ui.Do(Sub()
+                      Tap(pos.TileView1, Enumerable.Range(0, pos.TileView1.DataRowCount).Single(Function(r) CStr(pos.TileView1.GetRowCellValue(r, "Item Name")) = "Tea"))
+                      Assert.Equal("20.00", pos.LabelControl8.Text)
+                  End Sub, 60)
+        Finally
+            Db.Scalar("update [Item] set RateEditable = 0 where [Item Name] = 'Tea'")
         End Try
     End Sub
 

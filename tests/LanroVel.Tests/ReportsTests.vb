@@ -335,6 +335,14 @@ Public Class ReportsTests
         Assert.Equal({0, 0, 100, 20, 10}, sold.ToArray())
     End Sub
 
+    ' J121: the inventory report opened again takes the place of its ribbon category; no second one piles up.
+    <Fact>
+    Public Sub InventoryReportOpenedTwiceKeepsOneCategory()
+        Open("inventory_Report")
+        Open("inventory_Report")
+        Assert.Equal(1, Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Where(Function(p) p.Name = "ctrInventoryReport").Count()))
+    End Sub
+
     ' J121, J128: "zzz" typed key by key in the report's filter row stays in its cell and leaves no row; Clear Filter
     ' empties the filter row's cells and shows every row again.
     <Theory>
