@@ -37,7 +37,7 @@ Partial Public Class Add_New_Item
             ' With no picture chosen, the icon is the letter file for the first non-space
             ' character of the name. For example, " green tea" gives "g.png". An empty or
             ' all-space name makes Substring throw here.
-            Dim path2 As String = Application.StartupPath & "\\Aikawns\\" & Replace(TextEdit1.Text.Trim, " ", "").Substring(0, 1) & ".png"
+            Dim path2 As String = Application.StartupPath & "\\Icons\\" & Replace(TextEdit1.Text.Trim, " ", "").Substring(0, 1) & ".png"
             pic = Image.FromFile(path2)
             pic.Save(memoryStream2, ImageFormat.Png)
             pic.Dispose()
@@ -55,7 +55,7 @@ Partial Public Class Add_New_Item
             ' default letter icons.
             For x = 65 To 90
                 Dim ms As New System.IO.MemoryStream()
-                Dim path As String = Application.StartupPath & "\\Aikawns\\" & Convert.ToChar(x) & ".png"
+                Dim path As String = Application.StartupPath & "\\Icons\\" & Convert.ToChar(x) & ".png"
                 Dim pic1 As Image = Image.FromFile(path)
                 Exists = AreSameImage(pic2, pic1)
                 pic1.Dispose()
@@ -72,7 +72,7 @@ Partial Public Class Add_New_Item
         If Exists Then
             Dim pic As Image
             Dim memoryStream2 As New System.IO.MemoryStream()
-            Dim path2 As String = Application.StartupPath & "\\Aikawns\\" & Replace(TextEdit1.Text.Trim, " ", "").Substring(0, 1) & ".png"
+            Dim path2 As String = Application.StartupPath & "\\Icons\\" & Replace(TextEdit1.Text.Trim, " ", "").Substring(0, 1) & ".png"
             pic = Image.FromFile(path2)
             pic.Save(memoryStream2, ImageFormat.Png)
             pic.Dispose()

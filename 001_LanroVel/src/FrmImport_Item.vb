@@ -247,9 +247,9 @@ Public Class FrmImport_Item
                     End If
                     Dim ms As New MemoryStream()
                     ' The icon is chosen by the first character of the trimmed name, so "Apple"
-                    ' uses Aikawns\A.png. A file must exist for every first character that
+                    ' uses Icons\A.png. A file must exist for every first character that
                     ' appears.
-                    Dim p As String = Application.StartupPath & "\\Aikawns\\" & Convert.ToString(_nitem("Item Name")).Trim().Substring(0, 1) & ".png"
+                    Dim p As String = Application.StartupPath & "\\Icons\\" & Convert.ToString(_nitem("Item Name")).Trim().Substring(0, 1) & ".png"
                     Dim img As Image = Image.FromFile((p))
                     ' Re-encodes the icon as PNG bytes for the Binary column.
                     img.Save(ms, System.Drawing.Imaging.ImageFormat.Png)

@@ -48,12 +48,12 @@ Public Class MastersTests
                 Copy(f, Path.Combine(root, name.Replace("/", "\")))
             Next
         Next
-        ' The item form loads its letter icons from StartupPath & "\\Aikawns\\X.png" (the test host's folder):
-        ' found through MONO_IOMAP in Aikawns, read by GDI+ under the literal name.
-        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Aikawns"))
-        For Each f In Directory.GetFiles(Path.Combine(root, "Aikawns"))
-            File.Copy(f, Path.Combine(Application.StartupPath, "Aikawns", Path.GetFileName(f)), True)
-            Copy(f, Application.StartupPath & "\\Aikawns\\" & Path.GetFileName(f))
+        ' The item form loads its letter icons from StartupPath & "\\Icons\\X.png" (the test host's folder):
+        ' found through MONO_IOMAP in Icons, read by GDI+ under the literal name.
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Icons"))
+        For Each f In Directory.GetFiles(Path.Combine(root, "Icons"))
+            File.Copy(f, Path.Combine(Application.StartupPath, "Icons", Path.GetFileName(f)), True)
+            Copy(f, Application.StartupPath & "\\Icons\\" & Path.GetFileName(f))
         Next
     End Sub
 
