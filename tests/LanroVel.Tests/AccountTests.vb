@@ -3,8 +3,8 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Ribbon
 
 ' The account jobs, started from the main window's ribbon as the admin of a first start uses them:
-' the notifications (J139), companies (J140, J141), the adjust password (J142), users (J143), permissions (J144),
-' Account and Info (J145).
+' the notifications, companies, the adjust password, users, permissions,
+' Account and Info.
 Public Class AccountTests
     Implements IClassFixture(Of Database)
 
@@ -143,7 +143,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub ACompanyIsAddedEditedAndDeletedFromTheList() ' J140
+    Public Sub ACompanyIsAddedEditedAndDeletedFromTheList()
         Dim list = CompanyList()
         Answer(Of NewCompany)(Sub(f)
                                   f.CompanyNameTextEdit.Text = "Corner Shop"
@@ -181,7 +181,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub NotificationsAreCountedAndCleared() ' J139
+    Public Sub NotificationsAreCountedAndCleared()
         Dim m = Ui.Get(Function() Main())
         Ui.Do(Sub()
                   ' The count goes on from what earlier clicks in this run left.
@@ -208,7 +208,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub NotificationsCloseOnAClickElsewhere() ' J139
+    Public Sub NotificationsCloseOnAClickElsewhere()
         Dim m = Ui.Get(Function() Main())
         Ui.Do(Sub()
                   ClickRibbon(m.BarButtonItem134)
@@ -222,7 +222,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub EveryFontSizeLeavesTheProgramRunning() ' J156
+    Public Sub EveryFontSizeLeavesTheProgramRunning()
         Dim m = Ui.Get(Function() Main())
         Ui.Do(Sub()
                   Dim ribbon = m.RibbonControl1
@@ -243,13 +243,13 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub AnotherCompanyCannotBeChosen() ' J141
+    Public Sub AnotherCompanyCannotBeChosen()
         Ui.Do(Sub() ClickRibbon(Main().BarButtonItem1))
         Assert.Contains("In this beta version we're not allow you to choose another company", Ui.Messages)
     End Sub
 
     <Fact>
-    Public Sub TheAdjustPasswordIsChangedOnlyWithTheOldOne() ' J142
+    Public Sub TheAdjustPasswordIsChangedOnlyWithTheOldOne()
         Dim change = Sub(old As String, [new] As String)
                          Answer(Of FrmAdjust_ChangePwd)(Sub(f)
                                                             f.txtOldPwd.Text = old
@@ -266,7 +266,7 @@ Public Class AccountTests
         Assert.Equal("adj2", Login("admin")("Adjust_Pwd"))
     End Sub
 
-    ' J142: a user other than the first of the Login table changes his own adjust password; the first one's stays.
+    ' A user other than the first of the Login table changes his own adjust password; the first one's stays.
     <Fact>
     Public Sub TheAdjustPasswordIsChangedInTheUsersOwnRow()
         Dim admin = Login("admin")("Adjust_Pwd")
@@ -287,7 +287,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub AccountAndInfoShowTheUserAndCompany() ' J145
+    Public Sub AccountAndInfoShowTheUserAndCompany()
         Ui.Do(Sub()
                   ClickRibbon(Main().BarButtonItem181)
                   Dim panel = Screen(Of Acount)()
@@ -300,7 +300,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub AUserIsAddedWithItsFlags() ' J143
+    Public Sub AUserIsAddedWithItsFlags()
         Answer(Of Add_Users_New)(Sub(f)
                                      f.TextEdit1.Text = "cashier"
                                      f.TextEdit2.Text = "pw"
@@ -323,7 +323,7 @@ Public Class AccountTests
         Assert.Equal("admin", Login("admin")("UserPassword"))
     End Sub
 
-    ' J144: a user without the Receipt permission who clicks Receipt is told "Permission Denied!!" (with the alert
+    ' A user without the Receipt permission who clicks Receipt is told "Permission Denied!!" (with the alert
     ' sound) and stays where he was.
     <Fact>
     Public Sub ReceiptIsDeniedWithoutThePermission()
@@ -350,7 +350,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub PermissionsAndCompaniesAreKeptPerUser() ' J144
+    Public Sub PermissionsAndCompaniesAreKeptPerUser()
         Answer(Of frmAllowedAction)(Sub(f)
                                         f.CheckedListBoxControl1.Items(0).CheckState = CheckState.Unchecked
                                         f.CheckedListBoxControl1.Items(1).CheckState = CheckState.Checked

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports LanroVel
 Imports LanroVel.DrateNex_OfficeDataSetTableAdapters
 
-' Backup, restore, settings and utilities (J146-J157): the Backup page's buttons, the FTP backup
+' Backup, restore, settings and utilities: the Backup page's buttons, the FTP backup
 ' settings, the backup folder and the start-up backup, Options, Help, the font size and the error report.
 Public Class BackupTests
     Implements IClassFixture(Of Database)
@@ -49,7 +49,7 @@ Public Class BackupTests
         Return ds.Login.Rows.Cast(Of DataRow).Any(Function(r) CStr(r("UserName")) = "admin")
     End Function
 
-    ' J146 then J147: "Local Backup" writes the .bak the user names; a row deleted afterwards is back
+    ' "Local Backup" writes the .bak the user names; a row deleted afterwards is back
     ' after "Restore" from that file.
     <Fact>
     Public Sub LocalBackupThenRestoreBringsBackADeletedRow()
@@ -85,7 +85,7 @@ Public Class BackupTests
               End Sub)
     End Sub
 
-    ' J148: "Cloud Backup" backs the database up and uploads the file to the FTP account.
+    ' "Cloud Backup" backs the database up and uploads the file to the FTP account.
     <Fact>
     Public Sub CloudBackupIsUploaded()
         Dim served = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ftp" & Guid.NewGuid().ToString("N"))).FullName
@@ -109,7 +109,7 @@ Public Class BackupTests
         End Using
     End Sub
 
-    ' J149: the FTP account is saved in table FTP, and picking its address again shows its user and
+    ' The FTP account is saved in table FTP, and picking its address again shows its user and
     ' password for an update.
     <Fact>
     Public Sub FtpSettingsAreSavedAndShownAgain()
@@ -188,7 +188,7 @@ Public Class BackupTests
                       End Function)
     End Function
 
-    ' J151: "Backup Database Path" (from the ribbon) saves the folder the user picks as the company's (table
+    ' "Backup Database Path" (from the ribbon) saves the folder the user picks as the company's (table
     ' DataBaseBakup_Path) and shows it again; the backup offered at start-up (FrmDatabackup) writes its .bak there.
     <Fact>
     Public Sub BackupFolderIsSavedAndTheStartUpBackupGoesThere()
@@ -248,7 +248,7 @@ Public Class BackupTests
 
     End Sub
 
-    ' J147's error path: a restore from a file that is no backup tells the user so and changes nothing.
+    ' The restore's error path: a restore from a file that is no backup tells the user so and changes nothing.
     <Fact>
     Public Sub RestoreFromAFileThatIsNoBackupChangesNothing()
         Dim wrong = Path.Combine(Folder, "notes.bak")
@@ -262,7 +262,7 @@ Public Class BackupTests
         Assert.True(AdminExists())
     End Sub
 
-    ' J150: "Folder Copy" starts the folder-copy tool BackupSoftware.exe, which ships beside the program; nothing is
+    ' "Folder Copy" starts the folder-copy tool BackupSoftware.exe, which ships beside the program; nothing is
     ' reported.
     <Fact>
     Public Sub FolderCopyStartsTheTool()
@@ -288,7 +288,7 @@ Public Class BackupTests
         Assert.Single(started)
     End Sub
 
-    ' J152: Options keeps the colour and theme chosen (read at the next start) and shows them again.
+    ' Options keeps the colour and theme chosen (read at the next start) and shows them again.
     <Fact>
     Public Sub OptionsAreKeptAndShownAgain()
         Dim oldColor = getreg(_ProductName, "color"), oldTheme = getreg(_ProductName, "Theme")
@@ -315,7 +315,7 @@ Public Class BackupTests
         End Try
     End Sub
 
-    ' J153: Help opens the manual's window (Help_Group, as HelpDialoge makes it) under its title, with the
+    ' Help opens the manual's window (Help_Group, as HelpDialoge makes it) under its title, with the
     ' manual Help\Help.rtf that ships beside the program.
     <Fact>
     Public Sub HelpShowsTheManual()
@@ -329,7 +329,7 @@ Public Class BackupTests
         Assert.StartsWith("Help - Manual|LanroVel Manual" & vbLf & vbLf & "LanroVel keeps the sales", shown)
     End Sub
 
-    ' J156: the font size chosen on the ribbon's track bar is the size of the windows opened after it (8 gives 8.5).
+    ' The font size chosen on the ribbon's track bar is the size of the windows opened after it (8 gives 8.5).
     <Fact>
     Public Sub FontSizeChoiceAppliesToNewWindows()
         Dim main = Ui.Get(Function() LanroVel.My.MyProject.Forms.Startup)
@@ -356,7 +356,7 @@ Public Class BackupTests
         End Try
     End Sub
 
-    ' J157: after an error the user is asked to send a report (declined here: nothing opens); the
+    ' After an error the user is asked to send a report (declined here: nothing opens); the
     ' report window (Report, which Child opens on OK) shows the error and saves it where the user says.
     <Fact>
     Public Sub ErrorReportIsShownAndSaved()

@@ -1,8 +1,8 @@
 Imports System.Reflection
 Imports LanroVel
 
-' Charts, pivot and workbook (issue 9): the monthly GST view's pie charts (J130) and its GSTR-1 Excel and
-' GSTR-3B exports (J132, J134), the salesman reports' bar charts (J124, J125) and the table picker's pivot
+' Charts, pivot and workbook: the monthly GST view's pie charts and its GSTR-1 Excel and
+' GSTR-3B exports, the salesman reports' bar charts and the table picker's pivot
 ' of the tables by type, each opened as the program opens it.
 Public Class ChartsTests
     Implements IClassFixture(Of Database)
@@ -60,7 +60,7 @@ Public Class ChartsTests
         Return screen
     End Function
 
-    ' J130: the GST view opens with the year's sales' and purchases' taxes in its two pies; the month picked
+    ' The GST view opens with the year's sales' and purchases' taxes in its two pies; the month picked
     ' narrows both pies to that month, and the label gives the tax difference.
     <Fact>
     Public Sub MonthlyGstCharts()
@@ -99,7 +99,7 @@ Public Class ChartsTests
         Return (row, target, saved)
     End Function
 
-    ' J132: the view's "GSTR-1 Excel" sums the month's lines by HSN (its workbook on a task) and writes the
+    ' The view's "GSTR-1 Excel" sums the month's lines by HSN (its workbook on a task) and writes the
     ' workbook, its B2CL sheet with the large inter-state sale (number, value, state code, rate, taxable), to
     ' the file asked for.
     <Fact>
@@ -114,7 +114,7 @@ Public Class ChartsTests
         End Using
     End Sub
 
-    ' J132: "GSTR-1 CSV" writes that B2CL sheet as CSV into the .zip asked for.
+    ' "GSTR-1 CSV" writes that B2CL sheet as CSV into the .zip asked for.
     <Fact>
     Public Sub Gstr1Csv()
         GstViewOnOctober()
@@ -124,7 +124,7 @@ Public Class ChartsTests
         End Using
     End Sub
 
-    ' J133: "GSTR-1 Json", after the turnover asked for, writes the return's JSON: period, turnover and the
+    ' "GSTR-1 Json", after the turnover asked for, writes the return's JSON: period, turnover and the
     ' B2CL section with the large inter-state sale.
     <Fact>
     Public Sub Gstr1Json()
@@ -143,7 +143,7 @@ Public Class ChartsTests
         Assert.Equal({"B1", "354000", "54000"}, {CStr(inv("inum")), CStr(inv("val")), CStr(inv("itms")(0)("itm_det")("iamt"))})
     End Sub
 
-    ' J133: "GSTR-1 Json" for November 2019, with a large sale of two lines to Goa and a small sale to Karnataka (no tax in
+    ' "GSTR-1 Json" for November 2019, with a large sale of two lines to Goa and a small sale to Karnataka (no tax in
     ' the invoices' totals, so the year's pies stay as they are): one B2CL entry, Goa's, its lines numbered 1 and 2.
     <Fact>
     Public Sub Gstr1JsonNumbersTheLinesOfALargeSale()
@@ -169,7 +169,7 @@ Public Class ChartsTests
         Assert.Equal({1, 2}, b2cl("Inv").Single()("itms").Select(Function(i) CInt(i("num"))).ToArray())
     End Sub
 
-    ' J134: the view's "GSTR-3B" writes the month's sales by state (the inter-state one's taxable and IGST) to
+    ' The view's "GSTR-3B" writes the month's sales by state (the inter-state one's taxable and IGST) to
     ' the file asked for and sums the month's purchases.
     <Fact>
     Public Sub Gstr3B()
@@ -209,7 +209,7 @@ Public Class ChartsTests
               End Sub)
     End Sub
 
-    ' J124: the salesman report opens on today (no sales); searching the day of the sales charts each
+    ' The salesman report opens on today (no sales); searching the day of the sales charts each
     ' salesman's total, the deleted invoice left out.
     <Fact>
     Public Sub SalesmanChart()
@@ -220,7 +220,7 @@ Public Class ChartsTests
         Assert.Equal({"Asha: 30", "Ravi: 150"}, Ui.Get(Function() Points(screen.ChartControl1, 0)))
     End Sub
 
-    ' J125: the salesman item-wise report charts the item lines by salesman and by item.
+    ' The salesman item-wise report charts the item lines by salesman and by item.
     <Fact>
     Public Sub SalesmanItemChart()
         SalesmenWithSales()

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 Imports LanroVel
 
-' Sales, quotations, challans and purchase (J39-J72): each list, opened as Startup opens it, builds its
+' Sales, quotations, challans and purchase: each list, opened as Startup opens it, builds its
 ' ribbon page; its buttons open the editors, which save, edit, delete, print and convert documents.
 Public Class EditorsTests
     Implements IClassFixture(Of Database)
@@ -195,7 +195,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceIsCreatedWithTwoLines()
-        ' J40 (the list's New)
+        ' The list's New
         Seed()
         Dim list = OpenSaleList()
         Dim id = NewSaleInvoice(list)
@@ -205,7 +205,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoicePercentOnTheTotalDiscountIsTakenOfTheLineValue()
-        ' J40: 10% applied on a line's Total Discount is 10% of quantity times rate (2 x 100), which the line is saved with.
+        ' 10% applied on a line's Total Discount is 10% of quantity times rate (2 x 100), which the line is saved with.
         Seed()
         OpenSaleList()
         OnWindow(Of New_Sale_Invoice)(Sub(f)
@@ -225,7 +225,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoicePercentTypedWithItsSignAsksForAValue()
-        ' J40: "10%" typed in the line's percentage box, with its Total Discount focused, is refused with a message,
+        ' "10%" typed in the line's percentage box, with its Total Discount focused, is refused with a message,
         ' and the invoice is then saved with the line as it was.
         Seed()
         OpenSaleList()
@@ -248,7 +248,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleItemPickedBeforeTheCustomerIsPickedAgainAfterIt()
-        ' J40: an item picked before the customer is refused; picked again once the customer is in, the line takes
+        ' An item picked before the customer is refused; picked again once the customer is in, the line takes
         ' the item's selling price.
         Seed()
         OpenSaleList()
@@ -266,7 +266,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoicesReverseWindowClosesOnAClickElsewhereAndWithTheInvoice()
-        ' J40: the line's "..." shows the Reverse / Fix Quantity window; a click on the invoice closes it, and
+        ' The line's "..." shows the Reverse / Fix Quantity window; a click on the invoice closes it, and
         ' one left open goes with the invoice.
         Dim list = OpenSaleList()
         Dim closedByClick = False
@@ -303,7 +303,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceIsListedAndEdited()
-        ' J39, J41: the list shows the new invoice; its Edit reopens it with its lines and saves the change.
+        ' The list shows the new invoice; its Edit reopens it with its lines and saves the change.
         Seed()
         Dim list = OpenSaleList()
         Dim id = NewSaleInvoice(list)
@@ -324,7 +324,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleListPaneFollowsTheFocusedInvoice()
-        ' J39: after a sort, after the list is reloaded when an edit is saved, and after a find-panel search, the item
+        ' After a sort, after the list is reloaded when an edit is saved, and after a find-panel search, the item
         ' pane lists the lines of the invoice under the focus, and the header's BindingSource is on that invoice.
         Seed()
         Dim list = OpenSaleList()
@@ -359,7 +359,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceIsDeleted()
-        ' J42: the list's Remove, answered Yes, deletes the invoice and its lines and gives their stock back, and
+        ' The list's Remove, answered Yes, deletes the invoice and its lines and gives their stock back, and
         ' credits its total back to the customer's balance.
         Seed()
         Dim list = OpenSaleList()
@@ -379,7 +379,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceIsExportedToPdf()
-        ' J43: Invoice > Export To > PDF writes the invoice to the file the save dialog names.
+        ' Invoice > Export To > PDF writes the invoice to the file the save dialog names.
         Seed()
         Dim list = OpenSaleList()
         Dim id = NewSaleInvoice(list)
@@ -420,7 +420,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceBecomesQuotationAndChallan()
-        ' J45, J46: Invoice To Quotation and Invoice To Delivery Challan save the invoice's lines as a new document.
+        ' Invoice To Quotation and Invoice To Delivery Challan save the invoice's lines as a new document.
         Seed()
         Dim list = OpenSaleList()
         Dim id = NewSaleInvoice(list)
@@ -438,7 +438,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub QuotationRateIsTheBillAmountPlusTheDiscount()
-        ' J45: in the quotation made from an invoice, a bill amount of 118 and a discount of 12 give the rate 130; applied
+        ' In the quotation made from an invoice, a bill amount of 118 and a discount of 12 give the rate 130; applied
         ' to the first line (18 % tax) it keeps the rate 130 and a discount of 30 on the taxable 100.
         Seed()
         Dim list = OpenSaleList()
@@ -472,7 +472,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub QuotationIsCreatedEditedAndDeleted()
-        ' J55-J57: the quotation list's New saves two lines, Edit changes one, Remove deletes all.
+        ' The quotation list's New saves two lines, Edit changes one, Remove deletes all.
         Seed()
         Dim list = CType(OpenList(Function() New FrmQuotation, "ctrQuotationChallan"), FrmQuotation)
         Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
@@ -499,7 +499,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub QuotationPercentOnTheTotalDiscountTakesTheWholeLine()
-        ' J55: 10 % given with the line's Total Discount focused takes 10 % of the line (3 at 200), not of one unit.
+        ' 10 % given with the line's Total Discount focused takes 10 % of the line (3 at 200), not of one unit.
         Seed()
         OpenList(Function() New FrmQuotation, "ctrQuotationChallan")
         Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
@@ -517,7 +517,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub QuotationBecomesSaleInvoice()
-        ' J58: Quotation To Invoice opens the new sale invoice with the quotation's lines; its Save keeps them.
+        ' Quotation To Invoice opens the new sale invoice with the quotation's lines; its Save keeps them.
         Seed()
         Dim list = CType(OpenList(Function() New FrmQuotation, "ctrQuotationChallan"), FrmQuotation)
         Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
@@ -544,7 +544,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub QuotationInvoiceRateIsTheBillAmountPlusTheDiscount()
-        ' J58: in the invoice made from a quotation, a bill amount of 118 and a discount of 12 give the rate 130; applied
+        ' In the invoice made from a quotation, a bill amount of 118 and a discount of 12 give the rate 130; applied
         ' to the line (18 % tax) it keeps the rate 130 and a discount of 30 on the taxable 100.
         Seed()
         Dim list = CType(OpenList(Function() New FrmQuotation, "ctrQuotationChallan"), FrmQuotation)
@@ -605,7 +605,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub QuotationLinesArePickedThroughTheItemLookUp()
-        ' J55 as a user enters it: each item is picked in the line's look-up (dropped down again for the second
+        ' A quotation as a user enters it: each item is picked in the line's look-up (dropped down again for the second
         ' line), and the second line's quantity is typed and confirmed with Enter.
         Seed()
         OpenList(Function() New FrmQuotation, "ctrQuotationChallan")
@@ -627,7 +627,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub KeysTypedAfterALookUpPickGoToTheInvoicesGrid()
-        ' J40: after an item is picked with a click in the line's look-up, the focus (where the next typed keys go) is in
+        ' After an item is picked with a click in the line's look-up, the focus (where the next typed keys go) is in
         ' the invoice's grid, not in the closed drop-down's grid, where the keys renamed the picked item.
         Seed()
         OpenSaleList()
@@ -644,7 +644,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub QuotationIsExportedToPdf()
-        ' J59: Invoice > Export To > PDF writes the quotation to the file the save dialog names.
+        ' Invoice > Export To > PDF writes the quotation to the file the save dialog names.
         Seed()
         Dim list = CType(OpenList(Function() New FrmQuotation, "ctrQuotationChallan"), FrmQuotation)
         Dim id = NewDocument(Of Frm_Quotation)("ctrQuotationChallan", "Quotation", Sub(f)
@@ -662,7 +662,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub DeliveryChallanIsCreatedEditedExportedAndDeleted()
-        ' J60-J63: the challan list's New saves two lines, Edit changes one, Export To PDF writes it, Remove deletes it.
+        ' The challan list's New saves two lines, Edit changes one, Export To PDF writes it, Remove deletes it.
         Seed()
         Dim list = CType(OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan"), DeliveryChallan)
         Dim id = NewDocument(Of Frm_DeliveryChallan)("ctrDeliveryChallan", "Delivery_Challan", Sub(f)
@@ -693,7 +693,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub DeliveryChallanLineIsRecalculatedWhenLeftByAClick()
-        ' J60: a quantity typed into a line's Quantity cell and left by a click on the other line shows the line's new
+        ' A quantity typed into a line's Quantity cell and left by a click on the other line shows the line's new
         ' total at once (BeforeLeaveRow reads the posted quantity) and is saved with it.
         Seed()
         OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan")
@@ -714,7 +714,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub DeliveryChallanDescriptionTypedInItsDropDownIsKeptByAClickOnTheGrid()
-        ' J61: text typed into a line's Description drop-down, then a click on the grid (which closes the cell's editor):
+        ' Text typed into a line's Description drop-down, then a click on the grid (which closes the cell's editor):
         ' the drop-down closes first, keeping the text, and the line is saved with it.
         Seed()
         OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan")
@@ -736,7 +736,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub DeliveryChallanItemPickedBeforeTheBusinessIsRefusedAndThenPickedAgain()
-        ' J60: an item picked before the business is refused with a message; once the business is picked, the same pick
+        ' An item picked before the business is refused with a message; once the business is picked, the same pick
         ' fills the line, which is saved with its item.
         Seed()
         OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan")
@@ -752,7 +752,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub DeliveryChallanPercentageTotalDiscountIsTakenOfTheLineValue()
-        ' J60: 10% typed in the discount panel with a line's Total Discount focused takes 10% of the line's value
+        ' 10% typed in the discount panel with a line's Total Discount focused takes 10% of the line's value
         ' (4 x 250), which the line is saved with.
         Seed()
         OpenList(Function() New DeliveryChallan, "ctrDeliveryChallan")
@@ -773,7 +773,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleReturnIsCreatedEditedAndExported()
-        ' J47-J49: a return against a sale takes the sale's lines, Edit changes one, Export To PDF writes it.
+        ' A return against a sale takes the sale's lines, Edit changes one, Export To PDF writes it.
         Seed()
         Dim inv = NewSaleInvoice(OpenSaleList())
         Dim list = CType(OpenList(Function() New SaleInvoice_Return, "ctrinvsaleReturn"), SaleInvoice_Return)
@@ -799,7 +799,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleReturnPercentOnTheTotalDiscountIsTakenOfTheLineValue()
-        ' J47, J48: 10% applied on a line's Total Discount is 10% of quantity times rate, in a new return and in its edit.
+        ' 10% applied on a line's Total Discount is 10% of quantity times rate, in a new return and in its edit.
         Seed()
         Dim inv = NewSaleInvoice(OpenSaleList())
         Dim list = CType(OpenList(Function() New SaleInvoice_Return, "ctrinvsaleReturn"), SaleInvoice_Return)
@@ -839,7 +839,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub PurchaseInvoiceIsEnteredEditedAndOrdered()
-        ' J64-J66, J68: New saves two lines, Edit changes one, Change Attention saves a purchase order with the lines.
+        ' New saves two lines, Edit changes one, Change Attention saves a purchase order with the lines.
         Seed()
         Dim list = CType(OpenList(Function() New frm_Purchase_Invoice, "ctrinvpurchase"), frm_Purchase_Invoice)
         Dim id = NewPurchaseInvoice()
@@ -861,7 +861,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub PurchaseItemPickedBeforeTheSupplierIsPickedAgainAfterIt()
-        ' J64: an item picked before the supplier is refused with "Fill Data"; picked again once the supplier is in, the
+        ' An item picked before the supplier is refused with "Fill Data"; picked again once the supplier is in, the
         ' line takes the item's purchase price.
         Seed()
         OpenList(Function() New frm_Purchase_Invoice, "ctrinvpurchase")
@@ -878,7 +878,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub PurchaseLineKeepsItsQuantityWhenItsTotalAndQuantityAreRefused()
-        ' J64: in the line's total-and-quantity flyout, a quantity of 0.0 and a total that is no number are each refused
+        ' In the line's total-and-quantity flyout, a quantity of 0.0 and a total that is no number are each refused
         ' with a message, and the line keeps its quantity.
         Seed()
         OpenList(Function() New frm_Purchase_Invoice, "ctrinvpurchase")
@@ -902,7 +902,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub PurchaseInvoiceInTheLedgerIsNotDeleted()
-        ' J67: Delete refuses an invoice that the supplier's ledger holds.
+        ' Delete refuses an invoice that the supplier's ledger holds.
         Seed()
         Dim list = CType(OpenList(Function() New frm_Purchase_Invoice, "ctrinvpurchase"), frm_Purchase_Invoice)
         Dim id = NewPurchaseInvoice()
@@ -915,7 +915,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub PurchaseOrderIsCreatedInvoicedPrintedAndDeleted()
-        ' J69-J72: the order list's New saves two lines, Order To Invoice saves them as a purchase invoice,
+        ' The order list's New saves two lines, Order To Invoice saves them as a purchase invoice,
         ' Print and Quick Print preview the order (its two layouts), and the main window's Delete Order removes the order and its lines.
         Seed()
         Dim list = CType(OpenList(Function() New FrmPurchase_Order, "PurchaseOrder"), FrmPurchase_Order)
@@ -967,7 +967,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub OrderToInvoiceItemPickedWithoutAnInvoiceNumberIsPickedAgainAfterIt()
-        ' J71: in the invoice made from an order, an item picked while the invoice number is cleared is refused with
+        ' In the invoice made from an order, an item picked while the invoice number is cleared is refused with
         ' "Fill Data"; picked again once a number is in, it is saved as a third line.
         Seed()
         Dim list = CType(OpenList(Function() New FrmPurchase_Order, "PurchaseOrder"), FrmPurchase_Order)
@@ -996,7 +996,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub ReceiptIsRecordedEditedAndDeleted()
-        ' J50-J52: the receipt list's New records a payment from the customer, Edit changes it, Delete removes it.
+        ' The receipt list's New records a payment from the customer, Edit changes it, Delete removes it.
         Seed()
         Dim list = CType(OpenList(Function() New Receipt, "ctrpayment"), Receipt)
         OnWindow(Of New_Receipt)(Sub(f)
@@ -1014,7 +1014,7 @@ Public Class EditorsTests
                                  End Sub)
         Click("ctrpayment", "Edit")
         Assert.Equal(300.0, CDbl(Db.Scalar("SELECT Amount FROM Receipt WHERE id = " & id)))
-        ' J53: its PDF (Receipt_Report.repx, exported after the list's task hands it back to the window) shows the new amount.
+        ' Its PDF (Receipt_Report.repx, exported after the list's task hands it back to the window) shows the new amount.
         Focus(list.GridView1, id)
         Dim pdf = Path.Combine(Path.GetTempPath(), "receipt" & Guid.NewGuid().ToString("N") & ".pdf")
         BackupTests.AnswerDialogWith(pdf)
@@ -1033,7 +1033,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub ReceiptIsPostedUnderItsOwnNumber()
-        ' J51: a receipt saved after earlier ones takes the next receipt number; its customer's and its bank's ledger
+        ' A receipt saved after earlier ones takes the next receipt number; its customer's and its bank's ledger
         ' entries carry that number.
         Seed()
         Db.Scalar("INSERT INTO Receipt ([Receipt Number], [Date], Amount, [Company Code]) VALUES ('RC00041', '2019-06-10', 10, " & _CompanyCode & ")")
@@ -1056,7 +1056,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SalesmanIsAdded()
-        ' J54: the main window's Salesman item opens the master; Save stores the salesman.
+        ' The main window's Salesman item opens the master; Save stores the salesman.
         OnWindow(Of SalesMan_Master)(Sub(f)
                                          f.txtSalesCode.Text = "S1"
                                          f.TextEdit1.Text = "Ravi"
@@ -1070,7 +1070,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SalesmanLoadedForEditIsSavedInItsOwnRow()
-        ' J54: a salesman loaded by a double-click on its row is saved over that row, even when another row was clicked
+        ' A salesman loaded by a double-click on its row is saved over that row, even when another row was clicked
         ' before Save.
         Db.Scalar("INSERT INTO SalesMan_Master (Saleman_Code, Saleman_Name, Moblie_No, Company_ID) VALUES ('E1', 'Kiran', '9000000011', " & _CompanyCode & "), ('E2', 'Lata', '9000000012', " & _CompanyCode & ")")
         Dim kiran = CInt(Db.Scalar("SELECT Salesman_ID FROM SalesMan_Master WHERE Saleman_Name = 'Kiran'"))
@@ -1093,7 +1093,7 @@ Public Class EditorsTests
 
     <Fact>
     Public Sub SaleInvoiceQuantityIsTypedIntoAClickedCell()
-        ' J40 as a user types a line's quantity: a click on the Quantity cell opens its editor with no F2; closed, a digit
+        ' An invoice as a user types a line's quantity: a click on the Quantity cell opens its editor with no F2; closed, a digit
         ' typed on the cell opens it again starting with that digit, and Enter posts it.
         Seed()
         OpenSaleList()

@@ -1,7 +1,7 @@
 Imports System.Drawing
 Imports LanroVel
 
-' Masters, items, contacts, bank and expenses (J73-J107), opened as the ribbon items and "+" buttons
+' Masters, items, contacts, bank and expenses, opened as the ribbon items and "+" buttons
 ' open them (GlobalModule.Child shows them modal) and driven through their own buttons.
 Public Class MastersTests
     Implements IClassFixture(Of Database)
@@ -126,7 +126,7 @@ Public Class MastersTests
         Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
     End Function
 
-    ' J75: the HSN/SAC master (ribbon, default instance) keeps a new code.
+    ' The HSN/SAC master (ribbon, default instance) keeps a new code.
     <Fact>
     Public Sub HsnCode()
         OnDialog(Of HSN_Code)(Sub(f)
@@ -138,7 +138,7 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '0901'")))
     End Sub
 
-    ' J75: letters typed as a code's IGST in the edit form are refused with the column's message and the form stays
+    ' Letters typed as a code's IGST in the edit form are refused with the column's message and the form stays
     ' open; the rate then typed is kept.
     <Fact>
     Public Sub HsnCodeRefusesLettersAsARate()
@@ -159,7 +159,7 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '0903' AND IGST = 5")))
     End Sub
 
-    ' J92: a new contact saved by New_Business.
+    ' A new contact saved by New_Business.
     <Fact>
     Public Sub NewContact()
         OnDialog(Of New_Business)(Sub(f)
@@ -173,7 +173,7 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE [Business Name] = 'Ravi Traders'")))
     End Sub
 
-    ' J92: the contact form's Save draws its caption beside its image, also at its designed size (as the POS
+    ' The contact form's Save draws its caption beside its image, also at its designed size (as the POS
     ' counter's "New" shows the form).
     <Fact>
     Public Sub ContactFormsSaveShowsItsCaption()
@@ -210,7 +210,7 @@ Public Class MastersTests
                       End Function)
     End Function
 
-    ' J84: the table master adds a table and deletes it again.
+    ' The table master adds a table and deletes it again.
     <Fact>
     Public Sub TableMaster()
         OnDialog(Of FrmTableMaster)(Sub(f)
@@ -231,7 +231,7 @@ Public Class MastersTests
 
 
 
-    ' J74: the manage-items list shows the company's items and deletes one (after the question).
+    ' The manage-items list shows the company's items and deletes one (after the question).
     <Fact>
     Public Sub ManageItems()
         Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Green Tea', " & _CompanyCode & ")")
@@ -246,7 +246,7 @@ Public Class MastersTests
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Green Tea'")))
     End Sub
 
-    ' J74: an item edited from Manage Items and saved without its Tax tab shown keeps its HSN code's description.
+    ' An item edited from Manage Items and saved without its Tax tab shown keeps its HSN code's description.
     <Fact>
     Public Sub EditedItemKeepsItsHsnDescription()
         Db.Scalar("INSERT INTO HSN (HSN_Code, Description, IGST, SGST, CGST, CESS) VALUES ('1701', 'Cane sugar', 5, 2.5, 2.5, 0)")
@@ -265,7 +265,7 @@ Public Class MastersTests
         Assert.Equal("Cane sugar", Db.Scalar("SELECT Description FROM HSN WHERE HSN_Code = '1701'"))
     End Sub
 
-    ' J87: the waiter master adds a waiter once (a second one of the same name is not added).
+    ' The waiter master adds a waiter once (a second one of the same name is not added).
     <Fact>
     Public Sub WaiterMaster()
         OnDialog(Of Waiter_Master)(Sub(f)
@@ -278,7 +278,7 @@ Public Class MastersTests
         Run(Sub() Child(New Waiter_Master, False))
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Waiter_Master WHERE Waiter_Name = 'Mohan'")))
     End Sub
-    ' J73: the item form refuses a second item of a name the company has (its own duplicate check).
+    ' The item form refuses a second item of a name the company has (its own duplicate check).
     <Fact>
     Public Sub AnItemOfAnExistingNameIsRefused()
         Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Masala Tea', " & _CompanyCode & ")")
@@ -292,7 +292,7 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Item WHERE [Item Name] = 'Masala Tea'")))
     End Sub
 
-    ' J73: a new item with opening stock: the item with its letter icon, its stock and its opening ledger entry.
+    ' A new item with opening stock: the item with its letter icon, its stock and its opening ledger entry.
     <Fact>
     Public Sub NewItemWithOpeningStock()
         Db.Scalar("INSERT INTO HSN (HSN_Code, Description, IGST, SGST, CGST, CESS) VALUES ('0902', 'Tea', 5, 2.5, 2.5, 0)")
@@ -311,7 +311,7 @@ Public Class MastersTests
         Assert.Equal(5, CInt(Db.Scalar("SELECT Available FROM tblinventoryledger WHERE Type = 'Opening' AND Item = " & item)))
     End Sub
 
-    ' J73: a left click on the item form's photo box opens its image menu (found as the form finds it); "Load..." puts the chosen picture in the box.
+    ' A left click on the item form's photo box opens its image menu (found as the form finds it); "Load..." puts the chosen picture in the box.
     <Fact>
     Public Sub ItemPhotoIsLoadedFromALeftClick()
         Dim png = Path.Combine(Path.GetTempPath(), "photo" & Guid.NewGuid().ToString("N") & ".png")
@@ -337,7 +337,7 @@ Public Class MastersTests
         Assert.True(loaded)
     End Sub
 
-    ' J73 as a user fills the item form: the HSN code is clicked in its drop-down (the third of three).
+    ' A new item as a user fills the item form: the HSN code is clicked in its drop-down (the third of three).
     <Fact>
     Public Sub NewItemWithAnHsnCodePickedFromTheList()
         Db.Scalar("INSERT INTO HSN (HSN_Code, Description, IGST, SGST, CGST, CESS) VALUES ('1001', 'First', 5, 2.5, 2.5, 0), ('1002', 'Second', 12, 6, 6, 0), ('1003', 'Third', 28, 14, 14, 1)")
@@ -359,7 +359,7 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM HSN WHERE HSN_Code = '1003' AND Description = 'Third' AND IGST = 28")))
     End Sub
 
-    ' J144: Allowed Actions (as the Account panel opens it) keeps the actions for the user picked in its look-up.
+    ' Allowed Actions (as the Account panel opens it) keeps the actions for the user picked in its look-up.
     <Fact>
     Public Sub AllowedActionsAreSavedForThePickedUser()
         Db.Scalar("INSERT INTO Login (UserName, UserPassword, RoleMode) VALUES ('waiter9', 'pw', 'User')")
@@ -377,7 +377,7 @@ Public Class MastersTests
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM Login WHERE UserName = 'admin' AND Json LIKE '%Expenses"":0%'")))
     End Sub
 
-    ' J85: the table category master adds a category.
+    ' The table category master adds a category.
     <Fact>
     Public Sub TableCategoryMaster()
         OnDialog(Of FrmTableCategory_Master)(Sub(f)
@@ -389,7 +389,7 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM TableCategory_Master WHERE Category_Name = 'Garden'")))
     End Sub
 
-    ' J86: the captain master adds a captain.
+    ' The captain master adds a captain.
     <Fact>
     Public Sub CaptainMaster()
         OnDialog(Of FrmCaptainMaster)(Sub(f)
@@ -401,7 +401,7 @@ Public Class MastersTests
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Captain_Master WHERE Captain_Name = 'Anil'")))
     End Sub
 
-    ' J88: the order type master adds an order type.
+    ' The order type master adds an order type.
     <Fact>
     Public Sub OrderTypeMaster()
         OnDialog(Of FrmOrder_Type)(Sub(f)
@@ -412,7 +412,7 @@ Public Class MastersTests
         Run(Sub() Child(New FrmOrder_Type, False))
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Order_Type WHERE Ordertype_name = 'Home Delivery'")))
     End Sub
-    ' J81: a category's price for an item (frmMultiPrice "Edit" opens FrmMultiPrice_Set) is kept in the price list.
+    ' A category's price for an item (frmMultiPrice "Edit" opens FrmMultiPrice_Set) is kept in the price list.
     <Fact>
     Public Sub MultiPriceForACategory()
         Db.Scalar("INSERT INTO Item ([Item Name], [Selling Price], [Sell Include Tax], [Company Code]) VALUES ('Coffee', 100, 0, " & _CompanyCode & ")")
@@ -432,7 +432,7 @@ Public Class MastersTests
         Run(Sub() Child(New frmMultiPrice, False))
         Assert.Equal(90D, Convert.ToDecimal(Db.Scalar("SELECT Price FROM Multi_PriceMaster WHERE Item_ID = " & item & " AND Category_ID = " & category)))
     End Sub
-    ' J82: a price list (a category) is assigned to a contact once; its list shows the assignment.
+    ' A price list (a category) is assigned to a contact once; its list shows the assignment.
     <Fact>
     Public Sub AssignAPriceListToAContact()
         Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [Company Code]) VALUES ('Hotel Raj', 'Raj', 'Goa', 'Business', " & _CompanyCode & ")")
@@ -456,7 +456,7 @@ Public Class MastersTests
         Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_PriceList WHERE Business_ID = " & business)))
     End Sub
 
-    ' J102: the bank master (ribbon, default instance) keeps a new bank.
+    ' The bank master (ribbon, default instance) keeps a new bank.
     <Fact>
     Public Sub BankMaster()
         OnDialog(Of Bank)(Sub(f)
@@ -481,7 +481,7 @@ Public Class MastersTests
         Return bank
     End Function
 
-    ' J100: a deposit into a new bank account: its balance row and its opening ledger entry.
+    ' A deposit into a new bank account: its balance row and its opening ledger entry.
     <Fact>
     Public Sub BankDeposit()
         Dim bank = BankWithDeposit("Canara", 500D)
@@ -489,7 +489,7 @@ Public Class MastersTests
         Assert.Equal(500, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Bank Balance Ledger] WHERE Type = 'Opening' AND Credit = 500 AND identy = " & bank)))
     End Sub
 
-    ' J99: the bank accounts list shows the bank's ledger and its credit and debit in the chart; the ribbon's PDF
+    ' The bank accounts list shows the bank's ledger and its credit and debit in the chart; the ribbon's PDF
     ' exports its ledger report (Bank_Ledger_Report.repx); "Adjust" adds to its balance, "Remove" deletes it.
     <Fact>
     Public Sub BankAccounts()
@@ -535,7 +535,7 @@ Public Class MastersTests
         Return book
     End Function
 
-    ' J101: the bank book builds its ribbon page in the main window; its "Deposite Withdral" keeps a bank entry, and the
+    ' The bank book builds its ribbon page in the main window; its "Deposite Withdral" keeps a bank entry, and the
     ' book opened again lists the bank with its balance.
     <Fact>
     Public Sub BankBook()
@@ -550,7 +550,7 @@ Public Class MastersTests
         Assert.Equal(entries, Ui.Get(Function() book.GridView1.DataRowCount))
     End Sub
 
-    ' J104: a local expense from the bank book's "Expense": kept under its category, and the amount paid in the chosen
+    ' A local expense from the bank book's "Expense": kept under its category, and the amount paid in the chosen
     ' contact's ledger.
     <Fact>
     Public Sub LocalExpense()
@@ -575,7 +575,7 @@ Public Class MastersTests
         Assert.Equal(1250, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Expenses' AND Identy = " & business)))
     End Sub
 
-    ' J104: a local expense with "debited also" ticked: the second ledger row is a debit that follows the row saved
+    ' A local expense with "debited also" ticked: the second ledger row is a debit that follows the row saved
     ' just before it, so the contact's balance ends where it began.
     <Fact>
     Public Sub LocalExpenseDebitedAlso()
@@ -600,7 +600,7 @@ Public Class MastersTests
         Assert.Equal(1000, CInt(Db.Scalar("SELECT [Closing Balance] " & last)))
     End Sub
 
-    ' J104: a purchase expense from the main ribbon: the amount is the picked purchase invoice's grand total, kept as paid
+    ' A purchase expense from the main ribbon: the amount is the picked purchase invoice's grand total, kept as paid
     ' against that purchase under the chosen GST kind.
     <Fact>
     Public Sub PurchaseExpense()
@@ -630,7 +630,7 @@ Public Class MastersTests
         ClickButton(editor, 0)
     End Sub
 
-    ' J105: the expense form's "+" beside the category opens the category list; a category made there ("New") with a
+    ' The expense form's "+" beside the category opens the category list; a category made there ("New") with a
     ' sub-category is in the form's list.
     <Fact>
     Public Sub ExpenseCategoryFromTheExpenseForm()
@@ -651,7 +651,7 @@ Public Class MastersTests
         Assert.Equal("Travel", Db.Scalar("SELECT CategoryName FROM tblExpensesCategoryxoxo WHERE SubCategory = 'Taxi'"))
     End Sub
 
-    ' J105: the category list's "Edit" renames a category, its "Delete" (after the question) removes it.
+    ' The category list's "Edit" renames a category, its "Delete" (after the question) removes it.
     <Fact>
     Public Sub EditAndDeleteAnExpenseCategory()
         Db.Scalar("INSERT INTO tblExpensesCategoryxoxo (CategoryName, SubCategory, [Company Code]) VALUES ('Rent', 'Shop', " & _CompanyCode & ")")
@@ -679,7 +679,7 @@ Public Class MastersTests
         Return Ui.Get(Function() Enumerable.Range(0, view.DataRowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, field))).ToList())
     End Function
 
-    ' J98: the balances screen's "New" keeps an opening balance (New_Ledger); "Adjust" a debit on it.
+    ' The balances screen's "New" keeps an opening balance (New_Ledger); "Adjust" a debit on it.
     <Fact>
     Public Sub OpeningBalanceAndAdjustment()
         Dim business = Contact("Sharma Stores")
@@ -704,7 +704,7 @@ Public Class MastersTests
         Assert.Equal(700, CInt(Db.Scalar("SELECT [Closing Balance] FROM [Business Balance Ledger] WHERE Type = 'Adjust' AND Identy = " & business)))
     End Sub
 
-    ' J97: the balances list shows each contact's latest closing balance.
+    ' The balances list shows each contact's latest closing balance.
     <Fact>
     Public Sub ContactBalances()
         Dim business = Contact("Gupta Agencies")
@@ -716,7 +716,7 @@ Public Class MastersTests
         Assert.Equal("400", Ui.Get(Function() Convert.ToString(list.GridView1.GetRowCellValue(row, "Closing Balance"))))
     End Sub
 
-    ' J77: the inventory shows an item's latest available stock and its ledger entries.
+    ' The inventory shows an item's latest available stock and its ledger entries.
     <Fact>
     Public Sub Inventory()
         Db.Scalar("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Sugar', " & _CompanyCode & ")")
@@ -730,7 +730,7 @@ Public Class MastersTests
         Assert.Equal(2, Shown(list.GridView2, "Item Name").Where(Function(n) n = "Sugar").Count())
     End Sub
 
-    ' J78, J96: "Download" on the item and contact imports saves the template that ships beside the program: a
+    ' "Download" on the item and contact imports saves the template that ships beside the program: a
     ' workbook whose first sheet holds the header row that the import reads.
     <Fact>
     Public Sub ImportTemplatesAreDownloaded()
@@ -755,7 +755,7 @@ Public Class MastersTests
         Assert.Equal("Business Name|Role|Contact Persone Name|GST Tin|Adhar No|Pan No|Mobile|State|Address|PinCode|City|Email ID|LandLine No|Group", header())
     End Sub
 
-    ' J91, J93: the contact list shows a contact; its "Edit" changes it and "Delete" (after the question) removes it.
+    ' The contact list shows a contact; its "Edit" changes it and "Delete" (after the question) removes it.
     <Fact>
     Public Sub EditAndDeleteAContact()
         Dim business = Contact("Verma Sons")
@@ -777,7 +777,7 @@ Public Class MastersTests
         Assert.True(Ui.Get(Function() list.FindForm().Enabled))
     End Sub
 
-    ' J91: the contact list's side panel shows a long name whole: its name label wraps it at its width and grows to hold it.
+    ' The contact list's side panel shows a long name whole: its name label wraps it at its width and grows to hold it.
     <Fact>
     Public Sub ContactsSidePanelNameGrowsToHoldALongName()
         Contact("Krishna Agro Industries Private Limited")
@@ -790,7 +790,7 @@ Public Class MastersTests
               End Sub)
     End Sub
 
-    ' J91: the contact list's "Print", and the print button of its "Print Preview", put the contacts' text on the default printer.
+    ' The contact list's "Print", and the print button of its "Print Preview", put the contacts' text on the default printer.
     <Fact>
     Public Sub ContactListIsPrinted()
         Contact("Kapoor Mills")
@@ -809,7 +809,7 @@ Public Class MastersTests
         editor.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, {editor.Properties.Buttons(index)})
     End Sub
 
-    ' J76: the item form's "+" beside the group opens the item group master; the group added there is in the form's list.
+    ' The item form's "+" beside the group opens the item group master; the group added there is in the form's list.
     <Fact>
     Public Sub ItemGroupFromTheItemForm()
         Dim groups As List(Of String) = Nothing
@@ -847,7 +847,7 @@ Public Class MastersTests
         Assert.Contains("Haldiram", brands)
     End Sub
 
-    ' J94: the contact form's "+" beside the group opens the business groups; the group added there is in its list.
+    ' The contact form's "+" beside the group opens the business groups; the group added there is in its list.
     <Fact>
     Public Sub BusinessGroupFromTheContactForm()
         Dim groups As List(Of String) = Nothing
@@ -864,7 +864,7 @@ Public Class MastersTests
         Assert.Contains("Wholesalers", groups)
     End Sub
 
-    ' J90: the billing counter setup shows the counter's name and keeps the new one for the POS screens.
+    ' The billing counter setup shows the counter's name and keeps the new one for the POS screens.
     <Fact>
     Public Sub BillingCounter()
         Dim file = Application.StartupPath & "\BillingCounter.txt"
@@ -881,7 +881,7 @@ Public Class MastersTests
         Assert.Equal("Counter 2", GblCounterName)
     End Sub
 
-    ' J89: the kitchen printer setup lists the installed printers and keeps the chosen one for the KOT prints.
+    ' The kitchen printer setup lists the installed printers and keeps the chosen one for the KOT prints.
     <Fact>
     Public Sub KitchenPrinter()
         Dim file = Application.StartupPath & "\KitchenPrinter.txt"
@@ -897,7 +897,7 @@ Public Class MastersTests
         Assert.Equal("Kitchen", IO.File.ReadAllText(file))
     End Sub
 
-    ' J83: a price list (a category) is assigned to a business group once; its list shows the assignment.
+    ' A price list (a category) is assigned to a business group once; its list shows the assignment.
     <Fact>
     Public Sub AssignAPriceListToABusinessGroup()
         Db.Scalar("INSERT INTO tblBusinessGroup (GroupName, [Company Code]) VALUES ('Retailers', " & _CompanyCode & ")")
@@ -919,7 +919,7 @@ Public Class MastersTests
         Assert.Equal(category, CInt(Db.Scalar("SELECT PriceList_CategoryID FROM Business_CategoryWisePriceList WHERE Business_CategoryID = " & group)))
     End Sub
 
-    ' J79: a production recipe: the finished item with its raw items and their units.
+    ' A production recipe: the finished item with its raw items and their units.
     <Fact>
     Public Sub ProductionRecipe()
         For Each name In {"Lemonade", "Lemon"}
@@ -941,7 +941,7 @@ Public Class MastersTests
         Assert.Equal(2, CInt(Db.Scalar("SELECT Unit FROM Production_Row_Detail WHERE P_ItemID = " & recipe & " AND P_Row_ID = " & raw)))
     End Sub
 
-    ' J80: finishing a production adds the made units to the item's stock and takes its recipe's raw items out,
+    ' Finishing a production adds the made units to the item's stock and takes its recipe's raw items out,
     ' from the stock after a purchase of the raw item and a sale of the product.
     <Fact>
     Public Sub FinishProduction()
@@ -968,7 +968,7 @@ Public Class MastersTests
         Assert.Equal(9, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
     End Sub
 
-    ' J80: a finished batch, made after an earlier one, is logged in the stock ledger under its own number;
+    ' A finished batch, made after an earlier one, is logged in the stock ledger under its own number;
     ' showing it again and pressing Ctrl+S saves nothing a second time.
     <Fact>
     Public Sub FinishedBatchLedgerAndShow()
@@ -1002,7 +1002,7 @@ Public Class MastersTests
         Assert.Equal(8, CInt(Db.Scalar("SELECT CreditDebit FROM tblInventory WHERE Item = " & raw)))
     End Sub
 
-    ' J95: the contact list's "Send SMS" sends the typed message to the selected contact through the company's SMS gateway.
+    ' The contact list's "Send SMS" sends the typed message to the selected contact through the company's SMS gateway.
     <Fact>
     Public Sub BulkSms()
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sms" & Guid.NewGuid().ToString("N"))).FullName
@@ -1024,7 +1024,7 @@ Public Class MastersTests
         Assert.Contains("9811111111", File.ReadAllText(Path.Combine(folder, "sms.log")))
     End Sub
 
-    ' J95: "Send SMS" to two selected contacts, one without a number: the other one still gets the whole message
+    ' "Send SMS" to two selected contacts, one without a number: the other one still gets the whole message
     ' (its "&" and "#" included), and the counts are reported.
     <Fact>
     Public Sub BulkSmsPastAContactWithoutANumber()

@@ -1,6 +1,6 @@
 Imports LanroVel
 
-' Messaging (issue 22, jobs J29, J44, J53, J108-J116, J135-J138) and the outside servers' stand-ins (issue 25):
+' Messaging and the outside servers' stand-ins:
 ' the SMS gateway, the mail server and the "Recharge Grid" server, each started on 127.0.0.1 and
 ' reached through the program's own settings.
 Public Class MessagingTests
@@ -24,7 +24,7 @@ Public Class MessagingTests
               End Sub)
     End Sub
 
-    ' J138: the SMS gateway settings are asked for and kept in the company's row.
+    ' The SMS gateway settings are asked for and kept in the company's row.
     <Fact>
     Public Sub SmsSettingsAreKeptForTheCompany()
         SaveSmsSettings("http://127.0.0.1:1/sms?to=<MOBNO>&text=<MSG>")
@@ -33,7 +33,7 @@ Public Class MessagingTests
         Assert.Equal("SENT-OK", _SMSRESPONSE)
     End Sub
 
-    ' J44: a sale invoice picked in its list goes by SMS through the company's gateway, with the template's text.
+    ' A sale invoice picked in its list goes by SMS through the company's gateway, with the template's text.
     <Fact>
     Public Sub SaleInvoiceIsSentBySms()
         Using sms = StartSmsGateway()
@@ -45,7 +45,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J44: a customer without a mobile number gets no SMS; the program says so.
+    ' A customer without a mobile number gets no SMS; the program says so.
     <Fact>
     Public Sub SaleInvoiceWithoutMobileIsNotSent()
         Using sms = StartSmsGateway()
@@ -57,7 +57,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J44: the sale invoice goes by e-mail to its customer with its PDF and the template's text.
+    ' The sale invoice goes by e-mail to its customer with its PDF and the template's text.
     <Fact>
     Public Sub SaleInvoiceIsMailedWithItsPdf()
         Using mail = StartMailServer("shop@example.com", "secret")
@@ -72,7 +72,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J44: a wrong mail password is refused by the server and the program shows its error message.
+    ' A wrong mail password is refused by the server and the program shows its error message.
     <Fact>
     Public Sub WrongMailPasswordShowsTheError()
         Using mail = StartMailServer("shop@example.com", "secret")
@@ -86,7 +86,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J53: a receipt picked in its list goes by SMS to its customer with the template's text.
+    ' A receipt picked in its list goes by SMS to its customer with the template's text.
     <Fact>
     Public Sub ReceiptIsSentBySms()
         Using sms = StartSmsGateway()
@@ -99,7 +99,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J53: the receipt list's plain Mail (the receipt only) mails the picked receipt to its customer.
+    ' The receipt list's plain Mail (the receipt only) mails the picked receipt to its customer.
     <Fact>
     Public Sub ReceiptIsMailedFromThePlainMailButton()
         Using mail = StartMailServer("shop@example.com", "secret")
@@ -113,7 +113,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J44, J53: without a template written first, the sale invoice's SMS and the receipt's e-mail go out with the
+    ' Without a template written first, the sale invoice's SMS and the receipt's e-mail go out with the
     ' templates that ship beside the program (here the test host's folder, where no test writes one).
     <Fact>
     Public Sub ShippedTemplatesAreSentWithoutWritingOne()
@@ -130,7 +130,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J29: the POS's current-balance alert sends today's takings by pay type to the company's alert number.
+    ' The POS's current-balance alert sends today's takings by pay type to the company's alert number.
     <Fact>
     Public Sub CurrentBalanceAlertIsSentBySms()
         Using sms = StartSmsGateway()
@@ -144,7 +144,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J99: a contact's balance message carries the Closing Balance of its newest ledger row for the company; its
+    ' A contact's balance message carries the Closing Balance of its newest ledger row for the company; its
     ' mail's PDF is named after the contact.
     <Fact>
     Public Sub BusinessBalanceIsSentBySmsAndMail()
@@ -210,7 +210,7 @@ Public Class MessagingTests
         Return New MailHost With {.Server = server, .Folder = folder}
     End Function
 
-    ' J137: the company's mail settings are saved and used from then on.
+    ' The company's mail settings are saved and used from then on.
     <Fact>
     Public Sub MailSettingsAreKeptForTheCompany()
         SaveMailSettings("localhost", "shop@example.com", "secret")
@@ -220,7 +220,7 @@ Public Class MessagingTests
         Assert.Equal("secret", _EmailPassword)
     End Sub
 
-    ' J135: a template is written with the notify form's fields and kept as the sender reads it.
+    ' A template is written with the notify form's fields and kept as the sender reads it.
     <Fact>
     Public Sub TemplateIsWrittenWithTheNotifyFormsFields()
         Dim fields = Ui.Get(Function()
@@ -239,7 +239,7 @@ Public Class MessagingTests
         Assert.Equal("Total: [Grand Total]", saved.Trim())
     End Sub
 
-    ' J136: the templates list shows what was written and the picked one's text.
+    ' The templates list shows what was written and the picked one's text.
     <Fact>
     Public Sub TemplatesListShowsTheWrittenTemplates()
         WriteTemplate(New List(Of String) From {"CompanyName"}, "Email Receipt", "Thanks from ", "CompanyName")
@@ -254,7 +254,7 @@ Public Class MessagingTests
               End Sub)
     End Sub
 
-    ' J108-J116: each period report is mailed to the company's alert address with the report's PDF and
+    ' Each period report is mailed to the company's alert address with the report's PDF and
     ' its template's totals, as the report's Mail button does it (each on a day of its own).
     <Theory>
     <InlineData("frmSalesItemwiseReport", "XtraReport2", "Sales ItemWise", "Sales Item Wise Report", "Sale Invoice", "Sale Invoice Item List", 1)>
@@ -290,7 +290,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J108-J116: a date-wise report's mailed IGST total is the sum of its lines' IGST, not of their CGST.
+    ' A date-wise report's mailed IGST total is the sum of its lines' IGST, not of their CGST.
     <Theory>
     <InlineData("frmSalesDatewiseReport", "Sales DateWise", "Sale Invoice", "Sale Invoice Item List")>
     <InlineData("frmSalesReturnDatewiseReport", "Sales Return DateWise", "Sale_Invoice_Return", "Sale_Invoice_ReturnList")>
@@ -308,7 +308,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J108-J116: a report mail that fails (here its template is missing) shows the error and closes its window.
+    ' A report mail that fails (here its template is missing) shows the error and closes its window.
     <Fact>
     Public Sub FailedReportMailShowsTheErrorAndCloses()
         Environment.CurrentDirectory = Work
@@ -317,7 +317,7 @@ Public Class MessagingTests
         Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
     End Sub
 
-    ' J154: the API setting form logs in to the Recharge Grid and keeps the account in the registry.
+    ' The API setting form logs in to the Recharge Grid and keeps the account in the registry.
     <Fact>
     Public Sub RechargeGridLogInKeepsTheAccount()
         Dim log = Path.Combine(Work, "grid.log")
@@ -332,7 +332,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J154: a wrong key is refused by the server and the account is not kept.
+    ' A wrong key is refused by the server and the account is not kept.
     <Fact>
     Public Sub RechargeGridRefusesAWrongKey()
         Dim log = Path.Combine(Work, "grid.log")
@@ -347,7 +347,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J154: the main window's "Start Link" logs in with the kept account, keeps the link started for the next start and
+    ' The main window's "Start Link" logs in with the kept account, keeps the link started for the next start and
     ' enables "Stop Link", which stops it.
     <Fact>
     Public Sub RechargeGridLinkStartsAndStops()
@@ -369,7 +369,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' J155: the connection log shows what the Recharge Grid link wrote, newest first.
+    ' The connection log shows what the Recharge Grid link wrote, newest first.
     <Fact>
     Public Sub RechargeGridLogIsShown()
         Dim port = Hosts.FreePort()

@@ -102,7 +102,7 @@ Public Class PosTests
         panel.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(panel, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
-    ' J13: the shift opens with an Opening row of the user in Staff_Master.
+    ' The shift opens with an Opening row of the user in Staff_Master.
     <Fact>
     Public Sub OpenACounterShift()
         Dim pos = OpenCounter()
@@ -111,13 +111,13 @@ Public Class PosTests
         Assert.NotEqual(0, CInt(Db.Scalar("select count(*) from Staff_Master where Type = 'Opening' and UserName = '" & _UserName & "'")))
     End Sub
 
-    ' J13: "No" to the opening amount of a counter's first shift quits, as it does for a later shift.
+    ' "No" to the opening amount of a counter's first shift quits, as it does for a later shift.
     <Fact>
     Public Sub DecliningTheFirstShiftQuits()
         Assert.Equal(0, OwnDomain.Make(Nothing).DeclineTheFirstShift(Db.ConnectionString))
     End Sub
 
-    ' J14: two tiles tapped make two lines; a second tap on one adds to its quantity.
+    ' Two tiles tapped make two lines; a second tap on one adds to its quantity.
     <Fact>
     Public Sub BuildABill()
         Dim pos = OpenCounter()
@@ -132,7 +132,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J15: with quick customer on, "New" opens the quick form; the customer it saves is the company's,
+    ' With quick customer on, "New" opens the quick form; the customer it saves is the company's,
     ' in its state, and the bill's customer list has it.
     <Fact>
     Public Sub QuickAddACustomer()
@@ -159,7 +159,7 @@ Public Class PosTests
         Assert.Contains("Ravi", Ui.Get(Function() pos.DrateNex_OfficeDataSet.Business.Select(Function(b) CStr(b("Business Name"))).ToList()))
     End Sub
 
-    ' J16: "DISCOUNT" asks the amount in its flyout; the bill's net is the total less the discount.
+    ' "DISCOUNT" asks the amount in its flyout; the bill's net is the total less the discount.
     <Fact>
     Public Sub GiveABillDiscount()
         Dim pos = OpenCounter()
@@ -180,7 +180,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J14: the search box narrows the item tiles to the names with the typed text; emptied, it shows them all.
+    ' The search box narrows the item tiles to the names with the typed text; emptied, it shows them all.
     <Fact>
     Public Sub SearchTheItemsByName()
         Dim pos = OpenCounter()
@@ -193,7 +193,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J14: an item past its expiry date is still added to the bill, with a warning.
+    ' An item past its expiry date is still added to the bill, with a warning.
     <Fact>
     Public Sub AddAnExpiredItem()
         SeedItems()
@@ -210,7 +210,7 @@ Public Class PosTests
         End Try
     End Sub
 
-    ' J15: a line taken for a customer of another state is charged CGST and SGST once a customer of the
+    ' A line taken for a customer of another state is charged CGST and SGST once a customer of the
     ' company's state is picked instead.
     <Fact>
     Public Sub PickACustomerOfTheSameStateAfterOneOfAnother()
@@ -235,7 +235,7 @@ Public Class PosTests
         End Try
     End Sub
 
-    ' J15: a customer picked for the bill gives it his GST number and role, also after another customer of the
+    ' A customer picked for the bill gives it his GST number and role, also after another customer of the
     ' same state.
     <Fact>
     Public Sub PickACustomerOfTheSameState()
@@ -256,7 +256,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J14: with a price category on, a tile of the second layout bills the item at the category's price.
+    ' With a price category on, a tile of the second layout bills the item at the category's price.
     <Fact>
     Public Sub BillAtTheCategoryPriceOnTheSecondLayout()
         Session.SignInAsAdmin()
@@ -277,7 +277,7 @@ Public Class PosTests
         End Try
     End Sub
 
-    ' J23: "Reset Kot No" sets the company's KOT number back to 0 and drops its parked orders and KOTs.
+    ' "Reset Kot No" sets the company's KOT number back to 0 and drops its parked orders and KOTs.
     <Fact>
     Public Sub ResetTheKotNumber()
         Dim pos = OpenCounter()
@@ -301,12 +301,12 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J20: "Order" writes the KOT with its lines and parks the bill; the screen is cleared.
+    ' "Order" writes the KOT with its lines and parks the bill; the screen is cleared.
     <Fact>
     Public Sub SendAnOrderToTheKitchen()
         Dim pos = OpenCounter()
         Dim before = CInt(Db.Scalar("select count(*) from Park"))
-        ' the kitchen printer set up as J89 keeps it: the Kitchen queue
+        ' the kitchen printer set up in its master keeps it: the Kitchen queue
         File.WriteAllText(Application.StartupPath & "\KitchenPrinter.txt", "Kitchen")
         Dim pdfs = PdfsIn("PDF/Kitchen")
         OrderTwoItems(pos)
@@ -325,7 +325,7 @@ Public Class PosTests
         Assert.Contains("Samosa", Printed("PDF/Kitchen", pdfs, "Tea"))
     End Sub
 
-    ' J21: the parked order is unparked from "View Order": its lines and total are back on the bill.
+    ' The parked order is unparked from "View Order": its lines and total are back on the bill.
     <Fact>
     Public Sub UnparkAnOrder()
         Dim pos = OpenCounter()
@@ -350,7 +350,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J21: the Delete cell of a parked order in "View Order" (its in-cell button, double-clicked) drops the park and its lines.
+    ' The Delete cell of a parked order in "View Order" (its in-cell button, double-clicked) drops the park and its lines.
     <Fact>
     Public Sub DeleteAParkedOrder()
         Dim pos = OpenCounter()
@@ -373,7 +373,7 @@ Public Class PosTests
         Return c.Controls.Cast(Of Control)().SelectMany(Function(k) If(TypeOf k Is DevExpress.XtraEditors.BaseEdit, {k}, Editors(k)))
     End Function
 
-    ' J22: "View Table" picks the table T1; its order is parked on the table, which turns "Running Table";
+    ' "View Table" picks the table T1; its order is parked on the table, which turns "Running Table";
     ' picking T1 again brings the order back on the bill.
     <Fact>
     Public Sub OrderForATable()
@@ -405,7 +405,7 @@ Public Class PosTests
               End Sub, 60)
     End Sub
 
-    ' J18: the unparked order is printed as a paid bill: a Sale Invoice with its lines, the park gone, the
+    ' The unparked order is printed as a paid bill: a Sale Invoice with its lines, the park gone, the
     ' bill printed on the default printer (the PDF queue).
     <Fact>
     Public Sub PrintAnUnparkedBill()
@@ -442,7 +442,7 @@ Public Class PosTests
         Return park
     End Function
 
-    ' J26: with the bill layout chosen in the POS settings, "Last Billing Record" lists today's bills;
+    ' With the bill layout chosen in the POS settings, "Last Billing Record" lists today's bills;
     ' "Print" prints the unpaid bill again, on the default printer, and its pay button settles it in cash.
     <Fact>
     Public Sub ReprintAndSettleALastBill()
@@ -479,7 +479,7 @@ Public Class PosTests
         Assert.Equal("Cash", CStr(Db.Scalar("select PayType from Payment_Option where Invoice_ID = '" & invoice & "'")))
     End Sub
 
-    ' J30: a layout picked in the LayOut list (the Down key picks the next one, as a pick from the drop-down
+    ' A layout picked in the LayOut list (the Down key picks the next one, as a pick from the drop-down
     ' does) shows the tile panel of that layout.
     <Fact>
     Public Sub TheLayoutPickedShowsItsTiles()
@@ -493,7 +493,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J30: the print template chosen under "Options" is the one the counter shows (each choice's first word
+    ' The print template chosen under "Options" is the one the counter shows (each choice's first word
     ' beside its circle) and keeps at its next opening.
     <Fact>
     Public Sub ThePrintTemplateChosenIsKept()
@@ -508,7 +508,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J26: "Last Billing Record" searched by the bill number lists that bill alone; "Cash -> Wallet" turns
+    ' "Last Billing Record" searched by the bill number lists that bill alone; "Cash -> Wallet" turns
     ' its cash payment and receipt into wallet ones and takes the cash off the counter; "Wallet -> Cash" back.
     ' Two bills are paid on the one screen: the second is a bill of its own.
     <Fact>
@@ -552,7 +552,7 @@ Public Class PosTests
         Assert.Equal(35.0, CDbl(Db.Scalar(counter & "'Wallet To Cash' and Cr_Dr = 'CR'")))
     End Sub
 
-    ' J28: "Report" lists the user's cash rows of the counter: the shift's opening and the bill's cash.
+    ' "Report" lists the user's cash rows of the counter: the shift's opening and the bill's cash.
     <Fact>
     Public Sub ShowMyShiftReport()
         Dim pos = OpenCounter()
@@ -576,7 +576,7 @@ Public Class PosTests
         Assert.Contains("BUY|" & invoice & "|35", rows)
     End Sub
 
-    ' J19: with the payment option on, "Print" opens the payment panel; 20 in cash and 15 by cheque make
+    ' With the payment option on, "Print" opens the payment panel; 20 in cash and 15 by cheque make
     ' the bill's 35 and "Submit" saves the sale with one payment row for each.
     <Fact>
     Public Sub SplitThePayment()
@@ -608,7 +608,7 @@ Public Class PosTests
         Ui.Do(Sub() pos.ChkPayOption.Checked = False)
     End Sub
 
-    ' J19: a bill of 35 paid as 0.1, 32.2 and 2.7 is paid to the cent (the sum in Double is
+    ' A bill of 35 paid as 0.1, 32.2 and 2.7 is paid to the cent (the sum in Double is
     ' 35.00000000000001): "Submit" saves the sale and says no "Amount Not Same".
     <Fact>
     Public Sub PayInCentsThatAddUpToTheBill()
@@ -633,7 +633,7 @@ Public Class PosTests
         Assert.Equal(before + 1, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
     End Sub
 
-    ' J19: a bill paid as 20 and then 15 in cash writes two cash rows in the counter's cash, the second
+    ' A bill paid as 20 and then 15 in cash writes two cash rows in the counter's cash, the second
     ' numbered after the first and opening with its closing.
     <Fact>
     Public Sub TwoCashPaymentsFollowEachOther()
@@ -659,7 +659,7 @@ Public Class PosTests
         Assert.Equal(CDbl(Db.Scalar("select Closing_Amount " & row & "20")), CDbl(Db.Scalar("select Opening_Amount " & row & "15")))
     End Sub
 
-    ' J19: a bill of the customer Visitor paid as 20 in cash and 15 by cheque: the sale takes 35 off the
+    ' A bill of the customer Visitor paid as 20 in cash and 15 by cheque: the sale takes 35 off the
     ' customer's balance of 100, and each payment adds to the balance the one before it left.
     <Fact>
     Public Sub TwoPaymentsOfACustomerFollowEachOther()
@@ -691,7 +691,7 @@ Public Class PosTests
         Assert.Equal({100.0, 65.0, 85.0, 100.0}, balances.ToArray())
     End Sub
 
-    ' J19 at a counter where the user has no cash row yet: a bill paid in cash still writes its cash row,
+    ' A cash sale at a counter where the user has no cash row yet: a bill paid in cash still writes its cash row,
     ' opening at 0.
     <Fact>
     Public Sub PayCashAtACounterWithoutCashRows()
@@ -719,7 +719,7 @@ Public Class PosTests
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Staff_Master where Type = 'BUY' and Doc_No = '" & invoice & "' and Opening_Amount = 0 and Closing_Amount = 35")))
     End Sub
 
-    ' J24: "Staff Manage" keeps the counter's cash: a deposit of 100 and a withdrawal of 30 move the
+    ' "Staff Manage" keeps the counter's cash: a deposit of 100 and a withdrawal of 30 move the
     ' closing cash by 70; an adjustment with a wrong adjust password is refused and adds no row.
     <Fact>
     Public Sub MoveCounterCash()
@@ -767,7 +767,7 @@ Public Class PosTests
         EditorsTests.ClickItem(item)
     End Sub
 
-    ' J33: the kitchen lists the order's pending lines; "+1" makes Tea ready, "Kot N Complate" completes
+    ' The kitchen lists the order's pending lines; "+1" makes Tea ready, "Kot N Complate" completes
     ' the KOT with all its lines, and the pending list no longer shows it.
     <Fact>
     Public Sub CompleteAKotInTheKitchen()
@@ -789,7 +789,7 @@ Public Class PosTests
         Assert.Equal(0, Ui.Get(Function() Enumerable.Range(0, kot.GridView2.DataRowCount).Count(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.colInvoiceID)) = park)))
     End Sub
 
-    ' J33: a completed KOT, reopened by Minus on a line in the "Complate" list or by "Kot N Pending", is listed as
+    ' A completed KOT, reopened by Minus on a line in the "Complate" list or by "Kot N Pending", is listed as
     ' pending with no end time, nor have its lines one.
     <Fact>
     Public Sub ReopenAKotInTheKitchen()
@@ -821,7 +821,7 @@ Public Class PosTests
         Assert.Equal({"", ""}, Ui.Get(Function() rows().Select(Function(r) CStr(kot.GridView2.GetRowCellValue(r, kot.ColEnd_date))).ToArray()))
     End Sub
 
-    ' J34: "Pending Item Report" totals the items still to cook, ordered against done.
+    ' "Pending Item Report" totals the items still to cook, ordered against done.
     <Fact>
     Public Sub ReportThePendingKotItems()
         Dim pos = OpenCounter()
@@ -896,7 +896,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J35 and J36: the captain's pick-up order of two tiles goes to the kitchen as a KOT with its lines
+    ' The captain's pick-up order of two tiles goes to the kitchen as a KOT with its lines
     ' and is parked; the screen shows the KOT among the order type's tiles.
     <Fact>
     Public Sub TakeACaptainOrder()
@@ -913,7 +913,7 @@ Public Class PosTests
         Assert.Contains(kotNo, Ui.Get(Function() Enumerable.Range(0, cap.TileView3.DataRowCount).Select(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No"))).ToList()))
     End Sub
 
-    ' J35: a weighed item (no scale here: its weight is typed, 0.5) is ordered at its weight and charged at its rate
+    ' A weighed item (no scale here: its weight is typed, 0.5) is ordered at its weight and charged at its rate
     ' per unit: the parked line keeps 0.5 and 20 x 0.5.
     <Fact>
     Public Sub TakeACaptainOrderOfAWeighedItem()
@@ -933,7 +933,7 @@ Public Class PosTests
         End Try
     End Sub
 
-    ' J35: a second tap on a weighed item whose weight dialog is closed with no weight leaves its line as it was.
+    ' A second tap on a weighed item whose weight dialog is closed with no weight leaves its line as it was.
     <Fact>
     Public Sub CloseTheWeightDialogOfACaptainsWeighedItem()
         Session.SignInAsAdmin()
@@ -953,7 +953,7 @@ Public Class PosTests
         End Try
     End Sub
 
-    ' J35: a line taken for a customer of another state is charged CGST and SGST once the customer of the
+    ' A line taken for a customer of another state is charged CGST and SGST once the customer of the
     ' company's state is picked instead.
     <Fact>
     Public Sub PickACaptainsCustomerOfTheSameStateAfterOneOfAnother()
@@ -979,7 +979,7 @@ Public Class PosTests
         End Try
     End Sub
 
-    ' J14: an item priced at the counter whose price prompt is closed empty is billed at its own price.
+    ' An item priced at the counter whose price prompt is closed empty is billed at its own price.
     <Fact>
     Public Sub CloseThePricePromptEmpty()
         Session.SignInAsAdmin()
@@ -997,7 +997,7 @@ Public Class PosTests
         End Try
     End Sub
 
-    ' J37: the captain opens the KOT, "Print" and "Ok" as unpaid: a Sale Invoice of 35 marked UnPaid; the
+    ' The captain opens the KOT, "Print" and "Ok" as unpaid: a Sale Invoice of 35 marked UnPaid; the
     ' parked order and its KOT are gone.
     <Fact>
     Public Sub BillACaptainOrder()
@@ -1025,7 +1025,7 @@ Public Class PosTests
         Assert.Equal(before + 2, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
     End Sub
 
-    ' J37: a table's two KOTs billed one at a time as unpaid are two invoices, each of its own KOT's line, and the
+    ' A table's two KOTs billed one at a time as unpaid are two invoices, each of its own KOT's line, and the
     ' parked order's total keeps only the open KOT's; "Ok" as unpaid with no KOT opened writes no invoice.
     <Fact>
     Public Sub BillATablesKotsOneAtATime()
@@ -1059,8 +1059,8 @@ Public Class PosTests
         Assert.Equal(before + 2, CInt(Db.Scalar("select count(*) from [Sale Invoice]")))
     End Sub
 
-    ' J38: "Preview Report" lists the running order's lines of the order type.
-    ' J28: the captain's day screens open from its ribbon.
+    ' "Preview Report" lists the running order's lines of the order type.
+    ' The captain's day screens open from its ribbon.
     <Fact>
     Public Sub PreviewTheRunningBill()
         Dim cap = OpenCaptain()
@@ -1092,7 +1092,7 @@ Public Class PosTests
         Assert.Equal({"StaffMasterRpt_Pos", "DailyCashCounterReport", "TodaySalesRecord", "CashCounterRecord"}, opened)
     End Sub
 
-    ' J27: the day end keeps the counted cash against the system's and refuses a second day end the same day.
+    ' The day end keeps the counted cash against the system's and refuses a second day end the same day.
     <Fact>
     Public Sub CloseTheDay()
         Dim pos = OpenCounter()
@@ -1118,7 +1118,7 @@ Public Class PosTests
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from DayEndProcess")))
     End Sub
 
-    ' J27 at a counter where the user has no ledger row yet: the day end still writes its row to the counter's ledger.
+    ' The day end at a counter where the user has no ledger row yet: the day end still writes its row to the counter's ledger.
     <Fact>
     Public Sub CloseTheDayAtACounterWithoutLedgerRows()
         Session.SignInAsAdmin()
@@ -1141,7 +1141,7 @@ Public Class PosTests
         Assert.Equal(rows + 1, CInt(Db.Scalar(ledger)))
     End Sub
 
-    ' J17: the line's sales man button picks a sales man in its flyout, the remark button adds a note;
+    ' The line's sales man button picks a sales man in its flyout, the remark button adds a note;
     ' the order sent to the kitchen keeps both on the item's KOT line.
     <Fact>
     Public Sub AssignASalesmanAndARemark()
@@ -1175,7 +1175,7 @@ Public Class PosTests
         Assert.Equal("less sugar", CStr(Db.Scalar("select Remark from Kot_EntryList where [Invoice Code] = " & park)))
     End Sub
 
-    ' J25: "Receipt" takes 50 in cash from the customer: the Receipt row, the counter's cash row, and the
+    ' "Receipt" takes 50 in cash from the customer: the Receipt row, the counter's cash row, and the
     ' receipt printed with its number. Saved empty first, it marks the customer box on the visible form (no scroll bar).
     <Fact>
     Public Sub TakeACustomerPayment()
@@ -1208,7 +1208,7 @@ Public Class PosTests
         Assert.False(scrolls)
     End Sub
 
-    ' J28 and J31: after a paid bill, "Today Sales", "Cash Counter", "Daily Cash Counter" and "DashBorad"
+    ' After a paid bill, "Today Sales", "Cash Counter", "Daily Cash Counter" and "DashBorad"
     ' show the day's bills, sales and counter cash as the saved rows hold them.
     <Fact>
     Public Sub ShowTheDaysFigures()
@@ -1252,7 +1252,7 @@ Public Class PosTests
         Assert.Equal(cashIn.ToString("n2") & "|" & balance.ToString("n2"), shown("daily"))
     End Sub
 
-    ' J32: "Shortcut" shows the shortcut panel and locks the bill's panels; its close button frees them.
+    ' "Shortcut" shows the shortcut panel and locks the bill's panels; its close button frees them.
     <Fact>
     Public Sub ShowTheShortcuts()
         Dim pos = OpenCounter()
@@ -1266,7 +1266,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J30: the duplicate and direct print options are kept: the next counter screen opens with them on.
+    ' The duplicate and direct print options are kept: the next counter screen opens with them on.
     <Fact>
     Public Sub KeepThePrintSettings()
         Dim pos = OpenCounter()
@@ -1284,7 +1284,7 @@ Public Class PosTests
               End Sub)
     End Sub
 
-    ' J33 as the cook presses it: one click on the "+1" button of a line's cell, not focused before, makes the line ready.
+    ' A ready line as the cook presses it: one click on the "+1" button of a line's cell, not focused before, makes the line ready.
     <Fact>
     Public Sub MarkAKitchenLineReadyWithOneClick()
         Dim pos = OpenCounter()

@@ -1,9 +1,9 @@
 Imports LanroVel
 Imports LanroVel.DrateNex_OfficeDataSetTableAdapters
 
-' Reports: the period report screens with their period reports (J108-J116), the expense voucher (J103),
-' the GSTR-1 summary (J131) of a month with sales, by section, with the invoices' figures, the inventory
-' report's item ledger (J121), the monthly GST view (J130), the report designer (J129) and the editors'
+' Reports: the period report screens with their period reports, the expense voucher,
+' the GSTR-1 summary of a month with sales, by section, with the invoices' figures, the inventory
+' report's item ledger, the monthly GST view, the report designer and the editors'
 ' hover help.
 Public Class ReportsTests
     Implements IClassFixture(Of Database)
@@ -74,7 +74,7 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
-    Public Sub Gstr1Summary() ' J131
+    Public Sub Gstr1Summary()
         Dim rows = Ui.Get(Function()
                               Using f As New frmGSTR_1_Summary("March", 2021)
                                   f.Show()
@@ -138,7 +138,7 @@ Public Class ReportsTests
         Return screen
     End Function
 
-    ' J103: the expense list, opened from the main window's ribbon, exports the focused expense's voucher (a .repx
+    ' The expense list, opened from the main window's ribbon, exports the focused expense's voucher (a .repx
     ' layout on the program's own connection) to PDF from its own ribbon page (the item named btnSMS does it).
     <Fact>
     Public Sub ExpenseVoucher()
@@ -166,7 +166,7 @@ Public Class ReportsTests
         Assert.Contains("321", text)
     End Sub
 
-    ' J108-J116: each period report, opened as Startup opens it, shows the month's rows and totals on its
+    ' Each period report, opened as Startup opens it, shows the month's rows and totals on its
     ' grid; its period report, exported to PDF from the focused row, carries the same total.
     <Theory>
     <InlineData("Sales_ItemWise_Report", 1, "Sales", 1200.0)>
@@ -188,7 +188,7 @@ Public Class ReportsTests
         Assert.InRange(text.IndexOf(_CompayName), 0, text.IndexOf("Qty")) ' the report header above the page header
     End Sub
 
-    ' J110, J111, J114: the period report's export, its file dialog cancelled, leaves no wait window over the program.
+    ' The period report's export, its file dialog cancelled, leaves no wait window over the program.
     <Theory>
     <InlineData("Sales_DateWise_Reprot", 2, "TotGrandTot", 1416.0)>
     <InlineData("Sales_Return_ItemWise_Report", 1, "Qty", 5.0)>
@@ -234,9 +234,9 @@ Public Class ReportsTests
         Return screen
     End Function
 
-    ' J107, J117-J120, J122, J123, J126-J128: each grid report, opened from the main window's ribbon, shows the
+    ' Each grid report, opened from the main window's ribbon, shows the
     ' saved documents' figures for the period (or the tea, or Acme) searched; "Export To Excel" writes the same
-    ' rows to the chosen file. (The inventory and salesman reports are J121, J124 and J125.)
+    ' rows to the chosen file.
     <Theory>
     <InlineData("BarButtonItem238", "ctrLedgerReport", "2021-03-01", "ClosingStock", 1, 780.0)>
     <InlineData("BarButtonItem215", "ctrSalesMatrixReport", "2021-03-01", "Quantity", 1, 120.0)>
@@ -277,7 +277,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' J107, J110, J116, J121, J128: the report's "Report" drop-down offers Quick Print, which prints the searched grid on
+    ' The report's "Report" drop-down offers Quick Print, which prints the searched grid on
     ' the default printer (a PDF lands from the PDF queue); the Counter Cash Report's page starts with its title.
     <Theory>
     <InlineData("BarButtonItem238", "ctrLedgerReport")>
@@ -296,7 +296,7 @@ Public Class ReportsTests
         Assert.StartsWith(title, PosTests.Printed("PDF", before, title).Trim())
     End Sub
 
-    ' J116: the purchase date-wise report's "Report" preview prints the searched rows under the report's title, every
+    ' The purchase date-wise report's "Report" preview prints the searched rows under the report's title, every
     ' figure whole, with the footer's totals under them.
     <Fact>
     Public Sub PurchaseDateWisePrinted()
@@ -317,7 +317,7 @@ Public Class ReportsTests
         Next
     End Sub
 
-    ' J121: the inventory report shows the item's stock after its last ledger row, as the inventory does; a
+    ' The inventory report shows the item's stock after its last ledger row, as the inventory does; a
     ' double-click on the item opens its stock ledger with its rows.
     <Fact>
     Public Sub InventoryItemLedger()
@@ -335,7 +335,7 @@ Public Class ReportsTests
         Assert.Equal({0, 0, 100, 20, 10}, sold.ToArray())
     End Sub
 
-    ' J121: the inventory report opened again takes the place of its ribbon category; no second one piles up.
+    ' The inventory report opened again takes the place of its ribbon category; no second one piles up.
     <Fact>
     Public Sub InventoryReportOpenedTwiceKeepsOneCategory()
         Open("inventory_Report")
@@ -343,7 +343,7 @@ Public Class ReportsTests
         Assert.Equal(1, Ui.Get(Function() MainForm.RibbonControl1.PageCategories.Where(Function(p) p.Name = "ctrInventoryReport").Count()))
     End Sub
 
-    ' J121, J128: "zzz" typed key by key in the report's filter row stays in its cell and leaves no row; Clear Filter
+    ' "zzz" typed key by key in the report's filter row stays in its cell and leaves no row; Clear Filter
     ' empties the filter row's cells and shows every row again.
     <Theory>
     <InlineData("BarButtonItem232", "ctrInventoryReport")>
@@ -361,7 +361,7 @@ Public Class ReportsTests
         Assert.Equal(rows, Ui.Get(Function() CInt(Part(screen, "GridView1").RowCount)))
     End Sub
 
-    ' J130: the monthly GST view, opened from its ribbon item, for 2021 and March: the month's sales tax on
+    ' The monthly GST view, opened from its ribbon item, for 2021 and March: the month's sales tax on
     ' its grid and pie, and the difference of sales and purchase tax.
     <Fact>
     Public Sub MonthlyGst()
@@ -386,7 +386,7 @@ Public Class ReportsTests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
-    ' J129: the report designer, opened from the ribbon for the receipt's layout, lists its fields; a label's
+    ' The report designer, opened from the ribbon for the receipt's layout, lists its fields; a label's
     ' text changed in the list and saved lands in the layout file.
     <Fact>
     Public Sub ReportDesigner()
@@ -419,7 +419,7 @@ Public Class ReportsTests
         Assert.Equal(shown, saved.Root.Elements("Band").Elements().Sum(Function(e) If(e.Name.LocalName = "Table", e.Elements("Row").Elements("Cell").Count(), 1)))
     End Sub
 
-    ' J129: "Design POS Invoice" and "Design Ledger" open the layouts that ship for them with their fields.
+    ' "Design POS Invoice" and "Design Ledger" open the layouts that ship for them with their fields.
     <Fact>
     Public Sub PosInvoiceAndLedgerLayoutsAreDesigned()
         For Each entry In {("BarButtonItem175", "[Item Name]"), ("BarButtonItem159", "[Closing Balance]")}

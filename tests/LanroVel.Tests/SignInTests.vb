@@ -1,6 +1,6 @@
 Imports LanroVel
 
-' J03/J04: the admin of a first start signs in and chooses the company; a wrong password is refused.
+' The admin of a first start signs in and chooses the company; a wrong password is refused.
 Public Class SignInTests
     Implements IClassFixture(Of Database)
 

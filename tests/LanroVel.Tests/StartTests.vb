@@ -2,8 +2,8 @@ Imports System.Globalization
 Imports LanroVel
 Imports DevExpress.XtraBars.Docking2010.Customization
 
-' The start: the main window (J01), the mode choice (J03), the trial and activation (J05, J06), About (J07),
-' the first-run screens (J08), the database at start (J09), the backup prompt (J10) and the exit (J12).
+' The start: the main window, the mode choice, the trial and activation, About,
+' the first-run screens, the database at start, the backup prompt and the exit.
 Public Class StartTests
     Implements IClassFixture(Of Database)
 
@@ -26,7 +26,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub TheMainWindowOpensWithItsBrandAndRibbon() ' J01
+    Public Sub TheMainWindowOpensWithItsBrandAndRibbon()
         Ui.Do(Sub()
                   _ProductCompanyName = Nothing
                   WaitStop()
@@ -42,7 +42,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub EachModeIsChosenThenSignedIn() ' J03
+    Public Sub EachModeIsChosenThenSignedIn()
         For Each pick In {("btnPos", "P"), ("SimpleButton4", "A"), ("btnKot", "K"), ("btnCaptain", "C"), ("SimpleButton1", "M")}
             Ui.Reset()
             ManagementState = "M"
@@ -61,7 +61,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub WelcomeAndWhatsNewAreShownOnce() ' J08
+    Public Sub WelcomeAndWhatsNewAreShownOnce()
         Dim saved = {CStr(getreg(_ProductName, "welcome")), CStr(getreg(_ProductName, "whatsnew"))}
         Try
             OwnDomain.Restore({"", ""}, {"welcome", "whatsnew"})
@@ -81,7 +81,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub TheTrialCountsItsDaysFromTheFirstRun() ' J05
+    Public Sub TheTrialCountsItsDaysFromTheFirstRun()
         Dim saved = OwnDomain.Keys.Select(Function(k) CStr(getreg(_ProductName, k))).ToArray()
         Try
             ' A first run starts the trial today: start-up goes on without asking for activation.
@@ -113,7 +113,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub AnEndedTrialStopsTheStartAndActivationIsRefused() ' J05, J06
+    Public Sub AnEndedTrialStopsTheStartAndActivationIsRefused()
         Dim port = Hosts.FreePort()
         Using server = Process.Start(New ProcessStartInfo("dotnet", $"""{MessagingTests.StandIn("LicenseServer")}"" {port}") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Hosts.WaitForPort(port)
@@ -133,18 +133,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub GoToManagementFromAPosStartShowsTheMainWindow() ' J11
+    Public Sub GoToManagementFromAPosStartShowsTheMainWindow()
         Assert.Equal({"1", "True"}, OwnDomain.Make(Nothing).GoToManagementFromAPosStart(Db.ConnectionString))
     End Sub
 
     <Fact>
-    Public Sub ClosingSelectModeEndsTheProgram() ' J12
+    Public Sub ClosingSelectModeEndsTheProgram()
         Dim result = OwnDomain.Make(Nothing).ExitFromSelectMode()
         Assert.Equal({"0", "True"}, result)
     End Sub
 
     <Fact>
-    Public Sub TheRememberedConnectionIsUsedAtTheNextStart() ' J02
+    Public Sub TheRememberedConnectionIsUsedAtTheNextStart()
         ' Connect To Master takes a PC name without a port: the SQL Server stand-in on its usual one.
         Dim data = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sql" & Guid.NewGuid().ToString("N"))).FullName
         Using server = Hosts.Start("dotnet", $"""{MessagingTests.StandIn("SqlServer")}"" --port 1433 --data ""{data}"" --user sa --password Secret1")
@@ -167,7 +167,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub EnterInConnectToMasterConnects() ' J02
+    Public Sub EnterInConnectToMasterConnects()
         ' The PC name without a port: the SQL Server stand-in on its usual one. The settings the connection saves
         ' are kept apart, as for the remembered connection.
         Dim data = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sql" & Guid.NewGuid().ToString("N"))).FullName
@@ -197,7 +197,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub ASecondStartFindsTheDatabaseInPlace() ' J09
+    Public Sub ASecondStartFindsTheDatabaseInPlace()
         ' The fixture's database had its first start; the program reads the script beside itself.
         Dim beside = Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Database")).FullName
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Schema.sql"), Path.Combine(beside, "Schema.sql"), True)
@@ -214,7 +214,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub TheStartOffersABackupIntoTheCompanysFolder() ' J10
+    Public Sub TheStartOffersABackupIntoTheCompanysFolder()
         Session.SignInAsAdmin()
         ' No folder set for the company: nothing to back up into.
         Dim label = "", enabled = True
@@ -248,7 +248,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub AboutShowsTheTrialsEnd() ' J07
+    Public Sub AboutShowsTheTrialsEnd()
         AccountTests.Answer(Of About)(Sub(f) AboutText = f.LabelControl9.Text)
         Ui.Do(Sub()
                   Using host As New Form, info As New Info
@@ -329,7 +329,7 @@ Public Class OwnDomain
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
-    ' J12: SelectMode's "Close" ends the program: every window, the main one too, is closed.
+    ' SelectMode's "Close" ends the program: every window, the main one too, is closed.
     ' Returns the windows left open and whether the main window is gone.
     Public Function ExitFromSelectMode() As String()
         Environment.CurrentDirectory = AccountTests.ProgramFolder()
@@ -350,7 +350,7 @@ Public Class OwnDomain
         Return {CStr(left), CStr(gone)}
     End Function
 
-    ' J13: the counter's first shift, its opening amount of 0 answered No. Returns the windows left open.
+    ' The counter's first shift, its opening amount of 0 answered No. Returns the windows left open.
     Public Function DeclineTheFirstShift(connection As String) As Integer
         Environment.CurrentDirectory = AccountTests.ProgramFolder()
         LanroVel.My.Settings("DrateNex_OfficeConnectionString") = connection
@@ -371,7 +371,7 @@ Public Class OwnDomain
         Return left
     End Function
 
-    ' J11: the start as Startup runs it on a master PC's registry of this domain's own, in POS mode, and the counter's
+    ' The start as Startup runs it on a master PC's registry of this domain's own, in POS mode, and the counter's
     ' "Go to Management". Returns how often Connect To Master opened (a second time it is cancelled) and whether the
     ' main window shows.
     Public Function GoToManagementFromAPosStart(connection As String) As String()
@@ -421,7 +421,7 @@ Public Class OwnDomain
         Return {CStr(connects), CStr(shown)}
     End Function
 
-    ' J02: the program run from its entry point (Mono saves its settings with the entry assembly's configuration) on
+    ' The program run from its entry point (Mono saves its settings with the entry assembly's configuration) on
     ' a master PC's registry of this domain's own. With fill, Connect To Master gets the PC name and login typed,
     ' "Remember everything always" ticked and Connect pressed; without, it is left to its Load and closed if it
     ' shows. Welcome and What's New are passed; "What you want?"'s Close ends the program. Returns whether the
@@ -472,7 +472,7 @@ Public Class OwnDomain
         Return connected
     End Function
 
-    ' J05 and J06 in a registry store of this domain's own: the first run 16 days back, past the start's 15
+    ' The trial in a registry store of this domain's own: the first run 16 days back, past the start's 15
     ' days of trial. The start's check shows the activation box, whose "Activate" asks the licence server.
     ' Returns the texts of the message shown, the button after it, how the start ended, the licence after it
     ' and the PC id the box showed.

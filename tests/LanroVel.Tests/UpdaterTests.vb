@@ -1,6 +1,6 @@
 Imports System.IO.Compression
 
-' J158: the updater downloads Update.zip over FTP and unpacks it over its working folder.
+' The updater downloads Update.zip over FTP and unpacks it over its working folder.
 Public Class UpdaterTests
 
     <Fact>

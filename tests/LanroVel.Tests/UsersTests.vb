@@ -1,7 +1,7 @@
 Imports LanroVel
 Imports LanroVel.DrateNex_OfficeDataSetTableAdapters
 
-' Users (J143): the Login table's adapter, as Add_Users and Add_Users_New use it, keeps a new user.
+' Users: the Login table's adapter, as Add_Users and Add_Users_New use it, keeps a new user.
 Public Class UsersTests
     Implements IClassFixture(Of Database)
 
