@@ -20,15 +20,15 @@ Partial Public Class Frm_DeliveryChallan
             s.Append("0")
         Next
 
-        Dim invoicecode As String
+        Dim Code As String
         ' Val reads only leading digits and gives 0 for empty or non-numeric text, so a blank
         ' counter yields 1 as the first number.
-        Dim i As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast"))
+        Dim lastNumber As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast"))
         ' The counter is written back to the current Company row before the code is built. A
         ' Company row must therefore already be current.
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", i + 1)
-        invoicecode = _DeliveryChallanPrefix & String.Format("{0:" & s.ToString & "}", i + 1)
-        Return invoicecode
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", lastNumber + 1)
+        Code = _DeliveryChallanPrefix & String.Format("{0:" & s.ToString & "}", lastNumber + 1)
+        Return Code
 
     End Function
 

@@ -16,7 +16,7 @@ Partial Public Class Frm_DeliveryChallan
 
             Dim cess As Double
             Dim discount As String
-            Dim abs As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
 
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
             Try
@@ -46,19 +46,19 @@ Partial Public Class Frm_DeliveryChallan
                 ' If the flag or the price cannot be read, the catch below falls back to the plain
                 ' selling price.
                 If ((GetFromSearchLookup(sender, "Sell Include Tax")) = True) Then
-                    Dim a As String
-                    Dim b As Double = 0
-                    Dim vgt As Double = 0
+                    Dim rateText As String
+                    Dim calculatedRate As Double = 0
+                    Dim priceWithoutTax As Double = 0
                     ' Removes the discount, then strips IGST out of the tax-inclusive price. Only
                     ' the IGST rate is used here. Example: price 118, discount 10, IGST 18 gives
                     ' 108 / 1.18 = 91.53.
-                    vgt = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    priceWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
                     ' Adds the discount back per unit; quantity was set to 1 above. Continuing the
                     ' example: 10 * 1 + 91.53 = 101.53 becomes the rate.
-                    b = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + vgt), 2)
-                    SetRowValue(GridView1, col1rate, b)
-                    a = b.ToString
-                    GlobalModule.alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + a)
+                    calculatedRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + priceWithoutTax), 2)
+                    SetRowValue(GridView1, col1rate, calculatedRate)
+                    rateText = calculatedRate.ToString
+                    GlobalModule.alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + rateText)
 
                 Else
                     SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))
@@ -308,11 +308,11 @@ Partial Public Class Frm_DeliveryChallan
 
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
-            Dim txtquantity As Double = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
+            Dim quantity As Double = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
             ' A zero quantity skips the whole calculation, because the rate divides by quantity.
-            If txtquantity <> "0" Then
-                Dim row1 As Integer = 0
-                row1 = GridView1.GetRowHandle(GridView1.DataRowCount)
+            If quantity <> "0" Then
+                Dim rowHandle As Integer = 0
+                rowHandle = GridView1.GetRowHandle(GridView1.DataRowCount)
                 ' The entered amount is written first. The total recalculated at the end replaces
                 ' it and can differ by a cent through rounding.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))

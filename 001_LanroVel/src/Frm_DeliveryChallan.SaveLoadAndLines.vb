@@ -26,11 +26,11 @@ Partial Public Class Frm_DeliveryChallan
     End Function
 
     Sub save(ByVal noclose As String)
-        Dim ItemID As Object
-        Dim Month() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+        Dim Id As Object
+        Dim ArrMonths() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
         ' Each line records the quantity being saved as its LastQuantity.
-        For ib As Integer = 0 To GridView1.DataRowCount - 1
-            Me.GridView1.SetRowCellValue(ib, colLastQuantity, Me.GridView1.GetRowCellValue(ib, colQuantity))
+        For i As Integer = 0 To GridView1.DataRowCount - 1
+            Me.GridView1.SetRowCellValue(i, colLastQuantity, Me.GridView1.GetRowCellValue(i, colQuantity))
         Next
         GridView1.EndUpdate()
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Company Code", _CompanyCode)
@@ -46,7 +46,7 @@ Partial Public Class Frm_DeliveryChallan
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Counter_Name", GblCounterName)
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "User_ID", _UserName)
         ' DateTime.Month runs 1 to 12, so it is shifted down by one to index the array.
-        SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Month", Month(DateEdit1.DateTime.Month - 1))
+        SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Month", ArrMonths(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Year", DateEdit1.DateTime.Year())
 
         Try
@@ -72,10 +72,10 @@ Partial Public Class Frm_DeliveryChallan
 
         ' Read after the header update so each line is stamped with the id the saved header row
         ' holds. The header must therefore be saved before the lines.
-        ItemID = GetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "id")
+        Id = GetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "id")
 
-        For id As Integer = 0 To GridView1.DataRowCount - 1
-            Me.GridView1.SetRowCellValue(id, colInvoiceCode, ItemID)
+        For i As Integer = 0 To GridView1.DataRowCount - 1
+            Me.GridView1.SetRowCellValue(i, colInvoiceCode, Id)
         Next
         Try
             Me.Validate()
@@ -93,16 +93,15 @@ Partial Public Class Frm_DeliveryChallan
     Private Sub New_Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim cols() As GridColumn = New GridColumn() {colTotalDiscount, colTaxableValues, colCGSTAmt_, colSGSTAmt_, colIGSTAmt_, colIGSTAmt_, colType, colCESSAmt_, colTotalAmt_}
-        Dim cola() As GridColumn = cols
-        For i As Integer = 0 To cola.Length - 1
-            Dim col As GridColumn = cola(i)
+        For i As Integer = 0 To cols.Length - 1
+            Dim col As GridColumn = cols(i)
             col.AppearanceCell.ForeColor = Color.DarkGray
             col.Image = My.Resources.BuildingBlocksSaveHeader
             ' Example: a field name "Total_Amt" is shown as "Total.Amt".
             col.Caption = col.FieldName.ToString.Replace("_", ".")
         Next
 
-        AddHandler GridControl1.Leave, AddressOf py
+        AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item Name").Visible = True
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Type").Visible = True
@@ -124,8 +123,8 @@ Partial Public Class Frm_DeliveryChallan
             Dim Edit As DevExpress.XtraEditors.LookUpEdit = sender
             ' Any failure, such as no matching row or a missing field, returns "". Callers treat
             ' "" as absent.
-            Dim l As DataRowView = Edit.Properties.GetDataSourceRowByKeyValue(CType(Edit, DevExpress.XtraEditors.BaseEdit).EditValue)
-            Return l(Field)
+            Dim row As DataRowView = Edit.Properties.GetDataSourceRowByKeyValue(CType(Edit, DevExpress.XtraEditors.BaseEdit).EditValue)
+            Return row(Field)
         Catch ex As Exception
             Return ""
         End Try
@@ -269,7 +268,7 @@ Partial Public Class Frm_DeliveryChallan
             SetRowValue(GridView1, colCGSTAmt_, 0)
         End If
         SetRowValue(GridView1, colCESSAmt_, GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS) / 100)
-        Dim R As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
+        Dim taxableLessDiscount As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
         Dim total_tax As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
         SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + total_tax)
     End Sub
@@ -296,19 +295,19 @@ Partial Public Class Frm_DeliveryChallan
             GridView1.FocusedColumn = GridView1.VisibleColumns(0)
             GridView1.ShowEditor()
         Else
-            Dim InvoiceID As Integer
+            Dim HeaderID As Integer
             ' A line without an invoice code belongs to no saved challan, so its ChallanID stays
             ' 0.
             If Convert.ToString(GridView1.GetFocusedRowCellValue(colInvoiceCode)) = "" Then
-                InvoiceID = Nothing
+                HeaderID = Nothing
             Else
-                InvoiceID = GridView1.GetFocusedRowCellValue(colInvoiceCode)
+                HeaderID = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
-            Dim _Delete As New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .ChallanID = InvoiceID}
+            Dim NewDeletedItem As New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .ChallanID = HeaderID}
             ' A zero ChallanID is False, so only lines from a saved challan are recorded as
             ' deleted. Unsaved lines are just removed from the grid.
-            If _Delete.ChallanID Then
-                iDeletedDictionary.Add(_Delete)
+            If NewDeletedItem.ChallanID Then
+                iDeletedDictionary.Add(NewDeletedItem)
             End If
             GridView1.DeleteSelectedRows()
         End If
@@ -338,7 +337,7 @@ Partial Public Class Frm_DeliveryChallan
     End Function
 
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub py(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 End Class

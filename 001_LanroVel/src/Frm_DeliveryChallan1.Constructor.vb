@@ -20,8 +20,8 @@ Partial Public Class Frm_DeliveryChallan1
     ''' loaded and current.
     ''' </summary>
     Public Function GETCODE()
-        Dim str As String
-        Dim strnumbernew As Integer
+        Dim Code As String
+        Dim lastNumber As Integer
         Dim i As Integer
 
         ' s is a form-level field, so it must be cleared or the mask would grow on every call.
@@ -32,16 +32,16 @@ Partial Public Class Frm_DeliveryChallan1
 
         ' Val gives 0 for an empty or non-numeric counter, so a company with no stored value
         ' starts at note 1.
-        strnumbernew = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast"))
+        lastNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast"))
         ' The counter moves up as soon as a code is made, so every call to GETCODE uses up one
         ' number, even if the note is never saved.
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", strnumbernew + 1)
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", lastNumber + 1)
         ' Example: prefix "DC", _InvoiceLength 4 and a stored value of 41 give "DC0042". A number
         ' with more digits than the mask is printed in full, not cut. A length of 0 leaves the
         ' number unpadded.
-        str = _DeliveryChallanPrefix & String.Format("{0:" + s.ToString() + "}", CInt(strnumbernew + 1))
+        Code = _DeliveryChallanPrefix & String.Format("{0:" + s.ToString() + "}", CInt(lastNumber + 1))
 
-        Return str
+        Return Code
     End Function
 
     Private Sub AdvanceTextEdit_SelectedIndexChanged(sender As Object, e As EventArgs) Handles AdvanceTextEdit.SelectedIndexChanged

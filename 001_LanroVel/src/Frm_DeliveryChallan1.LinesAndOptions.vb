@@ -63,7 +63,7 @@ Partial Public Class Frm_DeliveryChallan1
             SetRowValue(GridView1, colCGSTAmt_, 0)
         End If
         SetRowValue(GridView1, colCESSAmt_, GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS) / 100)
-        Dim R As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
+        Dim taxableLessDiscount As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
         Dim total_tax As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
         SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + total_tax)
     End Sub
@@ -81,7 +81,7 @@ Partial Public Class Frm_DeliveryChallan1
     End Sub
 
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub GridControl1_LostFocus(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 
@@ -92,19 +92,19 @@ Partial Public Class Frm_DeliveryChallan1
             GridView1.FocusedColumn = GridView1.VisibleColumns(0)
             GridView1.ShowEditor()
         Else
-            Dim InvoiceID As Integer
+            Dim HeaderID As Integer
             ' A line without an invoice code belongs to no saved challan, so its ChallanID stays
             ' 0.
             If Convert.ToString(GridView1.GetFocusedRowCellValue(colInvoiceCode)) = "" Then
-                InvoiceID = Nothing
+                HeaderID = Nothing
             Else
-                InvoiceID = GridView1.GetFocusedRowCellValue(colInvoiceCode)
+                HeaderID = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
-            Dim _Delete As New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .ChallanID = InvoiceID}
+            Dim NewDeletedItem As New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .ChallanID = HeaderID}
             ' A zero ChallanID is False, so only lines from a saved challan are recorded as
             ' deleted. Unsaved lines are just removed from the grid.
-            If _Delete.ChallanID Then
-                iDeletedDictionary.Add(_Delete)
+            If NewDeletedItem.ChallanID Then
+                iDeletedDictionary.Add(NewDeletedItem)
             End If
             GridView1.DeleteSelectedRows()
         End If
@@ -123,7 +123,7 @@ Partial Public Class Frm_DeliveryChallan1
 
             Dim cess As Double
             Dim discount As String
-            Dim abs As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
 
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
             Try
@@ -153,19 +153,19 @@ Partial Public Class Frm_DeliveryChallan1
                 ' If the flag or the price cannot be read, the catch below falls back to the plain
                 ' selling price.
                 If ((GetFromSearchLookup(sender, "Sell Include Tax")) = True) Then
-                    Dim a As String
-                    Dim b As Double = 0
-                    Dim vgt As Double = 0
+                    Dim rateText As String
+                    Dim calculatedRate As Double = 0
+                    Dim priceWithoutTax As Double = 0
                     ' Removes the discount, then strips IGST out of the tax-inclusive price. Only
                     ' the IGST rate is used here. Example: price 118, discount 10, IGST 18 gives
                     ' 108 / 1.18 = 91.53.
-                    vgt = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    priceWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
                     ' Adds the discount back per unit; quantity was set to 1 above. Continuing the
                     ' example: 10 * 1 + 91.53 = 101.53 becomes the rate.
-                    b = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + vgt), 2)
-                    SetRowValue(GridView1, col1rate, b)
-                    a = b.ToString
-                    GlobalModule.alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + a)
+                    calculatedRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + priceWithoutTax), 2)
+                    SetRowValue(GridView1, col1rate, calculatedRate)
+                    rateText = calculatedRate.ToString
+                    GlobalModule.alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + rateText)
 
                 Else
                     SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))

@@ -39,11 +39,11 @@ Partial Public Class Frm_DeliveryChallan1
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "User_ID", _UserName)
 
         ' Month is stored as the text of the array entry, not as a number.
-        Dim mm = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+        Dim ArrMonths = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
 
 
         ' DateTime.Month runs 1 to 12, so subtract 1 for the index. March (3) reads entry 2.
-        SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Month", mm(DateEdit1.DateTime.Month - 1))
+        SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Month", ArrMonths(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Year", DateEdit1.DateTime.Year)
         ' An error while saving the company row is shown and does not stop the challan save.
         Try
@@ -82,8 +82,8 @@ Partial Public Class Frm_DeliveryChallan1
             ' skips the rest and keeps the form open.
             For i As Integer = 0 To GridView1.DataRowCount - 1
 
-                Dim CustomerRecord As New Delivery_Challan_List
-                With CustomerRecord
+                Dim listRow As New Delivery_Challan_List
+                With listRow
                     .Item = Convert.ToString(GridView1.GetRowCellValue(i, colItem))
                     .Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription))
                     .Type = Convert.ToString(GridView1.GetRowCellValue(i, colType))
@@ -105,7 +105,7 @@ Partial Public Class Frm_DeliveryChallan1
                     .Challan_ID = Convert.ToInt32(Id)
                     .Company_Code = Convert.ToInt32(_CompanyCode)
                     .Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
-                    db.Delivery_Challan_Lists.InsertOnSubmit(CustomerRecord)
+                    db.Delivery_Challan_Lists.InsertOnSubmit(listRow)
                     db.SubmitChanges()
                 End With
             Next
@@ -133,7 +133,7 @@ Partial Public Class Frm_DeliveryChallan1
 
         Next
 
-        AddHandler GridControl1.Leave, AddressOf GridControl1_LostFocus
+        AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
 
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
 
@@ -151,10 +151,10 @@ Partial Public Class Frm_DeliveryChallan1
         RepositoryItemSearchLookUpEdit1.View.OptionsBehavior.AutoExpandAllGroups = True
 
         If globamode = Mode.ChangeAttenstion Then
-            Dim jk As New DataClasses1DataContext()
-            Dim gg = (From i In jk.Sale_Invoices Where i.id = EditRecordID).OrderByDescending(Function(i) i.id).FirstOrDefault()
+            Dim db As New DataClasses1DataContext()
+            Dim invoice = (From i In db.Sale_Invoices Where i.id = EditRecordID).OrderByDescending(Function(i) i.id).FirstOrDefault()
 
-            If gg IsNot Nothing Then
+            If invoice IsNot Nothing Then
 
 
                 ' The copy gets today's dates, not the invoice's dates.
@@ -163,18 +163,18 @@ Partial Public Class Frm_DeliveryChallan1
 
                 ' The invoice's Business_Name holds a business id as text. Val reads its leading
                 ' number, and the match is limited to the current company.
-                Dim jkas = (From i In jk.linqBusinesses Where CDbl(i.id) = Val(gg.Business_Name) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault()
+                Dim business = (From i In db.linqBusinesses Where CDbl(i.id) = Val(invoice.Business_Name) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault()
 
-                If jkas IsNot Nothing Then
-                    TextEdit2.Text = jkas.Business_Name
+                If business IsNot Nothing Then
+                    TextEdit2.Text = business.Business_Name
                 End If
 
-                ReferenceTextEdit.Text = gg.Reference
-                AdvanceTextEdit.EditValue = gg.Advance
-                TextEdit6.Text = gg.Eco__Merchant_Id
-                TextEdit5.Text = gg.Eco__Ope__GSTTin
-                TextEdit4.Text = gg.Shipping_Address
-                TextEdit3.Text = gg.Billing_Address
+                ReferenceTextEdit.Text = invoice.Reference
+                AdvanceTextEdit.EditValue = invoice.Advance
+                TextEdit6.Text = invoice.Eco__Merchant_Id
+                TextEdit5.Text = invoice.Eco__Ope__GSTTin
+                TextEdit4.Text = invoice.Shipping_Address
+                TextEdit3.Text = invoice.Billing_Address
 
 
                 Sale_Invoice_Item_ListTableAdapter.Fill(DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, EditRecordID)
@@ -193,9 +193,9 @@ Partial Public Class Frm_DeliveryChallan1
     ''' </summary>
     Function LookUpColumn(sender As Object, Field As String) As String
         Try
-            Dim obj As DevExpress.XtraEditors.LookUpEdit = CType(sender, DevExpress.XtraEditors.LookUpEdit)
-            Dim drv As System.Data.DataRowView = CType(obj.Properties.GetDataSourceRowByKeyValue(obj.EditValue), System.Data.DataRowView)
-            Return drv(Field)
+            Dim Edit As DevExpress.XtraEditors.LookUpEdit = CType(sender, DevExpress.XtraEditors.LookUpEdit)
+            Dim row As System.Data.DataRowView = CType(Edit.Properties.GetDataSourceRowByKeyValue(Edit.EditValue), System.Data.DataRowView)
+            Return row(Field)
         Catch ex As Exception
             Return ""
         End Try

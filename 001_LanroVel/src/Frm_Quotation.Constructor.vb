@@ -17,13 +17,13 @@ Partial Public Class Frm_Quotation
         Next
         ' The number comes from the current row of CompanyBindingSource, so the company table must
         ' be filled and positioned before this runs.
-        Dim Length As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last"))
+        Dim lastNumber As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last"))
         ' The counter is moved forward before the code is built, so each call takes the next
         ' number in the sequence.
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", Length + 1)
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", lastNumber + 1)
         ' With _InvoiceLength 5 and Qt_Last 41, s holds "00000" and the code is _QTPrefix &
         ' "00042". Zero padding only sets a minimum width, so 123456 keeps all six digits.
-        Dim Code As String = _QTPrefix & String.Format("{0:" & s.ToString & "}", Length + 1)
+        Dim Code As String = _QTPrefix & String.Format("{0:" & s.ToString & "}", lastNumber + 1)
         Return Code
     End Function
 

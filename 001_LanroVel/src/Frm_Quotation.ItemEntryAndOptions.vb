@@ -13,10 +13,10 @@ Partial Public Class Frm_Quotation
 
         If DxValidationProvider1.Validate Then
 
-            Dim TOTAL_DISCOUNT As String
+            Dim discount As String
             Dim EXPIRE_DATE As Date
-            Dim PosCode As String
-            PosCode = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String
+            itemText = GridView1.GetFocusedRowCellDisplayText(colItem)
 
 
             GlobalModule.SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
@@ -35,9 +35,9 @@ Partial Public Class Frm_Quotation
             GlobalModule.SetRowValue(GridView1, colhsn_sac, GetFromSearchLookup(sender, "HSN/SAC"))
 
             GlobalModule.SetRowValue(GridView1, colQuantity, 1)
-            TOTAL_DISCOUNT = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+            discount = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
             ' An empty discount is stored as 0 so the rate arithmetic below has a number.
-            If TOTAL_DISCOUNT = "" Then
+            If discount = "" Then
                 GlobalModule.SetRowValue(GridView1, col1discount, 0.0)
             Else
                 GlobalModule.SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))
@@ -45,21 +45,21 @@ Partial Public Class Frm_Quotation
 
             Try
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim hh As String
-                    Dim QTY As Double = 0.0
+                    Dim rateText As String
+                    Dim calculatedRate As Double = 0.0
 
-                    Dim RATE As Double = 0.0
+                    Dim priceWithoutTax As Double = 0.0
                     ' Strips tax from a tax-inclusive selling price using IGST alone, even when
                     ' CGST/SGST are shown. For example, price 123, discount 5, IGST 18 gives (123
                     ' − 5) / 1.18 = 100.
-                    RATE = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GlobalModule.GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
-                    ' Despite its name, QTY holds the unit rate. It adds the discount back on top
+                    priceWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GlobalModule.GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    ' The unit rate adds the discount back on top
                     ' of the tax-free price: 5 × 1 + 100 = 105.00. Quantity is always 1 here, set
                     ' just above.
-                    QTY = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1discount) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) + (RATE)), 2)
-                    GlobalModule.SetRowValue(GridView1, col1rate, QTY)
-                    hh = QTY.ToString
-                    GlobalModule.alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + hh)
+                    calculatedRate = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1discount) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) + (priceWithoutTax)), 2)
+                    GlobalModule.SetRowValue(GridView1, col1rate, calculatedRate)
+                    rateText = calculatedRate.ToString
+                    GlobalModule.alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + rateText)
                 Else
                     GlobalModule.SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))
 
@@ -259,45 +259,45 @@ Partial Public Class Frm_Quotation
                 Exit Sub
             End If
 
-            Dim i As Double
-            Dim grid As GridView = CType(GridControl1.FocusedView, GridView)
-            Dim row As DataRowView = CType((grid.GetRow(grid.FocusedRowHandle)), DataRowView)
-            i = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim quantity As Double
+            Dim view As GridView = CType(GridControl1.FocusedView, GridView)
+            Dim row As DataRowView = CType((view.GetRow(view.FocusedRowHandle)), DataRowView)
+            quantity = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
             ' Quantity 0 would divide by zero in the rate step, so such a row is left unchanged.
-            If i <> "0" Then
+            If quantity <> "0" Then
                 Dim rowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
-                Dim rrpp As Double
+                Dim rate As Double
                 ' The gross is written first, then overwritten below by the sum of its parts. The
                 ' two can differ by a cent after rounding.
                 GlobalModule.SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
-                Dim ndd As Double = 0.0
-                rrpp = 0.0
+                Dim taxable As Double = 0.0
+                rate = 0.0
                 ' Works the taxable value back out of the gross: gross / (1 + sum of all four
                 ' rates / 100). For example, 1180 with IGST 18 and the rest 0 gives 1180 / 1.18 =
                 ' 1000.
-                ndd = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                taxable = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
                 ' Per-unit rate before discount: (discount × quantity + taxable) / quantity,
                 ' rounded to 2. For example, discount 5, quantity 2, taxable 1000 gives (10 +
                 ' 1000) / 2 = 505.00. Quantity 0 never gets here because of the check above.
-                rrpp = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + (ndd)) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
-                Dim yy As Double
-                Dim d As Double
-                Dim td As Double
-                Dim dc As Double
-                Dim de As Double
-                Dim DD As Double
+                rate = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + (taxable)) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                Dim discount As Double
+                Dim igstRate As Double
+                Dim total As Double
+                Dim cgstRate As Double
+                Dim sgstRate As Double
+                Dim cessRate As Double
                 ' Stored with two decimals. The tax amounts below are computed from this rounded
-                ' value, not from ndd.
-                GlobalModule.SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(ndd).ToString("F"))
-                GlobalModule.SetRowValue(GridView1, col1rate, rrpp.ToString)
-                yy = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                GlobalModule.SetRowValue(GridView1, colTotalDiscount, yy)
+                ' value, not from taxable.
+                GlobalModule.SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxable).ToString("F"))
+                GlobalModule.SetRowValue(GridView1, col1rate, rate.ToString)
+                discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                GlobalModule.SetRowValue(GridView1, colTotalDiscount, discount)
 
 
                 Try
-                    d = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
                     ' A zero rate leaves its amount cell as it was rather than clearing it.
-                    If d <> 0.0 Then
+                    If igstRate <> 0.0 Then
                         GlobalModule.SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                     End If
 
@@ -307,8 +307,8 @@ Partial Public Class Frm_Quotation
                     TextEdit7.Text = ""
                 End Try
                 Try
-                    dc = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If dc <> 0 Then
+                    cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If cgstRate <> 0 Then
                         GlobalModule.SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     End If
 
@@ -316,8 +316,8 @@ Partial Public Class Frm_Quotation
                     TextEdit7.Text = ""
                 End Try
                 Try
-                    de = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If de <> 0 Then
+                    sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If sgstRate <> 0 Then
                         GlobalModule.SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
 
@@ -326,8 +326,8 @@ Partial Public Class Frm_Quotation
                 End Try
                 Try
 
-                    DD = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If DD <> 0 Then
+                    cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If cessRate <> 0 Then
                         GlobalModule.SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
 
@@ -337,8 +337,8 @@ Partial Public Class Frm_Quotation
                 Try
                     ' The total is taxable plus all four amounts. For example, 1000 + 180 =
                     ' 1180.00.
-                    td = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    GlobalModule.SetRowValue(GridView1, colTotalAmt_, td)
+                    total = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    GlobalModule.SetRowValue(GridView1, colTotalAmt_, total)
                 Catch ex As Exception
                     TextEdit7.Text = ""
                 End Try

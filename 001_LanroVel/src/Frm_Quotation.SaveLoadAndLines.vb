@@ -29,8 +29,8 @@ Partial Public Class Frm_Quotation
         SetCurrentRowValueViaBinding(QuotationBindingSource, "Grand Total", GetTotal(colTotalAmt_))
         SetCurrentRowValueViaBinding(QuotationBindingSource, "Counter_Name", GblCounterName)
         SetCurrentRowValueViaBinding(QuotationBindingSource, "User_ID", _UserName)
-        Dim s() As String = New String() {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
-        SetCurrentRowValueViaBinding(QuotationBindingSource, "Month", s(DateEdit1.DateTime.Month - 1))
+        Dim ArrMonths() As String = New String() {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+        SetCurrentRowValueViaBinding(QuotationBindingSource, "Month", ArrMonths(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(QuotationBindingSource, "Year", DateEdit1.DateTime.Year)
 
         Try
@@ -84,7 +84,7 @@ Partial Public Class Frm_Quotation
             gcol.Caption = gcol.FieldName.ToString.Replace("_", ".")
         Next
 
-        AddHandler GridControl1.Leave, AddressOf qc
+        AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item Name").Visible = True
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Type").Visible = True
@@ -105,9 +105,9 @@ Partial Public Class Frm_Quotation
     Function LookUpColumn(ByVal sender As Object, ByVal Field As String) As String
 
         Try
-            Dim slue As DevExpress.XtraEditors.LookUpEdit = sender
-            Dim ItemDataRowView = DirectCast(slue.Properties.GetDataSourceRowByKeyValue(slue.EditValue), DataRowView)
-            Return ItemDataRowView.Item(Field)
+            Dim Edit As DevExpress.XtraEditors.LookUpEdit = sender
+            Dim row = DirectCast(Edit.Properties.GetDataSourceRowByKeyValue(Edit.EditValue), DataRowView)
+            Return row.Item(Field)
         Catch ex As Exception
             Return ""
         End Try
@@ -189,10 +189,10 @@ Partial Public Class Frm_Quotation
 
             WaitStart()
             If globamode = Mode.NewRow Then
-                Dim sk As New DataClasses1DataContext
+                Dim db As New DataClasses1DataContext
                 ' Takes the latest quotation by row id, not by Quotation ID text. Numbering
                 ' follows insertion order.
-                Dim invv = (From i In sk.Quotations Where i.Company_Code = _CompanyCode _
+                Dim Last = (From i In db.Quotations Where i.Company_Code = _CompanyCode _
                                                     Order By i.id Descending Select i).FirstOrDefault()
                 s.Clear()
                 Dim k As Integer
@@ -202,13 +202,13 @@ Partial Public Class Frm_Quotation
                 Next
                 ' If this company has no earlier quotation, no ID is assigned here and Qt_Last is
                 ' left unchanged.
-                If Not invv Is Nothing Then
+                If Not Last Is Nothing Then
 
-                    Dim invoice As String = invv.Quotation_ID
+                    Dim Lastcode As String = Last.Quotation_ID
                     ' Takes the text after the prefix as the last number. For example, prefix "QT"
                     ' and stored ID "QT000041" give 41. The tail must be all digits or the
                     ' conversion to Integer throws.
-                    Invoice_ID = invoice.Substring(Convert.ToInt32(_QTPrefix.Length))
+                    Invoice_ID = Lastcode.Substring(Convert.ToInt32(_QTPrefix.Length))
                     ' The string plus 1 is converted back to a number, so 41 becomes 42. That
                     ' value becomes the company's new Qt_Last.
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", Invoice_ID.ToString + 1)
@@ -262,11 +262,11 @@ Partial Public Class Frm_Quotation
 
         End If
         SetRowValue(GridView1, colCESSAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS)) / 100)
-        Dim s1 As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
-        Dim s2 As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        Dim taxableLessDiscount As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
+        Dim total_tax As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
         ' The total is the taxable value plus all taxes. The discount has already been taken out
         ' of the taxable value, so it is not subtracted again. In the example: 285 + 51.3 = 336.3.
-        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + s2)
+        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + total_tax)
 
     End Sub
     Private Sub GridView1_BeforeLeaveRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowAllowEventArgs) Handles GridView1.BeforeLeaveRow
@@ -291,18 +291,18 @@ Partial Public Class Frm_Quotation
             GridView1.FocusedColumn = GridView1.VisibleColumns(0)
             GridView1.ShowEditor()
         Else
-            Dim sorderid As Integer
+            Dim HeaderID As Integer
             ' A line with no quotation code is treated as id 0.
             If Convert.ToString(GridView1.GetFocusedRowCellValue(colInvoiceCode)) = "" Then
-                sorderid = 0
+                HeaderID = 0
             Else
-                sorderid = GridView1.GetFocusedRowCellValue(colInvoiceCode)
+                HeaderID = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
 
-            Dim d As New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .QuotationID = sorderid}
+            Dim NewDeletedItem As New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .QuotationID = HeaderID}
             ' Only lines tied to a saved quotation (nonzero id) are recorded as deleted. Unsaved
             ' lines are simply removed.
-            If d.QuotationID Then iDeletedDictionary.Add(d)
+            If NewDeletedItem.QuotationID Then iDeletedDictionary.Add(NewDeletedItem)
             GridView1.DeleteSelectedRows()
         End If
     End Sub
@@ -311,13 +311,13 @@ Partial Public Class Frm_Quotation
     ''' </summary>
     Function GetFromSearchLookup(ByVal s As Object, ByVal col As String) As Object
 
-        Dim sc As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
-        Dim sID As Object = sc.GetRowCellValue(sc.FocusedRowHandle, col)
-        Return sID
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
+        Dim val As Object = view.GetRowCellValue(view.FocusedRowHandle, col)
+        Return val
 
     End Function
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub qc(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 End Class

@@ -16,26 +16,26 @@ Partial Public Class Frm_Quotation1
     ''' must already be loaded and current.
     ''' </summary>
     Public Function GETCODE()
-        Dim CodeDisplay As String
-        Dim SalesID As Integer
+        Dim Code As String
+        Dim lastNumber As Integer
         Dim Zero As String
-        Dim d1 As StringBuilder = New StringBuilder
+        Dim zeros As StringBuilder = New StringBuilder
 
         For j = 1 To _InvoiceLength
-            d1.Append("0")
+            zeros.Append("0")
         Next
 
         ' Val turns an empty or non-numeric Qt_Last into 0, so the first code is built from 1.
-        SalesID = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last"))
+        lastNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last"))
         ' The counter is advanced in the bound company row before the code is built, so every call
         ' uses up one number. Calling this twice for one quotation skips a number.
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", SalesID + 1)
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", lastNumber + 1)
         ' The format string holds _InvoiceLength zeros as a custom pattern. With prefix "QT",
         ' length 5 and Qt_Last 41 this gives "QT00042". Longer numbers are not cut, and a length
         ' of 0 gives the plain number.
-        CodeDisplay = _QTPrefix _
-                    + String.Format("{0:" + d1.ToString + "}", SalesID + 1)
-        Return CodeDisplay
+        Code = _QTPrefix _
+                    + String.Format("{0:" + zeros.ToString + "}", lastNumber + 1)
+        Return Code
     End Function
     Public Sub New(ByVal Mode As Mode)
 

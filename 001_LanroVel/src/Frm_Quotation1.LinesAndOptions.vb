@@ -36,13 +36,13 @@ Partial Public Class Frm_Quotation1
             If globamode = Mode.NewRow Then
                 'code to generate new Invoice ID
 
-                Dim ctxt As New DataClasses1DataContext
+                Dim db As New DataClasses1DataContext
                 ' "Latest" means highest id for this company, not highest Quotation_ID, so
                 ' numbering follows insertion order.
-                Dim invocelast As Quotation = (From i As Quotation In ctxt.Quotations
+                Dim Last As Quotation = (From i As Quotation In db.Quotations
                                   Where i.Company_Code = _CompanyCode
                                   Order By i.id Descending).FirstOrDefault
-                Dim lst As String
+                Dim Lastcode As String
                 ' The zero mask is rebuilt on every save, so a new save starts with a cleared
                 ' builder and gets exactly _InvoiceLength zeros.
                 s.Clear()
@@ -50,14 +50,14 @@ Partial Public Class Frm_Quotation1
                     s.Append("0")
                 Next
                 ' When the company has no quotation yet, no ID or Qt_Last is assigned here.
-                If invocelast Is Nothing Then
+                If Last Is Nothing Then
                 Else
-                    lst = invocelast.Quotation_ID
+                    Lastcode = Last.Quotation_ID
                     ' The number is whatever follows _QTPrefix in the latest Quotation_ID. With
                     ' prefix "QT", _InvoiceLength 4 and last ID "QT0041", this gives 41, Qt_Last
                     ' becomes 42 and the new ID is "QT0042". CInt throws if that remainder is not
                     ' numeric.
-                    Invoice_ID = CInt(lst.Substring(Convert.ToInt32(_QTPrefix.Length)))
+                    Invoice_ID = CInt(Lastcode.Substring(Convert.ToInt32(_QTPrefix.Length)))
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", CDbl(Invoice_ID.ToString) + 1)
                     SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1))
                 End If
@@ -108,11 +108,11 @@ Partial Public Class Frm_Quotation1
         End If
         ' Cess is charged in both cases.
         SetRowValue(GridView1, colCESSAmt_, ((GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS)) / 100))
-        Dim abc As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
-        Dim efg As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        Dim taxableLessDiscount As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
+        Dim total_tax As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
         ' The discount is already taken out of the taxable value, so the total is taxable value
         ' plus all tax shares: 285 + 51.30 = 336.30.
-        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + efg)
+        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + total_tax)
 
     End Sub
     ''' <summary>
@@ -138,17 +138,17 @@ Partial Public Class Frm_Quotation1
             GridView1.FocusedColumn = GridView1.VisibleColumns(0)
             GridView1.ShowEditor()
         Else
-            Dim rowid As Integer
+            Dim HeaderID As Integer
             ' Rows that were never saved have no invoice code. They are removed from the grid
             ' without being added to iDeletedDictionary.
             If GridView1.GetFocusedRowCellValue(colInvoiceCode) = Nothing Then
-                rowid = 0
+                HeaderID = 0
             Else
-                rowid = GridView1.GetFocusedRowCellValue(colInvoiceCode)
+                HeaderID = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
             Dim NewDeletedItem As DeletedList = New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem),
             .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity),
-            .QuotationID = rowid}
+            .QuotationID = HeaderID}
 
 
             If NewDeletedItem.QuotationID <> 0 Then
@@ -163,15 +163,15 @@ Partial Public Class Frm_Quotation1
     ''' of the lookup's popup grid.
     ''' </summary>
     Public Function GetFromSearchLookup(s As Object, col As String)
-        Dim ss As Object
-        Dim g As GridView = s.Properties.View
-        ss = g.GetRowCellValue(g.FocusedRowHandle, col)
-        Return ss
+        Dim val As Object
+        Dim view As GridView = s.Properties.View
+        val = view.GetRowCellValue(view.FocusedRowHandle, col)
+        Return val
     End Function
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate Then
             Dim cess As Double
-            Dim Item As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
             Try
                 ' Because of the empty Catch, an expiry value that won't convert to a date skips
@@ -190,9 +190,9 @@ Partial Public Class Frm_Quotation1
             SetRowValue(GridView1, colhsn_sac, GetFromSearchLookup(sender, "HSN/SAC"))
             ' Quantity is reset to 1 on every item pick.
             SetRowValue(GridView1, colQuantity, 1)
-            Dim disss As String = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+            Dim discount As String = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
             ' A blank discount is stored as 0, so the row arithmetic always has a number.
-            If disss = "" Then
+            If discount = "" Then
                 SetRowValue(GridView1, col1discount, 0.0)
             Else
                 SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))
@@ -200,17 +200,17 @@ Partial Public Class Frm_Quotation1
 
             Try
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim afterTaxvalue As Double = 0.0
-                    Dim taxvalue As Double = 0.0
+                    Dim calculatedRate As Double = 0.0
+                    Dim priceWithoutTax As Double = 0.0
                     ' A tax-inclusive price has the item's IGST percent removed from price less
                     ' discount, whichever tax columns are shown. With price 118, discount 10 and
                     ' IGST 18, (118-10)/1.18 = 91.53. Adding the discount times quantity (just set
                     ' to 1) back gives a rate of 101.53.
-                    taxvalue = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
-                    afterTaxvalue = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + taxvalue), 2)
-                    SetRowValue(GridView1, col1rate, afterTaxvalue)
-                    Dim msgstring As String = afterTaxvalue.ToString
-                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & msgstring)
+                    priceWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    calculatedRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + priceWithoutTax), 2)
+                    SetRowValue(GridView1, col1rate, calculatedRate)
+                    Dim rateText As String = calculatedRate.ToString
+                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & rateText)
                 Else
                     SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))
                 End If
@@ -227,15 +227,15 @@ Partial Public Class Frm_Quotation1
 
             Else
                 SetRowValue(GridView1, colIGST, 0)
-                Dim cgsts As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
-                If cgsts = "0.00" Then
+                Dim cgst As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
+                If cgst = "0.00" Then
                     SetRowValue(GridView1, colCGST, 0.0)
                 Else
                     SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
                 End If
 
-                Dim sgsts As Double = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
-                If sgsts = "0.00" Then
+                Dim sgst As Double = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
+                If sgst = "0.00" Then
                     SetRowValue(GridView1, colSGST, 0)
                 Else
                     SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))

@@ -9,8 +9,8 @@ Partial Public Class Frm_Quotation1
     Sub save(ByVal noclose As String)
         ' Before saving, each row's Last Quantity is overwritten with its current Quantity, so the
         ' stored Last_Quantity always equals the saved Quantity.
-        For z = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(z, colLastQuantity, GridView1.GetRowCellValue(z, colQuantity))
+        For i = 0 To GridView1.DataRowCount - 1
+            GridView1.SetRowCellValue(i, colLastQuantity, GridView1.GetRowCellValue(i, colQuantity))
         Next
         GridView1.EndUpdate()
 
@@ -61,16 +61,16 @@ Partial Public Class Frm_Quotation1
         ' Quotation_ID.
         Dim Quotation_ID = GetCurrentRowValueViaBinding(QuotationBindingSource, "id")
         ' The quotation id is also written into the grid's code column so the grid rows carry it.
-        For d = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(d, colInvoiceCode, Quotation_ID)
+        For i = 0 To GridView1.DataRowCount - 1
+            GridView1.SetRowCellValue(i, colInvoiceCode, Quotation_ID)
         Next
         Try
 
             Me.Validate()
             Dim db As New DataClasses1DataContext()
             For j As Integer = 0 To GridView1.DataRowCount - 1
-                Dim ob As New Quotation_List
-                With ob
+                Dim listRow As New Quotation_List
+                With listRow
                     .Item = Convert.ToString(GridView1.GetRowCellValue(j, colItem))
                     .Description = Convert.ToString(GridView1.GetRowCellValue(j, colDescription))
                     .Type = Convert.ToString(GridView1.GetRowCellValue(j, colType))
@@ -95,7 +95,7 @@ Partial Public Class Frm_Quotation1
 
                     ' Each item row is submitted on its own. If a later row fails, the earlier
                     ' rows stay inserted and the form does not close.
-                    db.Quotation_Lists.InsertOnSubmit(ob)
+                    db.Quotation_Lists.InsertOnSubmit(listRow)
                     db.SubmitChanges()
                 End With
             Next
@@ -111,13 +111,13 @@ Partial Public Class Frm_Quotation1
     Private Sub New_Sale_Invoice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Calculated columns are greyed, get a header image, and take a caption from their field
         ' name with underscores turned into dots.
-        Dim arr() As GridColumn = New GridColumn() {colTotalDiscount, colTaxableValues, colCGSTAmt_, colSGSTAmt_, colIGSTAmt_, colIGSTAmt_, colType, colCESSAmt_, colTotalAmt_}
-        For Each gr As GridColumn In arr
-            gr.AppearanceCell.ForeColor = Color.DarkGray
-            gr.Image = My.Resources.BuildingBlocksSaveHeader
-            gr.Caption = gr.FieldName.ToString.Replace("_", ".")
+        Dim cols() As GridColumn = New GridColumn() {colTotalDiscount, colTaxableValues, colCGSTAmt_, colSGSTAmt_, colIGSTAmt_, colIGSTAmt_, colType, colCESSAmt_, colTotalAmt_}
+        For Each col As GridColumn In cols
+            col.AppearanceCell.ForeColor = Color.DarkGray
+            col.Image = My.Resources.BuildingBlocksSaveHeader
+            col.Caption = col.FieldName.ToString.Replace("_", ".")
         Next
-        AddHandler GridControl1.Leave, AddressOf qe
+        AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item Name").Visible = True
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Type").Visible = True
@@ -131,25 +131,25 @@ Partial Public Class Frm_Quotation1
         RepositoryItemSearchLookUpEdit1.View.OptionsBehavior.AutoExpandAllGroups = True
         ' In this mode the quotation is pre-filled from the sale invoice whose id is EditRecordID.
         If globamode = Mode.ChangeAttenstion Then
-            Dim bil As Sale_Invoice = Nothing
+            Dim invoice As Sale_Invoice = Nothing
             Dim db As New DataClasses1DataContext
-            bil = db.Sale_Invoices.Where(Function(i) i.id = EditRecordID).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault()
-            If bil IsNot Nothing Then
+            invoice = db.Sale_Invoices.Where(Function(i) i.id = EditRecordID).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault()
+            If invoice IsNot Nothing Then
                 ' Both dates are set to now instead of being copied from the invoice.
                 DateEdit1.DateTime = Now()
                 DateEdit2.DateTime = Now()
 
-                ' The business is found by reading bil.Business_Name as a number with Val and
+                ' The business is found by reading invoice.Business_Name as a number with Val and
                 ' matching it to the business id within the current company. If no business
                 ' matches, the customer box is left unchanged.
-                Dim aw = db.linqBusinesses.Where(Function(i) i.id = Val(bil.Business_Name) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault()
-                If aw IsNot Nothing Then TextEdit2.Text = aw.Business_Name
-                ReferenceTextEdit.Text = bil.Reference
-                AdvanceTextEdit.EditValue = bil.Advance
-                TextEdit6.Text = bil.Eco__Merchant_Id
-                TextEdit5.Text = bil.Eco__Ope__GSTTin
-                TextEdit4.Text = bil.Shipping_Address
-                TextEdit3.Text = bil.Billing_Address
+                Dim business = db.linqBusinesses.Where(Function(i) i.id = Val(invoice.Business_Name) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault()
+                If business IsNot Nothing Then TextEdit2.Text = business.Business_Name
+                ReferenceTextEdit.Text = invoice.Reference
+                AdvanceTextEdit.EditValue = invoice.Advance
+                TextEdit6.Text = invoice.Eco__Merchant_Id
+                TextEdit5.Text = invoice.Eco__Ope__GSTTin
+                TextEdit4.Text = invoice.Shipping_Address
+                TextEdit3.Text = invoice.Billing_Address
                 ' The grid items are loaded from that invoice's item list for the current company.
                 Sale_Invoice_Item_ListTableAdapter.Fill(DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, EditRecordID)
             End If
@@ -162,8 +162,8 @@ Partial Public Class Frm_Quotation1
     Function LookUpColumn(ByVal sender As Object, ByVal Field As String) As String
         Try
             Dim edit As LookUpEdit = DirectCast(sender, LookUpEdit)
-            Dim gr As DataRowView = DirectCast(edit.Properties.GetDataSourceRowByKeyValue(edit.EditValue), DataRowView)
-            Return gr(Field)
+            Dim row As DataRowView = DirectCast(edit.Properties.GetDataSourceRowByKeyValue(edit.EditValue), DataRowView)
+            Return row(Field)
         Catch ex As Exception
             Return ""
         End Try
@@ -232,7 +232,7 @@ Partial Public Class Frm_Quotation1
         End If
     End Sub
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub qe(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 End Class
