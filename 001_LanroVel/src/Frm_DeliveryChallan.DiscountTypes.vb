@@ -24,7 +24,7 @@ Partial Public Class Frm_DeliveryChallan
             ' focused, no discount is applied and only the tax and total recalculation below runs.
             Dim tmp_FocusedColumn As String = GridView1.FocusedColumn.FieldName
 
-            Dim ff As Double = 0.0
+            Dim unitDiscount As Double = 0.0
             Dim To_Disc_amt As Double = 0.0
             Dim To_TABLE_VALUES As Double = 0.0
             If tmp_FocusedColumn = "1/Discount" Then
@@ -32,13 +32,13 @@ Partial Public Class Frm_DeliveryChallan
                 ' the same grid value.
                 Dim tmp_Qty As Double = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity))  ' Quantity
                 If tmp_Qty <> "0" Then
-                    ff = 0 : To_Disc_amt = 0
+                    unitDiscount = 0 : To_Disc_amt = 0
                     '1/DIscount Calculation
-                    ff = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
-                    GlobalModule.SetRowValue(GridView1, col1discount, ff.ToString)
+                    unitDiscount = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    GlobalModule.SetRowValue(GridView1, col1discount, unitDiscount.ToString)
 
                     '(1/Discount * Quantity) - Total Discount
-                    To_TABLE_VALUES = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) - Convert.ToDouble(ff) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
+                    To_TABLE_VALUES = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) - Convert.ToDouble(unitDiscount) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
                     GlobalModule.SetRowValue(GridView1, colTaxableValues, To_TABLE_VALUES)
 
                     'TotalDiscount Calculation
@@ -50,8 +50,8 @@ Partial Public Class Frm_DeliveryChallan
 
             ElseIf tmp_FocusedColumn = "Total Discount" Then
                 ' Only a quantity of 0 skips this branch.
-                Dim tmp_Total_Dis As Double = GlobalModule.GetRowValue(GridView1, colQuantity)
-                If tmp_Total_Dis <> "0" Then
+                Dim tmp_Qty As Double = GlobalModule.GetRowValue(GridView1, colQuantity)
+                If tmp_Qty <> "0" Then
                     Dim Totl_Dis As Double = 0.0
                     Dim I_per_Dis As Double = 0.0
                     ' Here the percentage is applied to quantity times rate. For example, 250 × 4
@@ -59,10 +59,10 @@ Partial Public Class Frm_DeliveryChallan
                     Totl_Dis = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     GlobalModule.SetRowValue(GridView1, colTotalDiscount, Totl_Dis.ToString)
 
-                    Dim Total_Valuess As Double = 0.0
+                    Dim Taxable_Values As Double = 0.0
                     ' For example, 250 × 4 − 100 = 900.
-                    Total_Valuess = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) - Totl_Dis, 2)
-                    GlobalModule.SetRowValue(GridView1, colTaxableValues, Total_Valuess)
+                    Taxable_Values = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) - Totl_Dis, 2)
+                    GlobalModule.SetRowValue(GridView1, colTaxableValues, Taxable_Values)
 
                     Dim Per_uni_Dis As Double = 0.0
 
@@ -143,16 +143,16 @@ Partial Public Class Frm_DeliveryChallan
             If tmp_FocusedColumn = "1/Discount" Then
                 Dim tmp_Qty As Double = GlobalModule.GetRowValue(GridView1, colQuantity)  'Quantity
                 If tmp_Qty <> "0" Then
-                    Dim ff As Double = 0.0
+                    Dim baseValue As Double = 0.0
                     Dim To_Disc_amt As Double = 0.0
                     Dim To_TABLE_VALUES As Double = 0.0
                     '1/DIscount Calculation
 
-                    ff = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                    baseValue = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
                     ' The per-unit discount is the stripped part over the quantity, and it is not
                     ' rounded. For example, (1180 − 1000) / 4 = 45. The taxable value itself is
                     ' not rewritten in this handler.
-                    GlobalModule.SetRowValue(GridView1, col1discount, (Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - ff) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)))
+                    GlobalModule.SetRowValue(GridView1, col1discount, (Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)))
 
                     'TotalDiscount Calculation
                     To_Disc_amt = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1discount)), 2)
@@ -160,20 +160,20 @@ Partial Public Class Frm_DeliveryChallan
 
                     ' The rate is backed out from the current taxable value plus the stripped
                     ' part. For example, (1180 − 1000 + 1180) / 4 = 340.
-                    Dim LP As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - ff + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
-                    GlobalModule.SetRowValue(GridView1, col1rate, LP)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - baseValue + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
+                    GlobalModule.SetRowValue(GridView1, col1rate, rate)
 
                 End If
 
             ElseIf tmp_FocusedColumn = "Total Discount" Then
-                Dim tmp_Total_Dis As Double = GlobalModule.GetRowValue(GridView1, colQuantity)
-                If tmp_Total_Dis <> "0" Then
-                    Dim Totl_Dis As Double = 0.0
+                Dim tmp_Qty As Double = GlobalModule.GetRowValue(GridView1, colQuantity)
+                If tmp_Qty <> "0" Then
+                    Dim baseValue As Double = 0.0
                     Dim I_per_Dis As Double = 0.0
                     ' This is the same inclusive split as the per-unit branch. For example, 1180
                     ' at 18% gives 1000, and the difference of 180 becomes the total discount.
-                    Totl_Dis = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
-                    GlobalModule.SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - Totl_Dis).ToString)
+                    baseValue = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                    GlobalModule.SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString)
 
                     Dim Per_uni_Dis As Double = 0.0
                     ' This reads back the total discount written just above, so the order of these
@@ -183,8 +183,8 @@ Partial Public Class Frm_DeliveryChallan
 
                     ' For example, (1180 + 180) / 4 = 340. The taxable value stays at 1180, and
                     ' the taxes below are computed on it.
-                    Dim TotalValues As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
-                    GlobalModule.SetRowValue(GridView1, col1rate, TotalValues)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
+                    GlobalModule.SetRowValue(GridView1, col1rate, rate)
                 End If
             End If
 
@@ -250,26 +250,26 @@ Partial Public Class Frm_DeliveryChallan
                     GlobalModule.SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
                     ' The taxable value is kept, and the rate is raised so that rate less discount
                     ' still matches it. For example, 900 / 4 + 25 = 250.
-                    Dim To_TABLE_VALUES As Double = (Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                    GlobalModule.SetRowValue(GridView1, col1rate, To_TABLE_VALUES)
+                    Dim rate As Double = (Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                    GlobalModule.SetRowValue(GridView1, col1rate, rate)
 
                     ' For example, 4 × 25 = 100.
                     Dim Total_disc As Double = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1discount))
                     GlobalModule.SetRowValue(GridView1, colTotalDiscount, Total_disc)
                 End If
             ElseIf tmp_FocusedColumn = "Total Discount" Then
-                Dim tmp_Total_Dis As Double = GlobalModule.GetRowValue(GridView1, colQuantity) ' Quantity
-                If tmp_Total_Dis <> "0" Then
+                Dim tmp_Qty As Double = GlobalModule.GetRowValue(GridView1, colQuantity) ' Quantity
+                If tmp_Qty <> "0" Then
                     ' The entered amount is the whole line discount, rounded to 2 places before it
                     ' is stored.
                     GlobalModule.SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
                     ' The rate is backed out from the kept taxable value. For example, (900 + 100)
                     ' / 4 = 250.
-                    Dim Total_Valuess As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
-                    GlobalModule.SetRowValue(GridView1, col1rate, Total_Valuess)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
+                    GlobalModule.SetRowValue(GridView1, col1rate, rate)
                     ' For example, 100 / 4 = 25.
-                    Dim LP As Double = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
-                    GlobalModule.SetRowValue(GridView1, col1discount, LP)
+                    Dim Per_uni_Dis As Double = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
+                    GlobalModule.SetRowValue(GridView1, col1discount, Per_uni_Dis)
                 End If
             End If
             Try
@@ -314,8 +314,8 @@ Partial Public Class Frm_DeliveryChallan
             Try
                 ' This is the same row total as in the other handlers, so it must come after the
                 ' tax blocks.
-                Dim Total_CGST As Double = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCESSAmt_)), 2)
-                GlobalModule.SetRowValue(GridView1, colTotalAmt_, Total_CGST)
+                Dim Total_Amount As Double = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCESSAmt_)), 2)
+                GlobalModule.SetRowValue(GridView1, colTotalAmt_, Total_Amount)
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try

@@ -10,23 +10,23 @@ Partial Public Class Frm_DeliveryChallan
         Try
             ' Blank text, the exact text "0", or a quantity whose value is zero is refused here.
             If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
-                Dim Sales_1_Rate As Double
+                Dim listValue As Double
                 ' Gross value at the list rate, e.g. quantity 2 at a rate of 600 gives 1200.00.
-                Sales_1_Rate = Math.Round((Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate"))), 2)
+                listValue = Math.Round((Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate"))), 2)
                 ' The entered amount stays as the line total unless the recomputed total below
                 ' succeeds.
                 SetRowValue(Me.GridView1, Me.colTotalAmt_, Math.Round((Convert.ToDouble(TextEdit8.Text.ToString())), 2))
                 SetRowValue(Me.GridView1, Me.colQuantity, TextEdit9.Text.ToString())
                 'Taxable Values
-                Dim AMT, Disc As Double
-                AMT = 0
+                Dim TaxableValues, Disc As Double
+                TaxableValues = 0
                 Disc = 0
                 ' Backs tax out of the inclusive amount using the sum of all four rates, e.g. 1180
                 ' with CGST 9 and SGST 9 gives 1180 / 1.18 = 1000.00.
-                AMT = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
-                SetRowValue(Me.GridView1, Me.colTaxableValues, Convert.ToDouble(AMT).ToString("F"))
+                TaxableValues = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
+                SetRowValue(Me.GridView1, Me.colTaxableValues, Convert.ToDouble(TaxableValues).ToString("F"))
                 'Discount
-                SetRowValue(Me.GridView1, Me.col1discount, Math.Round((Sales_1_Rate - AMT) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
+                SetRowValue(Me.GridView1, Me.col1discount, Math.Round((listValue - TaxableValues) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
                 ' The per-unit discount above is (gross − taxable) / quantity, e.g. (1200 − 1000)
                 ' / 2 = 100.00. The total reads Quantity and 1/Discount back from the row, so it
                 ' must come after both writes.
@@ -37,8 +37,8 @@ Partial Public Class Frm_DeliveryChallan
                 ' that tax. The catch clears the entry boxes and the remaining steps still run. A
                 ' zero rate leaves that amount column as it was.
                 Try
-                    Dim T As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                    If T <> 0 Then
+                    Dim TaxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    If TaxRate <> 0 Then
                         SetRowValue(Me.GridView1, Me.colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -46,8 +46,8 @@ Partial Public Class Frm_DeliveryChallan
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim T As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If T <> 0 Then
+                    Dim TaxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If TaxRate <> 0 Then
                         SetRowValue(Me.GridView1, Me.colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -55,8 +55,8 @@ Partial Public Class Frm_DeliveryChallan
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim T As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If T <> 0 Then
+                    Dim TaxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If TaxRate <> 0 Then
                         SetRowValue(Me.GridView1, Me.colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -64,8 +64,8 @@ Partial Public Class Frm_DeliveryChallan
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim T As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If T <> 0 Then
+                    Dim TaxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If TaxRate <> 0 Then
                         SetRowValue(Me.GridView1, Me.colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -116,11 +116,11 @@ Partial Public Class Frm_DeliveryChallan
                     ' value.
                     SetRowValue(Me.GridView1, Me.colQuantity, "1")
                     'Taxable Values
-                    Dim AMT, Disc As Double
-                    AMT = 0
+                    Dim TaxableValues, Disc As Double
+                    TaxableValues = 0
                     Disc = 0
-                    AMT = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
-                    SetRowValue(Me.GridView1, Me.colTaxableValues, Convert.ToDouble(AMT).ToString("F"))
+                    TaxableValues = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                    SetRowValue(Me.GridView1, Me.colTaxableValues, Convert.ToDouble(TaxableValues).ToString("F"))
                     'Discount
                     SetRowValue(Me.GridView1, Me.col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
                     Dim Dis As Double
@@ -132,8 +132,8 @@ Partial Public Class Frm_DeliveryChallan
                     ' As in the quantity path, each tax is isolated. A failure clears all three
                     ' boxes, and a zero rate leaves that amount unchanged.
                     Try
-                        Dim T As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                        If T <> 0 Then
+                        Dim TaxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        If TaxRate <> 0 Then
                             SetRowValue(Me.GridView1, Me.colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -142,8 +142,8 @@ Partial Public Class Frm_DeliveryChallan
                         txtDis.Text = ""
                     End Try
                     Try
-                        Dim T As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
-                        If T <> 0 Then
+                        Dim TaxRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
+                        If TaxRate <> 0 Then
                             SetRowValue(Me.GridView1, Me.colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -152,8 +152,8 @@ Partial Public Class Frm_DeliveryChallan
                         txtDis.Text = ""
                     End Try
                     Try
-                        Dim T As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                        If T <> 0 Then
+                        Dim TaxRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                        If TaxRate <> 0 Then
                             SetRowValue(Me.GridView1, Me.colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -162,8 +162,8 @@ Partial Public Class Frm_DeliveryChallan
                         txtDis.Text = ""
                     End Try
                     Try
-                        Dim T As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
-                        If T <> 0 Then
+                        Dim TaxRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
+                        If TaxRate <> 0 Then
                             SetRowValue(Me.GridView1, Me.colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                         End If
                     Catch ex As Exception

@@ -21,20 +21,20 @@ Partial Public Class Frm_DeliveryChallan1
                 ' of the rounded parts replaces it further down.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
                 'Amount Calculation 
-                Dim Ass As Double = 0
-                Dim barcodeDis As Double = 0
+                Dim taxable As Double = 0
+                Dim rate As Double = 0
 
                 ' Takes all four tax rates out of the total. Example: 118 with CGST 9, SGST 9,
                 ' IGST 0 and CESS 0 gives 118 / 1.18 = 100.
-                Ass = (Convert.ToDouble(TextEdit7.Text.ToString)) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                taxable = (Convert.ToDouble(TextEdit7.Text.ToString)) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
                 ' The rate per unit is the discount per unit plus the taxable value per unit.
                 ' Example: 1/Discount 10, quantity 2 and taxable 100 give (20 + 100) / 2 = 60.
-                barcodeDis = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + Ass) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Ass).ToString("F"))
-                SetRowValue(GridView1, col1rate, barcodeDis.ToString())
-                Dim barcodeTotDis As Double
-                barcodeTotDis = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, colTotalDiscount, barcodeTotDis)
+                rate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxable) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxable).ToString("F"))
+                SetRowValue(GridView1, col1rate, rate.ToString())
+                Dim discount As Double
+                discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, discount)
                 ' Each tax amount reads "Taxable Values" back from the row, so these steps must
                 ' stay after that cell is set. A zero rate leaves its amount cell as it was.
                 Try
@@ -68,11 +68,11 @@ Partial Public Class Frm_DeliveryChallan1
                     TextEdit7.Text = ""
                 End Try
                 Try
-                    Dim Totamt As Double
+                    Dim total As Double
                     ' Summed from the rounded cells, so it can differ from the typed total by
                     ' 0.01.
-                    Totamt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, Totamt)
+                    total = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, total)
                 Catch ex As Exception
                     TextEdit7.Text = ""
                 End Try
@@ -93,27 +93,27 @@ Partial Public Class Frm_DeliveryChallan1
         Try
             If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 'set Qty
-                Dim Total = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim listValue = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
 
                 'Amount Calculation 
-                Dim Ass As Double = 0
-                Dim barcodeDis As Double = 0
+                Dim TaxableValues As Double = 0
+                Dim rate As Double = 0
 
                 ' Rounded to 2 places so the discount below uses the same figure that the cell
                 ' shows.
-                Ass = Math.Round((Convert.ToDouble(TextEdit8.Text.ToString)) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Ass).ToString("F"))
-                ' Example: quantity 2, 1/Rate 60 and a total of 118 at 18% give Ass 100 and Total
+                TaxableValues = Math.Round((Convert.ToDouble(TextEdit8.Text.ToString)) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableValues).ToString("F"))
+                ' Example: quantity 2, 1/Rate 60 and a total of 118 at 18% give TaxableValues 100 and listValue
                 ' 120. The discount is then (120 - 100) / 2 = 10 per unit.
-                SetRowValue(GridView1, col1discount, Math.Round((Total - Ass) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((listValue - TaxableValues) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
 
-                Dim barcodeTotDis As Double
+                Dim Total_Discount As Double
                 ' Reads Quantity and 1/Discount back from the row, so this must follow the two
                 ' writes above it.
-                barcodeTotDis = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, colTotalDiscount, barcodeTotDis)
+                Total_Discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, Total_Discount)
                 Try
                     If Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2) <> 0 Then
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
@@ -148,9 +148,9 @@ Partial Public Class Frm_DeliveryChallan1
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim Totamt As Double
-                    Totamt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, Totamt)
+                    Dim total As Double
+                    total = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, total)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""

@@ -14,36 +14,36 @@ Partial Public Class Frm_Quotation
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 ' The string "0" is converted to a number for this comparison.
                 If quantity <> "0" Then
-                    Dim price As Double = 0
-                    Dim dis As Double = 0
+                    Dim unitDiscount As Double = 0
+                    Dim taxable As Double = 0
                     ' Per-unit discount = rate × percent / 100: rate 200 at 10 gives 20.
-                    price = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
-                    SetRowValue(GridView1, col1discount, price.ToString())
+                    unitDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString())
 
                     ' Taxable value = quantity × (rate - per-unit discount): 3 × (200 - 20) = 540.
                     ' The total discount then comes to 3 × 20 = 60.
-                    dis = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (price * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                    SetRowValue(GridView1, colTaxableValues, dis)
+                    taxable = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, colTaxableValues, taxable)
 
-                    Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, tot)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit13.Text.ToString(), Nothing) Then
                 ' This keeps the division by quantity below away from zero.
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> "0" Then
-                    Dim price As Double = 0
-                    Dim dis As Double = 0
-                    price = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
-                    SetRowValue(GridView1, colTotalDiscount, price.ToString())
+                    Dim totalDiscount As Double = 0
+                    Dim taxable As Double = 0
+                    totalDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString())
 
                     ' In this branch the percentage is taken of the whole line's value, and the result
                     ' is the discount for the whole line. Rate 200, quantity 3 and 10 percent give
                     ' total discount 60, taxable value 540 and per-unit discount 20.
-                    dis = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - price, 2)
-                    SetRowValue(GridView1, colTaxableValues, dis)
-                    Dim disc As Double = Math.Round(price / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, disc)
+                    taxable = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - totalDiscount, 2)
+                    SetRowValue(GridView1, colTaxableValues, taxable)
+                    Dim unitDiscount As Double = Math.Round(totalDiscount / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                 End If
             End If
             ' Each tax runs in its own Try, so a failure on one cell still lets the others and the
@@ -115,38 +115,38 @@ Partial Public Class Frm_Quotation
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
 
                 If quantity <> "0" Then
-                    Dim price As Double = 0
+                    Dim baseValue As Double = 0
                     Dim dis As Double = 0
                     ' The entry is a tax percentage, and the taxable value is treated as
                     ' tax-inclusive and split back out. Taxable 1180 at 18 gives 1000.00, a
                     ' difference of 180.
-                    price = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
 
                     ' Per-unit discount = (taxable - base) / quantity, left unrounded; with
                     ' quantity 2 that is 90. This button never changes the taxable value cell.
-                    SetRowValue(GridView1, col1discount, (((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - price) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))))))
+                    SetRowValue(GridView1, col1discount, (((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))))))
 
-                    Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, tot)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                     ' Rate = (difference + taxable) / quantity: (180 + 1180) / 2 = 680.
-                    Dim rate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - price) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    Dim rate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
                     SetRowValue(GridView1, col1rate, (rate))
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> "0" Then
-                    Dim price As Double = 0
+                    Dim baseValue As Double = 0
                     Dim dis As Double = 0
-                    price = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
 
                     ' The same split as above, but the whole difference goes to the total
                     ' discount. Per-unit discount and rate are then derived from it, giving 180,
                     ' 90 and 680 for the same example.
-                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - price).ToString())
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString())
 
-                    Dim disc As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                    SetRowValue(GridView1, col1discount, disc)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
                     'Rate=(Discunt amunt + Total amunt base) / Quantity    
                     Dim rate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity)))), 2)
@@ -217,11 +217,11 @@ Partial Public Class Frm_Quotation
                     ' The taxable value stays fixed and the rate is raised to cover the discount.
                     ' Taxable 500, quantity 5 and discount 10 give rate 110 and total discount 50;
                     ' the rate is left unrounded.
-                    Dim dis As Double = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString())).ToString()
-                    SetRowValue(GridView1, col1rate, dis)
+                    Dim rate As Double = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString())).ToString()
+                    SetRowValue(GridView1, col1rate, rate)
 
-                    Dim tot As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                    SetRowValue(GridView1, colTotalDiscount, tot)
+                    Dim totalDiscount As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
@@ -233,8 +233,8 @@ Partial Public Class Frm_Quotation
                     Dim rate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
                     SetRowValue(GridView1, col1rate, rate)
 
-                    Dim dis As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, dis)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                 End If
             End If
 

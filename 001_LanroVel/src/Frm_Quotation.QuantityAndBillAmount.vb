@@ -14,7 +14,7 @@ Partial Public Class Frm_Quotation
             If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' Uses the row's rate before anything is changed, so this is the undiscounted
                 ' value at the new quantity.
-                Dim BillAmt As Double = System.Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim listValue As Double = System.Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
 
                 SetRowValue(GridView1, colTotalAmt_, System.Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2)) '' AS  [Total AMT]
@@ -32,7 +32,7 @@ Partial Public Class Frm_Quotation
                 ' Per-unit discount is the gap between the list value (quantity times the old
                 ' rate) and the pre-tax value, spread over the quantity. Example: quantity 2 at
                 ' rate 70 gives 140; taxable 100 gives (140 - 100) / 2 = 20.
-                SetRowValue(GridView1, col1discount, System.Math.Round(((BillAmt - TaxableValues) / Convert.ToDouble(TextEdit9.Text.ToString())), 2))
+                SetRowValue(GridView1, col1discount, System.Math.Round(((listValue - TaxableValues) / Convert.ToDouble(TextEdit9.Text.ToString())), 2))
                 ' Reads Quantity and 1/Discount back from the row, so it must stay after both are
                 ' written above.
                 Dim Total_Discount As Double = System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2) ''AS [Total Dis_]

@@ -23,28 +23,28 @@ Partial Public Class Frm_Quotation1
             If Quantity = "0" Then
                 Exit Sub
             End If
-            Dim myNewRowHandle = GridView1.GetRowHandle(GridView1.DataRowCount)
+            Dim rowHandle = GridView1.GetRowHandle(GridView1.DataRowCount)
             ' The entered total is written first so it stays in the cell if the final summing step
             ' fails. Otherwise it is replaced by the recomputed sum.
             SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
 
-            Dim result As Double = 0
-            Dim totalResultDiscount As Double = 0
+            Dim taxable As Double = 0
+            Dim rate As Double = 0
             'total  = amount/(1+TaxPercent/100)
-            result = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+            taxable = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
             ' The rate is the taxable value per unit with the per-unit discount added back. It
-            ' uses the unrounded result, while the stored taxable value is rounded to two places.
-            totalResultDiscount = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + result) / (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))), 2)
-            SetRowValue(Me.GridView1, colTaxableValues, result.ToString("F"))
-            SetRowValue(Me.GridView1, col1rate, totalResultDiscount.ToString())
-            Dim Data2 As Double = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)
-            SetRowValue(Me.GridView1, colTotalDiscount, Data2)
+            ' uses the unrounded taxable, while the stored taxable value is rounded to two places.
+            rate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxable) / (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))), 2)
+            SetRowValue(Me.GridView1, colTaxableValues, taxable.ToString("F"))
+            SetRowValue(Me.GridView1, col1rate, rate.ToString())
+            Dim discount As Double = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)
+            SetRowValue(Me.GridView1, colTotalDiscount, discount)
             Try
-                Dim IGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                Dim igstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
                 ' A Double compared with Nothing is compared with 0, so a zero rate leaves the
                 ' amount cell as it was.
-                If IGST <> Nothing Then
-                    ' Reads "Taxable Values" from the row rather than using result, so this step
+                If igstRate <> Nothing Then
+                    ' Reads "Taxable Values" from the row rather than using taxable, so this step
                     ' depends on the value written above.
                     SetRowValue(Me.GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100), 2))
                 End If
@@ -53,8 +53,8 @@ Partial Public Class Frm_Quotation1
             End Try
 
             Try
-                Dim CGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                If CGST <> Nothing Then
+                Dim cgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                If cgstRate <> Nothing Then
                     SetRowValue(Me.GridView1, colCGSTAmt_, Math.Round(((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100), 2))
                 End If
             Catch ex As Exception
@@ -62,24 +62,24 @@ Partial Public Class Frm_Quotation1
             End Try
 
             Try
-                Dim SGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                If SGST <> Nothing Then
+                Dim sgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                If sgstRate <> Nothing Then
                     SetRowValue(Me.GridView1, colSGSTAmt_, Math.Round(((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100), 2))
                 End If
             Catch ex As Exception
                 TextEdit7.Text = ""
             End Try
             Try
-                Dim UTGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                If UTGST <> Nothing Then
+                Dim cessRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                If cessRate <> Nothing Then
                     SetRowValue(Me.GridView1, colCESSAmt_, Math.Round(((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100), 2))
                 End If
             Catch ex As Exception
                 TextEdit7.Text = ""
             End Try
             Try
-                Dim Amt As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                SetRowValue(Me.GridView1, colTotalAmt_, Amt)
+                Dim total As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                SetRowValue(Me.GridView1, colTotalAmt_, total)
             Catch ex As Exception
                 TextEdit7.Text = ""
             End Try
@@ -109,58 +109,58 @@ Partial Public Class Frm_Quotation1
                     MessageBox.Show("Please Enter some value or Zero not allow.")
                     Exit Sub
                 End If
-                Dim resultRate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim listValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 SetRowValue(Me.GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
-                Dim result As Double = 0
-                Dim totalResultDiscount As Double = 0
+                Dim TaxableValues As Double = 0
+                Dim rate As Double = 0
 
                 ' Unlike the single-total handler, the taxable value is rounded before it is used
                 ' for the discount.
-                result = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
+                TaxableValues = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
 
-                SetRowValue(Me.GridView1, colTaxableValues, result.ToString("F"))
-                SetRowValue(Me.GridView1, col1discount, Math.Round((resultRate - result) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                SetRowValue(Me.GridView1, colTaxableValues, TaxableValues.ToString("F"))
+                SetRowValue(Me.GridView1, col1discount, Math.Round((listValue - TaxableValues) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
                 ' Reads quantity and per-unit discount back from the row, so it must follow the
                 ' two writes above.
-                Dim Data2 As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(Me.GridView1, colTotalDiscount, Data2)
+                Dim Total_Discount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(Me.GridView1, colTotalDiscount, Total_Discount)
 
-                Dim i As Double
+                Dim igstRate As Double
                 Try
-                    i = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
                     ' A zero rate counts as Nothing, so its amount cell is not rewritten.
-                    If i <> Nothing Then
+                    If igstRate <> Nothing Then
                         SetRowValue(Me.GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100), 2))
                     End If
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim CgstData As Double
+                Dim cgstRate As Double
                 Try
-                    CgstData = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If CgstData <> Nothing Then
+                    cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If cgstRate <> Nothing Then
                         SetRowValue(Me.GridView1, colCGSTAmt_, Math.Round(((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100), 2))
                     End If
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim sgst As Double
+                Dim sgstRate As Double
                 Try
-                    sgst = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If sgst <> Nothing Then
+                    sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If sgstRate <> Nothing Then
                         SetRowValue(Me.GridView1, colSGSTAmt_, Math.Round(((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100), 2))
                     End If
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim utgst As Double
+                Dim cessRate As Double
                 Try
-                    utgst = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If utgst <> Nothing Then
+                    cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If cessRate <> Nothing Then
                         SetRowValue(Me.GridView1, colCESSAmt_, Math.Round(((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100), 2))
                     End If
                 Catch ex As Exception
@@ -168,8 +168,8 @@ Partial Public Class Frm_Quotation1
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim Data As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(Me.GridView1, colTotalAmt_, Data)
+                    Dim total As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(Me.GridView1, colTotalAmt_, total)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""

@@ -22,38 +22,38 @@ Partial Public Class Frm_Quotation1
                 ' Guards the divisions below, since Double division by zero gives Infinity or NaN
                 ' instead of throwing.
                 If quantity <> "0" Then
-                    Dim data As Double = 0
-                    Dim data2 As Double = 0
+                    Dim baseValue As Double = 0
+                    Dim totalDiscount As Double = 0
 
                     ' Backs the discount out of the taxable value: discount = taxable − taxable /
-                    ' (1 + pct / 100). With taxable 1100 and 10%, data is 1000 and the discount is
+                    ' (1 + pct / 100). With taxable 1100 and 10%, baseValue is 1000 and the discount is
                     ' 100. The taxable value itself is never changed.
-                    data = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString()) / 100), 2)
-                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - data) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
-                    data2 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, data2)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString()) / 100), 2)
+                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                    totalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                     ' The rate is (discount + taxable) / quantity. With taxable 1100, a discount
                     ' of 100 and quantity 4, the rate is 300.
-                    Dim data3 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - data + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, data3)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
 
                 Dim quantity As Double = GetRowValue(GridView1, colQuantity)
                 If quantity <> "0" Then
-                    Dim data As Double = 0
+                    Dim baseValue As Double = 0
                     Dim data1 As Double = 0
 
-                    data = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString()) / 100), 2)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString()) / 100), 2)
                     ' Stored unrounded; only the per-unit value below is rounded to 2 places.
-                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - data).ToString)
-                    Dim ans As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, ans)
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
-                    Dim data3 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, data3)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
                 End If
             End If
 
@@ -97,8 +97,8 @@ Partial Public Class Frm_Quotation1
             Try
                 ' The total is the taxable value plus all four tax amounts, e.g. 1000 + 90 + 90 +
                 ' 0 + 0 = 1180. If any cell fails to convert, the total keeps its old value.
-                Dim data As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, data)
+                Dim totalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, totalAmount)
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
@@ -126,11 +126,11 @@ Partial Public Class Frm_Quotation1
                     ' The entered amount is added to the per-unit taxable value, unrounded. With
                     ' taxable 1000, quantity 4 and 25 entered, the rate is 275 and the total
                     ' discount is 100.
-                    Dim data2 As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                    SetRowValue(GridView1, col1rate, data2)
+                    Dim rate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                    SetRowValue(GridView1, col1rate, rate)
 
-                    Dim data1 As Double = (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) * (Convert.ToDouble(GetRowValue(GridView1, col1discount)))
-                    SetRowValue(GridView1, colTotalDiscount, data1)
+                    Dim totalDiscount As Double = (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) * (Convert.ToDouble(GetRowValue(GridView1, col1discount)))
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
@@ -141,11 +141,11 @@ Partial Public Class Frm_Quotation1
 
                     ' With taxable 1000, quantity 4 and 100 entered, the rate is 275 and the
                     ' per-unit discount is 25.
-                    Dim data2 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, data2)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
 
-                    Dim data1 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, data1)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
                 End If
             End If
@@ -184,8 +184,8 @@ Partial Public Class Frm_Quotation1
             End Try
 
             Try
-                Dim frisper As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, frisper)
+                Dim totalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, totalAmount)
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
