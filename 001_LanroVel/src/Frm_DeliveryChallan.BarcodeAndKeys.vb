@@ -26,24 +26,24 @@ Partial Public Class Frm_DeliveryChallan
             If e.KeyCode <> Keys.Enter Then Return
             If DxValidationProvider1.Validate = True Then
                 If e.KeyCode = Keys.Enter Then
-                    Dim db8 As New NewsDBMLDataContext
+                    Dim db As New NewsDBMLDataContext
                     ' Only the first item with this barcode in the current company is used;
                     ' duplicate barcodes take whichever row the query returns first.
-                    Dim ScanGrid = (From i In db8.Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault
+                    Dim item = (From i In db.Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault
 
-                    If ScanGrid IsNot Nothing Then
+                    If item IsNot Nothing Then
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, ScanGrid.id)
+                        SetRowValue(GridView1, colItem, item.id)
 
-                        SetRowValue(GridView1, colType, ScanGrid.Type)
+                        SetRowValue(GridView1, colType, item.Type)
 
                         Try
                             ' An item with no expiry date throws on .Value here, and the empty
                             ' Catch skips the warning so the scan still goes on.
-                            If ScanGrid.ExpireDate.Value <> Nothing Then
+                            If item.ExpireDate.Value <> Nothing Then
                                 ' The warning shows from the stored expiry time onward, including
                                 ' that exact moment.
-                                If Now >= Convert.ToDateTime(ScanGrid.ExpireDate) Then
+                                If Now >= Convert.ToDateTime(item.ExpireDate) Then
                                     Msg("W:Keep in mind that item date has been expired!")
                                 End If
                             End If
@@ -51,75 +51,75 @@ Partial Public Class Frm_DeliveryChallan
 
                         End Try
 
-                        SetRowValue(GridView1, colhsn_sac, ScanGrid.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, item.HSN_SAC)
                         ' Each scan adds its own row with quantity 1, so scanning the same item
                         ' twice gives two rows, not one row of 2.
                         SetRowValue(GridView1, colQuantity, 1)
                         ' A null discount converts to an empty string, which is stored as 0.0.
-                        Dim discount As String = Convert.ToString(ScanGrid.Discount)
+                        Dim discount As String = Convert.ToString(item.Discount)
                         If discount = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, ScanGrid.Discount)
+                            SetRowValue(GridView1, col1discount, item.Discount)
                         End If
                         Try
-                            If ScanGrid.Sell_Include_Tax = True Then
+                            If item.Sell_Include_Tax = True Then
                                 Dim calculatedrate As Double = 0
-                                Dim rateoftax As Double = 0
-                                Dim show1 As String
+                                Dim priceWithoutTax As Double = 0
+                                Dim rateText As String
                                 ' Takes IGST back out of the discounted tax-inclusive price. With
                                 ' price 118, discount 0 and IGST 18, this gives 118 / 1.18 = 100.
-                                rateoftax = Convert.ToDouble(ScanGrid.Selling_Price - GetRowValue(GridView1, col1discount)) / (1.0 + (Convert.ToDouble(ScanGrid.IGST) / 100.0))
+                                priceWithoutTax = Convert.ToDouble(item.Selling_Price - GetRowValue(GridView1, col1discount)) / (1.0 + (Convert.ToDouble(item.IGST) / 100.0))
                                 ' With discount 0 and quantity 1, this gives a rate of 100.00 for
                                 ' the example above.
-                                calculatedrate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + rateoftax), 2)
+                                calculatedrate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + priceWithoutTax), 2)
                                 SetRowValue(GridView1, col1rate, calculatedrate)
-                                show1 = calculatedrate.ToString()
-                                alert(Me, "Sale value included", "This item current prise is" + ScanGrid.Selling_Price.ToString() + ". But now it is " + show1)
+                                rateText = calculatedrate.ToString()
+                                alert(Me, "Sale value included", "This item current prise is" + item.Selling_Price.ToString() + ". But now it is " + rateText)
 
                             Else
-                                SetRowValue(GridView1, col1rate, ScanGrid.Selling_Price)
+                                SetRowValue(GridView1, col1rate, item.Selling_Price)
                             End If
                         Catch ex As Exception
                             ' Any failure in the tax-inclusive branch, such as a null price or
                             ' IGST, falls back to the plain selling price.
-                            SetRowValue(GridView1, col1rate, ScanGrid.Selling_Price)
+                            SetRowValue(GridView1, col1rate, item.Selling_Price)
                         End Try
 
-                        SetRowValue(GridView1, colDescription, ScanGrid.Description)
+                        SetRowValue(GridView1, colDescription, item.Description)
                         ' IGST and CGST/SGST never both hold a rate on one row. The visible IGST
                         ' column picks IGST and zeroes the other two, otherwise IGST is zeroed.
                         If colIGST.Visible = True Then
-                            Dim IGSTRate As Double = Convert.ToDouble(ScanGrid.IGST)
+                            Dim IGSTRate As Double = Convert.ToDouble(item.IGST)
                             ' The string is converted to a number for this comparison, so this
                             ' tests the rate against zero.
                             If IGSTRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, ScanGrid.IGST)
+                                SetRowValue(GridView1, colIGST, item.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
-                            Dim CGSTRate As Double = Convert.ToDouble(ScanGrid.CGST)
+                            Dim CGSTRate As Double = Convert.ToDouble(item.CGST)
                             If CGSTRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, ScanGrid.CGST)
+                                SetRowValue(GridView1, colCGST, item.CGST)
                             End If
-                            Dim SGSTRate As Double = Convert.ToDouble(ScanGrid.SGST)
+                            Dim SGSTRate As Double = Convert.ToDouble(item.SGST)
                             If SGSTRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, ScanGrid.SGST)
+                                SetRowValue(GridView1, colSGST, item.SGST)
                             End If
                         End If
-                        Dim CESSRate As Double = Convert.ToDouble(ScanGrid.CESS)
+                        Dim CESSRate As Double = Convert.ToDouble(item.CESS)
                         If CESSRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, ScanGrid.CESS)
+                            SetRowValue(GridView1, colCESS, item.CESS)
                         End If
 
                         GridView1.FocusedRowHandle = GridView1.FocusedRowHandle

@@ -64,23 +64,23 @@ Partial Public Class Frm_DeliveryChallan1
                         Try
                             If item.Sell_Include_Tax = True Then
 
-                                Dim sellingprice As Double = 0.0
-                                Dim final_Selling_Price As Double = 0.0
+                                Dim calculatedRate As Double = 0.0
+                                Dim priceWithoutTax As Double = 0.0
 
                                 ' Tax-inclusive price is turned into a pre-tax rate by removing
                                 ' the discount and dividing by 1 + IGST/100, whichever tax columns
                                 ' are shown; the discount times quantity is then added back and
                                 ' rounded to 2 places. Example: price 128, discount 10, IGST 18,
                                 ' quantity 1 gives 118 / 1.18 = 100, then 100 + 10 = 110.
-                                final_Selling_Price = (Convert.ToDouble(item.Selling_Price - GetRowValue(GridView1, col1discount))) / (1 + (Convert.ToDouble(item.IGST) / 100))
+                                priceWithoutTax = (Convert.ToDouble(item.Selling_Price - GetRowValue(GridView1, col1discount))) / (1 + (Convert.ToDouble(item.IGST) / 100))
 
-                                sellingprice = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + final_Selling_Price), 2)
-                                SetRowValue(GridView1, col1rate, sellingprice)
+                                calculatedRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + priceWithoutTax), 2)
+                                SetRowValue(GridView1, col1rate, calculatedRate)
 
 
-                                Dim newPrice As String = sellingprice.ToString
+                                Dim rateText As String = calculatedRate.ToString
 
-                                alert(Me, "Sale value included", "This item current prise is" & item.Selling_Price.ToString & ". But now it is " & newPrice)
+                                alert(Me, "Sale value included", "This item current prise is" & item.Selling_Price.ToString & ". But now it is " & rateText)
 
                             Else
                                 SetRowValue(GridView1, col1rate, item.Selling_Price)

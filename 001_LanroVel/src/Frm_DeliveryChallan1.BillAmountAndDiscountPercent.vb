@@ -11,12 +11,12 @@ Partial Public Class Frm_DeliveryChallan1
                     ' Quantity is forced to 1 so the bill amount covers the whole line. That is
                     ' why the per-unit and total discount can both take the same value below.
                     SetRowValue(GridView1, colQuantity, "1")
-                    Dim Texts As Double = 0
+                    Dim TaxableValues As Double = 0
                     ' Backs the tax-exclusive taxable value out of the tax-inclusive bill amount
                     ' by dividing by dratenex the sum of the four rates. For example, a bill of
                     ' 118 with CGST 9, SGST 9, IGST 0 and CESS 0 gives 118 / 1.18 = 100.00.
-                    Texts = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Texts).ToString("F"))
+                    TaxableValues = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableValues).ToString("F"))
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
 
                     Dim discount As Double
@@ -26,17 +26,17 @@ Partial Public Class Frm_DeliveryChallan1
 
                     SetRowValue(GridView1, col1discount, discount)
                     SetRowValue(GridView1, colTotalDiscount, discount)
-                    Dim newTaxableValues As Double
+                    Dim igst As Double
                     Dim cgst As Double
-                    Dim lco As Double
-                    Dim co As Double
-                    Dim fr As Double
+                    Dim sgst As Double
+                    Dim cess As Double
+                    Dim Total_Amount As Double
 
                     Try
                         ' When a rate is zero, its amount cell is not written, so whatever that
                         ' cell already holds is added into the total further down.
-                        newTaxableValues = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                        If newTaxableValues <> 0 Then
+                        igst = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        If igst <> 0 Then
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -57,8 +57,8 @@ Partial Public Class Frm_DeliveryChallan1
                         txtDis.Text = ""
                     End Try
                     Try
-                        lco = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
-                        If lco <> 0 Then
+                        sgst = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
+                        If sgst <> 0 Then
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -67,8 +67,8 @@ Partial Public Class Frm_DeliveryChallan1
                         txtDis.Text = ""
                     End Try
                     Try
-                        co = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))
-                        If co <> 0 Then
+                        cess = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))
+                        If cess <> 0 Then
                             SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -81,8 +81,8 @@ Partial Public Class Frm_DeliveryChallan1
                         ' each already rounded to two places. It replaces the bill amount written
                         ' earlier and can differ from it by rounding. For example, 100 + 9 + 9 + 0
                         ' + 0 = 118.00.
-                        fr = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, fr)
+                        Total_Amount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, Total_Amount)
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""
@@ -168,40 +168,40 @@ Partial Public Class Frm_DeliveryChallan1
                 ' Only a quantity of 0 skips the discount.
                 Dim chargableQty As Double = GetRowValue(GridView1, colQuantity)
                 If chargableQty <> "0" Then
-                    Dim discount As Double
+                    Dim unitDiscount As Double
                     Dim TaxableValues As Double
-                    discount = 0
+                    unitDiscount = 0
                     TaxableValues = 0
 
                     ' For example, a rate of 200 at 10% gives 20.00 per unit. With quantity 3,
                     ' taxable is 600 - 60 = 540.00 and the total discount is 60.00.
-                    discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
-                    SetRowValue(GridView1, col1discount, discount.ToString)
-                    TaxableValues = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)))), 2)
+                    unitDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString)
+                    TaxableValues = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)))), 2)
                     SetRowValue(GridView1, colTaxableValues, TaxableValues)
-                    Dim td As Double
-                    td = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
-                    SetRowValue(GridView1, colTotalDiscount, td)
+                    Dim totalDiscount As Double
+                    totalDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 Dim chargableQty As Double = GetRowValue(GridView1, colQuantity)
                 If chargableQty <> "0" Then
-                    Dim td As Double
-                    Dim TaxableValues1 As Double
-                    td = 0
-                    TaxableValues1 = 0
+                    Dim totalDiscount As Double
+                    Dim TaxableValues As Double
+                    totalDiscount = 0
+                    TaxableValues = 0
 
                     ' The total discount is this percentage of rate times quantity. For example,
                     ' a rate of 200 at 10% with quantity 3 gives a total discount of 60.00,
                     ' taxable 540.00 and per-unit 20.00.
-                    td = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
-                    SetRowValue(GridView1, colTotalDiscount, td.ToString)
-                    TaxableValues1 = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - (td)), 2)
-                    SetRowValue(GridView1, colTaxableValues, TaxableValues1)
-                    Dim td1 As Double
+                    totalDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString)
+                    TaxableValues = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - (totalDiscount)), 2)
+                    SetRowValue(GridView1, colTaxableValues, TaxableValues)
+                    Dim unitDiscount As Double
                     ' Dividing by quantity is guarded by the non-zero check above.
-                    td1 = Math.Round((td / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                    SetRowValue(GridView1, col1discount, td1)
+                    unitDiscount = Math.Round((totalDiscount / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                 End If
             End If
 
@@ -209,9 +209,9 @@ Partial Public Class Frm_DeliveryChallan1
             ' the row holds.
             Dim igst As Double
             Dim cgst As Double
-            Dim lco As Double
-            Dim co As Double
-            Dim gf As Double
+            Dim sgst As Double
+            Dim cess As Double
+            Dim Total_Amount As Double
 
             Try
                 igst = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
@@ -234,24 +234,24 @@ Partial Public Class Frm_DeliveryChallan1
                 TextEdit13.Text = ""
             End Try
             Try
-                lco = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
-                If lco <> 0 Then
+                sgst = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
+                If sgst <> 0 Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
             End Try
             Try
-                co = Convert.ToDouble(GetRowValue(GridView1, colCESS))
-                If co <> 0 Then
+                cess = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                If cess <> 0 Then
                     SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
             End Try
             Try
-                gf = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, gf)
+                Total_Amount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, Total_Amount)
             Catch ex As Exception
                 TextEdit13.Text = ""
             End Try

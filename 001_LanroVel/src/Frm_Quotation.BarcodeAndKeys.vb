@@ -28,11 +28,11 @@ Partial Public Class Frm_Quotation
 
                 If e.KeyCode = Keys.Enter Then
 
-                    Dim nwDB As New NewsDBMLDataContext
+                    Dim db As New NewsDBMLDataContext
 
                     ' Takes the first item whose barcode matches within the current company. Any
                     ' other items with the same barcode are ignored.
-                    Dim ItemQuery = (From i In nwDB.Itemslinqtables Where (i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode)).FirstOrDefault
+                    Dim ItemQuery = (From i In db.Itemslinqtables Where (i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode)).FirstOrDefault
 
 
                     If ItemQuery IsNot Nothing Then
@@ -65,10 +65,10 @@ Partial Public Class Frm_Quotation
 
                         SetRowValue(GridView1, colQuantity, 1)
 
-                        Dim textChanged As String
+                        Dim discount As String
                         ' A null discount converts to an empty string and is stored as 0.
-                        textChanged = Convert.ToString(ItemQuery.Discount)
-                        If textChanged = "" Then
+                        discount = Convert.ToString(ItemQuery.Discount)
+                        If discount = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
                             SetRowValue(GridView1, col1discount, ItemQuery.Discount)
@@ -77,22 +77,22 @@ Partial Public Class Frm_Quotation
 
                         Try
                             If ItemQuery.Sell_Include_Tax = True Then
-                                Dim value As Double = 0
-                                Dim PercentBase As Double = 0
+                                Dim calculatedRate As Double = 0
+                                Dim priceWithoutTax As Double = 0
                                 ' Net unit price before tax, using IGST as the rate:
                                 ' (Selling_Price - discount) / (1 + IGST/100). With price 118,
                                 ' discount 10 and IGST 18, this is 108 / 1.18 = 91.525...
-                                PercentBase = Convert.ToDouble(ItemQuery.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(ItemQuery.IGST) / 100))
+                                priceWithoutTax = Convert.ToDouble(ItemQuery.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(ItemQuery.IGST) / 100))
                                 ' The discount times the quantity is added back and the sum is
                                 ' rounded to 2 places. Quantity is always 1 here, so the example
                                 ' gives 91.525... + 10 = 101.53. This reads the discount and
                                 ' quantity back from the row, so both must be set before this
                                 ' step.
-                                value = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + PercentBase), 2)
+                                calculatedRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + priceWithoutTax), 2)
 
-                                SetRowValue(GridView1, col1rate, value)
-                                Dim SellPrice As String = value.ToString
-                                alert(Me, "Sale value included", "This item current prise is" + ItemQuery.Selling_Price.ToString + ". But now it is " + SellPrice)
+                                SetRowValue(GridView1, col1rate, calculatedRate)
+                                Dim rateText As String = calculatedRate.ToString
+                                alert(Me, "Sale value included", "This item current prise is" + ItemQuery.Selling_Price.ToString + ". But now it is " + rateText)
                             Else
                                 SetRowValue(GridView1, col1rate, ItemQuery.Selling_Price)
                             End If

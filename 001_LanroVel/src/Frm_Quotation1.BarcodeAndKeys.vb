@@ -19,16 +19,16 @@ Partial Public Class Frm_Quotation1
                     Dim db As New NewsDBMLDataContext
                     ' The match is on both barcode and company. If a barcode repeats within a
                     ' company, the first row found is used.
-                    Dim q = (From i In db.Itemslinqtables Where i.SKU_Barcode = CStr(TxtBarcode.Text) And i.Company_Code = _CompanyCode).FirstOrDefault
-                    If Not q Is Nothing Then
+                    Dim ItemQuery = (From i In db.Itemslinqtables Where i.SKU_Barcode = CStr(TxtBarcode.Text) And i.Company_Code = _CompanyCode).FirstOrDefault
+                    If Not ItemQuery Is Nothing Then
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, q.id)
-                        SetRowValue(GridView1, colType, q.Type)
+                        SetRowValue(GridView1, colItem, ItemQuery.id)
+                        SetRowValue(GridView1, colType, ItemQuery.Type)
                         Try
                             ' A missing expiry date throws on .Value. The empty Catch below
                             ' swallows it, so such items just skip the warning.
-                            If q.ExpireDate.Value <> Nothing Then
-                                If Now >= Convert.ToDateTime(q.ExpireDate) Then
+                            If ItemQuery.ExpireDate.Value <> Nothing Then
+                                If Now >= Convert.ToDateTime(ItemQuery.ExpireDate) Then
                                     Msg("W:Keep in mind that item date has been expired!")
                                 End If
                             End If
@@ -36,72 +36,72 @@ Partial Public Class Frm_Quotation1
 
                         End Try
 
-                        SetRowValue(GridView1, colhsn_sac, q.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, ItemQuery.HSN_SAC)
                         SetRowValue(GridView1, colQuantity, 1)
-                        Dim d = Convert.ToString(q.Discount)
+                        Dim discount = Convert.ToString(ItemQuery.Discount)
                         ' A null discount converts to "", so it is written as 0.0 instead of being
                         ' left empty.
-                        If d = "" Then
+                        If discount = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, q.Discount)
+                            SetRowValue(GridView1, col1discount, ItemQuery.Discount)
                         End If
                         Try
-                            If q.Sell_Include_Tax = True Then
-                                Dim t4 As Double = 0
-                                Dim t5 As Double = 0
+                            If ItemQuery.Sell_Include_Tax = True Then
+                                Dim calculatedRate As Double = 0
+                                Dim priceWithoutTax As Double = 0
                                 ' With tax included, the IGST rate is backed out of the discounted
                                 ' price even when the CGST and SGST columns are the ones shown.
-                                ' Example: price 118, discount 10, IGST 18 gives t5 = 108 / 1.18 =
+                                ' Example: price 118, discount 10, IGST 18 gives priceWithoutTax = 108 / 1.18 =
                                 ' 91.5254.
-                                t5 = Convert.ToDouble(q.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(q.IGST) / 100)
+                                priceWithoutTax = Convert.ToDouble(ItemQuery.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(ItemQuery.IGST) / 100)
 
                                 ' The discount times quantity is added back and the total is
                                 ' rounded to 2 places. Example: 10 * 1 + 91.5254 = 101.53 is the
                                 ' new rate.
-                                t4 = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + t5), 2)
-                                SetRowValue(GridView1, col1rate, t4)
-                                Dim nrate = t4.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & q.Selling_Price.ToString & ". But now it is " & nrate)
+                                calculatedRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + priceWithoutTax), 2)
+                                SetRowValue(GridView1, col1rate, calculatedRate)
+                                Dim rateText = calculatedRate.ToString
+                                alert(Me, "Sale value included", "This item current prise is" & ItemQuery.Selling_Price.ToString & ". But now it is " & rateText)
                             Else
-                                SetRowValue(GridView1, col1rate, q.Selling_Price)
+                                SetRowValue(GridView1, col1rate, ItemQuery.Selling_Price)
                             End If
                         Catch ex As Exception
-                            SetRowValue(GridView1, col1rate, q.Selling_Price)
+                            SetRowValue(GridView1, col1rate, ItemQuery.Selling_Price)
                         End Try
 
-                        SetRowValue(GridView1, colDescription, q.Description)
+                        SetRowValue(GridView1, colDescription, ItemQuery.Description)
                         ' The visible IGST column decides which taxes apply. Either IGST is filled
                         ' and CGST/SGST are zeroed, or the reverse. CESS is set in both cases.
                         If colIGST.Visible Then
-                            Dim a1 As Double = Convert.ToDouble(q.IGST)
-                            If a1 = "0.00" Then
+                            Dim IGSTRate As Double = Convert.ToDouble(ItemQuery.IGST)
+                            If IGSTRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, q.IGST)
+                                SetRowValue(GridView1, colIGST, ItemQuery.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
-                            Dim a2 As Double = Convert.ToDouble(q.CGST)
-                            If a2 = "0.00" Then
+                            Dim CGSTRate As Double = Convert.ToDouble(ItemQuery.CGST)
+                            If CGSTRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, q.CGST)
+                                SetRowValue(GridView1, colCGST, ItemQuery.CGST)
                             End If
-                            Dim a3 As Double = Convert.ToDouble(q.SGST)
-                            If a3 = "0.00" Then
+                            Dim SGSTRate As Double = Convert.ToDouble(ItemQuery.SGST)
+                            If SGSTRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, q.SGST)
+                                SetRowValue(GridView1, colSGST, ItemQuery.SGST)
                             End If
                         End If
-                        Dim a4 As Double = Convert.ToDouble(q.CESS)
-                        If a4 = "0.00" Then
+                        Dim CESSRate As Double = Convert.ToDouble(ItemQuery.CESS)
+                        If CESSRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, q.CESS)
+                            SetRowValue(GridView1, colCESS, ItemQuery.CESS)
                         End If
                         ' This leaves the new row focused on the first visible column with its
                         ' editor open.

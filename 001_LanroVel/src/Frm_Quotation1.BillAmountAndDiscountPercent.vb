@@ -23,32 +23,32 @@ Partial Public Class Frm_Quotation1
                     ' columns with the same value.
                     SetRowValue(GridView1, colQuantity, "1")
 
-                    Dim [single] = 0.0
+                    Dim Taxable_Values = 0.0
                     Dim all = 0.0
-                    Dim price As Double
+                    Dim Discount As Double
 
                     ' Backs the pre-tax value out of the tax-inclusive bill amount by dividing by
                     ' dratenex the sum of all four rates. For example, 118 with CGST 9 and SGST 9
                     ' gives 118 / 1.18 = 100. IGST is summed too, so a row carrying IGST alongside
                     ' CGST and SGST is divided by the combined rate.
-                    [single] = Convert.ToDouble(Me.txtBillAmt.Text.ToString()) / ((1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble([single]).ToString("F"))
+                    Taxable_Values = Convert.ToDouble(Me.txtBillAmt.Text.ToString()) / ((1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Taxable_Values).ToString("F"))
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(Me.txtRate.Text.ToString()), 2))
 
                     ' Reads the rate and taxable value back from the grid, so it must run after
                     ' both are written above. The per-unit discount is the gap between them: rate
                     ' 120 and taxable 100 give 20.
-                    price = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    Discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
 
-                    SetRowValue(GridView1, col1discount, price)
-                    SetRowValue(GridView1, colTotalDiscount, price)
+                    SetRowValue(GridView1, col1discount, Discount)
+                    SetRowValue(GridView1, colTotalDiscount, Discount)
 
                     Try
-                        Dim IGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        Dim TaxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
                         ' A tax amount is only written when its rate is nonzero. With a zero rate,
                         ' whatever the amount cell already holds stays there and is still added
                         ' into the total.
-                        If IGST <> 0 Then
+                        If TaxRate <> 0 Then
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100), 2))
                         End If
                     Catch ex As Exception
@@ -57,8 +57,8 @@ Partial Public Class Frm_Quotation1
                         Me.txtDis.Text = ""
                     End Try
                     Try
-                        Dim CGST As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
-                        If CGST <> 0 Then
+                        Dim TaxRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
+                        If TaxRate <> 0 Then
                             SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100), 2))
                         End If
                     Catch ex As Exception
@@ -67,8 +67,8 @@ Partial Public Class Frm_Quotation1
                         Me.txtDis.Text = ""
                     End Try
                     Try
-                        Dim SGST As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                        If SGST <> 0 Then
+                        Dim TaxRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                        If TaxRate <> 0 Then
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100), 2))
                         End If
                     Catch ex As Exception
@@ -77,8 +77,8 @@ Partial Public Class Frm_Quotation1
                         Me.txtDis.Text = ""
                     End Try
                     Try
-                        Dim CESS As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
-                        If CESS <> 0 Then
+                        Dim TaxRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
+                        If TaxRate <> 0 Then
                             SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100), 2))
                         End If
                     Catch ex As Exception
@@ -165,41 +165,41 @@ Partial Public Class Frm_Quotation1
             If GridView1.FocusedColumn.FieldName = "1/Discount" AndAlso Double.TryParse(TextEdit13.Text.ToString(), Nothing) Then
                 Dim Quantity As Double = GetRowValue(GridView1, colQuantity)
                 If Quantity <> "0" Then
-                    Dim Discount As Double = 0
-                    Dim Rate As Double = 0
+                    Dim unitDiscount As Double = 0
+                    Dim taxable As Double = 0
 
 
                     ' Per-unit discount is the unit rate times the percentage. Rate 200 at 10%
                     ' gives 20. With quantity 3, the taxable value is 3 × 200 − 3 × 20 = 540.
-                    Discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(Me.TextEdit13.Text.ToString()) / 100, 2)
-                    SetRowValue(GridView1, col1discount, Discount.ToString())
-                    Rate = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (Discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)))), 2)
-                    SetRowValue(GridView1, colTaxableValues, Rate)
+                    unitDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(Me.TextEdit13.Text.ToString()) / 100, 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString())
+                    taxable = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)))), 2)
+                    SetRowValue(GridView1, colTaxableValues, taxable)
 
 
                     ' Reads the per-unit discount back from the grid, so it depends on it having
                     ' been set above. For the example above, the total discount is 3 × 20 = 60.
-                    Dim All_rate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, All_rate)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" AndAlso Double.TryParse(TextEdit13.Text.ToString(), Nothing) Then
                 Dim Quantity As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity))
                 If Quantity <> "0" Then
-                    Dim Discount As Double = 0
-                    Dim Rate As Double = 0
-                    Dim All_rate As Double = 0
+                    Dim unitDiscount As Double = 0
+                    Dim taxable As Double = 0
+                    Dim totalDiscount As Double = 0
 
                     ' The percentage is taken of the line amount. Rate 200 at 10% with quantity 3
                     ' gives a total discount of 60 and a taxable value of 540. The per-unit
                     ' discount becomes 60 / 3 = 20.
-                    All_rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Quantity * Convert.ToDouble(Me.TextEdit13.Text.ToString()) / 100, 2)
-                    SetRowValue(GridView1, colTotalDiscount, All_rate.ToString())
+                    totalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Quantity * Convert.ToDouble(Me.TextEdit13.Text.ToString()) / 100, 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString())
 
-                    Rate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - All_rate, 2)
-                    SetRowValue(GridView1, colTaxableValues, Rate)
+                    taxable = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - totalDiscount, 2)
+                    SetRowValue(GridView1, colTaxableValues, taxable)
 
-                    Discount = Math.Round(All_rate / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, Discount)
+                    unitDiscount = Math.Round(totalDiscount / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                 End If
             End If
             ' The tax amounts are derived from the taxable value just written. They must follow
