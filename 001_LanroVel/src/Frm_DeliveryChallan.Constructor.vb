@@ -4,8 +4,8 @@ Partial Public Class Frm_DeliveryChallan
     Private characters As New System.Text.StringBuilder
     Private numbers As New System.Text.StringBuilder
     Private s As New System.Text.StringBuilder
-    Dim Invoice_ID As Integer = 0
-    Dim iDeletedDictionary As New List(Of DeletedList)
+    Dim LastCodeNumber As Integer = 0
+    Dim DeletedItems As New List(Of DeletedList)
 
     ''' <summary>
     ''' Builds the next challan number from the company's stored counter and the delivery challan

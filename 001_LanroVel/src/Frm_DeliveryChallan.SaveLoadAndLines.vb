@@ -216,13 +216,13 @@ Partial Public Class Frm_DeliveryChallan
                     ' shorter ID makes Substring throw, and a non-numeric remainder makes the
                     ' integer conversion throw.
                     Dim ID As String = Lastcode.Substring(Convert.ToInt32(_DeliveryChallanPrefix.Length))
-                    Invoice_ID = CType(ID, Integer)
+                    LastCodeNumber = CType(ID, Integer)
 
-                    SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", CType(Invoice_ID.ToString(), Double) + 1)
+                    SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", CType(LastCodeNumber.ToString(), Double) + 1)
                     ' Example: prefix "DC", _InvoiceLength 4, last ID "DC0041" gives 41, so the
                     ' new ID is "DC0042" and DeliveryChallnLast becomes 42. When no earlier
                     ' challan exists for the company, no ID is assigned here.
-                    SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "[Challan ID]", _DeliveryChallanPrefix & String.Format("{0:" & s.ToString & "}", CType(Invoice_ID.ToString(), Double) + 1))
+                    SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "[Challan ID]", _DeliveryChallanPrefix & String.Format("{0:" & s.ToString & "}", CType(LastCodeNumber.ToString(), Double) + 1))
                 End If
 
             End With
@@ -307,7 +307,7 @@ Partial Public Class Frm_DeliveryChallan
             ' A zero ChallanID is False, so only lines from a saved challan are recorded as
             ' deleted. Unsaved lines are just removed from the grid.
             If NewDeletedItem.ChallanID Then
-                iDeletedDictionary.Add(NewDeletedItem)
+                DeletedItems.Add(NewDeletedItem)
             End If
             GridView1.DeleteSelectedRows()
         End If

@@ -13,7 +13,7 @@ Partial Public Class Frm_DeliveryChallan1
     Dim characters As New System.Text.StringBuilder()
     Dim numbers As New System.Text.StringBuilder()
     Dim s As New System.Text.StringBuilder()
-    Dim Invoice_ID As Integer = 0
+    Dim LastCodeNumber As Integer = 0
 
     ''' <summary>
     ''' Builds the next delivery note code from the current Company row, so that row must already be
@@ -95,6 +95,6 @@ Partial Public Class Frm_DeliveryChallan1
     Public Function GetTotal(col As GridColumn)
         Return CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
     End Function
-    Dim iDeletedDictionary As New List(Of DeletedList)
+    Dim DeletedItems As New List(Of DeletedList)
 
     End Class

@@ -104,7 +104,7 @@ Partial Public Class Frm_DeliveryChallan1
             ' A zero ChallanID is False, so only lines from a saved challan are recorded as
             ' deleted. Unsaved lines are just removed from the grid.
             If NewDeletedItem.ChallanID Then
-                iDeletedDictionary.Add(NewDeletedItem)
+                DeletedItems.Add(NewDeletedItem)
             End If
             GridView1.DeleteSelectedRows()
         End If

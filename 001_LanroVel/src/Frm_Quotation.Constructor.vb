@@ -5,7 +5,7 @@ Partial Public Class Frm_Quotation
     Dim characters As New Text.StringBuilder
     Dim numbers As New Text.StringBuilder
     Dim s As New Text.StringBuilder
-    Dim Invoice_ID As Integer = 0
+    Dim LastCodeNumber As Integer = 0
 
     ''' <summary>
     ''' Builds the next quotation code from the company prefix and the company's quotation counter.
@@ -69,7 +69,7 @@ Partial Public Class Frm_Quotation
         End If
     End Sub
 
-    Dim iDeletedDictionary As New List(Of DeletedList)
+    Dim DeletedItems As New List(Of DeletedList)
 
     ''' <summary>
     ''' Returns the value of the column's first summary item. A column with no summary items throws

@@ -208,13 +208,13 @@ Partial Public Class Frm_Quotation
                     ' Takes the text after the prefix as the last number. For example, prefix "QT"
                     ' and stored ID "QT000041" give 41. The tail must be all digits or the
                     ' conversion to Integer throws.
-                    Invoice_ID = Lastcode.Substring(Convert.ToInt32(_QTPrefix.Length))
+                    LastCodeNumber = Lastcode.Substring(Convert.ToInt32(_QTPrefix.Length))
                     ' The string plus 1 is converted back to a number, so 41 becomes 42. That
                     ' value becomes the company's new Qt_Last.
-                    SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", Invoice_ID.ToString + 1)
+                    SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", LastCodeNumber.ToString + 1)
                     ' The zero mask pads the number to _InvoiceLength digits. With a length of 6,
                     ' 42 is formatted as "000042", giving "QT000042".
-                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & s.ToString() & "}", Invoice_ID.ToString + 1))
+                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & s.ToString() & "}", LastCodeNumber.ToString + 1))
                 End If
 
 
@@ -302,7 +302,7 @@ Partial Public Class Frm_Quotation
             Dim NewDeletedItem As New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .QuotationID = HeaderID}
             ' Only lines tied to a saved quotation (nonzero id) are recorded as deleted. Unsaved
             ' lines are simply removed.
-            If NewDeletedItem.QuotationID Then iDeletedDictionary.Add(NewDeletedItem)
+            If NewDeletedItem.QuotationID Then DeletedItems.Add(NewDeletedItem)
             GridView1.DeleteSelectedRows()
         End If
     End Sub

@@ -72,8 +72,8 @@ Partial Public Class Frm_Quotation1
     End Function
 
 
-    Dim Invoice_ID As Integer = 0
-    Dim iDeletedDictionary As New List(Of DeletedList)
+    Dim LastCodeNumber As Integer = 0
+    Dim DeletedItems As New List(Of DeletedList)
 
     Private Sub AdvanceTextEdit_SelectedIndexChanged(sender As Object, e As EventArgs) Handles AdvanceTextEdit.SelectedIndexChanged
         ' The two layout items are shown only when the value is exactly "TSC". Any other value,

@@ -57,9 +57,9 @@ Partial Public Class Frm_Quotation1
                     ' prefix "QT", _InvoiceLength 4 and last ID "QT0041", this gives 41, Qt_Last
                     ' becomes 42 and the new ID is "QT0042". CInt throws if that remainder is not
                     ' numeric.
-                    Invoice_ID = CInt(Lastcode.Substring(Convert.ToInt32(_QTPrefix.Length)))
-                    SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", CDbl(Invoice_ID.ToString) + 1)
-                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1))
+                    LastCodeNumber = CInt(Lastcode.Substring(Convert.ToInt32(_QTPrefix.Length)))
+                    SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", CDbl(LastCodeNumber.ToString) + 1)
+                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & s.ToString & "}", CDbl(LastCodeNumber.ToString) + 1))
                 End If
 
             End If
@@ -140,7 +140,7 @@ Partial Public Class Frm_Quotation1
         Else
             Dim HeaderID As Integer
             ' Rows that were never saved have no invoice code. They are removed from the grid
-            ' without being added to iDeletedDictionary.
+            ' without being added to DeletedItems.
             If GridView1.GetFocusedRowCellValue(colInvoiceCode) = Nothing Then
                 HeaderID = 0
             Else
@@ -152,7 +152,7 @@ Partial Public Class Frm_Quotation1
 
 
             If NewDeletedItem.QuotationID <> 0 Then
-                iDeletedDictionary.Add(NewDeletedItem)
+                DeletedItems.Add(NewDeletedItem)
             End If
             GridView1.DeleteSelectedRows()
         End If
