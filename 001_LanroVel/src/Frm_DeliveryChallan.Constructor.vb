@@ -3,7 +3,7 @@ Partial Public Class Frm_DeliveryChallan
 
     Private characters As New System.Text.StringBuilder
     Private numbers As New System.Text.StringBuilder
-    Private s As New System.Text.StringBuilder
+    Private CodeFormat As New System.Text.StringBuilder
     Dim LastCodeNumber As Integer = 0
     Dim DeletedItems As New List(Of DeletedList)
 
@@ -17,7 +17,7 @@ Partial Public Class Frm_DeliveryChallan
         ' The zeros become a custom numeric format, where each 0 is a minimum digit. With a length
         ' of 4 and a stored counter of 41, the result is the prefix followed by 0042.
         For iLoopVar As Integer = 1 To _InvoiceLength
-            s.Append("0")
+            CodeFormat.Append("0")
         Next
 
         Dim Code As String
@@ -27,7 +27,7 @@ Partial Public Class Frm_DeliveryChallan
         ' The counter is written back to the current Company row before the code is built. A
         ' Company row must therefore already be current.
         SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", lastNumber + 1)
-        Code = _DeliveryChallanPrefix & String.Format("{0:" & s.ToString & "}", lastNumber + 1)
+        Code = _DeliveryChallanPrefix & String.Format("{0:" & CodeFormat.ToString & "}", lastNumber + 1)
         Return Code
 
     End Function

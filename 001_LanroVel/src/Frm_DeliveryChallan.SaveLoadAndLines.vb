@@ -204,11 +204,11 @@ Partial Public Class Frm_DeliveryChallan
                 ' The highest id decides the last challan, and the search is limited to the
                 ' current company.
                 Dim Last As Delivery_Challan = (From i In .Delivery_Challans Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
-                s.Clear()
+                CodeFormat.Clear()
                 ' Builds a custom numeric format of _InvoiceLength zeros. Numbers are padded to
                 ' that width, and longer numbers are kept whole rather than cut.
                 For ii As Integer = 1 To _InvoiceLength
-                    s.Append("0")
+                    CodeFormat.Append("0")
                 Next
                 If Last IsNot Nothing Then
                     Dim Lastcode As String = Last.Challan_ID
@@ -222,7 +222,7 @@ Partial Public Class Frm_DeliveryChallan
                     ' Example: prefix "DC", _InvoiceLength 4, last ID "DC0041" gives 41, so the
                     ' new ID is "DC0042" and DeliveryChallnLast becomes 42. When no earlier
                     ' challan exists for the company, no ID is assigned here.
-                    SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "[Challan ID]", _DeliveryChallanPrefix & String.Format("{0:" & s.ToString & "}", CType(LastCodeNumber.ToString(), Double) + 1))
+                    SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "[Challan ID]", _DeliveryChallanPrefix & String.Format("{0:" & CodeFormat.ToString & "}", CType(LastCodeNumber.ToString(), Double) + 1))
                 End If
 
             End With

@@ -12,7 +12,7 @@ Partial Public Class Frm_DeliveryChallan1
 
     Dim characters As New System.Text.StringBuilder()
     Dim numbers As New System.Text.StringBuilder()
-    Dim s As New System.Text.StringBuilder()
+    Dim CodeFormat As New System.Text.StringBuilder()
     Dim LastCodeNumber As Integer = 0
 
     ''' <summary>
@@ -24,10 +24,10 @@ Partial Public Class Frm_DeliveryChallan1
         Dim lastNumber As Integer
         Dim i As Integer
 
-        ' s is a form-level field, so it must be cleared or the mask would grow on every call.
-        s.Clear()
+        ' CodeFormat is a form-level field, so it must be cleared or the mask would grow on every call.
+        CodeFormat.Clear()
         For i = 1 To _InvoiceLength
-            s.Append("0")
+            CodeFormat.Append("0")
         Next
 
         ' Val gives 0 for an empty or non-numeric counter, so a company with no stored value
@@ -39,7 +39,7 @@ Partial Public Class Frm_DeliveryChallan1
         ' Example: prefix "DC", _InvoiceLength 4 and a stored value of 41 give "DC0042". A number
         ' with more digits than the mask is printed in full, not cut. A length of 0 leaves the
         ' number unpadded.
-        Code = _DeliveryChallanPrefix & String.Format("{0:" + s.ToString() + "}", CInt(lastNumber + 1))
+        Code = _DeliveryChallanPrefix & String.Format("{0:" + CodeFormat.ToString() + "}", CInt(lastNumber + 1))
 
         Return Code
     End Function

@@ -4,16 +4,16 @@ Partial Public Class Frm_Quotation
 
     Dim characters As New Text.StringBuilder
     Dim numbers As New Text.StringBuilder
-    Dim s As New Text.StringBuilder
+    Dim CodeFormat As New Text.StringBuilder
     Dim LastCodeNumber As Integer = 0
 
     ''' <summary>
     ''' Builds the next quotation code from the company prefix and the company's quotation counter.
     ''' </summary>
     Public Function GETCODE()
-        s.Clear()
+        CodeFormat.Clear()
         For i As Integer = 1 To _InvoiceLength
-            s.Append("0")
+            CodeFormat.Append("0")
         Next
         ' The number comes from the current row of CompanyBindingSource, so the company table must
         ' be filled and positioned before this runs.
@@ -21,9 +21,9 @@ Partial Public Class Frm_Quotation
         ' The counter is moved forward before the code is built, so each call takes the next
         ' number in the sequence.
         SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", lastNumber + 1)
-        ' With _InvoiceLength 5 and Qt_Last 41, s holds "00000" and the code is _QTPrefix &
+        ' With _InvoiceLength 5 and Qt_Last 41, CodeFormat holds "00000" and the code is _QTPrefix &
         ' "00042". Zero padding only sets a minimum width, so 123456 keeps all six digits.
-        Dim Code As String = _QTPrefix & String.Format("{0:" & s.ToString & "}", lastNumber + 1)
+        Dim Code As String = _QTPrefix & String.Format("{0:" & CodeFormat.ToString & "}", lastNumber + 1)
         Return Code
     End Function
 

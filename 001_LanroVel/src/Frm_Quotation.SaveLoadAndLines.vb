@@ -194,11 +194,11 @@ Partial Public Class Frm_Quotation
                 ' follows insertion order.
                 Dim Last = (From i In db.Quotations Where i.Company_Code = _CompanyCode _
                                                     Order By i.id Descending Select i).FirstOrDefault()
-                s.Clear()
+                CodeFormat.Clear()
                 Dim k As Integer
                 ' Builds a mask of _InvoiceLength zeros used to pad the quotation number.
                 For k = 1 To _InvoiceLength
-                    s.Append("0")
+                    CodeFormat.Append("0")
                 Next
                 ' If this company has no earlier quotation, no ID is assigned here and Qt_Last is
                 ' left unchanged.
@@ -214,7 +214,7 @@ Partial Public Class Frm_Quotation
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", LastCodeNumber.ToString + 1)
                     ' The zero mask pads the number to _InvoiceLength digits. With a length of 6,
                     ' 42 is formatted as "000042", giving "QT000042".
-                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & s.ToString() & "}", LastCodeNumber.ToString + 1))
+                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & CodeFormat.ToString() & "}", LastCodeNumber.ToString + 1))
                 End If
 
 

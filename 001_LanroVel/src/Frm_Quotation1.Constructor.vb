@@ -9,7 +9,7 @@ Partial Public Class Frm_Quotation1
 
     Dim characters As StringBuilder = New StringBuilder()
     Dim numbers As StringBuilder = New StringBuilder()
-    Dim s As StringBuilder = New StringBuilder()
+    Dim CodeFormat As StringBuilder = New StringBuilder()
 
     ''' <summary>
     ''' Returns the next quotation code and advances the company's Qt_Last counter. The company row

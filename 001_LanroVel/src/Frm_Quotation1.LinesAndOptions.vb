@@ -45,9 +45,9 @@ Partial Public Class Frm_Quotation1
                 Dim Lastcode As String
                 ' The zero mask is rebuilt on every save, so a new save starts with a cleared
                 ' builder and gets exactly _InvoiceLength zeros.
-                s.Clear()
+                CodeFormat.Clear()
                 For i As Integer = 1 To _InvoiceLength
-                    s.Append("0")
+                    CodeFormat.Append("0")
                 Next
                 ' When the company has no quotation yet, no ID or Qt_Last is assigned here.
                 If Last Is Nothing Then
@@ -59,7 +59,7 @@ Partial Public Class Frm_Quotation1
                     ' numeric.
                     LastCodeNumber = CInt(Lastcode.Substring(Convert.ToInt32(_QTPrefix.Length)))
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", CDbl(LastCodeNumber.ToString) + 1)
-                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & s.ToString & "}", CDbl(LastCodeNumber.ToString) + 1))
+                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" & CodeFormat.ToString & "}", CDbl(LastCodeNumber.ToString) + 1))
                 End If
 
             End If
