@@ -70,60 +70,60 @@ Partial Public Class FrmCaptain_Main
                 ' back through ToString.
                 If Me.GridView5.GetFocusedRowCellValue(Me.colweightfrommachine).ToString = "True" Then
 
-                    Dim ui As Double
+                    Dim quantity As Double
 
                     Try
                         ' Any exception from the scale read falls through to the manual weight
                         ' dialog rather than ending the handler.
-                        ui = serialtohere()
+                        quantity = serialtohere()
                     Catch ex As Exception
-                        Dim frm12 As New frmCustomWeightAsk(Me.GridView5.GetFocusedRowCellValue(Me.colmesure).ToString)
-                        frm12.TextEdit1.Text = Me.GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
+                        Dim customWeight As New frmCustomWeightAsk(Me.GridView5.GetFocusedRowCellValue(Me.colmesure).ToString)
+                        customWeight.TextEdit1.Text = Me.GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
 
-                        Dim fly2 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm12)
-                        fly2.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup 'This Flayout Dialog Form
+                        Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), customWeight)
+                        flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup 'This Flayout Dialog Form
 
 
-                        fly2.ShowDialog()
-                        Dim valuetoadd As Integer
-                        If frm12.ComboBoxEdit1.Text > 0 Then
-                            valuetoadd = 1000 * frm12.ComboBoxEdit1.Text
+                        flyout.ShowDialog()
+                        Dim grams As Integer
+                        If customWeight.ComboBoxEdit1.Text > 0 Then
+                            grams = 1000 * customWeight.ComboBoxEdit1.Text
                         Else
-                            valuetoadd = 0
+                            grams = 0
                         End If
-                        valuetoadd = valuetoadd + frm12.ComboBoxEdit2.Text
+                        grams = grams + customWeight.ComboBoxEdit2.Text
 
                         ' A non-numeric entry fails this conversion, and the outer Catch ends the
                         ' handler without changing the row.
-                        ui = frm12.TextEdit1.Text
+                        quantity = customWeight.TextEdit1.Text
 
 
 
                     End Try
-                    SetRowValue(Me.GridView5, colQuantity, ui)
+                    SetRowValue(Me.GridView5, colQuantity, quantity)
                     ' The flag is set to True even when the weight was typed by hand after the
                     ' scale read failed.
                     SetRowValue(Me.GridView5, Me.colweightfrommachine, True)
                     ' The display text is the weight plus the unit, e.g. 1.25 and "kg" give "1.25
                     ' kg".
-                    SetRowValue(Me.GridView5, Me.colposweight, (ui.ToString + " ") + Me.GridView5.GetFocusedRowCellValue(colmesure))
+                    SetRowValue(Me.GridView5, Me.colposweight, (quantity.ToString + " ") + Me.GridView5.GetFocusedRowCellValue(colmesure))
                 Else
 
-                    Dim frm12 As New ItemQuantity
-                    frm12.TextEdit1.Text = Me.GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
+                    Dim quantityBox As New ItemQuantity
+                    quantityBox.TextEdit1.Text = Me.GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
 
-                    Dim fly2 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm12)
-                    fly2.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup 'This Flayout Dialog Form
-                    fly2.ShowDialog()
+                    Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), quantityBox)
+                    flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup 'This Flayout Dialog Form
+                    flyout.ShowDialog()
 
-                    Dim valuetoadd As String = frm12.TextEdit1.Text
+                    Dim quantityText As String = quantityBox.TextEdit1.Text
 
 
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, valuetoadd)
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, quantityText)
 
                     ' A unit of "0" means no unit is shown, so 3 with "pcs" gives "3 pcs" and 3
                     ' with "0" gives "3".
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, valuetoadd.ToString + IIf(Not Me.GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString = "0", " " + Me.GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, quantityText.ToString + IIf(Not Me.GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString = "0", " " + Me.GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
 
                 End If
                 ' Opening the editor on column 2 and then on column 0 leaves focus on the first
@@ -161,7 +161,7 @@ Partial Public Class FrmCaptain_Main
 
     Private Sub RepositoryItemButtonEdit6_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit6.ButtonClick
 
-        Dim d As New frmdiscountbig()
+        Dim discountForm As New frmdiscountbig()
 
         ' EditRecordInvoiceID holds the quantity before the dialog opens and is read again after
         ' OK, so a value written to it while the dialog is open changes the result.
@@ -169,12 +169,12 @@ Partial Public Class FrmCaptain_Main
 
         ' All three fields get the pre-tax line amount, e.g. a rate of 120 and a quantity of 2
         ' give 240.
-        d.ftotal.Text = GetRowValue(Me.GridView5, colWithoutGSTRate_New) * GetRowValue(Me.GridView5, colQuantity)
-        d.stotal.Text = GetRowValue(Me.GridView5, colWithoutGSTRate_New) * GetRowValue(Me.GridView5, colQuantity)
-        d.TextEdit3.Text = GetRowValue(Me.GridView5, colWithoutGSTRate_New) * GetRowValue(Me.GridView5, colQuantity)
-        Dim dd As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), d)
-        dd.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-        If dd.ShowDialog = Windows.Forms.DialogResult.OK Then
+        discountForm.ftotal.Text = GetRowValue(Me.GridView5, colWithoutGSTRate_New) * GetRowValue(Me.GridView5, colQuantity)
+        discountForm.stotal.Text = GetRowValue(Me.GridView5, colWithoutGSTRate_New) * GetRowValue(Me.GridView5, colQuantity)
+        discountForm.TextEdit3.Text = GetRowValue(Me.GridView5, colWithoutGSTRate_New) * GetRowValue(Me.GridView5, colQuantity)
+        Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), discountForm)
+        flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+        If flyout.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The stored amount is divided back by the quantity to give a per-unit value, e.g. 240
             ' over 2 gives 120.
             SetRowValue(Me.GridView5, Me.GridColumn3, EditRecordInvoiceID / GetRowValue(Me.GridView5, colQuantity))
@@ -273,19 +273,19 @@ Partial Public Class FrmCaptain_Main
             If GetRowValue(Me.TileView2, Me.colGroupName) <> "" Then
                 Try
 
-                    Dim vf As New v()
+                    Dim pressedGroup As New v()
 
-                    Dim vjb As New DataClasses1DataContext()
-                    vf.bdm = GetRowValue(Me.TileView2, Me.colGroupName)
+                    Dim db As New DataClasses1DataContext()
+                    pressedGroup.bdm = GetRowValue(Me.TileView2, Me.colGroupName)
                     ' When several groups share a name, the one with the highest id is used.
-                    Dim jb = (From i In vjb.Tbl_ItemGroups Where i.GroupName = vf.bdm And i.CompanyCode = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-                    If jb IsNot Nothing Then
+                    Dim itemGroup = (From i In db.Tbl_ItemGroups Where i.GroupName = pressedGroup.bdm And i.CompanyCode = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                    If itemGroup IsNot Nothing Then
                         ' The filter goes to the tile view that belongs to the visible layout,
                         ' matching the choice made in CmbLayout_SelectedIndexChanged.
                         If CmbLayout.Text = "LayOut1" Then
-                            Me.TileView4.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(jb.id)
+                            Me.TileView4.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(itemGroup.id)
                         Else
-                            Me.TileView1.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(jb.id)
+                            Me.TileView1.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(itemGroup.id)
                         End If
 
                     End If

@@ -41,7 +41,7 @@ Partial Public Class FrmCaptain_Main
     ''' Strips the "\bin\x86\Release" segment so a run from that build folder resolves to the
     ''' project folder. Any other startup path passes through unchanged.
     ''' </summary>
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     ''' <summary>
     ''' The connection string is read once, when the control is created. Later changes to
     ''' GblConectionString do not reach this instance.
@@ -95,20 +95,20 @@ Partial Public Class FrmCaptain_Main
 
         ' Only a manager login matching _UserName sets the label. For anyone else lblCaptain keeps
         ' its designer text.
-        Dim q1 As Logintable = (From i As Logintable In db.Logintables
+        Dim captainLogin As Logintable = (From i As Logintable In db.Logintables
                                 Where i.id = _UserName And i.ISManager = True
                                 Select i).FirstOrDefault()
-        If q1 IsNot Nothing Then
-            lblCaptain.Text = q1.UserName
+        If captainLogin IsNot Nothing Then
+            lblCaptain.Text = captainLogin.UserName
         End If
 
 
-        Dim qvv As New Logintable
-        qvv = (From i As Logintable In db.Logintables
+        Dim managerLogin As New Logintable
+        managerLogin = (From i As Logintable In db.Logintables
                Where i.id = _UserName And i.ISManager = True
                Select i).FirstOrDefault()
         ' No manager match means a non-manager user, so the manager-only button is hidden.
-        If qvv Is Nothing Then
+        If managerLogin Is Nothing Then
 
             Try
                 Me.SimpleButton11.Visible = False

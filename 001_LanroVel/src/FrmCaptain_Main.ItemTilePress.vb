@@ -14,9 +14,9 @@ Partial Public Class FrmCaptain_Main
     ''' order.
     ''' </summary>
     Private Sub TileView1_ItemPress(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView1.ItemPress
-        Dim strBarcode As String
-        Dim extra As Integer = 0
-        For i As Integer = extra To GridView5.DataRowCount - 1
+        Dim itemText As String
+        Dim startRow As Integer = 0
+        For i As Integer = startRow To GridView5.DataRowCount - 1
             ' A row for the same item under an earlier KOT number never matches, so reordering an
             ' item in a new KOT always adds a fresh row.
             If GetRowValue(TileView1, colid1) = GridView5.GetRowCellValue(i, colItem) And GridView5.GetRowCellValue(i, ColKot_No) = lblKotNo.Text + 1 Then
@@ -25,7 +25,7 @@ Partial Public Class FrmCaptain_Main
                 ' by one.
                 If GetRowValue(TileView1, colAskWeight) Then
                     Dim qnty As Double
-                    Dim espkg As Integer
+                    Dim grams As Integer
                     Try
                         ' The scale reading is divided by 1000, so 1250 becomes 1.25. Any
                         ' exception from the scale read opens the manual weight dialog instead.
@@ -33,15 +33,15 @@ Partial Public Class FrmCaptain_Main
                         qnty = qnty / 1000
                     Catch ex As Exception
                         Dim customWeight As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
-                        Dim ff = New FlyoutDialog(Me.FindForm, customWeight)
-                        ff.Properties.Style = FlyoutStyle.MessageBox
-                        ff.ShowDialog()
+                        Dim flyout = New FlyoutDialog(Me.FindForm, customWeight)
+                        flyout.Properties.Style = FlyoutStyle.MessageBox
+                        flyout.ShowDialog()
                         If CDbl(customWeight.ComboBoxEdit1.Text) > 0 Then
-                            espkg = 1000 * CDbl(customWeight.ComboBoxEdit1.Text)
+                            grams = 1000 * CDbl(customWeight.ComboBoxEdit1.Text)
                         Else
-                            espkg = 0
+                            grams = 0
                         End If
-                        espkg = espkg + CDbl(customWeight.ComboBoxEdit2.Text)
+                        grams = grams + CDbl(customWeight.ComboBoxEdit2.Text)
                         ' An empty or non-numeric entry (the dialog closed) leaves the row as it
                         ' was.
                         If Not IsNumeric(customWeight.TextEdit1.Text) Then Exit Sub
@@ -120,21 +120,21 @@ Partial Public Class FrmCaptain_Main
 
         If GetRowValue(TileView1, colAskWeight) Then
             Dim qnty As Double
-            Dim espkg As Integer
+            Dim grams As Integer
             Try
                 qnty = serialtohere()
                 qnty = qnty / 1000
             Catch ex As Exception
                 Dim customWeight As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
-                Dim ff = New FlyoutDialog(Me.FindForm, customWeight)
-                ff.Properties.Style = FlyoutStyle.MessageBox
-                ff.ShowDialog()
+                Dim flyout = New FlyoutDialog(Me.FindForm, customWeight)
+                flyout.Properties.Style = FlyoutStyle.MessageBox
+                flyout.ShowDialog()
                 If CDbl(customWeight.ComboBoxEdit1.Text) > 0 Then
-                    espkg = 1000 * CDbl(customWeight.ComboBoxEdit1.Text)
+                    grams = 1000 * CDbl(customWeight.ComboBoxEdit1.Text)
                 Else
-                    espkg = 0
+                    grams = 0
                 End If
-                espkg = espkg + CDbl(customWeight.ComboBoxEdit2.Text)
+                grams = grams + CDbl(customWeight.ComboBoxEdit2.Text)
                 ' The row is already added: an empty or non-numeric entry gives it weight 0.
                 If IsNumeric(customWeight.TextEdit1.Text) Then qnty = customWeight.TextEdit1.Text
             End Try
@@ -160,14 +160,14 @@ Partial Public Class FrmCaptain_Main
         ' split. Other text keeps the tile price.
         If GetRowValue(TileView1, colRateEditable) Then
 
-            Dim Editqty = New ItemQuantity
-            Editqty.TextEdit1.Text = ItemPrice
-            Editqty.LabelControl3.Text = "Price"
-            Dim ff = New FlyoutDialog(Me.FindForm, Editqty)
-            ff.Properties.Style = FlyoutStyle.MessageBox
-            ff.ShowDialog()
+            Dim priceBox = New ItemQuantity
+            priceBox.TextEdit1.Text = ItemPrice
+            priceBox.LabelControl3.Text = "Price"
+            Dim flyout = New FlyoutDialog(Me.FindForm, priceBox)
+            flyout.Properties.Style = FlyoutStyle.MessageBox
+            flyout.ShowDialog()
 
-            If IsNumeric(Editqty.TextEdit1.Text) Then ItemPrice = Editqty.TextEdit1.Text
+            If IsNumeric(priceBox.TextEdit1.Text) Then ItemPrice = priceBox.TextEdit1.Text
 
         End If
 
@@ -219,7 +219,7 @@ Partial Public Class FrmCaptain_Main
         GridView5.FocusedColumn = GridView5.VisibleColumns(0)
         GridView5.ShowEditor()
 
-        strBarcode = GridView5.GetFocusedRowCellDisplayText(colItem)
+        itemText = GridView5.GetFocusedRowCellDisplayText(colItem)
         GridView5.UpdateCurrentRow()
 
 

@@ -25,12 +25,12 @@ Partial Public Class FrmCaptain_Main
         Dim lastReceipt As Integer
 
 
-        Dim splitstring As Integer
+        Dim digit As Integer
         Dim stLast As New StringBuilder
-        splitstring = 1
+        digit = 1
         ' Builds a run of _InvoiceLength zeros as a custom numeric format, so 4 turns receipt 42
         ' into "0042"; larger numbers are not cut, so 12345 stays "12345".
-        For splitstring = 1 To _InvoiceLength
+        For digit = 1 To _InvoiceLength
             stLast.Append("0")
         Next
 
@@ -49,8 +49,8 @@ Partial Public Class FrmCaptain_Main
 
         Try
             WaitStart()
-            Dim xx As New POS_KitchenPrint(id, Kot_NO)
-            Dim rr As New ReportPrintTool(xx)
+            Dim kitchenReport As New POS_KitchenPrint(id, Kot_NO)
+            Dim printTool As New ReportPrintTool(kitchenReport)
             WaitStop()
             ' Printing has its own Try so that a printer failure is logged and the preview below
             ' is still shown.
@@ -58,37 +58,37 @@ Partial Public Class FrmCaptain_Main
 
                 Dim KitchenPath As String
                 Dim KitchenContent As String
-                Dim walletasfilepath As String
+                Dim printerFilePath As String
                 KitchenContent = String.Empty
                 ' Removing the build output folder lets the file be found in the project folder
                 ' when run from there; elsewhere the path is unchanged.
                 KitchenPath = Application.StartupPath.Replace("\bin\x86\Release", "")
-                walletasfilepath = KitchenPath + "\KitchenPrinter.txt"
+                printerFilePath = KitchenPath + "\KitchenPrinter.txt"
 
 
-                If File.Exists(walletasfilepath) Then
+                If File.Exists(printerFilePath) Then
 
-                    KitchenContent = File.ReadAllText(walletasfilepath).Trim()
+                    KitchenContent = File.ReadAllText(printerFilePath).Trim()
 
                 End If
                 ' The whole file content, without leading or trailing line breaks and spaces, is
                 ' used as the printer name.
-                rr.PrinterSettings.PrinterName = KitchenContent
+                printTool.PrinterSettings.PrinterName = KitchenContent
 
-                rr.Print()
+                printTool.Print()
 
             Catch ex As Exception
-                Dim DayTime As String = Application.StartupPath & "\\Setting\\log.txt"
-                File.AppendAllText(DayTime, Environment.NewLine & "Pos Reprot Kitchen Print" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                Dim logPath As String = Application.StartupPath & "\\Setting\\log.txt"
+                File.AppendAllText(logPath, Environment.NewLine & "Pos Reprot Kitchen Print" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             End Try
 
             ' The preview is shown after every print attempt, whether or not printing worked.
-            rr.ShowPreviewDialog()
+            printTool.ShowPreviewDialog()
 
         Catch ex As Exception
             WaitStop()
-            Dim DayTime As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(DayTime, Environment.NewLine & "Pos  Reprot Kitchen1 Reprot" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logPath As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logPath, Environment.NewLine & "Pos  Reprot Kitchen1 Reprot" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Function
 
@@ -108,14 +108,14 @@ Partial Public Class FrmCaptain_Main
             Port.ReadTimeout = 9600
 
             While (True)
-                Dim _temp As String = Port.ReadLine()
-                If _temp Is Nothing Then
+                Dim reading As String = Port.ReadLine()
+                If reading Is Nothing Then
                     Throw New Exception("No")
                 End If
 
                 i = i + 1
                 ' Each line is converted to Integer, so a non-numeric line also ends in the Catch.
-                Num(i) = _temp
+                Num(i) = reading
 
                 If i > 4 Then
                     If Num(0) = Num(5) Then
@@ -133,8 +133,8 @@ Partial Public Class FrmCaptain_Main
                 End If
             End While
         Catch ex As Exception
-            Dim DayTime As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(DayTime, Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logPath As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logPath, Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
             ' Callers see only this message; the details are in the log.
             Throw New Exception("No")
@@ -214,9 +214,9 @@ Partial Public Class FrmCaptain_Main
 
 
         Catch ex As Exception
-            Dim DayTime As String = Application.StartupPath & "\\Setting\\log.txt"
+            Dim logPath As String = Application.StartupPath & "\\Setting\\log.txt"
             ' Unlike the other logs, only the message is written, not the exception type.
-            File.AppendAllText(DayTime, Environment.NewLine & "POS Load Event " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            File.AppendAllText(logPath, Environment.NewLine & "POS Load Event " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 

@@ -15,7 +15,7 @@ Partial Public Class FrmCaptain_Main
         Dim startrow As Integer = 0
 
         Dim itemrate As Double
-        Dim itemstatus As String
+        Dim itemText As String
         Dim i As Integer
         For i = startrow To GridView5.DataRowCount - 1
 
@@ -40,17 +40,17 @@ Partial Public Class FrmCaptain_Main
 
                     Catch ex As Exception
 
-                        Dim gramval As Integer
-                        Dim qty As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
-                        Dim sxy As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, qty)
-                        sxy.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-                        sxy.ShowDialog()
-                        If qty.ComboBoxEdit1.Text > 0 Then gramval = 1000 * qty.ComboBoxEdit1.Text
-                        gramval = gramval + qty.ComboBoxEdit2.Text
+                        Dim grams As Integer
+                        Dim customWeight As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
+                        Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, customWeight)
+                        flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+                        flyout.ShowDialog()
+                        If customWeight.ComboBoxEdit1.Text > 0 Then grams = 1000 * customWeight.ComboBoxEdit1.Text
+                        grams = grams + customWeight.ComboBoxEdit2.Text
                         ' An empty or non-numeric entry (the dialog closed) leaves the row as it
                         ' was.
-                        If Not IsNumeric(qty.TextEdit1.Text) Then Exit Sub
-                        itemqty = qty.TextEdit1.Text
+                        If Not IsNumeric(customWeight.TextEdit1.Text) Then Exit Sub
+                        itemqty = customWeight.TextEdit1.Text
                     End Try
 
                     ' The weight flag is set so the row is known to have been weighed.
@@ -119,15 +119,15 @@ Partial Public Class FrmCaptain_Main
 
             Catch ex As Exception
 
-                Dim gramval As Integer
-                Dim qty As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
-                Dim sxy As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, qty)
-                sxy.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-                sxy.ShowDialog()
-                If qty.ComboBoxEdit1.Text > 0 Then gramval = 1000 * qty.ComboBoxEdit1.Text
-                gramval = gramval + qty.ComboBoxEdit2.Text
+                Dim grams As Integer
+                Dim customWeight As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
+                Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, customWeight)
+                flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+                flyout.ShowDialog()
+                If customWeight.ComboBoxEdit1.Text > 0 Then grams = 1000 * customWeight.ComboBoxEdit1.Text
+                grams = grams + customWeight.ComboBoxEdit2.Text
                 ' The row is already added: an empty or non-numeric entry gives it weight 0.
-                If IsNumeric(qty.TextEdit1.Text) Then itemqty1 = qty.TextEdit1.Text
+                If IsNumeric(customWeight.TextEdit1.Text) Then itemqty1 = customWeight.TextEdit1.Text
             End Try
 
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, itemqty1)
@@ -142,17 +142,17 @@ Partial Public Class FrmCaptain_Main
         ' Tiles flagged with TileViewColumn70 ask for the price. The tile rate is the default, and
         ' an entered number replaces it.
         If GetRowValue(TileView4, TileViewColumn70) Then
-            Dim dt As New ItemQuantity
+            Dim priceBox As New ItemQuantity
 
 
-            dt.TextEdit1.Text = itemrate
-            dt.LabelControl3.Text = "Price"
-            Dim sx As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, dt)
+            priceBox.TextEdit1.Text = itemrate
+            priceBox.LabelControl3.Text = "Price"
+            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, priceBox)
 
-            sx.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-            sx.ShowDialog()
+            flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+            flyout.ShowDialog()
 
-            If IsNumeric(dt.TextEdit1.Text) Then itemrate = dt.TextEdit1.Text
+            If IsNumeric(priceBox.TextEdit1.Text) Then itemrate = priceBox.TextEdit1.Text
         End If
         SetRowValue(GridView5, colWithoutGSTRate, itemrate)
         SetRowValue(GridView5, colWithoutGSTRate_New, itemrate)
@@ -203,7 +203,7 @@ Partial Public Class FrmCaptain_Main
         GridView5.ShowEditor()
 
 
-        itemstatus = GridView5.GetFocusedRowCellDisplayText(colItem)
+        itemText = GridView5.GetFocusedRowCellDisplayText(colItem)
         GridView5.UpdateCurrentRow()
         ' Clears the item lookup for the next entry.
         Me.GridLookUpEdit1.Text = ""

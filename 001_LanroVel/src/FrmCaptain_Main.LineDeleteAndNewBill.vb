@@ -18,40 +18,36 @@ Partial Public Class FrmCaptain_Main
             Dim dc As New DataClasses1DataContext
 
 
-            Dim User = (From cust In dc.Parks Where ((cust.Invoice_ID = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString()) And cust.Company_Code = _CompanyCode)).ToList()(0)
+            Dim parked = (From cust In dc.Parks Where ((cust.Invoice_ID = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString()) And cust.Company_Code = _CompanyCode)).ToList()(0)
 
             ' The item is matched by park id, invoice code and KOT number within the company. If
-            ' no row matches, User1 is Nothing.
-            Dim User1 = (From cust In dc.Park_List1s Where CDbl(cust.id) = Val((GetRowValue(Me.GridView5, Me.ColParkId))) And
+            ' no row matches, parkedLine is Nothing.
+            Dim parkedLine = (From cust In dc.Park_List1s Where CDbl(cust.id) = Val((GetRowValue(Me.GridView5, Me.ColParkId))) And
                              CDbl(cust.Invoice_Code) = Val((GetRowValue(Me.GridView5, colInvoiceCode))) And
                              CDbl(cust.Kot_No) = Val((GetRowValue(Me.GridView5, Me.ColKot_No))) And
                              cust.Company_Code = _CompanyCode).FirstOrDefault()
 
 
-            ' User2 is the same tracked object as User, so these assignments change the parked
-            ' order that SubmitChanges saves. Setting User2 to Nothing below does not undo them.
-            If User1 IsNot Nothing Then
-            Dim User2 = User
-            User2.Total_Invoice = User.Total_Invoice - User1.Total_Amt_
-            User2.Total_Discount = User.Total_Discount - User1.Total_Discount
-            User2.Total_Taxable = User.Total_Taxable - User1.Taxable_Values
+            If parkedLine IsNot Nothing Then
+            parked.Total_Invoice = parked.Total_Invoice - parkedLine.Total_Amt_
+            parked.Total_Discount = parked.Total_Discount - parkedLine.Total_Discount
+            parked.Total_Taxable = parked.Total_Taxable - parkedLine.Taxable_Values
 
             ' Total_Tax falls by the sum of the same four amounts taken from the per-tax totals
             ' below.
-            User2.Total_Tax = (User.Total_Tax - (User1.IGST_Amt_ + User1.CGST_Amt_ + User1.CESS_Amt_ + User1.SGST_Amt_))
-            User2.Total_IGST = (User.Total_IGST - (User1.IGST_Amt_))
-            User2.Total_CGST = (User.Total_CGST - (User1.CGST_Amt_))
-            User2.Total_CESS = (User.Total_CESS - (User1.CESS_Amt_))
-            User2.Total_SGST = (User.Total_SGST - (User1.SGST_Amt_))
-            User2.Grand_Total = (User.Grand_Total - (User1.Total_Amt_))
+            parked.Total_Tax = (parked.Total_Tax - (parkedLine.IGST_Amt_ + parkedLine.CGST_Amt_ + parkedLine.CESS_Amt_ + parkedLine.SGST_Amt_))
+            parked.Total_IGST = (parked.Total_IGST - (parkedLine.IGST_Amt_))
+            parked.Total_CGST = (parked.Total_CGST - (parkedLine.CGST_Amt_))
+            parked.Total_CESS = (parked.Total_CESS - (parkedLine.CESS_Amt_))
+            parked.Total_SGST = (parked.Total_SGST - (parkedLine.SGST_Amt_))
+            parked.Grand_Total = (parked.Grand_Total - (parkedLine.Total_Amt_))
 
 
             ' The payment figure drops by the item amount plus all four taxes, while Grand_Total
             ' drops by the amount alone. For example, Total_Amt_ 100 with CGST 9 and SGST 9 lowers
             ' POSfinalpayment by 118 and Grand_Total by 100.
-            User2.POSfinalpayment = (User.POSfinalpayment - (User1.IGST_Amt_ + User1.CGST_Amt_ + User1.CESS_Amt_ + User1.SGST_Amt_ + User1.Total_Amt_))
+            parked.POSfinalpayment = (parked.POSfinalpayment - (parkedLine.IGST_Amt_ + parkedLine.CGST_Amt_ + parkedLine.CESS_Amt_ + parkedLine.SGST_Amt_ + parkedLine.Total_Amt_))
 
-            User2 = Nothing
             ' If saving the reduced totals fails, the error is ignored and the item is still
             ' deleted below.
             Try
@@ -59,8 +55,8 @@ Partial Public Class FrmCaptain_Main
             Catch
             End Try
             End If
-            If Not User1 Is Nothing Then
-                dc.Park_List1s.DeleteOnSubmit(User1)
+            If Not parkedLine Is Nothing Then
+                dc.Park_List1s.DeleteOnSubmit(parkedLine)
                 dc.SubmitChanges()
 
             End If
@@ -77,9 +73,9 @@ Partial Public Class FrmCaptain_Main
         ctrl.TextEdit17.Text = GetRowValue(GridView5, GridColumn9)
         ctrl.TextEdit18.Text = GetRowValue(GridView5, colTaxableValues)
 
-        Dim fd As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), ctrl)
-        fd.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-        fd.ShowDialog()
+        Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), ctrl)
+        flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+        flyout.ShowDialog()
     End Sub
 
     Private Sub SimpleButton9_Click(sender As Object, e As EventArgs) Handles SimpleButton9.Click
@@ -93,19 +89,19 @@ Partial Public Class FrmCaptain_Main
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice Date]", Now())
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Due Date]", Now())
             Dim dc As New DataClasses1DataContext
-            Dim irecid As Integer
+            Dim visitorId As Integer
             ' FirstOrDefault gives 0 when no Visitor customer exists, and the lookup then keeps
             ' its current value.
-            irecid = (From i In dc.linqBusinesses Where i.User_Name = "Visitor" And i.Business_Name = "Visitor" And i.Company_Code = _CompanyCode Select i.id).FirstOrDefault
-            If irecid <> 0 Then
-                LookUpEdit1.EditValue = irecid
+            visitorId = (From i In dc.linqBusinesses Where i.User_Name = "Visitor" And i.Business_Name = "Visitor" And i.Company_Code = _CompanyCode Select i.id).FirstOrDefault
+            If visitorId <> 0 Then
+                LookUpEdit1.EditValue = visitorId
             End If
             Invoice_No1 = ""
             SimpleButton3.Enabled = True
         Catch ex As Exception
-            Dim path2 As String
-            path2 = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(path2, Environment.NewLine & "POS SimpleButton9.Click" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logPath As String
+            logPath = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logPath, Environment.NewLine & "POS SimpleButton9.Click" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
     Private Sub PanelControl4_Paint(sender As Object, e As PaintEventArgs) Handles PanelControl4.Paint

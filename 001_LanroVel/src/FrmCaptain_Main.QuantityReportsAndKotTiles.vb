@@ -21,14 +21,14 @@ Partial Public Class FrmCaptain_Main
 
     Private Sub btnPlus_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles btnPlus.ButtonClick
         Try
-            Dim I As Integer
-            I = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity) + 1
+            Dim quantity As Integer
+            quantity = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity) + 1
 
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, I)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, quantity)
 
             ' The display weight is the quantity plus the measure, unless the measure is "0". For
             ' example, 3 with measure "kg" gives "3 kg", and 3 with measure "0" gives "3".
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, I.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, quantity.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
 
             ' Moving focus to visible column 2 and then column 0, with ShowEditor after each,
             ' opens and closes editors on the same row before it is posted.
@@ -58,15 +58,15 @@ Partial Public Class FrmCaptain_Main
 
     Private Sub btnMinus_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles btnMinus.ButtonClick
         Try
-            Dim I As Integer
+            Dim quantity As Integer
             ' Subtracts one from the focused row's quantity and then rebuilds the display weight
             ' the same way as btnPlus.
-            I = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity) - 1
-            If I < 1 Then Exit Sub
+            quantity = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity) - 1
+            If quantity < 1 Then Exit Sub
 
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, I)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, quantity)
 
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, I.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, quantity.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
 
 
             GridView5.FocusedRowHandle = GridView5.FocusedRowHandle
@@ -329,48 +329,48 @@ Partial Public Class FrmCaptain_Main
 
             ' AsEnumerable switches to LINQ to Objects, so Park_List1s rows are read first and the
             ' Kot_No filter runs in memory.
-            Dim pllst = From i In db.Park_List1s.AsEnumerable
+            Dim parkedLines = From i In db.Park_List1s.AsEnumerable
                        Where i.Kot_No = GblKotNo
                        Select i
 
-            If pllst Is Nothing Then Exit Sub
+            If parkedLines Is Nothing Then Exit Sub
 
             ' The current item list is cleared before the parked rows are added. A KOT number with
             ' no parked rows therefore still leaves the bill empty.
             Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-            For Each pl As Park_List1 In pllst
+            For Each parkedLine As Park_List1 In parkedLines
                 GridView5.AddNewRow()
-                SetRowValue(GridView5, colItem, pl.Item)
-                SetRowValue(GridView5, colType, pl.Type)
-                SetRowValue(GridView5, colWithoutGSTRate_New, pl.Saving)
-                SetRowValue(GridView5, GridColumn1, pl.HSN_SAC)
-                SetRowValue(GridView5, colQuantity, pl.Quantity)
+                SetRowValue(GridView5, colItem, parkedLine.Item)
+                SetRowValue(GridView5, colType, parkedLine.Type)
+                SetRowValue(GridView5, colWithoutGSTRate_New, parkedLine.Saving)
+                SetRowValue(GridView5, GridColumn1, parkedLine.HSN_SAC)
+                SetRowValue(GridView5, colQuantity, parkedLine.Quantity)
                 ' Parked rows get the bare quantity as display weight, without the measure suffix
                 ' that btnPlus and btnMinus append.
-                SetRowValue(GridView5, colposweight, pl.Quantity)
-                SetRowValue(GridView5, GridColumn2, pl._1_Rate)
-                SetRowValue(GridView5, GridColumn3, pl._1_Discount)
-                SetRowValue(GridView5, colTotalDiscount, pl.Total_Discount)
-                SetRowValue(GridView5, colTaxableValues, pl.Taxable_Values)
-                SetRowValue(GridView5, colwithoutGSTTotal, pl.Taxable_Values)
-                SetRowValue(GridView5, colTotalAmt_, pl.Total_Amt_)
-                SetRowValue(GridView5, colCGST, pl.CGST)
-                SetRowValue(GridView5, colCGSTAmt_, pl.CGST_Amt_)
-                SetRowValue(GridView5, colSGST, pl.SGST)
-                SetRowValue(GridView5, colSGSTAmt_, pl.SGST_Amt_)
-                SetRowValue(GridView5, colIGST, pl.IGST)
-                SetRowValue(GridView5, colIGSTAmt_, pl.IGST_Amt_)
-                SetRowValue(GridView5, colCESS, pl.CESS)
-                SetRowValue(GridView5, colCESSAmt_, pl.CESS_Amt_)
+                SetRowValue(GridView5, colposweight, parkedLine.Quantity)
+                SetRowValue(GridView5, GridColumn2, parkedLine._1_Rate)
+                SetRowValue(GridView5, GridColumn3, parkedLine._1_Discount)
+                SetRowValue(GridView5, colTotalDiscount, parkedLine.Total_Discount)
+                SetRowValue(GridView5, colTaxableValues, parkedLine.Taxable_Values)
+                SetRowValue(GridView5, colwithoutGSTTotal, parkedLine.Taxable_Values)
+                SetRowValue(GridView5, colTotalAmt_, parkedLine.Total_Amt_)
+                SetRowValue(GridView5, colCGST, parkedLine.CGST)
+                SetRowValue(GridView5, colCGSTAmt_, parkedLine.CGST_Amt_)
+                SetRowValue(GridView5, colSGST, parkedLine.SGST)
+                SetRowValue(GridView5, colSGSTAmt_, parkedLine.SGST_Amt_)
+                SetRowValue(GridView5, colIGST, parkedLine.IGST)
+                SetRowValue(GridView5, colIGSTAmt_, parkedLine.IGST_Amt_)
+                SetRowValue(GridView5, colCESS, parkedLine.CESS)
+                SetRowValue(GridView5, colCESSAmt_, parkedLine.CESS_Amt_)
                 SetRowValue(GridView5, colweightfrommachine, True)
                 ' Both the stable rate and colWithoutGSTRate_New are taken from the parked Saving
                 ' value.
-                SetRowValue(GridView5, stablerate, pl.Saving)
-                SetRowValue(GridView5, colmesure, pl.mesure)
-                SetRowValue(GridView5, ColKot_No, pl.Kot_No)
-                SetRowValue(GridView5, colInvoiceCode, pl.Invoice_Code)
+                SetRowValue(GridView5, stablerate, parkedLine.Saving)
+                SetRowValue(GridView5, colmesure, parkedLine.mesure)
+                SetRowValue(GridView5, ColKot_No, parkedLine.Kot_No)
+                SetRowValue(GridView5, colInvoiceCode, parkedLine.Invoice_Code)
                 ' Keeps the id of the parked row on the grid row.
-                SetRowValue(GridView5, ColParkId, pl.id)
+                SetRowValue(GridView5, ColParkId, parkedLine.id)
                 ' Each added row is recalculated and posted before the next one is added, and the
                 ' overall totals are refreshed each time.
                 LeaveOrEditvalueEvent()
@@ -382,7 +382,7 @@ Partial Public Class FrmCaptain_Main
                 SimpleButton3.Enabled = False
 
             Next
-            pllst = Nothing
+            parkedLines = Nothing
 
 
 
@@ -406,17 +406,17 @@ Partial Public Class FrmCaptain_Main
 
 
                     Dim db = New NewsDBMLDataContext
-                    Dim gt As tblTable_Master
+                    Dim tableRow As tblTable_Master
 
                     ' When no table matches both name and ID, ToList(0) throws, and the outer
                     ' Catch ends the handler without a message.
-                    gt = (From i In db.tblTable_Masters
+                    tableRow = (From i In db.tblTable_Masters
                                Where i.Table_Name = GblTableName And i.Table_ID = GblTableId).ToList(0)
 
-                    If gt IsNot Nothing Then
+                    If tableRow IsNot Nothing Then
 
 
-                        With gt
+                        With tableRow
                             .Type = CmbType.Text
                         End With
 

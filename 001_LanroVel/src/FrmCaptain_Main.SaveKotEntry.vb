@@ -41,16 +41,16 @@ Partial Public Class FrmCaptain_Main
                                   Order By cust.id Descending
                                   Select cust).FirstOrDefault
 
-                Dim count As Integer = 0
+                Dim parkNo As Integer = 0
 
                 If Not lastRecord Is Nothing Then
 
                     If lbltype.Text = "Table" Then
                         Dim tblKot_No As New DataTable
                         With GridControl2
-                            Dim bson = DirectCast(.DataSource, BindingSource)
-                            Dim ds = DirectCast(bson.DataSource, DataSet)
-                            tblKot_No = ds.Tables(bson.DataMember)
+                            Dim gridSource = DirectCast(.DataSource, BindingSource)
+                            Dim ds = DirectCast(gridSource.DataSource, DataSet)
+                            tblKot_No = ds.Tables(gridSource.DataMember)
                         End With
                         ' Keeps only rows not yet invoiced. KotNo comes from the first of them and
                         ' falls back to 0 when none are left.
@@ -60,11 +60,11 @@ Partial Public Class FrmCaptain_Main
                         ' A table that already has a ticket reuses that ticket's Invoice_ID, so
                         ' each new round of items joins the same invoice instead of opening a new
                         ' one.
-                        count = CInt(lastRecord.Invoice_ID)
+                        parkNo = CInt(lastRecord.Invoice_ID)
 
-                        Dim SavingParkin As New Kot_Entry
+                        Dim kotEntry As New Kot_Entry
 
-                        With SavingParkin
+                        With kotEntry
                             ' Val reads the leading number of the label text and gives 0 for empty
                             ' or non-numeric text. A total of 500 with the label "50" stores 450.
                             .Total_Invoice = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
@@ -90,7 +90,7 @@ Partial Public Class FrmCaptain_Main
                                 .KotNo = 0
                             End If
 
-                            .Invoice_ID = count
+                            .Invoice_ID = parkNo
                             .Company_Code = _CompanyCode
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
@@ -100,7 +100,7 @@ Partial Public Class FrmCaptain_Main
                             .OrderType = Convert.ToString(lbltype.Text)
                         End With
 
-                        DB.Kot_Entries.InsertOnSubmit(SavingParkin)
+                        DB.Kot_Entries.InsertOnSubmit(kotEntry)
                         ' The header is committed before any item, so it exists even when the item
                         ' loop fails.
                         DB.SubmitChanges()
@@ -109,9 +109,9 @@ Partial Public Class FrmCaptain_Main
 
                         Dim tblKot_No As New DataTable
                         With GridControl2
-                            Dim bson = DirectCast(.DataSource, BindingSource)
-                            Dim ds = DirectCast(bson.DataSource, DataSet)
-                            tblKot_No = ds.Tables(bson.DataMember)
+                            Dim gridSource = DirectCast(.DataSource, BindingSource)
+                            Dim ds = DirectCast(gridSource.DataSource, DataSet)
+                            tblKot_No = ds.Tables(gridSource.DataMember)
                         End With
                         tblKot_No.DefaultView.RowFilter = "[Invoice Code]=0"
                         tblKot_No = tblKot_No.DefaultView.ToTable
@@ -119,10 +119,10 @@ Partial Public Class FrmCaptain_Main
                         ' Pick Up and Home Delivery always take a fresh number from GETCODE_Park,
                         ' even when an earlier ticket exists for the same table and type.
                         SetParkNo = CInt(GETCODE_Park())
-                        count = SetParkNo
+                        parkNo = SetParkNo
 
-                        Dim SavingPark As New Kot_Entry
-                        With SavingPark
+                        Dim kotEntry As New Kot_Entry
+                        With kotEntry
                             .Company_Code = _CompanyCode
                             .Total_Invoice = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
                             .Total_Discount = GetTotal(colTotalDiscount)
@@ -133,7 +133,7 @@ Partial Public Class FrmCaptain_Main
                             .Total_CESS = GetTotal(colCESSAmt_)
                             .Total_SGST = GetTotal(colSGSTAmt_)
                             .Grand_Total = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
-                            .Invoice_ID = count
+                            .Invoice_ID = parkNo
                             .Business_Name = CInt(Val(LookUpEdit1.EditValue))
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
@@ -150,7 +150,7 @@ Partial Public Class FrmCaptain_Main
                             End If
 
                         End With
-                        DB.Kot_Entries.InsertOnSubmit(SavingPark)
+                        DB.Kot_Entries.InsertOnSubmit(kotEntry)
                         DB.SubmitChanges()
 
 
@@ -161,17 +161,17 @@ Partial Public Class FrmCaptain_Main
 
                     Dim tblKot_No As New DataTable
                     With GridControl2
-                        Dim bson = DirectCast(.DataSource, BindingSource)
-                        Dim ds = DirectCast(bson.DataSource, DataSet)
-                        tblKot_No = ds.Tables(bson.DataMember)
+                        Dim gridSource = DirectCast(.DataSource, BindingSource)
+                        Dim ds = DirectCast(gridSource.DataSource, DataSet)
+                        tblKot_No = ds.Tables(gridSource.DataMember)
                     End With
                     tblKot_No.DefaultView.RowFilter = "[Invoice Code]=0"
                     tblKot_No = tblKot_No.DefaultView.ToTable
                     SetParkNo = CInt(GETCODE_Park())
-                    count = SetParkNo
+                    parkNo = SetParkNo
 
-                    Dim SavingPark As New Kot_Entry
-                    With SavingPark
+                    Dim kotEntry As New Kot_Entry
+                    With kotEntry
                         .Company_Code = _CompanyCode
                         .Total_Invoice = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
                         .Total_Discount = GetTotal(colTotalDiscount)
@@ -182,7 +182,7 @@ Partial Public Class FrmCaptain_Main
                         .Total_CESS = GetTotal(colCESSAmt_)
                         .Total_SGST = GetTotal(colSGSTAmt_)
                         .Grand_Total = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
-                        .Invoice_ID = count
+                        .Invoice_ID = parkNo
                         .Business_Name = CInt(Val(LookUpEdit1.EditValue))
                         .Counter_Name = GblCounterName
                         .User_ID = _UserName
@@ -200,16 +200,16 @@ Partial Public Class FrmCaptain_Main
 
 
                     End With
-                    DB.Kot_Entries.InsertOnSubmit(SavingPark)
+                    DB.Kot_Entries.InsertOnSubmit(kotEntry)
                     DB.SubmitChanges()
 
 
                 End If
 
-                Dim GVSaving As Integer = 0
+                Dim kotNo As Integer = 0
 
                 ' If an earlier ticket exists and lbltype is neither Table, Pick Up nor Home
-                ' Delivery, no header is inserted and count stays 0. The items below are then
+                ' Delivery, no header is inserted and parkNo stays 0. The items below are then
                 ' stored with Invoice_Code 0.
                 For l = 0 To (GridView5.DataRowCount - 1)
                     Dim itemID As Integer = CInt(GridView5.GetRowCellValue(l, colItem))
@@ -223,11 +223,11 @@ Partial Public Class FrmCaptain_Main
                     ' too.
                     If Convert.ToString(GridView5.GetRowCellValue(l, colInvoiceCode)) = "0" Then
 
-                        GVSaving = CInt(GridView5.GetRowCellValue(l, ColKot_No))
+                        kotNo = CInt(GridView5.GetRowCellValue(l, ColKot_No))
 
-                        Dim Saving11 As New Kot_EntryList
+                        Dim kotLine As New Kot_EntryList
 
-                        With Saving11
+                        With kotLine
                             .Item = Convert.ToString(GridView5.GetRowCellValue(l, colItem))
                             .Type = Convert.ToString(GridView5.GetRowCellValue(l, colType))
                             .HSN_SAC = Convert.ToString(GridView5.GetRowCellValue(l, GridColumn1))
@@ -247,9 +247,9 @@ Partial Public Class FrmCaptain_Main
                             .CESS_Amt_ = Convert.ToDouble(GridView5.GetRowCellValue(l, colCESSAmt_))
                             .Total_Amt_ = Convert.ToDouble(GridView5.GetRowCellValue(l, colTotalAmt_))
                             .Company_Code = _CompanyCode
-                            ' Links the item to its header, because count holds the Invoice_ID
+                            ' Links the item to its header, because parkNo holds the Invoice_ID
                             ' written above.
-                            .Invoice_Code = count
+                            .Invoice_Code = parkNo
                             .mesure = Convert.ToString(GridView5.GetRowCellValue(l, colmesure))
                             .Kot_No = Convert.ToInt32(GridView5.GetRowCellValue(l, ColKot_No))
                             .Remark = Convert.ToString(GridView5.GetRowCellValue(l, ColRemark))
@@ -271,7 +271,7 @@ Partial Public Class FrmCaptain_Main
 
                         End With
 
-                        DB.Kot_EntryLists.InsertOnSubmit(Saving11)
+                        DB.Kot_EntryLists.InsertOnSubmit(kotLine)
                         ' Each item is submitted on its own. If a later row fails, the header and
                         ' earlier items stay saved.
                         DB.SubmitChanges()
@@ -281,7 +281,7 @@ Partial Public Class FrmCaptain_Main
 
                 Next
 
-                GVSaving = 0
+                kotNo = 0
 
             Catch ex As Exception
                 ' The inner handler logs under "Pos Save Park 2" and shows the error. The outer

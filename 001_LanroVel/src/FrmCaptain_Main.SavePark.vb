@@ -37,20 +37,20 @@ Partial Public Class FrmCaptain_Main
             End Try
             db.Connection.Open()
             db.Transaction = db.Connection.BeginTransaction()
-            Dim Value As Integer
+            Dim parkNo As Integer
             ' This takes the newest park record, by highest id, for this table, order type and
             ' company.
-            Dim isData = (From cust In db.Parks Where cust.Table_ID = GblTableId And cust.OrderType = GblType And cust.Company_Code = _CompanyCode).OrderByDescending(Function(cust) cust.id).Select(Function(cust) cust).FirstOrDefault
-            Value = 0
-            If isData IsNot Nothing Then
+            Dim lastPark = (From cust In db.Parks Where cust.Table_ID = GblTableId And cust.OrderType = GblType And cust.Company_Code = _CompanyCode).OrderByDescending(Function(cust) cust.id).Select(Function(cust) cust).FirstOrDefault
+            parkNo = 0
+            If lastPark IsNot Nothing Then
 
                 ' Only a "Table" order merges into the existing park record. Pick Up and Home
                 ' Delivery always insert a new one. For any other type text, when a record exists,
-                ' no park row is written and Value stays 0, so the item lines below are stored
+                ' no park row is written and parkNo stays 0, so the item lines below are stored
                 ' with Invoice_Code 0.
                 If lbltype.Text = "Table" Then
-                    Value = isData.Invoice_ID
-                    With isData
+                    parkNo = lastPark.Invoice_ID
+                    With lastPark
                         ' This adds only the grid's current totals to the stored ones and
                         ' subtracts LabelControl12 again on every save. For example, stored 500
                         ' plus grid 300 minus label 20 gives 780.
@@ -78,9 +78,9 @@ Partial Public Class FrmCaptain_Main
                 ElseIf lbltype.Text = "Pick Up" Or lbltype.Text = "Home Delivery" Then
                     ' SetParkNo supplies the number used both as the park's Invoice_ID and as
                     ' every new line's Invoice_Code.
-                    Value = SetParkNo
-                    Dim isDatadd As New Park
-                    With isDatadd
+                    parkNo = SetParkNo
+                    Dim newPark As New Park
+                    With newPark
 
                         .Company_Code = _CompanyCode
                         .Total_Invoice = (GetTotal(colTotalAmt_) - Val(LabelControl12.Text))
@@ -92,7 +92,7 @@ Partial Public Class FrmCaptain_Main
                         .Total_CESS = GetTotal(colCESSAmt_)
                         .Total_SGST = GetTotal(colSGSTAmt_)
                         .Grand_Total = (GetTotal(colTotalAmt_) - Val(LabelControl12.Text))
-                        .Invoice_ID = Value
+                        .Invoice_ID = parkNo
                         .Business_Name = Val(LookUpEdit1.EditValue)
                         .Counter_Name = GblCounterName
                         .User_ID = _UserName
@@ -103,13 +103,13 @@ Partial Public Class FrmCaptain_Main
                         .OrderType = Convert.ToString(lbltype.Text)
 
                     End With
-                    db.Parks.InsertOnSubmit(isDatadd)
+                    db.Parks.InsertOnSubmit(newPark)
                     db.SubmitChanges()
                 End If
             Else
-                Value = SetParkNo
-                Dim isDatadd As New Park
-                With isDatadd
+                parkNo = SetParkNo
+                Dim newPark As New Park
+                With newPark
 
                     .Company_Code = _CompanyCode
                     .Total_Invoice = (GetTotal(colTotalAmt_) - Val(LabelControl12.Text))
@@ -121,7 +121,7 @@ Partial Public Class FrmCaptain_Main
                     .Total_CESS = GetTotal(colCESSAmt_)
                     .Total_SGST = GetTotal(colSGSTAmt_)
                     .Grand_Total = (GetTotal(colTotalAmt_) - Val(LabelControl12.Text))
-                    .Invoice_ID = Value
+                    .Invoice_ID = parkNo
                     .Business_Name = Val(LookUpEdit1.EditValue)
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
@@ -132,7 +132,7 @@ Partial Public Class FrmCaptain_Main
                     .OrderType = Convert.ToString(lbltype.Text)
 
                 End With
-                db.Parks.InsertOnSubmit(isDatadd)
+                db.Parks.InsertOnSubmit(newPark)
                 db.SubmitChanges()
             End If
 
@@ -147,14 +147,14 @@ Partial Public Class FrmCaptain_Main
                     ' kotnumber ends up holding the KOT number of the last inserted row, and that
                     ' is the one printed. It stays 0 when no row is inserted.
                     kotnumber = CInt(GridView5.GetRowCellValue(i, ColKot_No))
-                    Dim isDataadd As New Park_List1
-                    With isDataadd
+                    Dim parkLine As New Park_List1
+                    With parkLine
 
                         .Item = Convert.ToString(GridView5.GetRowCellValue(i, colItem))
                         .Type = Convert.ToString(GridView5.GetRowCellValue(i, colType))
                         .HSN_SAC = Convert.ToString(GridView5.GetRowCellValue(i, GridColumn1))
                         .Saving = Convert.ToDouble(GridView5.GetRowCellValue(i, colWithoutGSTRate_New))
-                        .Quantity = CDbl(qty)
+                        .Quantity = qty
                         ._1_Rate = Convert.ToDouble(GridView5.GetRowCellValue(i, GridColumn2))
                         ._1_Discount = Convert.ToDouble(GridView5.GetRowCellValue(i, GridColumn3))
                         .Total_Discount = Convert.ToDouble(GridView5.GetRowCellValue(i, colTotalDiscount))
@@ -169,7 +169,7 @@ Partial Public Class FrmCaptain_Main
                         .CESS_Amt_ = Convert.ToDouble(GridView5.GetRowCellValue(i, colCESSAmt_))
                         .Total_Amt_ = Convert.ToDouble(GridView5.GetRowCellValue(i, colTotalAmt_))
                         .Company_Code = _CompanyCode
-                        .Invoice_Code = Value
+                        .Invoice_Code = parkNo
                         .mesure = Convert.ToString(GridView5.GetRowCellValue(i, colmesure))
                         .Kot_No = Convert.ToInt32(GridView5.GetRowCellValue(i, ColKot_No))
                         .Remark = Convert.ToString(GridView5.GetRowCellValue(i, ColRemark))
@@ -219,7 +219,7 @@ Partial Public Class FrmCaptain_Main
                         End If
 
                     End With
-                    db.Park_List1s.InsertOnSubmit(isDataadd)
+                    db.Park_List1s.InsertOnSubmit(parkLine)
                     ' Each line is sent on its own inside the save's transaction. A failure partway
                     ' rolls back the park and its lines, and skips the ticket and the table status.
                     db.SubmitChanges()
@@ -232,7 +232,7 @@ Partial Public Class FrmCaptain_Main
 
             If ChkKotPrint.Checked = True Then
 
-                Report_kitchen(Value, Convert.ToInt32(kotnumber))
+                Report_kitchen(parkNo, Convert.ToInt32(kotnumber))
             Else
             End If
 
@@ -241,9 +241,9 @@ Partial Public Class FrmCaptain_Main
                 Dim dbss As New NewsDBMLDataContext
                 ' Indexing (0) throws when no table matches both name and id. The outer handler
                 ' then logs it, and the status is not changed.
-                Dim isData1 As tblTable_Master = (From i In dbss.tblTable_Masters Where i.Table_Name = GblTableName _
+                Dim tableRow As tblTable_Master = (From i In dbss.tblTable_Masters Where i.Table_Name = GblTableName _
                                         And i.Table_ID = Convert.ToInt32(GblTableId)).ToList()(0)
-                With isData1
+                With tableRow
                     .Type = "Running Table"
                 End With
 

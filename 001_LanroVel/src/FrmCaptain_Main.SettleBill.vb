@@ -27,7 +27,7 @@ Partial Public Class FrmCaptain_Main
 
                 ' The next number comes from this company's invoice with the highest id, not the
                 ' highest invoice number.
-                Dim i = (From ii In db.Sale_Invoices Where ii.Company_Code = _CompanyCode Select ii).OrderByDescending(Function(ii) ii.id).FirstOrDefault
+                Dim lastInvoice = (From ii In db.Sale_Invoices Where ii.Company_Code = _CompanyCode Select ii).OrderByDescending(Function(ii) ii.id).FirstOrDefault
                 ' Without clearing, the zeros from earlier clicks would pile up and widen every
                 ' later number.
                 s.Clear()
@@ -39,11 +39,11 @@ Partial Public Class FrmCaptain_Main
                     s.Append("0") ' Add zeroes 
                 Next
 
-                If IsNothing(i) = False Then
-                    Dim ii As String = i.Invoice_ID
+                If IsNothing(lastInvoice) = False Then
+                    Dim lastInvoiceId As String = lastInvoice.Invoice_ID
                     ' The text after the prefix must be numeric. Otherwise the Catch below ends
                     ' the click with nothing saved.
-                    Invoice_ID = ii.Substring(Convert.ToInt32(_NewSalePrefix.Length))
+                    Invoice_ID = lastInvoiceId.Substring(Convert.ToInt32(_NewSalePrefix.Length))
 
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last",
                                                  CDbl(Invoice_ID.ToString()) + 1)
@@ -89,7 +89,7 @@ Partial Public Class FrmCaptain_Main
 
             Dim db As New DataClasses1DataContext
 
-            Dim i = (From ii In db.Sale_Invoices Where ii.Company_Code = _CompanyCode Select ii).OrderByDescending(Function(ii) ii.id).FirstOrDefault
+            Dim lastInvoice = (From ii In db.Sale_Invoices Where ii.Company_Code = _CompanyCode Select ii).OrderByDescending(Function(ii) ii.id).FirstOrDefault
             s.Clear()
 
 
@@ -97,9 +97,9 @@ Partial Public Class FrmCaptain_Main
                 s.Append("0") ' Add zeroes 
             Next
 
-            If IsNothing(i) = False Then
-                Dim ii As String = i.Invoice_ID
-                Invoice_ID = ii.Substring(Convert.ToInt32(_NewSalePrefix.Length))
+            If IsNothing(lastInvoice) = False Then
+                Dim lastInvoiceId As String = lastInvoice.Invoice_ID
+                Invoice_ID = lastInvoiceId.Substring(Convert.ToInt32(_NewSalePrefix.Length))
 
                 SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last",
                                              CDbl(Invoice_ID.ToString()) + 1)

@@ -139,19 +139,19 @@ Partial Public Class FrmCaptain_Main
             Dim db As New DataClasses1DataContext
             If ParkCode <> "" AndAlso ParkCode <> "0" Then
                 ' The billed lines' amounts come off the parked order's totals, as an edited line's difference goes on them.
-                For Each Settle As Park In (From i In db.Parks Where i.Invoice_ID = ParkCode And i.Company_Code = _CompanyCode Select i).ToList
-                    For Each ParkList As Park_List1 In (From i In db.Park_List1s Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Kot_No = KotNo And i.Company_Code = _CompanyCode Select i).ToList
-                        With Settle
-                            .Total_Invoice = Settle.Total_Invoice - ParkList.Total_Amt_
-                            .Total_Discount = Settle.Total_Discount - ParkList.Total_Discount
-                            .Total_Taxable = Settle.Total_Taxable - ParkList.Taxable_Values
-                            .Total_Tax = Settle.Total_Tax - (ParkList.IGST_Amt_ + ParkList.CGST_Amt_ + ParkList.CESS_Amt_ + ParkList.SGST_Amt_)
-                            .Total_IGST = Settle.Total_IGST - ParkList.IGST_Amt_
-                            .Total_CGST = Settle.Total_CGST - ParkList.CGST_Amt_
-                            .Total_CESS = Settle.Total_CESS - ParkList.CESS_Amt_
-                            .Total_SGST = Settle.Total_SGST - ParkList.SGST_Amt_
-                            .Grand_Total = Settle.Grand_Total - ParkList.Total_Amt_
-                            .POSfinalpayment = Settle.POSfinalpayment - (ParkList.IGST_Amt_ + ParkList.CGST_Amt_ + ParkList.CESS_Amt_ + ParkList.SGST_Amt_ + ParkList.Total_Amt_)
+                For Each parked As Park In (From i In db.Parks Where i.Invoice_ID = ParkCode And i.Company_Code = _CompanyCode Select i).ToList
+                    For Each parkedLine As Park_List1 In (From i In db.Park_List1s Where i.Invoice_Code = CInt(Val(ParkCode)) And i.Kot_No = KotNo And i.Company_Code = _CompanyCode Select i).ToList
+                        With parked
+                            .Total_Invoice = parked.Total_Invoice - parkedLine.Total_Amt_
+                            .Total_Discount = parked.Total_Discount - parkedLine.Total_Discount
+                            .Total_Taxable = parked.Total_Taxable - parkedLine.Taxable_Values
+                            .Total_Tax = parked.Total_Tax - (parkedLine.IGST_Amt_ + parkedLine.CGST_Amt_ + parkedLine.CESS_Amt_ + parkedLine.SGST_Amt_)
+                            .Total_IGST = parked.Total_IGST - parkedLine.IGST_Amt_
+                            .Total_CGST = parked.Total_CGST - parkedLine.CGST_Amt_
+                            .Total_CESS = parked.Total_CESS - parkedLine.CESS_Amt_
+                            .Total_SGST = parked.Total_SGST - parkedLine.SGST_Amt_
+                            .Grand_Total = parked.Grand_Total - parkedLine.Total_Amt_
+                            .POSfinalpayment = parked.POSfinalpayment - (parkedLine.IGST_Amt_ + parkedLine.CGST_Amt_ + parkedLine.CESS_Amt_ + parkedLine.SGST_Amt_ + parkedLine.Total_Amt_)
                         End With
                     Next
                 Next

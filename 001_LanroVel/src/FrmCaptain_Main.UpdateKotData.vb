@@ -22,35 +22,35 @@ Partial Public Class FrmCaptain_Main
                 Dim Db As New DataClasses1DataContext
                 ' Item(0) throws when no bill matches. The outer handler then logs "POS Minus" and
                 ' neither record is changed.
-                Dim Settle As Park = (From cust In Db.Parks Where cust.Invoice_ID = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString And cust.Company_Code = _CompanyCode).ToList.Item(0)
+                Dim parked As Park = (From cust In Db.Parks Where cust.Invoice_ID = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString And cust.Company_Code = _CompanyCode).ToList.Item(0)
 
 
-                Dim ParkList As Park_List1 = (From cust In Db.Park_List1s Where cust.id = Val(GetRowValue(GridView5, ColParkId)) And cust.Invoice_Code = Val(GetRowValue(GridView5, colInvoiceCode)) And cust.Kot_No = Val(GetRowValue(GridView5, ColKot_No)) And cust.Company_Code = _CompanyCode).ToList.Item(0)
+                Dim parkedLine As Park_List1 = (From cust In Db.Park_List1s Where cust.id = Val(GetRowValue(GridView5, ColParkId)) And cust.Invoice_Code = Val(GetRowValue(GridView5, colInvoiceCode)) And cust.Kot_No = Val(GetRowValue(GridView5, ColKot_No)) And cust.Company_Code = _CompanyCode).ToList.Item(0)
 
 
                 ' Each bill total moves by the new grid value minus the stored line value, so
                 ' these must run before the line is overwritten below. Example: a bill total of
                 ' 500, a stored line of 120 and an edited line of 150 give 530.
-                With Settle
-                    .Total_Invoice = ((Settle.Total_Invoice + GetRowValue(GridView5, colTotalAmt_)) - ParkList.Total_Amt_)
-                    .Total_Discount = Settle.Total_Discount + GetRowValue(GridView5, colTotalDiscount) - ParkList.Total_Discount
-                    .Total_Taxable = (Settle.Total_Taxable + GetRowValue(GridView5, colTaxableValues)) - ParkList.Taxable_Values
+                With parked
+                    .Total_Invoice = ((parked.Total_Invoice + GetRowValue(GridView5, colTotalAmt_)) - parkedLine.Total_Amt_)
+                    .Total_Discount = parked.Total_Discount + GetRowValue(GridView5, colTotalDiscount) - parkedLine.Total_Discount
+                    .Total_Taxable = (parked.Total_Taxable + GetRowValue(GridView5, colTaxableValues)) - parkedLine.Taxable_Values
                     ' Total tax and final payment count all four amounts: IGST, CGST, SGST and
                     ' cess.
-                    .Total_Tax = Settle.Total_Tax + GetRowValue(GridView5, colIGSTAmt_) + GetRowValue(GridView5, colSGSTAmt_) + GetRowValue(GridView5, colCGSTAmt_) + GetRowValue(GridView5, colCESSAmt_) - (ParkList.IGST_Amt_ + ParkList.CGST_Amt_ + ParkList.CESS_Amt_ + ParkList.SGST_Amt_)
-                    .Total_IGST = Settle.Total_IGST + GetRowValue(GridView5, colIGSTAmt_) - ParkList.IGST_Amt_
-                    .Total_CGST = Settle.Total_CGST + GetRowValue(GridView5, colCGSTAmt_) - ParkList.CGST_Amt_
-                    .Total_CESS = Settle.Total_CESS + GetRowValue(GridView5, colCESSAmt_) - ParkList.CESS_Amt_
-                    .Total_SGST = Settle.Total_SGST + GetRowValue(GridView5, colSGSTAmt_) - ParkList.SGST_Amt_
-                    .Grand_Total = Settle.Grand_Total + GetRowValue(GridView5, colTotalAmt_) - ParkList.Total_Amt_
+                    .Total_Tax = parked.Total_Tax + GetRowValue(GridView5, colIGSTAmt_) + GetRowValue(GridView5, colSGSTAmt_) + GetRowValue(GridView5, colCGSTAmt_) + GetRowValue(GridView5, colCESSAmt_) - (parkedLine.IGST_Amt_ + parkedLine.CGST_Amt_ + parkedLine.CESS_Amt_ + parkedLine.SGST_Amt_)
+                    .Total_IGST = parked.Total_IGST + GetRowValue(GridView5, colIGSTAmt_) - parkedLine.IGST_Amt_
+                    .Total_CGST = parked.Total_CGST + GetRowValue(GridView5, colCGSTAmt_) - parkedLine.CGST_Amt_
+                    .Total_CESS = parked.Total_CESS + GetRowValue(GridView5, colCESSAmt_) - parkedLine.CESS_Amt_
+                    .Total_SGST = parked.Total_SGST + GetRowValue(GridView5, colSGSTAmt_) - parkedLine.SGST_Amt_
+                    .Grand_Total = parked.Grand_Total + GetRowValue(GridView5, colTotalAmt_) - parkedLine.Total_Amt_
                     ' Final payment moves by the change in line amount plus the change in its
                     ' taxes.
-                    .POSfinalpayment = Settle.POSfinalpayment + (GetRowValue(GridView5, colIGSTAmt_) + GetRowValue(GridView5, colSGSTAmt_) + GetRowValue(GridView5, colCGSTAmt_) + GetRowValue(GridView5, colCESSAmt_) + GetRowValue(GridView5, colTotalAmt_)) - (ParkList.IGST_Amt_ + ParkList.CGST_Amt_ + ParkList.CESS_Amt_ + ParkList.SGST_Amt_ + ParkList.Total_Amt_)
+                    .POSfinalpayment = parked.POSfinalpayment + (GetRowValue(GridView5, colIGSTAmt_) + GetRowValue(GridView5, colSGSTAmt_) + GetRowValue(GridView5, colCGSTAmt_) + GetRowValue(GridView5, colCESSAmt_) + GetRowValue(GridView5, colTotalAmt_)) - (parkedLine.IGST_Amt_ + parkedLine.CGST_Amt_ + parkedLine.CESS_Amt_ + parkedLine.SGST_Amt_ + parkedLine.Total_Amt_)
                 End With
 
                 ' The bill is saved together with the line below, in one SubmitChanges, so both
                 ' are stored or neither is.
-                With ParkList
+                With parkedLine
                     ' Saving is filled from the same column as WithoutGSTRate_New.
                     .Saving = Convert.ToDouble(GetRowValue(GridView5, colWithoutGSTRate_New))
                     .Quantity = GetRowValue(GridView5, colQuantity)
