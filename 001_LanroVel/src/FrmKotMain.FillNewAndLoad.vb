@@ -51,18 +51,18 @@ Partial Public Class FrmKotMain
         ' The list always starts with pending tickets, whatever the status box shows.
         Me.KotEntryDetailListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.KotEntryDetailList, _CompanyCode, "Pending")
         Dim db As New DataClasses1DataContext
-        Dim E As New Logintable
-        ' E is Nothing when the user has no row marked ISManager, so only managers keep the
+        Dim managerLogin As New Logintable
+        ' managerLogin is Nothing when the user has no row marked ISManager, so only managers keep the
         ' accounting button.
-        E = (From i As Logintable In db.Logintables Where (i.id = _UserName) And (i.ISManager = True) Select i).FirstOrDefault
-        If E Is Nothing Then
+        managerLogin = (From i As Logintable In db.Logintables Where (i.id = _UserName) And (i.ISManager = True) Select i).FirstOrDefault
+        If managerLogin Is Nothing Then
             Try
                 SimpleButton11.Visible = False
-            Catch hj As Exception
+            Catch ex As Exception
 
                 Dim oManagerFilePath As String = Application.StartupPath + "\\Setting\\log.txt"
                 ' Failures are appended to Setting\log.txt under the startup folder.
-                File.AppendAllText(oManagerFilePath, Environment.NewLine + "POS GO Managerment" + Environment.NewLine + hj.Message.ToString + hj.StackTrace.Substring(hj.StackTrace.LastIndexOf("c")))
+                File.AppendAllText(oManagerFilePath, Environment.NewLine + "POS GO Managerment" + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             End Try
         End If
     End Sub

@@ -10,7 +10,7 @@ Partial Public Class FrmKotMain
         Try
 
 
-            Dim str As Object
+            Dim quantity As Object
 
             ' When the done count already matches the order, nothing is copied. Otherwise both
             ' branches save the same fields, except Quantity_Pending.
@@ -32,17 +32,17 @@ Partial Public Class FrmKotMain
 
                 Dim dbDataContext1 As DataClasses1DataContext = New DataClasses1DataContext
 
-                Dim qur = (From cust In dbDataContext1.Kot_EntryLists Where cust.id = GetRowValue(GridView2, colid).ToString() Select (cust)).ToList()
-                Dim k As Kot_EntryList = Nothing
+                Dim kotLines = (From cust In dbDataContext1.Kot_EntryLists Where cust.id = GetRowValue(GridView2, colid).ToString() Select (cust)).ToList()
+                Dim kotLine As Kot_EntryList = Nothing
 
-                If qur.Count > 0 Then
-                    k = qur(0)
+                If kotLines.Count > 0 Then
+                    kotLine = kotLines(0)
                 End If
-                If k Is Nothing Then
+                If kotLine Is Nothing Then
                     Call Fill()
                     Exit Sub
                 End If
-                With k
+                With kotLine
                     .Quantity_New = GetRowValue(GridView2, colQuantity_New)
                     .Status = "Ready"
                     .End_date = Date.Now
@@ -58,16 +58,16 @@ Partial Public Class FrmKotMain
 
                 ' Runs after the item is submitted, so the item just saved as Ready no longer
                 ' counts. The ticket is matched by invoice, company and KOT number.
-                Dim db1 = (From i In dbDataContext1.Kot_EntryLists Where i.Invoice_Code = Val(GetRowValue(GridView2, colInvoiceID)) And i.Company_Code = _CompanyCode And i.Status = "Process" And i.Kot_No = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
+                Dim lineInProcess = (From i In dbDataContext1.Kot_EntryLists Where i.Invoice_Code = Val(GetRowValue(GridView2, colInvoiceID)) And i.Company_Code = _CompanyCode And i.Status = "Process" And i.Kot_No = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
 
 
-                If db1 Is Nothing Then
+                If lineInProcess Is Nothing Then
                     ' Only a ticket still Pending is moved on, so an already completed ticket
                     ' keeps its first end time.
-                    Dim qur1 = (From i In dbDataContext1.Kot_Entries Where i.Invoice_ID = GetRowValue(GridView2, colInvoiceID).ToString() And i.Company_Code = _CompanyCode And i.Status = "Pending" And i.KotNo = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
-                    If qur1 IsNot Nothing Then
+                    Dim kotEntry = (From i In dbDataContext1.Kot_Entries Where i.Invoice_ID = GetRowValue(GridView2, colInvoiceID).ToString() And i.Company_Code = _CompanyCode And i.Status = "Pending" And i.KotNo = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
+                    If kotEntry IsNot Nothing Then
 
-                        With qur1
+                        With kotEntry
 
                             .Status = "Complate"
                             .Kot_EndDate = Date.Now
@@ -86,8 +86,8 @@ Partial Public Class FrmKotMain
             Else
 
                 ' Copy the ordered quantity so the full amount is recorded as done.
-                str = GetRowValue(GridView2, colQuantity)
-                SetRowValue(GridView2, colQuantity_New, str)
+                quantity = GetRowValue(GridView2, colQuantity)
+                SetRowValue(GridView2, colQuantity_New, quantity)
 
                 SetRowValue(GridView2, colStatus, "Ready")
 
@@ -103,15 +103,15 @@ Partial Public Class FrmKotMain
 
                 Dim dbDataContext1 As DataClasses1DataContext = New DataClasses1DataContext
 
-                Dim qur = (From cust In dbDataContext1.Kot_EntryLists Where cust.id = GetRowValue(GridView2, colid).ToString() Select (cust)).ToList()
+                Dim kotLines = (From cust In dbDataContext1.Kot_EntryLists Where cust.id = GetRowValue(GridView2, colid).ToString() Select (cust)).ToList()
 
-                If qur.Count = 0 Then
+                If kotLines.Count = 0 Then
                     Call Fill()
                     Exit Sub
                 End If
-                Dim k As Kot_EntryList = qur(0)
+                Dim kotLine As Kot_EntryList = kotLines(0)
 
-                With k
+                With kotLine
                     .Quantity_New = GetRowValue(GridView2, colQuantity_New)
                     ' Computed after Quantity_New was set from Quantity in this branch, so with 4
                     ' ordered it yields 4 - 4 = 0.
@@ -128,14 +128,14 @@ Partial Public Class FrmKotMain
                     Exit Sub
                 End Try
 
-                Dim db2 = (From i In dbDataContext1.Kot_EntryLists Where i.Invoice_Code = Val(GetRowValue(GridView2, colInvoiceID)) And i.Company_Code = _CompanyCode And i.Status = "Process" And i.Kot_No = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
+                Dim lineInProcess = (From i In dbDataContext1.Kot_EntryLists Where i.Invoice_Code = Val(GetRowValue(GridView2, colInvoiceID)) And i.Company_Code = _CompanyCode And i.Status = "Process" And i.Kot_No = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
 
 
-                If db2 Is Nothing Then
-                    Dim qur2 = (From i In dbDataContext1.Kot_Entries Where i.Invoice_ID = GetRowValue(GridView2, colInvoiceID).ToString() And i.Company_Code = _CompanyCode And i.Status = "Pending" And i.KotNo = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
-                    If qur2 IsNot Nothing Then
+                If lineInProcess Is Nothing Then
+                    Dim kotEntry = (From i In dbDataContext1.Kot_Entries Where i.Invoice_ID = GetRowValue(GridView2, colInvoiceID).ToString() And i.Company_Code = _CompanyCode And i.Status = "Pending" And i.KotNo = Val(GetRowValue(GridView2, ColDetailKot)) Select i).FirstOrDefault()
+                    If kotEntry IsNot Nothing Then
 
-                        With qur2
+                        With kotEntry
 
                             .Status = "Complate"
                             .Kot_EndDate = Date.Now

@@ -8,33 +8,33 @@ Partial Public Class FrmKotMain
     Private Sub RepositoryItemButtonEdit6_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit6.ButtonClick
         Try
             If GetRowValue(GridView2, colQuantity_New) > 0 Then
-                Dim pp As Object = GetRowValue(GridView2, colQuantity_New) - 1
-                SetRowValue(GridView2, colQuantity_New, pp)
+                Dim quantityReady As Object = GetRowValue(GridView2, colQuantity_New) - 1
+                SetRowValue(GridView2, colQuantity_New, quantityReady)
                 SetRowValue(GridView2, colStatus, "Process")
-                SetRowValue(GridView2, ColQuantity_Pending, GetRowValue(GridView2, colQuantity) - pp)
+                SetRowValue(GridView2, ColQuantity_Pending, GetRowValue(GridView2, colQuantity) - quantityReady)
                 GridView2.FocusedRowHandle = GridView2.FocusedRowHandle
                 GridView2.FocusedColumn = GridView2.VisibleColumns(0)
                 GridView2.ShowEditor()
                 GridView2.UpdateCurrentRow()
 
                 Dim db As New DataClasses1DataContext
-                Dim c As Kot_EntryList = (From cust In db.Kot_EntryLists
+                Dim kotLine As Kot_EntryList = (From cust In db.Kot_EntryLists
                                           Where cust.id = GetRowValue(GridView2, colid).ToString).FirstOrDefault
-                If c IsNot Nothing Then
-                    c.Quantity_New = pp
-                    c.Quantity_Pending = GetRowValue(GridView2, colQuantity) - pp
-                    c.Status = "Process"
-                    c.End_date = CDate("1991-01-01")
+                If kotLine IsNot Nothing Then
+                    kotLine.Quantity_New = quantityReady
+                    kotLine.Quantity_Pending = GetRowValue(GridView2, colQuantity) - quantityReady
+                    kotLine.Status = "Process"
+                    kotLine.End_date = CDate("1991-01-01")
                 End If
-                Dim iw As Kot_Entry = (From i In db.Kot_Entries
+                Dim kotEntry As Kot_Entry = (From i In db.Kot_Entries
                                        Where i.Invoice_ID = GetRowValue(GridView2, colInvoiceID).ToString _
                                        And i.Company_Code = _CompanyCode _
                                        And i.Status = "Complate" _
                                        And i.KotNo = Val(GetRowValue(GridView2, ColDetailKot))
                                        Select i).FirstOrDefault
-                If iw IsNot Nothing Then
-                    iw.Status = "Pending"
-                    iw.Kot_EndDate = CDate("1991-01-01")
+                If kotEntry IsNot Nothing Then
+                    kotEntry.Status = "Pending"
+                    kotEntry.Kot_EndDate = CDate("1991-01-01")
                 End If
                 db.SubmitChanges()
             End If
@@ -70,12 +70,12 @@ Partial Public Class FrmKotMain
                     i.End_date = CDate("1991-01-01")
                 End If
             Next
-            Dim iw As Kot_Entry = (From i In db.Kot_Entries
+            Dim kotEntry As Kot_Entry = (From i In db.Kot_Entries
                                    Where i.Invoice_ID = InvoiceID And i.Company_Code = _CompanyCode And i.KotNo = KotNo
                                    Select i).FirstOrDefault
-            If iw IsNot Nothing Then
-                iw.Status = If(Complete, "Complate", "Pending")
-                iw.Kot_EndDate = If(Complete, Now, CDate("1991-01-01"))
+            If kotEntry IsNot Nothing Then
+                kotEntry.Status = If(Complete, "Complate", "Pending")
+                kotEntry.Kot_EndDate = If(Complete, Now, CDate("1991-01-01"))
             End If
             db.SubmitChanges()
             Call Fill()

@@ -12,15 +12,15 @@ Partial Public Class FrmKotMain
             ' reaches Quantity, further presses change nothing.
             If GetRowValue(GridView2, colQuantity_New) <> GetRowValue(GridView2, colQuantity) Then
 
-                Dim pp As Object = GetRowValue(GridView2, colQuantity_New) + 1
-                SetRowValue(GridView2, colQuantity_New, pp)
+                Dim quantityReady As Object = GetRowValue(GridView2, colQuantity_New) + 1
+                SetRowValue(GridView2, colQuantity_New, quantityReady)
                 ' The grid row shows Ready and an end time on every press, but the stored item
                 ' gets them only when all units are done.
                 SetRowValue(GridView2, colStatus, "Ready")
                 SetRowValue(GridView2, ColEnd_date, Now)
                 ' Pending is ordered minus ready; for example, Quantity 3 with Quantity_New 1
                 ' becomes 2, leaving 1 pending.
-                SetRowValue(GridView2, ColQuantity_Pending, GetRowValue(GridView2, colQuantity) - pp)
+                SetRowValue(GridView2, ColQuantity_Pending, GetRowValue(GridView2, colQuantity) - quantityReady)
                 GridView2.FocusedRowHandle = GridView2.FocusedRowHandle
                 GridView2.FocusedColumn = GridView2.VisibleColumns(0)
                 GridView2.ShowEditor()
@@ -28,10 +28,10 @@ Partial Public Class FrmKotMain
                 GridView2.UpdateCurrentRow()
 
                 Dim db As New DataClasses1DataContext
-                Dim c As List(Of Kot_EntryList) = (From cust In db.Kot_EntryLists _
+                Dim kotLines As List(Of Kot_EntryList) = (From cust In db.Kot_EntryLists _
                                                    Where cust.id = GetRowValue(GridView2, colid).ToString _
                              ).ToList
-                With c(0)
+                With kotLines(0)
                     .Quantity_New = GetRowValue(GridView2, colQuantity_New)
                     .Quantity_Pending = GetRowValue(GridView2, colQuantity) - GetRowValue(GridView2, colQuantity_New)
                     If GetRowValue(GridView2, colQuantity_New) = GetRowValue(GridView2, colQuantity) Then
@@ -45,7 +45,7 @@ Partial Public Class FrmKotMain
                     ' just-finished item no longer counts as Process.
                     db.SubmitChanges()
 
-                    Dim d As Kot_EntryList = (From i In db.Kot_EntryLists _
+                    Dim lineInProcess As Kot_EntryList = (From i In db.Kot_EntryLists _
                                                       Where i.Invoice_Code = Val(GetRowValue(GridView2, colInvoiceID)) _
                                                       And i.Company_Code = _CompanyCode _
                                                       And i.Status = "Process" _
@@ -53,16 +53,16 @@ Partial Public Class FrmKotMain
                                                       Select i).FirstOrDefault
                     ' The ticket is completed only when no item with the same invoice, company and
                     ' Kot number is still in Process.
-                    If d Is Nothing Then
-                        Dim iw As Kot_Entry = (From i In db.Kot_Entries _
+                    If lineInProcess Is Nothing Then
+                        Dim kotEntry As Kot_Entry = (From i In db.Kot_Entries _
                                                       Where i.Invoice_ID = GetRowValue(GridView2, colInvoiceID).ToString _
                                                       And i.Company_Code = _CompanyCode _
                                                       And i.Status = "Pending" _
                                                       And i.KotNo = Val(GetRowValue(GridView2, ColDetailKot)) _
                                                       Select i).FirstOrDefault
-                        If iw IsNot Nothing Then
+                        If kotEntry IsNot Nothing Then
 
-                            With iw
+                            With kotEntry
 
                                 .Status = "Complate"
                                 .Kot_EndDate = Now

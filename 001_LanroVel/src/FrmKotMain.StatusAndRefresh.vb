@@ -32,9 +32,9 @@ Partial Public Class FrmKotMain
 
     Private Sub GridView2_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView2.FocusedRowChanged
         Try
-            Dim D As DevExpress.XtraGrid.Views.Grid.GridView
-            D = sender
-            If D Is Nothing Then Exit Sub
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView
+            view = sender
+            If view Is Nothing Then Exit Sub
             ' The caption offers the opposite of the listed status. The exact text "Pending" gets
             ' a complete action, and every other value gets a pending action.
             If CmbStauts.Text = "Pending" Then
