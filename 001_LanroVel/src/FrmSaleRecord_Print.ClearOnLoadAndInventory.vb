@@ -5,7 +5,7 @@ Partial Public Class FrmSaleRecord_Print
     ''' Background loader started by Load. On the UI thread it does what the clear button does:
     ''' today's date, no filters, and the grid loaded.
     ''' </summary>
-    Private Sub aax()
+    Private Sub ClearOnUiThread()
         Invoke(Sub() SimpleButton3_Click(Nothing, Nothing))
     End Sub
 
@@ -21,12 +21,12 @@ Partial Public Class FrmSaleRecord_Print
         For Each line As Sale_Invoice_Item_List In (From l In db.Sale_Invoice_Item_Lists Where l.Invoice_Code = InvoiceCode Select l).ToList
             Dim TempItem As Integer = Val(line.Item)
             Dim TempQuantity As Integer = Convert.ToInt32(line.Quantity)
-            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = TempItem Order By ii.id Descending Select ii).FirstOrDefault
-            If Not a Is Nothing Then
+            Dim lastStock = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = TempItem Order By ii.id Descending Select ii).FirstOrDefault
+            If Not lastStock Is Nothing Then
                 Dim _Ledger As New tblinventoryledger
                 With _Ledger
                     .Sold = TempQuantity
-                    .Available = Convert.ToInt32(a.Available) - TempQuantity
+                    .Available = Convert.ToInt32(lastStock.Available) - TempQuantity
                     .Date = Now
                     .Note = "<color=gray>" & TempQuantity.ToString & " Item Sold"
                     .Type = "Sale"

@@ -24,28 +24,28 @@ Partial Public Class FrmSaleRecord_Print
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
         Try
             Dim dbc As New DataClasses1DataContext
-            Dim method As List(Of tblPaymentOption) = (From i In dbc.tblPaymentOptions Where i.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString Select i).ToList
-            Dim arr As New ArrayList
-            For Each i As tblPaymentOption In method
-                arr.Add(i.PayType)
+            Dim payments As List(Of tblPaymentOption) = (From i In dbc.tblPaymentOptions Where i.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString Select i).ToList
+            Dim payTypes As New ArrayList
+            For Each i As tblPaymentOption In payments
+                payTypes.Add(i.PayType)
             Next
             ' Only an invoice with exactly one payment row is converted. Zero rows also fall
             ' through to the multiple-entry warning.
-            If arr.Count = 1 Then
-                Dim vals As String
-                ' With one entry, this leaves vals holding its PayType.
-                For Each i In arr
-                    vals = i.ToString
+            If payTypes.Count = 1 Then
+                Dim payType As String
+                ' With one entry, this leaves payType holding its PayType.
+                For Each i In payTypes
+                    payType = i.ToString
                 Next
                 ' CmbLayout must hold one of these two exact texts. Any other text does nothing
                 ' and shows no message.
                 If CmbLayout.Text = "Cash -> Wallet" Then
-                    If vals.ToUpper = "CASH" Then
+                    If payType.ToUpper = "CASH" Then
                         Try
                             Dim db As New DataClasses1DataContext
                             ' Latest ledger row for this user, company and counter. Its
                             ' Closing_Amount, when present, becomes the new Opening_Amount.
-                            Dim chkcustalreadyexist As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
+                            Dim lastUserEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
                                                                     Where i.UserName = _UserName _
                                                             And i.Company_Code = _CompanyCode _
                                                    And i.Billing_Counter = GblCounterName
@@ -55,28 +55,28 @@ Partial Public Class FrmSaleRecord_Print
                             ' Removing "\bin\x86\Release" makes a run from that build folder read
                             ' the file from the project folder. Other start folders are used as
                             ' they are.
-                            Dim OpenText As String = Application.StartupPath.Replace("\bin\x86\Release", "")
-                            Dim OpeningStockPath As String = OpenText & "\BillingCounter.txt"
-                            Dim CounterName As String = ""
-                            If System.IO.File.Exists(OpenText & "\BillingCounter.txt") Then
-                                Using reader As TextReader = New StreamReader(OpeningStockPath)
-                                    CounterName = reader.ReadLine
+                            Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+                            Dim counterFilePath As String = appFolder & "\BillingCounter.txt"
+                            Dim billingCounter As String = ""
+                            If System.IO.File.Exists(appFolder & "\BillingCounter.txt") Then
+                                Using reader As TextReader = New StreamReader(counterFilePath)
+                                    billingCounter = reader.ReadLine
                                 End Using
                             End If
 
                             ' Latest row for the company and counter across all users. It
                             ' continues the Sr_No sequence, e.g. last Sr_No 41 gives 42, and the
                             ' first row gets 1.
-                            Dim chkcustalreadyexist1 As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
+                            Dim lastCounterEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
                                                                   Where i.Company_Code = _CompanyCode _
                                                           And i.Billing_Counter = GblCounterName
                                                                   Order By i.ID Descending
                                                                   Select i).FirstOrDefault
 
-                            Dim chkcustalreadyexist2 As New Tbl_StaffMaster
-                            With chkcustalreadyexist2
-                                If chkcustalreadyexist1 IsNot Nothing Then
-                                    .Sr_No = chkcustalreadyexist1.Sr_No + 1
+                            Dim staffEntry As New Tbl_StaffMaster
+                            With staffEntry
+                                If lastCounterEntry IsNot Nothing Then
+                                    .Sr_No = lastCounterEntry.Sr_No + 1
                                 Else
                                     .Sr_No = 1
                                 End If
@@ -85,14 +85,14 @@ Partial Public Class FrmSaleRecord_Print
                                 ' The stored counter is the first line of BillingCounter.txt, or
                                 ' empty when the file is absent. The lookups above filter by
                                 ' GblCounterName instead.
-                                .Billing_Counter = CounterName
+                                .Billing_Counter = billingCounter
                                 .UserName = _UserName
                                 .Type = "Adjust"
                                 .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                                 .Cr_Dr = "DR"
-                                If chkcustalreadyexist IsNot Nothing Then
-                                    .Opening_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount)
-                                    .Sift_No = chkcustalreadyexist.Sift_No
+                                If lastUserEntry IsNot Nothing Then
+                                    .Opening_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount)
+                                    .Sift_No = lastUserEntry.Sift_No
                                 End If
                                 ' DR lowers the staff cash balance, e.g. closing 5000 and grand
                                 ' total 1200 give 3800.
@@ -102,7 +102,7 @@ Partial Public Class FrmSaleRecord_Print
                                 .Doc_No = GetRowValue(GridView1, colInvoiceID)
                                 .Company_Code = _CompanyCode
                             End With
-                            db.Tbl_StaffMasters.InsertOnSubmit(chkcustalreadyexist2)
+                            db.Tbl_StaffMasters.InsertOnSubmit(staffEntry)
                             db.SubmitChanges()
 
 
@@ -130,27 +130,25 @@ Partial Public Class FrmSaleRecord_Print
 
                             ' Counting and listing are two separate queries against the receipts
                             ' table.
-                            Dim MyBillRecIST = From i In dbd.tblReceipts
-                            Dim xCount = From j In MyBillRecIST Where j.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString
+                            Dim receipts = From i In dbd.tblReceipts
+                            Dim invoiceReceipts = From j In receipts Where j.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString
 
-                            Dim Itms = xCount.Count
-                            Dim rest2 As Object
-                            If Itms = 0 Then
-                                rest2 = Nothing
+                            Dim receiptCount = invoiceReceipts.Count
+                            Dim lastReceipt As Object
+                            If receiptCount = 0 Then
+                                lastReceipt = Nothing
                             Else
 
-                                MyBillRecIST = xCount.ToList.AsQueryable
+                                receipts = invoiceReceipts.ToList.AsQueryable
                                 ' With no Order By, "Last" is the last receipt in the order the
                                 ' database returns them.
-                                rest2 = MyBillRecIST.Last
+                                lastReceipt = receipts.Last
                             End If
 
-                            If rest2 IsNot Nothing Then
-                                Dim comp As Object
-                                comp = rest2
-                                ' comp is typed Object, so PaymentMethod is bound at run time and
+                            If lastReceipt IsNot Nothing Then
+                                ' lastReceipt is typed Object, so PaymentMethod is bound at run time and
                                 ' needs Option Strict Off.
-                                comp.PaymentMethod = "WALLET"
+                                lastReceipt.PaymentMethod = "WALLET"
                                 Try
                                     dbd.SubmitChanges()
                                 Catch ex As Exception
@@ -168,48 +166,48 @@ Partial Public Class FrmSaleRecord_Print
                     End If
                 ElseIf CmbLayout.Text = "Wallet -> Cash" Then
 
-                    If vals.ToUpper = "WALLET" Then
+                    If payType.ToUpper = "WALLET" Then
                         Try
                             Dim db As New DataClasses1DataContext
-                            Dim chkcustalreadyexist As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
+                            Dim lastUserEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
                                                                     Where i.UserName = _UserName _
                                                             And i.Company_Code = _CompanyCode _
                                                    And i.Billing_Counter = GblCounterName
                                                                     Order By i.ID Descending
                                                                     Select i).FirstOrDefault
 
-                            Dim OpenText As String = Application.StartupPath.Replace("\bin\x86\Release", "")
-                            Dim OpeningStockPath As String = OpenText & "\BillingCounter.txt"
-                            Dim CounterName As String = ""
-                            If System.IO.File.Exists(OpenText & "\BillingCounter.txt") Then
-                                Using reader As TextReader = New StreamReader(OpeningStockPath)
-                                    CounterName = reader.ReadLine
+                            Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+                            Dim counterFilePath As String = appFolder & "\BillingCounter.txt"
+                            Dim billingCounter As String = ""
+                            If System.IO.File.Exists(appFolder & "\BillingCounter.txt") Then
+                                Using reader As TextReader = New StreamReader(counterFilePath)
+                                    billingCounter = reader.ReadLine
                                 End Using
                             End If
 
-                            Dim chkcustalreadyexist1 As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
+                            Dim lastCounterEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters
                                                                Where i.Company_Code = _CompanyCode _
                                                        And i.Billing_Counter = GblCounterName
                                                                Order By i.ID Descending
                                                                Select i).FirstOrDefault
 
-                            Dim chkcustalreadyexist2 As New Tbl_StaffMaster
-                            With chkcustalreadyexist2
-                                If chkcustalreadyexist1 IsNot Nothing Then
-                                    .Sr_No = chkcustalreadyexist1.Sr_No + 1
+                            Dim staffEntry As New Tbl_StaffMaster
+                            With staffEntry
+                                If lastCounterEntry IsNot Nothing Then
+                                    .Sr_No = lastCounterEntry.Sr_No + 1
                                 Else
                                     .Sr_No = 1
                                 End If
 
                                 .P_Date = Date.Now
-                                .Billing_Counter = CounterName
+                                .Billing_Counter = billingCounter
                                 .UserName = _UserName
                                 .Type = "BUY"
                                 .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                                 .Cr_Dr = "CR"
-                                If chkcustalreadyexist IsNot Nothing Then
-                                    .Opening_Amount = Convert.ToDouble(chkcustalreadyexist.Closing_Amount)
-                                    .Sift_No = chkcustalreadyexist.Sift_No
+                                If lastUserEntry IsNot Nothing Then
+                                    .Opening_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount)
+                                    .Sift_No = lastUserEntry.Sift_No
                                 End If
                                 ' CR raises the staff cash balance, e.g. closing 5000 and grand
                                 ' total 1200 give 6200.
@@ -218,7 +216,7 @@ Partial Public Class FrmSaleRecord_Print
                                 .Doc_No = GetRowValue(GridView1, colInvoiceID)
                                 .Company_Code = _CompanyCode
                             End With
-                            db.Tbl_StaffMasters.InsertOnSubmit(chkcustalreadyexist2)
+                            db.Tbl_StaffMasters.InsertOnSubmit(staffEntry)
                             db.SubmitChanges()
 
 
@@ -239,22 +237,20 @@ Partial Public Class FrmSaleRecord_Print
 
                             End Try
 
-                            Dim MyBillRecIST = From i In ddd.tblReceipts
-                            Dim xCount = From j In MyBillRecIST Where j.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString
-                            Dim Itms = xCount.Count
-                            Dim rest2 As Object
-                            If Itms = 0 Then
-                                rest2 = Nothing
+                            Dim receipts = From i In ddd.tblReceipts
+                            Dim invoiceReceipts = From j In receipts Where j.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString
+                            Dim receiptCount = invoiceReceipts.Count
+                            Dim lastReceipt As Object
+                            If receiptCount = 0 Then
+                                lastReceipt = Nothing
                             Else
 
-                                MyBillRecIST = xCount.ToList.AsQueryable
-                                rest2 = MyBillRecIST.Last
+                                receipts = invoiceReceipts.ToList.AsQueryable
+                                lastReceipt = receipts.Last
                             End If
 
-                            If rest2 IsNot Nothing Then
-                                Dim comp As Object
-                                comp = rest2
-                                comp.PaymentMethod = "CASH"
+                            If lastReceipt IsNot Nothing Then
+                                lastReceipt.PaymentMethod = "CASH"
                                 Try
                                     ddd.SubmitChanges()
                                 Catch ex As Exception

@@ -12,15 +12,15 @@ Partial Public Class FrmSaleRecord_Print
 
             Dim db As New DataClasses1DataContext
 
-            Dim cash = (From i In db.Business_Balance_Ledgers
+            Dim lastLedger = (From i In db.Business_Balance_Ledgers
                         Where i.Identy = Val(GetRowValue(Me.GridView1, Me.colSaleInvoice_BusinessName)) And i.Company_Code = _CompanyCode
                        Order By i.id Descending
                       ).FirstOrDefault
 
             ' With no ledger row, the click does nothing and the panel stays hidden.
-            If cash Is Nothing Then Exit Sub
-            Dim G_val As Double = Me.GridView6.Columns.Item("Amount").Summary.Item(0).SummaryValue
-            txtAmount.Text = Gbl_Amount - Val(G_val)
+            If lastLedger Is Nothing Then Exit Sub
+            Dim paidSoFar As Double = Me.GridView6.Columns.Item("Amount").Summary.Item(0).SummaryValue
+            txtAmount.Text = Gbl_Amount - Val(paidSoFar)
             PnlDetail.Visible = True
             Panel4.Visible = False
             Panel5.Visible = False
@@ -40,17 +40,17 @@ Partial Public Class FrmSaleRecord_Print
     Private Sub btn_LAYOFF_Click(sender As Object, e As EventArgs) Handles btn_LAYOFF.Click
         Try
 
-            Dim G_val As Object = Me.GridView6.Columns.Item("Amount").SummaryItem.SummaryValue
-            Dim GrandTotal As Double = Convert.ToDouble(Convert.ToDouble(GetRowValue(Me.GridView1, colGrandTotal)) - Convert.ToDouble(G_val))
+            Dim paidSoFar As Object = Me.GridView6.Columns.Item("Amount").SummaryItem.SummaryValue
+            Dim remaining As Double = Convert.ToDouble(Convert.ToDouble(GetRowValue(Me.GridView1, colGrandTotal)) - Convert.ToDouble(paidSoFar))
             ' _UserName and _CompanyCode must hold integer text, or Convert.ToInt32 throws and no
             ' row is added.
-            dtDetail.Rows.Add(Convert.ToDouble(GrandTotal), Convert.ToString("LAY OFF"), Convert.ToString(""), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+            dtDetail.Rows.Add(Convert.ToDouble(remaining), Convert.ToString("LAY OFF"), Convert.ToString(""), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
 
             GridControl4.DataSource = dtDetail
-            Dim g_val1 As Double = Convert.ToDouble(dtDetail.Compute("SUM(Amount)", ""))
+            Dim Paidamount As Double = Convert.ToDouble(dtDetail.Compute("SUM(Amount)", ""))
             ' Completion is enabled only on an exact match with the grand total. Nothing here
             ' turns it off again.
-            If CDec(g_val1) = CDec(Convert.ToDouble(GetRowValue(Me.GridView1, colGrandTotal))) Then
+            If CDec(Paidamount) = CDec(Convert.ToDouble(GetRowValue(Me.GridView1, colGrandTotal))) Then
                 SimpleButton4.Enabled = True
             End If
 

@@ -19,37 +19,37 @@ Partial Public Class FrmSaleRecord_Print
 
             ' The latest ledger row for this user, company and counter, when present, supplies the
             ' opening balance and Sift_No.
-            Dim vMAx1 As Tbl_StaffMaster = (From i In DC.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
+            Dim lastUserEntry As Tbl_StaffMaster = (From i In DC.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
             ' Stripping the release build folder lets a development run find BillingCounter.txt at
             ' the project root. An installed copy reads it from its own folder.
-            Dim billingcounter As String = Application.StartupPath.Replace("\bin\x86\Release", "")
-            Dim Pathbill As String = String.Concat(billingcounter, "\BillingCounter.txt")
-            Dim billstring As String = ""
+            Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+            Dim Pathbill As String = String.Concat(appFolder, "\BillingCounter.txt")
+            Dim billingCounter As String = ""
             If File.Exists(Pathbill) Then
                 Using r As TextReader = New StreamReader(Pathbill)
                     ' Only the first line is used as the counter name. If the file is missing,
                     ' Billing_Counter is saved as an empty string.
-                    billstring = r.ReadLine()
+                    billingCounter = r.ReadLine()
                 End Using
             End If
 
             ' Sr_No continues from the latest row for the company and counter across all users,
             ' not just this user.
-            Dim vMAx As Tbl_StaffMaster = (From i In DC.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
+            Dim lastCounterEntry As Tbl_StaffMaster = (From i In DC.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
 
             For Each Row As DataRow In dtDetail.Rows
 
                 If Row("PayType") = "CASH" Then
-                    Dim vStaffMaster As New Tbl_StaffMaster
+                    Dim staffEntry As New Tbl_StaffMaster
 
-                    With vStaffMaster
-                        If vMAx Is Nothing Then
+                    With staffEntry
+                        If lastCounterEntry Is Nothing Then
                             .Sr_No = 1
                         Else
-                            .Sr_No = vMAx.Sr_No + 1
+                            .Sr_No = lastCounterEntry.Sr_No + 1
                         End If
                         .P_Date = Date.Now
-                        .Billing_Counter = billstring
+                        .Billing_Counter = billingCounter
                         .UserName = _UserName
                         .Type = "BUY"
 
@@ -58,21 +58,21 @@ Partial Public Class FrmSaleRecord_Print
                         ' cash of 120 give Opening_Amount 500 and Closing_Amount 620.
                         .Amount = Convert.ToDouble(Row("Amount"))
                         .Cr_Dr = "CR"
-                        If vMAx1 IsNot Nothing Then
-                            .Opening_Amount = Convert.ToDouble(vMAx1.Closing_Amount)
-                            .Sift_No = vMAx1.Sift_No
+                        If lastUserEntry IsNot Nothing Then
+                            .Opening_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount)
+                            .Sift_No = lastUserEntry.Sift_No
                         End If
                         .Closing_Amount = Convert.ToDouble(.Opening_Amount) + Convert.ToDouble(Row("Amount"))
                         .Remark = ""
                         .Doc_No = GetRowValue(GridView1, colInvoiceID)
                         .Company_Code = _CompanyCode
                     End With
-                    DC.Tbl_StaffMasters.InsertOnSubmit(vStaffMaster)
+                    DC.Tbl_StaffMasters.InsertOnSubmit(staffEntry)
                     ' Each row is committed on its own. A failure partway keeps the rows already
                     ' submitted.
                     DC.SubmitChanges()
-                    vMAx = vStaffMaster
-                    vMAx1 = vStaffMaster
+                    lastCounterEntry = staffEntry
+                    lastUserEntry = staffEntry
                 End If
             Next
         Catch ex As Exception
@@ -162,11 +162,11 @@ Partial Public Class FrmSaleRecord_Print
 
             ' Reads the first summary item on the Amount column of the payments grid, which is the
             ' total paid so far.
-            Dim vGGtotal As Double = CDbl(Column.Summary(0).SummaryValue)
+            Dim paidSoFar As Double = CDbl(Column.Summary(0).SummaryValue)
 
             ' Amount still due, in whole units. Both sides are floored before subtracting, so
             ' 1250.75 due and 500.40 paid prefill 750.
-            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(vGGtotal))
+            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(paidSoFar))
             cmbBank.Visible = False
             CmbWallet.Visible = False
             txtDetail.Visible = True
@@ -224,8 +224,8 @@ Partial Public Class FrmSaleRecord_Print
             PnlDetail.Visible = True
             Dim Column As DevExpress.XtraGrid.Columns.GridColumn = GridView6.Columns("Amount")
 
-            Dim vGGtotal As Double = CDbl(Column.Summary(0).SummaryValue)
-            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(vGGtotal))
+            Dim paidSoFar As Double = CDbl(Column.Summary(0).SummaryValue)
+            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(paidSoFar))
             lbltype.Text = "CHEQUE"
             FillCheque()
             ' The bank combo takes the place of the free-text detail for cheques.
@@ -245,8 +245,8 @@ Partial Public Class FrmSaleRecord_Print
             PnlDetail.Visible = True
             Dim Column As DevExpress.XtraGrid.Columns.GridColumn = GridView6.Columns("Amount")
 
-            Dim vGGtotal As Double = CDbl(Column.Summary(0).SummaryValue)
-            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(vGGtotal))
+            Dim paidSoFar As Double = CDbl(Column.Summary(0).SummaryValue)
+            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(paidSoFar))
 
             Panel4.Visible = True
             Panel5.Visible = True
@@ -269,8 +269,8 @@ Partial Public Class FrmSaleRecord_Print
             PnlDetail.Visible = True
             Dim Column As DevExpress.XtraGrid.Columns.GridColumn = GridView6.Columns("Amount")
 
-            Dim vGGtotal As Double = CDbl(Column.Summary(0).SummaryValue)
-            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(vGGtotal))
+            Dim paidSoFar As Double = CDbl(Column.Summary(0).SummaryValue)
+            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(paidSoFar))
 
             Panel4.Visible = True
             Panel5.Visible = True
@@ -291,8 +291,8 @@ Partial Public Class FrmSaleRecord_Print
             PnlDetail.Visible = True
             Dim Column As DevExpress.XtraGrid.Columns.GridColumn = GridView6.Columns("Amount")
 
-            Dim vGGtotal As Double = CDbl(Column.Summary(0).SummaryValue)
-            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(vGGtotal))
+            Dim paidSoFar As Double = CDbl(Column.Summary(0).SummaryValue)
+            txtAmount.Text = Convert.ToInt32(Math.Floor(Gbl_Amount)) - Convert.ToInt32(Math.Floor(paidSoFar))
 
             Panel4.Visible = True
             Panel5.Visible = True

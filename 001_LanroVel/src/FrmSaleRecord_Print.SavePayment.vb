@@ -6,42 +6,42 @@ Partial Public Class FrmSaleRecord_Print
     Public Sub Save_StaffMaster()
         Try
             Dim db As New DataClasses1DataContext
-            Dim RowQMasters As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+            Dim lastUserEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
             ' This strips the build output folder so the text file is looked up in the project
             ' folder; elsewhere the startup path is used unchanged.
             Dim path As String = Application.StartupPath.Replace("\bin\x86\Release", "")
             Dim fileName As String = (path & "\BillingCounter.txt")
-            Dim Strline As String = ""
+            Dim billingCounter As String = ""
             If File.Exists(path & "\BillingCounter.txt") Then
                 Using sr As TextReader = New StreamReader(fileName)
                     ' Only the first line is read. If the file is missing, Billing_Counter is
                     ' saved as an empty string.
-                    Strline = sr.ReadLine  'BillingCountet readline from txt file
+                    billingCounter = sr.ReadLine  'BillingCountet readline from txt file
                 End Using
             End If
             ' The serial number comes from the latest entry for the company and counter across all
             ' users, so Sr_No runs per counter and starts at 1 when the counter has no entries.
-            Dim RowQMasters1 As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+            Dim lastCounterEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
             Dim SaveStaffMaster As New Tbl_StaffMaster
             ' Only cash payments go into the staff cash ledger; other payment types skip it.
             If RadioGroup2.Text = "Cash" Then
                 With SaveStaffMaster
-                    If RowQMasters1 IsNot Nothing Then
-                        .Sr_No = RowQMasters1.Sr_No + 1
+                    If lastCounterEntry IsNot Nothing Then
+                        .Sr_No = lastCounterEntry.Sr_No + 1
                     Else
                         .Sr_No = 1
                     End If
                     .P_Date = Date.Now
-                    .Billing_Counter = Strline
+                    .Billing_Counter = billingCounter
                     .UserName = _UserName
                     .Type = "BUY"
                     .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                     .Cr_Dr = "CR"
-                    ' RowQMasters is the latest entry for this user, company and counter; when
+                    ' lastUserEntry is the latest entry for this user, company and counter; when
                     ' present, its closing amount opens the new entry.
-                    If RowQMasters IsNot Nothing Then
-                        .Opening_Amount = Convert.ToDouble(RowQMasters.Closing_Amount)
-                        .Sift_No = RowQMasters.Sift_No
+                    If lastUserEntry IsNot Nothing Then
+                        .Opening_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount)
+                        .Sift_No = lastUserEntry.Sift_No
                     End If
                     ' The running balance carries forward. For example, a previous closing of 500
                     ' plus a grand total of 120 gives an opening of 500 and a closing of 620.
@@ -62,8 +62,8 @@ Partial Public Class FrmSaleRecord_Print
     Public Sub Save_PaymentOption()
         Try
             Dim db As New DataClasses1DataContext
-            Dim tblPay As New tblPaymentOption
-            With tblPay
+            Dim payment As New tblPaymentOption
+            With payment
                 .Company_Code = _CompanyCode
                 .User_ID = _UserName
                 .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
@@ -73,7 +73,7 @@ Partial Public Class FrmSaleRecord_Print
                 .Invoice_ID = GetRowValue(GridView1, colInvoiceID)
                 .Counter_Name = GblCounterName
             End With
-            db.tblPaymentOptions.InsertOnSubmit(tblPay)
+            db.tblPaymentOptions.InsertOnSubmit(payment)
             ' Each SubmitChanges commits on its own, so a later failure still leaves this payment
             ' row saved.
             db.SubmitChanges()
@@ -82,14 +82,14 @@ Partial Public Class FrmSaleRecord_Print
             ' customer, so no ledger entry or receipt is written.
             If GetRowValue(GridView1, colSaleInvoice_BusinessName).ToString <> "" Then
 
-                Dim RowLedger As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(GetRowValue(GridView1, colSaleInvoice_BusinessName)) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                Dim lastLedger As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(GetRowValue(GridView1, colSaleInvoice_BusinessName)) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
 
                 ' A credit is added only when the customer already has a ledger row; the receipt
                 ' below does not depend on it.
-                If RowLedger IsNot Nothing Then
-                    Dim Ledger As New Business_Balance_Ledger
+                If lastLedger IsNot Nothing Then
+                    Dim ledgerEntry As New Business_Balance_Ledger
                     If RadioGroup2.Text <> "ON A/C" Then
-                        With Ledger
+                        With ledgerEntry
                             .Date = Date.Now
                             .Type = "Sale Item"
                             .Note = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal)).ToString + "Ruppes Credit added"
@@ -99,9 +99,9 @@ Partial Public Class FrmSaleRecord_Print
                             .Credit = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                             ' For example, a previous balance of 1000 plus a grand total of 250
                             ' gives a closing balance of 1250.
-                            .Closing_Balance = Convert.ToDouble(RowLedger.Closing_Balance) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
+                            .Closing_Balance = Convert.ToDouble(lastLedger.Closing_Balance) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                         End With
-                        db.Business_Balance_Ledgers.InsertOnSubmit(Ledger)
+                        db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                         db.SubmitChanges()
                     End If
                 End If
@@ -131,19 +131,19 @@ Partial Public Class FrmSaleRecord_Print
     End Sub
 
     Public Function GETCODE_Receipt()
-        Dim GblReceipt As String
-        Dim Check As Integer
+        Dim receiptCode As String
+        Dim lastReceipt As Integer
         Dim sbZero As New System.Text.StringBuilder
         For i = 1 To _InvoiceLength
             sbZero.Append("0")
         Next
         ' Val gives 0 for an empty or non-numeric value, so the first receipt is number 1.
-        Check = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last"))
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last", Check + 1)
+        lastReceipt = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last"))
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last", lastReceipt + 1)
         ' _InvoiceLength zeros set the padded width. For example, a width of 5 and a last number
         ' of 41 give the prefix followed by 00042.
-        GblReceipt = _NewReceiptPrefix & String.Format("{0:" & sbZero.ToString & "}", Check + 1)
-        Return GblReceipt
+        receiptCode = _NewReceiptPrefix & String.Format("{0:" & sbZero.ToString & "}", lastReceipt + 1)
+        Return receiptCode
     End Function
 
     Private Sub RepositoryItemButtonEdit1_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit1.ButtonClick

@@ -41,8 +41,8 @@ Partial Public Class FrmSaleRecord_Print
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             ' The task runs in the background and is not awaited, so this Catch only sees failures
-            ' in starting it, not errors thrown inside aax.
-            Dim newThread As Threading.Tasks.Task = Threading.Tasks.Task.Run(AddressOf aax)
+            ' in starting it, not errors thrown inside ClearOnUiThread.
+            Dim newThread As Threading.Tasks.Task = Threading.Tasks.Task.Run(AddressOf ClearOnUiThread)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "FrmSaleRecord_Print  LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -121,15 +121,15 @@ Partial Public Class FrmSaleRecord_Print
 #Region "Linq Balance Management"
     Public Sub Linq_Management_ForNew()
         Try
-            Dim Data As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             ' The latest ledger row for this business and company, taken by highest id, supplies
             ' the running balance. Val gives 0 for a value that does not start with a number.
-            Dim Balance_Data As Business_Balance_Ledger = (From i In Data.Business_Balance_Ledgers Where i.Identy = Val(GetRowValue(GridView1, colSaleInvoice_BusinessName)) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            Dim lastLedger As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(GetRowValue(GridView1, colSaleInvoice_BusinessName)) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
             ' Posting happens only when the business already has a ledger row; with no earlier row
             ' nothing is written and no error is raised.
-            If Not Balance_Data Is Nothing Then
-                Dim Data2 As New Business_Balance_Ledger
-                With Data2
+            If Not lastLedger Is Nothing Then
+                Dim ledgerEntry As New Business_Balance_Ledger
+                With ledgerEntry
                     .Date = Date.Now
                     .Type = "Sale Item"
                     .Note = GetRowValue(GridView1, colGrandTotal).ToString & " Ruppes debit added"
@@ -139,11 +139,11 @@ Partial Public Class FrmSaleRecord_Print
                     .Debit = GetRowValue(GridView1, colGrandTotal)
                     ' The debit lowers the balance: a previous closing balance of 500 and an
                     ' invoice total of 120 give 380.
-                    .Closing_Balance = Convert.ToDouble(Balance_Data.Closing_Balance) + (-GetRowValue(GridView1, colGrandTotal))
+                    .Closing_Balance = Convert.ToDouble(lastLedger.Closing_Balance) + (-GetRowValue(GridView1, colGrandTotal))
                 End With
-                Data.Business_Balance_Ledgers.InsertOnSubmit(Data2)
+                db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                 ' The new row is saved only here, so if the submit fails the ledger is unchanged.
-                Data.SubmitChanges()
+                db.SubmitChanges()
             End If
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "" & "\\Setting\\log.txt", Environment.NewLine & "Pos Linq" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

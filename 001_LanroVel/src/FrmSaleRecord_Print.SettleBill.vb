@@ -17,8 +17,8 @@ Partial Public Class FrmSaleRecord_Print
 
                 ' ToList()(0) throws when no table matches, and the outer handler then skips every
                 ' later step.
-                Dim obj As tblTable_Master = (From i As tblTable_Master In dbNews.tblTable_Masters Where i.Table_ID = Convert.ToInt32(GetRowValue(GridView1, ColTable_ID))).ToList()(0)
-                With obj
+                Dim tableRow As tblTable_Master = (From i As tblTable_Master In dbNews.tblTable_Masters Where i.Table_ID = Convert.ToInt32(GetRowValue(GridView1, ColTable_ID))).ToList()(0)
+                With tableRow
                     .Type = "Paid Table"
                 End With
                 Try
@@ -28,8 +28,8 @@ Partial Public Class FrmSaleRecord_Print
             End If
 
             Dim db As New DataClasses1DataContext
-            Dim obj1 As Sale_Invoice = (From i As Sale_Invoice In db.Sale_Invoices Where i.id = Val(GetRowValue(GridView1, colid))).ToList()(0)
-            With obj1
+            Dim invoice As Sale_Invoice = (From i As Sale_Invoice In db.Sale_Invoices Where i.id = Val(GetRowValue(GridView1, colid))).ToList()(0)
+            With invoice
                 .Ispaid = "Paid"
 
             End With
@@ -61,16 +61,16 @@ Partial Public Class FrmSaleRecord_Print
     ''' </summary>
     Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
         Try
-            Dim totalcashamount As Double = Convert.ToDouble(GridView6.Columns("Amount").SummaryItem.SummaryValue)
+            Dim totalPaid As Double = Convert.ToDouble(GridView6.Columns("Amount").SummaryItem.SummaryValue)
             ' The split rows must sum exactly to the grand total, for example 60 + 40 for 100.
             ' Otherwise nothing is saved and the panel stays open.
-            If Convert.ToDecimal(totalcashamount) = Convert.ToDecimal(Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))) Then
+            If Convert.ToDecimal(totalPaid) = Convert.ToDecimal(Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))) Then
                 WaitStart()
                 Dim dbNews As New NewsDBMLDataContext
                 If Convert.ToInt32(GetRowValue(GridView1, ColTable_ID)) <> 0 Then
 
-                    Dim obj11 As tblTable_Master = (From i As tblTable_Master In dbNews.tblTable_Masters Where i.Table_ID = Convert.ToInt32(GetRowValue(GridView1, ColTable_ID))).ToList()(0)
-                    With obj11
+                    Dim tableRow As tblTable_Master = (From i As tblTable_Master In dbNews.tblTable_Masters Where i.Table_ID = Convert.ToInt32(GetRowValue(GridView1, ColTable_ID))).ToList()(0)
+                    With tableRow
                         .Type = "Paid Table"
                     End With
                     Try
@@ -79,8 +79,8 @@ Partial Public Class FrmSaleRecord_Print
                     End Try
                 End If
                 Dim db As New DataClasses1DataContext
-                Dim obj1 As Sale_Invoice = (From i As Sale_Invoice In db.Sale_Invoices Where i.id = Val(GetRowValue(GridView1, colid))).ToList()(0)
-                With obj1
+                Dim invoice As Sale_Invoice = (From i As Sale_Invoice In db.Sale_Invoices Where i.id = Val(GetRowValue(GridView1, colid))).ToList()(0)
+                With invoice
                     .Ispaid = "Paid"
 
                 End With
@@ -94,8 +94,8 @@ Partial Public Class FrmSaleRecord_Print
                 Linq_Management_ForNew()
                 ' One payment-option row is saved per split row, each submitted on its own.
                 For Each row As DataRow In dtDetail.Rows
-                    Dim obj As New tblPaymentOption
-                    With obj
+                    Dim payment As New tblPaymentOption
+                    With payment
                         .Company_Code = _CompanyCode
                         .User_ID = _UserName
                         .Amount = Convert.ToDouble(row("Amount"))
@@ -105,7 +105,7 @@ Partial Public Class FrmSaleRecord_Print
                         .Invoice_ID = GetRowValue(GridView1, colInvoiceID)
                         .Counter_Name = GblCounterName
                     End With
-                    db.tblPaymentOptions.InsertOnSubmit(obj)
+                    db.tblPaymentOptions.InsertOnSubmit(payment)
                     db.SubmitChanges()
                 Next
 
@@ -118,10 +118,10 @@ Partial Public Class FrmSaleRecord_Print
                     Dim ledger As Business_Balance_Ledger = (From i As Business_Balance_Ledger In db.Business_Balance_Ledgers Where i.Identy = Val(GetRowValue(GridView1, colSaleInvoice_BusinessName)) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
                     If ledger IsNot Nothing Then
                         For Each rowreceipt As DataRow In dtDetail.Rows
-                            Dim obj As New Business_Balance_Ledger
+                            Dim ledgerEntry As New Business_Balance_Ledger
                             ' ONAC and LAY OFF rows create neither a ledger credit nor a receipt.
                             If rowreceipt("PayType") <> "ONAC" AndAlso rowreceipt("PayType") <> "LAY OFF" Then
-                                With obj
+                                With ledgerEntry
                                     .Date = DateTime.Now
                                     .Type = "Sale Item"
                                     .Note = rowreceipt("Amount").ToString & "Ruppes Credit added"
@@ -135,9 +135,9 @@ Partial Public Class FrmSaleRecord_Print
                                     .Closing_Balance = Convert.ToDouble(ledger.Closing_Balance) + Convert.ToDouble(rowreceipt("Amount"))
 
                                 End With
-                                db.Business_Balance_Ledgers.InsertOnSubmit(obj)
+                                db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                                 db.SubmitChanges()
-                                ledger = obj
+                                ledger = ledgerEntry
                             End If
                         Next
                     End If
