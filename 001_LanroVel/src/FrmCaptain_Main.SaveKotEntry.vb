@@ -97,7 +97,7 @@ Partial Public Class FrmCaptain_Main
                             .Captain_ID = _UserName
                             .Waiter_Id = 0
                             .Table_ID = Convert.ToInt32(GlobalModule.GblTableId)
-                            .OrderType = Convert.ToString(lbltype.Text)
+                            .OrderType = lbltype.Text
                         End With
 
                         DB.Kot_Entries.InsertOnSubmit(kotEntry)
@@ -139,7 +139,7 @@ Partial Public Class FrmCaptain_Main
                             .User_ID = _UserName
                             .Captain_ID = _UserName
                             .Table_ID = Convert.ToInt32(GlobalModule.GblTableId)
-                            .OrderType = Convert.ToString(lbltype.Text)
+                            .OrderType = lbltype.Text
                             .Status = "Pending"
                             .Kot_StartDate = Date.Now
                             .Kot_EndDate = CDate("1991-01-01")
@@ -188,7 +188,7 @@ Partial Public Class FrmCaptain_Main
                         .User_ID = _UserName
                         .Captain_ID = _UserName
                         .Table_ID = Convert.ToInt32(GlobalModule.GblTableId)
-                        .OrderType = Convert.ToString(lbltype.Text)
+                        .OrderType = lbltype.Text
                         .Status = "Pending"
                         .Kot_StartDate = Date.Now
                         .Kot_EndDate = CDate("1991-01-01")

@@ -100,7 +100,7 @@ Partial Public Class FrmCaptain_Main
                         .Table_ID = Convert.ToInt32(GblTableId)
                         .POSfinalpayment = GetTotal(colIGSTAmt_) + GetTotal(colSGSTAmt_) + GetTotal(colCGSTAmt_) _
                         + GetTotal(colCESSAmt_) + GetTotal(colTotalAmt_)
-                        .OrderType = Convert.ToString(lbltype.Text)
+                        .OrderType = lbltype.Text
 
                     End With
                     db.Parks.InsertOnSubmit(newPark)
@@ -129,7 +129,7 @@ Partial Public Class FrmCaptain_Main
                     .Table_ID = Convert.ToInt32(GblTableId)
                     .POSfinalpayment = GetTotal(colIGSTAmt_) + GetTotal(colSGSTAmt_) + GetTotal(colCGSTAmt_) _
                     + GetTotal(colCESSAmt_) + GetTotal(colTotalAmt_)
-                    .OrderType = Convert.ToString(lbltype.Text)
+                    .OrderType = lbltype.Text
 
                 End With
                 db.Parks.InsertOnSubmit(newPark)
@@ -232,7 +232,7 @@ Partial Public Class FrmCaptain_Main
 
             If ChkKotPrint.Checked = True Then
 
-                Report_kitchen(parkNo, Convert.ToInt32(kotnumber))
+                Report_kitchen(parkNo, kotnumber)
             Else
             End If
 

@@ -41,10 +41,10 @@ Partial Public Class FrmSaleRecord_Print
         Try
 
             Dim paidSoFar As Object = Me.GridView6.Columns.Item("Amount").SummaryItem.SummaryValue
-            Dim remaining As Double = Convert.ToDouble(Convert.ToDouble(GetRowValue(Me.GridView1, colGrandTotal)) - Convert.ToDouble(paidSoFar))
+            Dim remaining As Double = Convert.ToDouble(GetRowValue(Me.GridView1, colGrandTotal)) - Convert.ToDouble(paidSoFar)
             ' _UserName and _CompanyCode must hold integer text, or Convert.ToInt32 throws and no
             ' row is added.
-            dtDetail.Rows.Add(Convert.ToDouble(remaining), Convert.ToString("LAY OFF"), Convert.ToString(""), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+            dtDetail.Rows.Add(remaining, "LAY OFF", "", "", Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
 
             GridControl4.DataSource = dtDetail
             Dim Paidamount As Double = Convert.ToDouble(dtDetail.Compute("SUM(Amount)", ""))

@@ -190,13 +190,13 @@ Partial Public Class FrmSaleRecord_Print
             If lbltype.Text = "CASH" Or lbltype.Text = "ONAC" Then
                 ' _UserName and _CompanyCode must be numeric. Otherwise Convert.ToInt32 throws,
                 ' the exception is logged, and no line is added.
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(txtDetail.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), lbltype.Text, txtDetail.Text, txtTraID.Text, Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
             End If
             If lbltype.Text = "CHEQUE" Or lbltype.Text = "CREDIT CARD" Or lbltype.Text = "DEBIT CARD" Then
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(cmbBank.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), lbltype.Text, cmbBank.Text, txtTraID.Text, Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
             End If
             If lbltype.Text = "WALLET" Then
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(CmbWallet.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), lbltype.Text, CmbWallet.Text, txtTraID.Text, Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
             End If
 
             GridControl4.DataSource = dtDetail
