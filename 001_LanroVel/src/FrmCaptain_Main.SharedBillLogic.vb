@@ -129,9 +129,9 @@ Partial Public Class FrmCaptain_Main
 
             Me.SaleInvoiceBindingSource.EndEdit()
             Me.Sale_InvoiceTableAdapter.Update(Me.DrateNex_OfficeDataSet.Sale_Invoice)
-            Dim x = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
+            Dim savedInvoiceId = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
             For i As Integer = 0 To GridView5.DataRowCount - 1
-                GridView5.SetRowCellValue(i, colInvoiceCode, x)
+                GridView5.SetRowCellValue(i, colInvoiceCode, savedInvoiceId)
             Next
             Me.SaleInvoiceItemListBindingSource.EndEdit()
             Me.Sale_Invoice_Item_ListTableAdapter.Update(Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List)
@@ -167,9 +167,9 @@ Partial Public Class FrmCaptain_Main
 
             If lbltype.Text = "Table" Then
                 Dim dbx As New NewsDBMLDataContext
-                Dim tbl As tblTable_Master = (From i In dbx.tblTable_Masters Where i.Table_ID = Convert.ToInt32(GblTableId)).FirstOrDefault
-                If tbl IsNot Nothing Then
-                    tbl.Type = If(Convert.ToString(GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Ispaid")) = "Paid", "Paid Table", "Printed Table")
+                Dim tableRow As tblTable_Master = (From i In dbx.tblTable_Masters Where i.Table_ID = Convert.ToInt32(GblTableId)).FirstOrDefault
+                If tableRow IsNot Nothing Then
+                    tableRow.Type = If(Convert.ToString(GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Ispaid")) = "Paid", "Paid Table", "Printed Table")
                     dbx.SubmitChanges()
                 End If
             End If

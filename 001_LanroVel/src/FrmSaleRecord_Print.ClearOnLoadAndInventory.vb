@@ -23,8 +23,8 @@ Partial Public Class FrmSaleRecord_Print
             Dim TempQuantity As Integer = Convert.ToInt32(line.Quantity)
             Dim lastStock = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = TempItem Order By ii.id Descending Select ii).FirstOrDefault
             If Not lastStock Is Nothing Then
-                Dim _Ledger As New tblinventoryledger
-                With _Ledger
+                Dim stockEntry As New tblinventoryledger
+                With stockEntry
                     .Sold = TempQuantity
                     .Available = Convert.ToInt32(lastStock.Available) - TempQuantity
                     .Date = Now
@@ -35,7 +35,7 @@ Partial Public Class FrmSaleRecord_Print
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
+                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(stockEntry)
                 _DB_Purchase.SubmitChanges()
             End If
         Next

@@ -22,10 +22,10 @@ Partial Public Class FrmSaleRecord_Print
             ' The serial number comes from the latest entry for the company and counter across all
             ' users, so Sr_No runs per counter and starts at 1 when the counter has no entries.
             Dim lastCounterEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
-            Dim SaveStaffMaster As New Tbl_StaffMaster
+            Dim staffEntry As New Tbl_StaffMaster
             ' Only cash payments go into the staff cash ledger; other payment types skip it.
             If RadioGroup2.Text = "Cash" Then
-                With SaveStaffMaster
+                With staffEntry
                     If lastCounterEntry IsNot Nothing Then
                         .Sr_No = lastCounterEntry.Sr_No + 1
                     Else
@@ -50,7 +50,7 @@ Partial Public Class FrmSaleRecord_Print
                     .Doc_No = GetRowValue(GridView1, colInvoiceID)
                     .Company_Code = _CompanyCode
                 End With
-                db.Tbl_StaffMasters.InsertOnSubmit(SaveStaffMaster)
+                db.Tbl_StaffMasters.InsertOnSubmit(staffEntry)
                 db.SubmitChanges()
             End If
         Catch ex As Exception
