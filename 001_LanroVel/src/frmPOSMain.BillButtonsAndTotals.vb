@@ -184,12 +184,12 @@ Partial Public Class frmPOSMain
 
         If TextEdit2.Text <> "" Then
             If (e.KeyCode = Keys.Enter) Then
-                Dim srt As String
+                Dim searchText As String
                 Dim BParameter = TileView1.ActiveFilterString
-                srt = TextEdit2.Text
+                searchText = TextEdit2.Text
                 ' The text before the first "*" is the barcode. strarr is class-level and is
                 ' cleared only after the item has been added.
-                strarr = srt.Split("*")
+                strarr = searchText.Split("*")
                 ' Single quotes are doubled so the barcode stays one literal in the filter.
                 TileView1.ActiveFilterString = "([SKU/Barcode]= '" + strarr(0).Replace("'", "''") + "')"
                 If TileView1.DataRowCount = 0 Then

@@ -25,7 +25,7 @@ Partial Public Class frmPOSMain
         ' steps read colTotalDiscount, so this must run first.
         SetRowValue(GridView5, colTotalDiscount, GetRowValue(GridView5, GridColumn3) * GetRowValue(GridView5, colQuantity))
         Dim SRate = GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)
-        Dim rrrResult = GetRowValue(GridView5, colTaxableValues)
+        Dim oldTaxableValue = GetRowValue(GridView5, colTaxableValues)
 
         SetRowValue(GridView5, colwithoutGSTTotal, (GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTotalDiscount))
         SetRowValue(GridView5, stablerate, GetRowValue(GridView5, colWithoutGSTRate_New))

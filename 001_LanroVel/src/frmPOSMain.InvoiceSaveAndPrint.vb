@@ -118,17 +118,17 @@ Partial Public Class frmPOSMain
                 Dim dbx As New NewsDBMLDataContext
                 ' The table must exist in tblTable_Masters. With no match, indexing the empty list
                 ' throws, and the outer handler logs and shows it and skips the cleanup and printing.
-                Dim abcx As tblTable_Master = (From i In dbx.tblTable_Masters Where i.Table_Name = GblTableName And i.Table_ID = Convert.ToInt32(GblTableId)).ToList()(0)
+                Dim TableRow As tblTable_Master = (From i In dbx.tblTable_Masters Where i.Table_Name = GblTableName And i.Table_ID = Convert.ToInt32(GblTableId)).ToList()(0)
 
                 If ChkISPaid.Checked Then
-                    abcx.Type = "Paid Table"
+                    TableRow.Type = "Paid Table"
                 Else
-                    abcx.Type = "Printed Table"
+                    TableRow.Type = "Printed Table"
                 End If
 
                 ' Clearing the variable does not discard the change. The data context still tracks
                 ' the entity, so SubmitChanges writes the new Type.
-                abcx = Nothing
+                TableRow = Nothing
                 Try
                     dbx.SubmitChanges()
 
@@ -143,41 +143,41 @@ Partial Public Class frmPOSMain
                 ' skips this block.
                 If Not Invoice_No1 = "" Then
 
-                    Dim db3dratenexx As New DataClasses1DataContext
-                    Dim abcx As Park = (From i In db3dratenexx.Parks Where i.Invoice_ID = Convert.ToString(Invoice_No1) And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
-                    If Not abcx Is Nothing Then
-                        db3dratenexx.Parks.DeleteOnSubmit(abcx)
-                        db3dratenexx.SubmitChanges()
+                    Dim db As New DataClasses1DataContext
+                    Dim ParkRow As Park = (From i In db.Parks Where i.Invoice_ID = Convert.ToString(Invoice_No1) And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
+                    If Not ParkRow Is Nothing Then
+                        db.Parks.DeleteOnSubmit(ParkRow)
+                        db.SubmitChanges()
                     End If
 
                     ' AsEnumerable makes this Where run in memory over the Park_List1s rows.
                     ' Unlike the Park header, these rows are matched on Invoice_Code alone.
-                    Dim mb = From i In db3dratenexx.Park_List1s.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
+                    Dim ParkListRows = From i In db.Park_List1s.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
 
-                    If Not mb Is Nothing Then
+                    If Not ParkListRows Is Nothing Then
                         ' Each deletion is submitted on its own. A failure partway leaves the
                         ' earlier rows deleted, and the handler below logs the error and shows it.
-                        For Each i21 In mb.ToList()
-                            db3dratenexx.Park_List1s.DeleteOnSubmit(i21)
-                            db3dratenexx.SubmitChanges()
+                        For Each ListRow In ParkListRows.ToList()
+                            db.Park_List1s.DeleteOnSubmit(ListRow)
+                            db.SubmitChanges()
                         Next
 
                     End If
 
                     '----------
 
-                    Dim abcdz As Kot_Entry = (From i In db3dratenexx.Kot_Entries Where i.Invoice_ID = Convert.ToString(Invoice_No1) And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
-                    If Not abcdz Is Nothing Then
-                        db3dratenexx.Kot_Entries.DeleteOnSubmit(abcdz)
-                        db3dratenexx.SubmitChanges()
+                    Dim KotRow As Kot_Entry = (From i In db.Kot_Entries Where i.Invoice_ID = Convert.ToString(Invoice_No1) And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
+                    If Not KotRow Is Nothing Then
+                        db.Kot_Entries.DeleteOnSubmit(KotRow)
+                        db.SubmitChanges()
                     End If
 
-                    Dim mbz = From i In db3dratenexx.Kot_EntryLists.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
+                    Dim KotListRows = From i In db.Kot_EntryLists.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
 
-                    If Not mbz Is Nothing Then
-                        For Each i21 In mbz.ToList()
-                            db3dratenexx.Kot_EntryLists.DeleteOnSubmit(i21)
-                            db3dratenexx.SubmitChanges()
+                    If Not KotListRows Is Nothing Then
+                        For Each KotListRow In KotListRows.ToList()
+                            db.Kot_EntryLists.DeleteOnSubmit(KotListRow)
+                            db.SubmitChanges()
                         Next
 
                     End If

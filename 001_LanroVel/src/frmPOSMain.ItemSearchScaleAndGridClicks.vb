@@ -295,13 +295,13 @@ Partial Public Class frmPOSMain
                             Dim Flyout1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm(), ItemForm)
                             Flyout1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                             Flyout1.ShowDialog()
-                            Dim tempjjjj As Integer
+                            Dim grams As Integer
                             If ItemForm.ComboBoxEdit1.Text > 0 Then
-                                tempjjjj = 1000 * ItemForm.ComboBoxEdit1.Text
+                                grams = 1000 * ItemForm.ComboBoxEdit1.Text
                             Else
-                                tempjjjj = 0
+                                grams = 0
                             End If
-                            tempjjjj = tempjjjj + ItemForm.ComboBoxEdit2.Text
+                            grams = grams + ItemForm.ComboBoxEdit2.Text
 
                             DSize = ItemForm.TextEdit1.Text
                         End Try

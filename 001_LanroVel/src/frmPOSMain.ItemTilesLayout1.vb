@@ -23,8 +23,8 @@ Partial Public Class frmPOSMain
                 If CheckEdit1.Checked Then
                     Try
                         Dim db1 As New DataClasses1DataContext()
-                        Dim q3 = From j In db1.Multi_PriceMasters Where j.Item = Convert.ToInt32(GetRowValue(TileView1, colid1)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode Order By j.ID Descending Select j
-                        Dim MultiRate As Multi_PriceMaster = q3.FirstOrDefault()
+                        Dim prices = From j In db1.Multi_PriceMasters Where j.Item = Convert.ToInt32(GetRowValue(TileView1, colid1)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode Order By j.ID Descending Select j
+                        Dim MultiRate As Multi_PriceMaster = prices.FirstOrDefault()
                         If MultiRate Is Nothing Then
                             XtraMessageBox.Show("Please Frist Add To Price In This Item!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Exit Sub
@@ -135,8 +135,8 @@ Partial Public Class frmPOSMain
                 Dim db1 As New DataClasses1DataContext()
                 ' When several category prices exist for the item and company, the one with the
                 ' highest ID wins.
-                Dim q3 = From i In db1.Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView1, colid1)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i
-                Dim MultiRate As Multi_PriceMaster = q3.FirstOrDefault()
+                Dim prices = From i In db1.Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView1, colid1)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i
+                Dim MultiRate As Multi_PriceMaster = prices.FirstOrDefault()
                 If MultiRate IsNot Nothing Then
                     saleprice = MultiRate.Price
                 Else

@@ -55,13 +55,13 @@ Partial Public Class frmPOSMain
                                 Dim frmCustomWeight1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frmCustomWeight)
                                 frmCustomWeight1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                                 frmCustomWeight1.ShowDialog()
-                                Dim mstm1 As Integer
+                                Dim grams As Integer
                                 If CDbl(frmCustomWeight.ComboBoxEdit1.Text) > 0 Then
-                                    mstm1 = CInt(1000 * CDbl(frmCustomWeight.ComboBoxEdit1.Text))
+                                    grams = CInt(1000 * CDbl(frmCustomWeight.ComboBoxEdit1.Text))
                                 Else
-                                    mstm1 = 0
+                                    grams = 0
                                 End If
-                                mstm1 = CInt(mstm1 + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
+                                grams = CInt(grams + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
                                 If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                                     Exit Sub
                                 End If
@@ -80,13 +80,13 @@ Partial Public Class frmPOSMain
                             Dim frmCustomWeight1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frmCustomWeight)
                             frmCustomWeight1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                             frmCustomWeight1.ShowDialog()
-                            Dim mstm1 As Integer
+                            Dim grams As Integer
                             If CDbl(frmCustomWeight.ComboBoxEdit1.Text) > 0 Then
-                                mstm1 = CInt(1000 * CDbl(frmCustomWeight.ComboBoxEdit1.Text))
+                                grams = CInt(1000 * CDbl(frmCustomWeight.ComboBoxEdit1.Text))
                             Else
-                                mstm1 = 0
+                                grams = 0
                             End If
-                            mstm1 = CInt(mstm1 + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
+                            grams = CInt(grams + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
                             If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                                 Exit Sub
                             End If
@@ -161,13 +161,13 @@ Partial Public Class frmPOSMain
                         Dim frmCustomWeight1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frmCustomWeight)
                         frmCustomWeight1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                         frmCustomWeight1.ShowDialog()
-                        Dim mstm1 As Integer
+                        Dim grams As Integer
                         If CDbl(frmCustomWeight.ComboBoxEdit1.Text) > 0 Then
-                            mstm1 = CInt(1000 * CDbl(frmCustomWeight.ComboBoxEdit1.Text))
+                            grams = CInt(1000 * CDbl(frmCustomWeight.ComboBoxEdit1.Text))
                         Else
-                            mstm1 = 0
+                            grams = 0
                         End If
-                        mstm1 = CInt(mstm1 + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
+                        grams = CInt(grams + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
                         If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                             Exit Sub
                         End If
@@ -178,13 +178,13 @@ Partial Public Class frmPOSMain
                     Dim frmCustomWeight1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frmCustomWeight)
                     frmCustomWeight1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                     frmCustomWeight1.ShowDialog()
-                    Dim mstm1 As Integer
+                    Dim grams As Integer
                     If CDbl(frmCustomWeight.ComboBoxEdit1.Text) > 0 Then
-                        mstm1 = CInt(1000 * CDbl(frmCustomWeight.ComboBoxEdit1.Text))
+                        grams = CInt(1000 * CDbl(frmCustomWeight.ComboBoxEdit1.Text))
                     Else
-                        mstm1 = 0
+                        grams = 0
                     End If
-                    mstm1 = CInt(mstm1 + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
+                    grams = CInt(grams + CDbl(frmCustomWeight.ComboBoxEdit2.Text))
                     If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                         Exit Sub
                     End If

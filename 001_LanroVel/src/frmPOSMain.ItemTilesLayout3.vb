@@ -63,14 +63,14 @@ Partial Public Class frmPOSMain
                                 flyout.Properties.Style = FlyoutStyle.Popup
 
                                 flyout.ShowDialog()
-                                Dim sd As Integer
+                                Dim grams As Integer
                                 If CType(frm.ComboBoxEdit1, TextEdit).Text > 0 Then
 
-                                    sd = 1000 * CType(frm.ComboBoxEdit1, TextEdit).Text
+                                    grams = 1000 * CType(frm.ComboBoxEdit1, TextEdit).Text
                                 Else
-                                    sd = 0
+                                    grams = 0
                                 End If
-                                sd = sd + CType(frm.ComboBoxEdit2, TextEdit).Text
+                                grams = grams + CType(frm.ComboBoxEdit2, TextEdit).Text
                                 If Not IsNumeric(frm.TextEdit1.Text) Then
                                     Exit Sub
                                 Else
@@ -94,14 +94,14 @@ Partial Public Class frmPOSMain
                             flyout.Properties.Style = FlyoutStyle.Popup
 
                             flyout.ShowDialog()
-                            Dim sd As Integer
+                            Dim grams As Integer
                             If CType(frm.ComboBoxEdit1, TextEdit).Text > 0 Then
 
-                                sd = 1000 * CType(frm.ComboBoxEdit1, TextEdit).Text
+                                grams = 1000 * CType(frm.ComboBoxEdit1, TextEdit).Text
                             Else
-                                sd = 0
+                                grams = 0
                             End If
-                            sd = sd + CType(frm.ComboBoxEdit2, TextEdit).Text
+                            grams = grams + CType(frm.ComboBoxEdit2, TextEdit).Text
                             If Not IsNumeric(frm.TextEdit1.Text) Then
                                 Exit Sub
                             Else
@@ -121,12 +121,12 @@ asdd:
                 Else
                     ' Items that are not weighed go up by one per tap, unless strarr supplies a
                     ' fixed quantity.
-                    Dim qtyyyy = GridView5.GetRowCellValue(r, colQuantity)
+                    Dim currentQuantity = GridView5.GetRowCellValue(r, colQuantity)
                     If strarr.Count = 2 Then
                         Category = strarr(1)
                         If Category = "" Then
-                            GridView5.SetRowCellValue(r, colQuantity, qtyyyy + 1)
-                            GridView5.SetRowCellValue(r, colposweight, (qtyyyy + 1).ToString + IIf(GridView5.GetRowCellValue(r, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(r, colmesure), ""))
+                            GridView5.SetRowCellValue(r, colQuantity, currentQuantity + 1)
+                            GridView5.SetRowCellValue(r, colposweight, (currentQuantity + 1).ToString + IIf(GridView5.GetRowCellValue(r, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(r, colmesure), ""))
                         Else
                             GridView5.SetRowCellValue(r, colQuantity, Category)
                             GridView5.SetRowCellValue(r, colposweight, Category.ToString + IIf(GridView5.GetRowCellValue(r, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(r, colmesure), ""))
@@ -134,8 +134,8 @@ asdd:
                         End If
 
                     Else
-                        GridView5.SetRowCellValue(r, colQuantity, qtyyyy + 1)
-                        GridView5.SetRowCellValue(r, colposweight, (qtyyyy + 1).ToString + IIf(GridView5.GetRowCellValue(r, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(r, colmesure), ""))
+                        GridView5.SetRowCellValue(r, colQuantity, currentQuantity + 1)
+                        GridView5.SetRowCellValue(r, colposweight, (currentQuantity + 1).ToString + IIf(GridView5.GetRowCellValue(r, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(r, colmesure), ""))
 
                     End If
                 End If
@@ -197,14 +197,14 @@ asdd:
                         flyout.Properties.Style = FlyoutStyle.Popup
 
                         flyout.ShowDialog()
-                        Dim sd As Integer
+                        Dim grams As Integer
                         If CType(frm.ComboBoxEdit1, TextEdit).Text > 0 Then
 
-                            sd = 1000 * CType(frm.ComboBoxEdit1, TextEdit).Text
+                            grams = 1000 * CType(frm.ComboBoxEdit1, TextEdit).Text
                         Else
-                            sd = 0
+                            grams = 0
                         End If
-                        sd = sd + CType(frm.ComboBoxEdit2, TextEdit).Text
+                        grams = grams + CType(frm.ComboBoxEdit2, TextEdit).Text
                         If Not IsNumeric(frm.TextEdit1.Text) Then
                             Exit Sub
                         Else
@@ -218,14 +218,14 @@ asdd:
                     flyout.Properties.Style = FlyoutStyle.Popup
 
                     flyout.ShowDialog()
-                    Dim sd As Integer
+                    Dim grams As Integer
                     If CType(frm.ComboBoxEdit1, TextEdit).Text > 0 Then
 
-                        sd = 1000 * CType(frm.ComboBoxEdit1, TextEdit).Text
+                        grams = 1000 * CType(frm.ComboBoxEdit1, TextEdit).Text
                     Else
-                        sd = 0
+                        grams = 0
                     End If
-                    sd = sd + CType(frm.ComboBoxEdit2, TextEdit).Text
+                    grams = grams + CType(frm.ComboBoxEdit2, TextEdit).Text
                     If Not IsNumeric(frm.TextEdit1.Text) Then
                         Exit Sub
                     Else
@@ -304,10 +304,10 @@ asdd:
             Dim frm As New ItemQuantity
             frm.TextEdit1.Text = Rate
             frm.LabelControl3.Text = "Price"
-            Dim fff As New FlyoutDialog(Me.FindForm, frm)
-            fff.Properties.Style = FlyoutStyle.Popup
+            Dim flyout As New FlyoutDialog(Me.FindForm, frm)
+            flyout.Properties.Style = FlyoutStyle.Popup
 
-            fff.ShowDialog()
+            flyout.ShowDialog()
 
             If IsNumeric(frm.TextEdit1.Text) Then Rate = frm.TextEdit1.Text
         End If

@@ -27,12 +27,12 @@ Partial Public Class frmPOSMain
                         Dim dc As New DataClasses1DataContext
                         ' Ordering by ID descending makes the most recently added price row for
                         ' this item, category and company the one that is used.
-                        Dim gg = From j In dc.Multi_PriceMasters Where j.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode Order By j.ID Descending Select j
+                        Dim prices = From j In dc.Multi_PriceMasters Where j.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode Order By j.ID Descending Select j
 
                         ' With the price list switched on, an item with no price row is refused
                         ' before its quantity changes. If the query itself throws, the click
                         ' carries on as if the price list were off.
-                        If gg.FirstOrDefault() Is Nothing Then
+                        If prices.FirstOrDefault() Is Nothing Then
                             XtraMessageBox.Show("Please Frist Add To Price In This Item!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Return
                         End If
@@ -58,13 +58,13 @@ Partial Public Class frmPOSMain
                                 w.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                                 w.ShowDialog()
 
-                                Dim firstv As Integer
+                                Dim grams As Integer
                                 If CDbl(a.ComboBoxEdit1.Text) > 0 Then
-                                    firstv = 1000 * CDbl(a.ComboBoxEdit1.Text)
+                                    grams = 1000 * CDbl(a.ComboBoxEdit1.Text)
                                 Else
-                                    firstv = 0
+                                    grams = 0
                                 End If
-                                firstv = firstv + CDbl(a.ComboBoxEdit2.Text)
+                                grams = grams + CDbl(a.ComboBoxEdit2.Text)
                                 ' An empty weight entry cancels the whole click and leaves the row
                                 ' as it was.
                                 If a.TextEdit1.Text.ToString = "" Then
@@ -90,13 +90,13 @@ Partial Public Class frmPOSMain
                             w.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                             w.ShowDialog()
 
-                            Dim firstv As Integer
+                            Dim grams As Integer
                             If CDbl(a.ComboBoxEdit1.Text) > 0 Then
-                                firstv = 1000 * CDbl(a.ComboBoxEdit1.Text)
+                                grams = 1000 * CDbl(a.ComboBoxEdit1.Text)
                             Else
-                                firstv = 0
+                                grams = 0
                             End If
-                            firstv = firstv + CDbl(a.ComboBoxEdit2.Text)
+                            grams = grams + CDbl(a.ComboBoxEdit2.Text)
                             If a.TextEdit1.Text.ToString = "" Then
                                 Return
                             End If
@@ -155,9 +155,9 @@ Partial Public Class frmPOSMain
         If CheckEdit1.Checked = True Then
             Try
                 Dim dc As New DataClasses1DataContext
-                Dim gg = From i In dc.Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i
+                Dim prices = From i In dc.Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i
 
-                Dim ff = gg.FirstOrDefault()
+                Dim ff = prices.FirstOrDefault()
                 If ff IsNot Nothing Then
                     dRate = ff.Price
                 Else
@@ -189,13 +189,13 @@ Partial Public Class frmPOSMain
                         w.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                         w.ShowDialog()
 
-                        Dim firstv As Integer
+                        Dim grams As Integer
                         If CDbl(a.ComboBoxEdit1.Text) > 0 Then
-                            firstv = 1000 * CDbl(a.ComboBoxEdit1.Text)
+                            grams = 1000 * CDbl(a.ComboBoxEdit1.Text)
                         Else
-                            firstv = 0
+                            grams = 0
                         End If
-                        firstv = firstv + CDbl(a.ComboBoxEdit2.Text)
+                        grams = grams + CDbl(a.ComboBoxEdit2.Text)
                         If a.TextEdit1.Text.ToString = "" Then
                             Return
                         End If
@@ -208,13 +208,13 @@ Partial Public Class frmPOSMain
                     w.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                     w.ShowDialog()
 
-                    Dim firstv As Integer
+                    Dim grams As Integer
                     If CDbl(a.ComboBoxEdit1.Text) > 0 Then
-                        firstv = 1000 * CDbl(a.ComboBoxEdit1.Text)
+                        grams = 1000 * CDbl(a.ComboBoxEdit1.Text)
                     Else
-                        firstv = 0
+                        grams = 0
                     End If
-                    firstv = firstv + CDbl(a.ComboBoxEdit2.Text)
+                    grams = grams + CDbl(a.ComboBoxEdit2.Text)
                     If a.TextEdit1.Text.ToString = "" Then
                         Return
                     End If
@@ -281,9 +281,9 @@ Partial Public Class frmPOSMain
             ent.TextEdit1.Text = dRate
             ent.LabelControl3.Text = "Price"
 
-            Dim ww As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, ent)
-            ww.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-            ww.ShowDialog()
+            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, ent)
+            flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+            flyout.ShowDialog()
             dRate = ent.TextEdit1.Text
         End If
 

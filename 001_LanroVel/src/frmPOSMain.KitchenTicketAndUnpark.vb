@@ -271,9 +271,9 @@ Partial Public Class frmPOSMain
         Try
             ' The invoice ID is converted to Integer here. A value that is not numeric throws, and
             ' the handler below logs it.
-            Dim bob As Integer = GetRowValue(GridView4, colInvoiceID)
+            Dim InvoiceID As Integer = GetRowValue(GridView4, colInvoiceID)
             Dim database As New DataClasses1DataContext
-            Dim sr = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = bob Select i
+            Dim sr = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = InvoiceID Select i
             If sr Is Nothing Then
                 Exit Sub
             End If

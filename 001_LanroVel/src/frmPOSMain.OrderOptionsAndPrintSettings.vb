@@ -91,11 +91,11 @@ Partial Public Class frmPOSMain
             T.Parks.DeleteOnSubmit(ParkRow)
             T.SubmitChanges()
 
-            Dim Abc = From i As Park_List1 In T.Park_List1s.AsEnumerable
+            Dim ParkListRows = From i As Park_List1 In T.Park_List1s.AsEnumerable
                       Where (CStr(i.Invoice_Code) = InvoiceID.ToString)
                       Select i
-            If Abc Is Nothing Then Exit Sub
-            For Each ListRow As Park_List1 In Abc
+            If ParkListRows Is Nothing Then Exit Sub
+            For Each ListRow As Park_List1 In ParkListRows
                 T.Park_List1s.DeleteOnSubmit(ListRow)
                 ' Each line row is submitted separately, so an error partway leaves the header and
                 ' earlier lines already deleted.
@@ -208,42 +208,42 @@ Partial Public Class frmPOSMain
             Dim T As DataClasses1DataContext = New DataClasses1DataContext
             ' Held orders are removed before their lines, and order tickets before their ticket
             ' lines, all limited to the current company.
-            Dim AC As IEnumerable(Of Park) = From i As Park In T.Parks.AsEnumerable
+            Dim ParkRows As IEnumerable(Of Park) = From i As Park In T.Parks.AsEnumerable
                                              Where i.Company_Code = _CompanyCode
                                              Select i
-            If AC IsNot Nothing Then
-                For Each ParkRow As Park In AC.ToList()
+            If ParkRows IsNot Nothing Then
+                For Each ParkRow As Park In ParkRows.ToList()
                     T.Parks.DeleteOnSubmit(ParkRow)
                     ' Each deletion is submitted on its own. A failure partway leaves earlier rows
                     ' deleted, skips the remaining tables, and skips Get_KotNo.
                     T.SubmitChanges()
                 Next
             End If
-            Dim ABc As IEnumerable(Of Park_List1) = From i As Park_List1 In T.Park_List1s.AsEnumerable
+            Dim ParkListRows As IEnumerable(Of Park_List1) = From i As Park_List1 In T.Park_List1s.AsEnumerable
                                                     Where (i.Company_Code = _CompanyCode)
                                                     Select i
-            If ABc IsNot Nothing Then
-                For Each ListRow As Park_List1 In ABc.ToList()
+            If ParkListRows IsNot Nothing Then
+                For Each ListRow As Park_List1 In ParkListRows.ToList()
                     T.Park_List1s.DeleteOnSubmit(ListRow)
                     T.SubmitChanges()
                 Next
             End If
 
-            Dim Fa As IEnumerable(Of Kot_Entry) = (From i As Kot_Entry In T.Kot_Entries.AsEnumerable
+            Dim KotRows As IEnumerable(Of Kot_Entry) = (From i As Kot_Entry In T.Kot_Entries.AsEnumerable
                                                    Where (i.Company_Code = _CompanyCode)
                                                    Select i)
-            If Not Fa Is Nothing Then
-                For Each KotRow As Kot_Entry In Fa.ToList()
+            If Not KotRows Is Nothing Then
+                For Each KotRow As Kot_Entry In KotRows.ToList()
                     T.Kot_Entries.DeleteOnSubmit(KotRow)
                     T.SubmitChanges()
                 Next
             End If
 
-            Dim Aba As IEnumerable(Of Kot_EntryList) = (From i As Kot_EntryList In T.Kot_EntryLists.AsEnumerable
+            Dim KotListRows As IEnumerable(Of Kot_EntryList) = (From i As Kot_EntryList In T.Kot_EntryLists.AsEnumerable
                                                         Where (i.Company_Code = _CompanyCode)
                                                         Select i)
-            If Not Aba Is Nothing Then
-                For Each KotListRow As Kot_EntryList In Aba.ToList()
+            If Not KotListRows Is Nothing Then
+                For Each KotListRow As Kot_EntryList In KotListRows.ToList()
                     T.Kot_EntryLists.DeleteOnSubmit(KotListRow)
                     T.SubmitChanges()
                 Next

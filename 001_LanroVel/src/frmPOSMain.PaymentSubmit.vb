@@ -109,15 +109,15 @@ Partial Public Class frmPOSMain
                         If query Is Nothing Then
                         Else
                             Dim runningBalance As Double = Convert.ToDouble(query.Closing_Balance)
-                            For Each row12 As DataRow In dtDetail.Rows
+                            For Each PayRow As DataRow In dtDetail.Rows
                                 Dim insert As New Business_Balance_Ledger
                                 ' ONAC and LAY OFF payments get no ledger credit and no receipt.
-                                If row12("PayType") <> "ONAC" AndAlso row12("PayType") <> "LAY OFF" Then
+                                If PayRow("PayType") <> "ONAC" AndAlso PayRow("PayType") <> "LAY OFF" Then
 
                                     With insert
                                         .Date = Date.Now
                                         .Type = "Sale Item"
-                                        .Note = row12("Amount").ToString() & "Ruppes Credit added"
+                                        .Note = PayRow("Amount").ToString() & "Ruppes Credit added"
                                         If Invoice_ID.ToString() = "" Then
                                             .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]").ToString()
                                         Else
@@ -127,10 +127,10 @@ Partial Public Class frmPOSMain
                                         .Company_Code = _CompanyCode
 
                                         .Identy = Val(LookUpEdit1.EditValue)
-                                        .Credit = Convert.ToDouble(row12("Amount"))
+                                        .Credit = Convert.ToDouble(PayRow("Amount"))
                                         ' New balance is the previous closing balance plus this
                                         ' payment. For example, 500 plus 200 gives 700.
-                                        runningBalance = runningBalance + Convert.ToDouble(row12("Amount"))
+                                        runningBalance = runningBalance + Convert.ToDouble(PayRow("Amount"))
                                         .Closing_Balance = runningBalance
 
                                     End With
@@ -144,14 +144,14 @@ Partial Public Class frmPOSMain
 
                         ' Each qualifying payment line gets its own receipt with its own receipt
                         ' number.
-                        For Each rowf As DataRow In dtDetail.Rows
+                        For Each PayRow As DataRow In dtDetail.Rows
                             Dim insertcustomer As New tblReceipt
-                            If rowf("PayType") <> "ONAC" AndAlso rowf("PayType") <> "LAY OFF" Then
+                            If PayRow("PayType") <> "ONAC" AndAlso PayRow("PayType") <> "LAY OFF" Then
                                 With insertcustomer
                                     .BusinessName = Val(LookUpEdit1.EditValue)
                                     .Date = Date.Now
-                                    .Amount = Convert.ToDouble(rowf("Amount"))
-                                    .PaymentMethod = rowf("PayType").ToString()
+                                    .Amount = Convert.ToDouble(PayRow("Amount"))
+                                    .PaymentMethod = PayRow("PayType").ToString()
                                     .CompanyCode = _CompanyCode
                                     .ReceiptNumber = GETCODE_Receipt()
                                     .Counter_Name = GblCounterName
@@ -171,9 +171,9 @@ Partial Public Class frmPOSMain
                     PnlPaymentOption.Visible = False
                     ' Reads the sale id before the screen is reset, so the report prints this
                     ' sale.
-                    Dim kk = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
+                    Dim InvoiceID = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
                     If ChkNoPrint.Checked = False Then  'this option purposely to disable printing in user desire that is on or off
-                        Reporting(kk)
+                        Reporting(InvoiceID)
                     Else
                         Msg("Successfully Saved....")
                     End If

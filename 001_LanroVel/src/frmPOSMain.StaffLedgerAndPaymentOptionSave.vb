@@ -37,15 +37,15 @@ Partial Public Class frmPOSMain
 
             ' This is the latest row from any user at this counter, so Sr_No runs on per counter.
             ' For example, 17 becomes 18.
-            Dim asa As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName _
+            Dim lastEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName _
                      Order By i.ID Descending Select i).FirstOrDefault()
 
             Dim Staff As New Tbl_StaffMaster
             ' Only cash sales move the shift balance.
             If RadioGroup2.Text = "Cash" Then
                 With (Staff)
-                    If (asa IsNot Nothing) Then
-                        .Sr_No = asa.Sr_No + 1
+                    If (lastEntry IsNot Nothing) Then
+                        .Sr_No = lastEntry.Sr_No + 1
                     Else
                         .Sr_No = 1
                     End If
@@ -114,12 +114,12 @@ Partial Public Class frmPOSMain
             db.SubmitChanges()
 
             If LookUpEdit1.EditValue.ToString() <> "" Then
-                Dim asa As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode _
+                Dim lastBalance As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode _
                        Order By i.id Descending Select i).FirstOrDefault()
 
                 ' A credit is added only when the customer already has a ledger row, since the new
                 ' closing balance chains from it.
-                If asa IsNot Nothing Then
+                If lastBalance IsNot Nothing Then
                     Dim TntLedger As New Business_Balance_Ledger
                     If RadioGroup2.Text <> "ON A/C" Then
                         With (TntLedger)
@@ -136,7 +136,7 @@ Partial Public Class frmPOSMain
                             .Identy = Val(LookUpEdit1.EditValue)
                             .Credit = Convert.ToDouble(LabelControl10.Text)
                             ' For example, 1000 plus 250 gives 1250.
-                            .Closing_Balance = Convert.ToDouble(asa.Closing_Balance) + Convert.ToDouble(Convert.ToDouble(LabelControl10.Text))
+                            .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + Convert.ToDouble(Convert.ToDouble(LabelControl10.Text))
                         End With
                         db.Business_Balance_Ledgers.InsertOnSubmit(TntLedger)
                         db.SubmitChanges()
