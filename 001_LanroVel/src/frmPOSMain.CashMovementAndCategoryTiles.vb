@@ -147,16 +147,16 @@ Partial Public Class frmPOSMain
                     f2.boh = GetRowValue(TileView2, colGroupName)
                     ' If no group with this name exists for the company, the current filter stays
                     ' as it is.
-                    Dim q = (From i In db.Tbl_ItemGroups Where i.GroupName = f2.boh And i.CompanyCode = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
-                    If q IsNot Nothing Then
+                    Dim itemGroup = (From i In db.Tbl_ItemGroups Where i.GroupName = f2.boh And i.CompanyCode = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
+                    If itemGroup IsNot Nothing Then
                         If CmbLayout.Text = "LayOut2" Then
-                            TileView3.Columns("Group").FilterInfo = New ColumnFilterInfo(q.id)
+                            TileView3.Columns("Group").FilterInfo = New ColumnFilterInfo(itemGroup.id)
                         ElseIf CmbLayout.Text = "LayOut3" Then
-                            TileView4.Columns("Group").FilterInfo = New ColumnFilterInfo(q.id)
+                            TileView4.Columns("Group").FilterInfo = New ColumnFilterInfo(itemGroup.id)
                         ElseIf CmbLayout.Text = "LayOut4" Then
-                            TileView5.Columns("Group").FilterInfo = New ColumnFilterInfo(q.id)
+                            TileView5.Columns("Group").FilterInfo = New ColumnFilterInfo(itemGroup.id)
                         Else
-                            TileView1.Columns("Group").FilterInfo = New ColumnFilterInfo(q.id)
+                            TileView1.Columns("Group").FilterInfo = New ColumnFilterInfo(itemGroup.id)
                         End If
 
                     End If

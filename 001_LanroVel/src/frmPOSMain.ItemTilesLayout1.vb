@@ -56,13 +56,13 @@ Partial Public Class frmPOSMain
                                 Dim FD As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
                                 FD.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                                 FD.ShowDialog()
-                                Dim Multiple As Integer
+                                Dim grams As Integer
                                 If CDbl(frm.ComboBoxEdit1.Text) > 0 Then
-                                    Multiple = 1000 * frm.ComboBoxEdit1.Text
+                                    grams = 1000 * frm.ComboBoxEdit1.Text
                                 Else
-                                    Multiple = 0
+                                    grams = 0
                                 End If
-                                Multiple = Multiple + frm.ComboBoxEdit2.Text
+                                grams = grams + frm.ComboBoxEdit2.Text
                                 ' An empty or non-numeric weight entry cancels the whole tap, and
                                 ' the row keeps its old quantity.
                                 If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
@@ -81,13 +81,13 @@ Partial Public Class frmPOSMain
                             Dim FD As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
                             FD.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                             FD.ShowDialog()
-                            Dim Multiple As Integer
+                            Dim grams As Integer
                             If CDbl(frm.ComboBoxEdit1.Text) > 0 Then
-                                Multiple = 1000 * frm.ComboBoxEdit1.Text
+                                grams = 1000 * frm.ComboBoxEdit1.Text
                             Else
-                                Multiple = 0
+                                grams = 0
                             End If
-                            Multiple = Multiple + frm.ComboBoxEdit2.Text
+                            grams = grams + frm.ComboBoxEdit2.Text
                             If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
                             Weight2 = Convert.ToDouble(frm.TextEdit1.Text)
                             GridView5.SetRowCellValue(i, colQuantity, Weight2)
@@ -169,13 +169,13 @@ Partial Public Class frmPOSMain
                         Dim FD As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
                         FD.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                         FD.ShowDialog()
-                        Dim Multiple As Integer = 0
+                        Dim grams As Integer = 0
                         If CDbl(frm.ComboBoxEdit1.Text) > 0 Then
-                            Multiple = 1000 * frm.ComboBoxEdit1.Text
+                            grams = 1000 * frm.ComboBoxEdit1.Text
                         Else
-                            Multiple = 0
+                            grams = 0
                         End If
-                        Multiple = Multiple + frm.ComboBoxEdit2.Text
+                        grams = grams + frm.ComboBoxEdit2.Text
                         ' An empty or non-numeric weight entry cancels the tap before the new
                         ' row is created.
                         If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
@@ -186,13 +186,13 @@ Partial Public Class frmPOSMain
                     Dim FD As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
                     FD.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                     FD.ShowDialog()
-                    Dim Multiple As Integer = 0
+                    Dim grams As Integer = 0
                     If CDbl(frm.ComboBoxEdit1.Text) > 0 Then
-                        Multiple = 1000 * frm.ComboBoxEdit1.Text
+                        grams = 1000 * frm.ComboBoxEdit1.Text
                     Else
-                        Multiple = 0
+                        grams = 0
                     End If
-                    Multiple = Multiple + frm.ComboBoxEdit2.Text
+                    grams = grams + frm.ComboBoxEdit2.Text
                     If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
                     Weight = Convert.ToDouble(frm.TextEdit1.Text)
                 End If
@@ -253,13 +253,13 @@ Partial Public Class frmPOSMain
         ' For rate-editable items, the price typed in the dialog replaces saleprice, including any
         ' category price. Text that is not a number keeps saleprice.
         If CBool(GetRowValue(TileView1, colRateEditable)) = True Then
-            Dim c As New ItemQuantity()
-            c.TextEdit1.Text = saleprice
-            c.LabelControl3.Text = "Price"
-            Dim b1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), c)
-            b1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-            b1.ShowDialog()
-            If IsNumeric(c.TextEdit1.Text) Then saleprice = c.TextEdit1.Text
+            Dim frm As New ItemQuantity()
+            frm.TextEdit1.Text = saleprice
+            frm.LabelControl3.Text = "Price"
+            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
+            flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+            flyout.ShowDialog()
+            If IsNumeric(frm.TextEdit1.Text) Then saleprice = frm.TextEdit1.Text
         End If
 
         ' Both columns keep the rate as entered, before any tax is taken out.

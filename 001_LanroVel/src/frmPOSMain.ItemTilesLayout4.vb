@@ -277,14 +277,14 @@ Partial Public Class frmPOSMain
         ' for this line only.
         If GetRowValue(TileView5, TileViewColumn106) Then
 
-            Dim ent As New ItemQuantity()
-            ent.TextEdit1.Text = dRate
-            ent.LabelControl3.Text = "Price"
+            Dim frm As New ItemQuantity()
+            frm.TextEdit1.Text = dRate
+            frm.LabelControl3.Text = "Price"
 
-            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, ent)
+            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
             flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
             flyout.ShowDialog()
-            dRate = ent.TextEdit1.Text
+            dRate = frm.TextEdit1.Text
         End If
 
         ' Both rate columns start from the same rate.
