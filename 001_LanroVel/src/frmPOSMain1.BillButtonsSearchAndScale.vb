@@ -16,14 +16,14 @@ Partial Public Class frmPOSMain1
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub SimpleButton5_Click_1(sender As Object, e As EventArgs) Handles SimpleButton5.Click
-        Dim dig As New ItemQuantity
-        dig.LabelControl3.Text = "Discount"
-        Dim flyoutDialog As New FlyoutDialog(Me.FindForm(), dig)
+        Dim frm As New ItemQuantity
+        frm.LabelControl3.Text = "Discount"
+        Dim flyoutDialog As New FlyoutDialog(Me.FindForm(), frm)
         flyoutDialog.Properties.Style = FlyoutStyle.Popup
         flyoutDialog.ShowDialog()
         ' Runs after the flyout closes. The dialog's text is stored as the invoice's overall
         ' discount.
-        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount", dig.TextEdit1.Text)
+        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount", frm.TextEdit1.Text)
         ' Setting this label fires LabelControl12_TextChanged, which recomputes the net total.
         LabelControl12.Text = IIf(GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString.Contains("."), GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString, GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString & ".00")
     End Sub
@@ -131,14 +131,14 @@ Partial Public Class frmPOSMain1
         ' EditRecordID is a class field set before the dialog opens. It holds the Item value of
         ' the focused row.
         EditRecordID = GetRowValue(GridView5, colItem)
-        Dim dig As New itemdetails
+        Dim frm As New itemdetails
 
-        dig.TextEdit15.Text = GetRowValue(GridView5, colGSTDiscount)
-        dig.TextEdit16.Text = GetRowValue(GridView5, GridColumn2)
-        dig.TextEdit17.Text = GetRowValue(GridView5, GridColumn9)
-        dig.TextEdit18.Text = GetRowValue(GridView5, colTaxableValues)
+        frm.TextEdit15.Text = GetRowValue(GridView5, colGSTDiscount)
+        frm.TextEdit16.Text = GetRowValue(GridView5, GridColumn2)
+        frm.TextEdit17.Text = GetRowValue(GridView5, GridColumn9)
+        frm.TextEdit18.Text = GetRowValue(GridView5, colTaxableValues)
 
-        Dim flyoutDialog As New FlyoutDialog(Me.FindForm(), dig)
+        Dim flyoutDialog As New FlyoutDialog(Me.FindForm(), frm)
         flyoutDialog.Properties.Style = FlyoutStyle.Default
 
         flyoutDialog.ShowDialog()

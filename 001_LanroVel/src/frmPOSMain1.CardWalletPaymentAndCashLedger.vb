@@ -175,12 +175,12 @@ Partial Public Class frmPOSMain1
                            Order By i.ID Descending
                            Select i).FirstOrDefault
 
-            Dim pth2 As String = Application.StartupPath()
+            Dim startupPath As String = Application.StartupPath()
             ' Stripping the build folder lets BillingCounter.txt be found in the project folder.
             ' In any other layout the startup path is used unchanged. Only the file's first line
             ' is stored as the counter.
-            Dim path111 As String = pth2.Replace("\bin\x86\Release", "")
-            Dim StrFileName As String = path111 + "\BillingCounter.txt"
+            Dim strpath As String = startupPath.Replace("\bin\x86\Release", "")
+            Dim StrFileName As String = strpath + "\BillingCounter.txt"
             Dim StrFile As String = ""
 
             If IO.File.Exists(StrFileName) = True Then
@@ -197,10 +197,10 @@ Partial Public Class frmPOSMain1
                      Order By i.ID Descending
                      Select i).FirstOrDefault
 
-            For Each drr As DataRow In dtDetail.Rows
+            For Each PayRow As DataRow In dtDetail.Rows
 
 
-                If drr("PayType") = "CASH" Then
+                If PayRow("PayType") = "CASH" Then
                     Dim i As New Tbl_StaffMaster
                     With i
                         If account1 IsNot Nothing Then
@@ -213,14 +213,14 @@ Partial Public Class frmPOSMain1
                         .Billing_Counter = StrFile
                         .UserName = _UserName
                         .Type = "BUY"
-                        .Amount = Convert.ToDouble(drr("Amount"))
+                        .Amount = Convert.ToDouble(PayRow("Amount"))
                         .Cr_Dr = "CR"
                         ' If the user has no row on this counter, account is Nothing and the
                         ' row opens at 0.
                         .Opening_Amount = If(account IsNot Nothing, Convert.ToDouble(account.Closing_Amount), 0)
                         ' For example, a previous closing of 1000 plus 250 cash gives an opening
                         ' of 1000 and a closing of 1250.
-                        .Closing_Amount = If(account IsNot Nothing, Convert.ToDouble(account.Closing_Amount), 0) + Convert.ToDouble(drr("Amount"))
+                        .Closing_Amount = If(account IsNot Nothing, Convert.ToDouble(account.Closing_Amount), 0) + Convert.ToDouble(PayRow("Amount"))
                         .Sift_No = If(account IsNot Nothing, account.Sift_No, Nothing)
                         .Remark = ""
                         If Invoice_ID.ToString = "" Then

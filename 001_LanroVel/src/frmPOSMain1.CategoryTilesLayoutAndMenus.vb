@@ -31,30 +31,30 @@ Partial Public Class frmPOSMain1
             If GetRowValue(TileView2, Me.colGroupName) <> "" Then
                 Try
                     Dim dbdatacontext As New DataClasses1DataContext
-                    Dim Bov As String
-                    Bov = GetRowValue(TileView2, Me.colGroupName)
+                    Dim groupName As String
+                    groupName = GetRowValue(TileView2, Me.colGroupName)
 
                     ' Group names are matched only within the current company. If several groups
                     ' share a name, the highest id wins.
-                    Dim BOVOBJ = (From i In dbdatacontext.Tbl_ItemGroups
-                                Where i.GroupName = Bov And (i.CompanyCode = GlobalModule._CompanyCode)
+                    Dim itemGroup = (From i In dbdatacontext.Tbl_ItemGroups
+                                Where i.GroupName = groupName And (i.CompanyCode = GlobalModule._CompanyCode)
                                 Order By i.id Descending
                                 Select i).FirstOrDefault()
 
                     ' If no group matches, the previous filter is left in place rather than
                     ' cleared.
-                    If BOVOBJ IsNot Nothing Then
+                    If itemGroup IsNot Nothing Then
                         ' The layout names match CmbLayout_SelectedIndexChanged, and any other
                         ' text falls to TileView1. Only the current layout's view gets the new
                         ' filter, so the other views keep their earlier group filter.
                         If CmbLayout.Text = "LayOut2" Then
-                            TileView3.Columns("Group").FilterInfo = New ColumnFilterInfo(BOVOBJ.id)
+                            TileView3.Columns("Group").FilterInfo = New ColumnFilterInfo(itemGroup.id)
                         ElseIf CmbLayout.Text = "LayOut3" Then
-                            TileView4.Columns("Group").FilterInfo = New ColumnFilterInfo(BOVOBJ.id)
+                            TileView4.Columns("Group").FilterInfo = New ColumnFilterInfo(itemGroup.id)
                         ElseIf CmbLayout.Text = "LayOut4" Then
-                            TileView5.Columns("Group").FilterInfo = New ColumnFilterInfo(BOVOBJ.id)
+                            TileView5.Columns("Group").FilterInfo = New ColumnFilterInfo(itemGroup.id)
                         Else
-                            TileView1.Columns("Group").FilterInfo = New ColumnFilterInfo(BOVOBJ.id)
+                            TileView1.Columns("Group").FilterInfo = New ColumnFilterInfo(itemGroup.id)
                         End If
                     End If
                 Catch ex As Exception

@@ -45,17 +45,17 @@ Partial Public Class frmPOSMain1
     End Function
 
     Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
-        Dim bok = sender
+        Dim customerLookup = sender
         If globalchangenames = True Then
 
 
             ' The control's Tag holds the state of the last chosen customer, so the GST columns
             ' are reset only when the state changes, not on every pick. The tax number and role
             ' follow every pick.
-            If LookUpColumn(bok, "State") <> Tag Then
+            If LookUpColumn(customerLookup, "State") <> Tag Then
 
 
-                If LookUpColumn(bok, "State") = _CompanyState Then
+                If LookUpColumn(customerLookup, "State") = _CompanyState Then
                     colIGST.Tag = False
                     colIGSTAmt_.Tag = False
 
@@ -81,7 +81,7 @@ Partial Public Class frmPOSMain1
 
                 End If
 
-                Tag = LookUpColumn(bok, "State")
+                Tag = LookUpColumn(customerLookup, "State")
                 ' Moving to the company's state keeps the rows, with the item's CGST and SGST in
                 ' place of IGST.
                 If Tag = _CompanyState Then
@@ -96,8 +96,8 @@ Partial Public Class frmPOSMain1
                     Next
                 End If
             End If
-            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(bok, "GST Tin"))
-            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(bok, "Role"))
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(customerLookup, "GST Tin"))
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(customerLookup, "Role"))
         End If
         
 
@@ -123,7 +123,7 @@ Partial Public Class frmPOSMain1
                 ' A customer with no group gives "", and Convert.ToInt32 throws. The outer Catch
                 ' then leaves the price list at -1 and unchecked.
                 Dim List__ = (From j In l.Business_CategoryWisePriceLists
-                    Where j.Business_CategoryID = Convert.ToInt32(LookUpColumn(bok, "Group")) And j.Company_ID = _CompanyCode
+                    Where j.Business_CategoryID = Convert.ToInt32(LookUpColumn(customerLookup, "Group")) And j.Company_ID = _CompanyCode
                     Order By j.ID Descending
                     Select j).FirstOrDefault
                 If Not List__ Is Nothing Then

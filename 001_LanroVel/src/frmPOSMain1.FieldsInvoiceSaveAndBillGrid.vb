@@ -203,8 +203,8 @@ Partial Public Class frmPOSMain1
     Sub LeaveOrEditvalueEvent()
         ' Total discount is the per-unit discount times quantity. For example, 5 × 3 = 15.
         SetRowValue(GridView5, colTotalDiscount, GetRowValue(GridView5, GridColumn3) * GetRowValue(GridView5, colQuantity))
-        Dim afterdis4 As Object = GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)
-        Dim afterdis3 As Object = GetRowValue(GridView5, colTaxableValues)
+        Dim SRate As Object = GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)
+        Dim oldTaxableValue As Object = GetRowValue(GridView5, colTaxableValues)
         SetRowValue(GridView5, colwithoutGSTTotal, GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity) - GetRowValue(GridView5, colTotalDiscount))
 
         SetRowValue(GridView5, stablerate, GetRowValue(GridView5, colWithoutGSTRate_New))
@@ -244,11 +244,11 @@ Partial Public Class frmPOSMain1
         Dim gsts As Object = (GetRowValue(GridView5, colIGST) + GetRowValue(GridView5, colCGST) + GetRowValue(GridView5, colSGST) + GetRowValue(GridView5, colCESS))
         ' Same tax-exclusive amount as the B2C taxable value, computed from the focused row's
         ' cells.
-        Dim bnb As Object = amtbeforetax / (1 + gsts / 100)
-        Dim prric As Object = GetRowValue(GridView5, GridColumn2)
+        Dim taxExclusiveAmt As Object = amtbeforetax / (1 + gsts / 100)
+        Dim SRate1 As Object = GetRowValue(GridView5, GridColumn2)
         ' GST discount is the list price times quantity minus the tax-exclusive amount. For
         ' example, 120 × 1 − 100 = 20.
-        Dim disgst As Object = (prric * GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)) - bnb
+        Dim disgst As Object = (SRate1 * GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)) - taxExclusiveAmt
 
         GridView5.SetRowCellValue(GridView5.FocusedRowHandle, Me.colGSTDiscount, disgst)
 

@@ -16,32 +16,32 @@ Partial Public Class frmPOSMain1
     ''' then refocuses the entry box.
     ''' </summary>
     Private Sub TileView1_ItemPress(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView1.ItemPress
-        Dim index As Integer
+        Dim grams As Integer
 
         Dim a As Integer = 0
         Dim b As String
 
-        Dim jh As Integer
+        Dim rowIndex As Integer
 
         ' Only the first row that matches the tile's item is updated; the method then exits before
         ' any new row is added.
-        For jh = 0 To GridView5.DataRowCount - 1
+        For rowIndex = 0 To GridView5.DataRowCount - 1
 
-            If GetRowValue(TileView1, colid1) = GridView5.GetRowCellValue(jh, colItem) Then
+            If GetRowValue(TileView1, colid1) = GridView5.GetRowCellValue(rowIndex, colItem) Then
                 ' With category pricing on, an item needs a Multi_PriceMasters entry for the
                 ' selected category and company, and the highest ID wins. An item without one is
                 ' refused here, even when it is already on the bill.
                 If CheckEdit1.Checked = True Then
-                    Dim fg As Multi_PriceMaster
+                    Dim findprice As Multi_PriceMaster
 
                     Try
 
                         Dim g As New DataClasses1DataContext()
 
-                        fg = (From j In g.Multi_PriceMasters
+                        findprice = (From j In g.Multi_PriceMasters
                               Where j.Item = CInt(GetRowValue(TileView1, colid1)) And j.Category_ID = LookUpEdit2.EditValue And j.Company_Code = _CompanyCode Order By j.ID Descending Select j).FirstOrDefault
 
-                        If fg Is Nothing Then
+                        If findprice Is Nothing Then
                             MessageBox.Show("Please Frist Add To Price In This Item")
                             Exit Sub
                         End If
@@ -55,13 +55,13 @@ Partial Public Class frmPOSMain1
 
                 If CBool(GetRowValue(TileView1, colAskWeight)) = True Then
 
-                    Dim weightfromm As Double
+                    Dim weight As Double
 
                     Try
                         ' A failed read or conversion from the scale falls through to manual
                         ' entry. A reading of 1250 becomes 1.25.
-                        weightfromm = CDbl(serialtohere())
-                        weightfromm = weightfromm / 1000
+                        weight = CDbl(serialtohere())
+                        weight = weight / 1000
 
                     Catch ex As Exception
                         Dim fd As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
@@ -70,28 +70,28 @@ Partial Public Class frmPOSMain1
 
                         flyout.ShowDialog()
                         If fd.ComboBoxEdit1.Text > 0 Then
-                            index = 1000 * fd.ComboBoxEdit1.Text
+                            grams = 1000 * fd.ComboBoxEdit1.Text
                         Else
-                            index = 0
+                            grams = 0
                         End If
-                        index = index + fd.ComboBoxEdit2.Text
+                        grams = grams + fd.ComboBoxEdit2.Text
                         ' The typed weight is stored as it is, without the divide by 1000 used for
                         ' the scale reading. An empty or non-numeric entry leaves the row as it was.
                         If Not IsNumeric(fd.TextEdit1.Text) Then Exit Sub
-                        weightfromm = fd.TextEdit1.Text
+                        weight = fd.TextEdit1.Text
 
                     End Try
-                    GridView5.SetRowCellValue(jh, colQuantity, weightfromm)
+                    GridView5.SetRowCellValue(rowIndex, colQuantity, weight)
                     ' This flag is set on both the scale path and the manual path.
-                    GridView5.SetRowCellValue(jh, colweightfrommachine, True)
+                    GridView5.SetRowCellValue(rowIndex, colweightfrommachine, True)
 
 
-                    GridView5.SetRowCellValue(jh, colposweight, weightfromm.ToString() + " " + GridView5.GetRowCellValue(jh, colmesure))
+                    GridView5.SetRowCellValue(rowIndex, colposweight, weight.ToString() + " " + GridView5.GetRowCellValue(rowIndex, colmesure))
 
                 Else
-                    Dim hjk As Object
+                    Dim currentQuantity As Object
 
-                    hjk = GridView5.GetRowCellValue(jh, colQuantity)
+                    currentQuantity = GridView5.GetRowCellValue(rowIndex, colQuantity)
                     ' If strarr has two parts and the second is not empty, that value replaces the
                     ' quantity. An empty second part adds one, as a plain tap does.
                     If strarr.Count = 2 Then
@@ -100,33 +100,33 @@ Partial Public Class frmPOSMain1
                         ff = strarr(1)
 
                         If ff = "" Then
-                            GridView5.SetRowCellValue(jh, colQuantity, hjk + 1)
+                            GridView5.SetRowCellValue(rowIndex, colQuantity, currentQuantity + 1)
 
                             ' A measure of "0" means no unit, so the label is just the number.
                             ' Quantity 3 with measure "kg" shows "3 kg".
-                            GridView5.SetRowCellValue(jh, colposweight, ((hjk + 1).ToString() + IIf(Not GridView5.GetRowCellValue(jh, colmesure).ToString() = "0", (" " + GridView5.GetRowCellValue(jh, colmesure)), "")))
+                            GridView5.SetRowCellValue(rowIndex, colposweight, ((currentQuantity + 1).ToString() + IIf(Not GridView5.GetRowCellValue(rowIndex, colmesure).ToString() = "0", (" " + GridView5.GetRowCellValue(rowIndex, colmesure)), "")))
 
                         Else
 
-                            GridView5.SetRowCellValue(jh, colQuantity, ff)
+                            GridView5.SetRowCellValue(rowIndex, colQuantity, ff)
 
-                            GridView5.SetRowCellValue(jh, colposweight, (ff.ToString() + IIf(Not GridView5.GetRowCellValue(jh, colmesure).ToString() = "0", (" " + GridView5.GetRowCellValue(jh, colmesure)), "")))
+                            GridView5.SetRowCellValue(rowIndex, colposweight, (ff.ToString() + IIf(Not GridView5.GetRowCellValue(rowIndex, colmesure).ToString() = "0", (" " + GridView5.GetRowCellValue(rowIndex, colmesure)), "")))
                         End If
 
                     Else
-                        GridView5.SetRowCellValue(jh, colQuantity, hjk + 1)
+                        GridView5.SetRowCellValue(rowIndex, colQuantity, currentQuantity + 1)
 
-                        GridView5.SetRowCellValue(jh, colposweight, ((hjk + 1).ToString() + IIf(Not GridView5.GetRowCellValue(jh, colmesure).ToString() = "0", (" " + GridView5.GetRowCellValue(jh, colmesure)), "")))
+                        GridView5.SetRowCellValue(rowIndex, colposweight, ((currentQuantity + 1).ToString() + IIf(Not GridView5.GetRowCellValue(rowIndex, colmesure).ToString() = "0", (" " + GridView5.GetRowCellValue(rowIndex, colmesure)), "")))
                     End If
 
 
                 End If
-                GridView5.FocusedRowHandle = jh
+                GridView5.FocusedRowHandle = rowIndex
                 GridView5.FocusedColumn = GridView5.VisibleColumns(2)
 
                 GridView5.ShowEditor()
 
-                GridView5.FocusedRowHandle = jh
+                GridView5.FocusedRowHandle = rowIndex
                 GridView5.FocusedColumn = GridView5.VisibleColumns(0)
 
                 GridView5.ShowEditor()
@@ -145,7 +145,7 @@ Partial Public Class frmPOSMain1
         ' The tile's selling price is used unless a category price replaces it below.
         price = GetRowValue(TileView1, colSellingPrice)
 
-        Dim pricess As Multi_PriceMaster
+        Dim MultiRate As Multi_PriceMaster
 
         If CheckEdit1.Checked = True Then
 
@@ -154,11 +154,11 @@ Partial Public Class frmPOSMain1
 
                 Dim g As New DataClasses1DataContext()
 
-                pricess = (From j In g.Multi_PriceMasters
+                MultiRate = (From j In g.Multi_PriceMasters
                            Where j.Item = CInt(GetRowValue(TileView1, colid1)) And j.Category_ID = LookUpEdit2.EditValue And j.Company_Code = _CompanyCode Order By j.ID Descending Select j).FirstOrDefault
 
-                If Not pricess Is Nothing Then
-                    price = pricess.Price
+                If Not MultiRate Is Nothing Then
+                    price = MultiRate.Price
                 Else
                     MessageBox.Show("Please Frist Add To Price In This Item")
                     Exit Sub
@@ -199,12 +199,12 @@ Partial Public Class frmPOSMain1
 
         If CBool(GetRowValue(TileView1, colAskWeight)) = True Then
 
-            Dim weightfromm As Double
+            Dim weight As Double
 
             Try
 
-                weightfromm = CDbl(serialtohere())
-                weightfromm = weightfromm / 1000
+                weight = CDbl(serialtohere())
+                weight = weight / 1000
 
             Catch ex As Exception
 
@@ -214,20 +214,20 @@ Partial Public Class frmPOSMain1
 
                 flyout.ShowDialog()
                 If ParseNumber(fd.ComboBoxEdit1.Text) > 0 Then
-                    index = 1000 * ParseNumber(fd.ComboBoxEdit1.Text)
+                    grams = 1000 * ParseNumber(fd.ComboBoxEdit1.Text)
                 Else
-                    index = 0
+                    grams = 0
                 End If
-                index = index + ParseNumber(fd.ComboBoxEdit2.Text)
-                weightfromm = ParseNumber(fd.TextEdit1.Text)
+                grams = grams + ParseNumber(fd.ComboBoxEdit2.Text)
+                weight = ParseNumber(fd.TextEdit1.Text)
 
             End Try
 
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weightfromm)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weight)
 
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
 
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, weightfromm.ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, weight.ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
 
         Else
 

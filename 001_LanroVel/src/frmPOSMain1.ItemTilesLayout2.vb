@@ -44,23 +44,23 @@ Partial Public Class frmPOSMain1
                         weightfm = weightfm / 1000
 
                     Catch ex As Exception
-                        Dim frmaskweightffm As New frmCustomWeightAsk(GetRowValue(Me.TileView3, TileViewColumn16))
-                        Dim fd As New FlyoutDialog(FindForm(), frmaskweightffm)
+                        Dim frmCustomWeight As New frmCustomWeightAsk(GetRowValue(Me.TileView3, TileViewColumn16))
+                        Dim fd As New FlyoutDialog(FindForm(), frmCustomWeight)
                         fd.Properties.Style = FlyoutStyle.Popup
                         fd.ShowDialog()
-                        Dim grm As Integer
+                        Dim grams As Integer
 
-                        If CType(frmaskweightffm.ComboBoxEdit1.Text, Double) > 0 Then
-                            grm = CType(CType((frmaskweightffm.ComboBoxEdit1.Text), Double) * 1000, Integer)
+                        If CType(frmCustomWeight.ComboBoxEdit1.Text, Double) > 0 Then
+                            grams = CType(CType((frmCustomWeight.ComboBoxEdit1.Text), Double) * 1000, Integer)
                         Else
-                            grm = 0
+                            grams = 0
                         End If
 
-                        grm = CType(grm + CType((frmaskweightffm.ComboBoxEdit2.Text), Double), Integer)
+                        grams = CType(grams + CType((frmCustomWeight.ComboBoxEdit2.Text), Double), Integer)
                         ' Only TextEdit1 becomes the weight. Non-numeric text ends the handler with
                         ' no change to the row.
-                        If Not IsNumeric(frmaskweightffm.TextEdit1.Text) Then Exit Sub
-                        weightfm = CType(frmaskweightffm.TextEdit1.Text, Double)
+                        If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then Exit Sub
+                        weightfm = CType(frmCustomWeight.TextEdit1.Text, Double)
                     End Try
 
                     GridView5.SetRowCellValue(i, colQuantity, weightfm)
@@ -138,19 +138,19 @@ Partial Public Class frmPOSMain1
                 weightfm = weightfm / 1000
 
             Catch ex As Exception
-                Dim frmaskweightffm As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
-                Dim fd As New FlyoutDialog(FindForm(), frmaskweightffm)
+                Dim frmCustomWeight As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
+                Dim fd As New FlyoutDialog(FindForm(), frmCustomWeight)
                 fd.Properties.Style = FlyoutStyle.Popup
                 fd.ShowDialog()
-                Dim grm As Integer
+                Dim grams As Integer
 
-                If CType(frmaskweightffm.ComboBoxEdit1.Text, Double) > 0 Then
-                    grm = CType(CType((frmaskweightffm.ComboBoxEdit1.Text), Double) * 1000, Integer)
+                If CType(frmCustomWeight.ComboBoxEdit1.Text, Double) > 0 Then
+                    grams = CType(CType((frmCustomWeight.ComboBoxEdit1.Text), Double) * 1000, Integer)
                 Else
-                    grm = 0
+                    grams = 0
                 End If
-                grm = CType(grm + CType((frmaskweightffm.ComboBoxEdit2.Text), Double), Integer)
-                If IsNumeric(frmaskweightffm.TextEdit1.Text) Then weightfm = CType(frmaskweightffm.TextEdit1.Text, Double)
+                grams = CType(grams + CType((frmCustomWeight.ComboBoxEdit2.Text), Double), Integer)
+                If IsNumeric(frmCustomWeight.TextEdit1.Text) Then weightfm = CType(frmCustomWeight.TextEdit1.Text, Double)
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weightfm)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)

@@ -56,13 +56,13 @@ Partial Class frmPOSMain1
                         Dim f As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, frm)
                         f.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                         f.ShowDialog()
-                        Dim nu As Integer
+                        Dim grams As Integer
                         If CType(frm.ComboBoxEdit1.Text, Double) > 0 Then
-                            nu = 1000 * CType(frm.ComboBoxEdit1.Text, Double)
+                            grams = 1000 * CType(frm.ComboBoxEdit1.Text, Double)
                         Else
-                            nu = 0
+                            grams = 0
                         End If
-                        nu = nu + CType(frm.ComboBoxEdit2.Text, Double)
+                        grams = grams + CType(frm.ComboBoxEdit2.Text, Double)
                         If Not IsNumeric(frm.TextEdit1.Text) Then Return
                         Qty = CType(frm.TextEdit1.Text, Double)
                     End Try
@@ -138,13 +138,13 @@ Partial Class frmPOSMain1
                 Dim f As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, frm)
                 f.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                 f.ShowDialog()
-                Dim nu As Integer
+                Dim grams As Integer
                 If CType(frm.ComboBoxEdit1.Text, Double) > 0 Then
-                    nu = 1000 * CType(frm.ComboBoxEdit1.Text, Double)
+                    grams = 1000 * CType(frm.ComboBoxEdit1.Text, Double)
                 Else
-                    nu = 0
+                    grams = 0
                 End If
-                nu = nu + CType(frm.ComboBoxEdit2.Text, Double)
+                grams = grams + CType(frm.ComboBoxEdit2.Text, Double)
                 If IsNumeric(frm.TextEdit1.Text) Then Qty = CType(frm.TextEdit1.Text, Double)
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, Qty)

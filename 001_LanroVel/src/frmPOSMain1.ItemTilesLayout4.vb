@@ -51,9 +51,9 @@ Partial Public Class frmPOSMain1
                         Dim fm As New Docking2010.Customization.FlyoutDialog(FindForm, fc)
                         fm.Properties.Style = Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                         fm.ShowDialog()
-                        Dim totalgrm As Integer = 0
-                        If fc.ComboBoxEdit1.Text > 0 Then totalgrm = 1000 * fc.ComboBoxEdit1.Text
-                        totalgrm = totalgrm + fc.ComboBoxEdit2.Text
+                        Dim grams As Integer = 0
+                        If fc.ComboBoxEdit1.Text > 0 Then grams = 1000 * fc.ComboBoxEdit1.Text
+                        grams = grams + fc.ComboBoxEdit2.Text
                         textvalue = fc.TextEdit1.Text
                     End Try
                     ' A weighed quantity replaces the old one instead of adding to it.
@@ -133,9 +133,9 @@ Partial Public Class frmPOSMain1
                 Dim fm As New Docking2010.Customization.FlyoutDialog(FindForm, fc)
                 fm.Properties.Style = Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                 fm.ShowDialog()
-                Dim totalgrm As Integer = 0
-                If fc.ComboBoxEdit1.Text > 0 Then totalgrm = 1000 * fc.ComboBoxEdit1.Text
-                totalgrm = totalgrm + fc.ComboBoxEdit2.Text
+                Dim grams As Integer = 0
+                If fc.ComboBoxEdit1.Text > 0 Then grams = 1000 * fc.ComboBoxEdit1.Text
+                grams = grams + fc.ComboBoxEdit2.Text
                 textvalue = fc.TextEdit1.Text
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, textvalue)
@@ -152,14 +152,14 @@ Partial Public Class frmPOSMain1
         ' The price prompt is prefilled with the list or tile price, and what the user leaves
         ' there becomes the price.
         If GetRowValue(TileView5, TileViewColumn106) Then
-            Dim ffc As New ItemQuantity
+            Dim frm As New ItemQuantity
 
-            ffc.TextEdit1.Text = totalprice
-            ffc.LabelControl3.Text = "Price"
-            Dim ffm As New Docking2010.Customization.FlyoutDialog(FindForm, ffc)
-            ffm.Properties.Style = Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-            ffm.ShowDialog()
-            totalprice = ffc.TextEdit1.Text
+            frm.TextEdit1.Text = totalprice
+            frm.LabelControl3.Text = "Price"
+            Dim flyout As New Docking2010.Customization.FlyoutDialog(FindForm, frm)
+            flyout.Properties.Style = Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+            flyout.ShowDialog()
+            totalprice = frm.TextEdit1.Text
         End If
 
         ' Both pre-tax columns start from the same entered price.

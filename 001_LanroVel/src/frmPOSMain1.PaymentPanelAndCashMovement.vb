@@ -68,26 +68,26 @@ Partial Public Class frmPOSMain1
 
     Private Function Validation() As Boolean
         Try
-            Dim fg As Boolean = True
+            Dim ret As Boolean = True
             Dim ErrorMessage As String = ""
             If ComboBoxEdit1.Text = "" Then
                 ErrorMessage = ErrorMessage + "Please Select Type." + vbNewLine
                 ComboBoxEdit1.Focus()
-                fg = False
+                ret = False
             End If
             If (TextEdit3.Text = "") Or (TextEdit3.Text = "0") Then
                 ErrorMessage = ErrorMessage + "Please Enter Amount." + vbNewLine
                 ' Focus goes to the first invalid field only.
-                If fg = True Then
+                If ret = True Then
                     TextEdit3.Focus()
                 End If
 
-                fg = False
+                ret = False
             End If
-            If fg = False Then
+            If ret = False Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(ErrorMessage, "Validation", MessageBoxButtons.OK)
             End If
-            Return fg
+            Return ret
         Catch ex As Exception
             ' After logging, the function reaches its end and returns False, so the submit is
             ' skipped.

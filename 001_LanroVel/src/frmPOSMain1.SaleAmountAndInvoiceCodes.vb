@@ -27,13 +27,13 @@ Partial Public Class frmPOSMain1
             cn.Open()
             ' The rows are limited to this company, so grouping by date and company gives at most
             ' one row, the day's sales, for the button caption.
-            Dim dacc As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code] from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate and [Company Code]=@CompanyCode group by [Invoice Date],[Company Code]", cn)
+            Dim cmd As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code] from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate and [Company Code]=@CompanyCode group by [Invoice Date],[Company Code]", cn)
             ' The date goes in as yyyy-MM-dd text, so the match does not depend on the client
             ' culture.
-            dacc.Parameters.AddWithValue("@InvoiceDate", Date.Now.Date.ToString("yyyy-MM-dd"))
-            dacc.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+            cmd.Parameters.AddWithValue("@InvoiceDate", Date.Now.Date.ToString("yyyy-MM-dd"))
+            cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
 
-            Using da As SqlDataAdapter = New SqlDataAdapter(dacc)
+            Using da As SqlDataAdapter = New SqlDataAdapter(cmd)
                 da.Fill(dt)
             End Using
 
@@ -47,13 +47,13 @@ Partial Public Class frmPOSMain1
 
             ' Takes the latest closing by P_Date for this counter and company, so the button shows
             ' the most recent cash closing.
-            Dim dacc1 As New SqlCommand("select top 1 (Closing_Amount) as Closing_Amount,Company_Code,Billing_Counter, P_Date from Staff_Master where Billing_Counter=@CounterName and Company_Code=@CompanyCode order by P_Date desc", cn)
-            dacc1.Parameters.AddWithValue("@CounterName", CStr(GblCounterName))
-            dacc1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+            Dim cmd1 As New SqlCommand("select top 1 (Closing_Amount) as Closing_Amount,Company_Code,Billing_Counter, P_Date from Staff_Master where Billing_Counter=@CounterName and Company_Code=@CompanyCode order by P_Date desc", cn)
+            cmd1.Parameters.AddWithValue("@CounterName", CStr(GblCounterName))
+            cmd1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
             ' The table is reused, so the first query's rows are cleared here. Otherwise the row
             ' count below would count sales rows too.
             dt.Clear()
-            Using da1 As SqlDataAdapter = New SqlDataAdapter(dacc1)
+            Using da1 As SqlDataAdapter = New SqlDataAdapter(cmd1)
                 da1.Fill(dt)
             End Using
             If dt.Rows.Count > 0 Then

@@ -22,7 +22,7 @@ Partial Public Class frmPOSMain1
             Dim db As New DataClasses1DataContext
             Dim rr As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
 
-            Dim kk As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
+            Dim lastEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
             ' Removes the build output folder from the path, so a run from there reads the file
             ' kept in the project folder.
             Dim path = Application.StartupPath.Replace("\bin\x86\Release", "")
@@ -40,10 +40,10 @@ Partial Public Class frmPOSMain1
             If CmdPayment.Text = "Cash" Then
 
                 With C
-                    If Not kk Is Nothing Then
+                    If Not lastEntry Is Nothing Then
                         ' Serial numbers run per company and counter: the last row plus one, or 1
                         ' when the counter has no rows yet.
-                        .Sr_No = kk.Sr_No + 1
+                        .Sr_No = lastEntry.Sr_No + 1
                     Else
                         .Sr_No = 1
                     End If
