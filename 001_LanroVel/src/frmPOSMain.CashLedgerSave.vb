@@ -52,18 +52,18 @@ Partial Public Class frmPOSMain
 
             ' The latest entry on this counter for any user gives the serial number. With no
             ' entry, the serial starts at 1.
-            Dim sm As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where
+            Dim lastEntry As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where
                                   i.Company_Code = _CompanyCode And
                                           i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
 
             For I As Integer = 0 To dtDetail.Rows.Count - 1
                 With dtDetail.Rows(I)
                     If .Item("PayType") = "CASH" Then
-                        Dim stm As New Tbl_StaffMaster
+                        Dim newEntry As New Tbl_StaffMaster
 
-                        With stm
-                            If sm IsNot Nothing Then
-                                .Sr_No = sm.Sr_No + 1
+                        With newEntry
+                            If lastEntry IsNot Nothing Then
+                                .Sr_No = lastEntry.Sr_No + 1
                             Else
                                 .Sr_No = 1
                             End If
@@ -90,12 +90,12 @@ Partial Public Class frmPOSMain
 
                             .Company_Code = _CompanyCode
                         End With
-                        db.Tbl_StaffMasters.InsertOnSubmit(stm)
+                        db.Tbl_StaffMasters.InsertOnSubmit(newEntry)
                         ' Each row is submitted on its own, so rows saved before an error stay
                         ' saved.
                         db.SubmitChanges()
-                        sm = stm
-                        itm = stm
+                        lastEntry = newEntry
+                        itm = newEntry
                     End If
                 End With
             Next

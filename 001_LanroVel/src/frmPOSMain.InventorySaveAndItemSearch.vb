@@ -74,7 +74,7 @@ Partial Public Class frmPOSMain
     ''' and puts the tiles' filter back, as jigar2 and jigar3 do for layouts 3 and 4.
     ''' </summary>
     Friend Shared Sub jigar(TileView1 As TileView, GridLookUpEdit1 As GridLookUpEdit, TileView1_ItemClick As Action, TextEdit2 As TextEdit)
-        Dim ck As String = TileView1.ActiveFilterString
+        Dim currentfilter As String = TileView1.ActiveFilterString
         TileView1.ActiveFilterString = "[id] = " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString
 
         If TileView1.DataRowCount = 0 Then
@@ -85,7 +85,7 @@ Partial Public Class frmPOSMain
             TextEdit2.Focus()
         End If
 
-        TileView1.ActiveFilterString = ck
+        TileView1.ActiveFilterString = currentfilter
     End Sub
 
     ''' <summary>

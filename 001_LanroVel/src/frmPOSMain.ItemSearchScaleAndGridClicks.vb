@@ -28,7 +28,7 @@ Partial Public Class frmPOSMain
     Public Sub jigar2()
         ' The current filter is saved and put back at the end, in both branches, so the search by
         ' id does not stay on the tiles.
-        Dim ck As String = TileView4.ActiveFilterString
+        Dim currentfilter As String = TileView4.ActiveFilterString
         TileView4.ActiveFilterString = "[id] = " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString
 
         If TileView4.DataRowCount = 0 Then
@@ -41,12 +41,12 @@ Partial Public Class frmPOSMain
             TextEdit2.Focus()
         End If
 
-        TileView4.ActiveFilterString = ck
+        TileView4.ActiveFilterString = currentfilter
     End Sub
 
 
     Public Sub jigar3()
-        Dim ck As String = TileView5.ActiveFilterString
+        Dim currentfilter As String = TileView5.ActiveFilterString
         TileView5.ActiveFilterString = "[id] = " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString
 
         If TileView5.DataRowCount = 0 Then
@@ -57,7 +57,7 @@ Partial Public Class frmPOSMain
             TextEdit2.Focus()
         End If
 
-        TileView5.ActiveFilterString = ck
+        TileView5.ActiveFilterString = currentfilter
     End Sub
 
     Private Sub GridLookUpEdit1_KeyDown(sender As Object, e As KeyEventArgs) Handles GridLookUpEdit1.KeyDown

@@ -15,7 +15,7 @@ Partial Public Class frmPOSMain
         Dim item_Text As String
         Dim item_Price As Double
         Dim cch As Integer = 0
-        Dim sr As Double = 0
+        Dim weight As Double = 0
         ' Searches only rows on the pending KOT, numbered lblKotNo + 1. Every row this method adds
         ' uses that same number, so each item keeps one row per pending KOT.
         For i As Integer = cch To GridView5.DataRowCount - 1
@@ -40,11 +40,11 @@ Partial Public Class frmPOSMain
                 ' For weighed items the scale reading is divided by 1000, so 1250 becomes 1.25.
                 If GetRowValue(TileView3, TileViewColumn35) Then
                     Try
-                        sr = CDbl(serialtohere())
-                        sr = sr / 1000
-                        GridView5.SetRowCellValue(i, colQuantity, sr)
+                        weight = CDbl(serialtohere())
+                        weight = weight / 1000
+                        GridView5.SetRowCellValue(i, colQuantity, weight)
                         GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                        GridView5.SetRowCellValue(i, colposweight, sr.ToString & " " + GridView5.GetRowCellValue(i, colmesure))
+                        GridView5.SetRowCellValue(i, colposweight, weight.ToString & " " + GridView5.GetRowCellValue(i, colmesure))
                     Catch ex As Exception
                         ' When strarr has exactly two elements and the second is not empty, that
                         ' value is used as the quantity instead of any weight or increment.
@@ -65,10 +65,10 @@ Partial Public Class frmPOSMain
                                 If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                                     Exit Sub
                                 End If
-                                sr = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
-                                GridView5.SetRowCellValue(i, colQuantity, sr)
+                                weight = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
+                                GridView5.SetRowCellValue(i, colQuantity, weight)
                                 GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                                GridView5.SetRowCellValue(i, colposweight, sr.ToString & " " + GridView5.GetRowCellValue(i, colmesure))
+                                GridView5.SetRowCellValue(i, colposweight, weight.ToString & " " + GridView5.GetRowCellValue(i, colmesure))
                             Else
                                 GridView5.SetRowCellValue(i, colQuantity, x)
                                 ' The display text is the quantity followed by the measure unit,
@@ -90,27 +90,27 @@ Partial Public Class frmPOSMain
                             If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                                 Exit Sub
                             End If
-                            sr = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
-                            GridView5.SetRowCellValue(i, colQuantity, sr)
+                            weight = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
+                            GridView5.SetRowCellValue(i, colQuantity, weight)
                             GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                            GridView5.SetRowCellValue(i, colposweight, sr.ToString & " " + GridView5.GetRowCellValue(i, colmesure))
+                            GridView5.SetRowCellValue(i, colposweight, weight.ToString & " " + GridView5.GetRowCellValue(i, colmesure))
                         End If
                     End Try
                 Else
                     ' Unweighed items go up by one, unless strarr supplies a quantity.
-                    Dim qt As Object = GridView5.GetRowCellValue(i, colQuantity)
+                    Dim currentQuantity As Object = GridView5.GetRowCellValue(i, colQuantity)
                     If strarr.Count = 2 Then
                         Dim x As String = strarr(1)
                         If x = "" Then
-                            GridView5.SetRowCellValue(i, colQuantity, qt + 1)
-                            GridView5.SetRowCellValue(i, colposweight, (qt + 1).ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
+                            GridView5.SetRowCellValue(i, colQuantity, currentQuantity + 1)
+                            GridView5.SetRowCellValue(i, colposweight, (currentQuantity + 1).ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                         Else
                             GridView5.SetRowCellValue(i, colQuantity, x)
                             GridView5.SetRowCellValue(i, colposweight, x.ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                         End If
                     Else
-                        GridView5.SetRowCellValue(i, colQuantity, qt + 1)
-                        GridView5.SetRowCellValue(i, colposweight, (qt + 1).ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
+                        GridView5.SetRowCellValue(i, colQuantity, currentQuantity + 1)
+                        GridView5.SetRowCellValue(i, colposweight, (currentQuantity + 1).ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                     End If
                 End If
                 ' The editor is shown on the third visible column and then on the first, so the
@@ -151,8 +151,8 @@ Partial Public Class frmPOSMain
         ' behind.
         If GetRowValue(TileView3, TileViewColumn35) Then
             Try
-                sr = CDbl(serialtohere())
-                sr = sr / 1000
+                weight = CDbl(serialtohere())
+                weight = weight / 1000
             Catch ex As Exception
                 If strarr.Count = 2 Then
                     Dim x As String = strarr(1)
@@ -171,7 +171,7 @@ Partial Public Class frmPOSMain
                         If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                             Exit Sub
                         End If
-                        sr = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
+                        weight = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
                     End If
                 Else
                     Dim frmCustomWeight As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
@@ -188,7 +188,7 @@ Partial Public Class frmPOSMain
                     If Not IsNumeric(frmCustomWeight.TextEdit1.Text) Then
                         Exit Sub
                     End If
-                    sr = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
+                    weight = Convert.ToDouble(frmCustomWeight.TextEdit1.Text)
                 End If
 
             End Try
@@ -214,9 +214,9 @@ Partial Public Class frmPOSMain
             Dim x As String = strarr(1)
             If x = "" Then
                 If GetRowValue(TileView3, TileViewColumn35) Then
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, sr)
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weight)
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, sr.ToString & " " + GridView5.GetFocusedRowCellValue(colmesure))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, weight.ToString & " " + GridView5.GetFocusedRowCellValue(colmesure))
                 Else
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
@@ -226,9 +226,9 @@ Partial Public Class frmPOSMain
                 GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, x.ToString + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
             End If
         ElseIf GetRowValue(TileView3, TileViewColumn35) Then
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, sr)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weight)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, sr.ToString & " " + GridView5.GetFocusedRowCellValue(colmesure))
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, weight.ToString & " " + GridView5.GetFocusedRowCellValue(colmesure))
         Else
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))

@@ -53,24 +53,24 @@ Partial Public Class frmPOSMain
                             Dim line As String = strarr(1)
                             If line = "" Then
 
-                                Dim a As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
-                                Dim w As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, a)
-                                w.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-                                w.ShowDialog()
+                                Dim frm As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
+                                Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+                                flyout.ShowDialog()
 
                                 Dim grams As Integer
-                                If CDbl(a.ComboBoxEdit1.Text) > 0 Then
-                                    grams = 1000 * CDbl(a.ComboBoxEdit1.Text)
+                                If CDbl(frm.ComboBoxEdit1.Text) > 0 Then
+                                    grams = 1000 * CDbl(frm.ComboBoxEdit1.Text)
                                 Else
                                     grams = 0
                                 End If
-                                grams = grams + CDbl(a.ComboBoxEdit2.Text)
+                                grams = grams + CDbl(frm.ComboBoxEdit2.Text)
                                 ' An empty weight entry cancels the whole click and leaves the row
                                 ' as it was.
-                                If a.TextEdit1.Text.ToString = "" Then
+                                If frm.TextEdit1.Text.ToString = "" Then
                                     Return
                                 End If
-                                Mrp = Convert.ToDouble(a.TextEdit1.Text)
+                                Mrp = Convert.ToDouble(frm.TextEdit1.Text)
                                 GridView5.SetRowCellValue(i, colQuantity, Mrp)
                                 GridView5.SetRowCellValue(i, colweightfrommachine, True)
                                 ' The display text is the quantity followed by a space and the
@@ -85,22 +85,22 @@ Partial Public Class frmPOSMain
                                                           )
                             End If
                         Else
-                            Dim a As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
-                            Dim w As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, a)
-                            w.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-                            w.ShowDialog()
+                            Dim frm As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
+                            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                            flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+                            flyout.ShowDialog()
 
                             Dim grams As Integer
-                            If CDbl(a.ComboBoxEdit1.Text) > 0 Then
-                                grams = 1000 * CDbl(a.ComboBoxEdit1.Text)
+                            If CDbl(frm.ComboBoxEdit1.Text) > 0 Then
+                                grams = 1000 * CDbl(frm.ComboBoxEdit1.Text)
                             Else
                                 grams = 0
                             End If
-                            grams = grams + CDbl(a.ComboBoxEdit2.Text)
-                            If a.TextEdit1.Text.ToString = "" Then
+                            grams = grams + CDbl(frm.ComboBoxEdit2.Text)
+                            If frm.TextEdit1.Text.ToString = "" Then
                                 Return
                             End If
-                            Mrp = Convert.ToDouble(a.TextEdit1.Text)
+                            Mrp = Convert.ToDouble(frm.TextEdit1.Text)
 
                             GridView5.SetRowCellValue(i, colQuantity, Mrp)
                             GridView5.SetRowCellValue(i, colweightfrommachine, True)
@@ -111,12 +111,12 @@ Partial Public Class frmPOSMain
 
                     ' A non-weighed item goes up by one unless a quantity was typed into strarr,
                     ' in which case the typed value replaces the old quantity.
-                    Dim QQ = GridView5.GetRowCellValue(i, colQuantity)
+                    Dim currentQuantity = GridView5.GetRowCellValue(i, colQuantity)
                     If strarr.Count = 2 Then
                         Dim line As String = strarr(1)
                         If line = "" Then
-                            GridView5.SetRowCellValue(i, colQuantity, QQ + 1)
-                            GridView5.SetRowCellValue(i, colposweight, (((QQ + 1).ToString + (IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))))
+                            GridView5.SetRowCellValue(i, colQuantity, currentQuantity + 1)
+                            GridView5.SetRowCellValue(i, colposweight, (((currentQuantity + 1).ToString + (IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))))
                                                           )
                         Else
                             GridView5.SetRowCellValue(i, colQuantity, line)
@@ -125,8 +125,8 @@ Partial Public Class frmPOSMain
                         End If
 
                     Else
-                        GridView5.SetRowCellValue(i, colQuantity, QQ + 1)
-                        GridView5.SetRowCellValue(i, colposweight, (((QQ + 1).ToString + (IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))))
+                        GridView5.SetRowCellValue(i, colQuantity, currentQuantity + 1)
+                        GridView5.SetRowCellValue(i, colposweight, (((currentQuantity + 1).ToString + (IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))))
                                                       )
                     End If
                 End If
@@ -157,9 +157,9 @@ Partial Public Class frmPOSMain
                 Dim dc As New DataClasses1DataContext
                 Dim prices = From i In dc.Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i
 
-                Dim ff = prices.FirstOrDefault()
-                If ff IsNot Nothing Then
-                    dRate = ff.Price
+                Dim MultiRate = prices.FirstOrDefault()
+                If MultiRate IsNot Nothing Then
+                    dRate = MultiRate.Price
                 Else
                     XtraMessageBox.Show("Please Frist Add To Price In This Item!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return
@@ -184,41 +184,41 @@ Partial Public Class frmPOSMain
                     Dim line As String = strarr(1)
                     If line = "" Then
 
-                        Dim a As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
-                        Dim w As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, a)
-                        w.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-                        w.ShowDialog()
+                        Dim frm As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
+                        Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                        flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+                        flyout.ShowDialog()
 
                         Dim grams As Integer
-                        If CDbl(a.ComboBoxEdit1.Text) > 0 Then
-                            grams = 1000 * CDbl(a.ComboBoxEdit1.Text)
+                        If CDbl(frm.ComboBoxEdit1.Text) > 0 Then
+                            grams = 1000 * CDbl(frm.ComboBoxEdit1.Text)
                         Else
                             grams = 0
                         End If
-                        grams = grams + CDbl(a.ComboBoxEdit2.Text)
-                        If a.TextEdit1.Text.ToString = "" Then
+                        grams = grams + CDbl(frm.ComboBoxEdit2.Text)
+                        If frm.TextEdit1.Text.ToString = "" Then
                             Return
                         End If
-                        Mrp = Convert.ToDouble(a.TextEdit1.Text)
+                        Mrp = Convert.ToDouble(frm.TextEdit1.Text)
 
                     End If
                 Else
-                    Dim a As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
-                    Dim w As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, a)
-                    w.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-                    w.ShowDialog()
+                    Dim frm As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
+                    Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                    flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+                    flyout.ShowDialog()
 
                     Dim grams As Integer
-                    If CDbl(a.ComboBoxEdit1.Text) > 0 Then
-                        grams = 1000 * CDbl(a.ComboBoxEdit1.Text)
+                    If CDbl(frm.ComboBoxEdit1.Text) > 0 Then
+                        grams = 1000 * CDbl(frm.ComboBoxEdit1.Text)
                     Else
                         grams = 0
                     End If
-                    grams = grams + CDbl(a.ComboBoxEdit2.Text)
-                    If a.TextEdit1.Text.ToString = "" Then
+                    grams = grams + CDbl(frm.ComboBoxEdit2.Text)
+                    If frm.TextEdit1.Text.ToString = "" Then
                         Return
                     End If
-                    Mrp = Convert.ToDouble(a.TextEdit1.Text)
+                    Mrp = Convert.ToDouble(frm.TextEdit1.Text)
 
                 End If
             End Try

@@ -180,14 +180,14 @@ Partial Public Class frmPOSMain
         Try
             Invoice_No1 = GetRowValue(GridView4, colInvoiceID)
             Dim database As New DataClasses1DataContext
-            Dim sr = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = GetRowValue(GridView4, colInvoiceID) Select i
-            If sr Is Nothing Then
+            Dim ParkListRows = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = GetRowValue(GridView4, colInvoiceID) Select i
+            If ParkListRows Is Nothing Then
                 Exit Sub
             End If
             ' The grid is cleared first, so restored items replace the current order and are not
             ' added to it.
             Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-            For Each i In sr
+            For Each i In ParkListRows
                 GridView5.AddNewRow()
                 SetRowValue(GridView5, colItem, i.Item)
                 SetRowValue(GridView5, colType, i.Type)
@@ -242,9 +242,9 @@ Partial Public Class frmPOSMain
             CmbWaiter.EditValue = GetRowValue(GridView4, ColWaiter_Id)
             LookUpEdit1.EditValue = GetRowValue(GridView4, colBusinessName)
 
-            Dim i1 = (From i In database.Parks Where i.Invoice_ID = Convert.ToString(Invoice_No1) And i.Company_Code = _CompanyCode Select i).FirstOrDefault
+            Dim ParkRow = (From i In database.Parks Where i.Invoice_ID = Convert.ToString(Invoice_No1) And i.Company_Code = _CompanyCode Select i).FirstOrDefault
 
-            sr = Nothing
+            ParkListRows = Nothing
             PanelControl3.Enabled = True
             PanelControl1.Enabled = True
             PanelControl12.Enabled = True
@@ -273,12 +273,12 @@ Partial Public Class frmPOSMain
             ' the handler below logs it.
             Dim InvoiceID As Integer = GetRowValue(GridView4, colInvoiceID)
             Dim database As New DataClasses1DataContext
-            Dim sr = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = InvoiceID Select i
-            If sr Is Nothing Then
+            Dim ParkListRows = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = InvoiceID Select i
+            If ParkListRows Is Nothing Then
                 Exit Sub
             End If
             Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-            For Each i In sr
+            For Each i In ParkListRows
                 GridView5.AddNewRow()
                 SetRowValue(GridView5, colItem, i.Item)
                 SetRowValue(GridView5, colType, i.Type)

@@ -40,9 +40,9 @@ Partial Public Class frmPOSMain
 
             ' The focused row is read here, before the dialog opens and possibly changes focus.
             EditRecordInvoiceID = CStr(GetRowValue(GridView5, colQuantity))
-            Dim Xfrm = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, Frm)
-            Xfrm.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-            If Xfrm.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim flyout = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, Frm)
+            flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+            If flyout.ShowDialog = Windows.Forms.DialogResult.OK Then
                 SetRowValue(GridView5, ColSalesman_ID, Frm.cmbSales.EditValue)
                 GridView5.FocusedRowHandle = GridView5.FocusedRowHandle
                 ' This needs at least three visible columns; with fewer, indexing throws.
@@ -81,25 +81,25 @@ Partial Public Class frmPOSMain
 
     Private Sub RptbtnDelete_DoubleClick(sender As Object, e As EventArgs) Handles RptbtnDelete.DoubleClick, btnDelete.Click
         Try
-            Dim T As DataClasses1DataContext = New DataClasses1DataContext
+            Dim db As DataClasses1DataContext = New DataClasses1DataContext
             Dim InvoiceID As Integer = CInt(GetRowValue(GridView4, colInvoiceID))
-            Dim ParkRow As Park = (From i As Park In T.Parks
+            Dim ParkRow As Park = (From i As Park In db.Parks
                                    Where (CStr(i.Invoice_ID) = InvoiceID.ToString) AndAlso i.Company_Code = _CompanyCode
                                    Select i).FirstOrDefault()
             ' If no held order matches, ParkRow is Nothing, the delete raises an error that goes
             ' to the log, and none of the lines below run.
-            T.Parks.DeleteOnSubmit(ParkRow)
-            T.SubmitChanges()
+            db.Parks.DeleteOnSubmit(ParkRow)
+            db.SubmitChanges()
 
-            Dim ParkListRows = From i As Park_List1 In T.Park_List1s.AsEnumerable
+            Dim ParkListRows = From i As Park_List1 In db.Park_List1s.AsEnumerable
                       Where (CStr(i.Invoice_Code) = InvoiceID.ToString)
                       Select i
             If ParkListRows Is Nothing Then Exit Sub
             For Each ListRow As Park_List1 In ParkListRows
-                T.Park_List1s.DeleteOnSubmit(ListRow)
+                db.Park_List1s.DeleteOnSubmit(ListRow)
                 ' Each line row is submitted separately, so an error partway leaves the header and
                 ' earlier lines already deleted.
-                T.SubmitChanges()
+                db.SubmitChanges()
             Next
             ' The XpoProvider prefix tells DevExpress DataAccess which database provider to use;
             ' parameter 0 is the company code.
@@ -139,9 +139,9 @@ Partial Public Class frmPOSMain
 
     Private Sub RepbtnRemark_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles RepbtnRemark.ButtonClick
         Dim Frm = New FrmRemrak_Add
-        Dim Xfrm = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, Frm)
-        Xfrm.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-        If Xfrm.ShowDialog = Windows.Forms.DialogResult.OK Then
+        Dim flyout = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, Frm)
+        flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+        If flyout.ShowDialog = Windows.Forms.DialogResult.OK Then
             SetRowValue(GridView5, ColRemark, Frm.TextEdit1.Text)
             GridView5.FocusedRowHandle = GridView5.FocusedRowHandle
             GridView5.FocusedColumn = GridView5.VisibleColumns(2)
@@ -205,47 +205,47 @@ Partial Public Class frmPOSMain
             ' The Kot_No reset is written to the database before any deletion, so it stays saved
             ' even if a later deletion fails.
             Me.CompanyTableAdapter.Update(Me.DrateNex_OfficeDataSet.Company)
-            Dim T As DataClasses1DataContext = New DataClasses1DataContext
+            Dim db As DataClasses1DataContext = New DataClasses1DataContext
             ' Held orders are removed before their lines, and order tickets before their ticket
             ' lines, all limited to the current company.
-            Dim ParkRows As IEnumerable(Of Park) = From i As Park In T.Parks.AsEnumerable
+            Dim ParkRows As IEnumerable(Of Park) = From i As Park In db.Parks.AsEnumerable
                                              Where i.Company_Code = _CompanyCode
                                              Select i
             If ParkRows IsNot Nothing Then
                 For Each ParkRow As Park In ParkRows.ToList()
-                    T.Parks.DeleteOnSubmit(ParkRow)
+                    db.Parks.DeleteOnSubmit(ParkRow)
                     ' Each deletion is submitted on its own. A failure partway leaves earlier rows
                     ' deleted, skips the remaining tables, and skips Get_KotNo.
-                    T.SubmitChanges()
+                    db.SubmitChanges()
                 Next
             End If
-            Dim ParkListRows As IEnumerable(Of Park_List1) = From i As Park_List1 In T.Park_List1s.AsEnumerable
+            Dim ParkListRows As IEnumerable(Of Park_List1) = From i As Park_List1 In db.Park_List1s.AsEnumerable
                                                     Where (i.Company_Code = _CompanyCode)
                                                     Select i
             If ParkListRows IsNot Nothing Then
                 For Each ListRow As Park_List1 In ParkListRows.ToList()
-                    T.Park_List1s.DeleteOnSubmit(ListRow)
-                    T.SubmitChanges()
+                    db.Park_List1s.DeleteOnSubmit(ListRow)
+                    db.SubmitChanges()
                 Next
             End If
 
-            Dim KotRows As IEnumerable(Of Kot_Entry) = (From i As Kot_Entry In T.Kot_Entries.AsEnumerable
+            Dim KotRows As IEnumerable(Of Kot_Entry) = (From i As Kot_Entry In db.Kot_Entries.AsEnumerable
                                                    Where (i.Company_Code = _CompanyCode)
                                                    Select i)
             If Not KotRows Is Nothing Then
                 For Each KotRow As Kot_Entry In KotRows.ToList()
-                    T.Kot_Entries.DeleteOnSubmit(KotRow)
-                    T.SubmitChanges()
+                    db.Kot_Entries.DeleteOnSubmit(KotRow)
+                    db.SubmitChanges()
                 Next
             End If
 
-            Dim KotListRows As IEnumerable(Of Kot_EntryList) = (From i As Kot_EntryList In T.Kot_EntryLists.AsEnumerable
+            Dim KotListRows As IEnumerable(Of Kot_EntryList) = (From i As Kot_EntryList In db.Kot_EntryLists.AsEnumerable
                                                         Where (i.Company_Code = _CompanyCode)
                                                         Select i)
             If Not KotListRows Is Nothing Then
                 For Each KotListRow As Kot_EntryList In KotListRows.ToList()
-                    T.Kot_EntryLists.DeleteOnSubmit(KotListRow)
-                    T.SubmitChanges()
+                    db.Kot_EntryLists.DeleteOnSubmit(KotListRow)
+                    db.SubmitChanges()
                 Next
             End If
             Get_KotNo()

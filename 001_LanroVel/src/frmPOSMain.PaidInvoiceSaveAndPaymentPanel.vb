@@ -99,24 +99,24 @@ Partial Public Class frmPOSMain
                 ' after the invoice is saved, and a failure here is only logged.
                 If Not Invoice_No1 = "" Then
                     Dim db As New DataClasses1DataContext
-                    Dim rc As Park = (From i As Park In db.Parks
+                    Dim ParkRow As Park = (From i As Park In db.Parks
                                  Where i.Invoice_ID.ToString = Invoice_No1 And _
                                  i.Company_Code = _CompanyCode Select i).FirstOrDefault
 
-                    If Not rc Is Nothing Then
-                        db.Parks.DeleteOnSubmit(rc)
+                    If Not ParkRow Is Nothing Then
+                        db.Parks.DeleteOnSubmit(ParkRow)
                         db.SubmitChanges()
                     End If
 
                     ' AsEnumerable loads the rows and filters them in memory, with Invoice_Code
                     ' compared as text. Every matching list row is deleted, but only the first
                     ' Park and Kot_Entry header is.
-                    Dim rc2 = From i In db.Park_List1s.AsEnumerable
+                    Dim ParkListRows = From i In db.Park_List1s.AsEnumerable
                                 Where i.Invoice_Code.ToString = Invoice_No1 And _
                                 i.Company_Code = _CompanyCode Select i
 
-                    If Not rc2 Is Nothing Then
-                        For Each rec In rc2.ToList()
+                    If Not ParkListRows Is Nothing Then
+                        For Each rec In ParkListRows.ToList()
                             db.Park_List1s.DeleteOnSubmit(rec)
                             ' Changes are submitted after each row, so rows deleted before a
                             ' failure stay deleted.
@@ -124,21 +124,21 @@ Partial Public Class frmPOSMain
                         Next
                     End If
 
-                    Dim rc1 As Kot_Entry = (From i As Kot_Entry In db.Kot_Entries
+                    Dim KotRow As Kot_Entry = (From i As Kot_Entry In db.Kot_Entries
                                  Where i.Invoice_ID.ToString = Invoice_No1 And _
                                  i.Company_Code = _CompanyCode Select i).FirstOrDefault
 
-                    If Not rc1 Is Nothing Then
-                        db.Kot_Entries.DeleteOnSubmit(rc1)
+                    If Not KotRow Is Nothing Then
+                        db.Kot_Entries.DeleteOnSubmit(KotRow)
                         db.SubmitChanges()
                     End If
 
-                    Dim rc3 = From i In db.Kot_EntryLists.AsEnumerable
+                    Dim KotListRows = From i In db.Kot_EntryLists.AsEnumerable
                                 Where i.Invoice_Code.ToString = Invoice_No1 And _
                                 i.Company_Code = _CompanyCode Select i
 
-                    If Not rc3 Is Nothing Then
-                        For Each rec In rc3.ToList()
+                    If Not KotListRows Is Nothing Then
+                        For Each rec In KotListRows.ToList()
                             db.Kot_EntryLists.DeleteOnSubmit(rec)
                             db.SubmitChanges()
                         Next
