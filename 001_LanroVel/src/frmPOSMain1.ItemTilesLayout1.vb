@@ -64,21 +64,21 @@ Partial Public Class frmPOSMain1
                         weight = weight / 1000
 
                     Catch ex As Exception
-                        Dim fd As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
-                        Dim flyout As New FlyoutDialog(FindForm(), fd)
+                        Dim frm As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
+                        Dim flyout As New FlyoutDialog(FindForm(), frm)
                         flyout.Properties.Style = WindowsUI.FlyoutStyle.Popup
 
                         flyout.ShowDialog()
-                        If fd.ComboBoxEdit1.Text > 0 Then
-                            grams = 1000 * fd.ComboBoxEdit1.Text
+                        If frm.ComboBoxEdit1.Text > 0 Then
+                            grams = 1000 * frm.ComboBoxEdit1.Text
                         Else
                             grams = 0
                         End If
-                        grams = grams + fd.ComboBoxEdit2.Text
+                        grams = grams + frm.ComboBoxEdit2.Text
                         ' The typed weight is stored as it is, without the divide by 1000 used for
                         ' the scale reading. An empty or non-numeric entry leaves the row as it was.
-                        If Not IsNumeric(fd.TextEdit1.Text) Then Exit Sub
-                        weight = fd.TextEdit1.Text
+                        If Not IsNumeric(frm.TextEdit1.Text) Then Exit Sub
+                        weight = frm.TextEdit1.Text
 
                     End Try
                     GridView5.SetRowCellValue(rowIndex, colQuantity, weight)
@@ -208,18 +208,18 @@ Partial Public Class frmPOSMain1
 
             Catch ex As Exception
 
-                Dim fd As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
-                Dim flyout As New FlyoutDialog(FindForm(), fd)
+                Dim frm As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
+                Dim flyout As New FlyoutDialog(FindForm(), frm)
                 flyout.Properties.Style = WindowsUI.FlyoutStyle.Popup
 
                 flyout.ShowDialog()
-                If ParseNumber(fd.ComboBoxEdit1.Text) > 0 Then
-                    grams = 1000 * ParseNumber(fd.ComboBoxEdit1.Text)
+                If ParseNumber(frm.ComboBoxEdit1.Text) > 0 Then
+                    grams = 1000 * ParseNumber(frm.ComboBoxEdit1.Text)
                 Else
                     grams = 0
                 End If
-                grams = grams + ParseNumber(fd.ComboBoxEdit2.Text)
-                weight = ParseNumber(fd.TextEdit1.Text)
+                grams = grams + ParseNumber(frm.ComboBoxEdit2.Text)
+                weight = ParseNumber(frm.TextEdit1.Text)
 
             End Try
 

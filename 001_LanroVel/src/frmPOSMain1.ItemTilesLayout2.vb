@@ -45,9 +45,9 @@ Partial Public Class frmPOSMain1
 
                     Catch ex As Exception
                         Dim frmCustomWeight As New frmCustomWeightAsk(GetRowValue(Me.TileView3, TileViewColumn16))
-                        Dim fd As New FlyoutDialog(FindForm(), frmCustomWeight)
-                        fd.Properties.Style = FlyoutStyle.Popup
-                        fd.ShowDialog()
+                        Dim flyout As New FlyoutDialog(FindForm(), frmCustomWeight)
+                        flyout.Properties.Style = FlyoutStyle.Popup
+                        flyout.ShowDialog()
                         Dim grams As Integer
 
                         If CType(frmCustomWeight.ComboBoxEdit1.Text, Double) > 0 Then
@@ -139,9 +139,9 @@ Partial Public Class frmPOSMain1
 
             Catch ex As Exception
                 Dim frmCustomWeight As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
-                Dim fd As New FlyoutDialog(FindForm(), frmCustomWeight)
-                fd.Properties.Style = FlyoutStyle.Popup
-                fd.ShowDialog()
+                Dim flyout As New FlyoutDialog(FindForm(), frmCustomWeight)
+                flyout.Properties.Style = FlyoutStyle.Popup
+                flyout.ShowDialog()
                 Dim grams As Integer
 
                 If CType(frmCustomWeight.ComboBoxEdit1.Text, Double) > 0 Then
@@ -163,14 +163,14 @@ Partial Public Class frmPOSMain1
         ' These items ask for a price, prefilled with the current one. Non-numeric input keeps
         ' the current price.
         If CType(GetRowValue(Me.TileView3, TileViewColumn34), Boolean) = True Then
-            Dim od As New ItemQuantity
-            od.TextEdit1.Text = (Price)
-            od.LabelControl3.Text = "Price"
-            Dim fd As New FlyoutDialog(FindForm, od)
-            fd.Properties.Style = FlyoutStyle.Popup
-            fd.ShowDialog()
+            Dim frm As New ItemQuantity
+            frm.TextEdit1.Text = (Price)
+            frm.LabelControl3.Text = "Price"
+            Dim flyout As New FlyoutDialog(FindForm, frm)
+            flyout.Properties.Style = FlyoutStyle.Popup
+            flyout.ShowDialog()
             Dim typedPrice As Double
-            If Double.TryParse(od.TextEdit1.Text, typedPrice) Then Price = typedPrice
+            If Double.TryParse(frm.TextEdit1.Text, typedPrice) Then Price = typedPrice
         End If
 
         SetRowValue(GridView5, colWithoutGSTRate, Price)

@@ -53,9 +53,9 @@ Partial Class frmPOSMain1
                         ' If reading the scale throws, the weight is asked for in a flyout, and
                         ' the quantity comes from its TextEdit1.
                         Dim frm As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
-                        Dim f As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, frm)
-                        f.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-                        f.ShowDialog()
+                        Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, frm)
+                        flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+                        flyout.ShowDialog()
                         Dim grams As Integer
                         If CType(frm.ComboBoxEdit1.Text, Double) > 0 Then
                             grams = 1000 * CType(frm.ComboBoxEdit1.Text, Double)
@@ -135,9 +135,9 @@ Partial Class frmPOSMain1
                 Qty = Qty / 1000
             Catch ex As Exception
                 Dim frm As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
-                Dim f As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, frm)
-                f.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-                f.ShowDialog()
+                Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, frm)
+                flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+                flyout.ShowDialog()
                 Dim grams As Integer
                 If CType(frm.ComboBoxEdit1.Text, Double) > 0 Then
                     grams = 1000 * CType(frm.ComboBoxEdit1.Text, Double)
@@ -157,13 +157,13 @@ Partial Class frmPOSMain1
         ' Items flagged on the tile ask for the price, and a typed number replaces even a
         ' price-list price.
         If GetRowValue(TileView4, TileViewColumn70) Then
-            Dim f As New ItemQuantity
-            f.TextEdit1.Text = Rate1
-            f.LabelControl3.Text = "Price"
-            Dim ff1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, f)
-            ff1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-            ff1.ShowDialog()
-            If IsNumeric(f.TextEdit1.Text) Then Rate1 = f.TextEdit1.Text
+            Dim frm As New ItemQuantity
+            frm.TextEdit1.Text = Rate1
+            frm.LabelControl3.Text = "Price"
+            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, frm)
+            flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+            flyout.ShowDialog()
+            If IsNumeric(frm.TextEdit1.Text) Then Rate1 = frm.TextEdit1.Text
         End If
         SetRowValue(GridView5, colWithoutGSTRate, Rate1)
         SetRowValue(GridView5, colWithoutGSTRate_New, Rate1)

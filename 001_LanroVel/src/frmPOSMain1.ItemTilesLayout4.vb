@@ -47,14 +47,14 @@ Partial Public Class frmPOSMain1
                         textvalue = serialtohere()
                         textvalue = textvalue / 1000
                     Catch ex As Exception
-                        Dim fc As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
-                        Dim fm As New Docking2010.Customization.FlyoutDialog(FindForm, fc)
-                        fm.Properties.Style = Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                        fm.ShowDialog()
+                        Dim frm As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
+                        Dim flyout As New Docking2010.Customization.FlyoutDialog(FindForm, frm)
+                        flyout.Properties.Style = Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                        flyout.ShowDialog()
                         Dim grams As Integer = 0
-                        If fc.ComboBoxEdit1.Text > 0 Then grams = 1000 * fc.ComboBoxEdit1.Text
-                        grams = grams + fc.ComboBoxEdit2.Text
-                        textvalue = fc.TextEdit1.Text
+                        If frm.ComboBoxEdit1.Text > 0 Then grams = 1000 * frm.ComboBoxEdit1.Text
+                        grams = grams + frm.ComboBoxEdit2.Text
+                        textvalue = frm.TextEdit1.Text
                     End Try
                     ' A weighed quantity replaces the old one instead of adding to it.
                     GridView5.SetRowCellValue(j, colQuantity, textvalue)
@@ -129,14 +129,14 @@ Partial Public Class frmPOSMain1
                 textvalue = serialtohere()
                 textvalue = textvalue / 1000
             Catch ex As Exception
-                Dim fc As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
-                Dim fm As New Docking2010.Customization.FlyoutDialog(FindForm, fc)
-                fm.Properties.Style = Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                fm.ShowDialog()
+                Dim frm As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
+                Dim flyout As New Docking2010.Customization.FlyoutDialog(FindForm, frm)
+                flyout.Properties.Style = Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                flyout.ShowDialog()
                 Dim grams As Integer = 0
-                If fc.ComboBoxEdit1.Text > 0 Then grams = 1000 * fc.ComboBoxEdit1.Text
-                grams = grams + fc.ComboBoxEdit2.Text
-                textvalue = fc.TextEdit1.Text
+                If frm.ComboBoxEdit1.Text > 0 Then grams = 1000 * frm.ComboBoxEdit1.Text
+                grams = grams + frm.ComboBoxEdit2.Text
+                textvalue = frm.TextEdit1.Text
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, textvalue)
             ' Set even when the weight was typed into the fallback dialog, so the division by 1000
