@@ -270,7 +270,7 @@ Partial Public Class frmPOSMain
             colTotalAmt_.Visible = False
             colGSTDiscount.Visible = False
 
-            AddHandler GridControl1.Leave, AddressOf zo
+            AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
 
             Fill_SaleAmt()
             Get_KotNo()

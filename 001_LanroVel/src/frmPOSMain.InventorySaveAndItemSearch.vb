@@ -91,7 +91,7 @@ Partial Public Class frmPOSMain
     ''' <summary>
     ''' Leaving the item tiles commits the bill grid's current row and refreshes the totals.
     ''' </summary>
-    Private Sub zo(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView5.UpdateCurrentRow()
         rr()
     End Sub
