@@ -45,43 +45,43 @@ Partial Public Class FrmNewPurchase_Order1
             ' keeps its text and the flyout stays open.
             If Not TextEdit15.Text.ToString.Trim = "" Then
 
-                Dim A1, a2 As Double
+                Dim roundedQty, igstRate As Double
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                     ' The quantity, rounded to a whole number, must be nonzero before it is used
                     ' as a divisor below. This keeps Infinity or NaN out of the rate and discount
                     ' cells. A zero quantity skips the discount step, but taxes and total are
                     ' still recomputed.
-                    A1 = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If Not A1 = 0 Then
+                    roundedQty = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If Not roundedQty = 0 Then
                         SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
 
-                        Dim x As Double
+                        Dim unitRate As Double
                         ' Per unit, rate = taxable / qty + discount. Example: taxable 900, qty 10
                         ' and discount 10 give a rate of 100.
-                        x = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                        SetRowValue(GridView1, col1rate, x)
-                        Dim z As Double
+                        unitRate = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                        SetRowValue(GridView1, col1rate, unitRate)
+                        Dim discount As Double
                         ' This reads back the per-unit value just written, so it must follow the
                         ' SetRowValue above. Example: 10 × 10 gives a total discount of 100.
-                        z = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                        SetRowValue(GridView1, colTotalDiscount, z)
+                        discount = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                        SetRowValue(GridView1, colTotalDiscount, discount)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                    A1 = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If Not A1 = 0 Then
+                    roundedQty = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If Not roundedQty = 0 Then
                         ' The total is stored rounded to 2 places, and the lines below read it
                         ' back from the row.
                         SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
 
-                        Dim d As Double
+                        Dim unitRate As Double
                         ' Example: taxable 900, total discount 100 and qty 3 give a rate of 333.33
                         ' and a per-unit discount of 33.33.
-                        d = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1rate, d)
-                        Dim z As Double
-                        z = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, z)
+                        unitRate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
+                        Dim discount As Double
+                        discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, discount)
                     End If
 
                 End If
@@ -91,13 +91,13 @@ Partial Public Class FrmNewPurchase_Order1
                 ' places, e.g. 1000 at 9% gives 90.00.
                 Try
 
-                    a2 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                    igstRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
                     ' A zero rate leaves the stored amount untouched rather than writing 0, so the
                     ' total below uses whatever amount the row already held.
-                    If Not a2 = "0" Then
-                        Dim i As Double
-                        i = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
-                        SetRowValue(GridView1, colIGSTAmt_, i)
+                    If Not igstRate = "0" Then
+                        Dim taxAmount As Double
+                        taxAmount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
+                        SetRowValue(GridView1, colIGSTAmt_, taxAmount)
                     End If
                 Catch ex As Exception
                     TextEdit15.Text = ""
@@ -109,9 +109,9 @@ Partial Public Class FrmNewPurchase_Order1
                     cgstRate = Convert.ToDouble(GetRowValue(GridView1, colCGST))
                     If Not cgstRate = "0" Then
 
-                        Dim i As Double
-                        i = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
-                        SetRowValue(GridView1, colCGSTAmt_, i)
+                        Dim taxAmount As Double
+                        taxAmount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
+                        SetRowValue(GridView1, colCGSTAmt_, taxAmount)
                     End If
                 Catch ex As Exception
                     TextEdit15.Text = ""
@@ -123,9 +123,9 @@ Partial Public Class FrmNewPurchase_Order1
                     sgstRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
                     If Not sgstRate = "0" Then
 
-                        Dim i As Double
-                        i = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
-                        SetRowValue(GridView1, colSGSTAmt_, i)
+                        Dim taxAmount As Double
+                        taxAmount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
+                        SetRowValue(GridView1, colSGSTAmt_, taxAmount)
                     End If
                 Catch ex As Exception
                     TextEdit15.Text = ""
@@ -137,9 +137,9 @@ Partial Public Class FrmNewPurchase_Order1
                     cessRate = Convert.ToDouble(GetRowValue(GridView1, colCESS))
                     If Not cessRate = "0" Then
 
-                        Dim i As Double
-                        i = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
-                        SetRowValue(GridView1, colCESSAmt_, i)
+                        Dim taxAmount As Double
+                        taxAmount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
+                        SetRowValue(GridView1, colCESSAmt_, taxAmount)
                     End If
                 Catch ex As Exception
                     TextEdit15.Text = ""
@@ -147,11 +147,11 @@ Partial Public Class FrmNewPurchase_Order1
 
                 Try
 
-                    Dim t As Double
+                    Dim lineTotal As Double
                     ' This is the taxable value plus all four tax amounts, e.g. 1000 + 90 + 90 + 0
                     ' + 0 = 1180.00.
-                    t = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, t)
+                    lineTotal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit15.Text = ""
                 End Try
@@ -177,22 +177,22 @@ Partial Public Class FrmNewPurchase_Order1
         Try
             If Not TextEdit13.Text.ToString.Trim = "" Then
 
-                Dim A1 As Double
+                Dim roundedQty As Double
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    A1 = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If Not A1 = "0" Then
-                        Dim d, b As Double
-                        d = 0 : b = 0
+                    roundedQty = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If Not roundedQty = "0" Then
+                        Dim disc, TaxableAmt As Double
+                        disc = 0 : TaxableAmt = 0
                         ' Per unit, discount = rate × percent / 100. Example: rate 250 at 10%
                         ' gives 25. With qty 4, taxable is 1000 − 100 = 900 and the total discount
                         ' is 100.
-                        d = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(TextEdit13.Text.ToString)) / 100, 2)
-                        SetRowValue(GridView1, col1discount, d.ToString)
-                        b = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - (d) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, colTaxableValues, b)
-                        Dim d3 As Double
-                        d3 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                        SetRowValue(GridView1, colTotalDiscount, d3)
+                        disc = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(TextEdit13.Text.ToString)) / 100, 2)
+                        SetRowValue(GridView1, col1discount, disc.ToString)
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - (disc) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, colTaxableValues, TaxableAmt)
+                        Dim discount As Double
+                        discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                        SetRowValue(GridView1, colTotalDiscount, discount)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                     Dim qty As Integer
@@ -200,21 +200,21 @@ Partial Public Class FrmNewPurchase_Order1
                     ' discount step and keeps zero out of the division below.
                     qty = GetRowValue(GridView1, colQuantity)
                     If Not qty = "0" Then
-                        Dim d, b As Double
-                        d = 0 : b = 0
+                        Dim disc, TaxableAmt As Double
+                        disc = 0 : TaxableAmt = 0
                         ' The percentage is taken of the line amount (rate times quantity). Example:
                         ' rate 250, qty 4 at 10% gives a total of 100, taxable 900 and a per-unit
                         ' discount of 25.
-                        d = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * (Convert.ToDouble(TextEdit13.Text.ToString)) / 100, 2)
+                        disc = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * (Convert.ToDouble(TextEdit13.Text.ToString)) / 100, 2)
 
-                        SetRowValue(GridView1, colTotalDiscount, d.ToString)
-                        b = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - d, 2)
-                        SetRowValue(GridView1, colTaxableValues, b)
+                        SetRowValue(GridView1, colTotalDiscount, disc.ToString)
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - disc, 2)
+                        SetRowValue(GridView1, colTaxableValues, TaxableAmt)
 
-                        Dim d3 As Double
+                        Dim discount As Double
 
-                        d3 = Math.Round(d / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, col1discount, d3)
+                        discount = Math.Round(disc / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, col1discount, discount)
                     End If
 
                 End If
@@ -222,12 +222,12 @@ Partial Public Class FrmNewPurchase_Order1
                 ' clears TextEdit13 instead.
                 Try
 
-                    Dim a2 As Double
-                    a2 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                    If Not a2 = 0 Then
-                        Dim i As Double
-                        i = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
-                        SetRowValue(GridView1, colIGSTAmt_, i)
+                    Dim igstRate As Double
+                    igstRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                    If Not igstRate = 0 Then
+                        Dim taxAmount As Double
+                        taxAmount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
+                        SetRowValue(GridView1, colIGSTAmt_, taxAmount)
                     End If
                 Catch ex As Exception
                     TextEdit13.Text = ""
@@ -239,9 +239,9 @@ Partial Public Class FrmNewPurchase_Order1
                     cgstRate = Convert.ToDouble(GetRowValue(GridView1, colCGST))
                     If Not cgstRate = 0 Then
 
-                        Dim i As Double
-                        i = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
-                        SetRowValue(GridView1, colCGSTAmt_, i)
+                        Dim taxAmount As Double
+                        taxAmount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
+                        SetRowValue(GridView1, colCGSTAmt_, taxAmount)
                     End If
                 Catch ex As Exception
                     TextEdit13.Text = ""
@@ -253,9 +253,9 @@ Partial Public Class FrmNewPurchase_Order1
                     sgstRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
                     If Not sgstRate = 0 Then
 
-                        Dim i As Double
-                        i = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
-                        SetRowValue(GridView1, colSGSTAmt_, i)
+                        Dim taxAmount As Double
+                        taxAmount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
+                        SetRowValue(GridView1, colSGSTAmt_, taxAmount)
                     End If
                 Catch ex As Exception
                     TextEdit13.Text = ""
@@ -267,9 +267,9 @@ Partial Public Class FrmNewPurchase_Order1
                     cessRate = Convert.ToDouble(GetRowValue(GridView1, colCESS))
                     If Not cessRate = 0 Then
 
-                        Dim i As Double
-                        i = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
-                        SetRowValue(GridView1, colCESSAmt_, i)
+                        Dim taxAmount As Double
+                        taxAmount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
+                        SetRowValue(GridView1, colCESSAmt_, taxAmount)
                     End If
                 Catch ex As Exception
                     TextEdit13.Text = ""
@@ -277,9 +277,9 @@ Partial Public Class FrmNewPurchase_Order1
 
                 Try
 
-                    Dim t As Double
-                    t = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, t)
+                    Dim lineTotal As Double
+                    lineTotal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit13.Text = ""
                 End Try

@@ -20,28 +20,28 @@ Partial Public Class New_Purchase_Invoice
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                     ' The quantity is the divisor below. Anything that rounds to 0 skips the line
                     ' update, but the tax steps still run.
-                    Dim i As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If i <> 0 Then
-                        Dim Singlediscount As Double
-                        Dim SingleRate As Double
+                    Dim roundedQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If roundedQty <> 0 Then
+                        Dim discount As Double
+                        Dim unitRate As Double
                         SetRowValue(GridView1, col1discount, ((Convert.ToDouble(TextEdit15.Text.ToString())).ToString()))
-                        SingleRate = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + (Convert.ToDouble(TextEdit15.Text.ToString()))).ToString()
-                        SetRowValue(GridView1, col1rate, SingleRate)
-                        Singlediscount = (Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)))
-                        SetRowValue(GridView1, colTotalDiscount, Singlediscount)
+                        unitRate = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + (Convert.ToDouble(TextEdit15.Text.ToString()))).ToString()
+                        SetRowValue(GridView1, col1rate, unitRate)
+                        discount = (Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)))
+                        SetRowValue(GridView1, colTotalDiscount, discount)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    Dim i As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If i <> 0 Then
-                        Dim Singlediscount As Double
-                        Dim SingleRate As Double
+                    Dim roundedQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If roundedQty <> 0 Then
+                        Dim discount As Double
+                        Dim unitRate As Double
                         SetRowValue(GridView1, colTotalDiscount, (Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2)).ToString())
                         ' This reads back the total discount just stored, so it must follow the
                         ' line above.
-                        SingleRate = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, col1rate, SingleRate)
-                        Singlediscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, col1discount, Singlediscount)
+                        unitRate = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
+                        discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, col1discount, discount)
                     End If
                 End If
 
@@ -109,33 +109,33 @@ Partial Public Class New_Purchase_Invoice
                 ' For example, rate 100, 5% and quantity 10 give a per-unit discount of 5, taxable
                 ' 950 and a total discount of 50.
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    Dim i As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If i <> "0" Then
+                    Dim roundedQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If roundedQty <> "0" Then
                         Dim disc As Double = 0
-                        Dim SingleRate As Double = 0
+                        Dim TaxableAmt As Double = 0
                         disc = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                         SetRowValue(GridView1, col1discount, (disc).ToString())
-                        SingleRate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - ((disc) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, colTaxableValues, SingleRate)
+                        TaxableAmt = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - ((disc) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, colTaxableValues, TaxableAmt)
                         ' The total is built from the per-unit discount already rounded to 2
                         ' places.
-                        Dim singlepricediscount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
-                        SetRowValue(GridView1, colTotalDiscount, singlepricediscount)
+                        Dim discount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
+                        SetRowValue(GridView1, colTotalDiscount, discount)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    Dim i As Integer = GetRowValue(GridView1, colQuantity)
-                    If i <> "0" Then
+                    Dim qty As Integer = GetRowValue(GridView1, colQuantity)
+                    If qty <> "0" Then
                         Dim disc As Double = 0
-                        Dim SingleRate As Double = 0
+                        Dim TaxableAmt As Double = 0
                         disc = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                         SetRowValue(GridView1, colTotalDiscount, (disc).ToString())
-                        SingleRate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - (disc)), 2)
-                        SetRowValue(GridView1, colTaxableValues, SingleRate)
+                        TaxableAmt = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - (disc)), 2)
+                        SetRowValue(GridView1, colTaxableValues, TaxableAmt)
                         ' The per-unit value is rounded separately, so it times the quantity may
                         ' differ from the total. For example, 10 over 3 gives 3.33, and 3 × 3.33 =
                         ' 9.99.
-                        Dim singlepricediscount As Double = Math.Round((disc) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, singlepricediscount)
+                        Dim discount As Double = Math.Round((disc) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, discount)
                     End If
                 End If
 

@@ -11,7 +11,7 @@ Partial Public Class New_Purchase_Invoice
             ' which ends silently and leaves the flyout open.
             If TextEdit14.Text.ToString.Trim <> "" Then
                 Dim i, Qty As Integer
-                Dim Rate, discount, lblsgstvalue, TaxableAmt, InclusivePrice As Double
+                Dim discount, roundedValue, TaxableAmt, InclusivePrice As Double
                 ' Which split is done depends on the focused grid column. Any other column only
                 ' refreshes the taxes and the total.
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
@@ -20,18 +20,18 @@ Partial Public Class New_Purchase_Invoice
                     ' and total below still run in that case.
                     If Qty <> "0" Then
                         discount = 0
-                        lblsgstvalue = 0
+                        roundedValue = 0
                         ' Removes the entered percentage from the taxable value. For example,
                         ' taxable 1100 at 10 gives 1000, so 1/Discount = (1100 - 1000) / 2 = 50
                         ' for Qty 2.
-                        Rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
-                        SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (Rate)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
-                        lblsgstvalue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                        SetRowValue(GridView1, colTotalDiscount, lblsgstvalue)
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
+                        SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (TaxableAmt)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                        roundedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                        SetRowValue(GridView1, colTotalDiscount, roundedValue)
 
                         ' Unit rate is (discount + taxable) / Qty, so the example gives (100 +
                         ' 1100) / 2 = 600. The taxable value itself is not changed here.
-                        InclusivePrice = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - Rate + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        InclusivePrice = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TaxableAmt + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
                         SetRowValue(GridView1, col1rate, (InclusivePrice))
                     End If
 
@@ -56,30 +56,30 @@ Partial Public Class New_Purchase_Invoice
                 End If
 
                 Try
-                    lblsgstvalue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                    roundedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
                     ' Nothing compares as 0 for a Double, so a zero rate writes a zero amount
                     ' instead of keeping the previous value.
-                    If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)) Else SetRowValue(GridView1, colIGSTAmt_, 0.0)
+                    If roundedValue <> Nothing Then SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)) Else SetRowValue(GridView1, colIGSTAmt_, 0.0)
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    lblsgstvalue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
-                    If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
+                    roundedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
+                    If roundedValue <> Nothing Then SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
 
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    lblsgstvalue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
+                    roundedValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If roundedValue <> Nothing Then SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
 
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    lblsgstvalue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
-                    If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
+                    roundedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
+                    If roundedValue <> Nothing Then SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
 
                 Catch ex As Exception
                     TextEdit14.Text = ""
@@ -88,8 +88,8 @@ Partial Public Class New_Purchase_Invoice
                 ' Line total = taxable value + CGST + SGST + IGST + cess. For example, 1100 + 99 +
                 ' 99 + 0 + 0 = 1298.
                 Try
-                    lblsgstvalue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, lblsgstvalue)
+                    roundedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, roundedValue)
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
@@ -124,62 +124,62 @@ Partial Public Class New_Purchase_Invoice
         Dim OldTotal As Object = Nothing
         Try
             If TextEdit7.Text.ToString.Trim <> "" Then
-                Dim Qty, i As Integer
-                Dim DataView As DataRowView
+                Dim Qty, rowHandle As Integer
+                Dim rowView As DataRowView
                 Dim view As DevExpress.XtraGrid.Views.Grid.GridView = GridControl1.FocusedView
-                Dim Amt, lblsgstvalue, InclusivePrice As Double
-                DataView = view.GetRow(view.FocusedRowHandle)
+                Dim Amt, roundedValue, InclusivePrice As Double
+                rowView = view.GetRow(view.FocusedRowHandle)
                 Qty = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
 
                 If Qty <> "0" Then
-                    i = GridView1.GetRowHandle(GridView1.DataRowCount)
+                    rowHandle = GridView1.GetRowHandle(GridView1.DataRowCount)
 
                     ' The typed total is stored first, and the sum further down replaces it.
                     OldTotal = GetRowValue(GridView1, colTotalAmt_)
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
 
                     Dim TaxableAmt As Double = 0
-                    Dim Oneperdiscount As Double = 0
+                    Dim unitRate As Double = 0
                     ' Backs the taxes out of the entered total using the sum of all four rates.
                     ' For example, 1298 with CGST 9 and SGST 9 gives 1298 / 1.18 = 1100.
                     TaxableAmt = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
 
                     ' Unit rate is the per-unit discount plus the taxable value per unit. With
                     ' 1/Discount 50, Qty 2 and taxable 1100 it is (100 + 1100) / 2 = 600.
-                    Oneperdiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + TaxableAmt) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                    unitRate = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + TaxableAmt) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
 
                     ' The taxable value is written as a fixed-point string, and the tax amounts
                     ' below read this stored value back rather than the unrounded TaxableAmt.
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
-                    SetRowValue(GridView1, col1rate, Oneperdiscount.ToString)
-                    Dim TotalAmt As Double
+                    SetRowValue(GridView1, col1rate, unitRate.ToString)
+                    Dim totalDiscount As Double
                     ' The total discount is recomputed from the row's existing per-unit discount,
                     ' which this handler leaves as it was.
-                    TotalAmt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                    totalDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
 
-                    SetRowValue(GridView1, colTotalDiscount, TotalAmt)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                     Try
-                        lblsgstvalue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                        If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2)) Else SetRowValue(GridView1, colIGSTAmt_, 0.0)
+                        roundedValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        If roundedValue <> Nothing Then SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2)) Else SetRowValue(GridView1, colIGSTAmt_, 0.0)
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
                     Try
-                        lblsgstvalue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                        If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
+                        roundedValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                        If roundedValue <> Nothing Then SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
                     Try
-                        lblsgstvalue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                        If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
+                        roundedValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                        If roundedValue <> Nothing Then SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
                     Try
-                        lblsgstvalue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                        If lblsgstvalue <> Nothing Then SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
+                        roundedValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                        If roundedValue <> Nothing Then SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
@@ -188,8 +188,8 @@ Partial Public Class New_Purchase_Invoice
                     ' can differ from it by rounding. For example, 1100 + 99 + 99 gives 1298
                     ' again.
                     Try
-                        lblsgstvalue = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, lblsgstvalue)
+                        roundedValue = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, roundedValue)
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
