@@ -17,20 +17,20 @@ Partial Public Class FrmNewPurchase_Order
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                     Dim qty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
                     If qty <> 0 Then
-                        Dim discount As Double = 0.0, _Total As Double = 0.0
+                        Dim discount As Double = 0.0, lineTotal As Double = 0.0
 
                         ' Example: rate 250 and 10 give a per-unit discount of 25.00. With qty 4
                         ' the taxable value is 1000 - 100 = 900.00 and the total discount is
                         ' 100.00.
                         discount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString())) / CDbl(100)), 2)
                         SetRowValue(GridView1, col1discount, discount.ToString())
-                        Dim _taxableValue As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)))), 2)
-                        SetRowValue(GridView1, colTaxableValues, _taxableValue)
+                        Dim TaxableAmt As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)))), 2)
+                        SetRowValue(GridView1, colTaxableValues, TaxableAmt)
 
                         ' This reads col1discount back from the grid, so it uses the per-unit
                         ' value written just above.
-                        Dim _ToTaldiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                        SetRowValue(GridView1, colTotalDiscount, _ToTaldiscount)
+                        Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                        SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
@@ -38,18 +38,18 @@ Partial Public Class FrmNewPurchase_Order
                     ' A zero quantity skips this branch, so the per-unit split below never divides
                     ' by zero.
                     If qty <> 0 Then
-                        Dim _ToTaldiscount As Double = 0.0, _Total As Double = 0.0
+                        Dim totalDiscount As Double = 0.0, lineTotal As Double = 0.0
                         ' The percentage is taken of the line amount (rate times quantity). Example:
                         ' rate 250, 10% and qty 4 give a total discount of 100.00, a taxable value
                         ' of 900.00 and 25.00 per unit.
-                        _ToTaldiscount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString()) / (100))), 2)
-                        SetRowValue(GridView1, colTotalDiscount, _ToTaldiscount.ToString())
+                        totalDiscount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString()) / (100))), 2)
+                        SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString())
 
-                        Dim _taxableValue As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - _ToTaldiscount), 2)
-                        SetRowValue(GridView1, colTaxableValues, _taxableValue)
+                        Dim TaxableAmt As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - totalDiscount), 2)
+                        SetRowValue(GridView1, colTaxableValues, TaxableAmt)
 
-                        Dim _Discount As Double = Math.Round(((_ToTaldiscount) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, col1discount, _Discount)
+                        Dim discount As Double = Math.Round(((totalDiscount) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, col1discount, discount)
 
                     End If
                 End If
@@ -59,17 +59,17 @@ Partial Public Class FrmNewPurchase_Order
                 ' failure only clears the input box. A zero rate skips the write, and that amount
                 ' column keeps its previous value.
                 Try
-                    Dim _IGST As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                    If _IGST <> 0 Then
+                    Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                    If igstRate <> 0 Then
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / CDbl(100)), 2))
                     End If
                 Catch ex As Exception
                     TextEdit13.Text = ""
                 End Try
                 Try
-                    Dim _CGST As Double
-                    _CGST = Convert.ToDouble(GetRowValue(GridView1, colCGST))
-                    If _CGST <> 0 Then
+                    Dim cgstRate As Double
+                    cgstRate = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                    If cgstRate <> 0 Then
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / CDbl(100)), 2))
 
                     End If
@@ -77,10 +77,10 @@ Partial Public Class FrmNewPurchase_Order
                     TextEdit13.Text = ""
                 End Try
                 Try
-                    Dim _SGST As Double
+                    Dim sgstRate As Double
                     ' A cell value that cannot convert throws here and is caught below.
-                    _SGST = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
-                    If _SGST <> 0 Then
+                    sgstRate = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
+                    If sgstRate <> 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / CDbl(100)), 2))
 
                     End If
@@ -89,9 +89,9 @@ Partial Public Class FrmNewPurchase_Order
                 End Try
 
                 Try
-                    Dim _cess As Double
-                    _cess = Convert.ToDouble(GetRowValue(GridView1, colCESS))
-                    If _cess <> 0 Then
+                    Dim cessRate As Double
+                    cessRate = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                    If cessRate <> 0 Then
                         SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / CDbl(100)), 2))
                     End If
                 Catch ex As Exception
@@ -100,8 +100,8 @@ Partial Public Class FrmNewPurchase_Order
                 Try
                     ' The total reads all four amount columns back from the row, so it must run
                     ' after every tax block.
-                    Dim _Total As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, _Total)
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit13.Text = ""
                 End Try
@@ -129,39 +129,39 @@ Partial Public Class FrmNewPurchase_Order
                     Dim qty As Integer = GetRowValue(GridView1, colQuantity)
                     If qty <> 0 Then
 
-                        Dim _tax As Double = 0.0, _Total As Double = 0.0
+                        Dim TaxableAmt As Double = 0.0, lineTotal As Double = 0.0
                         ' Example: a taxable value of 1100 at 10% gives a base of 1000.00. With
                         ' qty 4 the per-unit discount is 25, the total discount 100.00 and the
                         ' rate (100 + 1100) / 4 = 300.00.
-                        _tax = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / ((1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / ((1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
                         ' The per-unit discount is stored unrounded; only the total derived from
                         ' it is rounded.
-                        SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - _tax) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
-                        Dim _Discount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                        SetRowValue(GridView1, colTotalDiscount, _Discount)
+                        SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TaxableAmt) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                        Dim discount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                        SetRowValue(GridView1, colTotalDiscount, discount)
 
-                        Dim _taxableValue As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - _tax + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1rate, _taxableValue)
+                        Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TaxableAmt + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                     Dim qty As Integer = GetRowValue(GridView1, colQuantity)
                     If qty <> 0 Then
 
-                        Dim discount As Double = 0.0, _Total As Double = 0.0
-                        Dim discount1 As Double
+                        Dim TaxableAmt As Double = 0.0, lineTotal As Double = 0.0
+                        Dim discount As Double
 
                         ' This is the same back-calculation as the per-unit branch, and with the
                         ' same figures it gives 100 total, 25.00 per unit and a rate of 300.00.
                         ' The total discount is stored unrounded, as text.
-                        discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / ((1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
-                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discount).ToString())
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / ((1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
+                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TaxableAmt).ToString())
 
-                        discount1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, discount1)
+                        discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, discount)
 
-                        Dim _taxableValue As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1rate, _taxableValue)
+                        Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
 
                     End If
                 End If
@@ -169,17 +169,17 @@ Partial Public Class FrmNewPurchase_Order
                 ' These use the taxable value the row already had, since this handler never
                 ' changes it.
                 Try
-                    Dim _IGST As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                    If _IGST <> 0 Then
+                    Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                    If igstRate <> 0 Then
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / CDbl(100)), 2))
                     End If
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    Dim _CGST As Double
-                    _CGST = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
-                    If _CGST <> 0 Then
+                    Dim cgstRate As Double
+                    cgstRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
+                    If cgstRate <> 0 Then
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / CDbl(100)), 2))
 
                     End If
@@ -187,9 +187,9 @@ Partial Public Class FrmNewPurchase_Order
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    Dim _SGST As Double
-                    _SGST = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If _SGST <> 0 Then
+                    Dim sgstRate As Double
+                    sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If sgstRate <> 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / CDbl(100)), 2))
                     End If
                 Catch ex As Exception
@@ -197,9 +197,9 @@ Partial Public Class FrmNewPurchase_Order
                 End Try
 
                 Try
-                    Dim _cess As Double
-                    _cess = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
-                    If _cess <> 0 Then
+                    Dim cessRate As Double
+                    cessRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
+                    If cessRate <> 0 Then
                         SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / CDbl(100)), 2))
 
                     End If
@@ -207,9 +207,9 @@ Partial Public Class FrmNewPurchase_Order
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    Dim _Total As Double
-                    _Total = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, _Total)
+                    Dim lineTotal As Double
+                    lineTotal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try

@@ -17,10 +17,10 @@ Partial Public Class FrmNewPurchase_Order
             If TextEdit7.Text.ToString().Trim() <> "" Then
                 Dim View1 As GridView = GridControl1.FocusedView
                 Dim row As DataRowView = View1.GetRow(View1.FocusedRowHandle)
-                Dim quantiy As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim Qty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 ' A zero quantity skips the whole update without a message and leaves the panel
                 ' open. This guard also prevents the division by quantity below.
-                If quantiy <> "0" Then
+                If Qty <> "0" Then
                     Dim intRowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
                     ' This holds the typed total only until the total is rebuilt from the rounded
                     ' parts further down, so the final figure can differ from the typed one by
@@ -28,28 +28,28 @@ Partial Public Class FrmNewPurchase_Order
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
 
                     Dim taxableAmt As Double = 0
-                    Dim salesrate As Double = 0
+                    Dim unitRate As Double = 0
                     ' Strips CESS, IGST, SGST and CGST out of the total at their combined
                     ' percentage. For example, 1180 at CGST 9 and SGST 9 gives 1180 / 1.18 = 1000.
                     taxableAmt = (Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
                     ' The rate is the taxable value plus the line discount, spread over the
                     ' quantity. For example, taxable 1000, quantity 4 and per-unit discount 5 give
                     ' (20 + 1000) / 4 = 255.
-                    salesrate = Math.Round(((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + taxableAmt))) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                    unitRate = Math.Round(((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + taxableAmt))) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
 
                     ' The tax amounts below read "Taxable Values" back from the grid, so this
                     ' write must come before them.
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableAmt).ToString("F"))
-                    SetRowValue(GridView1, col1rate, salesrate.ToString())
-                    Dim amountdis As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                    SetRowValue(GridView1, colTotalDiscount, amountdis)
+                    SetRowValue(GridView1, col1rate, unitRate.ToString())
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
-                    Dim IGSTVlue As Double
+                    Dim igstRate As Double
                     Try
-                        IGSTVlue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
                         ' Nothing compares as 0 for a Double, so the amount is written only for a
                         ' non-zero rate. A zero rate leaves the cell's earlier amount in place.
-                        If IGSTVlue <> Nothing Then
+                        If igstRate <> Nothing Then
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -57,28 +57,28 @@ Partial Public Class FrmNewPurchase_Order
                         ' steps.
                         TextEdit7.Text = ""
                     End Try
-                    Dim CGSTValue As Double
+                    Dim cgstRate As Double
                     Try
-                        CGSTValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                        If CGSTValue <> Nothing Then
+                        cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                        If cgstRate <> Nothing Then
                             SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                         End If
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
-                    Dim SGSTValue As Double
+                    Dim sgstRate As Double
                     Try
-                        SGSTValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                        If SGSTValue <> Nothing Then
+                        sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                        If sgstRate <> Nothing Then
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                         End If
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
-                    Dim CESSValue As Double
+                    Dim cessRate As Double
                     Try
-                        CESSValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                        If CESSValue <> Nothing Then
+                        cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                        If cessRate <> Nothing Then
                             SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -89,8 +89,8 @@ Partial Public Class FrmNewPurchase_Order
                     Try
                         ' Sums the cells just written, so it must stay after all four tax amount
                         ' steps.
-                        Dim totalamt As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, totalamt)
+                        Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, lineTotal)
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
@@ -119,9 +119,9 @@ Partial Public Class FrmNewPurchase_Order
             ' Both boxes must be filled and not exactly "0". A zero quantity would divide by zero
             ' in the discount step.
             If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim()) <> 0 Then
-                ' Despite its name, this is the gross line value before discount, quantity times
+                ' This is the gross line value before discount, quantity times
                 ' unit rate.
-                Dim salesrate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 ' Quantity is written first because the line-discount step reads it back from the
                 ' grid. The total is read before it, so a total that is no number writes nothing.
                 Dim enteredTotal As Double = Convert.ToDouble(TextEdit8.Text.ToString())
@@ -129,7 +129,6 @@ Partial Public Class FrmNewPurchase_Order
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredTotal, 2))
 
                 Dim taxableAmt As Double = 0
-                Dim totaldiscount As Double = 0
                 ' Unlike the amount-only path, the taxable value is rounded to 2 places before the
                 ' discount is derived from it.
                 taxableAmt = Math.Round((Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
@@ -138,27 +137,27 @@ Partial Public Class FrmNewPurchase_Order
                 ' The per-unit discount is the gap between gross value and taxable value, spread
                 ' over the quantity. For example, quantity 4 at rate 255 gives 1020, and with
                 ' taxable 1000 that is (1020 - 1000) / 4 = 5.
-                SetRowValue(GridView1, col1discount, Math.Round((salesrate - taxableAmt) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - taxableAmt) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
                 ' Reads back the per-unit discount written just above, so these two steps must
                 ' stay in this order.
-                Dim amountdis As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, colTotalDiscount, amountdis)
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
-                Dim IGSTVlue As Double
+                Dim igstRate As Double
                 Try
 
-                    IGSTVlue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                    If IGSTVlue <> Nothing Then
+                    igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    If igstRate <> Nothing Then
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim CGSTValue As Double
+                Dim cgstRate As Double
                 Try
-                    CGSTValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If CGSTValue <> Nothing Then
+                    cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If cgstRate <> Nothing Then
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -167,10 +166,10 @@ Partial Public Class FrmNewPurchase_Order
 
                 End Try
 
-                Dim SGSTValue As Double
+                Dim sgstRate As Double
                 Try
-                    SGSTValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If SGSTValue <> Nothing Then
+                    sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If sgstRate <> Nothing Then
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -178,10 +177,10 @@ Partial Public Class FrmNewPurchase_Order
                     TextEdit9.Text = ""
 
                 End Try
-                Dim CESSValue As Double
+                Dim cessRate As Double
                 Try
-                    CESSValue = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If CESSValue <> Nothing Then
+                    cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If cessRate <> Nothing Then
                         SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -192,8 +191,8 @@ Partial Public Class FrmNewPurchase_Order
 
                 'set toatal amt within grid
                 Try
-                    Dim totalamt As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, totalamt)
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""

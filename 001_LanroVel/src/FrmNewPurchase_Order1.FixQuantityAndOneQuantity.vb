@@ -20,25 +20,25 @@ Partial Public Class FrmNewPurchase_Order1
                     ' This provisional total stays in the row if the recomputation at the end
                     ' fails.
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredBillAmt, 2))
-                    Dim TotalTaxAmt As Double = 0.0
-                    Dim Totallnamt As Double = 0.0
+                    Dim TaxableAmt As Double = 0.0
+                    Dim discount As Double = 0.0
                     ' The bill amount is taken as tax-inclusive, so the taxable value is backed
                     ' out by dividing by dratenex the summed rates. For example, a bill of 1180
                     ' with rates totalling 18 gives 1180 / 1.18 = 1000.
-                    TotalTaxAmt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TotalTaxAmt).ToString("F"))
+                    TaxableAmt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
                     SetRowValue(GridView1, col1rate, Math.Round(enteredRate, 2))
                     ' The discount is the entered rate minus the taxable value just stored. For
                     ' example, a rate of 1200 against a taxable value of 1000 gives 200.
-                    Totallnamt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    SetRowValue(GridView1, col1discount, Totallnamt)
-                    SetRowValue(GridView1, colTotalDiscount, Totallnamt)
+                    discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, discount)
+                    SetRowValue(GridView1, colTotalDiscount, discount)
                     ' Each tax is computed in its own Try, so one failure only clears the inputs
                     ' and the remaining taxes are still written.
                     Try
-                        Dim IGSTAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        Dim igstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
 
-                        If IGSTAmt <> 0 Then
+                        If igstRate <> 0 Then
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                         End If
 
@@ -51,9 +51,9 @@ Partial Public Class FrmNewPurchase_Order1
 
 
                     Try
-                        Dim CGSTAmt As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
+                        Dim cgstRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
 
-                        If CGSTAmt <> 0 Then
+                        If cgstRate <> 0 Then
                             SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                         End If
 
@@ -64,9 +64,9 @@ Partial Public Class FrmNewPurchase_Order1
                     End Try
 
                     Try
-                        Dim SGSTAmt As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                        Dim sgstRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
 
-                        If SGSTAmt <> 0 Then
+                        If sgstRate <> 0 Then
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -77,9 +77,9 @@ Partial Public Class FrmNewPurchase_Order1
 
 
                     Try
-                        Dim CESSAmt As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
+                        Dim cessRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
 
-                        If CESSAmt <> 0 Then
+                        If cessRate <> 0 Then
                             SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                         End If
 
@@ -92,9 +92,9 @@ Partial Public Class FrmNewPurchase_Order1
                     Try
                         ' Each tax amount is read back from the row. An amount skipped above
                         ' because its rate is zero adds whatever the row already held.
-                        Dim ttlAmt As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
 
-                        SetRowValue(GridView1, colTotalAmt_, ttlAmt)
+                        SetRowValue(GridView1, colTotalAmt_, lineTotal)
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""
@@ -133,30 +133,30 @@ Partial Public Class FrmNewPurchase_Order1
             ' per-unit discount.
             If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' This uses the row's existing 1/Rate, read before any cell in the row is changed.
-                Dim nettotal As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
                 Dim enteredTotal As Double = Convert.ToDouble(TextEdit8.Text.ToString)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredTotal, 2))
-                Dim TotalTaxAmt As Double = 0.0
+                Dim TaxableAmt As Double = 0.0
                 Dim Totallnamt As Double = 0.0
                 ' The taxable value is backed out of the tax-inclusive total and rounded to two
                 ' places. For example, 1180 with rates totalling 18 gives 1000.
-                TotalTaxAmt = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TotalTaxAmt).ToString("F"))
+                TaxableAmt = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
                 ' The per-unit discount is the gap between list value and taxable value, spread
                 ' over the quantity. For example, quantity 10 at rate 120 gives 1200, and (1200 -
                 ' 1000) / 10 = 20.
-                SetRowValue(GridView1, col1discount, Math.Round((nettotal - TotalTaxAmt) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - TaxableAmt) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
 
                 ' This reads back the quantity and per-unit discount just written. For example, 10
                 ' × 20 = 200.
-                Dim Totaldisamt As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, colTotalDiscount, Totaldisamt)
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 Try
-                    Dim IGSTAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    Dim igstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
 
-                    If IGSTAmt <> 0 Then
+                    If igstRate <> 0 Then
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                     End If
 
@@ -168,9 +168,9 @@ Partial Public Class FrmNewPurchase_Order1
 
 
                 Try
-                    Dim CGSTAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    Dim cgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
 
-                    If CGSTAmt <> 0 Then
+                    If cgstRate <> 0 Then
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     End If
 
@@ -180,9 +180,9 @@ Partial Public Class FrmNewPurchase_Order1
                 End Try
 
                 Try
-                    Dim SGSTAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    Dim sgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
 
-                    If SGSTAmt <> 0 Then
+                    If sgstRate <> 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -192,9 +192,9 @@ Partial Public Class FrmNewPurchase_Order1
 
 
                 Try
-                    Dim CESSAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    Dim cessRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
 
-                    If CESSAmt <> 0 Then
+                    If cessRate <> 0 Then
                         SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
 
@@ -206,9 +206,9 @@ Partial Public Class FrmNewPurchase_Order1
                 Try
                     ' Taxes skipped for a zero rate contribute the row's existing amount to this
                     ' sum.
-                    Dim ttlAmt As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
 
-                    SetRowValue(GridView1, colTotalAmt_, ttlAmt)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""

@@ -7,32 +7,32 @@ Partial Public Class New_Purchase_Invoice
 
             If Not TextEdit8.Text.Trim = "" And Not TextEdit9.Text.Trim = "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
 
-                Dim rate As Double
-                Dim rated As Double
+                Dim grossValue As Double
+                Dim totalDiscount As Double
                 ' Gross value of the entered quantity at the row's current per-unit rate. For
                 ' example, 10 × 110 = 1100.00. The rate column is not changed by this handler.
-                rate = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Rate")), 2)
-                Dim dd As Double = 0
+                grossValue = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim TaxableAmt As Double = 0
                 ' Backs tax out of the tax-inclusive bill amount: bill / (1 + sum of the four tax
                 ' rates / 100). For example, 1180 with CGST 9 and SGST 9 gives 1180 / 1.18 =
                 ' 1000.00.
-                dd = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
+                TaxableAmt = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
                 Call SetRowValue(Me.GridView1, colQuantity, TextEdit9.Text.ToString)
 
                 Call SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
-                Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(dd).ToString("F"))
+                Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
                 ' Per-unit discount is the gross value at the current rate minus the taxable
                 ' value, spread over the quantity. For example, (1100 − 1000) / 10 = 10.00.
-                Call SetRowValue(Me.GridView1, col1discount, Math.Round((rate - dd) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
-                rated = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Discount")), 2)
-                Call SetRowValue(Me.GridView1, colTotalDiscount, rated)
+                Call SetRowValue(Me.GridView1, col1discount, Math.Round((grossValue - TaxableAmt) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
+                totalDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Discount")), 2)
+                Call SetRowValue(Me.GridView1, colTotalDiscount, totalDiscount)
 
-                Dim Val As Double
+                Dim taxRate As Double
                 Try
-                    Val = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST"), 2)
+                    taxRate = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST"), 2)
                     ' A zero rate skips the write, so the row keeps whatever amount this column
                     ' already held.
-                    If Not Val = 0R Then
+                    If Not taxRate = 0R Then
                         Call SetRowValue(Me.GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST")) / 100), 2))
                     End If
                 Catch ex As Exception
@@ -41,8 +41,8 @@ Partial Public Class New_Purchase_Invoice
                 End Try
 
                 Try
-                    Val = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"), 2)
-                    If Not Val = 0R Then
+                    taxRate = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"), 2)
+                    If Not taxRate = 0R Then
                         Call SetRowValue(Me.GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST")) / 100), 2))
                     End If
                 Catch ex As Exception
@@ -51,8 +51,8 @@ Partial Public Class New_Purchase_Invoice
                 End Try
 
                 Try
-                    Val = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST"), 2)
-                    If Not Val = 0R Then
+                    taxRate = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST"), 2)
+                    If Not taxRate = 0R Then
                         Call SetRowValue(Me.GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")) / 100), 2))
                     End If
                 Catch ex As Exception
@@ -61,8 +61,8 @@ Partial Public Class New_Purchase_Invoice
                 End Try
 
                 Try
-                    Val = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS"), 2)
-                    If Not Val = 0R Then
+                    taxRate = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS"), 2)
+                    If Not taxRate = 0R Then
                         Call SetRowValue(Me.GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")) / 100), 2))
                     End If
                 Catch ex As Exception
@@ -71,9 +71,9 @@ Partial Public Class New_Purchase_Invoice
                 End Try
 
                 Try
-                    Dim ccc As Double
-                    ccc = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    Call SetRowValue(Me.GridView1, colTotalAmt_, ccc)
+                    Dim lineTotal As Double
+                    lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    Call SetRowValue(Me.GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
@@ -106,25 +106,25 @@ Partial Public Class New_Purchase_Invoice
                 QTY = Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Quantity")
                 If Not QTY = "0" Then
 
-                    Dim Dis As Double
-                    Dim ddd As Double = 0
-                    ddd = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))) / 100))
+                    Dim discount As Double
+                    Dim TaxableAmt As Double = 0
+                    TaxableAmt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))) / 100))
                     Call SetRowValue(Me.GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
 
                     ' Quantity is forced to 1, so the bill amount and rate describe one unit.
                     Call SetRowValue(Me.GridView1, colQuantity, "1")
                     Call SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
-                    Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(ddd).ToString("F"))
+                    Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
 
-                    Dis = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    Call SetRowValue(Me.GridView1, col1discount, Dis)
+                    discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    Call SetRowValue(Me.GridView1, col1discount, discount)
                     ' With quantity 1, the total discount equals the per-unit discount.
-                    Call SetRowValue(Me.GridView1, colTotalDiscount, Dis)
+                    Call SetRowValue(Me.GridView1, colTotalDiscount, discount)
 
-                    Dim Val As Double
+                    Dim taxRate As Double
                     Try
-                        Val = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST"), 2)
-                        If Not Val = 0R Then
+                        taxRate = Math.Round(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST"), 2)
+                        If Not taxRate = 0R Then
                             Call SetRowValue(Me.GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST")) / 100), 2))
                         End If
                     Catch ex As Exception
@@ -134,8 +134,8 @@ Partial Public Class New_Purchase_Invoice
                     End Try
 
                     Try
-                        Val = GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST")
-                        If Not Val = 0R Then
+                        taxRate = GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST")
+                        If Not taxRate = 0R Then
                             Call SetRowValue(Me.GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST")) / 100), 2))
                         End If
                     Catch ex As Exception
@@ -145,8 +145,8 @@ Partial Public Class New_Purchase_Invoice
                     End Try
 
                     Try
-                        Val = GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")
-                        If Not Val = 0R Then
+                        taxRate = GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")
+                        If Not taxRate = 0R Then
                             Call SetRowValue(Me.GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST")) / 100), 2))
                         End If
                     Catch ex As Exception
@@ -156,8 +156,8 @@ Partial Public Class New_Purchase_Invoice
                     End Try
 
                     Try
-                        Val = GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")
-                        If Not Val = 0R Then
+                        taxRate = GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")
+                        If Not taxRate = 0R Then
                             Call SetRowValue(Me.GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS")) / 100), 2))
                         End If
                     Catch ex As Exception
@@ -167,9 +167,9 @@ Partial Public Class New_Purchase_Invoice
                     End Try
 
                     Try
-                        Dim ccc As Double
-                        ccc = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        Call SetRowValue(Me.GridView1, colTotalAmt_, ccc)
+                        Dim lineTotal As Double
+                        lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        Call SetRowValue(Me.GridView1, colTotalAmt_, lineTotal)
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""

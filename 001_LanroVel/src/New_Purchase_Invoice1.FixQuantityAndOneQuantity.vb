@@ -26,29 +26,29 @@ Partial Public Class New_Purchase_Invoice1
             If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' Gross value before discount is quantity times the unit rate, e.g. 2 x 60 =
                 ' 120.00. This is the base the per-unit discount is taken from.
-                Dim tv As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                Dim sub_tot As Double = 0.0
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim TaxableAmt As Double = 0.0
                 Dim rate As Double = 0.0
                 ' Backs tax out of the typed total using the combined rate of all four taxes. For
                 ' example, 118 / (1 + 18 / 100) = 100.00.
-                sub_tot = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                TaxableAmt = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(sub_tot).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
                 ' Per-unit discount spreads the gap between gross value and taxable value over the
                 ' quantity, e.g. (120 - 100) / 2 = 10.00. The zero check above keeps this divisor
                 ' from being "0".
-                SetRowValue(GridView1, col1discount, Math.Round(((tv - sub_tot) / Convert.ToDouble(TextEdit9.Text.ToString)), 2))
+                SetRowValue(GridView1, col1discount, Math.Round(((grossValue - TaxableAmt) / Convert.ToDouble(TextEdit9.Text.ToString)), 2))
                 ' Reads Quantity and 1/Discount back from the row, so the two writes above must
                 ' land on the focused row before this line.
-                Dim tota As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)
-                SetRowValue(GridView1, colTotalDiscount, CDbl(tota))
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)
+                SetRowValue(GridView1, colTotalDiscount, CDbl(totalDiscount))
                 ' Each tax has its own Try, so a failure clears the input boxes but the remaining
                 ' taxes are still attempted. A zero rate leaves that amount column as it was.
                 Try
-                    Dim CESS_Val As Double
-                    CESS_Val = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                    If CESS_Val = 0 Then
+                    Dim taxRate As Double
+                    taxRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    If taxRate = 0 Then
 
                     Else
                         ' Tax amount is the stored taxable value times the rate, e.g. 100.00 x 9 /
@@ -60,9 +60,9 @@ Partial Public Class New_Purchase_Invoice1
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim CESS_Val As Double
-                    CESS_Val = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If CESS_Val = 0 Then
+                    Dim taxRate As Double
+                    taxRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If taxRate = 0 Then
 
                     Else
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2))
@@ -72,9 +72,9 @@ Partial Public Class New_Purchase_Invoice1
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim CESS_Val As Double
-                    CESS_Val = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If CESS_Val = 0 Then
+                    Dim taxRate As Double
+                    taxRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If taxRate = 0 Then
 
                     Else
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) / 100), 2))
@@ -84,9 +84,9 @@ Partial Public Class New_Purchase_Invoice1
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim CESS_Val As Double
-                    CESS_Val = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If CESS_Val = 0 Then
+                    Dim taxRate As Double
+                    taxRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If taxRate = 0 Then
 
                     Else
                         SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) / 100), 2))
@@ -100,8 +100,8 @@ Partial Public Class New_Purchase_Invoice1
                 ' by a paisa. Any amount left untouched for a zero-rate tax still enters this sum.
                 Try
 
-                    Dim total As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_"))) + (Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")))) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_"))), 2)
-                    SetRowValue(GridView1, colTotalAmt_, CDbl(total))
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_"))) + (Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")))) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_"))), 2)
+                    SetRowValue(GridView1, colTotalAmt_, CDbl(lineTotal))
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
@@ -134,32 +134,32 @@ Partial Public Class New_Purchase_Invoice1
                 If totalqty = "0" Then
 
                 Else
-                    Dim sub_tot As Double = 0.0
+                    Dim TaxableAmt As Double = 0.0
                     Dim rate As Double = 0.0
                     ' Unlike the quantity path, the taxable value is not rounded here. It is only
                     ' formatted to two decimals when stored. For example, 118 / 1.18 = 100.00.
-                    sub_tot = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    TaxableAmt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
                     Dim rateVal As Double = Convert.ToDouble(txtRate.Text.ToString)
                     ' Quantity is forced to 1, so the per-unit and total discount below are the
                     ' same figure.
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(sub_tot).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
                     ' The typed rate is stored first because the discount below reads it back from
                     ' the row.
                     SetRowValue(GridView1, col1rate, Math.Round(rateVal, 2))
                     ' Discount is the stored rate minus the stored taxable value, e.g. 110.00 -
                     ' 100.00 = 10.00.
-                    Dim totdis As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))), 2)
-                    SetRowValue(GridView1, col1discount, CDbl(totdis))
-                    SetRowValue(GridView1, colTotalDiscount, CDbl(totdis))
+                    Dim discount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))), 2)
+                    SetRowValue(GridView1, col1discount, CDbl(discount))
+                    SetRowValue(GridView1, colTotalDiscount, CDbl(discount))
                     ' As in the quantity path, each tax is isolated: a failure clears the three
                     ' inputs and the rest still run. A zero rate leaves its amount column
                     ' unchanged.
                     Try
-                        Dim CESS_Val As Double
-                        CESS_Val = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                        If CESS_Val = 0 Then
+                        Dim taxRate As Double
+                        taxRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        If taxRate = 0 Then
 
                         Else
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) / 100), 2))
@@ -170,9 +170,9 @@ Partial Public Class New_Purchase_Invoice1
                         txtDis.Text = ""
                     End Try
                     Try
-                        Dim CESS_Val As Double
-                        CESS_Val = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
-                        If CESS_Val = 0 Then
+                        Dim taxRate As Double
+                        taxRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
+                        If taxRate = 0 Then
 
                         Else
                             SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2))
@@ -183,9 +183,9 @@ Partial Public Class New_Purchase_Invoice1
                         txtDis.Text = ""
                     End Try
                     Try
-                        Dim CESS_Val As Double
-                        CESS_Val = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                        If CESS_Val = 0 Then
+                        Dim taxRate As Double
+                        taxRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                        If taxRate = 0 Then
 
                         Else
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) / 100), 2))
@@ -196,9 +196,9 @@ Partial Public Class New_Purchase_Invoice1
                         txtDis.Text = ""
                     End Try
                     Try
-                        Dim CESS_Val As Double
-                        CESS_Val = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
-                        If CESS_Val = 0 Then
+                        Dim taxRate As Double
+                        taxRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
+                        If taxRate = 0 Then
 
                         Else
                             SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) / 100), 2))
@@ -211,8 +211,8 @@ Partial Public Class New_Purchase_Invoice1
                     ' Line total is recomputed from the stored cells and replaces the bill amount
                     ' written at the start.
                     Try
-                        Dim total As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_"))) + (Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")))) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_"))), 2)
-                        SetRowValue(GridView1, colTotalAmt_, CDbl(total))
+                        Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_"))) + (Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")))) + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_"))), 2)
+                        SetRowValue(GridView1, colTotalAmt_, CDbl(lineTotal))
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""
