@@ -14,19 +14,19 @@ Partial Public Class New_Purchase_Invoice1
         deletingbusinessbalance()
         If Question("Dear sir, If you're sure this person had given you money, then may i add debit to him?") = True Then
 
-            Dim asals As New DataClasses1DataContext()
+            Dim db As New DataClasses1DataContext()
             ' This looks up the supplier's latest ledger row for this company. The supplier is
             ' identified by the numeric value of TextEdit2.
-            Dim asll = From i In asals.Business_Balance_Ledgers Where Val(TextEdit2.EditValue) = i.Identy And i.Company_Code = _CompanyCode
-            Dim aslg = asll.OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-            If aslg Is Nothing = False Then
+            Dim supplierLedgers = From i In db.Business_Balance_Ledgers Where Val(TextEdit2.EditValue) = i.Identy And i.Company_Code = _CompanyCode
+            Dim lastLedger = supplierLedgers.OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+            If lastLedger Is Nothing = False Then
 
                 ' The new closing balance is the party's latest closing balance minus the refund.
                 ' For example, 5000 minus 1200 gives 3800. If the party has no earlier ledger row,
                 ' no refund entry is written.
-                Dim BLL As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Payment Get Back", .Note = totalamount.ToString & " Rupees get back", .Debit = totalamount, .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = Val(TextEdit2.EditValue), .Closing_Balance = aslg.Closing_Balance + (-totalamount)}
-                asals.Business_Balance_Ledgers.InsertOnSubmit(BLL)
-                asals.SubmitChanges()
+                Dim ledgerRow As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Payment Get Back", .Note = totalamount.ToString & " Rupees get back", .Debit = totalamount, .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = Val(TextEdit2.EditValue), .Closing_Balance = lastLedger.Closing_Balance + (-totalamount)}
+                db.Business_Balance_Ledgers.InsertOnSubmit(ledgerRow)
+                db.SubmitChanges()
             End If
         End If
         ' Each save is caught separately, so a failed invoice update still lets the item list save
@@ -112,35 +112,35 @@ Partial Public Class New_Purchase_Invoice1
 
                     ' Quantity is rounded to whole units before the zero test. This keeps the
                     ' divisions below from running with a quantity under 0.5.
-                    Dim abc As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If abc <> 0 Then
+                    Dim roundedQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If roundedQty <> 0 Then
 
                         SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
-                        Dim bcd As Double
+                        Dim unitRate As Double
                         ' In this path the taxable value stays as it is and the rate is rebuilt as
                         ' taxable per unit plus the discount. For example, taxable 900, quantity
                         ' 10 and discount 10 give rate 100 and total discount 100.
-                        bcd = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                        SetRowValue(GridView1, col1rate, bcd)
-                        Dim total As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) _
+                        unitRate = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                        SetRowValue(GridView1, col1rate, unitRate)
+                        Dim discount As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) _
                                           * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                        SetRowValue(GridView1, colTotalDiscount, total)
+                        SetRowValue(GridView1, colTotalDiscount, discount)
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                    Dim abc As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If abc <> 0 Then
+                    Dim roundedQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If roundedQty <> 0 Then
 
                         SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
                         ' The rate becomes taxable plus the total discount, divided by quantity.
                         ' For example, taxable 900, discount 100 and quantity 10 give rate 100 and
                         ' a per-unit discount of 10.
-                        Dim doct As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1rate, doct)
+                        Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
 
-                        Dim one As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, one)
+                        Dim discount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, discount)
 
                     End If
                 End If
@@ -148,9 +148,9 @@ Partial Public Class New_Purchase_Invoice1
                 ' rest. A zero rate leaves that tax amount unchanged. For example, taxable 900 at
                 ' 9 % gives 81.00.
                 Try
-                    Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                    Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
 
-                    If tot <> "0" Then
+                    If igstRate <> "0" Then
 
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2))
                     End If
@@ -159,8 +159,8 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    Dim cgst As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
-                    If cgst <> "0" Then
+                    Dim cgstRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                    If cgstRate <> "0" Then
 
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2))
                     End If
@@ -169,8 +169,8 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    Dim sgst As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                    If sgst <> "0" Then
+                    Dim sgstRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                    If sgstRate <> "0" Then
 
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2))
                     End If
@@ -179,8 +179,8 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    Dim cess As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
-                    If cess <> "0" Then
+                    Dim cessRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                    If cessRate <> "0" Then
 
                         SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2))
                     End If
@@ -192,8 +192,8 @@ Partial Public Class New_Purchase_Invoice1
                     ' The line total is taxable value plus the CGST, SGST, IGST and CESS amounts.
                     ' For example, 900 plus 81 plus 81 gives 1062.00. It must run after every tax
                     ' amount has been refreshed.
-                    Dim totamt As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, totamt)
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit15.Text = ""
                 End Try
@@ -217,49 +217,49 @@ Partial Public Class New_Purchase_Invoice1
 
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                    Dim abc As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                    If abc <> "0" Then
+                    Dim roundedQty As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                    If roundedQty <> "0" Then
 
-                        Dim one As Double = 0
-                        Dim tot As Double = 0
-                        one = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
-                        SetRowValue(GridView1, col1discount, one.ToString)
+                        Dim disc As Double = 0
+                        Dim TaxableAmt As Double = 0
+                        disc = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                        SetRowValue(GridView1, col1discount, disc.ToString)
                         ' In this path the rate stays as it is and the taxable value is rebuilt.
                         ' For example, rate 100, 10 % and quantity 10 give a per-unit discount of
                         ' 10, taxable 900 and total discount 100.
-                        tot = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - one * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, colTaxableValues, tot)
-                        Dim total As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                        SetRowValue(GridView1, colTotalDiscount, total)
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - disc * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, colTaxableValues, TaxableAmt)
+                        Dim discount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                        SetRowValue(GridView1, colTotalDiscount, discount)
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
                     ' Quantity is read as an Integer here. A quantity that rounds to 0 skips the
                     ' discount entirely.
-                    Dim abc As Integer = GetRowValue(GridView1, colQuantity)
-                    If abc <> "0" Then
+                    Dim qty As Integer = GetRowValue(GridView1, colQuantity)
+                    If qty <> "0" Then
 
-                        Dim total As Double = 0
-                        Dim taxable As Double = 0
-                        total = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
-                        SetRowValue(GridView1, colTotalDiscount, total.ToString)
+                        Dim disc As Double = 0
+                        Dim TaxableAmt As Double = 0
+                        disc = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                        SetRowValue(GridView1, colTotalDiscount, disc.ToString)
                         ' The percentage is taken from quantity times rate. For example, rate 100,
                         ' 10 % and quantity 10 give a total discount of 100, a taxable value of 900
                         ' and a per-unit discount of 10.
-                        taxable = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - total, 2)
-                        SetRowValue(GridView1, colTaxableValues, taxable)
-                        Dim one As Double = Math.Round(total / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, one)
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - disc, 2)
+                        SetRowValue(GridView1, colTaxableValues, TaxableAmt)
+                        Dim discount As Double = Math.Round(disc / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, discount)
 
                     End If
 
 
                 End If
                 Try
-                    Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                    Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
 
-                    If tot <> 0 Then
+                    If igstRate <> 0 Then
 
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2))
                     End If
@@ -268,8 +268,8 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    Dim cgst As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
-                    If cgst <> 0 Then
+                    Dim cgstRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                    If cgstRate <> 0 Then
 
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2))
                     End If
@@ -278,8 +278,8 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    Dim sgst As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                    If sgst <> 0 Then
+                    Dim sgstRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                    If sgstRate <> 0 Then
 
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2))
                     End If
@@ -288,8 +288,8 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    Dim cess As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
-                    If cess <> 0 Then
+                    Dim cessRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                    If cessRate <> 0 Then
 
                         SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2))
                     End If
@@ -298,8 +298,8 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    Dim totamt As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, totamt)
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit13.Text = ""
                 End Try

@@ -18,52 +18,52 @@ Partial Public Class New_Purchase_Invoice1
                     ' The Integer conversion rounds a fractional quantity for this check only, so
                     ' 0.4 counts as zero and nothing is changed. The divisions below use the
                     ' quantity as Double.
-                    Dim newQty As Integer
-                    newQty = GetRowValue(GridView1, colQuantity)
-                    If newQty <> CDbl("0") Then
-                        Dim total1025 As Double
-                        Dim totalf2 As Double
-                        total1025 = 0.0
-                        totalf2 = 0.0
+                    Dim Qty As Integer
+                    Qty = GetRowValue(GridView1, colQuantity)
+                    If Qty <> CDbl("0") Then
+                        Dim TaxableAmt As Double
+                        Dim discount As Double
+                        TaxableAmt = 0.0
+                        discount = 0.0
                         ' The entered percentage is applied as taxable / (1 + p/100), and the
                         ' difference from taxable becomes the discount. For example, 1100 at 10
                         ' percent gives 1000 and a discount of 100. The taxable value cell itself
                         ' is not changed.
-                        total1025 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1.0 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100.0)), 2)
-                        SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - total1025) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1.0 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100.0)), 2)
+                        SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TaxableAmt) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
 
-                        totalf2 = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
-                        SetRowValue(GridView1, colTotalDiscount, totalf2)
+                        discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
+                        SetRowValue(GridView1, colTotalDiscount, discount)
 
-                        Dim total7a As Double
+                        Dim InclusivePrice As Double
                         ' Rate is set so that quantity times rate less the total discount gives
                         ' back the unchanged taxable value. For example, taxable 1100 at 10
                         ' percent with quantity 4 gives base 1000, discount 100, unit discount 25
                         ' and rate (100 + 1100) / 4 = 300.
-                        total7a = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - total1025) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1rate, total7a)
+                        InclusivePrice = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TaxableAmt) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1rate, InclusivePrice)
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    Dim newQty As Integer
-                    newQty = GetRowValue(GridView1, colQuantity)
-                    If newQty <> CDbl("0") Then
-                        Dim total7 As Double
-                        Dim total5 As Double
-                        total7 = 0.0
-                        total5 = 0.0
-                        total7 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1.0 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100.0)), 2)
+                    Dim Qty As Integer
+                    Qty = GetRowValue(GridView1, colQuantity)
+                    If Qty <> CDbl("0") Then
+                        Dim TaxableAmt As Double
+                        Dim discount As Double
+                        TaxableAmt = 0.0
+                        discount = 0.0
+                        TaxableAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1.0 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100.0)), 2)
                         ' This uses the same base as the unit-discount branch, but here the total
                         ' discount is set first and the unit discount is derived from it, rounded
                         ' to 2 places.
-                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - total7).ToString())
+                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TaxableAmt).ToString())
 
-                        total5 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, total5)
+                        discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, discount)
 
-                        Dim total225 As Double
-                        total225 = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, col1rate, total225)
+                        Dim InclusivePrice As Double
+                        InclusivePrice = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, col1rate, InclusivePrice)
 
                     End If
                 End If
@@ -71,43 +71,43 @@ Partial Public Class New_Purchase_Invoice1
                     ' Each tax has its own Try, so one unreadable rate does not stop the others; a
                     ' failure only clears the input box. A zero rate leaves the previous amount
                     ' untouched rather than setting it to zero.
-                    Dim _IGSTpir As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                    If _IGSTpir <> 0 Then
+                    Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                    If igstRate <> 0 Then
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    Dim _CGSTpir As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
-                    If _CGSTpir <> 0 Then
+                    Dim cgstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
+                    If cgstRate <> 0 Then
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    Dim _SGSTpir As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If _SGSTpir <> 0 Then
+                    Dim sgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If sgstRate <> 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    Dim _CESSpir As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
-                    If _CESSpir <> 0 Then
+                    Dim cessRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
+                    If cessRate <> 0 Then
                         SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    Dim _TotalAmt As Double
+                    Dim lineTotal As Double
                     ' The line total is the taxable value plus all four tax amounts, so those
                     ' amounts must be recomputed before this runs.
-                    _TotalAmt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, _TotalAmt)
+                    lineTotal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try
@@ -138,77 +138,77 @@ Partial Public Class New_Purchase_Invoice1
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         Try
             If TextEdit7.Text.ToString.Trim <> "" Then
-                Dim grid As DevExpress.XtraGrid.Views.Grid.GridView
-                Dim row As System.Data.DataRowView
-                grid = GridControl1.FocusedView
-                row = grid.GetRow(grid.FocusedRowHandle)
+                Dim view As DevExpress.XtraGrid.Views.Grid.GridView
+                Dim rowView As System.Data.DataRowView
+                view = GridControl1.FocusedView
+                rowView = view.GetRow(view.FocusedRowHandle)
 
-                Dim newQty As Integer
-                newQty = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
-                If newQty <> CDbl("0") Then
-                    Dim totalf2 As Integer
-                    Dim total7 As Double
-                    Dim total5 As Double
-                    Dim total5a As Double
+                Dim Qty As Integer
+                Qty = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                If Qty <> CDbl("0") Then
+                    Dim rowHandle As Integer
+                    Dim totalDiscount As Double
+                    Dim unitRate As Double
+                    Dim TaxableAmt As Double
 
-                    totalf2 = GridView1.GetRowHandle(GridView1.DataRowCount)
+                    rowHandle = GridView1.GetRowHandle(GridView1.DataRowCount)
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
-                    total5a = 0.0
-                    total5 = 0.0
+                    TaxableAmt = 0.0
+                    unitRate = 0.0
                     ' The sum of all four tax percentages is backed out of the target total to get
                     ' the taxable value. For example, 1180 with CGST 9 and SGST 9 gives 1180 /
                     ' 1.18 = 1000.
-                    total5a = (Convert.ToDouble(TextEdit7.Text.ToString) / (1.0 + (RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0))
+                    TaxableAmt = (Convert.ToDouble(TextEdit7.Text.ToString) / (1.0 + (RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + RateOrZero(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0))
                     ' The existing unit discount times quantity is added back onto the new taxable
                     ' value. With unit discount 25 and quantity 4, (100 + 1000) / 4 = 275. The
                     ' discount is kept, and only rate and taxable value move.
-                    total5 = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + total5a) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                    unitRate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + TaxableAmt) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
 
                     ' The unrounded taxable value is stored through the "F" format, which uses the
                     ' current culture's default number of decimal places.
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(total5a).ToString("F"))
-                    SetRowValue(GridView1, col1rate, total5.ToString)
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                    SetRowValue(GridView1, col1rate, unitRate.ToString)
 
-                    total7 = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                    SetRowValue(GridView1, colTotalDiscount, total7)
+                    totalDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                     Try
-                        Dim _SGSTpir As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                        If _SGSTpir <> 0 Then
+                        Dim igstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        If igstRate <> 0 Then
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) / 100, 2))
                         End If
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
                     Try
-                        Dim _CGSTpir As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                        If _CGSTpir <> 0 Then
+                        Dim cgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                        If cgstRate <> 0 Then
                             SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100, 2))
                         End If
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
                     Try
-                        Dim _CGSTpir As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                        If _CGSTpir <> 0 Then
+                        Dim sgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                        If sgstRate <> 0 Then
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) / 100, 2))
                         End If
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
                     Try
-                        Dim _CGSTpir As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                        If _CGSTpir <> 0 Then
+                        Dim cessRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                        If cessRate <> 0 Then
                             SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) / 100, 2))
                         End If
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
                     Try
-                        Dim _TotalAmt As Double
+                        Dim lineTotal As Double
                         ' The total is rebuilt from the rounded parts and overwrites the target
                         ' written earlier, so it can differ from the entered amount by rounding.
-                        _TotalAmt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, _TotalAmt)
+                        lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, lineTotal)
                     Catch ex As Exception
                         TextEdit7.Text = ""
                     End Try
