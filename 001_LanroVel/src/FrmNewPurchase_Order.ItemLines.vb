@@ -306,8 +306,8 @@ Partial Public Class FrmNewPurchase_Order
                         ' Per-unit discount is added back onto the taxable value per unit.
                         ' Example: taxable 200, quantity 2, discount 5 gives rate 105 and total
                         ' discount 10.
-                        Dim amt As Double = CDbl((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString())).ToString())
-                        GlobalModule.SetRowValue(GridView1, col1rate, amt)
+                        Dim unitRate As Double = CDbl((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString())).ToString())
+                        GlobalModule.SetRowValue(GridView1, col1rate, unitRate)
                         Dim totaldiscount As Double = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1discount))
                         GlobalModule.SetRowValue(GridView1, colTotalDiscount, totaldiscount)
                     End If
@@ -317,45 +317,45 @@ Partial Public Class FrmNewPurchase_Order
                         GlobalModule.SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2).ToString())
                         ' Total discount is spread over the quantity. Example: taxable 200, total
                         ' discount 10, quantity 2 gives rate 105.00 and 5.00 per unit.
-                        Dim amt1 = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
-                        GlobalModule.SetRowValue(GridView1, col1rate, amt1)
+                        Dim unitRate = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
+                        GlobalModule.SetRowValue(GridView1, col1rate, unitRate)
                         Dim disceach = Math.Round(Convert.ToDouble((GlobalModule.GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
                         GlobalModule.SetRowValue(GridView1, col1discount, disceach)
                     End If
                 End If
                 Try
-                    Dim IGST_ As Double
-                    IGST_ = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colIGST)), 2)
+                    Dim igstRate As Double
+                    igstRate = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colIGST)), 2)
                     ' A zero rate leaves the existing tax amount untouched rather than writing 0.
                     ' Amount = taxable × rate / 100, so 200 at 9 gives 18.00.
-                    If IGST_ <> "0" Then
+                    If igstRate <> "0" Then
                         GlobalModule.SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colIGST)) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit15.Text = ""
                 End Try
                 Try
-                    Dim CGST_ As Double
-                    CGST_ = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCGST))
-                    If CGST_ <> "0" Then
+                    Dim cgstRate As Double
+                    cgstRate = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCGST))
+                    If cgstRate <> "0" Then
                         GlobalModule.SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCGST)) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit15.Text = ""
                 End Try
                 Try
-                    Dim SGST_ As Double
-                    SGST_ = Me.GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                    If SGST_ <> "0" Then
+                    Dim sgstRate As Double
+                    sgstRate = Me.GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                    If sgstRate <> "0" Then
                         GlobalModule.SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colSGST)) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit15.Text = ""
                 End Try
                 Try
-                    Dim CESS_ As Double
-                    CESS_ = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCESS))
-                    If CESS_ <> "0" Then
+                    Dim cessRate As Double
+                    cessRate = Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCESS))
+                    If cessRate <> "0" Then
                         GlobalModule.SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colCESS)) / 100, 2))
                     End If
                 Catch ex As Exception

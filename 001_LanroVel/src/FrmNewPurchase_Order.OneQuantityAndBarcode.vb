@@ -39,19 +39,19 @@ Partial Public Class FrmNewPurchase_Order
     Private Sub WindowsUIButtonPanel2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                Dim dblDiscountAmt As Double
-                Dim dblCgst_sgst_IGSTAmt As Double
+                Dim discount As Double
+                Dim taxAmount As Double
 
                 ' An empty quantity cell converts to 0 here, which skips the whole recompute
                 ' below.
-                Dim dblquantity As Int32 = CType(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"), Int32)
+                Dim Qty As Int32 = CType(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"), Int32)
                 ' Both entries are read before any cell is written, so text that is no number
                 ' leaves the row as it was.
                 Dim enteredBillAmt As Double = Convert.ToDouble(txtBillAmt.Text.ToString())
                 Dim enteredRate As Double = Convert.ToDouble(txtRate.Text.ToString())
 
                 ' Quantity is forced to 1 so the entered bill amount stands for the whole row.
-                If dblquantity <> "0" Then
+                If Qty <> "0" Then
                     'set quantity as 1
                     SetRowValue(GridView1, colQuantity, "1")
 
@@ -59,23 +59,23 @@ Partial Public Class FrmNewPurchase_Order
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredBillAmt, 2))
 
                     'Carry out the taxable value 
-                    Dim dblTaxableValue As Double = 0
+                    Dim TaxableAmt As Double = 0
 
                     ' Tax-inclusive bill split back to taxable value using the sum of all four
                     ' rates, e.g. bill 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100.
-                    dblTaxableValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")))) / 100))
+                    TaxableAmt = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")))) / 100))
 
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(dblTaxableValue).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
 
                     SetRowValue(GridView1, col1rate, Math.Round(enteredRate, 2))
                     ' Discount is the entered rate minus the taxable value read back from the row,
                     ' so the rate and taxable value must be written first, e.g. rate 110 and
                     ' taxable 100 give a discount of 10.
-                    dblDiscountAmt = 0
+                    discount = 0
                     'set discount
-                    dblDiscountAmt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    SetRowValue(GridView1, col1discount, dblDiscountAmt)
-                    SetRowValue(GridView1, colTotalDiscount, dblDiscountAmt)
+                    discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, discount)
+                    SetRowValue(GridView1, colTotalDiscount, discount)
 
                     'set igst
                     Try
@@ -83,9 +83,9 @@ Partial Public Class FrmNewPurchase_Order
                         ' places, e.g. 100 at 9 gives 9.00; a zero rate leaves that amount cell
                         ' untouched.
                         If Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2) <> 0 Then
-                            dblCgst_sgst_IGSTAmt = 0
-                            dblCgst_sgst_IGSTAmt = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) / 100, 2)
-                            SetRowValue(GridView1, colIGSTAmt_, dblCgst_sgst_IGSTAmt)
+                            taxAmount = 0
+                            taxAmount = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) / 100, 2)
+                            SetRowValue(GridView1, colIGSTAmt_, taxAmount)
                         End If
                     Catch ex As Exception
                         txtBillAmt.Text = ""
@@ -96,9 +96,9 @@ Partial Public Class FrmNewPurchase_Order
                     'set cgst
                     Try
                         If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) <> 0 Then
-                            dblCgst_sgst_IGSTAmt = 0
-                            dblCgst_sgst_IGSTAmt = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100, 2)
-                            SetRowValue(GridView1, colCGSTAmt_, dblCgst_sgst_IGSTAmt)
+                            taxAmount = 0
+                            taxAmount = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100, 2)
+                            SetRowValue(GridView1, colCGSTAmt_, taxAmount)
                         End If
                     Catch ex As Exception
                         txtBillAmt.Text = ""
@@ -109,9 +109,9 @@ Partial Public Class FrmNewPurchase_Order
                     'set sgst
                     Try
                         If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
-                            dblCgst_sgst_IGSTAmt = 0
-                            dblCgst_sgst_IGSTAmt = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) / 100, 2)
-                            SetRowValue(GridView1, colSGSTAmt_, dblCgst_sgst_IGSTAmt)
+                            taxAmount = 0
+                            taxAmount = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) / 100, 2)
+                            SetRowValue(GridView1, colSGSTAmt_, taxAmount)
                         End If
                     Catch ex As Exception
                         txtBillAmt.Text = ""
@@ -122,9 +122,9 @@ Partial Public Class FrmNewPurchase_Order
                     'set cess
                     Try
                         If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) <> 0 Then
-                            dblCgst_sgst_IGSTAmt = 0
-                            dblCgst_sgst_IGSTAmt = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) / 100, 2)
-                            SetRowValue(GridView1, colCESSAmt_, dblCgst_sgst_IGSTAmt)
+                            taxAmount = 0
+                            taxAmount = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) / 100, 2)
+                            SetRowValue(GridView1, colCESSAmt_, taxAmount)
                         End If
                     Catch ex As Exception
                         txtBillAmt.Text = ""
@@ -133,13 +133,13 @@ Partial Public Class FrmNewPurchase_Order
                     End Try
 
 
-                    Dim dbltotalamt As Double
+                    Dim lineTotal As Double
                     Try
                         ' The total is rebuilt from the rounded parts and replaces the bill amount
                         ' written earlier, so it can differ by rounding, e.g. bill 100 at 9+9
                         ' gives taxable 84.75, CGST 7.63, SGST 7.63, total 100.01.
-                        dbltotalamt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, dbltotalamt)
+                        lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, lineTotal)
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""
@@ -177,21 +177,21 @@ Partial Public Class FrmNewPurchase_Order
 
                     ' The match is by barcode within the current company; with duplicate barcodes
                     ' only the first match is used.
-                    Dim objl = (From i In db.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode).FirstOrDefault
+                    Dim barcodeItem = (From i In db.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode).FirstOrDefault
 
-                    If objl IsNot Nothing Then
+                    If barcodeItem IsNot Nothing Then
 
                         ' The values below go into the row just added.
                         GridView1.AddNewRow()
 
-                        SetRowValue(GridView1, colItem, objl.id)
-                        SetRowValue(GridView1, colType, objl.Type)
+                        SetRowValue(GridView1, colItem, barcodeItem.id)
+                        SetRowValue(GridView1, colType, barcodeItem.Type)
                         Try
                             ' An expired item only raises a warning and is still added; a bad or
                             ' missing date is ignored.
-                            If objl.ExpireDate <> "" Then
+                            If barcodeItem.ExpireDate <> "" Then
 
-                                If Now() >= objl.ExpireDate Then
+                                If Now() >= barcodeItem.ExpireDate Then
                                     Msg("W:Item Date expired")
                                 End If
 
@@ -200,70 +200,70 @@ Partial Public Class FrmNewPurchase_Order
 
                         End Try
 
-                        SetRowValue(GridView1, colhsn_sac, objl.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, barcodeItem.HSN_SAC)
 
                         SetRowValue(GridView1, colQuantity, 1)
-                        Dim ST = Convert.ToString(objl.Discount)
+                        Dim discountText = Convert.ToString(barcodeItem.Discount)
 
 
                         ' A null discount becomes an empty string here and is stored as 0.
-                        If ST = "" Then
+                        If discountText = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, objl.Discount)
+                            SetRowValue(GridView1, col1discount, barcodeItem.Discount)
                         End If
 
                         Try
-                            If objl.Purchase_Include_Tax = True Then
+                            If barcodeItem.Purchase_Include_Tax = True Then
 
-                                Dim dbrate As Double = 0
-                                Dim dblTaxableRate As Double = 0
+                                Dim purchaseRate As Double = 0
+                                Dim priceWithoutTax As Double = 0
 
-                                dblTaxableRate = 0
-                                dbrate = 0
+                                priceWithoutTax = 0
+                                purchaseRate = 0
 
                                 ' Only the IGST rate is divided out of a tax-inclusive purchase
                                 ' price, and the per-unit discount times quantity is added back,
                                 ' e.g. price 118, IGST 18, discount 5, quantity 1 gives 100 + 5 =
                                 ' 105.
-                                dblTaxableRate = Convert.ToDouble(objl.Purchase_Price) / (1 + Convert.ToDouble(objl.IGST) / 100)
+                                priceWithoutTax = Convert.ToDouble(barcodeItem.Purchase_Price) / (1 + Convert.ToDouble(barcodeItem.IGST) / 100)
 
-                                dbrate = Math.Round(((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + dblTaxableRate), 2)
+                                purchaseRate = Math.Round(((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + priceWithoutTax), 2)
 
-                                SetRowValue(GridView1, col1rate, dbrate.ToString())
+                                SetRowValue(GridView1, col1rate, purchaseRate.ToString())
 
-                                Dim dblstr As String = dbrate.ToString()
+                                Dim purchaseRateText As String = purchaseRate.ToString()
 
                                 ' The alert shows the stored purchase price next to the recomputed
                                 ' rate.
-                                alert(Me, "Purchase value included", "This item current price is " & objl.Purchase_Price.ToString() & ". But now it is " & dblstr)
+                                alert(Me, "Purchase value included", "This item current price is " & barcodeItem.Purchase_Price.ToString() & ". But now it is " & purchaseRateText)
                             Else
-                                Dim STR = Convert.ToString(objl.Purchase_Price)
-                                If STR = "" Then
+                                Dim priceText = Convert.ToString(barcodeItem.Purchase_Price)
+                                If priceText = "" Then
                                     SetRowValue(GridView1, col1rate, 0.0)
                                 Else
-                                    SetRowValue(GridView1, col1rate, objl.Purchase_Price)
+                                    SetRowValue(GridView1, col1rate, barcodeItem.Purchase_Price)
                                 End If
                             End If
                         Catch ex As Exception
-                            Dim PriceStr = Convert.ToString(objl.Purchase_Price)
-                            If PriceStr = "" Then
+                            Dim priceText = Convert.ToString(barcodeItem.Purchase_Price)
+                            If priceText = "" Then
                                 SetRowValue(GridView1, col1rate, 0.0)
                             Else
-                                SetRowValue(GridView1, col1rate, objl.Purchase_Price)
+                                SetRowValue(GridView1, col1rate, barcodeItem.Purchase_Price)
                             End If
                         End Try
 
-                        SetRowValue(GridView1, colDescription, objl.Description)
+                        SetRowValue(GridView1, colDescription, barcodeItem.Description)
 
                         ' A visible IGST column means IGST only with CGST and SGST zeroed;
                         ' otherwise IGST is zeroed and CGST and SGST are taken from the item.
                         If colIGST.Visible Then
-                            Dim igstStr As Double = Convert.ToDouble(objl.IGST)
-                            If igstStr = "0.00" Then
+                            Dim igstRate As Double = Convert.ToDouble(barcodeItem.IGST)
+                            If igstRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, objl.IGST)
+                                SetRowValue(GridView1, colIGST, barcodeItem.IGST)
                             End If
 
                             SetRowValue(GridView1, colCGST, 0)
@@ -271,27 +271,27 @@ Partial Public Class FrmNewPurchase_Order
                         Else
                             SetRowValue(GridView1, colIGST, 0)
 
-                            Dim CgstStr As Double = Convert.ToDouble(objl.CGST)
-                            If CgstStr = "0.00" Then
+                            Dim cgstRate As Double = Convert.ToDouble(barcodeItem.CGST)
+                            If cgstRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, objl.CGST)
+                                SetRowValue(GridView1, colCGST, barcodeItem.CGST)
                             End If
 
-                            Dim SgstStr As Double = Convert.ToDouble(objl.SGST)
-                            If SgstStr = "0.00" Then
+                            Dim sgstRate As Double = Convert.ToDouble(barcodeItem.SGST)
+                            If sgstRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, objl.SGST)
+                                SetRowValue(GridView1, colSGST, barcodeItem.SGST)
                             End If
                         End If
 
                         ' Cess is set in both cases.
-                        Dim CessStr As Double = Convert.ToDouble(objl.CESS)
-                        If CessStr = "0.00" Then
+                        Dim cessRate As Double = Convert.ToDouble(barcodeItem.CESS)
+                        If cessRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, objl.CESS)
+                            SetRowValue(GridView1, colCESS, barcodeItem.CESS)
                         End If
 
                         GridView1.FocusedRowHandle = GridView1.FocusedRowHandle

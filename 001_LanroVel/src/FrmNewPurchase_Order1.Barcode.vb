@@ -28,26 +28,26 @@ Partial Public Class FrmNewPurchase_Order1
                     Dim db As New NewsDBMLDataContext
                     ' Items are matched on both barcode and company. If more than one matches, the
                     ' first is used. If none match, the result is Nothing.
-                    Dim item2 = (From i In db.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault
+                    Dim barcodeItem = (From i In db.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault
 
-                    If item2 IsNot Nothing Then
+                    If barcodeItem IsNot Nothing Then
                         GridView1.AddNewRow()
 
 
-                        SetRowValue(GridView1, colItem, item2.id)
-                        SetRowValue(GridView1, colType, item2.Type)
+                        SetRowValue(GridView1, colItem, barcodeItem.id)
+                        SetRowValue(GridView1, colType, barcodeItem.Type)
                         Try
                             ' Reading Value throws when the item has no expiry date. The empty
                             ' Catch means such items are added without a warning.
-                            If item2.ExpireDate.Value <> Nothing Then
-                                If Now >= Convert.ToDateTime(item2.ExpireDate) Then
+                            If barcodeItem.ExpireDate.Value <> Nothing Then
+                                If Now >= Convert.ToDateTime(barcodeItem.ExpireDate) Then
                                     Msg("W:Item Date expired")
                                 End If
                             End If
                         Catch ex As Exception
 
                         End Try
-                        SetRowValue(GridView1, colhsn_sac, item2.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, barcodeItem.HSN_SAC)
 
                         ' The quantity is set before the price block because the tax-inclusive
                         ' rate calculation reads it back from the row.
@@ -56,91 +56,91 @@ Partial Public Class FrmNewPurchase_Order1
 
                         ' A missing discount is stored as 0, so the rate calculation can read it
                         ' as a number.
-                        Dim dk5 As String = Convert.ToString(item2.Discount)
-                        If dk5 = "" Then
+                        Dim discountText As String = Convert.ToString(barcodeItem.Discount)
+                        If discountText = "" Then
                             SetRowValue(GridView1, col1discount, 0.00)
                         Else
-                            SetRowValue(GridView1, col1discount, item2.Discount)
+                            SetRowValue(GridView1, col1discount, barcodeItem.Discount)
                         End If
 
                         'Adding purchase Price
 
                         Try
 
-                            If item2.Purchase_Include_Tax = True Then
+                            If barcodeItem.Purchase_Include_Tax = True Then
 
-                                Dim unitprice As Double = 0.00
-                                Dim PSD As Double = 0.00
+                                Dim priceWithoutTax As Double = 0.00
+                                Dim purchaseRate As Double = 0.00
 
                                 ' A tax-inclusive purchase price is converted to a pre-tax unit
                                 ' price using IGST alone. For example, 118 with IGST 18 gives 118
                                 ' / 1.18 = 100.
-                                unitprice = Convert.ToDouble(item2.Purchase_Price) / (1 + Convert.ToDouble(item2.IGST) / 100)
+                                priceWithoutTax = Convert.ToDouble(barcodeItem.Purchase_Price) / (1 + Convert.ToDouble(barcodeItem.IGST) / 100)
 
                                 ' Quantity is always 1 here, so the rate is the discount plus the
                                 ' unit price, rounded to 2 places. With a discount of 5, 100
                                 ' becomes 105.00. This step reads the discount and quantity back
                                 ' from the row, so they must be set before it.
-                                PSD = Math.Round((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + unitprice), 2)
-                                SetRowValue(GridView1, col1rate, PSD.ToString)
-                                Dim cc = PSD.ToString
-                                alert(Me, "Purchase value included", "This item current price is " + item2.Purchase_Price.ToString + ". But now it is " + cc)
+                                purchaseRate = Math.Round((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + priceWithoutTax), 2)
+                                SetRowValue(GridView1, col1rate, purchaseRate.ToString)
+                                Dim purchaseRateText = purchaseRate.ToString
+                                alert(Me, "Purchase value included", "This item current price is " + barcodeItem.Purchase_Price.ToString + ". But now it is " + purchaseRateText)
                             Else
-                                Dim st5 As String = Convert.ToString(item2.Purchase_Price)
-                                If st5 = "" Then
+                                Dim priceText As String = Convert.ToString(barcodeItem.Purchase_Price)
+                                If priceText = "" Then
                                     SetRowValue(GridView1, col1rate, 0.00)
                                 Else
-                                    SetRowValue(GridView1, col1rate, item2.Purchase_Price)
+                                    SetRowValue(GridView1, col1rate, barcodeItem.Purchase_Price)
                                 End If
                             End If
                         Catch ex As Exception
-                            Dim cv As String = Convert.ToString(item2.Purchase_Price)
-                            If cv = "" Then
+                            Dim priceText As String = Convert.ToString(barcodeItem.Purchase_Price)
+                            If priceText = "" Then
                                 SetRowValue(GridView1, col1rate, 0.00)
                             Else
-                                SetRowValue(GridView1, col1rate, item2.Purchase_Price)
+                                SetRowValue(GridView1, col1rate, barcodeItem.Purchase_Price)
                             End If
 
                         End Try
 
 
-                        SetRowValue(GridView1, colDescription, item2.Description)
+                        SetRowValue(GridView1, colDescription, barcodeItem.Description)
 
                         ' Only one tax scheme is filled per row. When the IGST column is shown,
                         ' CGST and SGST are zero. Otherwise IGST is zero.
                         If colIGST.Visible = True Then
-                            Dim qqq As Double = Convert.ToDouble(item2.IGST)
+                            Dim igstRate As Double = Convert.ToDouble(barcodeItem.IGST)
                             ' The string is converted to Double for the comparison, so an IGST of
                             ' zero is written as 0.00.
-                            If qqq = "0.00" Then
+                            If igstRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.00)
                             Else
-                                SetRowValue(GridView1, colIGST, item2.IGST)
+                                SetRowValue(GridView1, colIGST, barcodeItem.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
 
-                            Dim csg As Double = Convert.ToDouble(item2.CGST)
-                            If csg = "0.00" Then
+                            Dim cgstRate As Double = Convert.ToDouble(barcodeItem.CGST)
+                            If cgstRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.00)
                             Else
-                                SetRowValue(GridView1, colCGST, item2.CGST)
+                                SetRowValue(GridView1, colCGST, barcodeItem.CGST)
                             End If
-                            Dim ssg As Double = Convert.ToDouble(item2.SGST)
-                            If ssg = "0.00" Then
+                            Dim sgstRate As Double = Convert.ToDouble(barcodeItem.SGST)
+                            If sgstRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, item2.SGST)
+                                SetRowValue(GridView1, colSGST, barcodeItem.SGST)
                             End If
                         End If
 
-                        Dim cess As Double = Convert.ToDouble(item2.CESS)
-                        If cess = "0.00" Then
+                        Dim cessRate As Double = Convert.ToDouble(barcodeItem.CESS)
+                        If cessRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, item2.CESS)
+                            SetRowValue(GridView1, colCESS, barcodeItem.CESS)
                         End If
 
                         GridView1.FocusedRowHandle = GridView1.FocusedRowHandle

@@ -27,105 +27,105 @@ Partial Public Class New_Purchase_Invoice
                     Dim dbstock As New NewsDBMLDataContext
                     ' A barcode matches only within the current company; FirstOrDefault gives
                     ' Nothing on no match, which the Else branch reports.
-                    Dim quer = (From p In dbstock.Itemslinqtables Where p.SKU_Barcode = txtBorcode.Text And p.Company_Code = _CompanyCode Select p).FirstOrDefault
+                    Dim barcodeItem = (From p In dbstock.Itemslinqtables Where p.SKU_Barcode = txtBorcode.Text And p.Company_Code = _CompanyCode Select p).FirstOrDefault
 
-                    If quer IsNot Nothing Then
+                    If barcodeItem IsNot Nothing Then
 
                         ' Every scan adds its own row with quantity 1, so scanning the same item
                         ' twice gives two rows, not a quantity of 2.
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, quer.id)
-                        SetRowValue(GridView1, colType, quer.Type)
+                        SetRowValue(GridView1, colItem, barcodeItem.id)
+                        SetRowValue(GridView1, colType, barcodeItem.Type)
                         Try
                             ' Reading Value on an item with no expiry date throws, and the empty
                             ' Catch swallows it, so a missing date only skips the warning and
                             ' never blocks the row.
-                            If Not quer.ExpireDate.Value = Nothing Then
-                                If Now >= Convert.ToDateTime(quer.ExpireDate) Then
+                            If Not barcodeItem.ExpireDate.Value = Nothing Then
+                                If Now >= Convert.ToDateTime(barcodeItem.ExpireDate) Then
                                     Msg("W:Item Date expired")
                                 End If
                             End If
                         Catch ex As Exception
 
                         End Try
-                        SetRowValue(GridView1, colhsn_sac, quer.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, barcodeItem.HSN_SAC)
                         SetRowValue(GridView1, colQuantity, 1)
                         Try
-                            If quer.Purchase_Include_Tax = True Then
-                                Dim price As Double = 0
-                                Dim total As Double = 0
+                            If barcodeItem.Purchase_Include_Tax = True Then
+                                Dim priceWithoutTax As Double = 0
+                                Dim purchaseRate As Double = 0
                                 ' Strips IGST out of a tax-inclusive purchase price, e.g. 118 with
                                 ' IGST 18 gives 118 / 1.18 = 100.
-                                price = Convert.ToDouble(quer.Purchase_Price) / (1 + (Convert.ToDouble(quer.IGST) / 100))
-                                total = Math.Round((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + price, 2)
-                                SetRowValue(GridView1, col1rate, total.ToString)
-                                Dim tot As String = total.ToString
-                                alert(Me, "Purchase value included", "This item current price is " & quer.Purchase_Price.ToString & ". But now it is " & tot)
+                                priceWithoutTax = Convert.ToDouble(barcodeItem.Purchase_Price) / (1 + (Convert.ToDouble(barcodeItem.IGST) / 100))
+                                purchaseRate = Math.Round((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + priceWithoutTax, 2)
+                                SetRowValue(GridView1, col1rate, purchaseRate.ToString)
+                                Dim purchaseRateText As String = purchaseRate.ToString
+                                alert(Me, "Purchase value included", "This item current price is " & barcodeItem.Purchase_Price.ToString & ". But now it is " & purchaseRateText)
                             Else
 
 
                                 ' Convert.ToString turns a missing price into "", so an item
                                 ' without a stored price gets a rate of 0.
-                                Dim ratn As String = Convert.ToString(quer.Purchase_Price)
-                                If ratn = "" Then
+                                Dim priceText As String = Convert.ToString(barcodeItem.Purchase_Price)
+                                If priceText = "" Then
                                     SetRowValue(GridView1, col1rate, 0.0)
                                 Else
-                                    SetRowValue(GridView1, col1rate, quer.Purchase_Price)
+                                    SetRowValue(GridView1, col1rate, barcodeItem.Purchase_Price)
                                 End If
                             End If
                         Catch ex As Exception
                             ' Any failure in the tax-inclusive branch falls back to the stored
                             ' purchase price, so the row still gets a rate.
-                            Dim ratn As String = Convert.ToString(quer.Purchase_Price)
-                            If ratn = "" Then
+                            Dim priceText As String = Convert.ToString(barcodeItem.Purchase_Price)
+                            If priceText = "" Then
                                 SetRowValue(GridView1, col1rate, 0.0)
                             Else
-                                SetRowValue(GridView1, col1rate, quer.Purchase_Price)
+                                SetRowValue(GridView1, col1rate, barcodeItem.Purchase_Price)
                             End If
                         End Try
 
-                        Dim Dis As String = Convert.ToString(quer.Discount)
-                        If Dis = "" Then
+                        Dim discountText As String = Convert.ToString(barcodeItem.Discount)
+                        If discountText = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, quer.Discount)
+                            SetRowValue(GridView1, col1discount, barcodeItem.Discount)
                         End If
 
-                        SetRowValue(GridView1, colDescription, quer.Description)
+                        SetRowValue(GridView1, colDescription, barcodeItem.Description)
                         ' The visible IGST column decides the tax scheme; the other scheme's
                         ' columns are set to 0 so a row never carries IGST together with CGST and
                         ' SGST.
                         If colIGST.Visible = True Then
-                            Dim igst As Double = Convert.ToDouble(quer.IGST)
+                            Dim igstRate As Double = Convert.ToDouble(barcodeItem.IGST)
                             ' The string is converted to Double for this comparison, so it is a
                             ' plain zero test.
-                            If igst = "0.00" Then
+                            If igstRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, quer.IGST)
+                                SetRowValue(GridView1, colIGST, barcodeItem.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
-                            Dim cgst As Double = Convert.ToDouble(quer.CGST)
-                            If cgst = "0.00" Then
+                            Dim cgstRate As Double = Convert.ToDouble(barcodeItem.CGST)
+                            If cgstRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, quer.CGST)
+                                SetRowValue(GridView1, colCGST, barcodeItem.CGST)
                             End If
-                            Dim sgst As Double = Convert.ToDouble(quer.SGST)
-                            If sgst = "0.00" Then
+                            Dim sgstRate As Double = Convert.ToDouble(barcodeItem.SGST)
+                            If sgstRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, quer.SGST)
+                                SetRowValue(GridView1, colSGST, barcodeItem.SGST)
                             End If
                         End If
-                        Dim cess As Double = Convert.ToDouble(quer.CESS)
-                        If cess = "0.00" Then
+                        Dim cessRate As Double = Convert.ToDouble(barcodeItem.CESS)
+                        If cessRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, quer.CESS)
+                            SetRowValue(GridView1, colCESS, barcodeItem.CESS)
                         End If
                         GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
                         GridView1.FocusedColumn = GridView1.VisibleColumns(2)

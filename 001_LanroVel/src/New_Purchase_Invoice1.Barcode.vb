@@ -32,75 +32,74 @@ Partial Public Class New_Purchase_Invoice1
                     Dim db = New NewsDBMLDataContext()
                     ' Items are matched by barcode within the current company only. If barcodes
                     ' repeat, only the first match is used.
-                    Dim fitem = (From i In db.Itemslinqtables
+                    Dim barcodeItem = (From i In db.Itemslinqtables
                                          Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode
                                          Select i).FirstOrDefault()
 
-                    If fitem IsNot Nothing Then
+                    If barcodeItem IsNot Nothing Then
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, fitem.id)
-                        SetRowValue(GridView1, colType, fitem.Type)
+                        SetRowValue(GridView1, colItem, barcodeItem.id)
+                        SetRowValue(GridView1, colType, barcodeItem.Type)
 
                         Try
                             ' ExpireDate.Value throws when the item has no expiry date. The empty
                             ' Catch swallows that, so such items get no warning and the scan goes
                             ' on.
-                            If fitem.ExpireDate.Value <> Nothing AndAlso Now >= Convert.ToDateTime(fitem.ExpireDate) Then
+                            If barcodeItem.ExpireDate.Value <> Nothing AndAlso Now >= Convert.ToDateTime(barcodeItem.ExpireDate) Then
                                 Msg("W:Item Date expired")
                             End If
                         Catch ex As Exception
 
                         End Try
-                        SetRowValue(GridView1, colhsn_sac, fitem.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, barcodeItem.HSN_SAC)
 
                         ' Each scan adds a new row with quantity 1. Scanning the same barcode
                         ' again adds another row rather than raising the quantity.
-                        Dim SetValue = 1
-                        SetRowValue(GridView1, colQuantity, SetValue)
-                        Dim sdicst As String
+                        SetRowValue(GridView1, colQuantity, 1)
+                        Dim discountText As String
                         ' Convert.ToString turns a missing discount into "", so a null discount is
                         ' written as 0.0.
-                        sdicst = Convert.ToString(fitem.Discount)
+                        discountText = Convert.ToString(barcodeItem.Discount)
 
-                        If sdicst = "" Then
+                        If discountText = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
 
                         Else
-                            SetRowValue(GridView1, col1discount, fitem.Discount)
+                            SetRowValue(GridView1, col1discount, barcodeItem.Discount)
 
                         End If
 
                         Try
 
 
-                            If fitem.Purchase_Include_Tax = True Then
+                            If barcodeItem.Purchase_Include_Tax = True Then
 
-                                Dim salesincludeprice As Double = 0
-                                Dim Total As Double = 0
+                                Dim priceWithoutTax As Double = 0
+                                Dim purchaseRate As Double = 0
 
                                 ' Purchase_Price includes tax here, so the IGST share is taken
                                 ' out. Example: price 118 with IGST 18 gives 118 / 1.18 = 100.
-                                salesincludeprice = (Convert.ToDouble(fitem.Purchase_Price) / (1 + (Convert.ToDouble(fitem.IGST) / 100)))
+                                priceWithoutTax = (Convert.ToDouble(barcodeItem.Purchase_Price) / (1 + (Convert.ToDouble(barcodeItem.IGST) / 100)))
                                 ' The rate is discount × quantity plus the net price, rounded to 2
                                 ' places. Quantity is always 1 at this point, so a discount of 5
                                 ' on the price above gives 105.00.
-                                Total = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + salesincludeprice), 2)
-                                SetRowValue(GridView1, col1rate, Total.ToString)
+                                purchaseRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + priceWithoutTax), 2)
+                                SetRowValue(GridView1, col1rate, purchaseRate.ToString)
 
-                                Dim totrate As String = Total.ToString
+                                Dim purchaseRateText As String = purchaseRate.ToString
 
                                 ' Shows the stored tax-inclusive price next to the net rate that
                                 ' was entered.
-                                alert(Me, "Purchase value included", "This item current price is " & fitem.Purchase_Price.ToString & ". But now it is " & totrate)
+                                alert(Me, "Purchase value included", "This item current price is " & barcodeItem.Purchase_Price.ToString & ". But now it is " & purchaseRateText)
                             Else
-                                Dim sprice As String
-                                sprice = Convert.ToString(fitem.Purchase_Price)
+                                Dim priceText As String
+                                priceText = Convert.ToString(barcodeItem.Purchase_Price)
 
-                                If sprice = "" Then
+                                If priceText = "" Then
                                     SetRowValue(GridView1, col1rate, 0.00)
 
                                 Else
-                                    SetRowValue(GridView1, col1rate, fitem.Purchase_Price)
+                                    SetRowValue(GridView1, col1rate, barcodeItem.Purchase_Price)
 
                                 End If
 
@@ -108,68 +107,68 @@ Partial Public Class New_Purchase_Invoice1
                         Catch exx As Exception
                             ' If the net-price step throws, for example because a value does not
                             ' convert, the stored purchase price is used unchanged.
-                            Dim sprice As String
-                            sprice = Convert.ToString(fitem.Purchase_Price)
+                            Dim priceText As String
+                            priceText = Convert.ToString(barcodeItem.Purchase_Price)
 
-                            If sprice = "" Then
+                            If priceText = "" Then
                                 SetRowValue(GridView1, col1rate, 0.00)
 
                             Else
-                                SetRowValue(GridView1, col1rate, fitem.Purchase_Price)
+                                SetRowValue(GridView1, col1rate, barcodeItem.Purchase_Price)
 
                             End If
                         End Try
 
 
-                        SetRowValue(GridView1, colDescription, fitem.Description)
+                        SetRowValue(GridView1, colDescription, barcodeItem.Description)
                         ' Only one tax scheme is filled per line. With the IGST column visible,
                         ' CGST and SGST are zeroed. Otherwise IGST is zeroed and CGST/SGST come
                         ' from the item.
                         If colIGST.Visible = True Then
-                            Dim sIGST As Double
+                            Dim igstRate As Double
 
-                            sIGST = Convert.ToDouble(fitem.IGST)
-                            If sIGST = "0.00" Then
+                            igstRate = Convert.ToDouble(barcodeItem.IGST)
+                            If igstRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, fitem.IGST)
+                                SetRowValue(GridView1, colIGST, barcodeItem.IGST)
                             End If
 
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
-                            Dim sIGST As Double
+                            Dim cgstRate As Double
                             SetRowValue(GridView1, colIGST, 0)
 
-                            sIGST = Convert.ToDouble(fitem.CGST)
-                            If sIGST = "0.00" Then
+                            cgstRate = Convert.ToDouble(barcodeItem.CGST)
+                            If cgstRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
 
                             Else
-                                SetRowValue(GridView1, colCGST, fitem.CGST)
+                                SetRowValue(GridView1, colCGST, barcodeItem.CGST)
 
                             End If
-                            Dim sSGST As Double
+                            Dim sgstRate As Double
 
-                            sSGST = Convert.ToDouble(fitem.SGST)
-                            If sSGST = "0.00" Then
+                            sgstRate = Convert.ToDouble(barcodeItem.SGST)
+                            If sgstRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
 
                             Else
-                                SetRowValue(GridView1, colSGST, fitem.SGST)
+                                SetRowValue(GridView1, colSGST, barcodeItem.SGST)
 
                             End If
 
                         End If
 
-                        Dim sCESS As Double
+                        Dim cessRate As Double
 
-                        sCESS = Convert.ToDouble(fitem.CESS)
-                        If sCESS = "0.00" Then
+                        cessRate = Convert.ToDouble(barcodeItem.CESS)
+                        If cessRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
 
                         Else
-                            SetRowValue(GridView1, colCESS, fitem.CESS)
+                            SetRowValue(GridView1, colCESS, barcodeItem.CESS)
 
                         End If
 
