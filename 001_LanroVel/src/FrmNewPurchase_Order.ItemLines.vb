@@ -14,9 +14,9 @@ Partial Public Class FrmNewPurchase_Order
         Try
             If DxValidationProvider1.Validate() Then
                 Dim Expire As String
-                Dim discount As String
-                Dim discount_type As String
-                discount_type = GridView1.GetFocusedRowCellDisplayText(colItem)
+                Dim discountText As String
+                Dim itemText As String
+                itemText = GridView1.GetFocusedRowCellDisplayText(colItem)
                 GlobalModule.SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
                 ' Expiry is only a warning; its own Try keeps a missing or unparseable date from
                 ' stopping the row fill.
@@ -31,9 +31,9 @@ Partial Public Class FrmNewPurchase_Order
                 ' Every item pick resets the quantity to 1, so the tax-inclusive rate below uses a
                 ' quantity of 1.
                 GlobalModule.SetRowValue(GridView1, Me.colQuantity, 1)
-                discount = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+                discountText = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
                 ' A null or DBNull discount converts to an empty string here and is stored as 0.
-                If discount = "" Then
+                If discountText = "" Then
                     GlobalModule.SetRowValue(GridView1, Me.col1discount, 0.0)
                 Else
                     GlobalModule.SetRowValue(GridView1, Me.col1discount, GetFromSearchLookup(sender, "Discount"))
@@ -44,30 +44,30 @@ Partial Public Class FrmNewPurchase_Order
                     ' IGST rate. The per-unit discount × quantity is then added on. Example: price
                     ' 118, IGST 18, discount 5, quantity 1 gives 105.00.
                     If GetFromSearchLookup(sender, "Purchase Include Tax") = True Then
-                        Dim p_incld_tax As Double = 0
-                        Dim tax_amt As Double = 0
-                        p_incld_tax = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
-                        tax_amt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + (p_incld_tax)), 2)
-                        GlobalModule.SetRowValue(GridView1, Me.col1rate, tax_amt.ToString())
-                        Dim pre_price As String = tax_amt.ToString
-                        GlobalModule.alert(Me, "Purchase value included", "This item current prise is " + GetFromSearchLookup(sender, "Purchase Price").ToString + ". But now it is " + pre_price)
+                        Dim priceWithoutTax As Double = 0
+                        Dim purchaseRate As Double = 0
+                        priceWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                        purchaseRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + (priceWithoutTax)), 2)
+                        GlobalModule.SetRowValue(GridView1, Me.col1rate, purchaseRate.ToString())
+                        Dim purchaseRateText As String = purchaseRate.ToString
+                        GlobalModule.alert(Me, "Purchase value included", "This item current prise is " + GetFromSearchLookup(sender, "Purchase Price").ToString + ". But now it is " + purchaseRateText)
                     Else
-                        Dim Sel_price As String
+                        Dim priceText As String
 
-                        Sel_price = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
+                        priceText = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
 
-                        If Sel_price = "" Then
+                        If priceText = "" Then
                             GlobalModule.SetRowValue(GridView1, Me.col1rate, 0.0)
                         Else
                             GlobalModule.SetRowValue(GridView1, Me.col1rate, GetFromSearchLookup(sender, "Purchase Price"))
                         End If
                     End If
                 Catch able As Exception
-                    Dim Sel_price As String
+                    Dim priceText As String
 
-                    Sel_price = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
+                    priceText = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
 
-                    If Sel_price = "" Then
+                    If priceText = "" Then
                         GlobalModule.SetRowValue(GridView1, Me.col1rate, 0.0)
                     Else
                         GlobalModule.SetRowValue(GridView1, Me.col1rate, GetFromSearchLookup(sender, "Purchase Price"))
@@ -78,10 +78,10 @@ Partial Public Class FrmNewPurchase_Order
                 ' IGST and CGST/SGST are exclusive: a visible IGST column means IGST only.
                 ' Otherwise CGST and SGST are used and IGST is zeroed.
                 If colIGST.Visible Then
-                    Dim igst As Double = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
+                    Dim igstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
                     ' The string "0.00" is converted to a number for this comparison, so this is a
                     ' plain zero test.
-                    If igst = "0.00" Then
+                    If igstRate = "0.00" Then
                         GlobalModule.SetRowValue(GridView1, colIGST, 0.0)
                     Else
                         GlobalModule.SetRowValue(GridView1, colIGST, GetFromSearchLookup(sender, "IGST"))
@@ -92,25 +92,25 @@ Partial Public Class FrmNewPurchase_Order
                 Else
                     GlobalModule.SetRowValue(GridView1, colIGST, 0)
 
-                    Dim cgst As Double
-                    cgst = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
-                    If cgst = "0.00" Then
+                    Dim cgstRate As Double
+                    cgstRate = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
+                    If cgstRate = "0.00" Then
                         GlobalModule.SetRowValue(GridView1, colCGST, 0.0)
                     Else
                         GlobalModule.SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
                     End If
 
 
-                    Dim sgst As Double
-                    sgst = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
-                    If sgst = "0.00" Then
+                    Dim sgstRate As Double
+                    sgstRate = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
+                    If sgstRate = "0.00" Then
                         GlobalModule.SetRowValue(GridView1, colSGST, 0)
                     Else
                         GlobalModule.SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
                     End If
                 End If
-                Dim CESS As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
-                If CESS = "0.00" Then
+                Dim cessRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
+                If cessRate = "0.00" Then
                     GlobalModule.SetRowValue(GridView1, colCESS, 0)
                 Else
                     GlobalModule.SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS"))

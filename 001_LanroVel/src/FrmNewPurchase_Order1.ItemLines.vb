@@ -107,7 +107,7 @@ Partial Public Class FrmNewPurchase_Order1
 
         Try
             If DxValidationProvider1.Validate() Then
-                Dim curItem As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+                Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
                 SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
                 Try
                     ' The expiry check is wrapped on its own so a missing or unreadable ExpireDate
@@ -122,30 +122,30 @@ Partial Public Class FrmNewPurchase_Order1
                 SetRowValue(GridView1, colhsn_sac, GetFromSearchLookup(sender, "HSN/SAC"))
                 ' Every pick resets the quantity to 1.
                 SetRowValue(GridView1, colQuantity, 1)
-                Dim digit As String = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
-                If digit = "" Then SetRowValue(GridView1, col1discount, 0.00) Else SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))
+                Dim discountText As String = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+                If discountText = "" Then SetRowValue(GridView1, col1discount, 0.00) Else SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))
                 Try
                     If GetFromSearchLookup(sender, "Purchase Include Tax") = True Then
-                        Dim valueWithoutTax = 0.0
-                        Dim purchaseValue = 0.0
+                        Dim priceWithoutTax = 0.0
+                        Dim purchaseRate = 0.0
                         ' Removes IGST from a tax-inclusive price, e.g. 118 at 18% gives 100.
-                        valueWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                        priceWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
                         ' Adds the discount back, because the row calculation subtracts discount ×
                         ' quantity later. With discount 5 and quantity 1, the rate becomes 105 and
                         ' the taxable value comes back to 100.
-                        purchaseValue = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + valueWithoutTax), 2)
+                        purchaseRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + priceWithoutTax), 2)
 
 
-                        SetRowValue(GridView1, col1rate, purchaseValue.ToString)
-                        Dim newPurchasePrise = purchaseValue.ToString
-                        alert(Me, "Purchase value included", "This item current prise is " & GetFromSearchLookup(sender, "Purchase Price").ToString & ". But now it is " & newPurchasePrise)
+                        SetRowValue(GridView1, col1rate, purchaseRate.ToString)
+                        Dim purchaseRateText = purchaseRate.ToString
+                        alert(Me, "Purchase value included", "This item current prise is " & GetFromSearchLookup(sender, "Purchase Price").ToString & ". But now it is " & purchaseRateText)
                     Else
-                        Dim digitP As String = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
-                        If digitP = "" Then SetRowValue(GridView1, col1rate, 0.00) Else SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Purchase Price"))
+                        Dim priceText As String = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
+                        If priceText = "" Then SetRowValue(GridView1, col1rate, 0.00) Else SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Purchase Price"))
                     End If
                 Catch ex As Exception
-                    Dim digitP As String = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
-                    If digitP = "" Then SetRowValue(GridView1, col1rate, 0.00) Else SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Purchase Price"))
+                    Dim priceText As String = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
+                    If priceText = "" Then SetRowValue(GridView1, col1rate, 0.00) Else SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Purchase Price"))
                 End Try
 
 
@@ -153,23 +153,23 @@ Partial Public Class FrmNewPurchase_Order1
                 ' The visibility of the IGST column decides which rates are copied; the rates of
                 ' the other scheme are set to zero.
                 If colIGST.Visible = True Then
-                    Dim digitIGST As Double = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
-                    If digitIGST = "0.00" Then SetRowValue(GridView1, colIGST, 0.00) Else SetRowValue(GridView1, colIGST, GetFromSearchLookup(sender, "IGST"))
+                    Dim igstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
+                    If igstRate = "0.00" Then SetRowValue(GridView1, colIGST, 0.00) Else SetRowValue(GridView1, colIGST, GetFromSearchLookup(sender, "IGST"))
                     SetRowValue(GridView1, colCGST, 0)
                     SetRowValue(GridView1, colSGST, 0)
                 Else
                     SetRowValue(GridView1, colIGST, 0)
-                    Dim digitCGST As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
-                    If digitCGST = "0.00" Then SetRowValue(GridView1, colCGST, 0.00) Else SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
+                    Dim cgstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
+                    If cgstRate = "0.00" Then SetRowValue(GridView1, colCGST, 0.00) Else SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
 
-                    Dim digitSGST As Double = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
-                    If digitSGST = "0.00" Then SetRowValue(GridView1, colSGST, 0) Else SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
+                    Dim sgstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
+                    If sgstRate = "0.00" Then SetRowValue(GridView1, colSGST, 0) Else SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
 
                 End If
 
-                Dim digitCESS As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
+                Dim cessRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
 
-                If digitCESS = "0.00" Then SetRowValue(GridView1, colCESS, 0) Else SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS"))
+                If cessRate = "0.00" Then SetRowValue(GridView1, colCESS, 0) Else SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS"))
 
                 ' Moving focus through the editors and then calling UpdateCurrentRow commits the
                 ' filled row before a new blank row is opened for the next item.

@@ -125,10 +125,10 @@ Partial Public Class New_Purchase_Invoice
 
             If DxValidationProvider1.Validate Then
 
-                Dim getvalue = GridView1.GetFocusedRowCellDisplayText(colItem)
+                Dim itemText = GridView1.GetFocusedRowCellDisplayText(colItem)
                 SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
-                Dim ca As String
-                Dim cb As String
+                Dim discountText As String
+                Dim priceText As String
 
 #Region "Disable Compare Date in Existing "
                 Try
@@ -150,8 +150,8 @@ Partial Public Class New_Purchase_Invoice
                 ' Picking an item always resets the quantity to 1.
                 SetRowValue(GridView1, colQuantity, 1)
 
-                ca = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
-                If ca = "" Then
+                discountText = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+                If discountText = "" Then
                     SetRowValue(GridView1, col1discount, 0.0)
                 Else
                     SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))
@@ -161,31 +161,31 @@ Partial Public Class New_Purchase_Invoice
                     ' A missing or non-Boolean flag throws, so the catch below falls back to the
                     ' plain purchase price.
                     If GetFromSearchLookup(sender, "Purchase Include Tax") = True Then
-                        Dim purchaseprice As Double = 0.0
-                        Dim purchaserate As Double = 0.0
+                        Dim priceWithoutTax As Double = 0.0
+                        Dim purchaseRate As Double = 0.0
 
                         ' The IGST rate strips the included tax from the stored purchase price,
                         ' even when the in-state columns are shown.
-                        purchaseprice = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                        priceWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
                         ' The rate becomes the tax-stripped price plus discount times quantity,
                         ' rounded to 2 places. Example: price 118 at IGST 18 gives 100; with
                         ' discount 2 and quantity 1 the rate is 102.00.
-                        purchaserate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + purchaseprice), 2)
+                        purchaseRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + priceWithoutTax), 2)
 
-                        SetRowValue(GridView1, col1rate, purchaserate.ToString)
-                        Dim wata3alalami As String = purchaserate.ToString
-                        alert(Me, "Purchase value included", "This item current prise is " + GetFromSearchLookup(sender, "Purchase Price").ToString + ". But now it is " + wata3alalami)
+                        SetRowValue(GridView1, col1rate, purchaseRate.ToString)
+                        Dim purchaseRateText As String = purchaseRate.ToString
+                        alert(Me, "Purchase value included", "This item current prise is " + GetFromSearchLookup(sender, "Purchase Price").ToString + ". But now it is " + purchaseRateText)
                     Else
-                        cb = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
-                        If cb = "" Then
+                        priceText = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
+                        If priceText = "" Then
                             SetRowValue(GridView1, col1rate, 0.0)
                         Else
                             SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Purchase Price"))
                         End If
                     End If
                 Catch ex As Exception
-                    cb = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
-                    If cb = "" Then
+                    priceText = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
+                    If priceText = "" Then
                         SetRowValue(GridView1, col1rate, 0.0)
                     Else
                         SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Purchase Price"))
@@ -197,8 +197,8 @@ Partial Public Class New_Purchase_Invoice
                 ' The visible tax columns decide which rates are copied; the rates of the other
                 ' set are zeroed so that only one set feeds the totals.
                 If colIGST.Visible = True Then
-                    Dim ia3alamy = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
-                    If ia3alamy = "0.00" Then
+                    Dim igstRate = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
+                    If igstRate = "0.00" Then
                         SetRowValue(GridView1, colIGST, 0.0)
                     Else
                         SetRowValue(GridView1, colIGST, GetFromSearchLookup(sender, "IGST"))
@@ -210,15 +210,15 @@ Partial Public Class New_Purchase_Invoice
 
                     SetRowValue(GridView1, colIGST, 0)
 
-                    Dim wa3ia = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
-                    If wa3ia = "0.00" Then
+                    Dim cgstRate = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
+                    If cgstRate = "0.00" Then
                         SetRowValue(GridView1, colCGST, 0.0)
                     Else
                         SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
                     End If
 
-                    Dim wa3ia_2 = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
-                    If wa3ia_2 = "0.00" Then
+                    Dim sgstRate = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
+                    If sgstRate = "0.00" Then
                         SetRowValue(GridView1, colSGST, 0)
                     Else
                         SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
@@ -226,8 +226,8 @@ Partial Public Class New_Purchase_Invoice
 
                 End If
 
-                Dim wa326y = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
-                If wa326y = "0.00" Then
+                Dim cessRate = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
+                If cessRate = "0.00" Then
                     SetRowValue(GridView1, colCESS, 0)
                 Else
                     SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS"))

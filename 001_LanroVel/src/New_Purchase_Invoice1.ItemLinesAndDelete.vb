@@ -18,9 +18,9 @@ Partial Public Class New_Purchase_Invoice1
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         Try
             If DxValidationProvider1.Validate Then
-                Dim itemcode As String 'declare
-                Dim CSS As Double
-                itemcode = GridView1.GetFocusedRowCellDisplayText(colItem) 'find item code
+                Dim itemText As String 'declare
+                Dim cessRate As Double
+                itemText = GridView1.GetFocusedRowCellDisplayText(colItem) 'find item code
                 SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
                 Try ' checking item date
                     ' A missing or unreadable expiry date is ignored, and an expired item is only
@@ -34,41 +34,41 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
                 SetRowValue(GridView1, colhsn_sac, GetFromSearchLookup(sender, "HSN/SAC"))
                 SetRowValue(GridView1, colQuantity, 1) 'add quantity
-                Dim dis As String = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+                Dim discountText As String = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
                 ' An empty discount is stored as 0 so the cell never holds an empty value.
-                If dis = "" Then
+                If discountText = "" Then
                     SetRowValue(GridView1, col1discount, 0.0) 'this part use for add discount
                 Else
                     SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))  'this part use for add discount
                 End If
                 Try 'find rate and add to gridview
                     If GetFromSearchLookup(sender, "Purchase Include Tax") = True Then
-                        Dim sum As Double
-                        sum = 0
-                        Dim disc As Double
-                        disc = 0
+                        Dim priceWithoutTax As Double
+                        priceWithoutTax = 0
+                        Dim purchaseRate As Double
+                        purchaseRate = 0
                         ' When the purchase price includes tax, the tax is taken out first: net =
                         ' price / (1 + IGST / 100). A price of 118 with IGST 18 gives 100.
-                        sum = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))) / 100)
+                        priceWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))) / 100)
                         ' The rate is that net price plus discount times quantity, rounded to two
                         ' places. Quantity was just set to 1, so a discount of 5 makes the rate
                         ' 105.00.
-                        disc = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + sum), 2)
-                        SetRowValue(GridView1, col1rate, disc.ToString)
-                        Dim s As String
-                        s = disc.ToString
-                        alert(Me, "Purchase value included", "This item current prise is " & GetFromSearchLookup(sender, "Purchase Price").ToString & ". But now it is " & s)
+                        purchaseRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + priceWithoutTax), 2)
+                        SetRowValue(GridView1, col1rate, purchaseRate.ToString)
+                        Dim purchaseRateText As String
+                        purchaseRateText = purchaseRate.ToString
+                        alert(Me, "Purchase value included", "This item current prise is " & GetFromSearchLookup(sender, "Purchase Price").ToString & ". But now it is " & purchaseRateText)
                     Else
-                        Dim dis2 As String = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
-                        If dis2 = "" Then
+                        Dim priceText As String = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
+                        If priceText = "" Then
                             SetRowValue(GridView1, col1rate, 0.0)
                         Else
                             SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Purchase Price"))
                         End If
                     End If
                 Catch ex As Exception
-                    Dim dis2 As String = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
-                    If dis2 = "" Then
+                    Dim priceText As String = Convert.ToString(GetFromSearchLookup(sender, "Purchase Price"))
+                    If priceText = "" Then
                         SetRowValue(GridView1, col1rate, 0.0)
                     Else
                         SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Purchase Price"))
@@ -78,8 +78,8 @@ Partial Public Class New_Purchase_Invoice1
                 ' IGST and CGST/SGST never both carry a value. The visible IGST column decides
                 ' which pair is filled and which is set to 0.
                 If colIGST.Visible Then
-                    Dim igst1 As Double = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
-                    If igst1 = "0.00" Then
+                    Dim igstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
+                    If igstRate = "0.00" Then
                         SetRowValue(GridView1, colIGST, 0.0)
                     Else
                         SetRowValue(GridView1, colIGST, GetFromSearchLookup(sender, "IGST")) 'add igst
@@ -88,21 +88,21 @@ Partial Public Class New_Purchase_Invoice1
                     SetRowValue(GridView1, colSGST, 0) 'add sgst
                 Else
                     SetRowValue(GridView1, colIGST, 0) ' add igst
-                    Dim cgst1 As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
-                    If cgst1 = "0.00" Then
+                    Dim cgstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
+                    If cgstRate = "0.00" Then
                         SetRowValue(GridView1, colCGST, 0.0)  'add cgst
                     Else
                         SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST")) 'add cgst
                     End If
-                    Dim sgst1 As Double = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
-                    If sgst1 = "0.00" Then
+                    Dim sgstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
+                    If sgstRate = "0.00" Then
                         SetRowValue(GridView1, colSGST, 0) 'add sgst
                     Else
                         SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST")) 'add sgst
                     End If
                 End If
-                CSS = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
-                If CSS = "0.00" Then
+                cessRate = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
+                If cessRate = "0.00" Then
                     SetRowValue(GridView1, colCESS, 0) 'add cess
                 Else
                     SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS")) 'add cess
