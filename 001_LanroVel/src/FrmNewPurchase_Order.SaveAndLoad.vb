@@ -200,7 +200,7 @@ Partial Public Class FrmNewPurchase_Order
 
             Next
 
-            AddHandler GridControl1.Leave, New EventHandler(AddressOf mh)
+            AddHandler GridControl1.Leave, New EventHandler(AddressOf GridControl1_Leave)
 
             'Itemname
             RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
@@ -288,11 +288,11 @@ Partial Public Class FrmNewPurchase_Order
                 ' total with the stored one. Clearing flag means later edits keep the computed
                 ' value.
                 If flag = True Then
-                    Dim dbx As New DataClasses1DataContext
-                    Dim BillMain = (From i In dbx.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+                    Dim db As New DataClasses1DataContext
+                    Dim savedBill = (From i In db.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
                     ' If no stored invoice has this id, the computed grand total stays.
-                    If BillMain Is Nothing = False Then
-                        txtGrandtot.Text = BillMain.Grand_Total
+                    If savedBill Is Nothing = False Then
+                        txtGrandtot.Text = savedBill.Grand_Total
                     End If
 
                     flag = False
@@ -311,10 +311,10 @@ Partial Public Class FrmNewPurchase_Order
             GridView1.UpdateCurrentRow()
             If globamode = Mode.EditRow Then
                 If flag = True Then
-                    Dim dbx As New DataClasses1DataContext
-                    Dim BillMain = (From i In dbx.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
-                    If BillMain Is Nothing = False Then
-                        txtGrandtot.Text = BillMain.Grand_Total
+                    Dim db As New DataClasses1DataContext
+                    Dim savedBill = (From i In db.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+                    If savedBill Is Nothing = False Then
+                        txtGrandtot.Text = savedBill.Grand_Total
                     End If
 
                     flag = False
@@ -332,12 +332,12 @@ Partial Public Class FrmNewPurchase_Order
     Public Function GetFromSearchLookup(ByVal s As Object, ByVal col As String)
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView
         View = s.Properties.View
-        Dim i = View.GetRowCellValue(View.FocusedRowHandle, col)
-        GetFromSearchLookup = i
+        Dim value = View.GetRowCellValue(View.FocusedRowHandle, col)
+        GetFromSearchLookup = value
     End Function
 
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub mh(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 End Class

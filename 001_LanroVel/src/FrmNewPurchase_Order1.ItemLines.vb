@@ -46,10 +46,10 @@ Partial Public Class FrmNewPurchase_Order1
             GridView1.UpdateCurrentRow()
 
             If globamode = Mode.ChangeAttenstion And flag = True Then
-                Dim dc As New DataClasses1DataContext
-                Dim q = (From i As Purchase_Invoice In dc.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
-                If q IsNot Nothing Then
-                    txtGrandtot.Text = q.Grand_Total
+                Dim db As New DataClasses1DataContext
+                Dim savedBill = (From i As Purchase_Invoice In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+                If savedBill IsNot Nothing Then
+                    txtGrandtot.Text = savedBill.Grand_Total
                 End If
                 flag = False
 
@@ -71,10 +71,10 @@ Partial Public Class FrmNewPurchase_Order1
             GridView1.BestFitColumns()
             GridView1.UpdateCurrentRow()
             If globamode = Mode.ChangeAttenstion And flag = True Then
-                Dim dc As New DataClasses1DataContext
-                Dim q = (From i As Purchase_Invoice In dc.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
-                If q IsNot Nothing Then
-                    txtGrandtot.Text = q.Grand_Total
+                Dim db As New DataClasses1DataContext
+                Dim savedBill = (From i As Purchase_Invoice In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+                If savedBill IsNot Nothing Then
+                    txtGrandtot.Text = savedBill.Grand_Total
                 End If
                 flag = False
 
@@ -93,8 +93,8 @@ Partial Public Class FrmNewPurchase_Order1
     ''' late-bound, so it must be a search lookup editor.
     ''' </summary>
     Function GetFromSearchLookup(ByVal s As Object, ByVal col As String) As Object
-        Dim sd As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
-        Dim Value As Object = sd.GetRowCellValue(sd.FocusedRowHandle, col)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
+        Dim Value As Object = view.GetRowCellValue(view.FocusedRowHandle, col)
         Return Value
 
     End Function

@@ -244,7 +244,7 @@ Partial Public Class FrmNewPurchase_Order1
                 ' Underscores in a field name show as dots, so "A_B" is captioned "A.B".
                 c.Caption = c.FieldName.ToString.Replace("_", ".")
             Next
-            AddHandler GridControl1.Leave, AddressOf LeaveNow
+            AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
 
             RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
             RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item Name").Visible = True
@@ -263,21 +263,21 @@ Partial Public Class FrmNewPurchase_Order1
             ' to the stored dates.
             If globamode = Mode.ChangeAttenstion Then
                 Dim Db As New DataClasses1DataContext
-                Dim q = (From i In Db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+                Dim savedBill = (From i In Db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
 
-                If q IsNot Nothing Then
+                If savedBill IsNot Nothing Then
                     Me.DateEdit1.DateTime = Now
                     Me.DateEdit2.DateTime = Now
                     ' Vendor_Name holds a business id as text. Val reads only its leading digits
                     ' and gives 0 for non-numeric text, which leaves the supplier blank unless a
                     ' business has id 0.
-                    Dim qb = (From i In Db.linqBusinesses Where i.id = Val(q.Vendor_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
-                    If qb IsNot Nothing Then
-                        Me.TextEdit2.Text = qb.Business_Name
+                    Dim supplier = (From i In Db.linqBusinesses Where i.id = Val(savedBill.Vendor_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
+                    If supplier IsNot Nothing Then
+                        Me.TextEdit2.Text = supplier.Business_Name
                     End If
-                    Me.TextEdit1.Text = q.Invoice_ID
-                    Me.ReferenceTextEdit.Text = q.Reference
-                    Me.AdvanceTextEdit.EditValue = q.Advance
+                    Me.TextEdit1.Text = savedBill.Invoice_ID
+                    Me.ReferenceTextEdit.Text = savedBill.Reference
+                    Me.AdvanceTextEdit.EditValue = savedBill.Advance
                     ' Loads the saved item lines of EditRecordID for this company into the grid.
                     Me.Purchase_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Purchase_Invoice_Item_List, _CompanyCode, EditRecordID)
                     flag = True
@@ -311,7 +311,7 @@ Partial Public Class FrmNewPurchase_Order1
         End If
     End Sub
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub LeaveNow(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 End Class

@@ -59,11 +59,11 @@ Partial Public Class New_Purchase_Invoice
             If globamode = Mode.EditRow Then
                 If flag = True Then
                     Dim db As New DataClasses1DataContext
-                    Dim idtt = From i In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i
-                    Dim ID = idtt.FirstOrDefault
-                    If (ID IsNot Nothing) Then
-                        If (ID.Grand_Total IsNot Nothing) Then
-                            txtGrandtot.Text = ID.Grand_Total
+                    Dim bills = From i In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i
+                    Dim savedBill = bills.FirstOrDefault
+                    If (savedBill IsNot Nothing) Then
+                        If (savedBill.Grand_Total IsNot Nothing) Then
+                            txtGrandtot.Text = savedBill.Grand_Total
                         Else
                             txtGrandtot.Text = 0
                         End If
@@ -88,11 +88,11 @@ Partial Public Class New_Purchase_Invoice
             If globamode = Mode.EditRow Then
                 If flag = True Then
                     Dim db As New DataClasses1DataContext
-                    Dim idtt = From i In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i
-                    Dim ID = idtt.FirstOrDefault
-                    If (ID IsNot Nothing) Then
-                        If (ID.Grand_Total IsNot Nothing) Then
-                            txtGrandtot.Text = ID.Grand_Total
+                    Dim bills = From i In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i
+                    Dim savedBill = bills.FirstOrDefault
+                    If (savedBill IsNot Nothing) Then
+                        If (savedBill.Grand_Total IsNot Nothing) Then
+                            txtGrandtot.Text = savedBill.Grand_Total
                         Else
                             txtGrandtot.Text = 0
                         End If
@@ -107,14 +107,14 @@ Partial Public Class New_Purchase_Invoice
     End Sub
 
     Function GetFromSearchLookup(ByVal s As Object, ByVal col As String) As Object
-        Dim iob As Object
+        Dim value As Object
 
         ' Late-bound: sender must be a search lookup editor. The value comes from the focused row
         ' of its popup view, which is the row just picked.
-        Dim v1 As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
-        iob = v1.GetRowCellValue(v1.FocusedRowHandle, col)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
+        value = view.GetRowCellValue(view.FocusedRowHandle, col)
 
-        Return iob
+        Return value
     End Function
 
 

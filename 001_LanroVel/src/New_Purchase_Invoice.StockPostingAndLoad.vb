@@ -166,7 +166,7 @@ Partial Public Class New_Purchase_Invoice
                 col.Caption = col.FieldName.ToString.Replace("_", ".")
             Next
             ' Below Code Is for Mouse Leave From GridControl Problem Temp Solve
-            AddHandler GridControl1.Leave, AddressOf og
+            AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
 
             'Type Of The LookUpEdit
             RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
@@ -228,7 +228,7 @@ Partial Public Class New_Purchase_Invoice
     End Sub
 
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub og(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 End Class

@@ -32,7 +32,7 @@ Partial Public Class New_Purchase_Invoice1
                 column.Image = My.Resources.BuildingBlocksSaveHeader
                 column.Caption = column.FieldName.ToString.Replace("_", ".")
             Next
-            AddHandler GridControl1.Leave, AddressOf fall
+            AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
             RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
             RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item Name").Visible = True
             RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Type").Visible = True
@@ -46,25 +46,25 @@ Partial Public Class New_Purchase_Invoice1
             RepositoryItemSearchLookUpEdit1.View.Columns.Item("Type").GroupIndex = 0
             RepositoryItemSearchLookUpEdit1.View.OptionsBehavior.AutoExpandAllGroups = True
             If globamode = Mode.ChangeAttenstion Then
-                Dim obj As New LanroVel.DataClasses1DataContext
-                Dim bill = (From i In obj.Purchase_Invoice_Orders
+                Dim db As New LanroVel.DataClasses1DataContext
+                Dim savedBill = (From i In db.Purchase_Invoice_Orders
                             Where i.id = EditRecordID
                             Order By i.id Descending
                             Select i).FirstOrDefault
-                If bill IsNot Nothing Then
+                If savedBill IsNot Nothing Then
                     DateEdit1.DateTime = Now
                     DateEdit2.DateTime = Now
-                    Dim bis = (From i In obj.linqBusinesses
-                               Where i.id = Val(bill.Vendor_Name) And
+                    Dim supplier = (From i In db.linqBusinesses
+                               Where i.id = Val(savedBill.Vendor_Name) And
                                    i.Company_Code = _CompanyCode
                                Order By i.id Descending
                                Select i).FirstOrDefault
-                    If bis IsNot Nothing Then
-                        TextEdit2.Text = bis.Business_Name
+                    If supplier IsNot Nothing Then
+                        TextEdit2.Text = supplier.Business_Name
                     End If
-                    TextEdit1.Text = bill.Order_ID
-                    ReferenceTextEdit.Text = bill.Reference
-                    AdvanceTextEdit.EditValue = bill.Advance
+                    TextEdit1.Text = savedBill.Order_ID
+                    ReferenceTextEdit.Text = savedBill.Reference
+                    AdvanceTextEdit.EditValue = savedBill.Advance
                     ' Loads the invoice lines for this company and record; flag arms a one-time
                     ' replacement of the grand total by the stored value.
                     Me.Purchase_Invoice_Order_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Purchase_Invoice_Order_List, _CompanyCode, EditRecordID)
@@ -153,14 +153,14 @@ Partial Public Class New_Purchase_Invoice1
             If globamode = Mode.ChangeAttenstion Then
                 If Me.flag = True Then
 
-                    Dim obj As New LanroVel.DataClasses1DataContext
-                    Dim bill = (From i In obj.Purchase_Invoice_Orders
+                    Dim db As New LanroVel.DataClasses1DataContext
+                    Dim savedBill = (From i In db.Purchase_Invoice_Orders
                                 Where i.id = EditRecordID
                                 Order By i.id Descending
                                 Select i).FirstOrDefault
-                    If bill IsNot Nothing Then
-                        If bill.Grand_Total Is Nothing = False Then
-                            txtGrandtot.Text = CDbl(bill.Grand_Total)
+                    If savedBill IsNot Nothing Then
+                        If savedBill.Grand_Total Is Nothing = False Then
+                            txtGrandtot.Text = CDbl(savedBill.Grand_Total)
                         Else
                             txtGrandtot.Text = 0
                         End If
@@ -186,14 +186,14 @@ Partial Public Class New_Purchase_Invoice1
             If globamode = Mode.ChangeAttenstion Then
                 If Me.flag = True Then
 
-                    Dim obj As New LanroVel.DataClasses1DataContext
-                    Dim bill = (From i In obj.Purchase_Invoice_Orders
+                    Dim db As New LanroVel.DataClasses1DataContext
+                    Dim savedBill = (From i In db.Purchase_Invoice_Orders
                                 Where i.id = EditRecordID
                                 Order By i.id Descending
                                 Select i).FirstOrDefault
-                    If bill IsNot Nothing Then
-                        If bill.Grand_Total Is Nothing = False Then
-                            txtGrandtot.Text = CDbl(bill.Grand_Total)
+                    If savedBill IsNot Nothing Then
+                        If savedBill.Grand_Total Is Nothing = False Then
+                            txtGrandtot.Text = CDbl(savedBill.Grand_Total)
                         Else
                             txtGrandtot.Text = 0
                         End If
@@ -214,7 +214,7 @@ Partial Public Class New_Purchase_Invoice1
         GetFromSearchLookup = view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub fall(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 End Class
