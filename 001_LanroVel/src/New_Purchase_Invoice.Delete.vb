@@ -14,25 +14,25 @@ Partial Public Class New_Purchase_Invoice
             iDeletedDictionary.Add(DeletedItem)
         Next i
 
-        Dim NDB1 As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
 
-        For Each j In iDeletedDictionary
+        For Each deleted In iDeletedDictionary
 
-            Dim item As Integer = j.ItemID
-            Dim itemquantity As Integer = j.ItemQuantity
+            Dim item As Integer = deleted.ItemID
+            Dim itemquantity As Integer = deleted.ItemQuantity
 
             ' The newest row by id holds the item's running stock. The new row takes its Available
             ' minus the returned quantity, e.g. 50 - 8 = 42. An item with no ledger row gets no
             ' return entry.
-            Dim workingwithinventoryledger As tblinventoryledger = (From k In NDB1.tblinventoryledgers Where k.Item = Val(item) Order By k.id Descending Select k).FirstOrDefault
-            If workingwithinventoryledger Is Nothing = False Then
+            Dim lastInventory As tblinventoryledger = (From k In db.tblinventoryledgers Where k.Item = Val(item) Order By k.id Descending Select k).FirstOrDefault
+            If lastInventory Is Nothing = False Then
 
-                Dim lastquantity As Nullable(Of Integer) = workingwithinventoryledger.Available
-                Dim item1 As New tblinventoryledger With {.Date = Now, .Doc_No = TextEdit1.Text, .Item = CInt(Val(item)), .Available = Convert.ToInt32(lastquantity) - itemquantity, .Type = "Purchase Item Return", .Note = "<color=red>" & itemquantity.ToString & " " & "Return (Delete Purchase Invoice)", .Counter_Name = GlobalModule.GblCounterName, .User_ID = _UserName}
-                NDB1.tblinventoryledgers.InsertOnSubmit(item1)
+                Dim lastquantity As Nullable(Of Integer) = lastInventory.Available
+                Dim invLedger As New tblinventoryledger With {.Date = Now, .Doc_No = TextEdit1.Text, .Item = CInt(Val(item)), .Available = Convert.ToInt32(lastquantity) - itemquantity, .Type = "Purchase Item Return", .Note = "<color=red>" & itemquantity.ToString & " " & "Return (Delete Purchase Invoice)", .Counter_Name = GlobalModule.GblCounterName, .User_ID = _UserName}
+                db.tblinventoryledgers.InsertOnSubmit(invLedger)
                 ' Submitting per item lets a later line for the same item find this row as the
                 ' newest. Two grid lines of 8 against 50 give 42, then 34.
-                NDB1.SubmitChanges()
+                db.SubmitChanges()
 
             Else
 
@@ -41,14 +41,14 @@ Partial Public Class New_Purchase_Invoice
     End Sub
 
     Private Sub deletingbusinessbalance()
-        Dim ddb As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
         ' The reversing entry subtracts the grid total from the supplier's latest closing balance.
         ' With no earlier ledger row for this supplier and company, nothing is posted.
-        Dim workingwithbusinessbalance As Business_Balance_Ledger = (From i In ddb.Business_Balance_Ledgers Where Val(i.Identy) = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-        If workingwithbusinessbalance Is Nothing = True Then Exit Sub
-        Dim item As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Purchase Invoice Deleted", .Note = GetTotal(colTotalAmt_).ToString & " Debit added via deleted invoice", .Debit = GetTotal(colTotalAmt_), .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = CInt(Val(TextEdit2.EditValue)), .Closing_Balance = Convert.ToDouble(workingwithbusinessbalance.Closing_Balance) + (-GetTotal(colTotalAmt_))}
-        ddb.Business_Balance_Ledgers.InsertOnSubmit(item)
-        ddb.SubmitChanges()
+        Dim lastLedger As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where Val(i.Identy) = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        If lastLedger Is Nothing = True Then Exit Sub
+        Dim ledgerRow As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Purchase Invoice Deleted", .Note = GetTotal(colTotalAmt_).ToString & " Debit added via deleted invoice", .Debit = GetTotal(colTotalAmt_), .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = CInt(Val(TextEdit2.EditValue)), .Closing_Balance = Convert.ToDouble(lastLedger.Closing_Balance) + (-GetTotal(colTotalAmt_))}
+        db.Business_Balance_Ledgers.InsertOnSubmit(ledgerRow)
+        db.SubmitChanges()
     End Sub
 
     Public Sub deletingoperatin(ByVal totalamount As Double)
@@ -62,10 +62,10 @@ Partial Public Class New_Purchase_Invoice
             Dim db As New DataClasses1DataContext
             ' The lookup runs on a new context after the reversing entry was submitted, so that
             ' entry is the newest row.
-            Dim workingwithbusinessbalance As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where Val(i.Identy) = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-            If workingwithbusinessbalance Is Nothing = False Then
-                Dim item As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Payment Get Back", .Note = totalamount.ToString & " " & "Rupees get back", .Debit = totalamount, .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = CInt(Val(TextEdit2.EditValue)), .Closing_Balance = Convert.ToDouble(workingwithbusinessbalance.Closing_Balance) + (-totalamount)}
-                db.Business_Balance_Ledgers.InsertOnSubmit(item)
+            Dim lastLedger As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where Val(i.Identy) = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            If lastLedger Is Nothing = False Then
+                Dim ledgerRow As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Payment Get Back", .Note = totalamount.ToString & " " & "Rupees get back", .Debit = totalamount, .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = CInt(Val(TextEdit2.EditValue)), .Closing_Balance = Convert.ToDouble(lastLedger.Closing_Balance) + (-totalamount)}
+                db.Business_Balance_Ledgers.InsertOnSubmit(ledgerRow)
                 db.SubmitChanges()
             End If
         End If

@@ -237,38 +237,38 @@ Partial Public Class New_Purchase_Invoice1
 
     Public Sub deletinginventoryoperation()
         For i = 0 To GridView1.DataRowCount - 1 'declare all deleted items into class for backup purpose
-            Dim dtobj As New DeletedList With {
+            Dim DeletedItem As New DeletedList With {
                     .ItemID = GridView1.GetRowCellValue(i, colItem),
                     .ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)}
-            iDeletedDictionary.Add(dtobj)
+            iDeletedDictionary.Add(DeletedItem)
         Next
         Dim db As New NewsDBMLDataContext
         ' The list holds the rows removed earlier with the delete button as well as every row
         ' still in the grid. Each of them gets its own stock return entry.
-        For Each pas As DeletedList In iDeletedDictionary
-            Dim ItemCode, newQntt As Integer
-            ItemCode = pas.ItemID
-            newQntt = pas.ItemQuantity
+        For Each deleted As DeletedList In iDeletedDictionary
+            Dim ItemCode, ItemQty As Integer
+            ItemCode = deleted.ItemID
+            ItemQty = deleted.ItemQuantity
             ' Each ledger entry is submitted inside the loop. A second entry for the same item
             ' therefore reads the one just written, so the available quantities chain one after
             ' another.
-            Dim readquery = (From i In db.tblinventoryledgers
+            Dim lastInventory = (From i In db.tblinventoryledgers
               Where i.Item = Val(ItemCode)
               Order By i.id Descending
               Select i).FirstOrDefault
 
             ' An item with no earlier ledger entry is skipped, so no return is recorded for it.
-            If readquery IsNot Nothing Then
+            If lastInventory IsNot Nothing Then
                 ' Available is nullable. If the last entry has no value, the new Available is
                 ' Nothing rather than a number.
-                Dim tmpAvalQnty As Integer? = readquery.Available
+                Dim tmpAvalQnty As Integer? = lastInventory.Available
                 Dim invLedger As New tblinventoryledger With {
                                     .Date = Now,
                                     .Doc_No = TextEdit1.Text,
-                                    .Item = Val(pas.ItemID),
-                                    .Available = tmpAvalQnty - newQntt,
+                                    .Item = Val(deleted.ItemID),
+                                    .Available = tmpAvalQnty - ItemQty,
                                     .Type = "Purchase Item Return",
-                                    .Note = "<color=red>" & newQntt.ToString & " Return (Delete Purchase Invoice)",
+                                    .Note = "<color=red>" & ItemQty.ToString & " Return (Delete Purchase Invoice)",
                                     .Counter_Name = GblCounterName,
                                     .User_ID = _UserName}
                 db.tblinventoryledgers.InsertOnSubmit(invLedger)
@@ -277,21 +277,21 @@ Partial Public Class New_Purchase_Invoice1
         Next
     End Sub
     Private Sub deletingbusinessbalance()
-        Dim dbbl As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
         ' The supplier's latest balance row for this company is the starting point. With no
         ' earlier row, no balance entry is written at all.
-        Dim readquery90 = (From i In dbbl.Business_Balance_Ledgers
+        Dim lastLedger = (From i In db.Business_Balance_Ledgers
                   Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode
                   Order By i.id Descending
                   Select i).FirstOrDefault
 
-        If readquery90 Is Nothing Then
+        If lastLedger Is Nothing Then
             Return
         Else
 
             ' The closing balance drops by the grid total. A previous closing of 5000 and a total
             ' of 1200 leave 3800. The date is the invoice date, not today.
-            Dim bablelger1 As New Business_Balance_Ledger With {
+            Dim ledgerRow As New Business_Balance_Ledger With {
                .Date = DateEdit1.DateTime,
                .Type = "Purchase Invoice Deleted",
                .Note = GetTotal(colTotalAmt_).ToString & " Debit" & " added via deleted invoice",
@@ -299,11 +299,11 @@ Partial Public Class New_Purchase_Invoice1
                .Doc_No = TextEdit1.Text,
                .Company_Code = _CompanyCode,
                .Identy = Val(TextEdit2.EditValue),
-               .Closing_Balance = readquery90.Closing_Balance + (-GetTotal(colTotalAmt_))}
+               .Closing_Balance = lastLedger.Closing_Balance + (-GetTotal(colTotalAmt_))}
 
 
-            dbbl.Business_Balance_Ledgers.InsertOnSubmit(bablelger1)
-            dbbl.SubmitChanges()
+            db.Business_Balance_Ledgers.InsertOnSubmit(ledgerRow)
+            db.SubmitChanges()
         End If
     End Sub
 
