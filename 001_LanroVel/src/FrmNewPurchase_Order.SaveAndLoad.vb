@@ -32,9 +32,9 @@ Partial Public Class FrmNewPurchase_Order
 
 
         'Month
-        Dim Mt() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+        Dim MonthNames() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
         ' DateTime.Month runs 1 to 12 and the array is 0-based, so March (3) reads index 2.
-        SetCurrentRowValueViaBinding(Purchase_Invoice_OrderBindingSource, "Month", Mt(DateEdit1.DateTime.Month - 1))
+        SetCurrentRowValueViaBinding(Purchase_Invoice_OrderBindingSource, "Month", MonthNames(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(Purchase_Invoice_OrderBindingSource, "Year", DateEdit1.DateTime.Year)
 
 

@@ -89,9 +89,9 @@ Partial Public Class FrmNewPurchase_Order1
 
         ' This is read after the header Update, so the lines get whatever id the bound header row
         ' holds at that point.
-        Dim last = GetCurrentRowValueViaBinding(Purchase_Invoice_OrderBindingSource, "id")
+        Dim ParentId = GetCurrentRowValueViaBinding(Purchase_Invoice_OrderBindingSource, "id")
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(i, ColOrder_Id, last)
+            GridView1.SetRowCellValue(i, ColOrder_Id, ParentId)
         Next
 
         Try
@@ -102,8 +102,8 @@ Partial Public Class FrmNewPurchase_Order1
 
             For i As Integer = 0 To GridView1.DataRowCount - 1
 
-                Dim _Purchase_OrderList As New Purchase_Invoice_Order_List
-                With _Purchase_OrderList
+                Dim itemRow As New Purchase_Invoice_Order_List
+                With itemRow
                     .Item = GridView1.GetRowCellValue(i, colItem)
                     .Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription))
                     .Type = Convert.ToString(GridView1.GetRowCellValue(i, colType))
@@ -124,11 +124,11 @@ Partial Public Class FrmNewPurchase_Order1
                     .CESS = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESS))
                     .CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
                     .Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
-                    .Order_Id = Convert.ToInt32(last)
+                    .Order_Id = Convert.ToInt32(ParentId)
                     .Company_Code = Convert.ToInt32(_CompanyCode)
                     .Last_Quantity = Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity))
                 End With
-                db.Purchase_Invoice_Order_Lists.InsertOnSubmit(_Purchase_OrderList)
+                db.Purchase_Invoice_Order_Lists.InsertOnSubmit(itemRow)
                 ' SubmitChanges runs once per row, so an exception partway through keeps the
                 ' earlier lines inserted, skips the rest, and skips Close.
                 db.SubmitChanges()

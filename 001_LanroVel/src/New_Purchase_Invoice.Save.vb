@@ -63,9 +63,9 @@ Partial Public Class New_Purchase_Invoice
 
         ' The header id is read only after the header update, and it is then stamped into every
         ' item line before the lines are saved.
-        Dim k = GetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "id")
+        Dim id = GetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "id")
         For i = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(i, colInvoiceCode, k)
+            GridView1.SetRowCellValue(i, colInvoiceCode, id)
         Next
 
         Try
@@ -140,20 +140,20 @@ Partial Public Class New_Purchase_Invoice
 
 
     Sub Linq_Management_ForNew()
-        Dim context As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
 
         ' No ledger row is written when the grid total equals OldValue, so an unchanged edit posts
         ' nothing.
         If GetTotal(colTotalAmt_) = OldValue Then Return 'if difference not has any amount then return
         ' The newest row by id for this supplier and company supplies the running balance. If none
         ' exists, nothing is posted, so the supplier needs an earlier ledger row.
-        Dim LastRecordBalancenDelete = (From i In context.Business_Balance_Ledgers Order By i.id Descending Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode).FirstOrDefault
-        If LastRecordBalancenDelete Is Nothing Then
+        Dim lastLedger = (From i In db.Business_Balance_Ledgers Order By i.id Descending Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode).FirstOrDefault
+        If lastLedger Is Nothing Then
             Exit Sub
         End If
 
-        Dim mm = New Business_Balance_Ledger
-        With mm
+        Dim ledgerRow = New Business_Balance_Ledger
+        With ledgerRow
             .Date = DateEdit1.DateTime
             .Type = "Purchase Item"
             .Note = GetTotal(colTotalAmt_).ToString & " Ruppes credit added"
@@ -162,15 +162,15 @@ Partial Public Class New_Purchase_Invoice
                 If OldValue > GetTotal(colTotalAmt_) Then
                     ' remove old* credit (- of new with old total amount) and add debit new - old
 
-                    Dim nn = OldValue - GetTotal(colTotalAmt_)
-                    .Note = nn.ToString & " Ruppes cleared from purchase"
-                    .Debit = nn
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
+                    .Note = difference.ToString & " Ruppes cleared from purchase"
+                    .Debit = difference
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
                     'Cnvert To Minus * credit (- of new with old total amount) And add credit new - old
 
-                    Dim nn = GetTotal(colTotalAmt_) - OldValue
-                    .Note = nn.ToString & " Ruppes added from sale"
-                    .Credit = nn
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
+                    .Note = difference.ToString & " Ruppes added from sale"
+                    .Credit = difference
                 End If
             End If
             .Doc_No = TextEdit1.Text
@@ -181,27 +181,27 @@ Partial Public Class New_Purchase_Invoice
             ' Runs in both modes. In edit mode it is always replaced below, because the return on
             ' equal totals leaves one of the two difference branches to apply. For example, a last
             ' closing of 1000 and a new total of 250 gives 1250.
-            .Closing_Balance = Convert.ToDouble(LastRecordBalancenDelete.Closing_Balance) + GetTotal(colTotalAmt_)
+            .Closing_Balance = Convert.ToDouble(lastLedger.Closing_Balance) + GetTotal(colTotalAmt_)
             If globamode = Mode.EditRow Then
                 If OldValue > GetTotal(colTotalAmt_) Then
                     ' remove old* credit (- of new with old total amount) and add debit new - old
 
-                    Dim nn = OldValue - GetTotal(colTotalAmt_)
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
                     ' In edit mode only the change is posted. For example, an old total of 500 and
                     ' a new total of 300 gives a debit of 200, and the closing becomes the last
                     ' closing minus 200.
-                    .Closing_Balance = LastRecordBalancenDelete.Closing_Balance + -nn
+                    .Closing_Balance = lastLedger.Closing_Balance + -difference
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
                     'Cnvert To Minus * credit (- of new with old total amount) And add credit new - old
 
-                    Dim nn = GetTotal(colTotalAmt_) - OldValue
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
                     ' For example, an old total of 300 and a new total of 500 gives a credit of
                     ' 200, and the closing becomes the last closing plus 200.
-                    .Closing_Balance = LastRecordBalancenDelete.Closing_Balance + nn
+                    .Closing_Balance = lastLedger.Closing_Balance + difference
                 End If
             End If
         End With
-        context.Business_Balance_Ledgers.InsertOnSubmit(mm)
-        context.SubmitChanges()
+        db.Business_Balance_Ledgers.InsertOnSubmit(ledgerRow)
+        db.SubmitChanges()
     End Sub
 End Class

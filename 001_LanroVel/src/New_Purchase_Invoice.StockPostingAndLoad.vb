@@ -8,37 +8,37 @@ Partial Public Class New_Purchase_Invoice
     ''' quantity changes on grid rows.
     ''' </summary>
     Public Sub Saveinventoryfor_edit_time()
-        Dim mdb As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         ' Deleted lines are posted before the grid loop, so a line removed and added again builds
         ' on the reduced stock.
-        For Each subData In iDeletedDictionary
-            Dim ListItem = subData.ItemID
-            Dim ItemQty = subData.ItemQuantity
+        For Each deleted In iDeletedDictionary
+            Dim ListItem = deleted.ItemID
+            Dim ItemQty = deleted.ItemQuantity
             ' The newest ledger row for the item (highest id) holds its running stock, so each new
             ' row builds on that row's Available.
-            Dim inv = (From i In mdb.tblinventoryledgers Where i.Item = Val(ListItem)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+            Dim lastInventory = (From i In db.tblinventoryledgers Where i.Item = Val(ListItem)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
             ' An item with no earlier ledger row gets no row here, so its stock is never started
             ' from this screen.
-            If inv IsNot Nothing Then
-                Dim Available_Amount = inv.Available '  here we get the available amount from the inventory
+            If lastInventory IsNot Nothing Then
+                Dim available = lastInventory.Available '  here we get the available amount from the inventory
 
-                Dim sob As New tblinventoryledger
-                With sob
+                Dim invLedger As New tblinventoryledger
+                With invLedger
                     .Date = Now
                     .Doc_No = TextEdit1.Text
                     .Item = Val(ListItem)
                     ' Example: Available 50 and 5 returned gives Available 45 and Purchased -5.
-                    .Available = Convert.ToInt32(Available_Amount) - ItemQty
+                    .Available = Convert.ToInt32(available) - ItemQty
                     .Type = "Purchase Item Return"
                     .Note = "<color=red>" & ItemQty.ToString & " Item returned"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                     .Purchased = ItemQty * -1
                 End With
-                mdb.tblinventoryledgers.InsertOnSubmit(sob)
+                db.tblinventoryledgers.InsertOnSubmit(invLedger)
                 ' Each row is submitted at once, so the lookup for a later entry of the same item
                 ' reads this row's Available rather than an older one.
-                mdb.SubmitChanges()
+                db.SubmitChanges()
             End If
         Next
 
@@ -46,28 +46,28 @@ Partial Public Class New_Purchase_Invoice
         For inc As Integer = 0 To GridView1.DataRowCount - 1
             Dim ListItem As Integer = GridView1.GetRowCellValue(inc, colItem)
             Dim ItemQty As Integer = GridView1.GetRowCellValue(inc, colQuantity)
-            Dim inv = (From i In mdb.tblinventoryledgers Where i.Item = Val(ListItem)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+            Dim lastInventory = (From i In db.tblinventoryledgers Where i.Item = Val(ListItem)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
 
             ' Rows whose quantity matches the last saved quantity write nothing; a null last
             ' quantity counts as -1, so rows added during this edit always post.
-            If inv IsNot Nothing And GridView1.GetRowCellValue(inc, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(inc, colLastQuantity)), -1, GridView1.GetRowCellValue(inc, colLastQuantity)) Then
+            If lastInventory IsNot Nothing And GridView1.GetRowCellValue(inc, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(inc, colLastQuantity)), -1, GridView1.GetRowCellValue(inc, colLastQuantity)) Then
 
 
-                Dim avaliable_Amount = inv.Available
+                Dim available = lastInventory.Available
 
 
-                Dim sob As New tblinventoryledger
+                Dim invLedger As New tblinventoryledger
 
 
                 ' A null last quantity marks a row added during this edit, so its full quantity is
                 ' posted.
                 If IsDBNull(GridView1.GetRowCellValue(inc, colLastQuantity)) Then
-                    With sob
+                    With invLedger
                         .Date = Now
                         .Doc_No = TextEdit1.Text
                         .Item = Val(ListItem)
                         .Type = "Purchase Item Again"
-                        .Available = Convert.ToInt32(avaliable_Amount) + GridView1.GetRowCellValue(inc, colQuantity)
+                        .Available = Convert.ToInt32(available) + GridView1.GetRowCellValue(inc, colQuantity)
                         .Type = "Purchase Item"
                         .Purchased = GridView1.GetRowCellValue(inc, colQuantity)
                         .Note = "<color=gray>" & GridView1.GetRowCellValue(inc, colQuantity).ToString & " Item purchase From Edit Invoice"
@@ -75,7 +75,7 @@ Partial Public Class New_Purchase_Invoice
                         .User_ID = _UserName
                     End With
                 Else
-                    With sob
+                    With invLedger
                         .Date = Now
                         .Doc_No = TextEdit1.Text
                         .Item = Val(ListItem)
@@ -86,7 +86,7 @@ Partial Public Class New_Purchase_Invoice
                             Dim subChanges = GridView1.GetRowCellValue(inc, colLastQuantity) - GridView1.GetRowCellValue(inc, colQuantity)
                             .Note = subChanges.ToString & "Purchased Item Returned"
                             .Purchased = -(subChanges)
-                            .Available = Convert.ToInt32(avaliable_Amount) + -(subChanges)
+                            .Available = Convert.ToInt32(available) + -(subChanges)
                         Else
                             .Type = "Purchase Item"
                             ' Example: last 7, now 10 gives subChanges 3, and Available is raised
@@ -94,7 +94,7 @@ Partial Public Class New_Purchase_Invoice
                             Dim subChanges = Convert.ToDouble(GridView1.GetRowCellValue(inc, colQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(inc, colLastQuantity))
                             .Purchased = subChanges
                             .Note = "<color=gray>" & subChanges.ToString & " Purchase item"
-                            .Available = Convert.ToInt32(avaliable_Amount) + subChanges
+                            .Available = Convert.ToInt32(available) + subChanges
                         End If
                     End With
 
@@ -102,8 +102,8 @@ Partial Public Class New_Purchase_Invoice
                 End If
 
 
-                mdb.tblinventoryledgers.InsertOnSubmit(sob)
-                mdb.SubmitChanges()
+                db.tblinventoryledgers.InsertOnSubmit(invLedger)
+                db.SubmitChanges()
             End If
         Next
 
@@ -114,17 +114,17 @@ Partial Public Class New_Purchase_Invoice
     ''' Available 20 and 4 bought gives 24.
     ''' </summary>
     Public Sub saveinventory()
-        Dim mdb As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         For inc As Integer = 0 To GridView1.DataRowCount - 1
             Dim ListItem As Integer = GridView1.GetRowCellValue(inc, colItem)
             Dim ItemQty As Integer = GridView1.GetRowCellValue(inc, colQuantity)
-            Dim inv = (From i In mdb.tblinventoryledgers Where i.Item = Val(ListItem)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-            If inv IsNot Nothing Then
-                Dim avaliable_Amount = inv.Available
-                Dim sob As New tblinventoryledger
-                With sob
+            Dim lastInventory = (From i In db.tblinventoryledgers Where i.Item = Val(ListItem)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+            If lastInventory IsNot Nothing Then
+                Dim available = lastInventory.Available
+                Dim invLedger As New tblinventoryledger
+                With invLedger
                     .Purchased = Convert.ToInt32(ItemQty)
-                    .Available = Convert.ToInt32(avaliable_Amount) + Convert.ToInt32(ItemQty)
+                    .Available = Convert.ToInt32(available) + Convert.ToInt32(ItemQty)
                     .Date = Now
                     .Note = "<color=gray>" & Convert.ToInt32(ItemQty).ToString & " Item Purchased"
                     .Type = "Purchase"
@@ -133,8 +133,8 @@ Partial Public Class New_Purchase_Invoice
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                mdb.tblinventoryledgers.InsertOnSubmit(sob)
-                mdb.SubmitChanges()
+                db.tblinventoryledgers.InsertOnSubmit(invLedger)
+                db.SubmitChanges()
             End If
         Next
 

@@ -40,10 +40,10 @@ Partial Public Class New_Purchase_Invoice1
         SetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "Grand Total", txtGrandtot.Text)
         SetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "Counter_Name", GblCounterName)
         SetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "User_ID", _UserName)
-        Dim Month() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+        Dim MonthNames() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
         ' DateTime.Month runs from 1 to 12, so subtracting 1 gives the array index. For example,
         ' March (3) reads index 2.
-        SetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "Month", Month(DateEdit1.DateTime.Month - 1))
+        SetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "Month", MonthNames(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "Year", DateEdit1.DateTime.Year)
         ' Each save step has its own Try, so a failed company update is reported but the invoice
         ' is still saved.
@@ -70,11 +70,11 @@ Partial Public Class New_Purchase_Invoice1
 
         Try
             Me.Validate()
-            Dim dx As New DataClasses1DataContext()
+            Dim db As New DataClasses1DataContext()
             Dim j As Integer
             For j = 0 To GridView1.DataRowCount - 1
-                Dim ex As New Purchase_Invoice_Item_List
-                With ex
+                Dim itemRow As New Purchase_Invoice_Item_List
+                With itemRow
                     .Item = GridView1.GetRowCellValue(j, colItem)
                     .Description = Convert.ToString(GridView1.GetRowCellValue(j, colDescription))
                     .Type = Convert.ToString(GridView1.GetRowCellValue(j, colType))
@@ -96,10 +96,10 @@ Partial Public Class New_Purchase_Invoice1
                     .Invoice_Code = Convert.ToString(id)
                     .Company_Code = Convert.ToInt32(_CompanyCode)
                     .Last_Quantity = Convert.ToInt32(GridView1.GetRowCellValue(j, colLastQuantity))
-                    dx.Purchase_Invoice_Item_Lists.InsertOnSubmit(ex)
+                    db.Purchase_Invoice_Item_Lists.InsertOnSubmit(itemRow)
                     ' Each row is submitted on its own. If one row fails, the rows before it stay
                     ' saved, the rest are skipped and the form stays open.
-                    dx.SubmitChanges()
+                    db.SubmitChanges()
                 End With
             Next
             ' Any value other than "noclose" closes the form after a successful save.
@@ -169,10 +169,10 @@ Partial Public Class New_Purchase_Invoice1
     End Sub
 
     Sub Linq_Management_ForNew()
-        Dim Lndx As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
 
-        Dim entry As Business_Balance_Ledger
-        Dim cr As Business_Balance_Ledger
+        Dim lastLedger As Business_Balance_Ledger
+        Dim ledgerRow As Business_Balance_Ledger
 
         ' An unchanged total posts no ledger row.
         If GetTotal(colTotalAmt_) = OldValue Then
@@ -181,11 +181,11 @@ Partial Public Class New_Purchase_Invoice1
 
         'If data is already exist in sDateEdit1.DateTimeledger table then find difference And execut this code 
         '----- Creat LEDGER ENTRY ----
-        entry = (From i In Lndx.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-        If entry IsNot Nothing Then
+        lastLedger = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        If lastLedger IsNot Nothing Then
             'Purchase item entry
-            cr = New Business_Balance_Ledger
-            With cr
+            ledgerRow = New Business_Balance_Ledger
+            With ledgerRow
                 .Date = DateEdit1.DateTime
                 .Type = "Purchase Item"
                 .Note = GetTotal(colTotalAmt_).ToString & " Ruppes credit added"
@@ -215,25 +215,25 @@ Partial Public Class New_Purchase_Invoice1
                 ' In edit mode the early exit above guarantees the total differs from OldValue, so
                 ' one of the branches below always replaces this closing balance with the previous
                 ' balance plus or minus the difference.
-                .Closing_Balance = Convert.ToDouble(entry.Closing_Balance) + GetTotal(colTotalAmt_)
+                .Closing_Balance = Convert.ToDouble(lastLedger.Closing_Balance) + GetTotal(colTotalAmt_)
                 If globamode = Mode.EditRow Then
                     If OldValue > GetTotal(colTotalAmt_) Then
                         Dim difference = OldValue - GetTotal(colTotalAmt_)
-                        .Closing_Balance = entry.Closing_Balance + (-difference)
+                        .Closing_Balance = lastLedger.Closing_Balance + (-difference)
                     ElseIf OldValue < GetTotal(colTotalAmt_) Then
                         Dim difference = GetTotal(colTotalAmt_) - OldValue
-                        .Closing_Balance = entry.Closing_Balance + difference
+                        .Closing_Balance = lastLedger.Closing_Balance + difference
                     End If
                 End If
             End With
-            Lndx.Business_Balance_Ledgers.InsertOnSubmit(cr)
-            Lndx.SubmitChanges()
+            db.Business_Balance_Ledgers.InsertOnSubmit(ledgerRow)
+            db.SubmitChanges()
         End If
     End Sub
 
 
     Sub saveinventory()
-        Dim dxinv As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         Dim j As Integer
         For j = 0 To GridView1.DataRowCount - 1
             Dim item As Integer
@@ -242,15 +242,15 @@ Partial Public Class New_Purchase_Invoice1
             Qty = GridView1.GetRowCellValue(j, colQuantity)
 
             '----- Creat Inventory LEDGER ----
-            Dim inventryrow As tblinventoryledger
+            Dim lastInventory As tblinventoryledger
 
             ' The running stock figure comes from this item's newest ledger row, chosen by highest
             ' id. An item with no earlier ledger row gets no purchase entry.
-            inventryrow = (From i In dxinv.tblinventoryledgers Where i.Item = Val(item) Order By i.id Descending Select i).FirstOrDefault
-            If inventryrow IsNot Nothing Then
-                Dim available = inventryrow.Available
-                Dim inventryentry As New tblinventoryledger
-                With inventryentry
+            lastInventory = (From i In db.tblinventoryledgers Where i.Item = Val(item) Order By i.id Descending Select i).FirstOrDefault
+            If lastInventory IsNot Nothing Then
+                Dim available = lastInventory.Available
+                Dim invLedger As New tblinventoryledger
+                With invLedger
                     .Purchased = Convert.ToInt32(Qty)
                     ' With 10 already available and 5 purchased, this stores 15.
                     .Available = Convert.ToInt32(available) + Convert.ToInt32(Qty)
@@ -264,10 +264,10 @@ Partial Public Class New_Purchase_Invoice1
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                dxinv.tblinventoryledgers.InsertOnSubmit(inventryentry)
+                db.tblinventoryledgers.InsertOnSubmit(invLedger)
                 ' Each row is submitted before the next query runs. If an item appears twice in
                 ' the grid, the second row then builds on the first row's Available.
-                dxinv.SubmitChanges()
+                db.SubmitChanges()
             End If
             '----- Creat Inventory LEDGER ----
         Next
