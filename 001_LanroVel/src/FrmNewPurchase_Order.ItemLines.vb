@@ -174,22 +174,20 @@ Partial Public Class FrmNewPurchase_Order
             Me.GridView1.FocusedColumn = Me.GridView1.VisibleColumns(0)
             GridView1.ShowEditor()
         Else
-            Dim VarDeleteVal As DeletedList
             Dim Order_ID As Integer
             If Convert.ToString(GridView1.GetFocusedRowCellValue(ColOrder_Id)) = "" Then
                 Order_ID = 0
             Else
                 Order_ID = CInt(GridView1.GetFocusedRowCellValue(ColOrder_Id))
             End If
-            Dim obj As DeletedList = New DeletedList()
-            obj.ItemID = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colItem)) = "", 0, CInt(GridView1.GetFocusedRowCellValue(colItem)))
-            obj.ItemQuantity = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colQuantity)) = "", 0, CInt(GridView1.GetFocusedRowCellValue(colQuantity)))
-            obj.OrderID = Order_ID
-            VarDeleteVal = obj
+            Dim DeletedItem As DeletedList = New DeletedList()
+            DeletedItem.ItemID = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colItem)) = "", 0, CInt(GridView1.GetFocusedRowCellValue(colItem)))
+            DeletedItem.ItemQuantity = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colQuantity)) = "", 0, CInt(GridView1.GetFocusedRowCellValue(colQuantity)))
+            DeletedItem.OrderID = Order_ID
             ' Only rows already carrying an order id are queued in the deleted list; rows without
             ' one are just removed from the grid.
-            If VarDeleteVal.OrderID <> 0 Then
-                iDeletedDictionary.Add(VarDeleteVal)
+            If DeletedItem.OrderID <> 0 Then
+                iDeletedDictionary.Add(DeletedItem)
             End If
             GridView1.DeleteSelectedRows()
         End If

@@ -266,11 +266,11 @@ Partial Public Class FrmNewPurchase_Order
 
         SetRowValue(GridView1, colCESSAmt_, GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS) / 100)
 
-        Dim taxable = Val(GetRowValue(GridView1, colTaxableValues)) - (Val(GetRowValue(GridView1, colTotalDiscount)))
+        Dim taxableLessDiscount = Val(GetRowValue(GridView1, colTaxableValues)) - (Val(GetRowValue(GridView1, colTotalDiscount)))
         ' All four amounts are summed because the regime not in use was set to 0 above, so only
         ' one of them counts.
-        Dim Tax = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
-        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + Tax)
+        Dim TotalTax = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + TotalTax)
         ' The grand total is rebuilt from every row each time, so editing one line updates the
         ' header total.
         txtGrandtot.Text = GetTotal(colTotalAmt_)

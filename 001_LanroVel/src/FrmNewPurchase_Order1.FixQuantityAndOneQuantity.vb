@@ -139,7 +139,6 @@ Partial Public Class FrmNewPurchase_Order1
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(enteredTotal, 2))
                 Dim TaxableAmt As Double = 0.0
-                Dim Totallnamt As Double = 0.0
                 ' The taxable value is backed out of the tax-inclusive total and rounded to two
                 ' places. For example, 1180 with rates totalling 18 gives 1000.
                 TaxableAmt = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)

@@ -29,7 +29,7 @@ Partial Public Class FrmNewPurchase_Order1
         End If
         ' Cess applies in both branches and is always based on the taxable value.
         SetRowValue(GridView1, colCESSAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS)) / 100)
-        Dim TotalValues As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
+        Dim taxableLessDiscount As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
         Dim TotalTax As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
         SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + TotalTax)
         ' The grand total is rebuilt from the line-total column after every recalculation.
@@ -250,16 +250,16 @@ Partial Public Class FrmNewPurchase_Order1
 
         End If
 
-        Dim DeleteItem = New DeletedList With {
+        Dim DeletedItem = New DeletedList With {
                .ItemID = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colItem)) = "", 0, GridView1.GetFocusedRowCellValue(colItem)),
                .ItemQuantity = If(Convert.ToString(GridView1.GetFocusedRowCellValue(colQuantity)) = "", 0, GridView1.GetFocusedRowCellValue(colQuantity)),
                 .OrderID = OrderId
                }
         ' Only rows that already carry an order id are recorded in iDeletedDictionary. Rows that
         ' were never saved are just dropped from the grid.
-        If DeleteItem.OrderID = 0 Then
+        If DeletedItem.OrderID = 0 Then
         Else
-            iDeletedDictionary.Add(DeleteItem)
+            iDeletedDictionary.Add(DeletedItem)
 
         End If
         GridView1.DeleteSelectedRows()

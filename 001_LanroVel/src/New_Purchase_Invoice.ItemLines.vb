@@ -37,11 +37,11 @@ Partial Public Class New_Purchase_Invoice
         ' Cess is charged in both branches, on the same taxable value.
         SetRowValue(GridView1, colCESSAmt_, GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS) / 100)
 
-        Dim val_1_ As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
-        Dim val_2_ As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        Dim taxableLessDiscount As Double = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
+        Dim TotalTax As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
         ' Line total is taxable value plus CGST, SGST, IGST and cess; the discount is already
         ' taken out of the taxable value.
-        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + val_2_)
+        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + TotalTax)
 
         txtGrandtot.Text = GetTotal(colTotalAmt_)
 
@@ -324,14 +324,14 @@ Partial Public Class New_Purchase_Invoice
             End If
 
 
-            Dim LV As DeletedList = New DeletedList() With {
+            Dim DeletedItem As DeletedList = New DeletedList() With {
                 .ItemID = GridView1.GetFocusedRowCellValue(colItem),
                 .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity),
                 .InvoicrID = InvoiceID
              }
 
-            If LV.InvoicrID <> 0 Then
-                iDeletedDictionary.Add(LV)
+            If DeletedItem.InvoicrID <> 0 Then
+                iDeletedDictionary.Add(DeletedItem)
             End If
 
             GridView1.DeleteSelectedRows()

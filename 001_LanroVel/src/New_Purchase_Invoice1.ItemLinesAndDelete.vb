@@ -170,13 +170,13 @@ Partial Public Class New_Purchase_Invoice1
             Else
                 InvoiceCode = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
-            Dim dtobj As New DeletedList With {
+            Dim DeletedItem As New DeletedList With {
             .ItemID = GridView1.GetFocusedRowCellValue(colItem),
             .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity),
             .InvoicrID = InvoiceCode}
             ' Only rows with a nonzero invoice code are remembered for the stock return. A row
             ' with no invoice code is just removed from the grid.
-            If dtobj.InvoicrID <> 0 Then iDeletedDictionary.Add(dtobj)
+            If DeletedItem.InvoicrID <> 0 Then iDeletedDictionary.Add(DeletedItem)
             GridView1.DeleteSelectedRows()
         End If
 
