@@ -9,11 +9,11 @@ Partial Public Class FrmNewPurchase_Order1
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                Dim Quantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim Qty As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 Dim enteredBillAmt As Double = Convert.ToDouble(txtBillAmt.Text.ToString)
                 Dim enteredRate As Double = Convert.ToDouble(txtRate.Text.ToString)
 
-                If Quantity <> "0" Then
+                If Qty <> "0" Then
                     ' Quantity is forced to 1, so the whole bill counts as one unit. That is why
                     ' the per-unit and total discount below get the same value.
                     SetRowValue(GridView1, colQuantity, "1")

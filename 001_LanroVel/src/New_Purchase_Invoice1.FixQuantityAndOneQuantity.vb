@@ -130,8 +130,8 @@ Partial Public Class New_Purchase_Invoice1
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                Dim totalqty = CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
-                If totalqty = "0" Then
+                Dim Qty = CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
+                If Qty = "0" Then
 
                 Else
                     Dim TaxableAmt As Double = 0.0
