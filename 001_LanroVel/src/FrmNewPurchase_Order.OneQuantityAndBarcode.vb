@@ -65,7 +65,7 @@ Partial Public Class FrmNewPurchase_Order
                     ' rates, e.g. bill 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100.
                     TaxableAmt = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")))) / 100))
 
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, TaxableAmt.ToString("F"))
 
                     SetRowValue(GridView1, col1rate, Math.Round(enteredRate, 2))
                     ' Discount is the entered rate minus the taxable value read back from the row,

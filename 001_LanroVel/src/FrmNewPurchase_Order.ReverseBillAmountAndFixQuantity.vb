@@ -39,7 +39,7 @@ Partial Public Class FrmNewPurchase_Order
 
                     ' The tax amounts below read "Taxable Values" back from the grid, so this
                     ' write must come before them.
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableAmt).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, taxableAmt.ToString("F"))
                     SetRowValue(GridView1, col1rate, unitRate.ToString())
                     Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
                     SetRowValue(GridView1, colTotalDiscount, totalDiscount)
@@ -133,7 +133,7 @@ Partial Public Class FrmNewPurchase_Order
                 ' discount is derived from it.
                 taxableAmt = Math.Round((Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
 
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableAmt).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, taxableAmt.ToString("F"))
                 ' The per-unit discount is the gap between gross value and taxable value, spread
                 ' over the quantity. For example, quantity 4 at rate 255 gives 1020, and with
                 ' taxable 1000 that is (1020 - 1000) / 4 = 5.

@@ -26,7 +26,7 @@ Partial Public Class FrmNewPurchase_Order1
                     ' out by dividing by dratenex the summed rates. For example, a bill of 1180
                     ' with rates totalling 18 gives 1180 / 1.18 = 1000.
                     TaxableAmt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, TaxableAmt.ToString("F"))
                     SetRowValue(GridView1, col1rate, Math.Round(enteredRate, 2))
                     ' The discount is the entered rate minus the taxable value just stored. For
                     ' example, a rate of 1200 against a taxable value of 1000 gives 200.
@@ -142,7 +142,7 @@ Partial Public Class FrmNewPurchase_Order1
                 ' The taxable value is backed out of the tax-inclusive total and rounded to two
                 ' places. For example, 1180 with rates totalling 18 gives 1000.
                 TaxableAmt = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, TaxableAmt.ToString("F"))
                 ' The per-unit discount is the gap between list value and taxable value, spread
                 ' over the quantity. For example, quantity 10 at rate 120 gives 1200, and (1200 -
                 ' 1000) / 10 = 20.

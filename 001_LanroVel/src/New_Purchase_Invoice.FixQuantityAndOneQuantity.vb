@@ -20,7 +20,7 @@ Partial Public Class New_Purchase_Invoice
                 Call SetRowValue(Me.GridView1, colQuantity, TextEdit9.Text.ToString)
 
                 Call SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
-                Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                Call SetRowValue(Me.GridView1, colTaxableValues, TaxableAmt.ToString("F"))
                 ' Per-unit discount is the gross value at the current rate minus the taxable
                 ' value, spread over the quantity. For example, (1100 − 1000) / 10 = 10.00.
                 Call SetRowValue(Me.GridView1, col1discount, Math.Round((grossValue - TaxableAmt) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
@@ -114,7 +114,7 @@ Partial Public Class New_Purchase_Invoice
                     ' Quantity is forced to 1, so the bill amount and rate describe one unit.
                     Call SetRowValue(Me.GridView1, colQuantity, "1")
                     Call SetRowValue(Me.GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
-                    Call SetRowValue(Me.GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                    Call SetRowValue(Me.GridView1, colTaxableValues, TaxableAmt.ToString("F"))
 
                     discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "Taxable Values")), 2)
                     Call SetRowValue(Me.GridView1, col1discount, discount)

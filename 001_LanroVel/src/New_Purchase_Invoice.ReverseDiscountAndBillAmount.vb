@@ -150,7 +150,7 @@ Partial Public Class New_Purchase_Invoice
 
                     ' The taxable value is written as a fixed-point string, and the tax amounts
                     ' below read this stored value back rather than the unrounded TaxableAmt.
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, TaxableAmt.ToString("F"))
                     SetRowValue(GridView1, col1rate, unitRate.ToString)
                     Dim totalDiscount As Double
                     ' The total discount is recomputed from the row's existing per-unit discount,

@@ -123,10 +123,10 @@ Partial Public Class New_Purchase_Invoice
                 Dim available = lastInventory.Available
                 Dim invLedger As New tblinventoryledger
                 With invLedger
-                    .Purchased = Convert.ToInt32(ItemQty)
-                    .Available = Convert.ToInt32(available) + Convert.ToInt32(ItemQty)
+                    .Purchased = ItemQty
+                    .Available = Convert.ToInt32(available) + ItemQty
                     .Date = Now
-                    .Note = "<color=gray>" & Convert.ToInt32(ItemQty).ToString & " Item Purchased"
+                    .Note = "<color=gray>" & ItemQty.ToString & " Item Purchased"
                     .Type = "Purchase"
                     .Doc_No = TextEdit1.Text
                     .Item = Val(ListItem)

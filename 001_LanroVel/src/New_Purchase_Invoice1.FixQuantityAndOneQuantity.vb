@@ -34,7 +34,7 @@ Partial Public Class New_Purchase_Invoice1
                 TaxableAmt = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, TaxableAmt.ToString("F"))
                 ' Per-unit discount spreads the gap between gross value and taxable value over the
                 ' quantity, e.g. (120 - 100) / 2 = 10.00. The zero check above keeps this divisor
                 ' from being "0".
@@ -144,7 +144,7 @@ Partial Public Class New_Purchase_Invoice1
                     ' same figure.
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, TaxableAmt.ToString("F"))
                     ' The typed rate is stored first because the discount below reads it back from
                     ' the row.
                     SetRowValue(GridView1, col1rate, Math.Round(rateVal, 2))

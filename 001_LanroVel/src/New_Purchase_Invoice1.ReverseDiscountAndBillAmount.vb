@@ -166,7 +166,7 @@ Partial Public Class New_Purchase_Invoice1
 
                     ' The unrounded taxable value is stored through the "F" format, which uses the
                     ' current culture's default number of decimal places.
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableAmt).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, TaxableAmt.ToString("F"))
                     SetRowValue(GridView1, col1rate, unitRate.ToString)
 
                     totalDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)

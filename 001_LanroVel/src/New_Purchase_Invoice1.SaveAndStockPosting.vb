@@ -251,13 +251,13 @@ Partial Public Class New_Purchase_Invoice1
                 Dim available = lastInventory.Available
                 Dim invLedger As New tblinventoryledger
                 With invLedger
-                    .Purchased = Convert.ToInt32(Qty)
+                    .Purchased = Qty
                     ' With 10 already available and 5 purchased, this stores 15.
-                    .Available = Convert.ToInt32(available) + Convert.ToInt32(Qty)
+                    .Available = Convert.ToInt32(available) + Qty
                     .Date = Now
                     ' The gray color tag formats the note when a DevExpress control displays it as
                     ' HTML text.
-                    .Note = "<color=gray>" & Convert.ToInt32(Qty).ToString & " Item Purchased"
+                    .Note = "<color=gray>" & Qty.ToString & " Item Purchased"
                     .Type = "Purchase"
                     .Doc_No = TextEdit1.Text
                     .Item = Val(item)
