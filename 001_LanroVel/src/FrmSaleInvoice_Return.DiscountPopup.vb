@@ -12,46 +12,44 @@ Partial Public Class FrmSaleInvoice_Return
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' Quantity is rounded to a whole number only for this guard. A quantity of 0.4
                 ' rounds to 0 and leaves the row untouched.
-                Dim Str As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
 
-                If Str <> "0" Then
-                    Dim discountR As Double = 0
-                    Dim i As Double = 0
+                If quantity <> "0" Then
+                    Dim unitDiscount As Double = 0
 
                     ' The unit discount is the percentage of the unit rate. For example, rate 200
                     ' at 10% gives 20.00.
-                    discountR = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
-                    SetRowValue(GridView1, col1discount, discountR.ToString)
+                    unitDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString)
 
                     ' Taxable value is quantity times rate, less quantity times unit discount. For
                     ' example, 3 × 200 − 20 × 3 = 540.00.
-                    Dim txrate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - discountR * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, colTaxableValues, txrate)
+                    Dim taxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
                     ' This reads the unit discount back from the grid, so it must come after the
                     ' write above it. For example, 3 × 20 = 60.00.
-                    Dim TotalDis As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, TotalDis)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 ' Implicit Integer conversion rounds to the nearest whole number. A quantity of
                 ' 0.4 becomes 0 and is skipped, so the division below never sees a zero quantity.
-                Dim Str As Integer = GetRowValue(GridView1, colQuantity)
+                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
 
-                If Str <> "0" Then
-                    Dim discountR As Double = 0
-                    Dim i As Double = 0
+                If quantity <> "0" Then
+                    Dim totalDiscount As Double = 0
 
-                    discountR = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
-                    SetRowValue(GridView1, colTotalDiscount, discountR.ToString)
+                    totalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString)
                     ' Here the discount is taken off the line value once, not per unit.
-                    Dim txrate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - discountR, 2)
-                    SetRowValue(GridView1, colTaxableValues, txrate)
+                    Dim taxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - totalDiscount, 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
 
                     ' The unit discount is derived back from the total by dividing by quantity and
                     ' rounding to 2 places.
-                    Dim str16 As Double = Math.Round(discountR / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, str16)
+                    Dim unitDiscount As Double = Math.Round(totalDiscount / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
                 End If
             End If
@@ -60,12 +58,12 @@ Partial Public Class FrmSaleInvoice_Return
             ' discount branch. Each tax has its own Try, so one unreadable cell does not stop the
             ' others.
             Try
-                Dim qagst As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
                 ' A zero rate skips the write, and the amount cell keeps whatever value it already
                 ' held. The line total below adds that value.
-                If qagst <> 0.0 Then
-                    Dim str5 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
-                    SetRowValue(GridView1, colIGSTAmt_, str5)
+                If igstRate <> 0.0 Then
+                    Dim igstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
+                    SetRowValue(GridView1, colIGSTAmt_, igstAmount)
                 End If
 
             Catch ex As Exception
@@ -73,10 +71,10 @@ Partial Public Class FrmSaleInvoice_Return
             End Try
 
             Try
-                Dim qacgst As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
-                If qacgst <> 0.0 Then
-                    Dim str6 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
-                    SetRowValue(GridView1, colCGSTAmt_, str6)
+                Dim cgstRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                If cgstRate <> 0.0 Then
+                    Dim cgstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
+                    SetRowValue(GridView1, colCGSTAmt_, cgstAmount)
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
@@ -85,19 +83,19 @@ Partial Public Class FrmSaleInvoice_Return
             Try
                 ' SGST is read by field name rather than through colSGST. An empty cell fails the
                 ' Double conversion and lands in the Catch.
-                Dim qasgst As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                If qasgst <> 0.0 Then
-                    Dim str7 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
-                    SetRowValue(GridView1, colSGSTAmt_, str7)
+                Dim sgstRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                If sgstRate <> 0.0 Then
+                    Dim sgstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
+                    SetRowValue(GridView1, colSGSTAmt_, sgstAmount)
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
             End Try
             Try
-                Dim qacess As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
-                If qacess <> 0.0 Then
-                    Dim str8 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
-                    SetRowValue(GridView1, colCESSAmt_, str8)
+                Dim cessRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                If cessRate <> 0.0 Then
+                    Dim cessAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
+                    SetRowValue(GridView1, colCESSAmt_, cessAmount)
                 End If
 
             Catch ex As Exception
@@ -106,8 +104,8 @@ Partial Public Class FrmSaleInvoice_Return
             Try
                 ' The line total is taxable value plus all four tax amounts. For example, 540 +
                 ' 48.60 CGST + 48.60 SGST = 637.20.
-                Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, tot)
+                Dim lineTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, lineTotal)
 
             Catch ex As Exception
                 TextEdit13.Text = ""
@@ -126,45 +124,43 @@ Partial Public Class FrmSaleInvoice_Return
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
         If TextEdit14.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString, Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim str As Integer = GetRowValue(GridView1, colQuantity)
+                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
 
-                If str <> "0" Then
-                    Dim discountR As Double = 0
-                    Dim i As Double = 0
+                If quantity <> "0" Then
+                    Dim discountedValue As Double = 0
 
                     ' For example, taxable 1180 at 18% gives 1180 / 1.18 = 1000.00.
-                    discountR = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                    discountedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
                     ' The unit discount is written without rounding. For example, (1180 − 1000) /
                     ' 3 = 60.
-                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discountR) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discountedValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
 
-                    Dim str15 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, str15)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                     ' For example, (1180 − 1000 + 1180) / 3 = 453.33.
-                    Dim str16 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discountR + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, str16)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discountedValue + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                Dim Str As Integer = GetRowValue(GridView1, colQuantity)
+                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
 
-                If Str <> "0" Then
-                    Dim discountR As Double = 0
-                    Dim i As Double = 0
+                If quantity <> "0" Then
+                    Dim discountedValue As Double = 0
 
                     ' This is the same net amount as in the unit-discount branch.
-                    discountR = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                    discountedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
                     ' The total discount is the gross minus the net. For example, 1180 − 1000 =
                     ' 180.
-                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discountR).ToString)
-                    Dim str13 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, str13)
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discountedValue).ToString)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                     ' The rate is rebuilt from taxable value plus total discount. For example,
                     ' (1180 + 180) / 3 = 453.33.
-                    Dim str14 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, str14)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
 
                 End If
             End If
@@ -173,46 +169,46 @@ Partial Public Class FrmSaleInvoice_Return
             ' This method never rewrites the taxable value, so these amounts are computed on the
             ' taxable value as it stood before the click.
             Try
-                Dim qagst As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                If qagst <> 0.0 Then
-                    Dim str9 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
-                    SetRowValue(GridView1, colIGSTAmt_, str9)
+                Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If igstRate <> 0.0 Then
+                    Dim igstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
+                    SetRowValue(GridView1, colIGSTAmt_, igstAmount)
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
 
             Try
-                Dim qacgst As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
-                If qacgst <> 0.0 Then
-                    Dim str10 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
-                    SetRowValue(GridView1, colCGSTAmt_, str10)
+                Dim cgstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
+                If cgstRate <> 0.0 Then
+                    Dim cgstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
+                    SetRowValue(GridView1, colCGSTAmt_, cgstAmount)
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
             Try
-                Dim qasgst As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                If qasgst <> 0.0 Then
-                    Dim str11 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
-                    SetRowValue(GridView1, colSGSTAmt_, str11)
+                Dim sgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                If sgstRate <> 0.0 Then
+                    Dim sgstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
+                    SetRowValue(GridView1, colSGSTAmt_, sgstAmount)
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
             Try
-                Dim qacess As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
-                If qacess <> 0.0 Then
-                    Dim str12 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
-                    SetRowValue(GridView1, colCESSAmt_, str12)
+                Dim cessRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
+                If cessRate <> 0.0 Then
+                    Dim cessAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
+                    SetRowValue(GridView1, colCESSAmt_, cessAmount)
                 End If
 
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
             Try
-                Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, tot)
+                Dim lineTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, lineTotal)
 
             Catch ex As Exception
                 TextEdit14.Text = ""
@@ -233,39 +229,39 @@ Partial Public Class FrmSaleInvoice_Return
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
         If TextEdit15.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit15.Text.ToString, Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim Str As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
 
-                If Str <> 0 Then
+                If quantity <> 0 Then
                     ' The entered amount becomes the unit discount as typed, with no rounding.
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
 
                     ' For example, taxable 540, quantity 3 and a flat 20 give 540 / 3 + 20 = 200.
                     ' The result is not rounded.
-                    Dim str16 As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                    SetRowValue(GridView1, col1rate, str16)
+                    Dim rate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                    SetRowValue(GridView1, col1rate, rate)
 
 
                     ' The total discount is not rounded here, unlike the percentage paths. For
                     ' example, 3 × 20 = 60.
-                    Dim TotalDis As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                    SetRowValue(GridView1, colTotalDiscount, TotalDis)
+                    Dim totalDiscount As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim str As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
 
-                If str <> 0 Then
+                If quantity <> 0 Then
 
                     ' The entered total is rounded to 2 places before it is used below.
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
 
                     ' For example, (540 + 60) / 3 = 200.00.
-                    Dim str16 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, str16)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
 
 
-                    Dim TotalDis As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, TotalDis)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
                 End If
 
@@ -273,10 +269,10 @@ Partial Public Class FrmSaleInvoice_Return
 
 
             Try
-                Dim qagst As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                If qagst <> "0" Then
-                    Dim str17 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
-                    SetRowValue(GridView1, colIGSTAmt_, str17)
+                Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If igstRate <> "0" Then
+                    Dim igstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
+                    SetRowValue(GridView1, colIGSTAmt_, igstAmount)
                 End If
 
             Catch ex As Exception
@@ -284,37 +280,37 @@ Partial Public Class FrmSaleInvoice_Return
             End Try
 
             Try
-                Dim qacgst As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
-                If qacgst <> "0" Then
-                    Dim str18 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
-                    SetRowValue(GridView1, colCGSTAmt_, str18)
+                Dim cgstRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                If cgstRate <> "0" Then
+                    Dim cgstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2)
+                    SetRowValue(GridView1, colCGSTAmt_, cgstAmount)
                 End If
 
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
             Try
-                Dim qasgst As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                If qasgst <> "0" Then
-                    Dim str19 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
-                    SetRowValue(GridView1, colSGSTAmt_, str19)
+                Dim sgstRate As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                If sgstRate <> "0" Then
+                    Dim sgstAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
+                    SetRowValue(GridView1, colSGSTAmt_, sgstAmount)
                 End If
 
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
             Try
-                Dim qacess As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
-                If qacess <> "0" Then
-                    Dim str20 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
-                    SetRowValue(GridView1, colCESSAmt_, str20)
+                Dim cessRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                If cessRate <> "0" Then
+                    Dim cessAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
+                    SetRowValue(GridView1, colCESSAmt_, cessAmount)
                 End If
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
             Try
-                Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, tot)
+                Dim lineTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, lineTotal)
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try

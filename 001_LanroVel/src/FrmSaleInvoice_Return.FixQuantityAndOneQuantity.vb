@@ -28,14 +28,14 @@ Partial Public Class FrmSaleInvoice_Return
             ' Amount and quantity must both be non-blank and not the literal text "0"; otherwise
             ' nothing in the row is changed.
             If (Not TextEdit8.Text.Trim() = "") And (Not TextEdit9.Text.Trim() = "") And (Not (TextEdit8.Text.Trim() = "0")) And (Not (TextEdit9.Text.Trim() = "0")) AndAlso (Convert.ToDouble(TextEdit9.Text.Trim()) <> 0) Then
-                Dim AMt As Double = 0
+                Dim grossValue As Double = 0
                 Dim DisAllamt As Double = 0
-                Dim OTaxable As Double = 0
+                Dim taxableValue As Double = 0
 
 
                 ' Pre-discount value of the line: entered quantity times the row's per-unit rate,
                 ' rounded to two places.
-                AMt = System.Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                grossValue = System.Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
                 Dim EnteredAmt As Double = Convert.ToDouble(TextEdit8.Text.ToString)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString) ''Rounding For Total Amounts
@@ -43,32 +43,32 @@ Partial Public Class FrmSaleInvoice_Return
                 ' taxable value and the rounded tax amounts, which can differ by a paisa from the
                 ' entered amount.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2)) ''= CGst + SGst + IGst + Taxable Value
-                OTaxable = 0
+                taxableValue = 0
                 DisAllamt = 0
                 ' Backs the taxable value out of the tax-inclusive amount by dividing by dratenex
                 ' the summed CESS, IGST, SGST and CGST rates. For example, 118 at CGST 9 and SGST
                 ' 9 gives 118 / 1.18 = 100.
-                OTaxable = System.Math.Round((Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))), 2)
+                taxableValue = System.Math.Round((Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))), 2)
 
-                SetRowValue(GridView1, colTaxableValues, OTaxable.ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                 ' Per-unit discount is the pre-discount value minus the taxable value, spread over
                 ' the quantity. For example, quantity 2 at rate 60 gives AMt 120; with taxable 100
                 ' that is (120 - 100) / 2 = 10. The guard at the top keeps the quantity from being
                 ' the literal "0" here.
-                SetRowValue(GridView1, col1discount, System.Math.Round(((AMt - OTaxable) / Convert.ToDouble(TextEdit9.Text.ToString)), 2)) ''1/Discount
-                Dim NDisAllamt As Double = 0
+                SetRowValue(GridView1, col1discount, System.Math.Round(((grossValue - taxableValue) / Convert.ToDouble(TextEdit9.Text.ToString)), 2)) ''1/Discount
+                Dim totalDiscount As Double = 0
                 ' Reads Quantity and 1/Discount back from the grid, so the two SetRowValue calls
                 ' above must run first.
-                NDisAllamt = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)
-                SetRowValue(GridView1, colTotalDiscount, NDisAllamt)
+                totalDiscount = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
-                Dim roundigst As Double = 0
+                Dim igstRate As Double = 0
                 Try
-                    roundigst = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
                     ' A tax amount column is written only when its rate is non-zero. Each tax
                     ' block has its own Try, so a failure in one clears the inputs but the later
                     ' blocks still run.
-                    If Not roundigst = 0 Then
+                    If Not igstRate = 0 Then
                         SetRowValue(GridView1, colIGSTAmt_, System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -77,10 +77,10 @@ Partial Public Class FrmSaleInvoice_Return
                 End Try
 
                 ''CGST
-                Dim roundcgst As Double = 0
+                Dim cgstRate As Double = 0
                 Try
-                    roundcgst = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If Not roundcgst = 0 Then
+                    cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If Not cgstRate = 0 Then
                         SetRowValue(GridView1, colCGSTAmt_, System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -89,10 +89,10 @@ Partial Public Class FrmSaleInvoice_Return
                 End Try
 
                 ''SGST
-                Dim roundsgst As Double = 0
+                Dim sgstRate As Double = 0
                 Try
-                    roundsgst = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If Not roundsgst = 0 Then
+                    sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If Not sgstRate = 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -100,10 +100,10 @@ Partial Public Class FrmSaleInvoice_Return
                     TextEdit9.Text = ""
                 End Try
                 ''CESS
-                Dim roundcess As Double = 0
+                Dim cessRate As Double = 0
                 Try
-                    roundcess = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If Not roundcess = 0 Then
+                    cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If Not cessRate = 0 Then
                         SetRowValue(GridView1, colCESSAmt_, System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -111,11 +111,11 @@ Partial Public Class FrmSaleInvoice_Return
                     TextEdit9.Text = ""
                 End Try
                 Try
-                    Dim RoundTotal As Double = 0
+                    Dim lineTotal As Double = 0
                     ' The final line total is the taxable value plus all four tax amounts, each
                     ' rounded to two places.
-                    RoundTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, RoundTotal) ''= CGst + SGst + IGst + Taxable Value
+                    lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal) ''= CGst + SGst + IGst + Taxable Value
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
@@ -144,40 +144,40 @@ Partial Public Class FrmSaleInvoice_Return
     ''' </summary>
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
-            Dim TotQty As Int32 = 0
+            Dim quantity As Int32 = 0
             If (Not txtBillAmt.Text.ToString.Trim() = "") And (Not txtRate.Text.ToString.Trim() = "") Then
-                TotQty = CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
+                quantity = CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
                 ' Runs only when the focused row currently has a non-zero quantity. In either case
                 ' the inputs are cleared and the flyout is hidden below.
-                If (Not TotQty = "0") Then
-                    Dim AMt As Double
+                If (Not quantity = "0") Then
+                    Dim unitDiscount As Double
                     Dim OTaxable As Double
-                    Dim TaxablAMt As Double
+                    Dim taxableValue As Double
                     Dim EnteredAmt As Double = Convert.ToDouble(txtBillAmt.Text.ToString)
                     Dim EnteredRate As Double = Convert.ToDouble(txtRate.Text.ToString)
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2)) ''= CGst + SGst + IGst + Taxable Value
-                    TaxablAMt = 0
+                    taxableValue = 0
                     OTaxable = 0
                     ' The taxable value is left unrounded here and only formatted with "F" when
                     ' written. For example, amount 118 at 18% total tax gives 100.
-                    TaxablAMt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
 
 
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxablAMt).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
                     ' Discount is rate minus taxable value, both read back from the cells just
                     ' written, so the two calls above must come first. For example, rate 130 and
                     ' taxable 100 give 30.
-                    AMt = System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    SetRowValue(GridView1, col1discount, AMt) ''1/Discount
-                    SetRowValue(GridView1, colTotalDiscount, AMt)
+                    unitDiscount = System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount) ''1/Discount
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
 
                     ''IGST
-                    Dim roundigst As Double = 0
+                    Dim igstRate As Double = 0
                     Try
-                        roundigst = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                        If Not roundigst = 0 Then
+                        igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        If Not igstRate = 0 Then
                             SetRowValue(GridView1, colIGSTAmt_, System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -186,12 +186,12 @@ Partial Public Class FrmSaleInvoice_Return
                         txtDis.Text = ""
                     End Try
                     ''CGST
-                    Dim roundcgst As Double = 0
+                    Dim cgstRate As Double = 0
                     Try
                         ' Unlike the IGST block, these rates are compared unrounded, so any
                         ' non-zero rate writes its amount.
-                        roundcgst = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))
-                        If Not roundcgst = 0 Then
+                        cgstRate = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))
+                        If Not cgstRate = 0 Then
                             SetRowValue(GridView1, colCGSTAmt_, System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -201,10 +201,10 @@ Partial Public Class FrmSaleInvoice_Return
                     End Try
 
                     ''SGST
-                    Dim roundsgst As Double = 0
+                    Dim sgstRate As Double = 0
                     Try
-                        roundsgst = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
-                        If Not roundsgst = 0 Then
+                        sgstRate = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
+                        If Not sgstRate = 0 Then
                             SetRowValue(GridView1, colSGSTAmt_, System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -213,10 +213,10 @@ Partial Public Class FrmSaleInvoice_Return
                         txtDis.Text = ""
                     End Try
                     ''CESS
-                    Dim roundcess As Double = 0
+                    Dim cessRate As Double = 0
                     Try
-                        roundcess = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))
-                        If Not roundcess = 0 Then
+                        cessRate = CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))
+                        If Not cessRate = 0 Then
                             SetRowValue(GridView1, colCESSAmt_, System.Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -225,9 +225,9 @@ Partial Public Class FrmSaleInvoice_Return
                         txtDis.Text = ""
                     End Try
                     Try
-                        Dim RoundTotal As Double = 0
-                        RoundTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, RoundTotal) ''= CGst + SGst + IGst + Taxable Value
+                        Dim lineTotal As Double = 0
+                        lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, lineTotal) ''= CGst + SGst + IGst + Taxable Value
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""

@@ -5,28 +5,28 @@ Partial Public Class FrmSaleInvoice_Return
         Dim db As New NewsDBMLDataContext
         For Each deletedItem In iDeletedDictionary
             Dim itemid = deletedItem.ItemID
-            Dim itemqty = deletedItem.ItemQuantity
+            Dim quantity = deletedItem.ItemQuantity
 
             ' The newest ledger row by id holds the running Available balance for the item. An
             ' item with no ledger row gets no entry.
-            Dim aaa = (From i In db.tblinventoryledgers Where i.Item = Val(itemid) Order By i.id Descending Select i).FirstOrDefault
-            If aaa IsNot Nothing Then
-                Dim a As Integer? = aaa.Available
-                Dim inventory As New tblinventoryledger
-                With inventory
+            Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemid) Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim LastAvailable As Integer? = lastEntry.Available
+                Dim entry As New tblinventoryledger
+                With entry
                     .Date = Now
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemid)
                     ' Removing a returned line takes its quantity back out of Available and
                     ' records it as Sold.
-                    .Available = Convert.ToInt32(a) - itemqty
+                    .Available = Convert.ToInt32(LastAvailable) - quantity
                     .Type = "Sale Item Return Deleted"
-                    .Note = "<color=red>" + itemqty.ToString + " Item Returned"
+                    .Note = "<color=red>" + quantity.ToString + " Item Returned"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
-                    .Sold = itemqty
+                    .Sold = quantity
                 End With
-                db.tblinventoryledgers.InsertOnSubmit(inventory)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 ' Each entry is submitted at once so the next lookup by highest id sees it. Two
                 ' rows for the same item then chain their balances.
                 db.SubmitChanges()
@@ -37,15 +37,15 @@ Partial Public Class FrmSaleInvoice_Return
         ' include the deletions.
         For i = 0 To GridView1.DataRowCount - 1
             Dim itemid As Integer = GridView1.GetRowCellValue(i, colItem)
-            Dim itemqty As Integer = GridView1.GetRowCellValue(i, colQuantity)
+            Dim quantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
 
-            Dim foundprev = (From o In db.tblinventoryledgers Where o.Item = Val(itemid) Order By o.id Descending Select o).FirstOrDefault
+            Dim lastEntry = (From o In db.tblinventoryledgers Where o.Item = Val(itemid) Order By o.id Descending Select o).FirstOrDefault
             ' A row with no LastQuantity is compared against -1, so any row added during this edit
             ' always posts. A row whose quantity equals its LastQuantity posts nothing.
-            If Not foundprev Is Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
-                Dim LastAvailable As Integer? = foundprev.Available
-                Dim Invetoryreturn As New tblinventoryledger
-                With Invetoryreturn
+            If Not lastEntry Is Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
+                Dim LastAvailable As Integer? = lastEntry.Available
+                Dim entry As New tblinventoryledger
+                With entry
                     ' The row is new to this edit, so its full quantity is posted as returned.
                     If IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)) Then
                         .Date = Now
@@ -77,14 +77,14 @@ Partial Public Class FrmSaleInvoice_Return
                             ' Sold must be assigned before this line and the next, because both
                             ' read it back. For example, LastQuantity 3 and Quantity 5 give Sold
                             ' -2, so Available rises by 2.
-                            .Note = "<color=Red>" + Invetoryreturn.Sold.ToString + " Item sale from Edit"
-                            .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(Invetoryreturn.Sold)
+                            .Note = "<color=Red>" + entry.Sold.ToString + " Item sale from Edit"
+                            .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(entry.Sold)
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         End If
                     End If
                 End With
-                db.tblinventoryledgers.InsertOnSubmit(Invetoryreturn)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 db.SubmitChanges()
             End If
         Next
@@ -99,24 +99,24 @@ Partial Public Class FrmSaleInvoice_Return
 
         For i = 0 To GridView1.DataRowCount - 1
             Dim itemid As Integer = GridView1.GetRowCellValue(i, colItem)
-            Dim itemqty As Integer = GridView1.GetRowCellValue(i, colQuantity)
-            Dim found = (From o In db.tblinventoryledgers Where o.Item = Val(itemid) Order By o.id Descending Select o).FirstOrDefault
-            If found IsNot Nothing Then
-                Dim LastAvailable As Integer? = found.Available
-                Dim newinventory As New tblinventoryledger
-                With newinventory
+            Dim quantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
+            Dim lastEntry = (From o In db.tblinventoryledgers Where o.Item = Val(itemid) Order By o.id Descending Select o).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim LastAvailable As Integer? = lastEntry.Available
+                Dim entry As New tblinventoryledger
+                With entry
 
-                    .Sold = -Convert.ToInt32(itemqty)
-                    .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(itemqty)
+                    .Sold = -Convert.ToInt32(quantity)
+                    .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(quantity)
                     .Date = Now
-                    .Note = "<color=Red>" + Convert.ToInt32(itemqty).ToString + " Item Sold"
+                    .Note = "<color=Red>" + Convert.ToInt32(quantity).ToString + " Item Sold"
                     .Type = "Sale Return"
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemid)
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                db.tblinventoryledgers.InsertOnSubmit(newinventory)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 db.SubmitChanges()
             End If
         Next

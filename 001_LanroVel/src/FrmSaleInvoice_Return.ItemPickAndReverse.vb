@@ -257,32 +257,32 @@ Partial Public Class FrmSaleInvoice_Return
 
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
-            Dim StockQuantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
-            If Not StockQuantity = "0" Then
+            Dim quantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            If Not quantity = "0" Then
 
                 Dim selectedrow As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
 
                 GlobalModule.SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))    'total value-----
                 'this formula convret same as textedit3
+                Dim taxableValue As Double = 0
                 Dim rate As Double = 0
-                Dim rateBeforeTax As Double = 0
                 ' The divisor adds all four rates, so the IGST and CGST/SGST pair set at item pick
                 ' must not both be nonzero.
-                rate = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))  '--rate before tayy to show in gried--
-                rateBeforeTax = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + (rate)) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                taxableValue = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))  '--rate before tayy to show in gried--
+                rate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + (taxableValue)) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
                 ' The taxable value is stored rounded to two decimals. The tax amounts below read
                 ' it back from the cell, so they are computed on the rounded figure, not on the
                 ' unrounded rate.
-                GlobalModule.SetRowValue(GridView1, colTaxableValues, rate.ToString("F"))    'torn into string and show number in grid-
-                GlobalModule.SetRowValue(GridView1, col1rate, rateBeforeTax.ToString())
-                Dim totalDisc = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                GlobalModule.SetRowValue(GridView1, colTotalDiscount, totalDisc)
+                GlobalModule.SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))    'torn into string and show number in grid-
+                GlobalModule.SetRowValue(GridView1, col1rate, rate.ToString())
+                Dim totalDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                GlobalModule.SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                 'here i use try catch for if user enter vs type value small than total tax then this tax recalculate with new enter value 
                 Try
 
-                    Dim resultIGST As Double = Math.Round(FocusedCellAsDouble("IGST"), 2)
-                    If Not resultIGST = 0 Then
+                    Dim igstRate As Double = Math.Round(FocusedCellAsDouble("IGST"), 2)
+                    If Not igstRate = 0 Then
                         ' Cells are read by field name. "Taxable Values", "IGST Amt_" and the
                         ' others must match the data column names exactly.
                         GlobalModule.SetRowValue(GridView1, colIGSTAmt_, Math.Round(FocusedCellAsDouble("Taxable Values") * FocusedCellAsDouble("IGST") / 100, 2))
@@ -295,9 +295,9 @@ Partial Public Class FrmSaleInvoice_Return
 
                 Try
 
-                    Dim resultCGST As Double = Math.Round(FocusedCellAsDouble("CGST"), 2)
+                    Dim cgstRate As Double = Math.Round(FocusedCellAsDouble("CGST"), 2)
 
-                    If Not resultCGST = 0 Then
+                    If Not cgstRate = 0 Then
                         GlobalModule.SetRowValue(GridView1, colCGSTAmt_, Math.Round(FocusedCellAsDouble("Taxable Values") * FocusedCellAsDouble("CGST") / 100, 2))
                     End If
 
@@ -306,8 +306,8 @@ Partial Public Class FrmSaleInvoice_Return
                 End Try
                 Try
 
-                    Dim resultSGST As Double = Math.Round(FocusedCellAsDouble("SGST"), 2)
-                    If Not resultSGST = 0 Then
+                    Dim sgstRate As Double = Math.Round(FocusedCellAsDouble("SGST"), 2)
+                    If Not sgstRate = 0 Then
                         GlobalModule.SetRowValue(GridView1, colSGSTAmt_, Math.Round(FocusedCellAsDouble("Taxable Values") * FocusedCellAsDouble("SGST") / 100, 2))
                     End If
 
@@ -317,8 +317,8 @@ Partial Public Class FrmSaleInvoice_Return
 
                 Try
 
-                    Dim resultCESS As Double = Math.Round(FocusedCellAsDouble("CESS"), 2)
-                    If Not resultCESS = 0 Then
+                    Dim cessRate As Double = Math.Round(FocusedCellAsDouble("CESS"), 2)
+                    If Not cessRate = 0 Then
 
                         GlobalModule.SetRowValue(GridView1, colCESSAmt_, Math.Round(FocusedCellAsDouble("Taxable Values") * FocusedCellAsDouble("CESS") / 100, 2))
                     End If
@@ -330,8 +330,8 @@ Partial Public Class FrmSaleInvoice_Return
                 'sum of all tax+ taxable value
                 Try
 
-                    Dim resultAFTERCALCULATION = Math.Round(FocusedCellAsDouble("Taxable Values") + FocusedCellAsDouble("CGST Amt_") + FocusedCellAsDouble("SGST Amt_") + FocusedCellAsDouble("IGST Amt_") + FocusedCellAsDouble("CESS Amt_"), 2)
-                    GlobalModule.SetRowValue(GridView1, colTotalAmt_, resultAFTERCALCULATION)
+                    Dim lineTotal = Math.Round(FocusedCellAsDouble("Taxable Values") + FocusedCellAsDouble("CGST Amt_") + FocusedCellAsDouble("SGST Amt_") + FocusedCellAsDouble("IGST Amt_") + FocusedCellAsDouble("CESS Amt_"), 2)
+                    GlobalModule.SetRowValue(GridView1, colTotalAmt_, lineTotal)
 
                 Catch ex As Exception
                     TextEdit7.Text = ""

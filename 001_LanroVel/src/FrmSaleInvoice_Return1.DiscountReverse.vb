@@ -18,49 +18,49 @@ Partial Public Class FrmSaleInvoice_Return1
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
         If Not TextEdit14.Text.ToString().Trim() = "" AndAlso Double.TryParse(TextEdit14.Text.ToString(), Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim qty As Integer = GetRowValue(GridView1, colQuantity)
+                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
                 ' A zero quantity skips the discount step, which divides by it. Tax and totals
                 ' below still run.
-                If qty <> "0" Then
-                    Dim _taxable As Double = 0.0
-                    Dim res_amt As Double
-                    Dim oneDisAmt As Double
+                If quantity <> "0" Then
+                    Dim discountedValue As Double = 0.0
+                    Dim totalDiscount As Double
+                    Dim rate As Double
                     Dim DiscAmt As Double = 0.0
                     ' The entered percent is taken out of the taxable value, which already holds
                     ' the discounted amount, and taxable is never changed. With taxable 1100, 10 %
                     ' and quantity 2, this gives 1000, a discount of 100, 50 per unit and a rate
                     ' of 600.
-                    _taxable = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / ((1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
+                    discountedValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / ((1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
 
                     ' The per-unit discount is stored unrounded. Only the line total derived from
                     ' it is rounded to two places.
-                    SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - _taxable) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                    SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - discountedValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
 
-                    res_amt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, res_amt)
+                    totalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                     ' Pre-discount unit rate is (taxable + line discount) / quantity, for example
                     ' (1100 + 100) / 2 = 600.
-                    oneDisAmt = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - _taxable + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, oneDisAmt)
+                    rate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discountedValue + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
 
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim qty As Integer = GetRowValue(GridView1, colQuantity)
-                If qty <> "0" Then
-                    Dim _taxable As Double = 0.0
-                    Dim res_amt As Double = 0.0
-                    Dim dicAmt As Double
-                    Dim oneDisAmt As Double
-                    _taxable = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / ((1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
+                Dim quantity As Integer = GetRowValue(GridView1, colQuantity)
+                If quantity <> "0" Then
+                    Dim discountedValue As Double = 0.0
+                    Dim totalDiscount As Double = 0.0
+                    Dim unitDiscount As Double
+                    Dim rate As Double
+                    discountedValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / ((1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
                     ' The line discount is stored as text. The next lines convert it back to
                     ' derive the per-unit discount and rate.
-                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (_taxable)).ToString())
-                    dicAmt = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                    SetRowValue(GridView1, col1discount, dicAmt)
-                    oneDisAmt = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, oneDisAmt)
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (discountedValue)).ToString())
+                    unitDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
+                    rate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
                 End If
             End If
 
@@ -68,32 +68,32 @@ Partial Public Class FrmSaleInvoice_Return1
             ' entry box without stopping the others. A zero rate leaves that tax's existing amount
             ' in place.
             Try
-                Dim Irate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                If Irate <> 0 Then
+                Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If igstRate <> 0 Then
                     SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
             Try
-                Dim Crate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
-                If Crate <> 0 Then
+                Dim cgstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
+                If cgstRate <> 0 Then
                     SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
             Try
-                Dim rateSGST As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                If rateSGST <> 0 Then
+                Dim sgstRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                If sgstRate <> 0 Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
             Try
-                Dim Crate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
-                If Crate <> 0 Then
+                Dim cessRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
+                If cessRate <> 0 Then
                     SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2))
                 End If
             Catch ex As Exception
@@ -102,8 +102,8 @@ Partial Public Class FrmSaleInvoice_Return1
             Try
                 ' The line total sums taxable and all four tax amounts as they now stand,
                 ' including amounts left over from skipped zero-rate taxes.
-                Dim total As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, total)
+                Dim lineTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, lineTotal)
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
@@ -125,27 +125,27 @@ Partial Public Class FrmSaleInvoice_Return1
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
         If Not TextEdit15.Text.ToString().Trim() = "" AndAlso Double.TryParse(TextEdit15.Text.ToString(), Nothing) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim res_amt As Double
-                Dim oneDisAmt As Double
+                Dim totalDiscount As Double
+                Dim rate As Double
                 ' Quantity is rounded to a whole number for the zero check, so a small fractional
                 ' quantity that rounds to zero skips the discount step.
-                Dim roundoff As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                If roundoff <> 0 Then
+                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                If quantity <> 0 Then
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString()).ToString())
                     ' Rate is taxable per unit plus the per-unit discount, for example 1000 / 2 +
                     ' 50 = 550.
-                    oneDisAmt = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString())).ToString()
-                    SetRowValue(GridView1, col1rate, oneDisAmt)
+                    rate = ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Convert.ToDouble(TextEdit15.Text.ToString())).ToString()
+                    SetRowValue(GridView1, col1rate, rate)
                     ' The line discount is quantity times the per-unit discount and is not
                     ' rounded.
-                    res_amt = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                    SetRowValue(GridView1, colTotalDiscount, res_amt)
+                    totalDiscount = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
 
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim total_round As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                If total_round <> 0 Then
+                Dim quantity As Double = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                If quantity <> 0 Then
 
                     ' The entered line discount is rounded to two places before the rate and
                     ' per-unit discount are derived from it.
@@ -153,13 +153,13 @@ Partial Public Class FrmSaleInvoice_Return1
 
                     ' With taxable 1000, line discount 100 and quantity 2, the rate is 550 and the
                     ' per-unit discount is 50.
-                    Dim _oneRateWithDis As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, _oneRateWithDis)
+                    Dim rate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, rate)
 
-                    Dim df As Double = Math.Round((Convert.ToDouble(GetRowValue(Me.GridView1, Me.colTotalDiscount)) / Convert.ToDouble(GetRowValue(Me.GridView1, Me.colQuantity))), 2)
+                    Dim unitDiscount As Double = Math.Round((Convert.ToDouble(GetRowValue(Me.GridView1, Me.colTotalDiscount)) / Convert.ToDouble(GetRowValue(Me.GridView1, Me.colQuantity))), 2)
 
 
-                    SetRowValue(Me.GridView1, col1discount, df)
+                    SetRowValue(Me.GridView1, col1discount, unitDiscount)
 
                 End If
 
@@ -167,16 +167,16 @@ Partial Public Class FrmSaleInvoice_Return1
 
 
             Try
-                Dim Irate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                If Irate <> "0" Then
+                Dim igstRate As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If igstRate <> "0" Then
                     SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
             Try
-                Dim Crate As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
-                If Crate <> "0" Then
+                Dim cgstRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                If cgstRate <> "0" Then
                     SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2))
                 End If
             Catch ex As Exception
@@ -185,24 +185,24 @@ Partial Public Class FrmSaleInvoice_Return1
             Try
                 ' The SGST rate is converted to Double before the zero test, so only a zero
                 ' rate skips the update. The amount itself uses the full rate.
-                Dim rateSGST As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
-                If rateSGST <> "0" Then
+                Dim sgstRate As Double = Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))
+                If sgstRate <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
             Try
-                Dim Crate As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
-                If Crate <> "0" Then
+                Dim cessRate As Double = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                If cessRate <> "0" Then
                     SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
             Try
-                Dim total As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, total)
+                Dim lineTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, lineTotal)
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try

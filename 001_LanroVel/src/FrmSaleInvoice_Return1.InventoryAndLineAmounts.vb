@@ -12,25 +12,25 @@ Partial Public Class FrmSaleInvoice_Return1
         'DELETE SECTION........
         For Each d As DeletedList In iDeletedDictionary
             Dim itemid As Integer = d.ItemID
-            Dim qty As Integer = d.ItemQuantity
+            Dim quantity As Integer = d.ItemQuantity
             ' The newest row (highest id) holds the item's running Available balance.
-            Dim result = (From i In db.tblinventoryledgers Where i.Item = Val(itemid) Order By i.id Descending Select i).FirstOrDefault
-            If result IsNot Nothing Then
-                Dim lastquantity As Integer? = result.Available
-                Dim t As New tblinventoryledger
-                With t
+            Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemid) Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim LastAvailable As Integer? = lastEntry.Available
+                Dim entry As New tblinventoryledger
+                With entry
                     .Date = Now
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemid)
                     ' A removed return line takes its quantity back out of stock. For example,
                     ' Available 50 with 3 removed gives 47.
-                    .Available = Convert.ToInt32(lastquantity) - qty
+                    .Available = Convert.ToInt32(LastAvailable) - quantity
                     .Type = "Sale Item Return Delete"
-                    .Note = "<color=red>" & qty.ToString & " Item Returned Delete"
+                    .Note = "<color=red>" & quantity.ToString & " Item Returned Delete"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                db.tblinventoryledgers.InsertOnSubmit(t)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 ' Submitting inside the loop means a later entry for the same item starts from
                 ' this balance.
                 db.SubmitChanges()
@@ -40,21 +40,21 @@ Partial Public Class FrmSaleInvoice_Return1
         Dim itemidcode As Integer
         For ix As Integer = 0 To GridView1.DataRowCount - 1
             itemidcode = GridView1.GetRowCellValue(ix, colItem)
-            Dim qty As Integer = GridView1.GetRowCellValue(ix, colQuantity)
-            Dim result5 = (From i In db.tblinventoryledgers Where i.Item = Val(itemidcode) Order By i.id Descending Select i).FirstOrDefault
+            Dim quantity As Integer = GridView1.GetRowCellValue(ix, colQuantity)
+            Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemidcode) Order By i.id Descending Select i).FirstOrDefault
             ' A row with no saved last quantity is compared against -1, so it counts as changed.
             ' An unchanged quantity writes nothing.
-            If result5 IsNot Nothing And GridView1.GetRowCellValue(ix, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(ix, colLastQuantity)), -1, GridView1.GetRowCellValue(ix, colLastQuantity)) Then
-                Dim lastquantity As Integer? = result5.Available
-                Dim t As New tblinventoryledger
+            If lastEntry IsNot Nothing And GridView1.GetRowCellValue(ix, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(ix, colLastQuantity)), -1, GridView1.GetRowCellValue(ix, colLastQuantity)) Then
+                Dim LastAvailable As Integer? = lastEntry.Available
+                Dim entry As New tblinventoryledger
                 ' A line added during the edit adds its whole quantity to stock.
                 If IsDBNull(GridView1.GetRowCellValue(ix, colLastQuantity)) Then
-                    With t
+                    With entry
                         .Date = Now
                         .Doc_No = TextEdit1.Text
                         .Item = Val(itemidcode)
                         .Type = "Sale Item Return Again"
-                        .Available = Convert.ToInt32(lastquantity) + Convert.ToInt32(GridView1.GetRowCellValue(ix, colQuantity))
+                        .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(GridView1.GetRowCellValue(ix, colQuantity))
                         .Type = "Sale Item Return Again"
                         .Sold = Convert.ToInt32(GridView1.GetRowCellValue(ix, colQuantity))
                         .Note = "<color=gray>" & GridView1.GetRowCellValue(ix, colQuantity).ToString & " Item Sale Return From Edit Invoice"
@@ -62,7 +62,7 @@ Partial Public Class FrmSaleInvoice_Return1
                         .User_ID = _UserName
                     End With
                 Else
-                    With t
+                    With entry
                         .Date = Now
                         .Doc_No = TextEdit1.Text
                         .Item = Val(itemidcode)
@@ -71,7 +71,7 @@ Partial Public Class FrmSaleInvoice_Return1
                         If GridView1.GetRowCellValue(ix, colQuantity) < GridView1.GetRowCellValue(ix, colLastQuantity) Then
                             .Type = "Sale Item Returned Edit"
                             .Note = (Convert.ToDouble(GridView1.GetRowCellValue(ix, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(ix, colQuantity)))).ToString & "Item Returned From Edit"
-                            .Available = Convert.ToInt32(lastquantity) - Convert.ToInt32(GridView1.GetRowCellValue(ix, colLastQuantity) - GridView1.GetRowCellValue(ix, colQuantity))
+                            .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(GridView1.GetRowCellValue(ix, colLastQuantity) - GridView1.GetRowCellValue(ix, colQuantity))
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
 
@@ -81,15 +81,15 @@ Partial Public Class FrmSaleInvoice_Return1
                             ' becomes 42.
                             .Type = "Sale Item Returned Edit"
                             .Sold = Convert.ToInt32(Convert.ToDouble(GridView1.GetRowCellValue(ix, colQuantity)) - Convert.ToInt32(GridView1.GetRowCellValue(ix, colLastQuantity)))
-                            .Note = "<color=gray>" & t.Sold.ToString & " Item sale Returned from Edit"
-                            .Available = Convert.ToInt32(lastquantity) + Convert.ToInt32(t.Sold)
+                            .Note = "<color=gray>" & entry.Sold.ToString & " Item sale Returned from Edit"
+                            .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(entry.Sold)
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         End If
                     End With
                 End If
 
-                db.tblinventoryledgers.InsertOnSubmit(t)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 db.SubmitChanges()
             End If
         Next
@@ -104,24 +104,24 @@ Partial Public Class FrmSaleInvoice_Return1
         Dim itemidcode As Integer
         For ix As Integer = 0 To GridView1.DataRowCount - 1
             itemidcode = GridView1.GetRowCellValue(ix, colItem)
-            Dim qty As Integer = GridView1.GetRowCellValue(ix, colQuantity)
-            Dim result5 = (From i In db.tblinventoryledgers Where i.Item = Val(itemidcode) Order By i.id Descending Select i).FirstOrDefault
-            If result5 IsNot Nothing Then
-                Dim lastquantity As Integer? = result5.Available
-                Dim t As New tblinventoryledger
-                With t
-                    .Sold = Convert.ToInt32(qty)
+            Dim quantity As Integer = GridView1.GetRowCellValue(ix, colQuantity)
+            Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemidcode) Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim LastAvailable As Integer? = lastEntry.Available
+                Dim entry As New tblinventoryledger
+                With entry
+                    .Sold = Convert.ToInt32(quantity)
                     ' For example, Available 20 with 4 returned gives 24.
-                    .Available = Convert.ToInt32(lastquantity) + Convert.ToInt32(qty)
+                    .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(quantity)
                     .Date = Now
-                    .Note = "<color=gray>" & Convert.ToInt32(qty).ToString & " Item Sold"
+                    .Note = "<color=gray>" & Convert.ToInt32(quantity).ToString & " Item Sold"
                     .Type = "Sale Return"
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemidcode)
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                db.tblinventoryledgers.InsertOnSubmit(t)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 db.SubmitChanges()
             End If
         Next

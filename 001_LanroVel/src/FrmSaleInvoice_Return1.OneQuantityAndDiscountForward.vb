@@ -9,11 +9,11 @@ Partial Public Class FrmSaleInvoice_Return1
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                Dim qty As Integer
-                qty = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim quantity As Integer
+                quantity = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 ' A zero quantity skips the recalculation, but the inputs are still cleared and
                 ' the flyout closed further down.
-                If qty = "0" Then
+                If quantity = "0" Then
                 Else
                     Dim parsed As Double
                     If Not Double.TryParse(txtBillAmt.Text, parsed) OrElse Not Double.TryParse(txtRate.Text, parsed) Then
@@ -28,32 +28,32 @@ Partial Public Class FrmSaleInvoice_Return1
                     ' if that step fails.
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
 
-                    Dim Discount, TaxableValue As Double
+                    Dim unitDiscount, TaxableValue As Double
                     TaxableValue = 0
-                    Discount = 0
+                    unitDiscount = 0
 
                     ' Backs the taxable value out of the tax-inclusive bill amount using the sum
                     ' of all four rates. Example: bill 118 with CGST 9 and SGST 9 gives 118 / 1.18
                     ' = 100.
                     TaxableValue = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableValue).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, TaxableValue.ToString("F"))
 
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
 
                     ' Reads rate and taxable value back from the grid, so it must come after both
                     ' are set. Example: rate 120, taxable 100 gives discount 20.
-                    Discount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    SetRowValue(GridView1, col1discount, Discount)
-                    SetRowValue(GridView1, colTotalDiscount, Discount)
+                    unitDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
 
-                    Dim d As Double
+                    Dim taxRate As Double
 
                     Try
                         ' Each tax amount is written only for a non-zero rate, so a zero rate
                         ' leaves that amount cell as it was. A failure clears the inputs and the
                         ' next tax block still runs.
-                        d = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                        If d = 0 Then
+                        taxRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        If taxRate = 0 Then
                         Else
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                         End If
@@ -64,8 +64,8 @@ Partial Public Class FrmSaleInvoice_Return1
                     End Try
 
                     Try
-                        d = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
-                        If d = 0 Then
+                        taxRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
+                        If taxRate = 0 Then
                         Else
                             SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                         End If
@@ -76,8 +76,8 @@ Partial Public Class FrmSaleInvoice_Return1
                     End Try
 
                     Try
-                        d = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                        If d = 0 Then
+                        taxRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                        If taxRate = 0 Then
                         Else
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                         End If
@@ -88,8 +88,8 @@ Partial Public Class FrmSaleInvoice_Return1
                     End Try
 
                     Try
-                        d = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
-                        If d = 0 Then
+                        taxRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
+                        If taxRate = 0 Then
                         Else
                             SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                         End If
@@ -99,13 +99,13 @@ Partial Public Class FrmSaleInvoice_Return1
                         txtDis.Text = ""
                     End Try
 
-                    Dim totalamt As Double
+                    Dim lineTotal As Double
 
                     Try
                         ' Rebuilds the total from rounded parts, so it can differ from the entered
                         ' bill by a paisa. Example: 100 + 9 + 9 = 118.
-                        totalamt = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, totalamt)
+                        lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, lineTotal)
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""
@@ -177,24 +177,24 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
         If TextEdit13.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, Nothing) Then
-            Dim TaxableValue, TotalDiscount, Discount As Double
+            Dim TaxableValue, TotalDiscount, unitDiscount As Double
 
             ' Per-unit discount. Example: rate 200, 10% and qty 3 give discount 20, taxable 540
             ' and total discount 60.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim qty As Double
+                Dim quantity As Double
                 ' Quantity is rounded to a whole number before the zero test.
-                qty = Math.Round(GetRowValue(GridView1, colQuantity), 0)
-                If qty = "0" Then
+                quantity = Math.Round(GetRowValue(GridView1, colQuantity), 0)
+                If quantity = "0" Then
                 Else
 
-                    Discount = 0
+                    unitDiscount = 0
                     TaxableValue = 0
 
-                    Discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
-                    SetRowValue(GridView1, col1discount, Discount.ToString)
+                    unitDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString)
 
-                    TaxableValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (Discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    TaxableValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
                     SetRowValue(GridView1, colTaxableValues, TaxableValue)
 
                     ' Reads the per-unit discount back from the cell just written at the line
@@ -203,10 +203,10 @@ Partial Public Class FrmSaleInvoice_Return1
                     SetRowValue(GridView1, colTotalDiscount, TotalDiscount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim qty As Integer
-                qty = GetRowValue(GridView1, colQuantity)
+                Dim quantity As Integer
+                quantity = GetRowValue(GridView1, colQuantity)
                 ' The zero-quantity skip also keeps the per-unit split from dividing by zero.
-                If qty = "0" Then
+                If quantity = "0" Then
                 Else
 
                     TotalDiscount = 0
@@ -227,10 +227,10 @@ Partial Public Class FrmSaleInvoice_Return1
             ' These steps run whichever column is focused. With any other column focused, the
             ' discount is unchanged and taxes and total are recomputed from the current taxable
             ' value.
-            Dim d As Double
+            Dim taxRate As Double
             Try
-                d = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                If d = 0 Then
+                taxRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If taxRate = 0 Then
                 Else
                     SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
                 End If
@@ -239,8 +239,8 @@ Partial Public Class FrmSaleInvoice_Return1
             End Try
 
             Try
-                d = Convert.ToDouble(GetRowValue(GridView1, colCGST))
-                If d = 0 Then
+                taxRate = Convert.ToDouble(GetRowValue(GridView1, colCGST))
+                If taxRate = 0 Then
                 Else
                     SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
                 End If
@@ -249,8 +249,8 @@ Partial Public Class FrmSaleInvoice_Return1
             End Try
 
             Try
-                d = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
-                If d = 0 Then
+                taxRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                If taxRate = 0 Then
                 Else
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If
@@ -259,8 +259,8 @@ Partial Public Class FrmSaleInvoice_Return1
             End Try
 
             Try
-                d = Convert.ToDouble(GetRowValue(GridView1, colCESS))
-                If d = 0 Then
+                taxRate = Convert.ToDouble(GetRowValue(GridView1, colCESS))
+                If taxRate = 0 Then
                 Else
                     SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
                 End If
@@ -269,11 +269,11 @@ Partial Public Class FrmSaleInvoice_Return1
             End Try
 
             Try
-                Dim totalamt As Double
+                Dim lineTotal As Double
                 ' Total is the taxable value plus the four tax amounts, each read back from the
                 ' row.
-                totalamt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, totalamt)
+                lineTotal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, lineTotal)
             Catch ex As Exception
                 TextEdit13.Text = ""
             End Try

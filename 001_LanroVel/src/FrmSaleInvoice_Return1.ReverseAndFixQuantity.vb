@@ -23,10 +23,10 @@ Partial Public Class FrmSaleInvoice_Return1
             Dim CurrentRow As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
 
 
-            Dim quntity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim quantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
 
             ' A zero quantity stops here because the unit rate below divides by Quantity.
-            If quntity = "0" Then
+            If quantity = "0" Then
                 Exit Sub
             End If
 
@@ -40,33 +40,33 @@ Partial Public Class FrmSaleInvoice_Return1
 
             SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 
-            Dim TaxableVvalue1 As Double = 0
-            Dim Rate1 As Double = 0
-            Dim amt1 As Double
+            Dim taxableValue As Double = 0
+            Dim rate As Double = 0
+            Dim totalDiscount As Double
 
             ' The four tax rates are percentages added together and taken out of the entered
             ' total. With a total of 118, CGST 9 and SGST 9, this gives 118 / 1.18 = 100. The
             ' value is not rounded here; only the text written to the cell is formatted.
-            TaxableVvalue1 = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+            taxableValue = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
 
             ' The unit rate is the new taxable value plus the line's existing per-unit discount,
             ' spread over the quantity. With a discount of 5, quantity 2 and taxable 100: (10 +
             ' 100) / 2 = 55.
-            Rate1 = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + TaxableVvalue1) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+            rate = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
 
-            SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableVvalue1).ToString("F"))
-            SetRowValue(GridView1, col1rate, Rate1.ToString)
+            SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
+            SetRowValue(GridView1, col1rate, rate.ToString)
 
-            amt1 = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+            totalDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
 
-            SetRowValue(GridView1, colTotalDiscount, amt1)
+            SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
-            Dim igst1 As Double
+            Dim igstRate As Double
             Try
                 ' Each tax amount is computed from the Taxable Values cell, so that cell must be
                 ' written first. A rate of 0 skips the write for that tax.
-                igst1 = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                If igst1 <> 0 Then
+                igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                If igstRate <> 0 Then
                     SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                 End If
             Catch ex As Exception
@@ -74,28 +74,28 @@ Partial Public Class FrmSaleInvoice_Return1
                 ' is still committed.
                 TextEdit7.Text = ""
             End Try
-            Dim Cgst1 As Double
+            Dim cgstRate As Double
             Try
-                Cgst1 = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                If Cgst1 <> 0 Then
+                cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                If cgstRate <> 0 Then
                     SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit7.Text = ""
             End Try
-            Dim sgst1 As Double
+            Dim sgstRate As Double
             Try
-                sgst1 = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                If sgst1 <> 0 Then
+                sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                If sgstRate <> 0 Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                 End If
             Catch ex As Exception
                 TextEdit7.Text = ""
             End Try
-            Dim cess1 As Double
+            Dim cessRate As Double
             Try
-                cess1 = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                If cess1 <> 0 Then
+                cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                If cessRate <> 0 Then
                     SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                 End If
             Catch ex As Exception
@@ -107,9 +107,9 @@ Partial Public Class FrmSaleInvoice_Return1
                 ' The total is rebuilt from the taxable value and the four tax cells, replacing
                 ' the value written earlier. For example, 100 + 9 + 9 = 118. Rounding of each part
                 ' can make it differ slightly from the typed total.
-                Dim tot As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
 
-                SetRowValue(GridView1, colTotalAmt_, tot)
+                SetRowValue(GridView1, colTotalAmt_, lineTotal)
             Catch ex As Exception
                 TextEdit7.Text = ""
             End Try
@@ -144,66 +144,66 @@ Partial Public Class FrmSaleInvoice_Return1
 
                 ' The existing 1/Rate is read before the new quantity is written, giving the gross
                 ' at the old unit rate. For example, 2 × 60 = 120.
-                Dim rate1 As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
 
-                Dim TaxableVvalue1 As Double = 0
-                Dim Rate As Double = 0
-                Dim amt1 As Double
+                Dim taxableValue As Double = 0
+                Dim unitDiscount As Double = 0
+                Dim totalDiscount As Double
 
                 ' Unlike the total-only path, the taxable value is rounded to 2 places here. The
                 ' tax amounts are then computed from the rounded figure.
-                TaxableVvalue1 = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
+                taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
 
-                SetRowValue(GridView1, colTaxableValues, TaxableVvalue1.ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                 ' The per-unit discount is the gross minus the taxable value, divided by the
                 ' quantity. For example, (120 − 100) / 2 = 10.
-                Rate = Math.Round(((rate1 - TaxableVvalue1) / Convert.ToDouble(TextEdit9.Text.ToString)), 2)
+                unitDiscount = Math.Round(((grossValue - taxableValue) / Convert.ToDouble(TextEdit9.Text.ToString)), 2)
 
-                SetRowValue(GridView1, col1discount, Rate)
+                SetRowValue(GridView1, col1discount, unitDiscount)
 
                 ' Quantity and 1/Discount are read back from the row, so this must follow the
                 ' writes above. For example, 2 × 10 = 20.
-                amt1 = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)
+                totalDiscount = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)
 
-                SetRowValue(GridView1, colTotalDiscount, amt1)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
-                Dim igst1 As Double
+                Dim igstRate As Double
                 Try
-                    igst1 = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                    If igst1 <> 0 Then
+                    igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    If igstRate <> 0 Then
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim Cgst1 As Double
+                Dim cgstRate As Double
                 Try
-                    Cgst1 = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If Cgst1 <> 0 Then
+                    cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If cgstRate <> 0 Then
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim sgst1 As Double
+                Dim sgstRate As Double
                 Try
-                    sgst1 = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If sgst1 <> 0 Then
+                    sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If sgstRate <> 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim cess1 As Double
+                Dim cessRate As Double
                 Try
-                    cess1 = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If cess1 <> 0 Then
+                    cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If cessRate <> 0 Then
                         SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
                 Catch ex As Exception
@@ -212,8 +212,8 @@ Partial Public Class FrmSaleInvoice_Return1
                 End Try
 
                 Try
-                    Dim tot As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, tot)
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""

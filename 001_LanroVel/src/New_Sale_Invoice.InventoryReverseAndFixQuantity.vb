@@ -23,59 +23,59 @@ Partial Public Class New_Sale_Invoice
     ''' </summary>
     Sub Saveinventoryfor_edit_time()
 
-        Dim _DB_Purchase As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         For Each i As DeletedList In iDeletedDictionary
-            Dim TempItem = i.ItemID
-            Dim TempQuantity = i.ItemQuantity
+            Dim itemId = i.ItemID
+            Dim quantity = i.ItemQuantity
             ' The newest ledger row by id holds the current balance. An item with no ledger rows
             ' gets no entry.
-            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
-            Dim b As Integer?
+            Dim lastEntry = (From ii In db.tblinventoryledgers Where ii.Item = Val(itemId) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim LastAvailable As Integer?
 
-            If Not a Is Nothing Then
-                b = a.Available
+            If Not lastEntry Is Nothing Then
+                LastAvailable = lastEntry.Available
 
 
-                Dim _Ledger As New tblinventoryledger
-                With _Ledger
+                Dim entry As New tblinventoryledger
+                With entry
                     .Date = Now
                     .Doc_No = TextEdit1.Text
-                    .Item = Val(TempItem)
+                    .Item = Val(itemId)
                     ' Returned stock is added back, e.g. balance 10 with 3 returned gives 13.
-                    .Available = Convert.ToInt32(b) + TempQuantity
+                    .Available = Convert.ToInt32(LastAvailable) + quantity
                     .Type = "Sale Item Return"
-                    .Note = "<color=red>" & TempQuantity.ToString & " Item returned"
+                    .Note = "<color=red>" & quantity.ToString & " Item returned"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 ' Submitting each entry right away lets the next lookup for the same item see this
                 ' balance.
-                _DB_Purchase.SubmitChanges()
+                db.SubmitChanges()
             End If
         Next
 
 
         For i = 0 To GridView1.DataRowCount - 1
-            Dim TempItem As Integer = GridView1.GetRowCellValue(i, colItem)
-            Dim TempQuantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
-            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
-            Dim b As Integer?
+            Dim itemId As Integer = GridView1.GetRowCellValue(i, colItem)
+            Dim quantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
+            Dim lastEntry = (From ii In db.tblinventoryledgers Where ii.Item = Val(itemId) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim LastAvailable As Integer?
             ' A row with no last quantity is compared against -1, so it is written unless its
             ' quantity is -1. A row whose quantity did not change writes nothing.
-            If Not a Is Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
-                b = a.Available
-                Dim _Ledger As New tblinventoryledger
+            If Not lastEntry Is Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
+                LastAvailable = lastEntry.Available
+                Dim entry As New tblinventoryledger
                 ' No last quantity means the row was added during this edit, so its whole quantity
                 ' counts as sold.
                 If IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)) Then
 
-                    With _Ledger
+                    With entry
                         .Date = Now
                         .Doc_No = TextEdit1.Text
-                        .Item = Val(TempItem)
+                        .Item = Val(itemId)
                         .Type = "Sale Item Again"
-                        .Available = Convert.ToInt32(b) - Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
+                        .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
                         .Type = "Sale Item"
                         .Sold = Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
                         .Note = "<color=gray>" & GridView1.GetRowCellValue(i, colQuantity).ToString & " Item Sale From Edit Invoice"
@@ -85,17 +85,17 @@ Partial Public Class New_Sale_Invoice
 
                 Else
 
-                    With _Ledger
+                    With entry
                         .Date = Now
                         .Doc_No = TextEdit1.Text
-                        .Item = Val(TempItem)
+                        .Item = Val(itemId)
                         ' A lower quantity is a return. The difference goes back to stock, e.g.
                         ' last 5 and now 3 gives a balance 2 higher.
                         If GridView1.GetRowCellValue(i, colQuantity) < GridView1.GetRowCellValue(i, colLastQuantity) Then
                             .Type = "Sale Item Returned"
                             .Note = Convert.ToDouble(Convert.ToDouble((GridView1.GetRowCellValue(i, colLastQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)))).ToString & "Item Returned"
 
-                            .Available = Convert.ToInt32(b) + Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         Else
@@ -105,15 +105,15 @@ Partial Public Class New_Sale_Invoice
 
                             .Sold = Convert.ToInt32((Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)) - Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity))))
                             .Note = "<color=gray>" & .Sold.ToString & " Item sale from Edit"
-                            .Available = Convert.ToInt32(b) - Convert.ToInt32(.Sold)
+                            .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(.Sold)
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         End If
                     End With
                 End If
 
-                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
-                _DB_Purchase.SubmitChanges()
+                db.tblinventoryledgers.InsertOnSubmit(entry)
+                db.SubmitChanges()
             End If
         Next
 
@@ -126,20 +126,20 @@ Partial Public Class New_Sale_Invoice
     ''' item's latest balance.
     ''' </summary>
     Sub saveinventory()
-        Dim _DB_Purchase As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            Dim TempItem As Integer = GridView1.GetRowCellValue(i, colItem)
-            Dim TempQuantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
-            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
-            Dim b As Integer?
-            If Not a Is Nothing Then
-                b = a.Available
-                Dim _Ledger As New tblinventoryledger
-                With _Ledger
-                    .Sold = Convert.ToInt32(TempQuantity)
-                    .Available = Convert.ToInt32(b) - Convert.ToInt32(TempQuantity)
+            Dim itemId As Integer = GridView1.GetRowCellValue(i, colItem)
+            Dim quantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
+            Dim lastEntry = (From ii In db.tblinventoryledgers Where ii.Item = Val(itemId) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim LastAvailable As Integer?
+            If Not lastEntry Is Nothing Then
+                LastAvailable = lastEntry.Available
+                Dim entry As New tblinventoryledger
+                With entry
+                    .Sold = Convert.ToInt32(quantity)
+                    .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(quantity)
                     .Date = Now
-                    .Note = "<color=gray>" & Convert.ToInt32(TempQuantity).ToString & " Item Sold"
+                    .Note = "<color=gray>" & Convert.ToInt32(quantity).ToString & " Item Sold"
                     .Type = "Sale"
                     If Invoice_ID.ToString = "" Then
                         .Doc_No = TextEdit1.Text
@@ -149,12 +149,12 @@ Partial Public Class New_Sale_Invoice
                         ' give "SI0042". s must be filled before this runs.
                         .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
                     End If
-                    .Item = Val(TempItem)
+                    .Item = Val(itemId)
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
-                _DB_Purchase.SubmitChanges()
+                db.tblinventoryledgers.InsertOnSubmit(entry)
+                db.SubmitChanges()
             End If
         Next
 
@@ -174,11 +174,11 @@ Partial Public Class New_Sale_Invoice
             Dim View As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = View.GetRow(View.FocusedRowHandle)
 
-            Dim Qty As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim quantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
 
             ' A zero quantity leaves the row unchanged, which also avoids dividing by zero when
             ' the rate is worked out.
-            If Qty = "0" Then
+            If quantity = "0" Then
 
             Else
 
@@ -186,25 +186,25 @@ Partial Public Class New_Sale_Invoice
                 ' This value is provisional and is replaced once the taxes are recalculated.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 
-                Dim fixx As Double = 0
-                Dim kk As Double = 0
+                Dim taxableValue As Double = 0
+                Dim rate As Double = 0
 
                 ' The entered total includes all taxes, so dividing by dratenex the summed rates
                 ' gives the pre-tax taxable value. For example, a total of 100 with CGST 9 and
                 ' SGST 9 gives 100 / 1.18 = 84.745….
-                fixx = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                taxableValue = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
 
 
                 ' The unit rate is worked back as (per-unit discount × quantity + taxable value) /
                 ' quantity. For example, a discount of 5, quantity 2 and taxable value 100 give a
                 ' rate of 55.
-                kk = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + fixx) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                rate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
 
 
                 ' "F" stores the taxable value at two decimals, and the tax amounts below are
                 ' computed from this stored value.
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(fixx).ToString("F"))
-                SetRowValue(GridView1, col1rate, kk.ToString)
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
+                SetRowValue(GridView1, col1rate, rate.ToString)
                 SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2))
 
                 Try
@@ -257,8 +257,8 @@ Partial Public Class New_Sale_Invoice
                     ' The total is rebuilt from the rounded tax amounts, so it can differ from the
                     ' figure entered and replaces the value set earlier. For example, 100 entered
                     ' gives taxable 84.75, CGST and SGST 7.63 each, and a total of 100.01.
-                    Dim TotalSum As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, TotalSum)
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     TextEdit7.Text = ""
@@ -284,18 +284,17 @@ Partial Public Class New_Sale_Invoice
             If Not TextEdit8.Text.Trim = "" And Not TextEdit9.Text.Trim = "" And Not TextEdit8.Text.Trim = "0" And Not TextEdit9.Text.Trim = "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' Gross value before discount: entered quantity times the unit rate, rounded to 2
                 ' places.
-                Dim rate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                Dim DisGridValue As Double = 0
-                Dim Dis1 As Double = 0
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim taxableValue As Double = 0
                 ' Strips all tax out of the entered total: total / (1 + sum of the four
                 ' percentages / 100), e.g. 118 / 1.18 = 100.
-                DisGridValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
                 SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(DisGridValue).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                 ' Per-unit discount is the gap between gross and taxable value, spread over the
                 ' quantity.
-                SetRowValue(GridView1, col1discount, Math.Round((rate - DisGridValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - taxableValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
                 ' Reads Quantity and 1/Discount back from the grid, so the quantity and discount
                 ' writes above must run first.
                 Dim totaldiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
@@ -304,10 +303,10 @@ Partial Public Class New_Sale_Invoice
                 ' Each tax step has its own Try: a failure clears both input boxes but the later
                 ' steps still run. A zero percentage leaves that amount cell as it was, and the
                 ' net total below still adds it.
-                Dim IGstAmt As Double
+                Dim igstRate As Double
                 Try
-                    IGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                    If (IGstAmt) = 0 Then
+                    igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    If (igstRate) = 0 Then
                     Else
                         ' Uses the taxable value stored in the grid, which was written as
                         ' two-decimal text.
@@ -317,10 +316,10 @@ Partial Public Class New_Sale_Invoice
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim CGstAmt As Double
+                Dim cgstRate As Double
                 Try
-                    CGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If (CGstAmt) = 0 Then
+                    cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If (cgstRate) = 0 Then
                     Else
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     End If
@@ -328,10 +327,10 @@ Partial Public Class New_Sale_Invoice
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim SGstAmt As Double
+                Dim sgstRate As Double
                 Try
-                    SGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If (SGstAmt) = 0 Then
+                    sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If (sgstRate) = 0 Then
                     Else
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
@@ -339,11 +338,11 @@ Partial Public Class New_Sale_Invoice
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim CessAmt As Double
+                Dim cessRate As Double
 
                 Try
-                    CessAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If (CessAmt) = 0 Then
+                    cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If (cessRate) = 0 Then
                     Else
                         SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
@@ -355,9 +354,9 @@ Partial Public Class New_Sale_Invoice
                 ' amounts, e.g. 100 + 9 + 9 = 118. Rounding can make it differ slightly from the
                 ' entered total.
                 Try
-                    Dim NetTotal As Double
-                    NetTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, NetTotal)
+                    Dim lineTotal As Double
+                    lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""

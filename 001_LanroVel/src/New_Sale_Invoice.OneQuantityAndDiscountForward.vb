@@ -21,16 +21,15 @@ Partial Public Class New_Sale_Invoice
             ' Any exception in this block, such as non-numeric text in the boxes, is shown by the
             ' outer catch. The boxes are read before the first cell is written.
             If txtBillAmt.Text.ToString.Trim() <> "" And txtRate.Text.ToString.Trim() <> "" Then
-                Dim xouantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                Dim quantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
                 ' A zero quantity leaves the row untouched, but the lines after this block still
                 ' clear the inputs and close the panel.
-                If xouantity <> "0" Then
-                    Dim xodiscount As Double
-                    Dim Ototal As Double = 0
-                    Dim x1TotalDIS As Double = 0
+                If quantity <> "0" Then
+                    Dim unitDiscount As Double
+                    Dim taxableValue As Double = 0
                     'count total 
-                    Ototal = System.Convert.ToDouble(Me.txtBillAmt.Text.ToString) / (1 + (((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")))) / 100))
-                    Dim xoRate As Double = Math.Round(System.Convert.ToDouble(Me.txtRate.Text.ToString), 2)
+                    taxableValue = System.Convert.ToDouble(Me.txtBillAmt.Text.ToString) / (1 + (((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")))) / 100))
+                    Dim rate As Double = Math.Round(System.Convert.ToDouble(Me.txtRate.Text.ToString), 2)
 
                     SetRowValue(GridView1, colQuantity, "1")
                     ' This is a provisional total. The recomputed sum further down overwrites it,
@@ -40,24 +39,24 @@ Partial Public Class New_Sale_Invoice
                     ' Ototal removes tax from the bill: bill / (1 + sum of the four rates / 100).
                     ' For example, 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100. It is stored
                     ' as a two-decimal string, so the tax amounts below use the rounded value.
-                    SetRowValue(GridView1, colTaxableValues, System.Convert.ToDouble(Ototal).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
 
-                    SetRowValue(GridView1, col1rate, xoRate)
+                    SetRowValue(GridView1, col1rate, rate)
                     ' The discount is the amount by which the rate exceeds the pre-tax value, e.g.
                     ' rate 120 and taxable 100 give 20. Both cells are read back from the row, so
                     ' they must be written above first.
-                    xodiscount = Math.Round(System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    unitDiscount = Math.Round(System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
 
                     ' Quantity was forced to 1, so the per-unit and total discounts are the same
                     ' number.
-                    SetRowValue(GridView1, col1discount, xodiscount)
-                    SetRowValue(GridView1, colTotalDiscount, xodiscount)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
 
                     '...........Taxt Calculation part *****************....................
 
                     Try
-                        Dim xoigstnew As Double = Math.Round(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST"), 2)
-                        If xoigstnew <> "0" Then
+                        Dim igstRate As Double = Math.Round(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "IGST"), 2)
+                        If igstRate <> "0" Then
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"))) / 100, 2))
 
                         End If
@@ -70,8 +69,8 @@ Partial Public Class New_Sale_Invoice
 
                     Try
                         ' CDbl on a DBNull cell throws and lands in the catch.
-                        Dim xogstnew As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))
-                        If xogstnew <> "0" Then
+                        Dim cgstRate As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CGST"))
+                        If cgstRate <> "0" Then
                             SetRowValue(GridView1, colCGSTAmt_, Math.Round((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -81,8 +80,8 @@ Partial Public Class New_Sale_Invoice
                     End Try
 
                     Try
-                        Dim xosgstnew As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST"))
-                        If xosgstnew <> "0" Then
+                        Dim sgstRate As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST"))
+                        If sgstRate <> "0" Then
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -92,8 +91,8 @@ Partial Public Class New_Sale_Invoice
                     End Try
 
                     Try
-                        Dim xocessnew As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS"))
-                        If xocessnew <> "0" Then
+                        Dim cessRate As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "CESS"))
+                        If cessRate <> "0" Then
                             SetRowValue(GridView1, colCESSAmt_, Math.Round((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) * (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"))) / 100, 2))
                         End If
                     Catch ex As Exception
@@ -103,11 +102,11 @@ Partial Public Class New_Sale_Invoice
                     End Try
 
                     Try
-                        Dim xoTotal As Double
+                        Dim lineTotal As Double
                         ' This is a sum of separately rounded parts, so it can differ from the
                         ' entered bill by a cent or so.
-                        xoTotal = Math.Round(((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")))), 2)
-                        SetRowValue(GridView1, colTotalAmt_, xoTotal)
+                        lineTotal = Math.Round(((System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_"))) + (System.Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")))), 2)
+                        SetRowValue(GridView1, colTotalAmt_, lineTotal)
                     Catch ex As Exception
                         Me.txtBillAmt.Text = ""
                         Me.txtRate.Text = ""
@@ -145,16 +144,16 @@ Partial Public Class New_Sale_Invoice
         Try
         If Me.txtBillAmt.Text.ToString.Trim() <> "" Then
             If Me.txtRate.Text.ToString.Trim() <> "" Then
-                Dim aa As Double
-                aa = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtBillAmt.Text)
-                Me.txtDis.Text = aa.ToString("F")
+                Dim discount As Double
+                discount = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtBillAmt.Text)
+                Me.txtDis.Text = discount.ToString("F")
             End If
         Else
             If Me.txtDis.Text.ToString.Trim() <> "" Then
                 If Me.txtRate.Text.ToString.Trim() <> "" Then
-                    Dim aa As Double
-                    aa = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtDis.Text)
-                    Me.txtBillAmt.Text = aa.ToString("F")
+                    Dim billAmount As Double
+                    billAmount = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtDis.Text)
+                    Me.txtBillAmt.Text = billAmount.ToString("F")
                 End If
             End If
         End If
@@ -172,16 +171,16 @@ Partial Public Class New_Sale_Invoice
         Try
         If Me.txtBillAmt.Text.ToString.Trim() <> "" Then
             If Me.txtDis.Text.ToString.Trim() <> "" Then
-                Dim aa As Double
-                aa = System.Convert.ToDouble(Me.txtBillAmt.Text) + System.Convert.ToDouble(Me.txtDis.Text)
-                Me.txtRate.Text = aa.ToString("F")
+                Dim rate As Double
+                rate = System.Convert.ToDouble(Me.txtBillAmt.Text) + System.Convert.ToDouble(Me.txtDis.Text)
+                Me.txtRate.Text = rate.ToString("F")
             End If
         Else
             If Me.txtDis.Text.ToString.Trim() <> "" Then
                 If Me.txtRate.Text.ToString.Trim() <> "" Then
-                    Dim aa As Double
-                    aa = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtDis.Text)
-                    Me.txtBillAmt.Text = aa.ToString("F")
+                    Dim billAmount As Double
+                    billAmount = System.Convert.ToDouble(Me.txtRate.Text) - System.Convert.ToDouble(Me.txtDis.Text)
+                    Me.txtBillAmt.Text = billAmount.ToString("F")
                 End If
             End If
         End If
@@ -201,40 +200,39 @@ Partial Public Class New_Sale_Invoice
             ' When the focused column is neither discount column, the percentage is ignored, but
             ' the tax amounts and total are still recomputed from the current taxable value.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                Dim xouantityRound As Double
-                xouantityRound = GetRowValue(Me.GridView1, colQuantity)
-                If xouantityRound <> "0" Then
-                    Dim xodiscount, xoRateDis, xoTaxableValue, xoTotalDIS As Double
-                    xoRateDis = 0
-                    xodiscount = 0
+                Dim quantity As Double
+                quantity = GetRowValue(Me.GridView1, colQuantity)
+                If quantity <> "0" Then
+                    Dim unitDiscount, taxableValue, totalDiscount As Double
+                    unitDiscount = 0
                     ' The per-unit discount is a percentage of the unit rate. For example, rate
                     ' 200, 10% and quantity 3 give 20 per unit, taxable 540, and a total discount
                     ' of 60.
-                    xoRateDis = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(Me.TextEdit13.Text.ToString) / 100, 2)
-                    SetRowValue(GridView1, col1discount, xoRateDis.ToString)
-                    xoTaxableValue = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) - (xoRateDis * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity))), 2)
-                    SetRowValue(GridView1, colTaxableValues, xoTaxableValue)
+                    unitDiscount = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(Me.TextEdit13.Text.ToString) / 100, 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString)
+                    taxableValue = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) - (unitDiscount * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
                     ' The per-unit discount is read back from the row, so it must be written
                     ' first.
-                    xoTotalDIS = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, xoTotalDIS)
+                    totalDiscount = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                Dim xouantity As Double
-                xouantity = GetRowValue(Me.GridView1, colQuantity)
+                Dim quantity As Double
+                quantity = GetRowValue(Me.GridView1, colQuantity)
                 ' This check also keeps the division by quantity below from producing Infinity.
-                If xouantity <> "0" Then
-                    Dim xoTotalDIS, xoTaxableValue, xoDis1 As Double
-                    xoTotalDIS = 0
-                    xoTaxableValue = 0
+                If quantity <> "0" Then
+                    Dim totalDiscount, taxableValue, unitDiscount As Double
+                    totalDiscount = 0
+                    taxableValue = 0
                     ' The percentage is taken of rate × quantity. For example, rate 200, 10% and
                     ' quantity 3 give a total discount of 60, taxable 540, and 20 per unit.
-                    xoTotalDIS = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(Me.TextEdit13.Text.ToString) / 100, 2)
-                    SetRowValue(GridView1, colTotalDiscount, xoTotalDIS.ToString)
-                    xoTaxableValue = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) - xoTotalDIS, 2)
-                    SetRowValue(GridView1, colTaxableValues, xoTaxableValue)
-                    xoDis1 = Math.Round(xoTotalDIS / System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, xoDis1)
+                    totalDiscount = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) * System.Convert.ToDouble(Me.TextEdit13.Text.ToString) / 100, 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString)
+                    taxableValue = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, col1rate)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) - totalDiscount, 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
+                    unitDiscount = Math.Round(totalDiscount / System.Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
                 End If
             End If
@@ -242,8 +240,8 @@ Partial Public Class New_Sale_Invoice
             ' Tax amounts read the taxable value just written to the row, so they must follow the
             ' discount branch.
             Try
-                Dim xoigstnew As Double = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colIGST)), 2)
-                If xoigstnew <> "0" Then
+                Dim igstRate As Double = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colIGST)), 2)
+                If igstRate <> "0" Then
                     SetRowValue(GridView1, colIGSTAmt_, Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colIGST)) / 100, 2))
                 End If
             Catch ex As Exception
@@ -251,9 +249,9 @@ Partial Public Class New_Sale_Invoice
             End Try
 
             Try
-                Dim xogstnew As Double = System.Convert.ToDouble(GetRowValue(Me.GridView1, colCGST))
+                Dim cgstRate As Double = System.Convert.ToDouble(GetRowValue(Me.GridView1, colCGST))
 
-                If xogstnew <> "0" Then
+                If cgstRate <> "0" Then
 
                     SetRowValue(GridView1, colCGSTAmt_, Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues)) * System.Convert.ToDouble(GetRowValue(Me.GridView1, colCGST)) / 100, 2))
 
@@ -264,8 +262,8 @@ Partial Public Class New_Sale_Invoice
             End Try
 
             Try
-                Dim xosgstnew As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST"))
-                If xosgstnew <> "0" Then
+                Dim sgstRate As Double = CDbl(Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "SGST"))
+                If sgstRate <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round((System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues))) * (System.Convert.ToDouble(GetRowValue(Me.GridView1, colSGST))) / 100, 2))
                 End If
             Catch ex As Exception
@@ -273,8 +271,8 @@ Partial Public Class New_Sale_Invoice
             End Try
 
             Try
-                Dim xocessnew As Double = System.Convert.ToDouble(GetRowValue(Me.GridView1, colCESS))
-                If xocessnew <> "0" Then
+                Dim cessRate As Double = System.Convert.ToDouble(GetRowValue(Me.GridView1, colCESS))
+                If cessRate <> "0" Then
                     SetRowValue(GridView1, colCESSAmt_, Math.Round((System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues))) * (System.Convert.ToDouble(GetRowValue(Me.GridView1, colCESS))) / 100, 2))
                 End If
             Catch ex As Exception
@@ -282,12 +280,12 @@ Partial Public Class New_Sale_Invoice
             End Try
 
             Try
-                Dim xoTotal As Double
+                Dim lineTotal As Double
                 ' Each part was rounded on its own, so this can differ slightly from rounding the
                 ' unrounded sum.
-                xoTotal = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colCGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colSGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colIGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colCESSAmt_)), 2)
+                lineTotal = Math.Round(System.Convert.ToDouble(GetRowValue(Me.GridView1, colTaxableValues)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colCGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colSGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colIGSTAmt_)) + System.Convert.ToDouble(GetRowValue(Me.GridView1, colCESSAmt_)), 2)
 
-                SetRowValue(GridView1, colTotalAmt_, xoTotal)
+                SetRowValue(GridView1, colTotalAmt_, lineTotal)
 
             Catch ex As Exception
                 Me.TextEdit13.Text = ""

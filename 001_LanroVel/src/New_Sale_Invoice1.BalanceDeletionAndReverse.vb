@@ -65,11 +65,11 @@ Partial Public Class New_Sale_Invoice1
             Dim View As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = View.GetRow(View.FocusedRowHandle)
 
-            Dim Qty As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim quantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
 
             ' A zero quantity leaves the row unchanged, which also avoids dividing by zero when
             ' the rate is worked out.
-            If Qty = "0" Then
+            If quantity = "0" Then
 
             Else
 
@@ -77,25 +77,25 @@ Partial Public Class New_Sale_Invoice1
                 ' This value is provisional and is replaced once the taxes are recalculated.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 
-                Dim fixx As Double = 0
-                Dim kk As Double = 0
+                Dim taxableValue As Double = 0
+                Dim rate As Double = 0
 
                 ' The entered total includes all taxes, so dividing by dratenex the summed rates
                 ' gives the pre-tax taxable value. For example, a total of 100 with CGST 9 and
                 ' SGST 9 gives 100 / 1.18 = 84.745….
-                fixx = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                taxableValue = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
 
 
                 ' The unit rate is worked back as (per-unit discount × quantity + taxable value) /
                 ' quantity. For example, a discount of 5, quantity 2 and taxable value 100 give a
                 ' rate of 55.
-                kk = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + fixx) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                rate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
 
 
                 ' "F" stores the taxable value at two decimals, and the tax amounts below are
                 ' computed from this stored value.
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(fixx).ToString("F"))
-                SetRowValue(GridView1, col1rate, kk.ToString)
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
+                SetRowValue(GridView1, col1rate, rate.ToString)
                 SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2))
 
                 Try
@@ -148,8 +148,8 @@ Partial Public Class New_Sale_Invoice1
                     ' The total is rebuilt from the rounded tax amounts, so it can differ from the
                     ' figure entered and replaces the value set earlier. For example, 100 entered
                     ' gives taxable 84.75, CGST and SGST 7.63 each, and a total of 100.01.
-                    Dim TotalSum As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, TotalSum)
+                    Dim lineTotal As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     TextEdit7.Text = ""

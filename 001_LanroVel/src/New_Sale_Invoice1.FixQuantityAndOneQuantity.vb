@@ -27,18 +27,17 @@ Partial Public Class New_Sale_Invoice1
             If Not TextEdit8.Text.Trim = "" And Not TextEdit9.Text.Trim = "" And Not TextEdit8.Text.Trim = "0" And Not TextEdit9.Text.Trim = "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' Gross value before discount: entered quantity times the unit rate, rounded to 2
                 ' places.
-                Dim rate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                Dim DisGridValue As Double = 0
-                Dim Dis1 As Double = 0
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim taxableValue As Double = 0
                 ' Strips all tax out of the entered total: total / (1 + sum of the four
                 ' percentages / 100), e.g. 118 / 1.18 = 100.
-                DisGridValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
                 SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(DisGridValue).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                 ' Per-unit discount is the gap between gross and taxable value, spread over the
                 ' quantity.
-                SetRowValue(GridView1, col1discount, Math.Round((rate - DisGridValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - taxableValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
                 ' Reads Quantity and 1/Discount back from the grid, so the quantity and discount
                 ' writes above must run first.
                 Dim totaldiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
@@ -47,10 +46,10 @@ Partial Public Class New_Sale_Invoice1
                 ' Each tax step has its own Try: a failure clears both input boxes but the later
                 ' steps still run. A zero percentage leaves that amount cell as it was, and the
                 ' net total below still adds it.
-                Dim IGstAmt As Double
+                Dim igstRate As Double
                 Try
-                    IGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
-                    If (IGstAmt) = 0 Then
+                    igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    If (igstRate) = 0 Then
                     Else
                         ' Uses the taxable value stored in the grid, which was written as
                         ' two-decimal text.
@@ -60,10 +59,10 @@ Partial Public Class New_Sale_Invoice1
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim CGstAmt As Double
+                Dim cgstRate As Double
                 Try
-                    CGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
-                    If (CGstAmt) = 0 Then
+                    cgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    If (cgstRate) = 0 Then
                     Else
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                     End If
@@ -71,10 +70,10 @@ Partial Public Class New_Sale_Invoice1
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim SGstAmt As Double
+                Dim sgstRate As Double
                 Try
-                    SGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                    If (SGstAmt) = 0 Then
+                    sgstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    If (sgstRate) = 0 Then
                     Else
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                     End If
@@ -82,11 +81,11 @@ Partial Public Class New_Sale_Invoice1
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
                 End Try
-                Dim CessAmt As Double
+                Dim cessRate As Double
 
                 Try
-                    CessAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
-                    If (CessAmt) = 0 Then
+                    cessRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    If (cessRate) = 0 Then
                     Else
                         SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                     End If
@@ -98,9 +97,9 @@ Partial Public Class New_Sale_Invoice1
                 ' amounts, e.g. 100 + 9 + 9 = 118. Rounding can make it differ slightly from the
                 ' entered total.
                 Try
-                    Dim NetTotal As Double
-                    NetTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, NetTotal)
+                    Dim lineTotal As Double
+                    lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, lineTotal)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""
@@ -133,36 +132,36 @@ Partial Public Class New_Sale_Invoice1
         Try
 
             If Not txtBillAmt.Text.ToString().Trim() = "" And Not txtRate.Text.ToString().Trim() = "" Then
-                Dim RowCount As Double
-                RowCount = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
-                If Not RowCount = "0" Then
+                Dim quantity As Double
+                quantity = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+                If Not quantity = "0" Then
 
-                    Dim DisGridValue As Double = 0
-                    Dim Dis1 As Double = 0
+                    Dim taxableValue As Double = 0
+                    Dim unitDiscount As Double = 0
                     ' Not rounded here; the "F" format below writes it with two decimals.
-                    DisGridValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
-                    Dim NewRate As Double = Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2)
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    Dim rate As Double = Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2)
                     ' Quantity is forced to 1, so the per-unit and total discount below are the
                     ' same value.
                     SetRowValue(GridView1, colQuantity, CType("1", String))
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
 
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(DisGridValue).ToString("F"))
-                    SetRowValue(GridView1, col1rate, NewRate)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
+                    SetRowValue(GridView1, col1rate, rate)
                     ' Discount is rate minus taxable value, e.g. rate 130 and amount 118 at 18%
                     ' give taxable 100 and discount 30. Both are read back from the grid, so the
                     ' two writes above must come first.
-                    Dis1 = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    SetRowValue(GridView1, col1discount, Dis1)
-                    SetRowValue(GridView1, colTotalDiscount, Dis1)
-                    Dim IGstAmt As Double
+                    unitDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
+                    Dim igstRate As Double
 
                     ' As in the total-and-quantity handler, each tax step fails on its own and
                     ' clears the three boxes; a zero percentage leaves the amount cell unchanged.
                     Try
-                        IGstAmt = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                        igstRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
 
-                        If (IGstAmt) = 0 Then
+                        If (igstRate) = 0 Then
                         Else
 
                             SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))
@@ -174,12 +173,12 @@ Partial Public Class New_Sale_Invoice1
                         txtDis.Text = ""
                     End Try
 
-                    Dim CGstAmt As Double
+                    Dim cgstRate As Double
                     Try
 
-                        CGstAmt = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
+                        cgstRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")
 
-                        If (CGstAmt) = 0 Then
+                        If (cgstRate) = 0 Then
                         Else
                             SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2))
                         End If
@@ -190,12 +189,12 @@ Partial Public Class New_Sale_Invoice1
                         txtDis.Text = ""
                     End Try
 
-                    Dim SGstAmt As Double
+                    Dim sgstRate As Double
 
                     Try
-                        SGstAmt = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
+                        sgstRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")
 
-                        If (SGstAmt) = 0 Then
+                        If (sgstRate) = 0 Then
                         Else
                             SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2))
                         End If
@@ -205,13 +204,13 @@ Partial Public Class New_Sale_Invoice1
                         txtRate.Text = ""
                         txtDis.Text = ""
                     End Try
-                    Dim CessAmt As Double
+                    Dim cessRate As Double
 
                     Try
 
-                        CessAmt = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
+                        cessRate = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")
 
-                        If (CessAmt) = 0 Then
+                        If (cessRate) = 0 Then
                         Else
                             SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2))
                         End If
@@ -223,10 +222,10 @@ Partial Public Class New_Sale_Invoice1
                     End Try
 
                     Try
-                        Dim NetTotal As Double
+                        Dim lineTotal As Double
                         ' Replaces the entered amount with taxable value plus the tax amounts.
-                        NetTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, NetTotal)
+                        lineTotal = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, lineTotal)
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""

@@ -24,59 +24,59 @@ Partial Public Class New_Sale_Invoice1
     ''' </summary>
     Sub Saveinventoryfor_edit_time()
 
-        Dim _DB_Purchase As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         For Each i As DeletedList In iDeletedDictionary
-            Dim TempItem = i.ItemID
-            Dim TempQuantity = i.ItemQuantity
+            Dim itemId = i.ItemID
+            Dim quantity = i.ItemQuantity
             ' The newest ledger row by id holds the current balance. An item with no ledger rows
             ' gets no entry.
-            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
-            Dim b As Integer?
+            Dim lastEntry = (From ii In db.tblinventoryledgers Where ii.Item = Val(itemId) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim LastAvailable As Integer?
 
-            If Not a Is Nothing Then
-                b = a.Available
+            If Not lastEntry Is Nothing Then
+                LastAvailable = lastEntry.Available
 
 
-                Dim _Ledger As New tblinventoryledger
-                With _Ledger
+                Dim entry As New tblinventoryledger
+                With entry
                     .Date = Now
                     .Doc_No = TextEdit1.Text
-                    .Item = Val(TempItem)
+                    .Item = Val(itemId)
                     ' Returned stock is added back, e.g. balance 10 with 3 returned gives 13.
-                    .Available = Convert.ToInt32(b) + TempQuantity
+                    .Available = Convert.ToInt32(LastAvailable) + quantity
                     .Type = "Sale Item Return"
-                    .Note = "<color=red>" & TempQuantity.ToString & " Item returned"
+                    .Note = "<color=red>" & quantity.ToString & " Item returned"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 ' Submitting each entry right away lets the next lookup for the same item see this
                 ' balance.
-                _DB_Purchase.SubmitChanges()
+                db.SubmitChanges()
             End If
         Next
 
 
         For i = 0 To GridView1.DataRowCount - 1
-            Dim TempItem As Integer = GridView1.GetRowCellValue(i, colItem)
-            Dim TempQuantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
-            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
-            Dim b As Integer?
+            Dim itemId As Integer = GridView1.GetRowCellValue(i, colItem)
+            Dim quantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
+            Dim lastEntry = (From ii In db.tblinventoryledgers Where ii.Item = Val(itemId) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim LastAvailable As Integer?
             ' A row with no last quantity is compared against -1, so it is written unless its
             ' quantity is -1. A row whose quantity did not change writes nothing.
-            If Not a Is Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
-                b = a.Available
-                Dim _Ledger As New tblinventoryledger
+            If Not lastEntry Is Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
+                LastAvailable = lastEntry.Available
+                Dim entry As New tblinventoryledger
                 ' No last quantity means the row was added during this edit, so its whole quantity
                 ' counts as sold.
                 If IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)) Then
 
-                    With _Ledger
+                    With entry
                         .Date = Now
                         .Doc_No = TextEdit1.Text
-                        .Item = Val(TempItem)
+                        .Item = Val(itemId)
                         .Type = "Sale Item Again"
-                        .Available = Convert.ToInt32(b) - Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
+                        .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
                         .Type = "Sale Item"
                         .Sold = Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
                         .Note = "<color=gray>" & GridView1.GetRowCellValue(i, colQuantity).ToString & " Item Sale From Edit Invoice"
@@ -86,17 +86,17 @@ Partial Public Class New_Sale_Invoice1
 
                 Else
 
-                    With _Ledger
+                    With entry
                         .Date = Now
                         .Doc_No = TextEdit1.Text
-                        .Item = Val(TempItem)
+                        .Item = Val(itemId)
                         ' A lower quantity is a return. The difference goes back to stock, e.g.
                         ' last 5 and now 3 gives a balance 2 higher.
                         If GridView1.GetRowCellValue(i, colQuantity) < GridView1.GetRowCellValue(i, colLastQuantity) Then
                             .Type = "Sale Item Returned"
                             .Note = Convert.ToDouble(Convert.ToDouble((GridView1.GetRowCellValue(i, colLastQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)))).ToString & "Item Returned"
 
-                            .Available = Convert.ToInt32(b) + Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            .Available = Convert.ToInt32(LastAvailable) + Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         Else
@@ -106,15 +106,15 @@ Partial Public Class New_Sale_Invoice1
 
                             .Sold = Convert.ToInt32((Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)) - Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity))))
                             .Note = "<color=gray>" & .Sold.ToString & " Item sale from Edit"
-                            .Available = Convert.ToInt32(b) - Convert.ToInt32(.Sold)
+                            .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(.Sold)
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         End If
                     End With
                 End If
 
-                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
-                _DB_Purchase.SubmitChanges()
+                db.tblinventoryledgers.InsertOnSubmit(entry)
+                db.SubmitChanges()
             End If
         Next
 
@@ -127,20 +127,20 @@ Partial Public Class New_Sale_Invoice1
     ''' item's latest balance.
     ''' </summary>
     Sub saveinventory()
-        Dim _DB_Purchase As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            Dim TempItem As Integer = GridView1.GetRowCellValue(i, colItem)
-            Dim TempQuantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
-            Dim a = (From ii In _DB_Purchase.tblinventoryledgers Where ii.Item = Val(TempItem) Order By ii.id Descending Select ii).FirstOrDefault
-            Dim b As Integer?
-            If Not a Is Nothing Then
-                b = a.Available
-                Dim _Ledger As New tblinventoryledger
-                With _Ledger
-                    .Sold = Convert.ToInt32(TempQuantity)
-                    .Available = Convert.ToInt32(b) - Convert.ToInt32(TempQuantity)
+            Dim itemId As Integer = GridView1.GetRowCellValue(i, colItem)
+            Dim quantity As Integer = GridView1.GetRowCellValue(i, colQuantity)
+            Dim lastEntry = (From ii In db.tblinventoryledgers Where ii.Item = Val(itemId) Order By ii.id Descending Select ii).FirstOrDefault
+            Dim LastAvailable As Integer?
+            If Not lastEntry Is Nothing Then
+                LastAvailable = lastEntry.Available
+                Dim entry As New tblinventoryledger
+                With entry
+                    .Sold = Convert.ToInt32(quantity)
+                    .Available = Convert.ToInt32(LastAvailable) - Convert.ToInt32(quantity)
                     .Date = Now
-                    .Note = "<color=gray>" & Convert.ToInt32(TempQuantity).ToString & " Item Sold"
+                    .Note = "<color=gray>" & Convert.ToInt32(quantity).ToString & " Item Sold"
                     .Type = "Sale"
                     If Invoice_ID.ToString = "" Then
                         .Doc_No = TextEdit1.Text
@@ -150,12 +150,12 @@ Partial Public Class New_Sale_Invoice1
                         ' give "SI0042". s must be filled before this runs.
                         .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
                     End If
-                    .Item = Val(TempItem)
+                    .Item = Val(itemId)
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                _DB_Purchase.tblinventoryledgers.InsertOnSubmit(_Ledger)
-                _DB_Purchase.SubmitChanges()
+                db.tblinventoryledgers.InsertOnSubmit(entry)
+                db.SubmitChanges()
             End If
         Next
 
