@@ -14,48 +14,47 @@ Partial Public Class FrmSaleInvoice_Return
     ''' </summary>
     Sub deletinginventoryoperation()
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            Dim Ii As New DeletedList
-            Ii.ItemID = GridView1.GetRowCellValue(i, colItem)
-            Ii.ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)
-            Dim ii1 As DeletedList = Ii
-            iDeletedDictionary.Add(ii1)
+            Dim deletedRow As New DeletedList
+            deletedRow.ItemID = GridView1.GetRowCellValue(i, colItem)
+            deletedRow.ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)
+            iDeletedDictionary.Add(deletedRow)
         Next
 
-        Dim dc As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         ' An item that has no ledger row yet is skipped, so its quantity is never taken out.
-        For Each obji As DeletedList In iDeletedDictionary
-            Dim id As Integer = obji.ItemID
-            Dim iq As Integer = obji.ItemQuantity
+        For Each deletedItem As DeletedList In iDeletedDictionary
+            Dim itemid As Integer = deletedItem.ItemID
+            Dim quantity As Integer = deletedItem.ItemQuantity
 
             ' The newest ledger row for the item, by highest id, holds the running stock. The new
             ' row carries that figure minus the returned quantity, so 10 available and 3 returned
             ' gives 7.
-            Dim _tblinventoryledger = (From i As tblinventoryledger In dc.tblinventoryledgers
-                                       Where i.Item = Val(id)
+            Dim lastEntry = (From i As tblinventoryledger In db.tblinventoryledgers
+                                       Where i.Item = Val(itemid)
                                        Order By i.id Descending
                                        Select i).FirstOrDefault()
 
-            If _tblinventoryledger IsNot Nothing Then
+            If lastEntry IsNot Nothing Then
 
-                Dim _Available = _tblinventoryledger.Available
+                Dim LastAvailable = lastEntry.Available
 
 
-                Dim obj As New tblinventoryledger With _
+                Dim entry As New tblinventoryledger With _
                                {
                                 .Date = Now,
                                 .Doc_No = TextEdit1.Text,
-                                .Item = Val(id),
-                                .Available = Convert.ToInt32(_Available) - iq,
+                                .Item = Val(itemid),
+                                .Available = Convert.ToInt32(LastAvailable) - quantity,
                                 .Type = "Sale Item Return",
-                                .Note = "<color=red>" + iq.ToString + " Return (Delete Sale Invoice)",
+                                .Note = "<color=red>" + quantity.ToString + " Return (Delete Sale Invoice)",
                                 .Counter_Name = GblCounterName,
                                 .User_ID = _UserName
     }
-                dc.tblinventoryledgers.InsertOnSubmit(obj)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 ' Submitting inside the loop lets a second line for the same item read the row
                 ' just written. Two lines of 3 and 2 on stock 10 give 7, then 5. A failure
                 ' partway leaves the earlier rows committed.
-                dc.SubmitChanges()
+                db.SubmitChanges()
             End If
         Next
     End Sub
@@ -170,20 +169,20 @@ Partial Public Class FrmSaleInvoice_Return
         End If
 
         If TextEdit2.Text <> "" Then
-            Dim _DC As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             ' The newest balance row for this customer within the current company is taken as the
             ' current balance.
-            Dim _Business_Balance_Ledger = (From i As Business_Balance_Ledger In _DC.Business_Balance_Ledgers
+            Dim lastBalance = (From i As Business_Balance_Ledger In db.Business_Balance_Ledgers
                                             Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode
                                             Order By i.id Descending
                                             Select i).FirstOrDefault
 
-            If _Business_Balance_Ledger Is Nothing Then
+            If lastBalance Is Nothing Then
                 LblPayment.Text = "0.00"
             Else
                 ' The Double is turned into text without a fixed format, so 1500.50 shows as
                 ' "1500.5", unlike the "0.00" shown when there is no row.
-                LblPayment.Text = Convert.ToDouble(_Business_Balance_Ledger.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastBalance.Closing_Balance)
             End If
         End If
 
@@ -262,24 +261,22 @@ Partial Public Class FrmSaleInvoice_Return
             GridView1.FocusedColumn = GridView1.VisibleColumns(0)
             GridView1.ShowEditor()
         Else
-            Dim ii1 As DeletedList
-            Dim id As Integer
+            Dim invoiceId As Integer
             ' A blank invoice code means the line has never been saved. It is treated as 0 and is
             ' not recorded for stock reversal.
             If Convert.ToString(GridView1.GetFocusedRowCellValue(colInvoiceCode)) = "" Then
-                id = 0
+                invoiceId = 0
             Else
-                id = GridView1.GetFocusedRowCellValue(colInvoiceCode)
+                invoiceId = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
 
-            Dim ii As New DeletedList
-            ii.ItemID = GridView1.GetFocusedRowCellValue(colItem)
-            ii.ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity)
-            ii.InvoicrID = id
-            ii1 = ii
+            Dim deletedRow As New DeletedList
+            deletedRow.ItemID = GridView1.GetFocusedRowCellValue(colItem)
+            deletedRow.ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity)
+            deletedRow.InvoicrID = invoiceId
 
-            If ii1.InvoicrID <> 0 Then
-                iDeletedDictionary.Add(ii1)
+            If deletedRow.InvoicrID <> 0 Then
+                iDeletedDictionary.Add(deletedRow)
             End If
 
             GridView1.DeleteSelectedRows()

@@ -28,11 +28,11 @@ Partial Public Class FrmSaleInvoice_Return
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Counter_Name", GblCounterName)
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "User_ID", _UserName)
 
-        Dim monthnameAray() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+        Dim month() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
 
         ' DateTime.Month runs from 1 to 12, so subtracting one gives an array index from 0 to 11.
         ' For example, March gives 3, which is index 2.
-        SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Month", monthnameAray(DateEdit1.DateTime.Month - 1))
+        SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Month", month(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Year", DateEdit1.DateTime.Year)
         Try
             Me.Validate()
@@ -57,24 +57,24 @@ Partial Public Class FrmSaleInvoice_Return
 
         ' The id is read only after the header row is saved, and each item line below stores it as
         ' Invoice_Code, so the header must be written before the lines.
-        Dim id = GetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "id")
+        Dim invoiceId = GetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "id")
 
 
         For i = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(i, colInvoiceCode, id)
+            GridView1.SetRowCellValue(i, colInvoiceCode, invoiceId)
         Next
 
         Try
             Me.Validate()
 
-            Dim MyDataContext1 As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
 
             Dim j As Integer
             For j = 0 To GridView1.DataRowCount - 1
-                Dim j1 As New Sale_Invoice_ReturnList
+                Dim line As New Sale_Invoice_ReturnList
 
 
-                With j1
+                With line
                     .Item = CType(GridView1.GetRowCellValue(j, Me.colItem), String)
                     .Description = Convert.ToString(GridView1.GetRowCellValue(j, Me.colDescription))
                     .Type = Convert.ToString(GridView1.GetRowCellValue(j, Me.colType))
@@ -93,11 +93,11 @@ Partial Public Class FrmSaleInvoice_Return
                     .CESS = Convert.ToDouble(GridView1.GetRowCellValue(j, Me.colCESS))
                     .CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(j, Me.colCESSAmt_))
                     .Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(j, Me.colTotalAmt_))
-                    .Invoice_Code = Convert.ToInt32(id)
+                    .Invoice_Code = Convert.ToInt32(invoiceId)
                     .Company_Code = Convert.ToInt32(_CompanyCode)
                     .Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(j, Me.colLastQuantity))
-                    MyDataContext1.Sale_Invoice_ReturnLists.InsertOnSubmit(j1)
-                    MyDataContext1.SubmitChanges()
+                    db.Sale_Invoice_ReturnLists.InsertOnSubmit(line)
+                    db.SubmitChanges()
                 End With
             Next
             ' The form closes unless the caller passes exactly "noclose".
@@ -120,21 +120,21 @@ Partial Public Class FrmSaleInvoice_Return
 
     Public Sub Linq_Management_ForNew()
 
-        Dim MyDataContext1 As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
 
         ' No ledger entry is posted when the return total equals OldValue.
         If GetTotal(colTotalAmt_) = OldValue Then Exit Sub
 
         ' The latest ledger row, by highest id, for this business and company supplies the running
         ' closing balance. Val gives 0 for a non-numeric EditValue.
-        Dim find_Last_Transaction_Data = (From i In MyDataContext1.Business_Balance_Ledgers
+        Dim lastBalance = (From i In db.Business_Balance_Ledgers
                                           Where i.Identy = Val(TextEdit2.EditValue) _
                                And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
 
         ' With no earlier ledger row for this business, no entry is posted at all.
-        If find_Last_Transaction_Data Is Nothing Then Exit Sub
-        Dim tBusiness_Balance_Ledger As New Business_Balance_Ledger
-        With tBusiness_Balance_Ledger
+        If lastBalance Is Nothing Then Exit Sub
+        Dim entry As New Business_Balance_Ledger
+        With entry
 
             .Date = Me.DateEdit1.DateTime
             .Type = "Sale Item Return"
@@ -144,13 +144,13 @@ Partial Public Class FrmSaleInvoice_Return
             If Me.globamode = Mode.EditRow Then
                 .Type = "Sale Item Adjust"
                 If OldValue > GetTotal(colTotalAmt_) Then
-                    Dim dif = OldValue - GetTotal(colTotalAmt_)
-                    .Note = dif.ToString & " Ruppes cleared from sale"
-                    .Credit = dif
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
+                    .Note = difference.ToString & " Ruppes cleared from sale"
+                    .Credit = difference
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                    Dim dif = GetTotal(colTotalAmt_) - OldValue
-                    .Note = dif.ToString & " Ruppes added from sale"
-                    .Debit = dif
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
+                    .Note = difference.ToString & " Ruppes added from sale"
+                    .Debit = difference
                 End If
             End If
             .Doc_No = Me.TextEdit1.Text
@@ -163,18 +163,18 @@ Partial Public Class FrmSaleInvoice_Return
                 .Credit = GetTotal(colTotalAmt_)
             End If
 
-            .Closing_Balance = Convert.ToDouble(find_Last_Transaction_Data.Closing_Balance) + GetTotal(colTotalAmt_)
+            .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + GetTotal(colTotalAmt_)
 
             If Me.globamode = Mode.EditRow Then
                 ' A lower total than before is credited: old 500, new 300, difference 200, so a
                 ' closing balance of 1000 becomes 1200.
                 If OldValue > GetTotal(colTotalAmt_) Then
-                    Dim dif = OldValue - GetTotal(colTotalAmt_)
-                    .Closing_Balance = find_Last_Transaction_Data.Closing_Balance + dif
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
+                    .Closing_Balance = lastBalance.Closing_Balance + difference
 
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                    Dim dif = GetTotal(colTotalAmt_) - OldValue
-                    .Closing_Balance = find_Last_Transaction_Data.Closing_Balance + (-dif)
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
+                    .Closing_Balance = lastBalance.Closing_Balance + (-difference)
 
                 End If
             End If
@@ -182,7 +182,7 @@ Partial Public Class FrmSaleInvoice_Return
 
         End With
 
-        MyDataContext1.Business_Balance_Ledgers.InsertOnSubmit(tBusiness_Balance_Ledger)
-        MyDataContext1.SubmitChanges()
+        db.Business_Balance_Ledgers.InsertOnSubmit(entry)
+        db.SubmitChanges()
     End Sub
 End Class

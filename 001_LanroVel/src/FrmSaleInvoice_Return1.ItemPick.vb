@@ -19,11 +19,11 @@ Partial Public Class FrmSaleInvoice_Return1
 
             ' Only a saved line carries an invoice code. An empty code becomes 0, which marks a
             ' row that was never stored.
-            Dim xItem As DeletedList = New DeletedList With {.ItemID = ToIntOrZero(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = ToIntOrZero(GridView1.GetFocusedRowCellValue(colQuantity)), .InvoicrID = ToIntOrZero(GridView1.GetFocusedRowCellValue(colInvoiceCode))}
+            Dim deletedRow As DeletedList = New DeletedList With {.ItemID = ToIntOrZero(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = ToIntOrZero(GridView1.GetFocusedRowCellValue(colQuantity)), .InvoicrID = ToIntOrZero(GridView1.GetFocusedRowCellValue(colInvoiceCode))}
             ' Only saved lines go into iDeletedDictionary, so they can be removed later. Unsaved
             ' rows are simply dropped from the grid.
-            If xItem.InvoicrID <> 0 Then
-                iDeletedDictionary.Add(xItem)
+            If deletedRow.InvoicrID <> 0 Then
+                iDeletedDictionary.Add(deletedRow)
             End If
 
             GridView1.DeleteSelectedRows()
@@ -51,8 +51,8 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' Reads from the row focused in the popup view of the lookup, not from the invoice grid.
     ''' </summary>
     Function GetFromSearchLookup(ByVal s As Object, ByVal col As String)
-        Dim v As GridView = s.Properties.View
-        GetFromSearchLookup = v.GetRowCellValue(v.FocusedRowHandle, col)
+        Dim view As GridView = s.Properties.View
+        GetFromSearchLookup = view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
 
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged

@@ -10,7 +10,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
         'Stock Mainaining on Deletion
 
-        Dim itempurchase As Integer
+        Dim quantity As Integer
 
 
 
@@ -21,14 +21,13 @@ Partial Public Class FrmSaleInvoice_Return1
         ' invoice's rows.
         For i = 0 To GridView1.DataRowCount - 1
 
-            Dim del As New DeletedList
+            Dim deletedRow As New DeletedList
 
-            del.ItemID = GridView1.GetRowCellValue(i, colItem)
-            del.ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)
+            deletedRow.ItemID = GridView1.GetRowCellValue(i, colItem)
+            deletedRow.ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)
 
 
-            Dim aboveclass As DeletedList = del
-            iDeletedDictionary.Add(aboveclass)
+            iDeletedDictionary.Add(deletedRow)
 
 
         Next
@@ -39,34 +38,34 @@ Partial Public Class FrmSaleInvoice_Return1
 
         'For Next (2nd)
 
-        For Each item In iDeletedDictionary
+        For Each deletedItem In iDeletedDictionary
 
-            Dim itemid As Integer = item.ItemID
-            itempurchase = item.ItemQuantity
+            Dim itemid As Integer = deletedItem.ItemID
+            quantity = deletedItem.ItemQuantity
 
             ' The row with the highest id is taken as the item's current stock.
-            Dim tblinveyffa = (From j In db.tblinventoryledgers Where j.Item = Val(itemid) Order By j.id Descending).FirstOrDefault
+            Dim lastEntry = (From j In db.tblinventoryledgers Where j.Item = Val(itemid) Order By j.id Descending).FirstOrDefault
             ''You Are Finding Last Available Item
 
-            If tblinveyffa Is Nothing Then
+            If lastEntry Is Nothing Then
             Else
-                Dim newavailableforshirt As Integer? = tblinveyffa.Available
+                Dim LastAvailable As Integer? = lastEntry.Available
 
-                Dim addinventoryledger As New tblinventoryledger
+                Dim entry As New tblinventoryledger
 
-                With addinventoryledger
+                With entry
                     .Date = Now
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemid)
                     ' A null Available is read as 0 here. Example: last Available 10 and a
                     ' returned quantity of 3 gives a new row with 7.
-                    .Available = Convert.ToInt32(newavailableforshirt) - itempurchase
+                    .Available = Convert.ToInt32(LastAvailable) - quantity
                     .Type = "Sale Item Return"
-                    .Note = "<color=red>" & itempurchase.ToString & " Return (Delete Sale Invoice)"
+                    .Note = "<color=red>" & quantity.ToString & " Return (Delete Sale Invoice)"
                     .Counter_Name = GlobalModule.GblCounterName
                     .User_ID = GlobalModule._UserName
                 End With
-                db.tblinventoryledgers.InsertOnSubmit(addinventoryledger)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 ' Each item is submitted on its own. A later row for the same item then reads the
                 ' row just written, so repeated items add up (10-3-2 gives 5, not 8).
                 db.SubmitChanges()
@@ -97,13 +96,13 @@ Partial Public Class FrmSaleInvoice_Return1
 
     Private Sub deletingbusinessbalance()
         Dim db As New DataClasses1DataContext
-        Dim getlastbalance = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending).FirstOrDefault
+        Dim lastBalance = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending).FirstOrDefault
         ' If the customer has no ledger row, no credit is written for the deleted invoice.
-        If getlastbalance Is Nothing Then Exit Sub
+        If lastBalance Is Nothing Then Exit Sub
 
-        Dim addbusinesbalancce As New Business_Balance_Ledger
+        Dim entry As New Business_Balance_Ledger
 
-        With addbusinesbalancce
+        With entry
             .Date = DateEdit1.DateTime
             .Type = "Sale Invoice Deleted"
             .Note = GetTotal(colTotalAmt_).ToString & " Credit added via deleted invoice"
@@ -113,10 +112,10 @@ Partial Public Class FrmSaleInvoice_Return1
             .Identy = Val(TextEdit2.EditValue)
             ' The deleted invoice's total is added on top of the last closing balance. Example:
             ' 500 + 120 gives 620.
-            .Closing_Balance = Convert.ToDouble(getlastbalance.Closing_Balance) + GetTotal(colTotalAmt_)
+            .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + GetTotal(colTotalAmt_)
 
         End With
-        db.Business_Balance_Ledgers.InsertOnSubmit(addbusinesbalancce)
+        db.Business_Balance_Ledgers.InsertOnSubmit(entry)
         db.SubmitChanges()
     End Sub
 
@@ -223,12 +222,12 @@ Partial Public Class FrmSaleInvoice_Return1
 
         If TextEdit2.Text <> "" Then
             Dim db As New DataClasses1DataContext
-            Dim getlastbalance = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending).FirstOrDefault
+            Dim lastBalance = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending).FirstOrDefault
             ' A customer with no ledger rows shows a balance of 0.00.
-            If getlastbalance Is Nothing Then
+            If lastBalance Is Nothing Then
                 LblPayment.Text = "0.00"
             Else
-                LblPayment.Text = Convert.ToDouble(getlastbalance.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastBalance.Closing_Balance)
             End If
         End If
 

@@ -23,10 +23,10 @@ Partial Public Class FrmSaleInvoice_Return1
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Counter_Name", GblCounterName)
 
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "User_ID", _UserName)
-        Dim strMonth As String() = New String(11) {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+        Dim month As String() = New String(11) {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
         ' DateTime.Month runs from 1 to 12, so it is shifted to a zero-based index: month 7 reads
         ' entry 6.
-        SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Month", strMonth(DateEdit1.DateTime.Month - 1))
+        SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Month", month(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Year", DateEdit1.DateTime.Year)
         Try
             Validate()
@@ -83,16 +83,16 @@ Partial Public Class FrmSaleInvoice_Return1
         End Try
     End Function
     Public Sub Linq_Management_ForNew()
-        Dim _Dbdatacontext As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
         ' No ledger entry is written when the return total still equals OldValue.
         If GetTotal(colTotalAmt_) = OldValue Then Exit Sub
         ' The latest entry for this customer and company, by highest id, supplies the balance the
         ' new entry builds on.
-        Dim _Closing_Balance = _Dbdatacontext.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+        Dim lastBalance = db.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
         ' A customer with no earlier ledger entry in this company gets no entry here.
-        If _Closing_Balance Is Nothing Then Exit Sub
-        Dim NewBusiness_Balance_Ledger As New Business_Balance_Ledger
-        With NewBusiness_Balance_Ledger
+        If lastBalance Is Nothing Then Exit Sub
+        Dim entry As New Business_Balance_Ledger
+        With entry
             .Date = DateEdit1.DateTime
             .Type = "Sale Item Return"
             .Note = GetTotal(colTotalAmt_).ToString & " Ruppes Credit added"
@@ -101,13 +101,13 @@ Partial Public Class FrmSaleInvoice_Return1
             If globamode = Mode.EditRow Then
                 .Type = "Sale Item Return Adjust"
                 If OldValue > GetTotal(colTotalAmt_) Then
-                    Dim Total = OldValue - GetTotal(colTotalAmt_)
-                    .Note = Total.ToString & " Ruppes cleared from sale Return"
-                    .Debit = Total
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
+                    .Note = difference.ToString & " Ruppes cleared from sale Return"
+                    .Debit = difference
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                    Dim Total = GetTotal(colTotalAmt_) - OldValue
-                    .Note = Total.ToString & " Ruppes added from sale Return"
-                    .Credit = Total
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
+                    .Note = difference.ToString & " Ruppes added from sale Return"
+                    .Credit = difference
                 End If
             End If
             .Doc_No = TextEdit1.Text
@@ -115,21 +115,21 @@ Partial Public Class FrmSaleInvoice_Return1
             .Identy = Val(TextEdit2.EditValue)
             If globamode = Mode.EditRow Then
                 If OldValue > GetTotal(colTotalAmt_) Then
-                    Dim Total = OldValue - GetTotal(colTotalAmt_)
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
                     ' The closing balance moves from the latest entry's balance by that same
                     ' difference, so 1,000 becomes 850 in the first case.
-                    .Closing_Balance = _Closing_Balance.Closing_Balance - Total
+                    .Closing_Balance = lastBalance.Closing_Balance - difference
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                    Dim Total = GetTotal(colTotalAmt_) - OldValue
-                    .Closing_Balance = _Closing_Balance.Closing_Balance + Total
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
+                    .Closing_Balance = lastBalance.Closing_Balance + difference
                 End If
             Else
                 .Credit = GetTotal(colTotalAmt_)
-                .Closing_Balance = _Closing_Balance.Closing_Balance + GetTotal(colTotalAmt_)
+                .Closing_Balance = lastBalance.Closing_Balance + GetTotal(colTotalAmt_)
             End If
         End With
-        _Dbdatacontext.Business_Balance_Ledgers.InsertOnSubmit(NewBusiness_Balance_Ledger)
-        _Dbdatacontext.SubmitChanges()
+        db.Business_Balance_Ledgers.InsertOnSubmit(entry)
+        db.SubmitChanges()
     End Sub
 
 

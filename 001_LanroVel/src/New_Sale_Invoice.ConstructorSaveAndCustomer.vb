@@ -121,11 +121,11 @@ Partial Public Class New_Sale_Invoice
         ' The invoice is written before its lines so that its "id" can be read back here and
         ' stamped on every line before the lines are saved. Reordering these blocks would save
         ' lines without the invoice id.
-        Dim tmpID = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
+        Dim invoiceId = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
 
         Dim i As Integer = 0 'row index
         For i = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(i, colInvoiceCode, tmpID)
+            GridView1.SetRowCellValue(i, colInvoiceCode, invoiceId)
         Next
 
         Try
@@ -243,17 +243,17 @@ Partial Public Class New_Sale_Invoice
         End If
 
         If TextEdit2.Text <> "" Then
-            Dim dx As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
 
             ' The current balance is the Closing_Balance of the ledger row with the highest id for
             ' this customer and company. With no ledger row it shows "0.00". Val turns a
             ' non-numeric EditValue into 0.
-            Dim iq_Menu = From i In dx.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i
-            Dim res = iq_Menu.FirstOrDefault
-            If res Is Nothing Then
+            Dim ledgerQuery = From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i
+            Dim lastBalance = ledgerQuery.FirstOrDefault
+            If lastBalance Is Nothing Then
                 LblPayment.Text = "0.00"
             Else
-                LblPayment.Text = Convert.ToDouble(res.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastBalance.Closing_Balance)
             End If
         End If
 

@@ -250,62 +250,62 @@ h:
 
         '=======================================DELETED ARRAY POPULATION=============================================================
 
-        For krr As Integer = 0 To GridView1.DataRowCount - 1
-            Dim singleitem As New DeletedList
-            singleitem.ItemID = CInt(GridView1.GetRowCellValue(krr, colItem))
+        For i As Integer = 0 To GridView1.DataRowCount - 1
+            Dim deletedRow As New DeletedList
+            deletedRow.ItemID = CInt(GridView1.GetRowCellValue(i, colItem))
 
-            singleitem.ItemQuantity = CInt(GridView1.GetRowCellValue(krr, colQuantity))
+            deletedRow.ItemQuantity = CInt(GridView1.GetRowCellValue(i, colQuantity))
 
-            iDeletedDictionary.Add(singleitem)
+            iDeletedDictionary.Add(deletedRow)
 
         Next
 
-        Dim inventoryledgerinstance As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
 
-        For Each itemin In iDeletedDictionary
+        For Each deletedItem In iDeletedDictionary
             Dim itemid As Integer
-            Dim quant As Integer
+            Dim quantity As Integer
 
-            itemid = itemin.ItemID
-            quant = itemin.ItemQuantity
+            itemid = deletedItem.ItemID
+            quantity = deletedItem.ItemQuantity
 
-            Dim res As New tblinventoryledger
+            Dim lastEntry As New tblinventoryledger
 
             ' The entry with the highest id is taken as the item's current stock level.
-            res = (From i In inventoryledgerinstance.tblinventoryledgers
+            lastEntry = (From i In db.tblinventoryledgers
                    Where i.Item = Val(itemid)
                    Order By i.id Descending
                    Select i).FirstOrDefault
 
-            Dim vall As Nullable(Of Integer)
+            Dim LastAvailable As Nullable(Of Integer)
 
 
             ' An item that has no earlier ledger entry gets no return entry.
-            If Not res Is Nothing Then
+            If Not lastEntry Is Nothing Then
 
-                vall = res.Available
+                LastAvailable = lastEntry.Available
 
-                Dim w As New tblinventoryledger
+                Dim entry As New tblinventoryledger
 
 
-                With w
+                With entry
                     .Date = RTime()
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemid)
                     ' The new stock level is the last available quantity plus the returned
                     ' quantity. Example: 5 available plus 3 returned gives 8.
-                    .Available = CInt(vall) + quant
+                    .Available = CInt(LastAvailable) + quantity
                     .Type = "Sale Item Return"
-                    .Note = "<color=red>" + quant.ToString + " Return (Delete Sale Invoice)"
+                    .Note = "<color=red>" + quantity.ToString + " Return (Delete Sale Invoice)"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
 
                 End With
 
-                inventoryledgerinstance.tblinventoryledgers.InsertOnSubmit(w)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 ' Changes are submitted once per item, so a failure partway through leaves the
                 ' earlier items already recorded.
-                inventoryledgerinstance.SubmitChanges()
+                db.SubmitChanges()
 
             End If
 
@@ -366,27 +366,27 @@ h:
     ''' </summary>
     Private Sub deletingbusinessbalance()
         '==============================================================CUSTOMER OPERATIONS===============================================
-        Dim Business_Balance_Ledgerinstance As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
 
-        Dim customerid As Business_Balance_Ledger
+        Dim lastBalance As Business_Balance_Ledger
 
         ' The latest balance entry for this customer within the current company gives the running
         ' balance.
-        customerid = (From i In Business_Balance_Ledgerinstance.Business_Balance_Ledgers
+        lastBalance = (From i In db.Business_Balance_Ledgers
                          Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode
                          Order By i.id Descending
                          Select i).FirstOrDefault
 
         ' A customer with no earlier balance entry gets no credit entry.
-        If customerid Is Nothing Then
+        If lastBalance Is Nothing Then
             Return
         End If
 
-        Dim opr As New Business_Balance_Ledger
+        Dim entry As New Business_Balance_Ledger
 
 
 
-        With opr
+        With entry
             .Date = DateEdit1.DateTime
             .Type = "Sale Invoice Deleted"
             .Note = GetTotal(colTotalAmt_).ToString + " Credit added via deleted invoice"
@@ -396,14 +396,14 @@ h:
             .Identy = Val(TextEdit2.EditValue)
             ' The new closing balance is the last closing balance plus the invoice total. Example:
             ' 1,500 plus 250 gives 1,750.
-            .Closing_Balance = Convert.ToDouble(customerid.Closing_Balance) + GetTotal(colTotalAmt_)
+            .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + GetTotal(colTotalAmt_)
 
 
         End With
 
 
-        Business_Balance_Ledgerinstance.Business_Balance_Ledgers.InsertOnSubmit(opr)
-        Business_Balance_Ledgerinstance.SubmitChanges()
+        db.Business_Balance_Ledgers.InsertOnSubmit(entry)
+        db.SubmitChanges()
 
     End Sub
 End Class

@@ -9,7 +9,7 @@ Partial Public Class New_Sale_Invoice
 
     Sub Linq_Management_ForNew()
 
-        Dim db1 As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
 
         ' An unchanged total writes no ledger entry, so re-saving an edit with the same amount
         ' adds nothing. OldValue is compared directly, so a new invoice whose total equals
@@ -18,11 +18,11 @@ Partial Public Class New_Sale_Invoice
 
         ' The customer's latest ledger row for this company (highest id) supplies the running
         ' closing balance for the new entry.
-        Dim ok = db1.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).[Select](Function(i) i).FirstOrDefault
+        Dim lastBalance = db.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).[Select](Function(i) i).FirstOrDefault
         ' With no earlier ledger row for this customer and company, no entry is written at all.
-        If ok Is Nothing Then Exit Sub
-        Dim lx As New Business_Balance_Ledger
-        With lx
+        If lastBalance Is Nothing Then Exit Sub
+        Dim entry As New Business_Balance_Ledger
+        With entry
             .Date = DateEdit1.DateTime
             .Type = "Sale Item "
             .Note = GetTotal(colTotalAmt_).ToString + " Ruppes debit added"
@@ -30,15 +30,15 @@ Partial Public Class New_Sale_Invoice
             If globamode = Mode.EditRow Then
                 .Type = "Sale Item Adjust"
                 If OldValue > GetTotal(colTotalAmt_) Then
-                    Dim TotalMinus = OldValue - GetTotal(colTotalAmt_)
-                    .Note = TotalMinus.ToString + " Ruppes cleared from sale"
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
+                    .Note = difference.ToString + " Ruppes cleared from sale"
 
-                    .Credit = TotalMinus
+                    .Credit = difference
 
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                    Dim TotalMinus = GetTotal(colTotalAmt_) - OldValue
-                    .Note = TotalMinus.ToString + " Ruppes added from sale"
-                    .Debit = TotalMinus
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
+                    .Note = difference.ToString + " Ruppes added from sale"
+                    .Debit = difference
 
                 End If
 
@@ -59,27 +59,27 @@ Partial Public Class New_Sale_Invoice
             If globamode = Mode.NewRow Then .Debit = GetTotal(colTotalAmt_)
             ' A new sale lowers the balance by the whole total. A previous balance of 500 and a
             ' total of 120 give 380. In edit mode this value is replaced just below.
-            .Closing_Balance = Convert.ToDouble(ok.Closing_Balance) + (-GetTotal(colTotalAmt_))
+            .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + (-GetTotal(colTotalAmt_))
 
 
             If globamode = Mode.EditRow Then
                 If OldValue > GetTotal(colTotalAmt_) Then
-                    Dim TotalMinus = OldValue - GetTotal(colTotalAmt_)
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
                     ' Only the difference is applied in edit mode. An old total of 300 and a new
                     ' total of 250 give a credit of 50, which raises the balance by 50.
-                    .Closing_Balance = ok.Closing_Balance + (TotalMinus)
+                    .Closing_Balance = lastBalance.Closing_Balance + (difference)
 
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                    Dim TotalMinus = GetTotal(colTotalAmt_) - OldValue
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
                     ' An old total of 250 and a new total of 300 give a debit of 50, which lowers
                     ' the balance by 50.
-                    .Closing_Balance = ok.Closing_Balance + (-TotalMinus)
+                    .Closing_Balance = lastBalance.Closing_Balance + (-difference)
 
                 End If
 
             End If
-            db1.Business_Balance_Ledgers.InsertOnSubmit(lx)
-            db1.SubmitChanges()
+            db.Business_Balance_Ledgers.InsertOnSubmit(entry)
+            db.SubmitChanges()
         End With
     End Sub
 
@@ -96,21 +96,21 @@ Partial Public Class New_Sale_Invoice
 
             If globamode = Mode.NewRow Then
 
-                Dim ok As New DataClasses1DataContext
+                Dim db As New DataClasses1DataContext
 
                 ' The last invoice number comes from the newest invoice of this company, ordered
                 ' by id.
-                Dim Je = ok.Sale_Invoices.Where(Function(i) i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).[Select](Function(i) i).FirstOrDefault
+                Dim lastInvoice = db.Sale_Invoices.Where(Function(i) i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).[Select](Function(i) i).FirstOrDefault
                 s.Clear()
                 For x As Integer = 1 To _InvoiceLength
                     s.Append("0")
                 Next
-                If Je IsNot Nothing Then
+                If lastInvoice IsNot Nothing Then
 
-                    Dim Leng = Je.Invoice_ID
+                    Dim lastInvoiceId = lastInvoice.Invoice_ID
                     ' This strips the prefix and reads the remaining text as a number. It assumes
                     ' the stored ID starts with the current prefix and that the rest is numeric.
-                    Invoice_ID = Leng.Substring(Convert.ToInt32(_NewSalePrefix.Length))
+                    Invoice_ID = lastInvoiceId.Substring(Convert.ToInt32(_NewSalePrefix.Length))
 
                     ' The company row records the next number, so the invoice and the company
                     ' counter stay in step.
@@ -185,14 +185,13 @@ Partial Public Class New_Sale_Invoice
         ' Cess is charged in both the in-state and out-of-state cases.
         SetRowValue(GridView1, colCESSAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS)) / 100)
 
-        Dim TotalDiscount = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
 
         '''Total
 
-        Dim TotalAmounta = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        Dim totalTax = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
 
 
-        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + TotalAmounta)
+        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + totalTax)
 
 
 
@@ -225,23 +224,23 @@ Partial Public Class New_Sale_Invoice
             GridView1.ShowEditor()
         Else
 
-            Dim Irid As Integer
+            Dim invoiceId As Integer
             ' An empty invoice code means the row was never saved.
             If GridView1.GetFocusedRowCellValue(colInvoiceCode).ToString = "" Then
-                Irid = 0
+                invoiceId = 0
             Else
-                Irid = CInt(GridView1.GetFocusedRowCellValue(colInvoiceCode))
+                invoiceId = CInt(GridView1.GetFocusedRowCellValue(colInvoiceCode))
 
             End If
-            Dim q As New DeletedList
-            q.ItemID = GridView1.GetFocusedRowCellValue(colItem)
-            q.ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity)
-            q.InvoicrID = Irid
-            With q
+            Dim deletedRow As New DeletedList
+            deletedRow.ItemID = GridView1.GetFocusedRowCellValue(colItem)
+            deletedRow.ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity)
+            deletedRow.InvoicrID = invoiceId
+            With deletedRow
                 ' Only rows already saved under an invoice are recorded as deleted. Unsaved rows
                 ' are simply dropped from the grid.
                 If .InvoicrID <> 0 Then
-                    iDeletedDictionary.Add(q)
+                    iDeletedDictionary.Add(deletedRow)
                 End If
             End With
             GridView1.DeleteSelectedRows()
@@ -266,8 +265,8 @@ Partial Public Class New_Sale_Invoice
     ''' </summary>
     Function GetFromSearchLookup(s As Object, col As String)
 
-        Dim s1 As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
-        Return s1.GetRowCellValue(s1.FocusedRowHandle, col)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
 
     End Function
 

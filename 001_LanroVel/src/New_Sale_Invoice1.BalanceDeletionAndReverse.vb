@@ -19,18 +19,18 @@ Partial Public Class New_Sale_Invoice1
 
         Dim db As New DataClasses1DataContext
 
-        Dim x As Business_Balance_Ledger
+        Dim lastBalance As Business_Balance_Ledger
         ' The newest ledger row for this customer and company, by highest id, supplies the running
         ' balance.
-        x = db.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+        lastBalance = db.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
 
         ' With no earlier ledger row there is no balance to carry forward, so nothing is posted.
-        If x Is Nothing Then
+        If lastBalance Is Nothing Then
 
         Else
 
-            Dim obj As New Business_Balance_Ledger
-            With obj
+            Dim entry As New Business_Balance_Ledger
+            With entry
 
                 .Date = DateEdit1.DateTime
                 .Type = "Sale Invoice Deleted"
@@ -41,10 +41,10 @@ Partial Public Class New_Sale_Invoice1
                 .Identy = Val(TextEdit2.EditValue)
                 ' A credit raises the closing balance. For example, 500 before and an invoice
                 ' total of 118 give 618.
-                .Closing_Balance = Convert.ToDouble(x.Closing_Balance) + GetTotal(colTotalAmt_)
+                .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + GetTotal(colTotalAmt_)
 
             End With
-            db.Business_Balance_Ledgers.InsertOnSubmit(obj)
+            db.Business_Balance_Ledgers.InsertOnSubmit(entry)
             db.SubmitChanges()
 
         End If

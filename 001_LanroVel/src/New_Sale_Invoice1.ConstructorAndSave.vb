@@ -59,10 +59,9 @@ Partial Public Class New_Sale_Invoice1
     ''' an empty string, closes it.
     ''' </summary>
     Sub save(noclose As String)
-        Dim x As Integer = 0
         ' Before saving, each row's current quantity is stored as its last quantity.
-        For rhv As Integer = x To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(rhv, colLastQuantity, GridView1.GetRowCellValue(rhv, colQuantity))
+        For i As Integer = 0 To GridView1.DataRowCount - 1
+            GridView1.SetRowCellValue(i, colLastQuantity, GridView1.GetRowCellValue(i, colQuantity))
         Next
         GridView1.EndUpdate()
         SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Company Code", _CompanyCode)
@@ -109,11 +108,11 @@ Partial Public Class New_Sale_Invoice1
 
         ' The line items are linked to the header through this id. The header update above must
         ' therefore run before the id is read.
-        Dim current_ID As New Object
-        current_ID = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
+        Dim invoiceId As New Object
+        invoiceId = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
 
-        For rhv As Integer = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(rhv, colInvoiceCode, current_ID)
+        For i As Integer = 0 To GridView1.DataRowCount - 1
+            GridView1.SetRowCellValue(i, colInvoiceCode, invoiceId)
         Next
 
         Try
@@ -121,34 +120,34 @@ Partial Public Class New_Sale_Invoice1
             Dim db As New DataClasses1DataContext()
             ' Each line is submitted on its own. If one row fails, the rows before it stay saved,
             ' the remaining rows are skipped, and the form does not close.
-            For rhv As Integer = 0 To GridView1.DataRowCount - 1
-                Dim Obj As Sale_Invoice_Item_List = New Sale_Invoice_Item_List
-                With Obj
-                    .Item = GridView1.GetRowCellValue(rhv, colItem)
-                    .Description = Convert.ToString(GridView1.GetRowCellValue(rhv, colDescription))
-                    .Type = Convert.ToString(GridView1.GetRowCellValue(rhv, colType))
-                    .HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(rhv, colhsn_sac))
-                    .Quantity = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colQuantity))
-                    ._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(rhv, col1rate))
-                    ._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(rhv, col1discount))
-                    .Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colTotalDiscount))
-                    .Taxable_Values = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colTaxableValues))
-                    .CGST = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colCGST))
-                    .CGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colCGSTAmt_))
-                    .SGST = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colSGST))
-                    .SGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colSGSTAmt_))
-                    .IGST = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colIGST))
-                    .IGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colIGSTAmt_))
-                    .CESS = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colCESS))
-                    .CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colCESSAmt_))
-                    .Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colTotalAmt_))
-                    .Invoice_Code = Convert.ToInt32(current_ID)
+            For i As Integer = 0 To GridView1.DataRowCount - 1
+                Dim line As Sale_Invoice_Item_List = New Sale_Invoice_Item_List
+                With line
+                    .Item = GridView1.GetRowCellValue(i, colItem)
+                    .Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription))
+                    .Type = Convert.ToString(GridView1.GetRowCellValue(i, colType))
+                    .HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(i, colhsn_sac))
+                    .Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity))
+                    ._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(i, col1rate))
+                    ._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, col1discount))
+                    .Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalDiscount))
+                    .Taxable_Values = Convert.ToDouble(GridView1.GetRowCellValue(i, colTaxableValues))
+                    .CGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGST))
+                    .CGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGSTAmt_))
+                    .SGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGST))
+                    .SGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGSTAmt_))
+                    .IGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGST))
+                    .IGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGSTAmt_))
+                    .CESS = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESS))
+                    .CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
+                    .Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
+                    .Invoice_Code = Convert.ToInt32(invoiceId)
                     .Company_Code = Convert.ToInt32(_CompanyCode)
-                    .Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(rhv, colLastQuantity))
-                    .Salesman_ID = Convert.ToInt32(GridView1.GetRowCellValue(rhv, ColSalesman_ID))
+                    .Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
+                    .Salesman_ID = Convert.ToInt32(GridView1.GetRowCellValue(i, ColSalesman_ID))
 
                 End With
-                db.Sale_Invoice_Item_Lists.InsertOnSubmit(Obj)
+                db.Sale_Invoice_Item_Lists.InsertOnSubmit(line)
                 db.SubmitChanges()
             Next
             If noclose <> "noclose" Then

@@ -105,18 +105,18 @@ Partial Public Class New_Sale_Invoice1
 
 
         If TextEdit2.Text <> "" Then
-            Dim Mydc As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
 
             ' The latest ledger row by id holds the balance shown.
-            Dim MyBalance As Business_Balance_Ledger = (From i As Business_Balance_Ledger In Mydc.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            Dim lastBalance As Business_Balance_Ledger = (From i As Business_Balance_Ledger In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
-            If MyBalance Is Nothing Then
+            If lastBalance Is Nothing Then
 
                 LblPayment.Text = "0.00"
 
             Else
 
-                LblPayment.Text = Convert.ToDouble(MyBalance.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastBalance.Closing_Balance)
 
             End If
 
@@ -143,7 +143,7 @@ Partial Public Class New_Sale_Invoice1
 
     Public Sub Linq_Management_ForNew()
 
-        Dim Mydc As New DataClasses1DataContext
+        Dim db As New DataClasses1DataContext
 
 
         ' No ledger entry is written when the grid total equals OldValue, so an edit that leaves
@@ -157,18 +157,18 @@ Partial Public Class New_Sale_Invoice1
 
         ' The row with the highest id is taken as the customer's current balance. Each entry's
         ' Closing_Balance builds on this one.
-        Dim MyBalance As Business_Balance_Ledger = (From i As Business_Balance_Ledger In Mydc.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        Dim lastBalance As Business_Balance_Ledger = (From i As Business_Balance_Ledger In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
         ' A customer with no earlier ledger row gets no entry here, because there is no balance to
         ' carry forward.
-        If MyBalance Is Nothing Then
+        If lastBalance Is Nothing Then
 
             Return
 
         End If
 
-        Dim NewRow As New Business_Balance_Ledger
-        With NewRow
+        Dim entry As New Business_Balance_Ledger
+        With entry
 
             .Date = (DateEdit1.DateTime)
             .Type = "Sale Item "
@@ -182,19 +182,19 @@ Partial Public Class New_Sale_Invoice1
 
                 If OldValue > GetTotal(colTotalAmt_) Then
 
-                    Dim Balance1 = OldValue - GetTotal(colTotalAmt_)
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
 
-                    .Note = Balance1.ToString + " Ruppes cleared from sale"
+                    .Note = difference.ToString + " Ruppes cleared from sale"
 
-                    .Credit = Balance1
+                    .Credit = difference
 
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
 
-                    Dim Balance1 = GetTotal(colTotalAmt_) - OldValue
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
 
-                    .Note = Balance1.ToString + " Ruppes added from sale"
+                    .Note = difference.ToString + " Ruppes added from sale"
 
-                    .Debit = Balance1
+                    .Debit = difference
 
                 End If
 
@@ -225,21 +225,21 @@ Partial Public Class New_Sale_Invoice1
             ' A sale lowers the closing balance. For example, 500 minus a total of 200 gives 300.
             ' In edit mode this is always overwritten below, because the early return guarantees
             ' OldValue differs from the total.
-            .Closing_Balance = Convert.ToDouble(MyBalance.Closing_Balance) + (-GetTotal(colTotalAmt_))
+            .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + (-GetTotal(colTotalAmt_))
 
             If globamode = Mode.EditRow Then
 
                 If OldValue > GetTotal(colTotalAmt_) Then
 
-                    Dim Balance1 = OldValue - GetTotal(colTotalAmt_)
+                    Dim difference = OldValue - GetTotal(colTotalAmt_)
 
-                    .Closing_Balance = (MyBalance.Closing_Balance + Balance1)
+                    .Closing_Balance = (lastBalance.Closing_Balance + difference)
 
                 ElseIf OldValue < GetTotal(colTotalAmt_) Then
 
-                    Dim Balance1 = GetTotal(colTotalAmt_) - OldValue
+                    Dim difference = GetTotal(colTotalAmt_) - OldValue
 
-                    .Closing_Balance = (MyBalance.Closing_Balance + (-Balance1))
+                    .Closing_Balance = (lastBalance.Closing_Balance + (-difference))
 
                 End If
 
@@ -247,8 +247,8 @@ Partial Public Class New_Sale_Invoice1
 
         End With
 
-        Mydc.Business_Balance_Ledgers.InsertOnSubmit(NewRow)
-        Mydc.SubmitChanges()
+        db.Business_Balance_Ledgers.InsertOnSubmit(entry)
+        db.SubmitChanges()
 
 
     End Sub

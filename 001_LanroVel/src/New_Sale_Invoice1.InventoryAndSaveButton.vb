@@ -175,16 +175,16 @@ Partial Public Class New_Sale_Invoice1
                 Dim db As New DataClasses1DataContext
 
                 ' Takes this company's last invoice by id. If none exists, Invoice_ID stays 0.
-                Dim x As Sale_Invoice = (From i In db.Sale_Invoices Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
+                Dim lastInvoice As Sale_Invoice = (From i In db.Sale_Invoices Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
                 For i As Integer = 1 To _InvoiceLength
                     s.Append("0")
                 Next
 
-                If Not x Is Nothing Then
-                    Dim Invid As String = x.Invoice_ID
+                If Not lastInvoice Is Nothing Then
+                    Dim lastInvoiceId As String = lastInvoice.Invoice_ID
                     ' Removes the prefix and keeps the numeric part, e.g. "SI0041" with a
                     ' two-letter prefix gives 41.
-                    Invoice_ID = Invid.Substring(Convert.ToInt32(_NewSalePrefix.Length))
+                    Invoice_ID = lastInvoiceId.Substring(Convert.ToInt32(_NewSalePrefix.Length))
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", Invoice_ID.ToString + 1)
                     SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1))
                 End If

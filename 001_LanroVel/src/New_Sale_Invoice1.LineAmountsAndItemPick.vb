@@ -75,24 +75,24 @@ Partial Public Class New_Sale_Invoice1
 
         Else
 
-            Dim invoiceIDfornonew As Integer
+            Dim invoiceId As Integer
 
             If Not GridView1.GetFocusedRowCellValue(colInvoiceCode) = Nothing Then
-                invoiceIDfornonew = GridView1.GetFocusedRowCellValue(colInvoiceCode)
+                invoiceId = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             Else
-                invoiceIDfornonew = 0
+                invoiceId = 0
             End If
-            Dim AAax As New DeletedList With {
+            Dim deletedRow As New DeletedList With {
                                                  .ItemID = GridView1.GetFocusedRowCellValue(colItem),
                                                  .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity),
-                                                  .InvoicrID = invoiceIDfornonew
+                                                  .InvoicrID = invoiceId
                                               }
-            With AAax
+            With deletedRow
                 ' An invoice code of 0 means the row was never saved, so it is dropped without a
                 ' stock return.
                 If .InvoicrID = Nothing Then
                 Else
-                    iDeletedDictionary.Add(AAax)
+                    iDeletedDictionary.Add(deletedRow)
                 End If
             End With
 
@@ -103,9 +103,8 @@ Partial Public Class New_Sale_Invoice1
     Function GetFromSearchLookup(ByVal s As Object, ByVal col As String)
         ' The lookup's popup view is focused on the row the user picked, so its cells supply the
         ' item's fields.
-        Dim sender As GridView = CType(s.Properties.View, GridView)
-        Dim aaa As Object = sender.GetRowCellValue(sender.FocusedRowHandle, col)
-        Return aaa
+        Dim view As GridView = CType(s.Properties.View, GridView)
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         ' On a failed validation the row is left unfilled.
@@ -310,42 +309,42 @@ Partial Public Class New_Sale_Invoice1
         ' Every row still in the grid is returned to stock, together with rows deleted earlier
         ' through the button panel.
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            Dim iDeletedData As New DeletedList With {
+            Dim deletedRow As New DeletedList With {
                                                     .ItemID = GridView1.GetRowCellValue(i, colItem),
                                                      .ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)
                                                  }
-            iDeletedDictionary.Add(iDeletedData)
+            iDeletedDictionary.Add(deletedRow)
         Next
 
-        Dim nd As New NewsDBMLDataContext()
+        Dim db As New NewsDBMLDataContext()
 
-        For Each jjj In iDeletedDictionary
+        For Each deletedItem In iDeletedDictionary
 
-            Dim bkc As Double = jjj.ItemID
-            Dim quantity As Integer = jjj.ItemQuantity
+            Dim itemid As Double = deletedItem.ItemID
+            Dim quantity As Integer = deletedItem.ItemQuantity
             ' The item's latest ledger row, the one with the highest id, holds the running
             ' Available figure. An item with no ledger rows gets no return entry.
-            Dim olda As tblinventoryledger = (From i In nd.tblinventoryledgers Where i.Item = Val(bkc) Order By i.id Descending Select i).FirstOrDefault
-            If Not olda Is Nothing Then
-                Dim totalavailable As Integer?
-                totalavailable = olda.Available
+            Dim lastEntry As tblinventoryledger = (From i In db.tblinventoryledgers Where i.Item = Val(itemid) Order By i.id Descending Select i).FirstOrDefault
+            If Not lastEntry Is Nothing Then
+                Dim LastAvailable As Integer?
+                LastAvailable = lastEntry.Available
 
-                Dim newInv As tblinventoryledger
-                newInv = New tblinventoryledger With {
+                Dim entry As tblinventoryledger
+                entry = New tblinventoryledger With {
                                             .Date = Now,
                                             .Doc_No = TextEdit1.Text,
-                                            .Item = Val(bkc),
-                                            .Available = Convert.ToInt32(totalavailable) + quantity,
+                                            .Item = Val(itemid),
+                                            .Available = Convert.ToInt32(LastAvailable) + quantity,
                                              .Type = "Sale Item Return",
                                                    .Note = "<color=red>" + quantity.ToString + " " + "Return (Delete Sale Invoice)",
                                                     .Counter_Name = GblCounterName,
                                                    .User_ID = _UserName
                                             }
 
-                nd.tblinventoryledgers.InsertOnSubmit(newInv)
+                db.tblinventoryledgers.InsertOnSubmit(entry)
                 ' Submitting inside the loop lets a repeated item's next lookup find this new row,
                 ' so its quantities add up.
-                nd.SubmitChanges()
+                db.SubmitChanges()
             End If
 
         Next
