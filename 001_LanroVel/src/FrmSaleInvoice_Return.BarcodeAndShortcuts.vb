@@ -19,22 +19,22 @@ Partial Class FrmSaleInvoice_Return
 
                     ' The lookup is limited to the current company. If several items share a
                     ' barcode, only the first match is used.
-                    Dim itemEdit As Itemslinqtable = (From i In db.Itemslinqtables Where (i.SKU_Barcode = TxtBarcode.Text) And (i.Company_Code = _CompanyCode)).FirstOrDefault
+                    Dim _record As Itemslinqtable = (From i In db.Itemslinqtables Where (i.SKU_Barcode = TxtBarcode.Text) And (i.Company_Code = _CompanyCode)).FirstOrDefault
 
-                    If itemEdit Is Nothing = False Then
+                    If _record Is Nothing = False Then
 
 
                         GridView1.AddNewRow()
 
-                        SetRowValue(GridView1, colItem, itemEdit.id)
-                        SetRowValue(GridView1, colType, itemEdit.Type)
-                        Dim itm As String
+                        SetRowValue(GridView1, colItem, _record.id)
+                        SetRowValue(GridView1, colType, _record.Type)
+                        Dim discountText As String
                         Try
                             ' The expiry check has its own Try so a bad or missing date never
                             ' stops the row from being added. Expired stock only raises a warning.
-                            If itemEdit.ExpireDate <> Nothing Then
+                            If _record.ExpireDate <> Nothing Then
 
-                                If Now >= Convert.ToDateTime(itemEdit.ExpireDate) Then
+                                If Now >= Convert.ToDateTime(_record.ExpireDate) Then
                                     Msg("W:Keep in mind that item date has been expired!")
 
                                 End If
@@ -45,7 +45,7 @@ Partial Class FrmSaleInvoice_Return
                         End Try
 
 
-                        SetRowValue(GridView1, colhsn_sac, itemEdit.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, _record.HSN_SAC)
                         ' A scan always adds one unit. The rate formula below depends on this
                         ' quantity.
                         SetRowValue(GridView1, colQuantity, 1)
@@ -53,59 +53,59 @@ Partial Class FrmSaleInvoice_Return
 
                         ' Convert.ToString turns a null discount into an empty string, so items
                         ' without a discount get 0.
-                        itm = Convert.ToString(itemEdit.Discount)
+                        discountText = Convert.ToString(_record.Discount)
 
-                        If itm = "" Then
+                        If discountText = "" Then
                             SetRowValue(GridView1, col1discount, 0.00)
 
 
                         Else
-                            SetRowValue(GridView1, col1discount, itemEdit.Discount)
+                            SetRowValue(GridView1, col1discount, _record.Discount)
                         End If
 
                         Try
 
-                            If (itemEdit.Sell_Include_Tax = True) Then
+                            If (_record.Sell_Include_Tax = True) Then
 
                                 'formula for include tax
                                 '2000-200/1+0.12=
-                                Dim z, y As Double
+                                Dim rate, rateWithoutTax As Double
 
-                                z = 0
-                                y = 0
+                                rate = 0
+                                rateWithoutTax = 0
 
 
                                 ' Backs the tax out of the tax-inclusive price using the IGST
                                 ' rate, whichever tax columns are visible. Example: price 2000,
                                 ' discount 200, IGST 12 gives (2000 - 200) / 1.12 = 1607.14.
-                                y = Convert.ToDouble(itemEdit.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(itemEdit.IGST) / 100))
+                                rateWithoutTax = Convert.ToDouble(_record.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(_record.IGST) / 100))
                                 ' Reads the discount and quantity already written to the row, so
                                 ' those cells must be set before this line. With quantity 1, the
                                 ' example gives 200 * 1 + 1607.14 = 1807.14, rounded to two
                                 ' places.
-                                z = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + y), 2)
-                                SetRowValue(GridView1, col1rate, z)
-                                Dim u As String = z.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & itemEdit.Selling_Price.ToString & ". But now it is " & u)
+                                rate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + rateWithoutTax), 2)
+                                SetRowValue(GridView1, col1rate, rate)
+                                Dim rateText As String = rate.ToString
+                                alert(Me, "Sale value included", "This item current prise is" & _record.Selling_Price.ToString & ". But now it is " & rateText)
                             Else
-                                SetRowValue(GridView1, col1rate, itemEdit.Selling_Price)
+                                SetRowValue(GridView1, col1rate, _record.Selling_Price)
                             End If
 
                         Catch ex As Exception
                             ' Any failure in the inclusive calculation, such as a missing IGST
                             ' value, falls back to the plain selling price so the row still gets a
                             ' rate.
-                            SetRowValue(GridView1, col1rate, itemEdit.Selling_Price)
+                            SetRowValue(GridView1, col1rate, _record.Selling_Price)
 
                         End Try
-                        SetRowValue(GridView1, colDescription, itemEdit.Description)
+                        SetRowValue(GridView1, colDescription, _record.Description)
                         '*********Tax code
                         If colIGST.Visible = True Then
-                            If Convert.ToDouble(itemEdit.IGST) = "0.00" Then
+                            If Convert.ToDouble(_record.IGST) = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
 
                             Else
-                                SetRowValue(GridView1, colIGST, itemEdit.IGST)
+                                SetRowValue(GridView1, colIGST, _record.IGST)
 
                             End If
                             SetRowValue(GridView1, colCGST, 0)
@@ -114,18 +114,18 @@ Partial Class FrmSaleInvoice_Return
 
                         Else
                             SetRowValue(GridView1, colIGST, 0)
-                            If Convert.ToDouble(itemEdit.CGST) = "0.00" Then
+                            If Convert.ToDouble(_record.CGST) = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
 
                             Else
-                                SetRowValue(GridView1, colCGST, itemEdit.CGST)
+                                SetRowValue(GridView1, colCGST, _record.CGST)
 
                             End If
-                            If Convert.ToDouble(itemEdit.SGST) = "0.00" Then
+                            If Convert.ToDouble(_record.SGST) = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
 
                             Else
-                                SetRowValue(GridView1, colSGST, itemEdit.SGST)
+                                SetRowValue(GridView1, colSGST, _record.SGST)
 
                             End If
 
@@ -133,14 +133,14 @@ Partial Class FrmSaleInvoice_Return
                         End If
 
 
-                        Dim Cess As Double = Convert.ToDouble(itemEdit.CESS)
-                        If Cess = "0.00" Then
+                        Dim cessRate As Double = Convert.ToDouble(_record.CESS)
+                        If cessRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
 
                         Else
 
 
-                            SetRowValue(GridView1, colCESS, itemEdit.CESS)
+                            SetRowValue(GridView1, colCESS, _record.CESS)
 
                         End If
 

@@ -18,11 +18,11 @@ Partial Public Class FrmSaleInvoice_Return
     ''' </summary>
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate() Then
-            Dim value As Double
-            Dim Dis As String
-            Dim datag As String
+            Dim cessRate As Double
+            Dim discountText As String
+            Dim itemText As String
 
-            datag = GridView1.GetFocusedRowCellDisplayText(colItem)
+            itemText = GridView1.GetFocusedRowCellDisplayText(colItem)
 
             GlobalModule.SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
 
@@ -41,8 +41,8 @@ Partial Public Class FrmSaleInvoice_Return
 
             ' Convert.ToString gives "" for a missing value, so an item with no discount gets 0
             ' and the rate arithmetic below still has a number.
-            Dis = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
-            If Dis = "" Then
+            discountText = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+            If discountText = "" Then
 
                 GlobalModule.SetRowValue(GridView1, col1discount, 0.0)
 
@@ -55,16 +55,16 @@ Partial Public Class FrmSaleInvoice_Return
                 ' 118, discount 10, IGST 18 and quantity 1 give (118 - 10) / 1.18 = 91.5254;
                 ' adding back 10 × 1 gives a rate of 101.53.
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim Rate As String
-                    Dim StoddVar As Double = 0
-                    Dim NV As Double = 0
-                    NV = (GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    Dim rateText As String
+                    Dim rate As Double = 0
+                    Dim rateWithoutTax As Double = 0
+                    rateWithoutTax = (GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
 
-                    StoddVar = ((GetRowValue(GridView1, col1discount) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity)))) + (NV))
-                    StoddVar = Math.Round(StoddVar, 2)
-                    GlobalModule.SetRowValue(GridView1, col1rate, StoddVar)
-                    Rate = StoddVar.ToString
-                    GlobalModule.alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + Rate)
+                    rate = ((GetRowValue(GridView1, col1discount) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity)))) + (rateWithoutTax))
+                    rate = Math.Round(rate, 2)
+                    GlobalModule.SetRowValue(GridView1, col1rate, rate)
+                    rateText = rate.ToString
+                    GlobalModule.alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + rateText)
 
                 Else
                     GlobalModule.SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))
@@ -79,11 +79,11 @@ Partial Public Class FrmSaleInvoice_Return
             ' not used is set to zero, so a row never carries both IGST and CGST/SGST rates.
             If colIGST.Visible = True Then  'Will Olny apply when visible is true
 
-                Dim igst As Double
-                igst = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
+                Dim igstRate As Double
+                igstRate = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
                 ' The string is converted to a Double for the comparison, so this is a test for a
                 ' zero rate.
-                If igst = "0.00" Then
+                If igstRate = "0.00" Then
                     GlobalModule.SetRowValue(GridView1, colIGST, 0.0)
                 Else
                     GlobalModule.SetRowValue(GridView1, colIGST, GetFromSearchLookup(sender, "IGST"))
@@ -96,19 +96,19 @@ Partial Public Class FrmSaleInvoice_Return
 
                 GlobalModule.SetRowValue(GridView1, colIGST, 0)
 
-                Dim CGST As Double
-                Dim SGST As Double
+                Dim cgstRate As Double
+                Dim sgstRate As Double
 
-                CGST = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
+                cgstRate = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
 
-                If CGST = "0.00" Then
+                If cgstRate = "0.00" Then
                     GlobalModule.SetRowValue(GridView1, colCGST, 0.0)
                 Else
                     GlobalModule.SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
                 End If
 
-                SGST = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
-                If SGST = "0.00" Then
+                sgstRate = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
+                If sgstRate = "0.00" Then
                     GlobalModule.SetRowValue(GridView1, colSGST, 0)
                 Else
                     GlobalModule.SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
@@ -117,9 +117,9 @@ Partial Public Class FrmSaleInvoice_Return
             End If
 
             ' CESS is applied in both the IGST and CGST/SGST cases.
-            value = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
+            cessRate = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
 
-            If value = "0.00" Then
+            If cessRate = "0.00" Then
                 GlobalModule.SetRowValue(GridView1, colCESS, 0)
             Else
 

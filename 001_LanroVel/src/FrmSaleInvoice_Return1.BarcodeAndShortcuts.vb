@@ -26,105 +26,105 @@ Partial Public Class FrmSaleInvoice_Return1
 
 
                 If e.KeyCode = Keys.Enter Then
-                    Dim dc As New NewsDBMLDataContext
+                    Dim db As New NewsDBMLDataContext
                     ' Matches on both barcode and the current company. If several items share a
                     ' barcode, the first one returned is used.
-                    Dim i_data As Itemslinqtable = (From i In dc.Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault
+                    Dim _record As Itemslinqtable = (From i In db.Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault
 
-                    If i_data IsNot Nothing Then
+                    If _record IsNot Nothing Then
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, i_data.id)
-                        SetRowValue(GridView1, colType, i_data.Type)
+                        SetRowValue(GridView1, colItem, _record.id)
+                        SetRowValue(GridView1, colType, _record.Type)
                         Try
                             ' Reading .Value on an item with no expiry date throws. The empty
                             ' Catch below swallows that, so such items are added without the
                             ' warning.
-                            If i_data.ExpireDate.Value <> Nothing AndAlso (Now) >= Convert.ToDateTime(i_data.ExpireDate) Then
+                            If _record.ExpireDate.Value <> Nothing AndAlso (Now) >= Convert.ToDateTime(_record.ExpireDate) Then
                                 Msg("W:Keep in mind that item date has been expired!")
                             End If
                         Catch ex As Exception
 
                         End Try
-                        SetRowValue(GridView1, colhsn_sac, i_data.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, _record.HSN_SAC)
                         ' The quantity always starts at 1, and the rate calculation below reads
                         ' this cell.
                         SetRowValue(GridView1, colQuantity, 1)
 
-                        Dim mynull As String = Convert.ToString(i_data.Discount)
+                        Dim discountText As String = Convert.ToString(_record.Discount)
                         ' A missing discount is stored as 0, so the rate calculation below always
                         ' has a number to subtract.
-                        If mynull = Nothing Then
+                        If discountText = Nothing Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, i_data.Discount)
+                            SetRowValue(GridView1, col1discount, _record.Discount)
                         End If
                         ' Any failure in the tax-inclusive calculation falls back to the full
                         ' selling price as the rate.
                         Try
-                            If i_data.Sell_Include_Tax = True Then
+                            If _record.Sell_Include_Tax = True Then
 
-                                Dim Calculated_Tax As Double = 0
-                                Dim Price_withTax As Double = 0
+                                Dim rate As Double = 0
+                                Dim rateWithoutTax As Double = 0
 
 
                                 ' Subtracts the discount before taking tax out of the
                                 ' tax-inclusive price. The divisor always uses the item's IGST
                                 ' percentage, whichever tax columns are shown.
-                                Price_withTax = Convert.ToDouble(i_data.Selling_Price - (GetRowValue(GridView1, col1discount))) / (1 + (Convert.ToDouble((i_data.IGST)) / 100))
+                                rateWithoutTax = Convert.ToDouble(_record.Selling_Price - (GetRowValue(GridView1, col1discount))) / (1 + (Convert.ToDouble((_record.IGST)) / 100))
 
                                 ' Adds the discount back once per unit of quantity and rounds to 2
                                 ' places. For example, price 118, discount 10 and IGST 18 give
                                 ' (118 - 10) / 1.18 = 91.525..., plus 10 × 1, so the rate is
                                 ' 101.53.
-                                Calculated_Tax = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) + Price_withTax), 2) '1 qty * difference amount of sell price
-                                SetRowValue(GridView1, col1rate, Calculated_Tax)
-                                Dim p As String = (Calculated_Tax).ToString
-                                alert(Me, "Sale value included", "This item current prise is" & i_data.Selling_Price.ToString & ". But now it is " & p)
+                                rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) + rateWithoutTax), 2) '1 qty * difference amount of sell price
+                                SetRowValue(GridView1, col1rate, rate)
+                                Dim rateText As String = (rate).ToString
+                                alert(Me, "Sale value included", "This item current prise is" & _record.Selling_Price.ToString & ". But now it is " & rateText)
                             Else
-                                SetRowValue(GridView1, col1rate, i_data.Selling_Price)
+                                SetRowValue(GridView1, col1rate, _record.Selling_Price)
                             End If
 
                         Catch ex As Exception
 
-                            SetRowValue(GridView1, col1rate, i_data.Selling_Price)
+                            SetRowValue(GridView1, col1rate, _record.Selling_Price)
                         End Try
 
-                        SetRowValue(GridView1, colDescription, i_data.Description)
+                        SetRowValue(GridView1, colDescription, _record.Description)
                         ' IGST column visibility decides the scheme. Either IGST is filled and
                         ' CGST/SGST are zeroed, or IGST is zeroed and CGST/SGST are filled.
                         If colIGST.Visible = True Then
-                            Dim IGST As Double = Convert.ToDouble((i_data.IGST))
+                            Dim igstRate As Double = Convert.ToDouble((_record.IGST))
                             ' The string is converted to Double, so this is a plain comparison
                             ' with zero.
-                            If IGST = "0.00" Then
+                            If igstRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, i_data.IGST)
+                                SetRowValue(GridView1, colIGST, _record.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
 
-                            Dim CGST As Double = Convert.ToDouble((i_data.CGST))
-                            If CGST = "0.00" Then
+                            Dim cgstRate As Double = Convert.ToDouble((_record.CGST))
+                            If cgstRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, i_data.CGST)
+                                SetRowValue(GridView1, colCGST, _record.CGST)
                             End If
 
-                            Dim SGST As Double = Convert.ToDouble((i_data.SGST))
-                            If SGST = "0.00" Then
+                            Dim sgstRate As Double = Convert.ToDouble((_record.SGST))
+                            If sgstRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, i_data.SGST)
+                                SetRowValue(GridView1, colSGST, _record.SGST)
                             End If
                         End If
-                        Dim CESS As Double = Convert.ToDouble((i_data.CESS))
-                        If CESS = "0.00" Then
+                        Dim cessRate As Double = Convert.ToDouble((_record.CESS))
+                        If cessRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, i_data.CESS)
+                            SetRowValue(GridView1, colCESS, _record.CESS)
                         End If
                         GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
                         GridView1.FocusedColumn = GridView1.VisibleColumns(2)
@@ -153,8 +153,8 @@ Partial Public Class FrmSaleInvoice_Return1
         Catch ex As Exception
             ' Errors are appended to Setting\log.txt under the startup folder and shown in a
             ' message.
-            Dim text As String = Application.StartupPath & "\\Setting\\" & "log.txt"
-            File.AppendAllText(text, Environment.NewLine & "Sale Invoice Return1 BarCode" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logPath As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+            File.AppendAllText(logPath, Environment.NewLine & "Sale Invoice Return1 BarCode" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Msg(ex.Message)
         End Try
     End Sub
@@ -175,8 +175,8 @@ Partial Public Class FrmSaleInvoice_Return1
             End If
 
         Catch ex As Exception
-            Dim text As String = Application.StartupPath & "\\Setting\\" & "log.txt"
-            File.AppendAllText(text, Environment.NewLine & "Sale Invoice Return1 MyBase.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logPath As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+            File.AppendAllText(logPath, Environment.NewLine & "Sale Invoice Return1 MyBase.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 
 

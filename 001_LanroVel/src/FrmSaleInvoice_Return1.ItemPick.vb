@@ -57,7 +57,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate Then
-            Dim xItemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
             Try
                 ' If the expiry value cannot be converted, the empty Catch skips the warning and
@@ -71,8 +71,8 @@ Partial Public Class FrmSaleInvoice_Return1
             SetRowValue(GridView1, colhsn_sac, GetFromSearchLookup(sender, "HSN/SAC"))
             SetRowValue(GridView1, colQuantity, 1)
 
-            Dim xDiscount As String = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
-            If xDiscount = "" Then
+            Dim discountText As String = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+            If discountText = "" Then
                 SetRowValue(GridView1, col1discount, 0.0)
             Else
                 SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))
@@ -82,15 +82,15 @@ Partial Public Class FrmSaleInvoice_Return1
             ' is never left empty.
             Try
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim NewRate As Double = 0
-                    Dim CurrentRate As Double = 0
-                    CurrentRate = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)
+                    Dim rate As Double = 0
+                    Dim rateWithoutTax As Double = 0
+                    rateWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)
                     ' Adds the discount back, times the quantity. Quantity is always 1 at this
                     ' point, so with the numbers above the rate is 10 + 91.53 = 101.53.
-                    NewRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + CurrentRate), 2)
-                    SetRowValue(GridView1, col1rate, NewRate)
-                    Dim s As String = NewRate.ToString
-                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & s)
+                    rate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + rateWithoutTax), 2)
+                    SetRowValue(GridView1, col1rate, rate)
+                    Dim rateText As String = rate.ToString
+                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & rateText)
                 Else
                     SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))
                 End If
@@ -103,10 +103,10 @@ Partial Public Class FrmSaleInvoice_Return1
             ' Whether the IGST column is visible decides which tax set is used. The other set is
             ' set to zero, so a row never carries IGST together with CGST and SGST.
             If colIGST.Visible = True Then
-                Dim iIGST = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
+                Dim igstRate = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
                 ' iIGST is a Double, so "0.00" is converted to a number and this is a numeric zero
                 ' test.
-                If iIGST = "0.00" Then
+                If igstRate = "0.00" Then
                     SetRowValue(GridView1, colIGST, 0.0)
                 Else
                     SetRowValue(GridView1, colIGST, GetFromSearchLookup(sender, "IGST"))
@@ -118,15 +118,15 @@ Partial Public Class FrmSaleInvoice_Return1
                 SetRowValue(GridView1, colIGST, 0)
 
 
-                Dim iCGST = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
-                If iCGST = "0.00" Then
+                Dim cgstRate = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
+                If cgstRate = "0.00" Then
                     SetRowValue(GridView1, colCGST, 0.0)
                 Else
                     SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
                 End If
 
-                Dim iSGST = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
-                If iSGST = "0.00" Then
+                Dim sgstRate = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
+                If sgstRate = "0.00" Then
                     SetRowValue(GridView1, colSGST, 0)
                 Else
                     SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
@@ -136,8 +136,8 @@ Partial Public Class FrmSaleInvoice_Return1
 
 
             ' CESS is filled in both tax cases.
-            Dim iCESS = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
-            If iCESS = "0.00" Then
+            Dim cessRate = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
+            If cessRate = "0.00" Then
                 SetRowValue(GridView1, colCESS, 0)
             Else
                 SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS"))

@@ -130,7 +130,7 @@ Partial Public Class FrmSaleInvoice_Return1
             ' Underscores become dots in the caption, so "TotalAmt_" shows as "TotalAmt.".
             grc.Caption = grc.FieldName.ToString.Replace("_", ".")
         Next
-        AddHandler Me.GridControl1.Leave, AddressOf rx
+        AddHandler Me.GridControl1.Leave, AddressOf GridControl1_Leave
 
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item Name").Visible = True
@@ -302,7 +302,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
 
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub rx(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 End Class

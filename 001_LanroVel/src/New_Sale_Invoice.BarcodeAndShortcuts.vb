@@ -84,27 +84,27 @@ Partial Public Class New_Sale_Invoice
 
                         ' Convert.ToString turns a missing discount into "", so a null discount
                         ' becomes 0.
-                        Dim ss As String = Convert.ToString(_record.Discount)
-                        If ss = "" Then
+                        Dim discountText As String = Convert.ToString(_record.Discount)
+                        If discountText = "" Then
                             SetRowValue(GridView1, col1discount, 0.00)
                         Else
                             SetRowValue(GridView1, col1discount, _record.Discount)
                         End If
                         Try
                             If _record.Sell_Include_Tax = True Then
-                                Dim totalamt = 0.0
-                                Dim sellprice = 0.0
+                                Dim rate = 0.0
+                                Dim rateWithoutTax = 0.0
                                 ' The divisor always uses the IGST rate, even when CGST and SGST
                                 ' are shown. For example, with price 118, discount 10 and IGST 18:
                                 ' (118 - 10) / 1.18 = 91.53.
-                                sellprice = Convert.ToDouble(_record.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(_record.IGST) / 100)
+                                rateWithoutTax = Convert.ToDouble(_record.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(_record.IGST) / 100)
                                 ' The discount times quantity is added back, and quantity is
                                 ' always 1 here. Continuing the example: 10 × 1 + 91.53 = 101.53,
                                 ' rounded to two places.
-                                totalamt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + sellprice), 2)
-                                SetRowValue(GridView1, col1rate, totalamt)
-                                Dim totalv = totalamt.ToString()
-                                alert(Me, "Sale value included", "This item current prise is" + _record.Selling_Price.ToString + ". But now it is " + totalv)
+                                rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + rateWithoutTax), 2)
+                                SetRowValue(GridView1, col1rate, rate)
+                                Dim rateText = rate.ToString()
+                                alert(Me, "Sale value included", "This item current prise is" + _record.Selling_Price.ToString + ". But now it is " + rateText)
                             Else
                                 SetRowValue(GridView1, col1rate, _record.Selling_Price)
                             End If
@@ -119,9 +119,9 @@ Partial Public Class New_Sale_Invoice
                         If colIGST.Visible = True Then
 
 
-                            Dim igst As Double = Convert.ToDouble(_record.IGST)
+                            Dim igstRate As Double = Convert.ToDouble(_record.IGST)
                             ' The string converts to the number 0, so this is a zero test.
-                            If igst = "0.00" Then
+                            If igstRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
                                 SetRowValue(GridView1, colIGST, _record.IGST)
@@ -132,24 +132,24 @@ Partial Public Class New_Sale_Invoice
                         Else
                             SetRowValue(GridView1, colIGST, 0)
 
-                            Dim cgst As Double = Convert.ToDouble(_record.CGST)
-                            If cgst = "0.00" Then
+                            Dim cgstRate As Double = Convert.ToDouble(_record.CGST)
+                            If cgstRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
                                 SetRowValue(GridView1, colCGST, _record.CGST)
                             End If
 
 
-                            Dim sgst As Double = Convert.ToDouble(_record.SGST)
-                            If sgst = "0.00" Then
+                            Dim sgstRate As Double = Convert.ToDouble(_record.SGST)
+                            If sgstRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
                                 SetRowValue(GridView1, colSGST, _record.SGST)
                             End If
                         End If
 
-                        Dim cess As Double = Convert.ToDouble(_record.CESS)
-                        If cess = "0.00" Then
+                        Dim cessRate As Double = Convert.ToDouble(_record.CESS)
+                        If cessRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
                             SetRowValue(GridView1, colCESS, _record.CESS)
@@ -180,12 +180,12 @@ Partial Public Class New_Sale_Invoice
                 Msg("Business Name not available")
             End If
         Catch ex As Exception
-            Dim _path As String = Application.StartupPath + "\\Setting\\log.txt"
+            Dim logPath As String = Application.StartupPath + "\\Setting\\log.txt"
 
             Dim text As String = _
        Environment.NewLine + "Sale Invoice BarCode" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
             ' Appends to the log file, creating the file if it is missing.
-            System.IO.File.AppendAllText(_path, text)
+            System.IO.File.AppendAllText(logPath, text)
             Msg(ex.Message)
         End Try
     End Sub
@@ -205,10 +205,10 @@ Partial Public Class New_Sale_Invoice
             End If
 
         Catch ex As Exception
-            Dim _path As String = Application.StartupPath + "\\Setting\\log.txt"
+            Dim logPath As String = Application.StartupPath + "\\Setting\\log.txt"
             Dim text As String = _
        Environment.NewLine + "Sale Invoice MyBase.KeyDown " + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
-            System.IO.File.AppendAllText(_path, text)
+            System.IO.File.AppendAllText(logPath, text)
         End Try
     End Sub
 

@@ -154,7 +154,7 @@ Partial Public Class New_Sale_Invoice
             ' field named "a_b" is captioned "a.b".
             c.Caption = c.FieldName.ToString.Replace("_", ".")
         Next
-        AddHandler GridControl1.Leave, AddressOf rz
+        AddHandler GridControl1.Leave, AddressOf GridControl1_Leave
         ' The "Item" field is added but hidden. Items are grouped by Type, with all groups
         ' expanded.
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False

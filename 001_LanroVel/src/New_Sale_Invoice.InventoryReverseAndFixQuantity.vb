@@ -5,7 +5,7 @@ Partial Public Class New_Sale_Invoice
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     ' GridControl1.Leave (added in Load): recalculates and commits the focused line as leaving the row does.
-    Private Sub rz(sender As Object, e As EventArgs)
+    Private Sub GridControl1_Leave(sender As Object, e As EventArgs)
         GridView1_BeforeLeaveRow(sender, Nothing)
     End Sub
 

@@ -9,10 +9,10 @@ Partial Public Class New_Sale_Invoice
 
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As Object, e As System.EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate Then
-            Dim IGSTValue As String
-            Dim cesstax As Double
+            Dim discountText As String
+            Dim cessRate As Double
 
-            Dim ItemString As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
 
             ' COLTO TYPE PLS SHOW EXPIRE DATE 
@@ -28,9 +28,9 @@ Partial Public Class New_Sale_Invoice
             End Try
             SetRowValue(GridView1, colhsn_sac, GetFromSearchLookup(sender, "HSN/SAC"))
             SetRowValue(GridView1, colQuantity, 1)
-            IGSTValue = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+            discountText = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
             ' A missing discount reads back as an empty string and is stored as 0.
-            If IGSTValue = "" Then
+            If discountText = "" Then
                 SetRowValue(GridView1, col1discount, 0.0)
             Else
                 SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))
@@ -41,22 +41,22 @@ Partial Public Class New_Sale_Invoice
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
 
 
-                    Dim price As String
+                    Dim rateText As String
 
-                    Dim currentwithouttax As Double = 0.0
-                    Dim currentaftertax As Double = 0.0
+                    Dim rateWithoutTax As Double = 0.0
+                    Dim rate As Double = 0.0
 
                     ' The rate is backed out of a tax-inclusive price using the IGST rate: the
                     ' discount is taken off first, then the result is divided by (1 + IGST/100).
                     ' Example: price 118, discount 10, IGST 18 gives 108 / 1.18 = 91.53.
-                    currentwithouttax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    rateWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
 
                     ' The discount times quantity is added back to the pre-tax amount. Quantity is
                     ' always 1 here, so price 118, discount 10, IGST 18 gives 91.53 + 10 = 101.53.
-                    currentaftertax = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + currentwithouttax), 2)
-                    SetRowValue(GridView1, col1rate, currentaftertax)
-                    price = currentaftertax.ToString
-                    alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But " + "now it is " + price)
+                    rate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + rateWithoutTax), 2)
+                    SetRowValue(GridView1, col1rate, rate)
+                    rateText = rate.ToString
+                    alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But " + "now it is " + rateText)
                     ' Jumps past the plain selling-price assignment so the tax-inclusive rate is
                     ' not overwritten.
                     GoTo h
@@ -77,10 +77,10 @@ h:
             ' Each row carries either IGST alone or CGST plus SGST. The rates of the scheme not in
             ' use are zeroed.
             If colIGST.Visible = True Then
-                Dim JH As Double = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
+                Dim igstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
                 ' The string "0.00" is converted to a number for this comparison, so it matches
                 ' any zero rate.
-                If JH = "0.00" Then
+                If igstRate = "0.00" Then
                     SetRowValue(GridView1, colIGST, 0.0)
                 Else
 
@@ -93,23 +93,23 @@ h:
 
                 SetRowValue(GridView1, colIGST, 0)
 
-                Dim GH As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
-                If GH = "0.00" Then
+                Dim cgstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "CGST"))
+                If cgstRate = "0.00" Then
                     SetRowValue(GridView1, colCGST, 0.0)
                 Else
                     SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
                 End If
 
-                Dim JT As Double = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
-                If JT = "0.00" Then
+                Dim sgstRate As Double = Convert.ToDouble(GetFromSearchLookup(sender, "SGST"))
+                If sgstRate = "0.00" Then
                     SetRowValue(GridView1, colSGST, 0)
                 Else
                     SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
                 End If
             End If
-            cesstax = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
+            cessRate = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
 
-            If cesstax = "0.00" Then
+            If cessRate = "0.00" Then
 
                 SetRowValue(GridView1, colCESS, 0)
             Else

@@ -19,23 +19,23 @@ Partial Public Class New_Sale_Invoice1
                     Dim db As New NewsDBMLDataContext
                     ' The match is on both barcode and the current company. If several rows share
                     ' a barcode, only the first is used.
-                    Dim SKURec = (From i In db.Itemslinqtables _
+                    Dim _record = (From i In db.Itemslinqtables _
                                   Where i.SKU_Barcode = TxtBarcode.Text _
                                       And i.Company_Code = _CompanyCode _
                                   Select i).FirstOrDefault
 
-                    If SKURec IsNot Nothing Then
+                    If _record IsNot Nothing Then
                         ' The new row is added before any values are written, so every SetRowValue
                         ' below targets this row.
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, SKURec.id)
-                        SetRowValue(GridView1, colType, SKURec.Type)
+                        SetRowValue(GridView1, colItem, _record.id)
+                        SetRowValue(GridView1, colType, _record.Type)
 
                         ' Exceptions are ignored so that a missing or unreadable expiry date never
                         ' stops the item from being added; expiry only warns and never blocks.
                         Try
-                            If SKURec.ExpireDate.Value <> Nothing Then
-                                If Now >= Convert.ToDateTime(SKURec.ExpireDate) Then
+                            If _record.ExpireDate.Value <> Nothing Then
+                                If Now >= Convert.ToDateTime(_record.ExpireDate) Then
                                     Msg("W:Keep in mind that item date has been expired!")
                                 End If
                             End If
@@ -43,63 +43,63 @@ Partial Public Class New_Sale_Invoice1
 
                         End Try
 
-                        SetRowValue(GridView1, colhsn_sac, SKURec.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, _record.HSN_SAC)
                         SetRowValue(GridView1, colQuantity, 1)
 
                         ' An absent discount converts to an empty string, which is stored as 0.
-                        Dim da As String = Convert.ToString(SKURec.Discount)
+                        Dim discountText As String = Convert.ToString(_record.Discount)
 
-                        If da = "" Then
+                        If discountText = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, SKURec.Discount)
+                            SetRowValue(GridView1, col1discount, _record.Discount)
 
                         End If
 
                         Try
-                            If SKURec.Sell_Include_Tax = True Then
-                                Dim RateLine As Double = 0
-                                Dim DiscountPerLine As Double = 0
+                            If _record.Sell_Include_Tax = True Then
+                                Dim rate As Double = 0
+                                Dim rateWithoutTax As Double = 0
 
                                 ' Strips tax from a tax-inclusive price using the IGST rate,
                                 ' whichever tax columns are shown. Example: price 128, discount
                                 ' 10, IGST 18 gives (128 - 10) / 1.18 = 100.
-                                DiscountPerLine = Convert.ToDouble(SKURec.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(SKURec.IGST) / 100))
+                                rateWithoutTax = Convert.ToDouble(_record.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(_record.IGST) / 100))
 
                                 ' Adds the discount times quantity back on top of the pre-tax
                                 ' price and rounds to 2 places. Quantity is always 1 here, so with
                                 ' the numbers above the rate is 10 * 1 + 100 = 110.
-                                RateLine = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * (Convert.ToDouble(GetRowValue(GridView1, _
-                                colQuantity))) + DiscountPerLine), 2)
-                                SetRowValue(GridView1, col1rate, RateLine)
+                                rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * (Convert.ToDouble(GetRowValue(GridView1, _
+                                colQuantity))) + rateWithoutTax), 2)
+                                SetRowValue(GridView1, col1rate, rate)
 
-                                Dim NewAssignedValue As String = RateLine.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & SKURec.Selling_Price.ToString & ". But now it is " & NewAssignedValue)
+                                Dim rateText As String = rate.ToString
+                                alert(Me, "Sale value included", "This item current prise is" & _record.Selling_Price.ToString & ". But now it is " & rateText)
 
                             Else
-                                SetRowValue(GridView1, col1rate, SKURec.Selling_Price)
+                                SetRowValue(GridView1, col1rate, _record.Selling_Price)
 
                             End If
                         Catch ex As Exception
                             ' Any failure in the tax-inclusive calculation falls back to the
                             ' stored selling price, so the row always gets a rate.
-                            SetRowValue(GridView1, col1rate, SKURec.Selling_Price)
+                            SetRowValue(GridView1, col1rate, _record.Selling_Price)
 
                         End Try
 
-                        SetRowValue(GridView1, colDescription, SKURec.Description)
+                        SetRowValue(GridView1, colDescription, _record.Description)
 
                         ' IGST and the CGST/SGST pair are mutually exclusive. The visible column
                         ' decides which set is filled, and the other set is zeroed.
                         If colIGST.Visible = True Then
-                            Dim a As Double = Convert.ToDouble(SKURec.IGST)
+                            Dim igstRate As Double = Convert.ToDouble(_record.IGST)
 
                             ' The string is converted to a number, so this is a plain zero test.
-                            If a = "0.00" Then
+                            If igstRate = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
 
                             Else
-                                SetRowValue(GridView1, colIGST, SKURec.IGST)
+                                SetRowValue(GridView1, colIGST, _record.IGST)
 
                             End If
 
@@ -109,34 +109,34 @@ Partial Public Class New_Sale_Invoice1
                         Else
                             SetRowValue(GridView1, colIGST, 0)
 
-                            Dim b As Double = Convert.ToDouble(SKURec.CGST)
+                            Dim cgstRate As Double = Convert.ToDouble(_record.CGST)
 
-                            If b = "0.00" Then
+                            If cgstRate = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
 
                             Else
-                                SetRowValue(GridView1, colCGST, SKURec.CGST)
+                                SetRowValue(GridView1, colCGST, _record.CGST)
 
                             End If
 
-                            Dim c As Double = Convert.ToDouble(SKURec.SGST)
+                            Dim sgstRate As Double = Convert.ToDouble(_record.SGST)
 
-                            If c = "0.00" Then
+                            If sgstRate = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
 
                             Else
-                                SetRowValue(GridView1, colSGST, SKURec.SGST)
+                                SetRowValue(GridView1, colSGST, _record.SGST)
 
                             End If
                         End If
 
-                        Dim cess As Double = Convert.ToDouble(SKURec.CESS)
+                        Dim cessRate As Double = Convert.ToDouble(_record.CESS)
 
-                        If cess = "0.00" Then
+                        If cessRate = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
 
                         Else
-                            SetRowValue(GridView1, colCESS, SKURec.CESS)
+                            SetRowValue(GridView1, colCESS, _record.CESS)
 
                         End If
 
@@ -171,8 +171,8 @@ Partial Public Class New_Sale_Invoice1
         Catch ex As Exception
             ' Errors are appended to Setting\log.txt under the application folder and also
             ' shown to the user.
-            Dim theDirectory As String = Application.StartupPath & "\\Setting\\log.txt"
-            IO.File.AppendAllText(theDirectory, Environment.NewLine & "Sale Invoice1 BarCode" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logPath As String = Application.StartupPath & "\\Setting\\log.txt"
+            IO.File.AppendAllText(logPath, Environment.NewLine & "Sale Invoice1 BarCode" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Msg(ex.Message)
         End Try
     End Sub
@@ -196,8 +196,8 @@ Partial Public Class New_Sale_Invoice1
             End If
 
         Catch ex As Exception
-            Dim theDirectory As String = Application.StartupPath & "\\Setting\\log.txt"
-            IO.File.AppendAllText(theDirectory, Environment.NewLine & "Sale Invoice1 MyBase.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logPath As String = Application.StartupPath & "\\Setting\\log.txt"
+            IO.File.AppendAllText(logPath, Environment.NewLine & "Sale Invoice1 MyBase.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 

@@ -115,7 +115,7 @@ Partial Public Class New_Sale_Invoice1
             Msg("Business Name not available")
             Exit Sub
         End If
-        Dim aaaaaaa As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+        Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
 
         SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
         ' A missing or unparseable expiry date raises no warning.
@@ -130,10 +130,10 @@ Partial Public Class New_Sale_Invoice1
 
         SetRowValue(GridView1, colhsn_sac, GetFromSearchLookup(sender, "HSN/SAC"))
         SetRowValue(GridView1, colQuantity, 1)
-        Dim stringdiscount As String
-        stringdiscount = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
+        Dim discountText As String
+        discountText = Convert.ToString(GetFromSearchLookup(sender, "Discount"))
 
-        If stringdiscount = "" Then
+        If discountText = "" Then
             SetRowValue(GridView1, col1discount, 0.0)
         Else
             SetRowValue(GridView1, col1discount, GetFromSearchLookup(sender, "Discount"))
@@ -143,21 +143,21 @@ Partial Public Class New_Sale_Invoice1
         Try
             If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
 
-                Dim vategotfrom As Double = 0.0
-                Dim onepresent As Double = 0.0
+                Dim rate As Double = 0.0
+                Dim rateWithoutTax As Double = 0.0
                 ' A tax-inclusive selling price is converted to a pre-tax unit rate. Quantity (set
                 ' to 1 above) and the discount must already be in the row. Example: price 118,
                 ' discount 10, IGST 18 gives (118 - 10) / 1.18 = 91.525, plus 10 * 1, rounded to
                 ' 101.53.
-                onepresent = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                rateWithoutTax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
 
-                vategotfrom = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + onepresent), 2)
+                rate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + rateWithoutTax), 2)
 
-                SetRowValue(GridView1, col1rate, vategotfrom)
+                SetRowValue(GridView1, col1rate, rate)
 
-                Dim mmm As String = vategotfrom.ToString
+                Dim rateText As String = rate.ToString
 
-                alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & mmm)
+                alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & rateText)
 
             Else
 
@@ -193,10 +193,10 @@ Partial Public Class New_Sale_Invoice1
             End If
 
         End If
-        Dim CessVal As Double
-        CessVal = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
+        Dim cessRate As Double
+        cessRate = Convert.ToDouble(GetFromSearchLookup(sender, "CESS"))
 
-        If CessVal = "0.00" Then
+        If cessRate = "0.00" Then
             SetRowValue(GridView1, colCESS, 0)
         Else
             SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS"))
