@@ -44,21 +44,21 @@ Partial Public Class FrmSaleInvoice_Return
     ''' cut, so 123456 gives "SR123456".
     ''' </summary>
     Public Function GETCODE()
-        Dim sbzero As New StringBuilder
+        Dim zeroFormat As New StringBuilder
         Dim code As String
         ' A length of 0 adds no zeros, which leaves the format empty and the number unpadded.
         For counter = 1 To _InvoiceLength
-            sbzero.Append("0")
+            zeroFormat.Append("0")
         Next
-        Dim _InvoiceNumber As Int32
+        Dim lastNumber As Int32
         ' Val returns 0 when the stored text does not start with a number, so the first code
         ' issued is 1.
-        _InvoiceNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
+        lastNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
         ' Each call advances the counter on the current company row, so calling GETCODE twice uses
         ' up two numbers.
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", _InvoiceNumber + 1)
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", lastNumber + 1)
         ' VB checks integer overflow, so a stored Int32.MaxValue throws here.
-        code = _NewSalePrefix + String.Format("{0:" + Convert.ToString(sbzero) + "}", (_InvoiceNumber + 1))
+        code = _NewSalePrefix + String.Format("{0:" + Convert.ToString(zeroFormat) + "}", (lastNumber + 1))
 
         Return code
     End Function

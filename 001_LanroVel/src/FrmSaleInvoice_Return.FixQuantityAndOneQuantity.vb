@@ -52,7 +52,7 @@ Partial Public Class FrmSaleInvoice_Return
 
                 SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                 ' Per-unit discount is the pre-discount value minus the taxable value, spread over
-                ' the quantity. For example, quantity 2 at rate 60 gives AMt 120; with taxable 100
+                ' the quantity. For example, quantity 2 at rate 60 gives grossValue 120; with taxable 100
                 ' that is (120 - 100) / 2 = 10. The guard at the top keeps the quantity from being
                 ' the literal "0" here.
                 SetRowValue(GridView1, col1discount, System.Math.Round(((grossValue - taxableValue) / Convert.ToDouble(TextEdit9.Text.ToString)), 2)) ''1/Discount

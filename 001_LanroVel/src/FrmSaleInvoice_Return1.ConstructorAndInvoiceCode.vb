@@ -48,15 +48,15 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' counter, so a call whose code is never used leaves a gap in the sequence.
     ''' </summary>
     Public Function GETCODE()
-        Dim NEWCODE As String
+        Dim code As String
         Dim LastNumber As Integer
-        Dim Zero As New System.Text.StringBuilder()
+        Dim zeroFormat As New System.Text.StringBuilder()
         Dim i As Integer
 
         ' Builds one "0" per digit of _InvoiceLength, for example "00000" for a length of 5. A
         ' length of 0 gives an empty format, so the number is written without padding.
         For i = 1 To _InvoiceLength
-            Zero.Append("0")
+            zeroFormat.Append("0")
         Next
 
         ' Val returns 0 for a blank or non-numeric value, so the first code issued is then 1.
@@ -68,10 +68,10 @@ Partial Public Class FrmSaleInvoice_Return1
 
         ' With a length of 5 and a last number of 41, this gives the prefix followed by "00042".
         ' Numbers longer than the pad width keep all their digits.
-        NEWCODE = _NewSalePrefix & String.Format("{0:" & Zero.ToString & "}", LastNumber + 1)
+        code = _NewSalePrefix & String.Format("{0:" & zeroFormat.ToString & "}", LastNumber + 1)
 
 
-        Return NEWCODE
+        Return code
     End Function
 
     ''' <summary>

@@ -104,7 +104,7 @@ Partial Public Class FrmSaleInvoice_Return1
             ' set to zero, so a row never carries IGST together with CGST and SGST.
             If colIGST.Visible = True Then
                 Dim igstRate = Convert.ToDouble(GetFromSearchLookup(sender, "IGST"))
-                ' iIGST is a Double, so "0.00" is converted to a number and this is a numeric zero
+                ' igstRate is a Double, so "0.00" is converted to a number and this is a numeric zero
                 ' test.
                 If igstRate = "0.00" Then
                     SetRowValue(GridView1, colIGST, 0.0)

@@ -27,20 +27,20 @@ Partial Public Class New_Sale_Invoice
         For i = 1 To _InvoiceLength
             s.Append("0")
         Next
-        Dim max As Integer
+        Dim lastNumber As Integer
         ' Val reads only the leading numeric part and gives 0 for text with no number, so an empty
         ' counter starts the sequence at 1.
-        max = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
+        lastNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
 
-        ' The counter is written back before the code is formatted, and both use max + 1, so the
+        ' The counter is written back before the code is formatted, and both use lastNumber + 1, so the
         ' stored value always equals the number just handed out and the next call goes on from
         ' there.
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", max + 1)
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", lastNumber + 1)
 
         Dim code As String
         ' With prefix "INV", length 5 and a stored 41, this gives "INV00042". The zeros only pad:
         ' 123456 under "00000" stays "123456", with no digits cut off.
-        code = _NewSalePrefix + String.Format("{0:" + s.ToString + "}", max + 1)
+        code = _NewSalePrefix + String.Format("{0:" + s.ToString + "}", lastNumber + 1)
 
         Return code
     End Function

@@ -36,7 +36,7 @@ Partial Public Class New_Sale_Invoice
                     ' and this value stays only if that step throws.
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(System.Convert.ToDouble(Me.txtBillAmt.Text.ToString), 2))
 
-                    ' Ototal removes tax from the bill: bill / (1 + sum of the four rates / 100).
+                    ' taxableValue removes tax from the bill: bill / (1 + sum of the four rates / 100).
                     ' For example, 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100. It is stored
                     ' as a two-decimal string, so the tax amounts below use the rounded value.
                     SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))

@@ -189,13 +189,13 @@ Partial Public Class New_Sale_Invoice1
 
         If globamode = Mode.ChangeAttenstion Then
 
-            Dim Q As Quotation
+            Dim quote As Quotation
             Dim db As New DataClasses1DataContext()
             ' The quotation to copy is the one whose id equals EditRecordID. If none is found, the
             ' header fields stay empty.
-            Q = (From i As Quotation In db.Quotations Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+            quote = (From i As Quotation In db.Quotations Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
 
-            If Q IsNot Nothing Then
+            If quote IsNot Nothing Then
 
                 ' Invoice and due dates start from today, not from the quotation's dates.
                 DateEdit1.DateTime = Now()
@@ -203,17 +203,17 @@ Partial Public Class New_Sale_Invoice1
                 ' Business_Name on the quotation holds the business id as text. Val reads its
                 ' leading number, and non-numeric text gives 0. The match is also restricted to
                 ' the current company.
-                Dim properties As linqBusiness = (From i As linqBusiness In db.linqBusinesses Where i.id = Val(Q.Business_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-                If properties IsNot Nothing Then
-                    TextEdit2.Text = properties.Business_Name
+                Dim business As linqBusiness = (From i As linqBusiness In db.linqBusinesses Where i.id = Val(quote.Business_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                If business IsNot Nothing Then
+                    TextEdit2.Text = business.Business_Name
                 End If
-                ReferenceTextEdit.Text = Q.Reference
-                AdvanceTextEdit.EditValue = Q.Advance
+                ReferenceTextEdit.Text = quote.Reference
+                AdvanceTextEdit.EditValue = quote.Advance
 
-                TextEdit6.Text = Q.Eco__Merchant_Id
-                TextEdit5.Text = Q.Eco__Ope__GSTTin
-                TextEdit4.Text = Q.Shipping_Address
-                TextEdit3.Text = Q.Billing_Address
+                TextEdit6.Text = quote.Eco__Merchant_Id
+                TextEdit5.Text = quote.Eco__Ope__GSTTin
+                TextEdit4.Text = quote.Shipping_Address
+                TextEdit3.Text = quote.Billing_Address
 
 
                 ' Loads the quotation's line list for this company and quotation id.
