@@ -29,7 +29,6 @@ Partial Public Class FrmSaleInvoice_Return
             ' nothing in the row is changed.
             If (Not TextEdit8.Text.Trim() = "") And (Not TextEdit9.Text.Trim() = "") And (Not (TextEdit8.Text.Trim() = "0")) And (Not (TextEdit9.Text.Trim() = "0")) AndAlso (Convert.ToDouble(TextEdit9.Text.Trim()) <> 0) Then
                 Dim grossValue As Double = 0
-                Dim DisAllamt As Double = 0
                 Dim taxableValue As Double = 0
 
 
@@ -44,7 +43,6 @@ Partial Public Class FrmSaleInvoice_Return
                 ' entered amount.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2)) ''= CGst + SGst + IGst + Taxable Value
                 taxableValue = 0
-                DisAllamt = 0
                 ' Backs the taxable value out of the tax-inclusive amount by dividing by dratenex
                 ' the summed CESS, IGST, SGST and CGST rates. For example, 118 at CGST 9 and SGST
                 ' 9 gives 118 / 1.18 = 100.
@@ -151,14 +149,12 @@ Partial Public Class FrmSaleInvoice_Return
                 ' the inputs are cleared and the flyout is hidden below.
                 If (Not quantity = "0") Then
                     Dim unitDiscount As Double
-                    Dim OTaxable As Double
                     Dim taxableValue As Double
                     Dim EnteredAmt As Double = Convert.ToDouble(txtBillAmt.Text.ToString)
                     Dim EnteredRate As Double = Convert.ToDouble(txtRate.Text.ToString)
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2)) ''= CGst + SGst + IGst + Taxable Value
                     taxableValue = 0
-                    OTaxable = 0
                     ' The taxable value is left unrounded here and only formatted with "F" when
                     ' written. For example, amount 118 at 18% total tax gives 100.
                     taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))

@@ -260,8 +260,6 @@ Partial Public Class FrmSaleInvoice_Return
             Dim quantity As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
             If Not quantity = "0" Then
 
-                Dim selectedrow As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
-
                 GlobalModule.SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))    'total value-----
                 'this formula convret same as textedit3
                 Dim taxableValue As Double = 0

@@ -25,7 +25,6 @@ Partial Public Class FrmSaleInvoice_Return1
                     Dim discountedValue As Double = 0.0
                     Dim totalDiscount As Double
                     Dim rate As Double
-                    Dim DiscAmt As Double = 0.0
                     ' The entered percent is taken out of the taxable value, which already holds
                     ' the discounted amount, and taxable is never changed. With taxable 1100, 10 %
                     ' and quantity 2, this gives 1000, a discount of 100, 50 per unit and a rate

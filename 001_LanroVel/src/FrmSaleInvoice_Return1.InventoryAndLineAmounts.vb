@@ -10,9 +10,9 @@ Partial Public Class FrmSaleInvoice_Return1
         Dim db As New NewsDBMLDataContext
 
         'DELETE SECTION........
-        For Each d As DeletedList In iDeletedDictionary
-            Dim itemid As Integer = d.ItemID
-            Dim quantity As Integer = d.ItemQuantity
+        For Each deletedItem As DeletedList In iDeletedDictionary
+            Dim itemid As Integer = deletedItem.ItemID
+            Dim quantity As Integer = deletedItem.ItemQuantity
             ' The newest row (highest id) holds the item's running Available balance.
             Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemid) Order By i.id Descending Select i).FirstOrDefault
             If lastEntry IsNot Nothing Then

@@ -30,8 +30,6 @@ Partial Public Class FrmSaleInvoice_Return1
                 Exit Sub
             End If
 
-            Dim RowHandle1 As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
-
             Dim enteredTotal As Double
             If Not Double.TryParse(TextEdit7.Text.ToString, enteredTotal) Then
                 MessageBox.Show("Please Enter a valid amount.")

@@ -24,9 +24,9 @@ Partial Public Class New_Sale_Invoice
     Sub Saveinventoryfor_edit_time()
 
         Dim db As New NewsDBMLDataContext
-        For Each i As DeletedList In iDeletedDictionary
-            Dim itemId = i.ItemID
-            Dim quantity = i.ItemQuantity
+        For Each deletedItem As DeletedList In iDeletedDictionary
+            Dim itemId = deletedItem.ItemID
+            Dim quantity = deletedItem.ItemQuantity
             ' The newest ledger row by id holds the current balance. An item with no ledger rows
             ' gets no entry.
             Dim lastEntry = (From ii In db.tblinventoryledgers Where ii.Item = Val(itemId) Order By ii.id Descending Select ii).FirstOrDefault
@@ -182,7 +182,6 @@ Partial Public Class New_Sale_Invoice
 
             Else
 
-                Dim vv As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
                 ' This value is provisional and is replaced once the taxes are recalculated.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 

@@ -145,11 +145,11 @@ h:
     End Sub
 
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
-        For colm = GridView1.RowCount - 1 To 0 Step -1
+        For i = GridView1.RowCount - 1 To 0 Step -1
 
             ' Rows showing "No Item" are dropped whenever the row count changes.
-            If GridView1.GetRowCellDisplayText(colm, colItem) = "No Item" Then
-                GridView1.DeleteRow(colm)
+            If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
+                GridView1.DeleteRow(i)
             End If
         Next
 

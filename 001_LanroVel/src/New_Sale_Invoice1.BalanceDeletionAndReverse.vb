@@ -73,7 +73,6 @@ Partial Public Class New_Sale_Invoice1
 
             Else
 
-                Dim vv As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
                 ' This value is provisional and is replaced once the taxes are recalculated.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 
