@@ -11,7 +11,7 @@ Partial Public Class FrmSaleInvoice_Return
         Next
         GridView1.EndUpdate()
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "[Invoice ID]", TextEdit1.Text)
-        SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "[Business Name]", CType(Me.TextEdit2.EditValue, Object))
+        SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "[Business Name]", Me.TextEdit2.EditValue)
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Company Code", _CompanyCode)
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Company Code", _CompanyCode)
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Total Invoice", GetTotal(colTotalAmt_))

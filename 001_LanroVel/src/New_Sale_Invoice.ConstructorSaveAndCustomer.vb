@@ -186,10 +186,10 @@ Partial Public Class New_Sale_Invoice
 
     Private Sub TextEdit2_EditValueChanged(sender As Object, e As EventArgs) Handles TextEdit2.EditValueChanged
         ' Both memo fields take the same "Address" value.
-        TextEdit4.Text = LookUpColumn(CType(sender, Object), "Address")
-        TextEdit3.Text = LookUpColumn(CType(sender, Object), "Address")
+        TextEdit4.Text = LookUpColumn(sender, "Address")
+        TextEdit3.Text = LookUpColumn(sender, "Address")
 
-        BarButtonItem3.Tag = LookUpColumn(CType(sender, Object), "Role")
+        BarButtonItem3.Tag = LookUpColumn(sender, "Role")
         ' Each button keeps the looked-up value in its Tag and is enabled only when that value is
         ' non-empty.
         If BarButtonItem3.Tag <> "" Then
@@ -198,7 +198,7 @@ Partial Public Class New_Sale_Invoice
             BarButtonItem3.Enabled = False
         End If
 
-        BarButtonItem2.Tag = LookUpColumn(CType(sender, Object), "GST Tin")
+        BarButtonItem2.Tag = LookUpColumn(sender, "GST Tin")
         If BarButtonItem2.Tag <> "" Then
             BarButtonItem2.Enabled = True
         Else
@@ -208,7 +208,7 @@ Partial Public Class New_Sale_Invoice
         ' A customer in the company's state gets CGST and SGST columns, and any other state gets
         ' IGST. With no customer, the state lookup returns an empty string, so IGST is shown
         ' unless the company state is also empty.
-        If LookUpColumn(CType(sender, Object), "State") = _CompanyState Then
+        If LookUpColumn(sender, "State") = _CompanyState Then
             colIGST.Visible = False
             colIGSTAmt_.Visible = False
 
@@ -234,10 +234,10 @@ Partial Public Class New_Sale_Invoice
             End If
         End If
 
-        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(CType(sender, Object), "GST Tin"))
-        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(CType(sender, Object), "Role"))
+        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
+        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
         If TextEdit2.Text <> "" Then
-            RibbonControl1.ApplicationDocumentCaption = LookUpColumn(CType(sender, Object), "State")
+            RibbonControl1.ApplicationDocumentCaption = LookUpColumn(sender, "State")
         Else
             RibbonControl1.ApplicationDocumentCaption = ""
         End If

@@ -288,7 +288,7 @@ Partial Public Class New_Sale_Invoice
                 ' Strips all tax out of the entered total: total / (1 + sum of the four
                 ' percentages / 100), e.g. 118 / 1.18 = 100.
                 taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
-                SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                 ' Per-unit discount is the gap between gross and taxable value, spread over the

@@ -140,7 +140,7 @@ Partial Public Class New_Sale_Invoice1
                     ' Treats the current taxable value as tax-inclusive and strips the percentage:
                     ' 1180 / (1 + 18/100) = 1000. The difference, not the base, becomes the
                     ' discount.
-                    discountedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (CType(1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100), Double)), 2)
+                    discountedValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
                     ' The per-unit discount is stored unrounded; only its product with quantity is
                     ' rounded below.
                     SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - discountedValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))

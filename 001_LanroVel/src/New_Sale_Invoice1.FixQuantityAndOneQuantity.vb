@@ -32,7 +32,7 @@ Partial Public Class New_Sale_Invoice1
                 ' Strips all tax out of the entered total: total / (1 + sum of the four
                 ' percentages / 100), e.g. 118 / 1.18 = 100.
                 taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
-                SetRowValue(GridView1, colQuantity, CType(TextEdit9.Text.ToString(), String))
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                 ' Per-unit discount is the gap between gross and taxable value, spread over the
@@ -143,7 +143,7 @@ Partial Public Class New_Sale_Invoice1
                     Dim rate As Double = Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2)
                     ' Quantity is forced to 1, so the per-unit and total discount below are the
                     ' same value.
-                    SetRowValue(GridView1, colQuantity, CType("1", String))
+                    SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
 
                     SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
