@@ -174,17 +174,17 @@ Partial Public Class FrmSaleInvoice_Return1
                 GridView1.DeleteRow(i)
             End If
         Next
-        For Each NewGridColumn As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-            If NewGridColumn.ColumnType.ToString = "System.DateTime" Then
-                NewGridColumn.DisplayFormat.FormatType = FormatType.DateTime
-                NewGridColumn.DisplayFormat.FormatString = "dd MMMM yyyy, dddd"
+        For Each column As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+            If column.ColumnType.ToString = "System.DateTime" Then
+                column.DisplayFormat.FormatType = FormatType.DateTime
+                column.DisplayFormat.FormatString = "dd MMMM yyyy, dddd"
             End If
             ' Every Double column is shown with two decimals and gets a Sum total in the footer.
-            If NewGridColumn.ColumnType.ToString = "System.Double" Then
-                NewGridColumn.DisplayFormat.FormatType = FormatType.Numeric
-                NewGridColumn.DisplayFormat.FormatString = " {0:n2}"
-                NewGridColumn.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
-                NewGridColumn.SummaryItem.DisplayFormat = " {0:n2}"
+            If column.ColumnType.ToString = "System.Double" Then
+                column.DisplayFormat.FormatType = FormatType.Numeric
+                column.DisplayFormat.FormatString = " {0:n2}"
+                column.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                column.SummaryItem.DisplayFormat = " {0:n2}"
             End If
 
         Next

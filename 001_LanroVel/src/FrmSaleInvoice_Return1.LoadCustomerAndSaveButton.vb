@@ -124,11 +124,11 @@ Partial Public Class FrmSaleInvoice_Return1
 
     Private Sub New_Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        For Each grc As DevExpress.XtraGrid.Columns.GridColumn In {colTotalDiscount, colTaxableValues, colCGSTAmt_, colSGSTAmt_, colIGSTAmt_, colIGSTAmt_, colType, colCESSAmt_, colTotalAmt_}
-            grc.AppearanceCell.ForeColor = Color.DarkGray
-            grc.Image = My.Resources.BuildingBlocksSaveHeader
+        For Each col As DevExpress.XtraGrid.Columns.GridColumn In {colTotalDiscount, colTaxableValues, colCGSTAmt_, colSGSTAmt_, colIGSTAmt_, colIGSTAmt_, colType, colCESSAmt_, colTotalAmt_}
+            col.AppearanceCell.ForeColor = Color.DarkGray
+            col.Image = My.Resources.BuildingBlocksSaveHeader
             ' Underscores become dots in the caption, so "TotalAmt_" shows as "TotalAmt.".
-            grc.Caption = grc.FieldName.ToString.Replace("_", ".")
+            col.Caption = col.FieldName.ToString.Replace("_", ".")
         Next
         AddHandler Me.GridControl1.Leave, AddressOf GridControl1_Leave
 

@@ -221,22 +221,22 @@ Partial Public Class New_Sale_Invoice1
                 GridView1.DeleteRow(i)
             End If
         Next
-        For Each item As GridColumn In GridView1.Columns
+        For Each column As GridColumn In GridView1.Columns
 
-            If item.ColumnType.ToString = "System.DateTime" Then
-                item.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                item.DisplayFormat.FormatString = "dd MMMM yyyy, dddd"
+            If column.ColumnType.ToString = "System.DateTime" Then
+                column.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+                column.DisplayFormat.FormatString = "dd MMMM yyyy, dddd"
 
             End If
 
             ' Double columns show two decimals and a summed footer. This is reapplied on every row
             ' count change.
-            If item.ColumnType.ToString = "System.Double" Then
-                item.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-                item.DisplayFormat.FormatString = " {0:n2}"
-                item.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+            If column.ColumnType.ToString = "System.Double" Then
+                column.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+                column.DisplayFormat.FormatString = " {0:n2}"
+                column.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 
-                item.SummaryItem.DisplayFormat = " {0:n2}"
+                column.SummaryItem.DisplayFormat = " {0:n2}"
 
             End If
 
