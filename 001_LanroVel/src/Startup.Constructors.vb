@@ -56,14 +56,14 @@ Partial Public Class Startup
         ElseIf color = "Teal" Then
             RibbonControl1.ColorScheme = DevExpress.XtraBars.Ribbon.RibbonControlColorScheme.Teal
         End If
-        Dim Thme As Object = getreg(_ProductName, "Theme")
-        If Thme = "Office 2013" Then
+        Dim themeName As Object = getreg(_ProductName, "Theme")
+        If themeName = "Office 2013" Then
             LookAndFeel.SetSkinStyle("Office 2013 Light")
-        ElseIf Thme = "Office Blue" Then
+        ElseIf themeName = "Office Blue" Then
             LookAndFeel.SetSkinStyle("Office 2010 Blue")
-        ElseIf Thme = "Colorfull" Then
+        ElseIf themeName = "Colorfull" Then
             LookAndFeel.SetSkinStyle("Office 2016 Colorful")
-        ElseIf Thme = "Apple" Then
+        ElseIf themeName = "Apple" Then
             LookAndFeel.SetSkinStyle("DevExpress Style")
         End If
         ' Add any initialization after the InitializeComponent() call.

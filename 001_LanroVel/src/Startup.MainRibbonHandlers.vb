@@ -185,8 +185,8 @@ Partial Public Class Startup
     End Sub
 
     Private Sub BarButtonItem84_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem84.ItemClick
-        Dim bsnls As New New_Bank_Ledger("", 0)
-        Child(bsnls, False)
+        Dim bankLedger As New New_Bank_Ledger("", 0)
+        Child(bankLedger, False)
     End Sub
 
     Private Sub BarButtonItem99_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem99.ItemClick
@@ -373,23 +373,23 @@ Partial Public Class Startup
         ' The notify form is built only to read its grid's column field names for the template,
         ' and it is never shown. The email handler below uses the same constructor arguments, so
         ' SMS and email templates get the same field list.
-        Dim okw As New frmsaleinvoicenotify(0, NotifyMode.SMS, Nothing)
-        Dim coln As New List(Of String)
-        For Each col As GridColumn In okw.GridView1.Columns
-            coln.Add(col.FieldName)
+        Dim frm As New frmsaleinvoicenotify(0, NotifyMode.SMS, Nothing)
+        Dim columns As New List(Of String)
+        For Each col As GridColumn In frm.GridView1.Columns
+            columns.Add(col.FieldName)
         Next
-        okw.Dispose()
-        Child(New SMS_WorkShop(coln, "SMS Sale Invoice"), False)
+        frm.Dispose()
+        Child(New SMS_WorkShop(columns, "SMS Sale Invoice"), False)
     End Sub
 
     Private Sub BarButtonItem163_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem163.ItemClick
-        Dim okw As New frmsaleinvoicenotify(0, NotifyMode.SMS, Nothing)
-        Dim coln As New List(Of String)
-        For Each col As GridColumn In okw.GridView1.Columns
-            coln.Add(col.FieldName)
+        Dim frm As New frmsaleinvoicenotify(0, NotifyMode.SMS, Nothing)
+        Dim columns As New List(Of String)
+        For Each col As GridColumn In frm.GridView1.Columns
+            columns.Add(col.FieldName)
         Next
-        okw.Dispose()
-        Child(New Email_WorkShop(coln, "Email Sale Invoice"), False)
+        frm.Dispose()
+        Child(New Email_WorkShop(columns, "Email Sale Invoice"), False)
     End Sub
 
     Private Sub BarButtonItem164_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem164.ItemClick
@@ -423,75 +423,75 @@ Partial Public Class Startup
     End Sub
 
     Private Sub BarButtonItem147_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem147.ItemClick
-        Dim okw As New frmUserBalanceNotify(0, NotifyMode.SMS, Nothing)
-        Dim coln As New List(Of String)
-        For Each col As GridColumn In okw.GridView1.Columns
-            coln.Add(col.FieldName)
+        Dim frm As New frmUserBalanceNotify(0, NotifyMode.SMS, Nothing)
+        Dim columns As New List(Of String)
+        For Each col As GridColumn In frm.GridView1.Columns
+            columns.Add(col.FieldName)
         Next
-        okw.Dispose()
+        frm.Dispose()
         ' These three names have no grid column; they are appended after the grid's fields.
-        coln.Add("From")
-        coln.Add("To")
-        coln.Add("Current Balance")
-        Child(New SMS_WorkShop(coln, "SMS Business Balance"), False)
+        columns.Add("From")
+        columns.Add("To")
+        columns.Add("Current Balance")
+        Child(New SMS_WorkShop(columns, "SMS Business Balance"), False)
     End Sub
 
     Private Sub BarButtonItem158_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem158.ItemClick
-        Dim okw As New frmUserBalanceNotify(0, NotifyMode.SMS, Nothing)
-        Dim coln As New List(Of String)
-        For Each col As GridColumn In okw.GridView1.Columns
-            coln.Add(col.FieldName)
+        Dim frm As New frmUserBalanceNotify(0, NotifyMode.SMS, Nothing)
+        Dim columns As New List(Of String)
+        For Each col As GridColumn In frm.GridView1.Columns
+            columns.Add(col.FieldName)
         Next
-        okw.Dispose()
+        frm.Dispose()
         ' Same extra names as the SMS business balance list, in the same order.
-        coln.Add("From")
-        coln.Add("To")
-        coln.Add("Current Balance")
-        Child(New Email_WorkShop(coln, "Email Business Balance"), False)
+        columns.Add("From")
+        columns.Add("To")
+        columns.Add("Current Balance")
+        Child(New Email_WorkShop(columns, "Email Business Balance"), False)
     End Sub
 
     Private Sub BarButtonItem160_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem160.ItemClick
-        Dim okw As New frmExprensesNotify(0, NotifyMode.SMS, Nothing)
-        Dim coln As New List(Of String)
-        For Each col As GridColumn In okw.GridView1.Columns
-            coln.Add(col.FieldName)
+        Dim frm As New frmExprensesNotify(0, NotifyMode.SMS, Nothing)
+        Dim columns As New List(Of String)
+        For Each col As GridColumn In frm.GridView1.Columns
+            columns.Add(col.FieldName)
         Next
-        okw.Dispose()
+        frm.Dispose()
 
-        Child(New SMS_WorkShop(coln, "SMS Expenses"), False)
+        Child(New SMS_WorkShop(columns, "SMS Expenses"), False)
     End Sub
 
     Private Sub BarButtonItem161_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem161.ItemClick
-        Dim okw As New frmExprensesNotify(0, NotifyMode.SMS, Nothing)
-        Dim coln As New List(Of String)
-        For Each col As GridColumn In okw.GridView1.Columns
-            coln.Add(col.FieldName)
+        Dim frm As New frmExprensesNotify(0, NotifyMode.SMS, Nothing)
+        Dim columns As New List(Of String)
+        For Each col As GridColumn In frm.GridView1.Columns
+            columns.Add(col.FieldName)
         Next
-        okw.Dispose()
+        frm.Dispose()
 
-        Child(New Email_WorkShop(coln, "Email Expenses"), False)
+        Child(New Email_WorkShop(columns, "Email Expenses"), False)
     End Sub
 
     Private Sub BarButtonItem149_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem149.ItemClick
-        Dim okw As New frmReceiptNotify(0, NotifyMode.SMS, Nothing)
-        Dim coln As New List(Of String)
-        For Each col As GridColumn In okw.GridView1.Columns
-            coln.Add(col.FieldName)
+        Dim frm As New frmReceiptNotify(0, NotifyMode.SMS, Nothing)
+        Dim columns As New List(Of String)
+        For Each col As GridColumn In frm.GridView1.Columns
+            columns.Add(col.FieldName)
         Next
-        okw.Dispose()
+        frm.Dispose()
 
-        Child(New SMS_WorkShop(coln, "SMS Receipt"), False)
+        Child(New SMS_WorkShop(columns, "SMS Receipt"), False)
     End Sub
 
     Private Sub BarButtonItem153_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem153.ItemClick
-        Dim okw As New frmReceiptNotify(0, NotifyMode.SMS, Nothing)
-        Dim coln As New List(Of String)
-        For Each col As GridColumn In okw.GridView1.Columns
-            coln.Add(col.FieldName)
+        Dim frm As New frmReceiptNotify(0, NotifyMode.SMS, Nothing)
+        Dim columns As New List(Of String)
+        For Each col As GridColumn In frm.GridView1.Columns
+            columns.Add(col.FieldName)
         Next
-        okw.Dispose()
+        frm.Dispose()
 
-        Child(New Email_WorkShop(coln, "Email Receipt"), False)
+        Child(New Email_WorkShop(columns, "Email Receipt"), False)
     End Sub
 
     Private Sub BarButtonItem144_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -499,11 +499,11 @@ Partial Public Class Startup
 
     Private Sub BarButtonItem152_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem152.ItemClick
         ' frmTemplates is hosted in a modal, message-box style flyout over this form.
-        Dim yes As New FlyoutDialog(Me, New frmTemplates)
-        yes.Properties.Style = FlyoutStyle.MessageBox
+        Dim templatesDialog As New FlyoutDialog(Me, New frmTemplates)
+        templatesDialog.Properties.Style = FlyoutStyle.MessageBox
 
         ' Show the dialog, and obtain its result.
-        Dim result = yes.ShowDialog()
+        Dim result = templatesDialog.ShowDialog()
 
         If result <> DialogResult.Yes Then
             Return

@@ -175,8 +175,8 @@ Partial Public Class Startup
 
     Private Sub BarButtonItem252_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem252.ItemClick
         Try
-            Dim _Form1 = New frmMain()
-            Child(_Form1, False)
+            Dim _frmMain = New frmMain()
+            Child(_frmMain, False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Recharge Grid" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
@@ -209,12 +209,12 @@ Partial Public Class Startup
     End Sub
     Private Sub RgOffline_WebSocloggedIn(sender As Object, e As EventArgs)
         Try
-            Dim ar As New ArrayList
-            Dim _WSObj99 As New w(Of String, String, Object, String, String, String, String)("", "", getreg(_ProductName, "RegUserName") & "," & getreg(_ProductName, "regAPIKey"), "", "", "", "LOGIN")
-            ar.Add(_WSObj99)
+            Dim messages As New ArrayList
+            Dim loginMessage As New w(Of String, String, Object, String, String, String, String)("", "", getreg(_ProductName, "RegUserName") & "," & getreg(_ProductName, "regAPIKey"), "", "", "", "LOGIN")
+            messages.Add(loginMessage)
 
 
-            Rg_Offline_WebSoc.Send(JsonConvert.SerializeObject(ar))
+            Rg_Offline_WebSoc.Send(JsonConvert.SerializeObject(messages))
         Catch ex As Exception
             RgOffline_Log = RgOffline_Log.Insert(0, Now() & "Error IN UserOutWebSocLoggedIn :" & ex.Message & ex.StackTrace.ToString & vbCrLf)
             RgOffline_Log = RgOffline_Log.Insert(0, "=========================================================================================================")

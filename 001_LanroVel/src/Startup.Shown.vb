@@ -30,37 +30,37 @@ Partial Public Class Startup
 
     Private Sub Startup_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
-            Dim LROption As RolemodeDB = RolemodeDB.OnlyForMyPC
+            Dim roleMode As RolemodeDB = RolemodeDB.OnlyForMyPC
 
             ' Each of the three role checks overwrites the one before, so a value stored under
             ' OnlyForMyPC beats OnlyForMasterPC, which beats OnlyForLocalPC. A role counts only
             ' when its registry value is present and not empty; with none set the default
             ' OnlyForMyPC stays.
             If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Brasatix Software System", RolemodeDB.OnlyForLocalPC.ToString(), "") <> "" And My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Brasatix Software System", RolemodeDB.OnlyForLocalPC.ToString(), "") <> Nothing Then
-                LROption = RolemodeDB.OnlyForLocalPC
+                roleMode = RolemodeDB.OnlyForLocalPC
             End If
 
             If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Brasatix Software System", RolemodeDB.OnlyForMasterPC.ToString(), "") <> "" And My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Brasatix Software System", RolemodeDB.OnlyForMasterPC.ToString(), "") <> Nothing Then
-                LROption = RolemodeDB.OnlyForMasterPC
+                roleMode = RolemodeDB.OnlyForMasterPC
             End If
 
             If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Brasatix Software System", RolemodeDB.OnlyForMyPC.ToString(), "") <> "" And My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Brasatix Software System", RolemodeDB.OnlyForMyPC.ToString(), "") <> Nothing Then
-                LROption = RolemodeDB.OnlyForMyPC
+                roleMode = RolemodeDB.OnlyForMyPC
             End If
             ' Stripping the build output folder lets a run from the Release folder find the
             ' database in the project folder. For example, "C:\Pos\bin\x86\Release" becomes
             ' "C:\Pos" and the file is "C:\Pos\DATA\Restaurant_POS.mdf". Any other start path is
             ' used unchanged.
-            Dim dbname As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+            Dim DirectoryPath As String = Application.StartupPath.Replace("\bin\x86\Release", "")
 
             ' The stored setting and GblConectionString get the same text here; if one changes,
             ' change the other the same way.
-            My.Settings("DrateNex_OfficeConnectionString") = String.Format("Data Source=(LocalDB)\v11.0;AttachDbFilename=" & dbname & "\DATA\Restaurant_POS.mdf;Integrated Security=True;Connect Timeout=30")
-            GblConectionString = String.Format("Data Source=(LocalDB)\v11.0;AttachDbFilename=" & dbname & "\DATA\Restaurant_POS.mdf;Integrated Security=True;Connect Timeout=30")
+            My.Settings("DrateNex_OfficeConnectionString") = String.Format("Data Source=(LocalDB)\v11.0;AttachDbFilename=" & DirectoryPath & "\DATA\Restaurant_POS.mdf;Integrated Security=True;Connect Timeout=30")
+            GblConectionString = String.Format("Data Source=(LocalDB)\v11.0;AttachDbFilename=" & DirectoryPath & "\DATA\Restaurant_POS.mdf;Integrated Security=True;Connect Timeout=30")
 
             ' Every role except OnlyForMyPC must get a Yes from the connection dialog before
             ' startup continues.
-            If LROption <> RolemodeDB.OnlyForMyPC Then
+            If roleMode <> RolemodeDB.OnlyForMyPC Then
                 If Child(frmConnectionAdmine, False) <> DialogResult.Yes Then
                     ' Application.Exit does not stop this handler, so Exit Try is what keeps the
                     ' rest of startup from running.

@@ -127,14 +127,14 @@ Partial Public Class Startup
             ' The form is built only to read its grid's column field names and is never shown
             ' here. Now.Date passes today with the time part dropped.
             Dim TheForm As New FrmPosCurrentSms(Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
+            Dim columns As New List(Of String)
             ' The names are collected in the grid's column order. An empty grid gives an empty
             ' list to the workshop screen.
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
-                lst.Add(item.FieldName)
+                columns.Add(item.FieldName)
             Next
             TheForm.Dispose()
-            Child(New SMS_WorkShop(lst, "SMS Alert Current Balance"), False)
+            Child(New SMS_WorkShop(columns, "SMS Alert Current Balance"), False)
         Catch ex As Exception
             ' ex.ToString already holds the stack trace, so the appended part repeats its tail
             ' from the last "c" onward. This logging runs inside the Catch with no handler of its
@@ -150,14 +150,14 @@ Partial Public Class Startup
     Private Sub BarButtonItem201_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem201.ItemClick
         Try
             Dim TheForm As New FrmPosCurrentSms(Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
+            Dim columns As New List(Of String)
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
-                lst.Add(item.FieldName)
+                columns.Add(item.FieldName)
             Next
             TheForm.Dispose()
             ' Same column source as the SMS current-balance button. Only the workshop screen and
             ' its title differ.
-            Child(New Email_WorkShop(lst, "Email Alert Current Balance"), False)
+            Child(New Email_WorkShop(columns, "Email Alert Current Balance"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Curent Alter Email" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
@@ -169,12 +169,12 @@ Partial Public Class Startup
             ' The closing-balance grid supplies the column names here, instead of the
             ' current-balance grid used above.
             Dim TheForm As New FrmPosClosingSms(Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
+            Dim columns As New List(Of String)
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
-                lst.Add(item.FieldName)
+                columns.Add(item.FieldName)
             Next
             TheForm.Dispose()
-            Child(New SMS_WorkShop(lst, "SMS Alert Closing Balance"), False)
+            Child(New SMS_WorkShop(columns, "SMS Alert Closing Balance"), False)
         Catch ex As Exception
             ' This entry is written under the same label as the current-balance SMS button.
             ' Entries from the two buttons are told apart only by the exception text and stack
@@ -191,12 +191,12 @@ Partial Public Class Startup
             ' The form is created only for its grid columns, like the SMS closing-balance button.
             ' The mode argument does not change which columns are read here.
             Dim TheForm As New FrmPosClosingSms(Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
+            Dim columns As New List(Of String)
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
-                lst.Add(item.FieldName)
+                columns.Add(item.FieldName)
             Next
             TheForm.Dispose()
-            Child(New Email_WorkShop(lst, "Email Alert Close Balance"), False)
+            Child(New Email_WorkShop(columns, "Email Alert Close Balance"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Closing Alter Email" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
@@ -235,12 +235,12 @@ Partial Public Class Startup
             ' Both date arguments are today's date. The form serves only as a source of column
             ' names, so the range does not affect the list passed on.
             Dim TheForm As New frmSalesItemwiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
+            Dim columns As New List(Of String)
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
-                lst.Add(item.FieldName)
+                columns.Add(item.FieldName)
             Next
             TheForm.Dispose()
-            Child(New Email_WorkShop(lst, "Email Sales ItemWise Report"), False)
+            Child(New Email_WorkShop(columns, "Email Sales ItemWise Report"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Item Wise Report" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
@@ -252,12 +252,12 @@ Partial Public Class Startup
         Try
             ' Same pattern as the item-wise button, using the category-wise report's grid columns.
             Dim TheForm As New frmSalesCategorywiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
+            Dim columns As New List(Of String)
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
-                lst.Add(item.FieldName)
+                columns.Add(item.FieldName)
             Next
             TheForm.Dispose()
-            Child(New Email_WorkShop(lst, "Email Sales CategoryWise Report"), False)
+            Child(New Email_WorkShop(columns, "Email Sales CategoryWise Report"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Category Wise Report" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
@@ -269,12 +269,12 @@ Partial Public Class Startup
         Try
             ' Same pattern, using the date-wise report's grid columns.
             Dim TheForm As New frmSalesDatewiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
+            Dim columns As New List(Of String)
             For Each item As DevExpress.XtraGrid.Columns.GridColumn In TheForm.GridView1.Columns
-                lst.Add(item.FieldName)
+                columns.Add(item.FieldName)
             Next
             TheForm.Dispose()
-            Child(New Email_WorkShop(lst, "Email Sales DateWise Report"), False)
+            Child(New Email_WorkShop(columns, "Email Sales DateWise Report"), False)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Design Sales Date Wise Report" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
