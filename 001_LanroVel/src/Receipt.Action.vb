@@ -3,7 +3,7 @@ Imports DevExpress.XtraBars.Ribbon
 
 Partial Class Receipt
 
-    ' The receipt list's "Look & Feel" group: the themes that Startup offers (Startup.2), one item each.
+    ' The receipt list's "Look & Feel" group: the themes that Startup offers (Startup.Constructors.vb), one item each.
     Private Class Action
         Public Shared Sub PopulateCustomizationGroup(page As RibbonPage, caption As String)
             Dim group As New RibbonPageGroup(caption)

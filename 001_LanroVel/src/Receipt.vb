@@ -99,61 +99,61 @@ Public Class Receipt
                                                                                      WaitStop()
                                                                                      printTool.ShowPreviewDialog()
                                                                                  Case Global.LanroVel.Reporting.QUICKPRINT
-                                                                                     Dim pdfpath = New ReportPrintTool(xtr)
+                                                                                     Dim printTool = New ReportPrintTool(xtr)
 
                                                                                      WaitStop()
-                                                                                     pdfpath.Print()
+                                                                                     printTool.Print()
                                                                                  Case Global.LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, Global.LanroVel.Reporting.MAIL_RECEIPT
-                                                                                     Dim pdfpath = New System.IO.MemoryStream()
-                                                                                     xtr.ExportToPdf(pdfpath)
+                                                                                     Dim pdfStream = New System.IO.MemoryStream()
+                                                                                     xtr.ExportToPdf(pdfStream)
                                                                                      ' The stream is rewound after the export so the
                                                                                      ' notify form reads the PDF from its first byte
                                                                                      ' instead of from the end.
-                                                                                     pdfpath.Seek(0, System.IO.SeekOrigin.Begin)
+                                                                                     pdfStream.Seek(0, System.IO.SeekOrigin.Begin)
                                                                                      WaitStop()
-                                                                                     Child(New frmReceiptNotify(id, NotifyMode.Email, pdfpath), False)
+                                                                                     Child(New frmReceiptNotify(id, NotifyMode.Email, pdfStream), False)
                                                                                  Case Global.LanroVel.Reporting.SMS
                                                                                      WaitStop()
                                                                                      Child(New frmReceiptNotify(id, NotifyMode.SMS, Nothing), False)
                                                                                  Case Global.LanroVel.Reporting.CSV
-                                                                                     Dim exextension = Global.LanroVel.Reporting.CSV.ToString()
+                                                                                     Dim extension = Global.LanroVel.Reporting.CSV.ToString()
                                                                                      ' The suggested file name is the current short date
                                                                                      ' in the user's culture followed by the mode name,
                                                                                      ' for example a date string followed by "CSV".
-                                                                                     Dim pdfpath = GlobalModule.SaveFile(exextension, Now.ToShortDateString & Global.LanroVel.Reporting.CSV.ToString())
-                                                                                     xtr.ExportToCsv(pdfpath)
+                                                                                     Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.CSV.ToString())
+                                                                                     xtr.ExportToCsv(filePath)
                                                                                      WaitStop()
                                                                                      alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                                                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
-                                                                                         Process.Start(System.IO.Path.GetDirectoryName(pdfpath), System.IO.Path.GetFileName(pdfpath))
+                                                                                         Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
                                                                                      End If
                                                                                  Case Global.LanroVel.Reporting.IMAGE
 
-                                                                                     Dim exextension = Global.LanroVel.Reporting.IMAGE.ToString()
-                                                                                     Dim pdfpath = GlobalModule.SaveFile(exextension, Now.ToShortDateString & Global.LanroVel.Reporting.IMAGE.ToString())
-                                                                                     xtr.ExportToImage(pdfpath)
+                                                                                     Dim extension = Global.LanroVel.Reporting.IMAGE.ToString()
+                                                                                     Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.IMAGE.ToString())
+                                                                                     xtr.ExportToImage(filePath)
                                                                                      WaitStop()
                                                                                      alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                                                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
-                                                                                         Process.Start(System.IO.Path.GetDirectoryName(pdfpath), System.IO.Path.GetFileName(pdfpath))
+                                                                                         Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
                                                                                      End If
                                                                                  Case Global.LanroVel.Reporting.PDF
-                                                                                     Dim exextension = Global.LanroVel.Reporting.PDF.ToString()
-                                                                                     Dim pdfpath = GlobalModule.SaveFile(exextension, Now.ToShortDateString & Global.LanroVel.Reporting.PDF.ToString())
-                                                                                     xtr.ExportToPdf(pdfpath)
+                                                                                     Dim extension = Global.LanroVel.Reporting.PDF.ToString()
+                                                                                     Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.PDF.ToString())
+                                                                                     xtr.ExportToPdf(filePath)
                                                                                      WaitStop()
                                                                                      alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                                                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
-                                                                                         Process.Start(System.IO.Path.GetDirectoryName(pdfpath), System.IO.Path.GetFileName(pdfpath))
+                                                                                         Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
                                                                                      End If
                                                                                  Case Global.LanroVel.Reporting.WEBPAGE
-                                                                                     Dim exextension = Global.LanroVel.Reporting.WEBPAGE.ToString()
-                                                                                     Dim pdfpath = GlobalModule.SaveFile(exextension, Now.ToShortDateString & Global.LanroVel.Reporting.WEBPAGE.ToString())
-                                                                                     xtr.ExportToHtml(pdfpath)
+                                                                                     Dim extension = Global.LanroVel.Reporting.WEBPAGE.ToString()
+                                                                                     Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.WEBPAGE.ToString())
+                                                                                     xtr.ExportToHtml(filePath)
                                                                                      WaitStop()
                                                                                      alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                                                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
-                                                                                         Process.Start(System.IO.Path.GetDirectoryName(pdfpath), System.IO.Path.GetFileName(pdfpath))
+                                                                                         Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
                                                                                      End If
                                                                              End Select
                                                                          Else
