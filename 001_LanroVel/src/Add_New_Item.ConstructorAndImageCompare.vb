@@ -11,7 +11,7 @@ Partial Public Class Add_New_Item
     Public Sub New(ByVal Mode As Mode, ByVal What As Integer)
         ' This call is required by the designer.
         ' Add any initialization after the InitializeComponent() call.
-        globalmode = Mode
+        formMode = Mode
         InitializeComponent()
         Select Case Mode
             Case Mode.NewRow

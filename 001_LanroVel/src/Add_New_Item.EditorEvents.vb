@@ -277,13 +277,13 @@ Partial Public Class Add_New_Item
     Private Sub PictureEdit1_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureEdit1.MouseDown
         If e.Button = MouseButtons.Left Then
             ' The popup menu is read through the non-public "Menu" property of PictureEdit. If
-            ' that property is not found, pi is Nothing and GetValue throws.
-            Dim pi As System.Reflection.PropertyInfo = GetType(DevExpress.XtraEditors.PictureEdit).GetProperty("Menu", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
-            Dim menu As DevExpress.Utils.Menu.DXPopupMenu = TryCast(pi.GetValue(PictureEdit1, Nothing), DevExpress.Utils.Menu.DXPopupMenu)
+            ' that property is not found, menuProperty is Nothing and GetValue throws.
+            Dim menuProperty As System.Reflection.PropertyInfo = GetType(DevExpress.XtraEditors.PictureEdit).GetProperty("Menu", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
+            Dim menu As DevExpress.Utils.Menu.DXPopupMenu = TryCast(menuProperty.GetValue(PictureEdit1, Nothing), DevExpress.Utils.Menu.DXPopupMenu)
             ' e.X and e.Y are relative to PictureEdit1, so the menu opens at the click point
             ' inside the control.
-            Dim pp As New Point(e.X, e.Y)
-            DevExpress.Utils.Menu.MenuManagerHelper.ShowMenu(menu, PictureEdit1.LookAndFeel, PictureEdit1.MenuManager, PictureEdit1, pp)
+            Dim clickPoint As New Point(e.X, e.Y)
+            DevExpress.Utils.Menu.MenuManagerHelper.ShowMenu(menu, PictureEdit1.LookAndFeel, PictureEdit1.MenuManager, PictureEdit1, clickPoint)
         End If
     End Sub
 

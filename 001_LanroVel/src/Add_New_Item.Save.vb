@@ -45,20 +45,19 @@ Partial Public Class Add_New_Item
             SetCurrentRowValueViaBinding(ItemBindingSource, "Image", arrImage2)
 
         Else
-            Dim pic2 As Image
-            pic2 = PictureEdit1.Image
+            Dim chosenImage As Image
+            chosenImage = PictureEdit1.Image
             Dim memoryStream As New System.IO.MemoryStream()
-            pic2.Save(memoryStream, ImageFormat.Png)
+            chosenImage.Save(memoryStream, ImageFormat.Png)
             Dim arrImage As Byte() = memoryStream.ToArray()
 
             ' Codes 65 to 90 are 'A' to 'Z'. This checks whether the chosen picture is one of the
             ' default letter icons.
             For x = 65 To 90
-                Dim ms As New System.IO.MemoryStream()
                 Dim path As String = Application.StartupPath & "\\Icons\\" & Convert.ToChar(x) & ".png"
-                Dim pic1 As Image = Image.FromFile(path)
-                Exists = AreSameImage(pic2, pic1)
-                pic1.Dispose()
+                Dim letterIcon As Image = Image.FromFile(path)
+                Exists = AreSameImage(chosenImage, letterIcon)
+                letterIcon.Dispose()
                 If Exists Then
                     Exit For
                 End If
@@ -87,10 +86,10 @@ Partial Public Class Add_New_Item
             ItemTableAdapter.Update(DrateNex_OfficeDataSet.Item)
             ' Edits, and new items with CheckEdit3 unticked, stop here. Only new items with
             ' CheckEdit3 ticked go on to create inventory and ledger rows.
-            If globalmode = Mode.NewRow And CheckEdit3.Checked = False Then
+            If formMode = Mode.NewRow And CheckEdit3.Checked = False Then
                 Me.Close()
                 Exit Sub
-            ElseIf globalmode = Mode.EditRow Then
+            ElseIf formMode = Mode.EditRow Then
                 Me.Close()
                 Exit Sub
             End If
@@ -104,11 +103,11 @@ Partial Public Class Add_New_Item
             Dim db As New NewsDBMLDataContext
             ' The highest id for the company is taken as the item just saved. First() throws if
             ' the company has no items.
-            Dim ccTable = (From i In db.Itemslinqtables Where i.Company_Code = _CompanyCode And i.Company_Code = _CompanyCode Order By i.id Descending).First()
+            Dim lastItem = (From i In db.Itemslinqtables Where i.Company_Code = _CompanyCode And i.Company_Code = _CompanyCode Order By i.id Descending).First()
 
 
             TblInventoryBindingSource.AddNew()
-            SetCurrentRowValueViaBinding(TblInventoryBindingSource, "Item", ccTable.id)
+            SetCurrentRowValueViaBinding(TblInventoryBindingSource, "Item", lastItem.id)
             SetCurrentRowValueViaBinding(TblInventoryBindingSource, "Warn Quantity", Val(TextEdit5.Text))
             SetCurrentRowValueViaBinding(TblInventoryBindingSource, "ReOrder Quantity", Val(TextEdit6.Text))
             SetCurrentRowValueViaBinding(TblInventoryBindingSource, "Notify", CheckEdit4.EditValue)
@@ -126,7 +125,7 @@ Partial Public Class Add_New_Item
             Validate()
             TblInventoryBindingSource.EndEdit()
             TblInventoryTableAdapter.Update(DrateNex_OfficeDataSet.tblInventory)
-            SaveLedgerByLINQ(ccTable.id)
+            SaveLedgerByLINQ(lastItem.id)
             Me.Close()
         Catch ex As Exception
             ' The form closes before the error is shown.
@@ -162,7 +161,7 @@ Partial Public Class Add_New_Item
         End Using
     End Sub
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        If globalmode = Mode.NewRow Then
+        If formMode = Mode.NewRow Then
             Dim GetMsg As String = ""
             Dim Result As Boolean = True
             Dim db As New DataClasses1DataContext
@@ -190,7 +189,7 @@ Partial Public Class Add_New_Item
                 Msg(GetMsg)
                 Return
             End If
-        ElseIf globalmode = Mode.EditRow Then
+        ElseIf formMode = Mode.EditRow Then
             Dim GetMsg As String = ""
             Dim Result As Boolean = True
             Dim db As New DataClasses1DataContext

@@ -82,6 +82,6 @@ Partial Public Class Add_New_Item
     ''' Dim at class scope makes this field Private, so only members of Add_New_Item can read or set
     ''' it.
     ''' </summary>
-    Dim globalmode As Mode
+    Dim formMode As Mode
 
 End Class

@@ -1,8 +1,8 @@
 Public Class NewCompany
-    Dim def As Mode = Nothing
+    Dim formMode As Mode = Nothing
 
     Public Sub New(ByVal Mode As Mode)
-        def = Mode
+        formMode = Mode
         ' This call is required by the designer.
         InitializeComponent()
 
