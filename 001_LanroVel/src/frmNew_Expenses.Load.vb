@@ -31,10 +31,10 @@ Partial Public Class frmNew_Expenses
         ' and layout.
         GridMajorProperty(Me.GridLookUpEdit1View, True, GridDesign.Advanced, True)
         GridMajorProperty(Me.GridView1, True, GridDesign.SimpleWithHeader, True)
-        ' Task.Run runs lq on a thread-pool thread, so any control lq touches has to be reached
-        ' through Invoke or BeginInvoke. Nothing waits on t, so the form shows before lq finishes,
-        ' and an exception thrown inside lq never reaches this handler.
-        Dim t As System.Threading.Tasks.Task = System.Threading.Tasks.Task.Run(New System.Action(AddressOf lq))
+        ' Task.Run runs LoadLookups on a thread-pool thread, so any control LoadLookups touches has to be reached
+        ' through Invoke or BeginInvoke. Nothing waits on t, so the form shows before LoadLookups finishes,
+        ' and an exception thrown inside LoadLookups never reaches this handler.
+        Dim t As System.Threading.Tasks.Task = System.Threading.Tasks.Task.Run(New System.Action(AddressOf LoadLookups))
 
     End Sub
 

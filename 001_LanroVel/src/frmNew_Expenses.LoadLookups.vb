@@ -5,7 +5,7 @@ Partial Public Class frmNew_Expenses
     ''' Background loader started by Load. On the UI thread it fills the business and bank
     ''' look-ups (SqlDataSource2 and SqlDataSource3) for the current company.
     ''' </summary>
-    Private Sub lq()
+    Private Sub LoadLookups()
         Invoke(Sub()
                    For Each Source As DevExpress.DataAccess.Sql.SqlDataSource In {SqlDataSource2, SqlDataSource3}
                        Source.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString

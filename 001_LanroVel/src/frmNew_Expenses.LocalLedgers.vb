@@ -11,12 +11,12 @@ Partial Public Class frmNew_Expenses
         If LookUpEdit1.Text = "" Then Exit Sub
         ' The newest row for this account and company, by highest id, supplies the opening figure.
         ' With no earlier row, nothing is posted.
-        Dim item = (From i In dbx.Bank_Balance_Ledgers Where i.identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-        If item Is Nothing Then
+        Dim last = (From i In dbx.Bank_Balance_Ledgers Where i.identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        If last Is Nothing Then
             Exit Sub
         Else
-            Dim VBi As New Bank_Balance_Ledger
-            With VBi
+            Dim entry As New Bank_Balance_Ledger
+            With entry
                 .Date = DateDateEdit.DateTime
                 .Type = "Expenses"
                 .note = AmountSpinEdit.Text.ToString & " Rupees paid"
@@ -25,20 +25,20 @@ Partial Public Class frmNew_Expenses
                 .identy = Val(LookUpEdit1.EditValue)
                 .Credit = Val(AmountSpinEdit.EditValue)
                 ' The credit is added to the last closing balance, for example 1000 + 200 = 1200.
-                .Closing_Balance = System.Convert.ToDouble(item.Closing_Balance) + Val(AmountSpinEdit.EditValue)
+                .Closing_Balance = System.Convert.ToDouble(last.Closing_Balance) + Val(AmountSpinEdit.EditValue)
 
             End With
 
-            dbx.Bank_Balance_Ledgers.InsertOnSubmit(VBi)
+            dbx.Bank_Balance_Ledgers.InsertOnSubmit(entry)
             ' Each row is committed on its own, so the first row stays saved even if the second
             ' insert fails.
             dbx.SubmitChanges()
 
             ' The extra debit row is written only when the box is ticked.
             If CheckEdit1.Checked = True Then
-                Dim firstRow = VBi
-                VBi = New Bank_Balance_Ledger
-                With VBi
+                Dim firstRow = entry
+                entry = New Bank_Balance_Ledger
+                With entry
                     .Date = DateDateEdit.DateTime
                     .Type = "Expenses"
                     .note = AmountSpinEdit.Text.ToString & " Rupees paid + debited also"
@@ -51,7 +51,7 @@ Partial Public Class frmNew_Expenses
 
                 End With
 
-                dbx.Bank_Balance_Ledgers.InsertOnSubmit(VBi)
+                dbx.Bank_Balance_Ledgers.InsertOnSubmit(entry)
                 dbx.SubmitChanges()
             End If
 
@@ -63,12 +63,12 @@ Partial Public Class frmNew_Expenses
         Dim dbx As New DataClasses1DataContext
 
         ' Val turns non-numeric text into 0, so the lookup then looks for account 0.
-        Dim item = (From i In dbx.Business_Balance_Ledgers Where i.Identy = Val(TextEdit1.Text) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-        If item Is Nothing Then
+        Dim last = (From i In dbx.Business_Balance_Ledgers Where i.Identy = Val(TextEdit1.Text) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        If last Is Nothing Then
             Exit Sub
         Else
-            Dim VBi As New Business_Balance_Ledger
-            With VBi
+            Dim entry As New Business_Balance_Ledger
+            With entry
                 .Date = DateDateEdit.DateTime
                 .Type = "Expenses"
                 .Note = AmountSpinEdit.Text.ToString & " Rupees paid"
@@ -76,17 +76,17 @@ Partial Public Class frmNew_Expenses
                 .Company_Code = _CompanyCode
                 .Identy = Val(TextEdit1.Text)
                 .Credit = Val(AmountSpinEdit.EditValue)
-                .Closing_Balance = System.Convert.ToDouble(item.Closing_Balance) + Val(AmountSpinEdit.EditValue)
+                .Closing_Balance = System.Convert.ToDouble(last.Closing_Balance) + Val(AmountSpinEdit.EditValue)
 
             End With
 
-            dbx.Business_Balance_Ledgers.InsertOnSubmit(VBi)
+            dbx.Business_Balance_Ledgers.InsertOnSubmit(entry)
             dbx.SubmitChanges()
 
             If CheckEdit1.Checked = True Then
-                Dim firstRow = VBi
-                VBi = New Business_Balance_Ledger
-                With VBi
+                Dim firstRow = entry
+                entry = New Business_Balance_Ledger
+                With entry
                     .Date = DateDateEdit.DateTime
                     .Type = "Expenses"
                     .Note = AmountSpinEdit.Text.ToString & " Rupees paid + debited also"
@@ -98,7 +98,7 @@ Partial Public Class frmNew_Expenses
 
                 End With
 
-                dbx.Business_Balance_Ledgers.InsertOnSubmit(VBi)
+                dbx.Business_Balance_Ledgers.InsertOnSubmit(entry)
                 dbx.SubmitChanges()
             End If
 

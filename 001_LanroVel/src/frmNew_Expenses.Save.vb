@@ -6,7 +6,7 @@ Partial Public Class frmNew_Expenses
 
     Private characters As New System.Text.StringBuilder()
     Private numbers As New System.Text.StringBuilder()
-    Private s As New System.Text.StringBuilder()
+    Private zeroMask As New System.Text.StringBuilder()
     Dim Invoice_ID As Integer = 0
 
     Public Sub New(Action As String)
@@ -39,18 +39,18 @@ Partial Public Class frmNew_Expenses
         SetCurrentRowValueViaBinding(TblExpensesBindingSource, "Expense ID", GETCODE())
     End Sub
     Public Function GETCODE()
-        Dim n As String
+        Dim newCode As String
         Dim idnew As Integer
         For i = 1 To _InvoiceLength
-            s.Append("0")
+            zeroMask.Append("0")
         Next
         ' Needs the company row filled in the constructor, which happens before this is called.
         idnew = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Expense Last"))
         SetCurrentRowValueViaBinding(CompanyBindingSource, "New Expense Last", idnew + 1)
         ' Zero padding follows _InvoiceLength. Example: prefix "EX", length 5, last 41 gives
         ' "EX00042".
-        n = _NewExpensePrefix + String.Format("{0:" + s.ToString() + "}", idnew + 1)
-        Return n
+        newCode = _NewExpensePrefix + String.Format("{0:" + zeroMask.ToString() + "}", idnew + 1)
+        Return newCode
     End Function
 
     Private Sub CheckEdit1_MouseHover(sender As Object, e As EventArgs) Handles CheckEdit1.MouseHover
@@ -63,8 +63,8 @@ Partial Public Class frmNew_Expenses
         ' A supplier with no earlier ledger row gets no entry, because there is no balance to
         ' carry forward.
         If last Is Nothing Then : Return : End If
-        Dim j As New Business_Balance_Ledger
-        With j
+        Dim entry As New Business_Balance_Ledger
+        With entry
             .Date = CDate(Me.DateDateEdit.DateTime)
             .Type = "Expenses"
             .Note = AmountSpinEdit.Text.ToString + " Rupees paid and now debited"
@@ -76,7 +76,7 @@ Partial Public Class frmNew_Expenses
             ' 5000 minus 1200 gives 3800.
             .Closing_Balance = Convert.ToDouble(last.Closing_Balance) + Val(-AmountSpinEdit.EditValue)
         End With
-        db.Business_Balance_Ledgers.InsertOnSubmit(j)
+        db.Business_Balance_Ledgers.InsertOnSubmit(entry)
         db.SubmitChanges()
     End Sub
     Public Sub BankLedgerForPurchase()
@@ -85,8 +85,8 @@ Partial Public Class frmNew_Expenses
         If LookUpEdit1.Text = "" Then : Return : End If
         Dim last = (From i In db.Bank_Balance_Ledgers Where i.identy = LookUpEdit1.EditValue And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
         If last Is Nothing Then : Return : End If
-        Dim j As New Bank_Balance_Ledger
-        With j
+        Dim entry As New Bank_Balance_Ledger
+        With entry
             .Date = CDate(Me.DateDateEdit.DateTime)
             .Type = "Expenses"
             .note = AmountSpinEdit.Text.ToString + " Rupees paid and now debited"
@@ -98,30 +98,30 @@ Partial Public Class frmNew_Expenses
             .Credit = Val(AmountSpinEdit.EditValue)
             .Closing_Balance = Convert.ToDouble(last.Closing_Balance) + Val(-AmountSpinEdit.EditValue)
         End With
-        db.Bank_Balance_Ledgers.InsertOnSubmit(j)
+        db.Bank_Balance_Ledgers.InsertOnSubmit(entry)
         db.SubmitChanges()
     End Sub
 
 
     Public Sub save(what As String)
         Dim db As NewsDBMLDataContext = New NewsDBMLDataContext
-        Dim k As tblExpense = (From i In db.tblExpenses Where i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        Dim lastExpense As tblExpense = (From i In db.tblExpenses Where i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
         Dim n As Integer
         Dim txt As String
-        ' s is a shared field that the code only appends to, so it is cleared before the zero mask
+        ' zeroMask is a shared field that the code only appends to, so it is cleared before the zero mask
         ' is rebuilt.
-        s.Clear()
+        zeroMask.Clear()
         For n = 1 To _InvoiceLength
-            s.Append("0")
+            zeroMask.Append("0")
         Next
-        If k IsNot Nothing Then
-            txt = k.ExpenseID
+        If lastExpense IsNot Nothing Then
+            txt = lastExpense.ExpenseID
             ' Recomputes the number from the newest stored expense of this company, so the saved
             ' ID follows stored rows, not the counter read when the form opened. Example: prefix
             ' "EX", length 5, stored "EX00041" gives 41, then "EX00042".
             Invoice_ID = txt.Substring(Convert.ToInt32(_NewExpensePrefix.Length))
             SetCurrentRowValueViaBinding(CompanyBindingSource, "New Expense Last", (Invoice_ID.ToString) + 1)
-            SetCurrentRowValueViaBinding(TblExpensesBindingSource, "[Expense ID]", _NewExpensePrefix + String.Format("{0:" + s.ToString() + "}", (Invoice_ID.ToString) + 1))
+            SetCurrentRowValueViaBinding(TblExpensesBindingSource, "[Expense ID]", _NewExpensePrefix + String.Format("{0:" + zeroMask.ToString() + "}", (Invoice_ID.ToString) + 1))
         End If
         SetCurrentRowValueViaBinding(TblExpensesBindingSource, "Type", what)
         SetCurrentRowValueViaBinding(TblExpensesBindingSource, "Company Code", _CompanyCode)
