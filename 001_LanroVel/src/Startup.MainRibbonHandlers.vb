@@ -300,7 +300,7 @@ Partial Public Class Startup
     End Sub
 
     Private Sub BarButtonItem134_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem134.ItemClick
-        FlyoutPanel3.Options.AnchorType = CType(0, DevExpress.Utils.Win.PopupToolWindowAnchor)
+        FlyoutPanel3.Options.AnchorType = DevExpress.Utils.Win.PopupToolWindowAnchor.TopLeft
         FlyoutPanel3.Options.HorzIndent = 65
         FlyoutPanel3.Options.VertIndent = 70
         FlyoutPanel3.Options.AnimationType = DevExpress.Utils.Win.PopupToolWindowAnimation.Slide

@@ -65,7 +65,7 @@ Partial Public Class frmNew_Expenses
         If last Is Nothing Then : Return : End If
         Dim entry As New Business_Balance_Ledger
         With entry
-            .Date = CDate(Me.DateDateEdit.DateTime)
+            .Date = Me.DateDateEdit.DateTime
             .Type = "Expenses"
             .Note = AmountSpinEdit.Text.ToString + " Rupees paid and now debited"
             .Doc_No = GetCurrentRowValueViaBinding(TblExpensesBindingSource, "Expense ID")
@@ -87,7 +87,7 @@ Partial Public Class frmNew_Expenses
         If last Is Nothing Then : Return : End If
         Dim entry As New Bank_Balance_Ledger
         With entry
-            .Date = CDate(Me.DateDateEdit.DateTime)
+            .Date = Me.DateDateEdit.DateTime
             .Type = "Expenses"
             .note = AmountSpinEdit.Text.ToString + " Rupees paid and now debited"
             .Doc_No = GetCurrentRowValueViaBinding(TblExpensesBindingSource, "Expense ID")
@@ -119,7 +119,7 @@ Partial Public Class frmNew_Expenses
             ' Recomputes the number from the newest stored expense of this company, so the saved
             ' ID follows stored rows, not the counter read when the form opened. Example: prefix
             ' "EX", length 5, stored "EX00041" gives 41, then "EX00042".
-            Invoice_ID = txt.Substring(Convert.ToInt32(_NewExpensePrefix.Length))
+            Invoice_ID = txt.Substring(_NewExpensePrefix.Length)
             SetCurrentRowValueViaBinding(CompanyBindingSource, "New Expense Last", (Invoice_ID.ToString) + 1)
             SetCurrentRowValueViaBinding(TblExpensesBindingSource, "[Expense ID]", _NewExpensePrefix + String.Format("{0:" + zeroMask.ToString() + "}", (Invoice_ID.ToString) + 1))
         End If
