@@ -45,8 +45,8 @@ Public Class Form1
         Try
             log("TRY")
             Dim arrArguments() As String = Environment.GetCommandLineArgs
-            Dim string1 As String = Convert.ToString(arrArguments(1).ToString)
-            Dim split As String() = string1.Split("|"c)
+            Dim argument As String = arrArguments(1)
+            Dim split As String() = argument.Split("|"c)
 
             ftp_path = split(0).Replace("?", " ")
             source_path = System.IO.Path.GetTempPath + "\Update.zip"
@@ -92,7 +92,6 @@ Public Class Form1
         Try
             log("try request : ")
 
-            Dim fsize As String
             Dim ftpRequest2 As System.Net.FtpWebRequest = DirectCast(System.Net.FtpWebRequest.Create(ftp_path), System.Net.FtpWebRequest)
 
             ' Logon to the server
@@ -100,8 +99,7 @@ Public Class Form1
             ftpRequest2.Method = "RETR"
 
             remoteStream = ftpRequest2.GetResponse().GetResponseStream
-            fsize = source_path
-            FS = System.IO.File.Create(fsize)
+            FS = System.IO.File.Create(source_path)
             bytesTotal = 1
 
             While bytesTotal >= 1
