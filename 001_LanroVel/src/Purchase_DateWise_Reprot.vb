@@ -71,10 +71,9 @@ Public Class Purchase_DateWise_Reprot
         bbsub_Export_Print.AddItems(New BarItem() {bbig2})
 
 #Region "Page>>OWN CUSTOM GROUP>>Action"
-        Dim asd1 As New Ribbon.RibbonPageGroup("Action")
-        asd1.ShowCaptionButton = False
-        asd1.AllowTextClipping = False
-        Dim actionGroup1 As Ribbon.RibbonPageGroup = asd1
+        Dim actionGroup1 As New Ribbon.RibbonPageGroup("Action")
+        actionGroup1.ShowCaptionButton = False
+        actionGroup1.AllowTextClipping = False
         actionGroup1.ItemLinks.AddRange({bbig_Rpt_Print})
 
 #End Region
@@ -84,20 +83,18 @@ Public Class Purchase_DateWise_Reprot
         bbig_Rfrsh.Id = Startup.RibbonControl1.Manager.GetNewItemId
         bbig_Rfrsh.Caption = "Refresh"
         bbig_Rfrsh.LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
-        Dim asd2 As New Ribbon.RibbonPageGroup("Refresh")
-        asd2.ShowCaptionButton = False
-        asd2.AllowTextClipping = False
-        Dim actionGroup2 As Ribbon.RibbonPageGroup = asd2
+        Dim actionGroup2 As New Ribbon.RibbonPageGroup("Refresh")
+        actionGroup2.ShowCaptionButton = False
+        actionGroup2.AllowTextClipping = False
         actionGroup2.ItemLinks.AddRange({bbig_Rfrsh})
         AddHandler bbig_Rfrsh.ItemClick, AddressOf Refesh_Data
 
 #End Region
 
 #Region "Page>>OWN CUSTOM GROUP>>Export To Excel / All"
-        Dim asd3 As New Ribbon.RibbonPageGroup("Export To Excel")
-        asd3.ShowCaptionButton = False
-        asd3.AllowTextClipping = False
-        Dim actionExportGroup3 As Ribbon.RibbonPageGroup = asd3
+        Dim actionExportGroup3 As New Ribbon.RibbonPageGroup("Export To Excel")
+        actionExportGroup3.ShowCaptionButton = False
+        actionExportGroup3.AllowTextClipping = False
         Dim BBTN_Export_Excel As New BarButtonItem()
         With BBTN_Export_Excel
             .Id = Startup.RibbonControl1.Manager.GetNewItemId
@@ -110,29 +107,25 @@ Public Class Purchase_DateWise_Reprot
 #End Region
 
 #Region "Page>>OWN CUSTOM GROUP>>Additional"
-        Dim bsi4 As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort")
+        Dim BCI_Clear_All_Sort As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort")
         ' These keys must match the names given by SetKeyName in InitializeComponent, or the
         ' button gets no glyph.
-        bsi4.Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
-        bsi4.Id = Startup.RibbonControl1.Manager.GetNewItemId
-        Dim BCI_Clear_All_Sort As BarButtonItem = bsi4
+        BCI_Clear_All_Sort.Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
+        BCI_Clear_All_Sort.Id = Startup.RibbonControl1.Manager.GetNewItemId
         AddHandler BCI_Clear_All_Sort.ItemClick, AddressOf BTN_Clr_All_Sort_Filtr_Group
 
-        Dim bsi5 As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Group")
-        bsi5.Glyph = ImageCollection1.Images("GroupItems.png")
-        bsi5.Id = Startup.RibbonControl1.Manager.GetNewItemId
-        Dim BCI_ClearGroup As BarButtonItem = bsi5
+        Dim BCI_ClearGroup As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Group")
+        BCI_ClearGroup.Glyph = ImageCollection1.Images("GroupItems.png")
+        BCI_ClearGroup.Id = Startup.RibbonControl1.Manager.GetNewItemId
         AddHandler BCI_ClearGroup.ItemClick, AddressOf Btn_Clr_Grp
 
-        Dim bsi6 As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Filter")
-        bsi6.Glyph = ImageCollection1.Images("FilterClear.png")
-        bsi6.Id = Startup.RibbonControl1.Manager.GetNewItemId
-        Dim BCI_Clear_Filter As BarButtonItem = bsi6
+        Dim BCI_Clear_Filter As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Filter")
+        BCI_Clear_Filter.Glyph = ImageCollection1.Images("FilterClear.png")
+        BCI_Clear_Filter.Id = Startup.RibbonControl1.Manager.GetNewItemId
         AddHandler BCI_Clear_Filter.ItemClick, AddressOf BTN_Clr_Filtr
-        Dim asd4 As New Ribbon.RibbonPageGroup("Additional")
-        asd4.ShowCaptionButton = False
-        asd4.AllowTextClipping = False
-        Dim actionGroup4 As Ribbon.RibbonPageGroup = asd4
+        Dim actionGroup4 As New Ribbon.RibbonPageGroup("Additional")
+        actionGroup4.ShowCaptionButton = False
+        actionGroup4.AllowTextClipping = False
         actionGroup4.ItemLinks.AddRange({BCI_ClearGroup, BCI_Clear_All_Sort, BCI_Clear_Filter})
 
 #End Region
@@ -188,10 +181,9 @@ Public Class Purchase_DateWise_Reprot
                                                        GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.False
                                                    End If
                                                End Sub
-        Dim asd5 As New Ribbon.RibbonPageGroup("View")
-        asd5.ShowCaptionButton = False
-        asd5.AllowTextClipping = False
-        Dim actionGroup5 As Ribbon.RibbonPageGroup = asd5
+        Dim actionGroup5 As New Ribbon.RibbonPageGroup("View")
+        actionGroup5.ShowCaptionButton = False
+        actionGroup5.AllowTextClipping = False
         ' The View group shows the boxes in this order: footer, fixed group, smooth scrolling.
         actionGroup5.ItemLinks.AddRange({bei3, bei2, bei4})
 
@@ -225,12 +217,11 @@ Public Class Purchase_DateWise_Reprot
         bsi63.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         bsi64.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
 
-        Dim asd6 As New Ribbon.RibbonPageGroup("Notify")
+        Dim actionGroup6 As New Ribbon.RibbonPageGroup("Notify")
         ' Only the Notify group shows a caption button. Its click opens the mail and SMS settings
         ' popup.
-        asd6.ShowCaptionButton = True
-        asd6.AllowTextClipping = False
-        Dim actionGroup6 As Ribbon.RibbonPageGroup = asd6
+        actionGroup6.ShowCaptionButton = True
+        actionGroup6.AllowTextClipping = False
         AddHandler actionGroup6.CaptionButtonClick, AddressOf RibbonPageGroup1_CaptionButtonClick
         bsi62.AddItems(New BarItem() {bsi64})
         actionGroup6.ItemLinks.AddRange({bsi62})
@@ -240,7 +231,7 @@ Public Class Purchase_DateWise_Reprot
 
         ' Groups appear in this order, not the order they were built in: Action, Refresh, Export,
         ' View, Additional, Notify.
-        OwnRibbonPage.Groups.AddRange(New Ribbon.RibbonPageGroup() {asd1, asd2, asd3, asd5, asd4, actionGroup6})
+        OwnRibbonPage.Groups.AddRange(New Ribbon.RibbonPageGroup() {actionGroup1, actionGroup2, actionExportGroup3, actionGroup5, actionGroup4, actionGroup6})
 #End Region
 
         ' The category is added only after its page and groups are complete.

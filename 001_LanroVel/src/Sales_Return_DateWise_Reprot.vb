@@ -25,13 +25,11 @@ Public Class Sales_Return_DateWise_Reprot
     ''' </summary>
     Public Sub CreateOwnPage(CategoryCaptionAndName() As String, ByVal CategoryColor As Color, PageCaptionAndName() As String)
         HideAllHeader()
-        Dim rpcc As RibbonPageCategory = New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True)
-        rpcc.AutoStretchPageHeaders = True
-        rpcc.Name = CategoryCaptionAndName(1)
-        Dim Rpc As RibbonPageCategory = rpcc
-        Dim rpcp As RibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
-        rpcp.Name = PageCaptionAndName(1)
-        Dim Rp As RibbonPage = rpcp
+        Dim Rpc As RibbonPageCategory = New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True)
+        Rpc.AutoStretchPageHeaders = True
+        Rpc.Name = CategoryCaptionAndName(1)
+        Dim Rp As RibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
+        Rp.Name = PageCaptionAndName(1)
         ' Looks through the ribbon's categories for one whose Name matches this screen's category,
         ' and removes the category and page.
         For Each pageCategory As RibbonPageCategory In CType(Startup.RibbonControl1.TotalPageCategory.Collection, CollectionBase)

@@ -11,12 +11,10 @@ Public Class inventory_Report
             Dim ReportOnFlyCategory As RibbonPageCategory = New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True)
             ReportOnFlyCategory.AutoStretchPageHeaders = True
             ReportOnFlyCategory.Name = CategoryCaptionAndName(1)
-            Dim Cat1 As RibbonPageCategory = ReportOnFlyCategory
-            Dim pg As RibbonPage = New RibbonPage(PageCaptionAndName(0))
-            pg.Name = PageCaptionAndName(1)
-            Dim ReportOnFly As RibbonPage = pg
+            Dim ReportOnFly As RibbonPage = New RibbonPage(PageCaptionAndName(0))
+            ReportOnFly.Name = PageCaptionAndName(1)
             For Each category As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-                If category.Name = Cat1.Name Then
+                If category.Name = ReportOnFlyCategory.Name Then
                     Startup.RibbonControl1.PageCategories.Remove(category)
                     Startup.RibbonControl1.Pages.Remove(ReportOnFly)
                     Exit For
@@ -24,7 +22,7 @@ Public Class inventory_Report
                 End If
             Next
 
-            Cat1.Pages.Add(ReportOnFly)
+            ReportOnFlyCategory.Pages.Add(ReportOnFly)
             Dim DesignReport As BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
             DesignReport.Caption = "Report"
             ' Ids come from the shared ribbon manager so they do not clash with items on other
@@ -173,7 +171,7 @@ Public Class inventory_Report
         Try
             ' With no rows the export does nothing and shows no message.
             If GridView1.RowCount > 0 Then
-                Dim title As String = "ExportToInventoryRpt"
+                Dim fileDefaultName As String = "ExportToInventoryRpt"
                 SaveFileDialog1.Filter = "Excel File|*.xls"
                 SaveFileDialog1.Title = "ExportToInventoryRpt"
                 ' The 12-hour "hh" has no AM/PM marker, so exports made twelve hours apart at the
