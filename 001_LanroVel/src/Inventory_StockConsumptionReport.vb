@@ -12,22 +12,20 @@ Public Class Inventory_StockConsumptionReport
         HideAllHeader()
 
         ' Both arrays need at least two entries: index 0 is the caption and index 1 is the name.
-        Dim CreateNewPage As New RibbonPageCategory(CategoryCaptionAndName(0) _
+        Dim pageCategory As New RibbonPageCategory(CategoryCaptionAndName(0) _
                                                     , CategoryColor _
                                                     , True)
 
-        CreateNewPage.AutoStretchPageHeaders = True
-        CreateNewPage.Name = CategoryCaptionAndName(1)
-        Dim rpcq As RibbonPageCategory = CreateNewPage
-        Dim aaw As New RibbonPage(PageCaptionAndName(0))
+        pageCategory.AutoStretchPageHeaders = True
+        pageCategory.Name = CategoryCaptionAndName(1)
+        Dim page As New RibbonPage(PageCaptionAndName(0))
 
-        aaw.Name = PageCaptionAndName(1)
+        page.Name = PageCaptionAndName(1)
 
-        Dim rbcd As RibbonPage = aaw
         For Each dExist As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If dExist.Name = rpcq.Name Then
+            If dExist.Name = pageCategory.Name Then
                 Startup.RibbonControl1.PageCategories.Remove(dExist)
-                Startup.RibbonControl1.Pages.Remove(rbcd)
+                Startup.RibbonControl1.Pages.Remove(page)
                 Exit For
 
             End If
@@ -35,7 +33,7 @@ Public Class Inventory_StockConsumptionReport
 
         'Creating Category
 
-        rpcq.Pages.Add(rbcd)
+        pageCategory.Pages.Add(page)
 
         'Adding New Item
 
@@ -158,11 +156,11 @@ Public Class Inventory_StockConsumptionReport
             }
 
         End With
-        Dim bsx As BarEditItem = OtherEditItem
+        Dim fixedGroupItem As BarEditItem = OtherEditItem
         ' A transparent back colour lets the check boxes take the ribbon's background.
-        bsx.Edit.Appearance.BackColor = System.Drawing.Color.Transparent
-        AddHandler bsx.Edit.EditValueChanged, Sub()
-                                                  If bsx.EditValue = False Then
+        fixedGroupItem.Edit.Appearance.BackColor = System.Drawing.Color.Transparent
+        AddHandler fixedGroupItem.Edit.EditValueChanged, Sub()
+                                                  If fixedGroupItem.EditValue = False Then
                                                       GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                   Else
                                                       GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -180,13 +178,13 @@ Public Class Inventory_StockConsumptionReport
                 .AllowFocused = False
             }
         End With
-        Dim bsy As BarEditItem = OtherEditItem
-        bsy.Edit.Appearance.BackColor = System.Drawing.Color.Transparent
-        AddHandler bsy.Edit.EditValueChanged, Sub()
+        Dim footerItem As BarEditItem = OtherEditItem
+        footerItem.Edit.Appearance.BackColor = System.Drawing.Color.Transparent
+        AddHandler footerItem.Edit.EditValueChanged, Sub()
                                                   ' The check value is the inverse of ShowFooter. The
                                                   ' item starts False to match the designer, which has
                                                   ' the footer shown.
-                                                  If bsy.EditValue = False Then
+                                                  If footerItem.EditValue = False Then
                                                       GridView1.OptionsView.ShowFooter = True
                                                   Else
                                                       GridView1.OptionsView.ShowFooter = False
@@ -200,10 +198,10 @@ Public Class Inventory_StockConsumptionReport
             .Id = Startup.RibbonControl1.Manager.GetNewItemId
             .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Near, .Caption = "Smooth Scrolling", .AllowFocused = False}
         End With
-        Dim bsz As BarEditItem = OtherEditItem
-        bsz.Edit.Appearance.BackColor = System.Drawing.Color.Transparent
-        AddHandler bsz.Edit.EditValueChanged, Sub()
-                                                  If bsz.EditValue = False Then
+        Dim smoothScrollItem As BarEditItem = OtherEditItem
+        smoothScrollItem.Edit.Appearance.BackColor = System.Drawing.Color.Transparent
+        AddHandler smoothScrollItem.Edit.EditValueChanged, Sub()
+                                                  If smoothScrollItem.EditValue = False Then
                                                       GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True
                                                   Else
                                                       GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.False
@@ -215,12 +213,12 @@ Public Class Inventory_StockConsumptionReport
             .ShowCaptionButton = False
             .AllowTextClipping = False
         End With
-        ViewGroup.ItemLinks.AddRange(New BarItem() {bsy, bsx, bsz})
+        ViewGroup.ItemLinks.AddRange(New BarItem() {footerItem, fixedGroupItem, smoothScrollItem})
         ' The order of this array is the left-to-right order of the groups on the page.
-        rbcd.Groups.AddRange(New RibbonPageGroup() {Report_Group, Refresh_Group, Export_Group, ViewGroup, OtherGroup})
+        page.Groups.AddRange(New RibbonPageGroup() {Report_Group, Refresh_Group, Export_Group, ViewGroup, OtherGroup})
         ' The category is added to the ribbon only after all its groups are filled.
-        Startup.RibbonControl1.PageCategories.Add(rpcq)
-        Startup.RibbonControl1.SelectedPage = rbcd
+        Startup.RibbonControl1.PageCategories.Add(pageCategory)
+        Startup.RibbonControl1.SelectedPage = page
 
     End Sub
     Private Sub ExporttoItem()
@@ -259,8 +257,8 @@ Public Class Inventory_StockConsumptionReport
             ' Failures are shown to the user and appended to Setting\log.txt under the startup
             ' folder.
             MessageBox.Show(ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Dim elf As String = Application.StartupPath & "\\Setting\\" & "log.txt"
-            File.AppendAllText(elf, Environment.NewLine & "EXPORT TO STOCK CONSUMPTION " & Environment.NewLine & ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "EXPORT TO STOCK CONSUMPTION " & Environment.NewLine & ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
     End Sub
@@ -313,15 +311,15 @@ Public Class Inventory_StockConsumptionReport
                                     Catch exLoad As Exception
                                         StopAnimation()
                                         MessageBox.Show(exLoad.Message, "Stock Consumption Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                        Dim elfLoad As String = Application.StartupPath & "\\Setting\\" & "log.txt"
-                                        File.AppendAllText(elfLoad, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT LOAD" & Environment.NewLine & exLoad.ToString())
+                                        Dim logFile As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+                                        File.AppendAllText(logFile, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT LOAD" & Environment.NewLine & exLoad.ToString())
                                     End Try
                                 End Sub)
 
                      End Sub)
         Catch ex As Exception
-            Dim elf As String = Application.StartupPath & "\\Setting\\" & "log.txt"
-            File.AppendAllText(elf, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT LOAD" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT LOAD" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
 
@@ -331,29 +329,29 @@ Public Class Inventory_StockConsumptionReport
         Try
 
             refresh()
-            Dim gfsss As New GridFormatRule()
-            Dim Condition1Sss As New FormatConditionRuleExpression()
-            gfsss.Column = Me.colClosingStock
-            Condition1Sss.PredefinedName = "Red Bold Text"
+            Dim negativeRule As New GridFormatRule()
+            Dim negativeCondition As New FormatConditionRuleExpression()
+            negativeRule.Column = Me.colClosingStock
+            negativeCondition.PredefinedName = "Red Bold Text"
             ' These rules compare against 0, so a closing stock of exactly 0 gets neither red nor
             ' green.
-            Condition1Sss.Expression = "[ClosingStock] < 0"
+            negativeCondition.Expression = "[ClosingStock] < 0"
 
-            gfsss.Rule = Condition1Sss
-            Me.GridView1.FormatRules.Add(gfsss)
-            Dim gfssa As New GridFormatRule()
-            Dim Condition1SA As New FormatConditionRuleExpression()
-            gfssa.Column = Me.colClosingStock
-            Condition1SA.PredefinedName = "Green Bold Text"
-            Condition1SA.Expression = "[ClosingStock] > 0"
+            negativeRule.Rule = negativeCondition
+            Me.GridView1.FormatRules.Add(negativeRule)
+            Dim positiveRule As New GridFormatRule()
+            Dim positiveCondition As New FormatConditionRuleExpression()
+            positiveRule.Column = Me.colClosingStock
+            positiveCondition.PredefinedName = "Green Bold Text"
+            positiveCondition.Expression = "[ClosingStock] > 0"
 
-            gfssa.Rule = Condition1SA
-            Me.GridView1.FormatRules.Add(gfssa)
+            positiveRule.Rule = positiveCondition
+            Me.GridView1.FormatRules.Add(positiveRule)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Stock Consumption Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Dim elf As String = Application.StartupPath & "\\Setting\\" & "log.txt"
-            File.AppendAllText(elf, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT SEARCH" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\" & "log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "INVENTORY STOCK CONSUMPTION REPORT SEARCH" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
     End Sub

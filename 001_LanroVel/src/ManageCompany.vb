@@ -23,41 +23,41 @@ Public Class ManageCompany
     ''' so one rename affects all three lists.
     ''' </summary>
     Private Sub ApplyingNavBars()
-        Dim gid As NavBarGroup = NavBarControl1.Groups.Add
-        gid.Caption = "Group"
-        gid.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
+        Dim groupingGroup As NavBarGroup = NavBarControl1.Groups.Add
+        groupingGroup.Caption = "Group"
+        groupingGroup.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
 
-        Dim gia As NavBarGroup = NavBarControl1.Groups.Add()
-        gia.Caption = "Sort (A-Z)"
-        gia.LargeImage = SharedImageCollection1.ImageSource.Images("SortUp.png")
+        Dim sortAscGroup As NavBarGroup = NavBarControl1.Groups.Add()
+        sortAscGroup.Caption = "Sort (A-Z)"
+        sortAscGroup.LargeImage = SharedImageCollection1.ImageSource.Images("SortUp.png")
 
-        Dim giz As NavBarGroup = NavBarControl1.Groups.Add()
-        giz.Caption = "Sort (Z-A)"
-        giz.LargeImage = SharedImageCollection1.ImageSource.Images("SortDown.png")
+        Dim sortDescGroup As NavBarGroup = NavBarControl1.Groups.Add()
+        sortDescGroup.Caption = "Sort (Z-A)"
+        sortDescGroup.LargeImage = SharedImageCollection1.ImageSource.Images("SortDown.png")
 
         ' Captions must stay equal to the FieldName. NavBarControl1_LinkClicked looks the column
         ' up by the link caption.
         For Each cl As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
             ' Adding a nav. bar item
-            Dim haha As NavBarItem = NavBarControl1.Items.Add()
-            haha.Caption = cl.FieldName
+            Dim columnItem As NavBarItem = NavBarControl1.Items.Add()
+            columnItem.Caption = cl.FieldName
             ' The column type is compared as a type-name string. Only DateTime columns get the
             ' time glyph.
             If cl.ColumnType.ToString = "System.DateTime" Then
-                haha.SmallImage = SharedImageCollection1.ImageSource.Images("Time_16x16")
+                columnItem.SmallImage = SharedImageCollection1.ImageSource.Images("Time_16x16")
             End If
             Select Case cl.FieldName.ToLower
                 Case "id", "company code"
                 Case Else
-                    Dim ILnkGC As DevExpress.XtraNavBar.NavBarItemLink = gia.ItemLinks.Add(haha)
-                    Dim lnkGC As DevExpress.XtraNavBar.NavBarItemLink = giz.ItemLinks.Add(haha)
+                    Dim ILnkGC As DevExpress.XtraNavBar.NavBarItemLink = sortAscGroup.ItemLinks.Add(columnItem)
+                    Dim lnkGC As DevExpress.XtraNavBar.NavBarItemLink = sortDescGroup.ItemLinks.Add(columnItem)
 
-                    Dim lnkGI As DevExpress.XtraNavBar.NavBarItemLink = gid.ItemLinks.Add(haha)
+                    Dim lnkGI As DevExpress.XtraNavBar.NavBarItemLink = groupingGroup.ItemLinks.Add(columnItem)
             End Select
         Next
-        NavBarControl1.Groups.Add(gid)
-        NavBarControl1.Groups.Add(gia)
-        NavBarControl1.Groups.Add(giz)
+        NavBarControl1.Groups.Add(groupingGroup)
+        NavBarControl1.Groups.Add(sortAscGroup)
+        NavBarControl1.Groups.Add(sortDescGroup)
     End Sub
     ''' <summary>
     ''' The provider prefix is put in front of the stored settings string on every call, so the
@@ -95,7 +95,6 @@ Public Class ManageCompany
                                       Dim rig As RibbonPageGroup
                                       Dim res As RibbonPageGroup
                                       Dim rex As RibbonPageGroup
-                                      Dim rriuy As DevExpress.Utils.SharedImageCollection
                                       Dim bePixel As BarEditItem
                                       Dim beFixGroup As BarEditItem
                                       Dim beFooter As BarEditItem
@@ -126,18 +125,16 @@ Public Class ManageCompany
                                           .Text = "Sort"
                                       End With
 
-                                      rriuy = SharedImageCollection1
-
                                       ' Images are taken by index, so their glyphs depend on the
                                       ' SetKeyName order in the designer: 10 GroupItems.png, 1
                                       ' QuickSearchToRecipient.png, 5 GroupInkTools.png, 0
                                       ' NewGrooveContact.png. Reordering the collection changes
                                       ' the button glyphs.
-                                      Dim bigimage2 = GlobalModule.RBBL(rriuy.ImageSource.Images(10), 12, 200, 200)
-                                      Dim bigimage3 = GlobalModule.RBBL(rriuy.ImageSource.Images(10), 0, 200, 200)
-                                      Dim bigimage4 = GlobalModule.RBBL(rriuy.ImageSource.Images(1), 12, 200, 200)
-                                      Dim bigimage5 = GlobalModule.RBBL(rriuy.ImageSource.Images(5), 5, 200, 200)
-                                      Dim bigimage6 = GlobalModule.RBBL(rriuy.ImageSource.Images(0), 20, 200, 200)
+                                      Dim bigimage2 = GlobalModule.RBBL(SharedImageCollection1.ImageSource.Images(10), 12, 200, 200)
+                                      Dim bigimage3 = GlobalModule.RBBL(SharedImageCollection1.ImageSource.Images(10), 0, 200, 200)
+                                      Dim bigimage4 = GlobalModule.RBBL(SharedImageCollection1.ImageSource.Images(1), 12, 200, 200)
+                                      Dim bigimage5 = GlobalModule.RBBL(SharedImageCollection1.ImageSource.Images(5), 5, 200, 200)
+                                      Dim bigimage6 = GlobalModule.RBBL(SharedImageCollection1.ImageSource.Images(0), 20, 200, 200)
 
                                       '############################################################
                                       Dim btcn As BarButtonItem = New BarButtonItem
