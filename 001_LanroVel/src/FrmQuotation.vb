@@ -334,12 +334,12 @@ Public Class FrmQuotation
     Public Function Reporting(Mode As Reporting)
         Dim waiting As Boolean = False
         Try
-            Dim active As Integer = 0
+            Dim quotationId As Integer = 0
             ' GetFocusedRowCellValue gives Nothing when no row is focused, and CType turns that
             ' into 0. The check below therefore also covers an empty selection. A DBNull id throws
             ' and ends up in the log.
-            active = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("id")
-            If active > 0 Then
+            quotationId = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("id")
+            If quotationId > 0 Then
                 WaitStart()
                 waiting = True
                 Dim xtraRpt2 As DevExpress.XtraReports.UI.XtraReport
@@ -350,7 +350,7 @@ Public Class FrmQuotation
                     xtraRpt2 = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Quotation_Report.repx", True)
                     ' The filter restricts the report to the one quotation. The id is an Integer,
                     ' so no quoting is needed.
-                    xtraRpt2.FilterString = "id=" & active.ToString
+                    xtraRpt2.FilterString = "id=" & quotationId.ToString
 
                 End If
                 If Mode <> LanroVel.Reporting.QUICKPRINT AndAlso Mode <> LanroVel.Reporting.PRINTSHOW Then
@@ -377,38 +377,38 @@ Public Class FrmQuotation
                         ' The stream is rewound so that the notify form reads the PDF from its
                         ' first byte. The stream is handed over and not disposed here.
                         ms.Seek(0, SeekOrigin.Begin)
-                        Child(New frmsaleinvoicenotify(active, NotifyMode.Email, ms), False)
+                        Child(New frmsaleinvoicenotify(quotationId, NotifyMode.Email, ms), False)
                     Case LanroVel.Reporting.SMS
-                        Child(New frmsaleinvoicenotify(active, NotifyMode.SMS, Nothing), False)
+                        Child(New frmsaleinvoicenotify(quotationId, NotifyMode.SMS, Nothing), False)
                     Case LanroVel.Reporting.CSV
-                        Dim sname As String = LanroVel.Reporting.CSV.ToString
+                        Dim extension As String = LanroVel.Reporting.CSV.ToString
                         ' The suggested file name is today's date in the current culture's short
                         ' format followed by the mode name.
-                        Dim sv = SaveFile(sname, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
+                        Dim sv = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
                         xtraRpt2.ExportToCsv(sv)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                             System.Diagnostics.Process.Start(IO.Path.GetDirectoryName(sv), IO.Path.GetFileName(sv))
                         End If
                     Case LanroVel.Reporting.IMAGE
-                        Dim sname As String = LanroVel.Reporting.IMAGE.ToString
-                        Dim sv = SaveFile(sname, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
+                        Dim extension As String = LanroVel.Reporting.IMAGE.ToString
+                        Dim sv = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
                         xtraRpt2.ExportToImage(sv)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                             System.Diagnostics.Process.Start(IO.Path.GetDirectoryName(sv), IO.Path.GetFileName(sv))
                         End If
                     Case LanroVel.Reporting.PDF
-                        Dim sname As String = LanroVel.Reporting.PDF.ToString
-                        Dim sv = SaveFile(sname, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
+                        Dim extension As String = LanroVel.Reporting.PDF.ToString
+                        Dim sv = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
                         xtraRpt2.ExportToPdf(sv)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                             System.Diagnostics.Process.Start(IO.Path.GetDirectoryName(sv), IO.Path.GetFileName(sv))
                         End If
                     Case LanroVel.Reporting.WEBPAGE
-                        Dim sname As String = LanroVel.Reporting.WEBPAGE.ToString
-                        Dim sv = SaveFile(sname, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
+                        Dim extension As String = LanroVel.Reporting.WEBPAGE.ToString
+                        Dim sv = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
                         xtraRpt2.ExportToHtml(sv)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
@@ -447,18 +447,18 @@ Public Class FrmQuotation
 
 #Region "NavBars"
     Private Sub ApplyingNavBars()
-        Dim grouptodaydue As NavBarGroup = NavBarControl1.Groups.Add
-        With grouptodaydue
+        Dim groupingGroup As NavBarGroup = NavBarControl1.Groups.Add
+        With groupingGroup
             .Caption = "Group"
             .LargeImage = ImageCollection1.Images.Item("GroupLevel.png")
         End With
-        Dim groupa As NavBarGroup = NavBarControl1.Groups.Add
-        With groupa
+        Dim sortAscGroup As NavBarGroup = NavBarControl1.Groups.Add
+        With sortAscGroup
             .Caption = "Sort (A-Z)"
             .LargeImage = ImageCollection1.Images.Item("SortUp.png")
         End With
-        Dim groupz As NavBarGroup = NavBarControl1.Groups.Add
-        With groupz
+        Dim sortDescGroup As NavBarGroup = NavBarControl1.Groups.Add
+        With sortDescGroup
             .Caption = "Sort (Z-A)"
             .LargeImage = ImageCollection1.Images.Item("SortDown.png")
         End With
@@ -477,14 +477,14 @@ Public Class FrmQuotation
                 Case "id", "company code"
                     Continue For
                 Case Else
-                    groupa.ItemLinks.Add(Navitem)
-                    groupz.ItemLinks.Add(Navitem)
-                    grouptodaydue.ItemLinks.Add(Navitem)
+                    sortAscGroup.ItemLinks.Add(Navitem)
+                    sortDescGroup.ItemLinks.Add(Navitem)
+                    groupingGroup.ItemLinks.Add(Navitem)
             End Select
         Next
-        NavBarControl1.Groups.Add(grouptodaydue)
-        NavBarControl1.Groups.Add(groupa)
-        NavBarControl1.Groups.Add(groupz)
+        NavBarControl1.Groups.Add(groupingGroup)
+        NavBarControl1.Groups.Add(sortAscGroup)
+        NavBarControl1.Groups.Add(sortDescGroup)
     End Sub
     Private Sub NavBarControl1_LinkClicked(sender As Object, e As NavBarLinkEventArgs) Handles NavBarControl1.LinkClicked
         ' The active group is matched by its caption text. The captions set in ApplyingNavBars

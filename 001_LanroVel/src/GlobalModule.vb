@@ -337,11 +337,11 @@ Module GlobalModule
         ch.Icon = Startup.Icon
         ch.StartPosition = FormStartPosition.CenterParent
         ch.AutoSize = False
-        Dim F_B_C As String = ch.Text
-        F_B_C = F_B_C.Replace("frm", "")
-        F_B_C = F_B_C.Replace("_", " ")
-        F_B_C = StrConv(F_B_C, VbStrConv.ProperCase)
-        ch.Text = F_B_C
+        Dim formTitle As String = ch.Text
+        formTitle = formTitle.Replace("frm", "")
+        formTitle = formTitle.Replace("_", " ")
+        formTitle = StrConv(formTitle, VbStrConv.ProperCase)
+        ch.Text = formTitle
         ch.Text = "Brasatix Pos And Accounting Software"
         AddHandler ch.Shown, AddressOf shown
         Try

@@ -256,7 +256,7 @@ Public Class MonthlyCustomerTurnovereReport
 
             ' An empty grid exports nothing and shows no message.
             If GridView1.RowCount > 0 Then
-                Dim isCustom As String = "ExportToMonthlyTurnoverRpt"
+                Dim fileDefaultName As String = "ExportToMonthlyTurnoverRpt"
                 ' ExportToXls writes the older XLS format, which matches this extension.
                 Me.SaveFileDialog1.Filter = "Excel File|*.xls"
                 Me.SaveFileDialog1.Title = "ExportToMonthlyTurnoverRpt"

@@ -14,10 +14,10 @@ Public Class New_Bank_Ledger
     End Sub
 
     Public Sub Linq_Management()
-        Dim log = New DataClasses1DataContext()
+        Dim db = New DataClasses1DataContext()
 
         ' The newest row for this bank and company carries the running closing balance.
-        Dim b = (From i In log.Bank_Balance_Ledgers
+        Dim b = (From i In db.Bank_Balance_Ledgers
                  Where i.identy = id And
                        i.Company_Code = _CompanyCode
                  Order By i.id Descending
@@ -40,8 +40,8 @@ Public Class New_Bank_Ledger
             End If
             .Closing_Balance = IIf(ComboBoxEdit1.SelectedIndex = 0, Val(b.Closing_Balance + SpinEdit1.Text), Val(b.Closing_Balance + -SpinEdit1.Text))
         End With
-        log.Bank_Balance_Ledgers.InsertOnSubmit(Ledger1)
-        log.SubmitChanges()
+        db.Bank_Balance_Ledgers.InsertOnSubmit(Ledger1)
+        db.SubmitChanges()
         Me.Close()
 
     End Sub
@@ -68,7 +68,7 @@ Public Class New_Bank_Ledger
                     Exit Sub
                 End Try
 
-                Dim log = New DataClasses1DataContext
+                Dim db = New DataClasses1DataContext
                 Dim Ledger1 = New Bank_Balance_Ledger
                 With Ledger1
                     .Date = Now
@@ -84,8 +84,8 @@ Public Class New_Bank_Ledger
                     End If
                     .Closing_Balance = IIf(ComboBoxEdit1.SelectedIndex = 0, Val(SpinEdit1.Text), Val(-SpinEdit1.Text))
                 End With
-                log.Bank_Balance_Ledgers.InsertOnSubmit(Ledger1)
-                log.SubmitChanges()
+                db.Bank_Balance_Ledgers.InsertOnSubmit(Ledger1)
+                db.SubmitChanges()
                 Me.Close()
             Else
                 Msg("Please Select Bank Name")

@@ -14,10 +14,10 @@ Public Class New_Ledger
     End Sub
 
     Public Sub Linq_Management()
-        Dim log = New DataClasses1DataContext()
+        Dim db = New DataClasses1DataContext()
 
         ' The newest row for this ledger and company carries the running closing balance.
-        Dim b = (From i In log.Business_Balance_Ledgers
+        Dim b = (From i In db.Business_Balance_Ledgers
                     Where i.Identy = id And
                                 i.Company_Code = _CompanyCode
                     Order By i.id Descending
@@ -44,8 +44,8 @@ Public Class New_Ledger
             ' for DR; e.g. 500 with 200 CR gives 700, with 200 DR gives 300.
             .Closing_Balance = IIf(ComboBoxEdit1.SelectedIndex = 0, Val(b.Closing_Balance + SpinEdit1.Text), Val(b.Closing_Balance + -SpinEdit1.Text))
         End With
-        log.Business_Balance_Ledgers.InsertOnSubmit(Ledger1)
-        log.SubmitChanges()
+        db.Business_Balance_Ledgers.InsertOnSubmit(Ledger1)
+        db.SubmitChanges()
         Me.Close()
 
     End Sub
@@ -74,7 +74,7 @@ Public Class New_Ledger
                     Exit Sub
                 End Try
 
-                Dim log = New DataClasses1DataContext
+                Dim db = New DataClasses1DataContext
                 Dim Ledger1 = New Business_Balance_Ledger
                 With Ledger1
                     .Date = Now
@@ -92,8 +92,8 @@ Public Class New_Ledger
                     ' e.g. 1000 DR gives -1000.
                     .Closing_Balance = IIf(ComboBoxEdit1.SelectedIndex = 0, Val(SpinEdit1.Text), Val(-SpinEdit1.Text))
                 End With
-                log.Business_Balance_Ledgers.InsertOnSubmit(Ledger1)
-                log.SubmitChanges()
+                db.Business_Balance_Ledgers.InsertOnSubmit(Ledger1)
+                db.SubmitChanges()
                 Me.Close()
             Else
                 Msg("Please Select Ledger Name")

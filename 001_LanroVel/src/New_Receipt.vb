@@ -63,15 +63,15 @@ Public Class New_Receipt
 
     Function GETCODE()
         Dim Code As String
-        Dim s1 As New System.Text.StringBuilder
+        Dim zeroString As New System.Text.StringBuilder
         ' The mask has _InvoiceLength zeros. With length 4 and a last value of 41, the code is the
         ' prefix followed by "0042".
         For i As Integer = 1 To _InvoiceLength
-            s1.Append("0")
+            zeroString.Append("0")
         Next
-        Dim vv As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last"))
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last", vv + 1)
-        Code = _NewReceiptPrefix & String.Format("{0:" & s1.ToString & "}", vv + 1)
+        Dim lastNumber As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last"))
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last", lastNumber + 1)
+        Code = _NewReceiptPrefix & String.Format("{0:" & zeroString.ToString & "}", lastNumber + 1)
         Return Code
     End Function
     Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit1.CheckedChanged

@@ -312,8 +312,8 @@ Public Class Purchase_CategoryWise_Report
             MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Errors are appended to Setting\log.txt under the startup folder. That folder must
             ' already exist or the logging call throws.
-            Dim MyString1 As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(MyString1, Environment.NewLine & "Export To Purchase " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Export To Purchase " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
     ''' <summary>
@@ -322,11 +322,11 @@ Public Class Purchase_CategoryWise_Report
     ''' </summary>
     Public Function Reporting(ByVal Mode As LanroVel.Reporting) As Object
         Try
-            Dim Text As String = ""
+            Dim groupName As String = ""
             ' With no focused row this is Nothing, which VB treats as equal to "", so that case
             ' also stops at the check.
-            Text = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Group Name")
-            If Text = "" Then
+            groupName = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Group Name")
+            If groupName = "" Then
                 Msg("Please select one row after do action")
                 Exit Function
             End If
@@ -389,8 +389,8 @@ Public Class Purchase_CategoryWise_Report
             End Select
         Catch ex As Exception
             WaitStop()
-            Dim MyString1 As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(MyString1, Environment.NewLine & "Purchase Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Purchase Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
     End Function
@@ -435,8 +435,8 @@ Public Class Purchase_CategoryWise_Report
 
                      End Sub)
         Catch ex As Exception
-            Dim MyString1 As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(MyString1, Environment.NewLine & "PURCHASE CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "PURCHASE CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
     End Sub
@@ -450,8 +450,8 @@ Public Class Purchase_CategoryWise_Report
 
             refresh()
         Catch ex As Exception
-            Dim MyString1 As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(MyString1, Environment.NewLine & "PURCHASE CATEGORY WISE REPORT SEARCH" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "PURCHASE CATEGORY WISE REPORT SEARCH" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
     End Sub

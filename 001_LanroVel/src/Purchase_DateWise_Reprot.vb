@@ -276,13 +276,13 @@ Public Class Purchase_DateWise_Reprot
     ''' </summary>
     Function Reporting(Mode As Reporting) As Object
         Try
-            Dim FirstRowColumnValue As String = ""
+            Dim invoiceDate As String = ""
             ' The grid field is named "Invoice Date", with a space, matching
             ' colInvoiceDate.FieldName. With no focused row the value is Nothing, and VB compares
             ' Nothing equal to "", so the check below fails and the "select one row" message is
             ' shown.
-            FirstRowColumnValue = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Invoice Date")
-            If FirstRowColumnValue <> "" Then
+            invoiceDate = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Invoice Date")
+            If invoiceDate <> "" Then
                 WaitStart()
                 Dim Report As DevExpress.XtraReports.UI.XtraReport = Nothing
                 If Mode <> Global.LanroVel.Reporting.SMS Then

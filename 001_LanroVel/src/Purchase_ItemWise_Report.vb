@@ -333,8 +333,8 @@ Public Class Purchase_ItemWise_Report
             GlobalModule.WaitStop()
             ' Errors are only appended to Setting\log.txt under the startup folder, and nothing is
             ' shown to the user.
-            Dim WriteText As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
-            IO.File.AppendAllText(WriteText, System.Environment.NewLine & "Sale Invoice" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
+            IO.File.AppendAllText(logFile, System.Environment.NewLine & "Sale Invoice" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
     End Function
@@ -367,8 +367,8 @@ Public Class Purchase_ItemWise_Report
             End If
         Catch ex As Exception
             MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Dim WriteText As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
-            IO.File.AppendAllText(WriteText, System.Environment.NewLine & "Export To " & System.Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
+            IO.File.AppendAllText(logFile, System.Environment.NewLine & "Export To " & System.Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 
@@ -412,8 +412,8 @@ Public Class Purchase_ItemWise_Report
                                                         End Sub)
                                           End Sub)
         Catch ex As Exception
-            Dim WriteText As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
-            IO.File.AppendAllText(WriteText, System.Environment.NewLine & "PURCHASE ITEM WISE REPORT LOAD" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
+            IO.File.AppendAllText(logFile, System.Environment.NewLine & "PURCHASE ITEM WISE REPORT LOAD" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 
@@ -421,8 +421,8 @@ Public Class Purchase_ItemWise_Report
         Try
             refresh()
         Catch ex As Exception
-            Dim WriteText As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
-            IO.File.AppendAllText(WriteText, System.Environment.NewLine & "PURCHASE ITEM WISE REPORT SEARCH" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
+            IO.File.AppendAllText(logFile, System.Environment.NewLine & "PURCHASE ITEM WISE REPORT SEARCH" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 

@@ -450,32 +450,32 @@ Public Class SaleInvoice_Return
                     Case LanroVel.Reporting.SMS
                         Child(New frmsaleinvoicenotify(id, NotifyMode.SMS, Nothing), False)
                     Case LanroVel.Reporting.CSV
-                        Dim FolderLocation As String = LanroVel.Reporting.CSV.ToString
-                        Dim fileN As Object = SaveFile(FolderLocation, Date.Now.ToShortDateString + LanroVel.Reporting.CSV.ToString)
+                        Dim extension As String = LanroVel.Reporting.CSV.ToString
+                        Dim fileN As Object = SaveFile(extension, Date.Now.ToShortDateString + LanroVel.Reporting.CSV.ToString)
                         report.ExportToCsv(fileN)
                         alert(Me.FindForm, Mode.ToString + " Exported !", Mode.ToString + " has been saved succesfully to the location.")
                         If (Question("Do you want to Open location of just now saved " + Mode.ToString().ToUpper() + "?") = True) Then
                             Process.Start(Path.GetDirectoryName(fileN), Path.GetFileName(fileN))
                         End If
                     Case LanroVel.Reporting.IMAGE
-                        Dim FolderLocation As String = LanroVel.Reporting.IMAGE.ToString
-                        Dim fileN As Object = SaveFile(FolderLocation, Date.Now.ToShortDateString + LanroVel.Reporting.IMAGE.ToString)
+                        Dim extension As String = LanroVel.Reporting.IMAGE.ToString
+                        Dim fileN As Object = SaveFile(extension, Date.Now.ToShortDateString + LanroVel.Reporting.IMAGE.ToString)
                         report.ExportToImage(fileN)
                         alert(Me.FindForm, Mode.ToString + " Exported !", Mode.ToString + " has been saved succesfully to the location.")
                         If (Question("Do you want to Open location of just now saved " + Mode.ToString().ToUpper() + "?") = True) Then
                             Process.Start(Path.GetDirectoryName(fileN), Path.GetFileName(fileN))
                         End If
                     Case LanroVel.Reporting.PDF
-                        Dim FolderLocation As String = LanroVel.Reporting.PDF.ToString
-                        Dim fileN As Object = SaveFile(FolderLocation, Date.Now.ToShortDateString + LanroVel.Reporting.PDF.ToString)
+                        Dim extension As String = LanroVel.Reporting.PDF.ToString
+                        Dim fileN As Object = SaveFile(extension, Date.Now.ToShortDateString + LanroVel.Reporting.PDF.ToString)
                         report.ExportToPdf(fileN)
                         alert(Me.FindForm, Mode.ToString + " Exported !", Mode.ToString + " has been saved succesfully to the location.")
                         If (Question("Do you want to Open location of just now saved " + Mode.ToString().ToUpper() + "?") = True) Then
                             Process.Start(Path.GetDirectoryName(fileN), Path.GetFileName(fileN))
                         End If
                     Case LanroVel.Reporting.WEBPAGE
-                        Dim FolderLocation As String = LanroVel.Reporting.WEBPAGE.ToString
-                        Dim fileN As Object = SaveFile(FolderLocation, Date.Now.ToShortDateString + LanroVel.Reporting.WEBPAGE.ToString)
+                        Dim extension As String = LanroVel.Reporting.WEBPAGE.ToString
+                        Dim fileN As Object = SaveFile(extension, Date.Now.ToShortDateString + LanroVel.Reporting.WEBPAGE.ToString)
                         report.ExportToHtml(fileN)
                         alert(Me.FindForm, Mode.ToString + " Exported !", Mode.ToString + " has been saved succesfully to the location.")
                         If (Question("Do you want to Open location of just now saved " + Mode.ToString().ToUpper() + "?") = True) Then
@@ -490,10 +490,10 @@ Public Class SaleInvoice_Return
             ' Visual Basic strings have no escapes, so the path holds doubled backslashes, which
             ' Windows treats as single separators. AppendAllText creates log.txt on first use but
             ' does not create the Setting folder.
-            Dim errrr As String = Application.StartupPath & "\\Setting\\log.txt"
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
             ' After the full exception text, the stack trace from its last letter c onward is
             ' appended again.
-            File.AppendAllText(errrr, Environment.NewLine & "Sale Invoice" & Environment.NewLine _
+            File.AppendAllText(logFile, Environment.NewLine & "Sale Invoice" & Environment.NewLine _
                                              & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         Finally
             If waiting Then

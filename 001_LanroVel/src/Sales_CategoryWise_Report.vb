@@ -309,8 +309,8 @@ Public Class Sales_CategoryWise_Report
         Catch ex As Exception
             MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' The log line ends with the stack trace's tail, starting from its last letter c.
-            Dim Text As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
-            System.IO.File.AppendAllText(Text, Environment.NewLine & "Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
     End Sub
@@ -320,12 +320,12 @@ Public Class Sales_CategoryWise_Report
     Public Function Reporting(ByVal Mode As LanroVel.Reporting)
         Dim xtraReport As DevExpress.XtraReports.UI.XtraReport
         Try
-            Dim RowName As String = ""
+            Dim groupName As String = ""
             ' A focused row is needed only as a gate. The report never uses the row's value.
-            RowName = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Group Name")
+            groupName = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Group Name")
             ' In VB a Nothing string compares equal to "", so a missing cell value also leads to
             ' the message.
-            If RowName <> "" Then
+            If groupName <> "" Then
                 Call WaitStart()
                 ' For SMS no report is built, and no Case below matches SMS, so only the wait
                 ' indicator is stopped.
@@ -407,8 +407,8 @@ Public Class Sales_CategoryWise_Report
             End If
         Catch ex As Exception
             WaitStop()
-            Dim Text As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
-            System.IO.File.AppendAllText(Text, Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Function
     ''' <summary>
@@ -446,8 +446,8 @@ Public Class Sales_CategoryWise_Report
                                         CreateOwnPage({"SaleCategoryWiseReport", "ctrSalesCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Category Wise Report", "pagesforSalesCatReport"})
                                         refresh()
                                     Catch ex As Exception
-                                        Dim Text As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
-                                        System.IO.File.AppendAllText(Text, Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                        Dim logFile As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
+                                        System.IO.File.AppendAllText(logFile, Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                                     Finally
                                         ' StopAnimation comes after Fill, so the loading animation
                                         ' stays up for the whole first query.
@@ -458,8 +458,8 @@ Public Class Sales_CategoryWise_Report
                      End Sub)
 
         Catch ex As Exception
-            Dim Text As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
-            System.IO.File.AppendAllText(Text, Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 
@@ -467,8 +467,8 @@ Public Class Sales_CategoryWise_Report
         Try
             refresh()
         Catch ex As Exception
-            Dim Text As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
-            System.IO.File.AppendAllText(Text, Environment.NewLine & "SALES CATEGORY WISE REPORT SEARCH" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath + "\\Setting\\log.txt"
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "SALES CATEGORY WISE REPORT SEARCH" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 End Class

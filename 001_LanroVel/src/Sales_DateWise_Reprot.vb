@@ -238,11 +238,11 @@ Public Class Sales_DateWise_Reprot
     Function Reporting(Mode As LanroVel.Reporting)
         Dim report As XtraReport
         Try
-            Dim barcode = ""
-            barcode = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Invoice Date")
+            Dim invoiceDate = ""
+            invoiceDate = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Invoice Date")
             ' An empty Invoice Date in the focused row, or no focused row, shows a message and
             ' exits before the wait indicator starts.
-            If barcode <> "" Then
+            If invoiceDate <> "" Then
                 WaitStart()
 
                 If Mode <> LanroVel.Reporting.SMS Then

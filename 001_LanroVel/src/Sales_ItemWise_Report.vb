@@ -215,32 +215,32 @@ Public Class Sales_ItemWise_Report
                 Case LanroVel.Reporting.CSV
                     ' The default file name is the short date followed by the mode name. The
                     ' chosen path is passed unchanged to the exporter.
-                    Dim SavedPreference = SaveFile(LanroVel.Reporting.CSV.ToString, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
-                    Report.ExportToCsv(SavedPreference)
+                    Dim fileName = SaveFile(LanroVel.Reporting.CSV.ToString, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
+                    Report.ExportToCsv(fileName)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        System.Diagnostics.Process.Start(Path.GetDirectoryName(SavedPreference), Path.GetFileName(SavedPreference))
+                        System.Diagnostics.Process.Start(Path.GetDirectoryName(fileName), Path.GetFileName(fileName))
                     End If
                 Case LanroVel.Reporting.IMAGE
-                    Dim SavedPreference = SaveFile(LanroVel.Reporting.IMAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
-                    Report.ExportToImage(SavedPreference)
+                    Dim fileName = SaveFile(LanroVel.Reporting.IMAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
+                    Report.ExportToImage(fileName)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        System.Diagnostics.Process.Start(Path.GetDirectoryName(SavedPreference), Path.GetFileName(SavedPreference))
+                        System.Diagnostics.Process.Start(Path.GetDirectoryName(fileName), Path.GetFileName(fileName))
                     End If
                 Case LanroVel.Reporting.PDF
-                    Dim SavedPreference = SaveFile(LanroVel.Reporting.PDF.ToString, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
-                    Report.ExportToPdf(SavedPreference)
+                    Dim fileName = SaveFile(LanroVel.Reporting.PDF.ToString, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
+                    Report.ExportToPdf(fileName)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        System.Diagnostics.Process.Start(Path.GetDirectoryName(SavedPreference), Path.GetFileName(SavedPreference))
+                        System.Diagnostics.Process.Start(Path.GetDirectoryName(fileName), Path.GetFileName(fileName))
                     End If
                 Case LanroVel.Reporting.WEBPAGE
-                    Dim SavedPreference = SaveFile(LanroVel.Reporting.WEBPAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
-                    Report.ExportToHtml(SavedPreference)
+                    Dim fileName = SaveFile(LanroVel.Reporting.WEBPAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
+                    Report.ExportToHtml(fileName)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        System.Diagnostics.Process.Start(Path.GetDirectoryName(SavedPreference), Path.GetFileName(SavedPreference))
+                        System.Diagnostics.Process.Start(Path.GetDirectoryName(fileName), Path.GetFileName(fileName))
                     End If
                 Case LanroVel.Reporting.MAIL_RECEIPT
                 Case LanroVel.Reporting.SMS
@@ -259,13 +259,13 @@ Public Class Sales_ItemWise_Report
     Private Sub ExporttoItem()
         Try
             If GridView1.RowCount > 0 Then
-                Dim FolderPath As String = "ExportToSaleItemRpt" 'folderpath to export data
+                Dim fileDefaultName As String = "ExportToSaleItemRpt" 'file name to export data
                 SaveFileDialog1.Filter = "Excel File|*.xls"
-                SaveFileDialog1.Title = FolderPath
+                SaveFileDialog1.Title = fileDefaultName
                 ' hh is a 12-hour clock, so exports at the same clock reading in the morning and
                 ' the afternoon get the same default name. For example, both 02:30 and 14:30 end
                 ' in "02_30".
-                SaveFileDialog1.FileName = FolderPath + Date.Now.ToString("dd_MM_yyyyhh_mm")
+                SaveFileDialog1.FileName = fileDefaultName + Date.Now.ToString("dd_MM_yyyyhh_mm")
                 If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                     If SaveFileDialog1.FileName.Length > 0 Then
                         GridView1.ExportToXls(SaveFileDialog1.FileName.ToString) 'TO EXPORT IN GIVEN FOLDER

@@ -354,11 +354,11 @@ Public Class Sales_Retrun_CategoryWise_Report
     ''' </summary>
     Public Function Reporting(ByVal Mode As LanroVel.Reporting)
         Try
-            Dim Reportname As String = ""
+            Dim groupName As String = ""
             ' If no row is focused, the result converts to Nothing. VB treats a Nothing string as
             ' equal to "", so that case falls through to the message below.
-            Reportname = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Group Name")
-            If Reportname <> "" Then
+            groupName = CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Group Name")
+            If groupName <> "" Then
 
 
                 ' WaitStop is called before the print and preview dialogs so the wait indicator

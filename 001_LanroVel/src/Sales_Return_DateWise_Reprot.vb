@@ -288,11 +288,11 @@ Public Class Sales_Return_DateWise_Reprot
     ''' </summary>
     Function Reporting(ByVal Mode As LanroVel.Reporting) As Object
         Try
-            Dim SbillNumber As String = ""
-            SbillNumber = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("Invoice Date")
+            Dim invoiceDate As String = ""
+            invoiceDate = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("Invoice Date")
             ' GetFocusedRowCellValue returns Nothing when no row has focus. In VB, Nothing
             ' compares equal to "", so an empty grid takes the message branch.
-            If SbillNumber <> "" Then
+            If invoiceDate <> "" Then
                 WaitStart()
                 Dim TempReport As XtraReport
                 If Mode <> LanroVel.Reporting.SMS Then

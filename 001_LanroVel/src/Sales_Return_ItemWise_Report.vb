@@ -298,11 +298,11 @@ Public Class Sales_Return_ItemWise_Report
     ''' </summary>
     Public Function Reporting(ByVal Mode As Reporting)
         Try
-            Dim ToBePrint As Integer = 0
-            ToBePrint = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("Item_Code")
+            Dim Item_Code As Integer = 0
+            Item_Code = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("Item_Code")
             ' Without a focused row holding a positive Item_Code, the action stops here and only
             ' the message is shown.
-            If ToBePrint > 0 Then
+            If Item_Code > 0 Then
                 GlobalModule.WaitStart()
                 Dim PrtRpt As DevExpress.XtraReports.UI.XtraReport
 

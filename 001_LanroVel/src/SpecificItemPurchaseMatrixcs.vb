@@ -263,16 +263,16 @@ Public Class SpecificItemPurchaseMatrixcs
 
     Function Reporting(Mode As Global.LanroVel.Reporting)
         Try
-            Dim PONO As Integer = 0
+            Dim Item_Code As Integer = 0
 
             Dim Rpt As XtraReport
 
             ' With no focused row the value is Nothing, which converts to 0 and reaches the
             ' message below. A DBNull cell throws InvalidCastException instead, which the Catch
             ' logs.
-            PONO = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("Item_Code")
+            Item_Code = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("Item_Code")
 
-            If PONO > 0 Then
+            If Item_Code > 0 Then
                 WaitStart()
 
                 Select Case Mode

@@ -195,11 +195,11 @@ Public Class SpecificItemSalesMatrixcs
     Public Function Reporting(ByVal Mode As Reporting)
         Try
 
-            Dim HoldInvoiceCode As Integer = 0
+            Dim Item_Code As Integer = 0
             ' A Nothing cell value converts to 0 in VB, so it falls through to the message branch.
-            HoldInvoiceCode = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("Item_Code")
+            Item_Code = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("Item_Code")
 
-            If HoldInvoiceCode > 0 Then
+            If Item_Code > 0 Then
                 WaitStart()
                 Dim report As XtraReport
 

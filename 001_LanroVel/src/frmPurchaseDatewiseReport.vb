@@ -120,34 +120,34 @@ Public Class frmPurchaseDatewiseReport
 
         Dim ProductName As String = ""
         Dim Date2 As String = ""
-        Dim D1 As Double = 0
-        Dim D2 As Double = 0
-        Dim D3 As Double = 0
-        Dim D4 As Double = 0
-        Dim D5 As Double = 0
-        Dim D6 As Double = 0
-        Dim D7 As Double = 0
-        Dim D8 As Double = 0
-        Dim D9 As Double = 0
-        Dim D10 As Double = 0
-        Dim D11 As Double = 0
-        Dim D12 As Double = 0
-        Dim D13 As Double = 0
+        Dim Qty_Tot As Double = 0
+        Dim TotTax_Tot As Double = 0
+        Dim TotDisount_Tot As Double = 0
+        Dim TotTaxbleValue_Tot As Double = 0
+        Dim TotIGST_Tot As Double = 0
+        Dim TotSGST_Tot As Double = 0
+        Dim TotCGST_Tot As Double = 0
+        Dim TotCESS_Tot As Double = 0
+        Dim TotGrandTot_Tot As Double = 0
+        Dim Cost_Tot As Double = 0
+        Dim TotCost_Tot As Double = 0
+        Dim Sales_Tot As Double = 0
+        Dim Profite_Tot As Double = 0
         If dt.Rows.Count > 0 Then
 
-            D1 = Convert.ToDouble(dt.Compute("SUM(Qty)", ""))
-            D2 = Convert.ToDouble(dt.Compute("SUM(TotTax)", ""))
-            D3 = Convert.ToDouble(dt.Compute("SUM(TotDisount)", ""))
-            D4 = Convert.ToDouble(dt.Compute("SUM(TotTaxbleValue)", ""))
-            D5 = Convert.ToDouble(dt.Compute("SUM(TotIGST)", ""))
-            D6 = Convert.ToDouble(dt.Compute("SUM(TotSGST)", ""))
-            D7 = Convert.ToDouble(dt.Compute("SUM(TotCGST)", ""))
-            D8 = Convert.ToDouble(dt.Compute("SUM(TotCESS)", ""))
-            D9 = Convert.ToDouble(dt.Compute("SUM(TotGrandTot)", ""))
-            D10 = Convert.ToDouble(dt.Compute("SUM(Cost)", ""))
-            D11 = Convert.ToDouble(dt.Compute("SUM(TotCost)", ""))
-            D12 = Convert.ToDouble(dt.Compute("SUM(Sales)", ""))
-            D13 = Convert.ToDouble(dt.Compute("SUM(Profite)", ""))
+            Qty_Tot = Convert.ToDouble(dt.Compute("SUM(Qty)", ""))
+            TotTax_Tot = Convert.ToDouble(dt.Compute("SUM(TotTax)", ""))
+            TotDisount_Tot = Convert.ToDouble(dt.Compute("SUM(TotDisount)", ""))
+            TotTaxbleValue_Tot = Convert.ToDouble(dt.Compute("SUM(TotTaxbleValue)", ""))
+            TotIGST_Tot = Convert.ToDouble(dt.Compute("SUM(TotIGST)", ""))
+            TotSGST_Tot = Convert.ToDouble(dt.Compute("SUM(TotSGST)", ""))
+            TotCGST_Tot = Convert.ToDouble(dt.Compute("SUM(TotCGST)", ""))
+            TotCESS_Tot = Convert.ToDouble(dt.Compute("SUM(TotCESS)", ""))
+            TotGrandTot_Tot = Convert.ToDouble(dt.Compute("SUM(TotGrandTot)", ""))
+            Cost_Tot = Convert.ToDouble(dt.Compute("SUM(Cost)", ""))
+            TotCost_Tot = Convert.ToDouble(dt.Compute("SUM(TotCost)", ""))
+            Sales_Tot = Convert.ToDouble(dt.Compute("SUM(Sales)", ""))
+            Profite_Tot = Convert.ToDouble(dt.Compute("SUM(Profite)", ""))
 
         End If
 
@@ -155,20 +155,20 @@ Public Class frmPurchaseDatewiseReport
         Date2 = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
         Me.Invoke(New MethodInvoker(Sub()
 
-        Replace("Qty", IIf(D1 <> "0", D1, 0))
+        Replace("Qty", IIf(Qty_Tot <> "0", Qty_Tot, 0))
         ' Math.Round rounds midpoints to the even digit.
-        Replace("TotTax", IIf(D2 <> "0", Math.Round(D2, 2), 0))
-        Replace("TotDisount", IIf(D3 <> "0", Math.Round(D3, 2), 0))
-        Replace("TotTaxbleValue", IIf(D4 <> "0", Math.Round(D4, 2), 0))
-        Replace("TotIGST", IIf(D5 <> "0", Math.Round(D5, 2), 0))
-        Replace("TotSGST", IIf(D6 <> "0", Math.Round(D6, 2), 0))
-        Replace("TotCGST", IIf(D7 <> "0", Math.Round(D7, 2), 0))
-        Replace("TotCESS", IIf(D8 <> "0", Math.Round(D8, 2), 0))
-        Replace("TotGrandTot", IIf(D9 <> "0", Math.Round(D9, 2), 0))
-        Replace("Cost", IIf(D10 <> "0", Math.Round(D10, 2), 0))
-        Replace("TotCost", IIf(D11 <> "0", Math.Round(D11, 2), 0))
-        Replace("Sales", IIf(D12 <> "0", Math.Round(D12, 2), 0))
-        Replace("Profite", IIf(D13 <> "0", Math.Round(D13, 2), 0))
+        Replace("TotTax", IIf(TotTax_Tot <> "0", Math.Round(TotTax_Tot, 2), 0))
+        Replace("TotDisount", IIf(TotDisount_Tot <> "0", Math.Round(TotDisount_Tot, 2), 0))
+        Replace("TotTaxbleValue", IIf(TotTaxbleValue_Tot <> "0", Math.Round(TotTaxbleValue_Tot, 2), 0))
+        Replace("TotIGST", IIf(TotIGST_Tot <> "0", Math.Round(TotIGST_Tot, 2), 0))
+        Replace("TotSGST", IIf(TotSGST_Tot <> "0", Math.Round(TotSGST_Tot, 2), 0))
+        Replace("TotCGST", IIf(TotCGST_Tot <> "0", Math.Round(TotCGST_Tot, 2), 0))
+        Replace("TotCESS", IIf(TotCESS_Tot <> "0", Math.Round(TotCESS_Tot, 2), 0))
+        Replace("TotGrandTot", IIf(TotGrandTot_Tot <> "0", Math.Round(TotGrandTot_Tot, 2), 0))
+        Replace("Cost", IIf(Cost_Tot <> "0", Math.Round(Cost_Tot, 2), 0))
+        Replace("TotCost", IIf(TotCost_Tot <> "0", Math.Round(TotCost_Tot, 2), 0))
+        Replace("Sales", IIf(Sales_Tot <> "0", Math.Round(Sales_Tot, 2), 0))
+        Replace("Profite", IIf(Profite_Tot <> "0", Math.Round(Profite_Tot, 2), 0))
 
         Replace("Invoice Date", IIf(Date2 <> "0", Date2, ""))
         ' The company name and alert email come from GridView1, which is bound to SQLExpenses and

@@ -86,13 +86,13 @@ Public Class frmSalesDatewiseReport
 
         Dim LedgerName As String = ""
         Dim D2 As String = ""
-        Dim CLQty As Double = 0
-        Dim CLTotDisount As Double = 0
+        Dim Qty_Tot As Double = 0
+        Dim TotDisount_Tot As Double = 0
         Dim TotTaxbleValue_Tot As Double = 0
         Dim TotTax_Tot As Double = 0
         Dim TotIGST_Tot As Double = 0
-        Dim TotTotSGST_TotCLProfit As Double = 0
-        Dim PTotTotCGST_Tot As Double = 0
+        Dim TotSGST_Tot As Double = 0
+        Dim TotCGST_Tot As Double = 0
         Dim TotCESS_Tot As Double = 0
         Dim TotGrandTot_Tot As Double = 0
         Dim Cost_Tot As Double = 0
@@ -100,13 +100,13 @@ Public Class frmSalesDatewiseReport
         Dim Sales_Tot As Double = 0
         Dim Profite_Tot As Double = 0
         If dt.Rows.Count > 0 Then
-            CLQty = Convert.ToDouble(dt.Compute("SUM(Qty)", ""))
+            Qty_Tot = Convert.ToDouble(dt.Compute("SUM(Qty)", ""))
             TotTax_Tot = Convert.ToDouble(dt.Compute("SUM(TotTax)", ""))
-            CLTotDisount = Convert.ToDouble(dt.Compute("SUM(TotDisount)", ""))
+            TotDisount_Tot = Convert.ToDouble(dt.Compute("SUM(TotDisount)", ""))
             TotTaxbleValue_Tot = Convert.ToDouble(dt.Compute("SUM(TotTaxbleValue)", ""))
             TotIGST_Tot = Convert.ToDouble(dt.Compute("SUM(TotIGST)", ""))
-            TotTotSGST_TotCLProfit = Convert.ToDouble(dt.Compute("SUM(TotSGST)", ""))
-            PTotTotCGST_Tot = Convert.ToDouble(dt.Compute("SUM(TotCGST)", ""))
+            TotSGST_Tot = Convert.ToDouble(dt.Compute("SUM(TotSGST)", ""))
+            TotCGST_Tot = Convert.ToDouble(dt.Compute("SUM(TotCGST)", ""))
             TotCESS_Tot = Convert.ToDouble(dt.Compute("SUM(TotCESS)", ""))
             TotGrandTot_Tot = Convert.ToDouble(dt.Compute("SUM(TotGrandTot)", ""))
             Cost_Tot = Convert.ToDouble(dt.Compute("SUM(Cost)", ""))
@@ -120,13 +120,13 @@ Public Class frmSalesDatewiseReport
 
         Me.Invoke(New MethodInvoker(Sub()
         ' Quantity goes in unrounded; the money values below are rounded to two decimals.
-        Replace("Qty", IIf(CLQty <> "0", CLQty, 0))
+        Replace("Qty", IIf(Qty_Tot <> "0", Qty_Tot, 0))
         Replace("TotTax", IIf(TotTax_Tot <> "0", Math.Round(TotTax_Tot, 2), 0))
-        Replace("TotDisount", IIf(CLTotDisount <> "0", Math.Round(CLTotDisount, 2), 0))
+        Replace("TotDisount", IIf(TotDisount_Tot <> "0", Math.Round(TotDisount_Tot, 2), 0))
         Replace("TotTaxbleValue", IIf(TotTaxbleValue_Tot <> "0", Math.Round(TotTaxbleValue_Tot, 2), 0))
         Replace("TotIGST", IIf(TotIGST_Tot <> "0", Math.Round(TotIGST_Tot, 2), 0))
-        Replace("TotSGST", IIf(TotTotSGST_TotCLProfit <> "0", Math.Round(TotTotSGST_TotCLProfit, 2), 0))
-        Replace("TotCGST", IIf(PTotTotCGST_Tot <> "0", Math.Round(PTotTotCGST_Tot, 2), 0))
+        Replace("TotSGST", IIf(TotSGST_Tot <> "0", Math.Round(TotSGST_Tot, 2), 0))
+        Replace("TotCGST", IIf(TotCGST_Tot <> "0", Math.Round(TotCGST_Tot, 2), 0))
         Replace("TotCESS", IIf(TotCESS_Tot <> "0", Math.Round(TotCESS_Tot, 2), 0))
         Replace("TotGrandTot", IIf(TotGrandTot_Tot <> "0", Math.Round(TotGrandTot_Tot, 2), 0))
 
