@@ -204,7 +204,7 @@ Public Class Purchase_ItemWise_Report
 
         Dim RepSendMessage As New BarButtonItem() With {
             .Id = Startup.RibbonControl1.Manager.GetNewItemId,
-            .Caption = "Send" & Chr(13) & Chr(10) & "Message",
+            .Caption = "Send" & vbNewLine & "Message",
             .LargeGlyph = New Bitmap("Images\custom mail 2.png")
         }
         AddHandler RepSendMessage.ItemClick, AddressOf RepSendMessage_ItemClick

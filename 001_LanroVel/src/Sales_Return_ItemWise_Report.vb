@@ -247,7 +247,7 @@ Public Class Sales_Return_ItemWise_Report
         Dim ps_Send As New DevExpress.XtraBars.BarButtonItem()
         ps_Send.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         ' The CR LF pair splits the caption over two lines under the large glyph.
-        ps_Send.Caption = "Send" & Chr(13) & Chr(10) & "Message"
+        ps_Send.Caption = "Send" & vbNewLine & "Message"
         ps_Send.LargeGlyph = New Bitmap("Images\custom mail 2.png")
         AddHandler ps_Send.ItemClick, AddressOf Me.BarButtonItem_Sms
 
