@@ -333,18 +333,18 @@ Public Class Sales_Return_ItemWise_Report
                         Child(New frmSalesReturnItemwiseReport(GlobalModule._CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime, NotifyMode.Email, mailstream), False)
 
                     Case LanroVel.Reporting.CSV
-                        Dim filename = LanroVel.Reporting.CSV.ToString
+                        Dim extension = LanroVel.Reporting.CSV.ToString
                         ' The suggested file name is the short date string followed by the mode
                         ' name, for example with "PDF" on the end.
-                        Dim p = SaveFile(filename, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
+                        Dim p = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
                         PrtRpt.ExportToCsv(p)
                         GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                             System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(p), System.IO.Path.GetFileName(p))
                         End If
                     Case LanroVel.Reporting.IMAGE
-                        Dim filename = LanroVel.Reporting.IMAGE.ToString
-                        Dim p = SaveFile(filename, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
+                        Dim extension = LanroVel.Reporting.IMAGE.ToString
+                        Dim p = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
                         PrtRpt.ExportToImage(p)
                         GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
@@ -352,9 +352,9 @@ Public Class Sales_Return_ItemWise_Report
                         End If
 
                     Case LanroVel.Reporting.PDF
-                        Dim filename = LanroVel.Reporting.PDF.ToString
+                        Dim extension = LanroVel.Reporting.PDF.ToString
 
-                        Dim p = SaveFile(filename, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
+                        Dim p = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
                         PrtRpt.ExportToPdf(p)
                         GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
@@ -362,8 +362,8 @@ Public Class Sales_Return_ItemWise_Report
                         End If
 
                     Case LanroVel.Reporting.WEBPAGE
-                        Dim filename = LanroVel.Reporting.WEBPAGE.ToString
-                        Dim p = SaveFile(filename, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
+                        Dim extension = LanroVel.Reporting.WEBPAGE.ToString
+                        Dim p = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
                         PrtRpt.ExportToHtml(p)
                         GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then

@@ -79,10 +79,10 @@ Public Class SpecificItemSalesMatrixcs
         GroupAction.ItemLinks.AddRange(New BarItem() {bar3})
 
         Dim btnRefresh = New DevExpress.XtraBars.BarButtonItem() With {.Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Caption = "Refresh", .LargeGlyph = New Bitmap(Application.StartupPath & "\Images\RefreshMeetingDetails.png")}
-        Dim Draw As DevExpress.XtraBars.Ribbon.RibbonPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False}
+        Dim RefreshGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False}
 
-        Draw.AllowTextClipping = False
-        Draw.ItemLinks.AddRange(New BarItem() {btnRefresh})
+        RefreshGroup.AllowTextClipping = False
+        RefreshGroup.ItemLinks.AddRange(New BarItem() {btnRefresh})
         AddHandler btnRefresh.ItemClick, Sub() refresh()
 
         Dim ExportItem As DevExpress.XtraBars.Ribbon.RibbonPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Export To Excel") With {.ShowCaptionButton = False}
@@ -182,7 +182,7 @@ Public Class SpecificItemSalesMatrixcs
         ViewGroup.ItemLinks.AddRange(New BarItem() {ShowFooter, FixedGroupTop, ScrollingStyle})
 
         ' Groups appear on the page in the order of this array.
-        Page.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {GroupAction, Draw, ExportItem, ViewGroup, Additional})
+        Page.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {GroupAction, RefreshGroup, ExportItem, ViewGroup, Additional})
 
         ' The category is added last, once the page and all its groups are in place.
         Startup.RibbonControl1.PageCategories.Add(PageCategory)
@@ -223,8 +223,8 @@ Public Class SpecificItemSalesMatrixcs
 
 
                     Case Global.LanroVel.Reporting.CSV
-                        Dim GridOptions = Global.LanroVel.Reporting.CSV.ToString
-                        Dim FN = SaveFile(GridOptions, ((Now).ToShortDateString & Global.LanroVel.Reporting.CSV.ToString))
+                        Dim extension = Global.LanroVel.Reporting.CSV.ToString
+                        Dim FN = SaveFile(extension, ((Now).ToShortDateString & Global.LanroVel.Reporting.CSV.ToString))
                         report.ExportToCsv(FN)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
@@ -235,8 +235,8 @@ Public Class SpecificItemSalesMatrixcs
                         End If
 
                     Case Global.LanroVel.Reporting.IMAGE
-                        Dim GridOptions = Global.LanroVel.Reporting.IMAGE.ToString
-                        Dim FN = SaveFile(GridOptions, ((Now).ToShortDateString & Global.LanroVel.Reporting.IMAGE.ToString))
+                        Dim extension = Global.LanroVel.Reporting.IMAGE.ToString
+                        Dim FN = SaveFile(extension, ((Now).ToShortDateString & Global.LanroVel.Reporting.IMAGE.ToString))
                         report.ExportToImage(FN)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
@@ -246,8 +246,8 @@ Public Class SpecificItemSalesMatrixcs
                             Process.Start(Directory, FileName)
                         End If
                     Case Global.LanroVel.Reporting.PDF
-                        Dim GridOptions = Global.LanroVel.Reporting.PDF.ToString
-                        Dim FN = SaveFile(GridOptions, ((Now).ToShortDateString & Global.LanroVel.Reporting.PDF.ToString))
+                        Dim extension = Global.LanroVel.Reporting.PDF.ToString
+                        Dim FN = SaveFile(extension, ((Now).ToShortDateString & Global.LanroVel.Reporting.PDF.ToString))
                         report.ExportToPdf(FN)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
@@ -257,8 +257,8 @@ Public Class SpecificItemSalesMatrixcs
                             Process.Start(Directory, FileName)
                         End If
                     Case Global.LanroVel.Reporting.WEBPAGE
-                        Dim GridOptions = Global.LanroVel.Reporting.WEBPAGE.ToString
-                        Dim FN = SaveFile(GridOptions, ((Now).ToShortDateString & Global.LanroVel.Reporting.WEBPAGE.ToString))
+                        Dim extension = Global.LanroVel.Reporting.WEBPAGE.ToString
+                        Dim FN = SaveFile(extension, ((Now).ToShortDateString & Global.LanroVel.Reporting.WEBPAGE.ToString))
                         report.ExportToHtml(FN)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then

@@ -182,10 +182,10 @@ Public Class frmSalesReturnCategorywiseReport
         End If
 
         Try
-            Dim ss As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
-            Dim test As New System.Net.Mail.MailAddress(AlertEmail)
+            Dim fromAddress As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
+            Dim toAddress As New System.Net.Mail.MailAddress(AlertEmail)
 
-            Using newmsg As New System.Net.Mail.MailMessage(ss, test)
+            Using newmsg As New System.Net.Mail.MailMessage(fromAddress, toAddress)
 
 
 
