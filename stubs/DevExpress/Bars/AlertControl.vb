@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 6, bars and ribbon): DevExpress.XtraBars.Alerter.AlertControl. Show opens a
+' Stand-in for DevExpress (bars and ribbon): DevExpress.XtraBars.Alerter.AlertControl. Show opens a
 ' small window with the caption, the text and the image at a corner of the owner's screen, fading in when
 ' asked, and the window closes by itself after AutoFormDelay milliseconds (or by its close button).
 

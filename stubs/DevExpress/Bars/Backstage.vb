@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 6, bars and ribbon): the DevExpress.XtraBars.Ribbon backstage view
+' Stand-in for DevExpress (bars and ribbon): the DevExpress.XtraBars.Ribbon backstage view
 ' (BackstageViewControl with its tab items, button items and separators, BackstageViewClientControl).
 ' Its items are a column of buttons on the left; the selected tab's content control fills the rest.
 ' Pressing an item raises ItemClick and ItemPressed; pressing a tab also selects it.

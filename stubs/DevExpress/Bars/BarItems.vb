@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 6, bars and ribbon): DevExpress.XtraBars bar items (BarItem, BarButtonItem,
+' Stand-in for DevExpress (bars and ribbon): DevExpress.XtraBars bar items (BarItem, BarButtonItem,
 ' BarLargeButtonItem, BarCheckItem, BarEditItem, BarStaticItem, BarSubItem, BarHeaderItem, BarListItem,
 ' BarButtonGroup, RibbonGalleryBarItem), their links, ItemClickEventArgs and the bar enums.
 ' Each link of an item is shown as a WinForms ToolStripItem (in a ribbon group's tool strip or in a menu);

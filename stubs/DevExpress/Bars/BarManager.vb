@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 6, bars and ribbon): DevExpress.XtraBars BarManager (the items of a form and
+' Stand-in for DevExpress (bars and ribbon): DevExpress.XtraBars BarManager (the items of a form and
 ' their ids), BarDockControl, StandaloneBarDockControl, PopupMenu (a WinForms context menu built from its
 ' links, opened at the point given) and PopupControlContainer (a panel shown as a drop-down).
 Imports DevExpress.Utils

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 6, bars and ribbon): the part of DevExpress.XtraEditors.BaseEdit that a bar edit
+' Stand-in for DevExpress (bars and ribbon): the part of DevExpress.XtraEditors.BaseEdit that a bar edit
 ' item uses to show its own value in its editor: that is no edit, so no EditValueChanged is raised for it.
 Namespace DevExpress.XtraEditors
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 6, bars and ribbon): DevExpress.XtraBars.Ribbon.RibbonControl. The pages that
+' Stand-in for DevExpress (bars and ribbon): DevExpress.XtraBars.Ribbon.RibbonControl. The pages that
 ' are shown (the ribbon's own pages, then those of its visible categories) are tabs in a tool strip; the
 ' selected page's visible groups are shown side by side, each a tool strip of its item links with the group's
 ' caption under it. An application button opens the backstage view or menu set as its drop-down control.

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 6, bars and ribbon): DevExpress.XtraBars.Ribbon pages, page groups, page
+' Stand-in for DevExpress (bars and ribbon): DevExpress.XtraBars.Ribbon pages, page groups, page
 ' categories and their collections, the ribbon enums and event args, RibbonForm, RibbonStatusBar, the gallery
 ' and radial menus. A change here tells every ribbon to show itself again (RibbonLayout.Changed).
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.Animation (TransitionManager, Transition,
+' Stand-in for DevExpress (Core): DevExpress.Utils.Animation (TransitionManager, Transition,
 ' transition types, waiting-indicator properties and enums). Transitions end at once: the control
 ' simply shows its new state; the settings are kept.
 Namespace DevExpress.Utils.Animation

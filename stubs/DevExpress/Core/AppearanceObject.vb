@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.AppearanceObject and its option objects
+' Stand-in for DevExpress (Core): DevExpress.Utils.AppearanceObject and its option objects
 ' (AppearanceOptions, TextOptions), SerializableAppearanceObject. Setting a value turns its Use flag on
 ' and raises Changed; the owning control applies the appearance (ApplyTo) to itself.
 Imports System.Drawing.Drawing2D

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.Behaviors (BehaviorManager, Behavior,
+' Stand-in for DevExpress (Core): DevExpress.Utils.Behaviors (BehaviorManager, Behavior,
 ' StubGlyphBehavior), the stub-glyph options and behavior sources. The manager keeps the behaviors
 ' set on each component; stub glyphs (letter images for items without one) are not drawn.
 Namespace DevExpress.Utils.Behaviors

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): the DevExpress.Data enums and event arguments, and
+' Stand-in for DevExpress (Core): the DevExpress.Data enums and event arguments, and
 ' DevExpress.Xpo.DB.JoinType, shared by grids, pivots and the query model.
 Namespace DevExpress.Data
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.FlyoutPanel, FlyoutPanelControl and
+' Stand-in for DevExpress (Core): DevExpress.Utils.FlyoutPanel, FlyoutPanelControl and
 ' PeekFormButton. The panel stays hidden until shown: ShowPopup shows it over its owner control at the
 ' anchor the options name; ShowBeakForm shows it in a small borderless window at a point. A click outside closes
 ' the beak window always, the panel shown over its owner when Options.CloseOnOuterClick is set.

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.FormatInfo, the display/edit format that
+' Stand-in for DevExpress (Core): DevExpress.Utils.FormatInfo, the display/edit format that
 ' editors and grid columns hold (FormatType + FormatString).
 Namespace DevExpress.Utils
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.Drawing.GraphicsCache, the drawing surface
+' Stand-in for DevExpress (Core): DevExpress.Utils.Drawing.GraphicsCache, the drawing surface
 ' that custom-draw event arguments hand out (e.Cache), wrapping a System.Drawing.Graphics.
 Namespace DevExpress.Utils.Drawing
 

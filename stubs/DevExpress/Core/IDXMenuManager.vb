@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.Menu.IDXMenuManager, the marker interface
+' Stand-in for DevExpress (Core): DevExpress.Utils.Menu.IDXMenuManager, the marker interface
 ' that BarManager and RibbonControl implement and that editors hold as MenuManager.
 Namespace DevExpress.Utils.Menu
 

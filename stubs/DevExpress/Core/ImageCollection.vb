@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.ImageCollection, ImageCollectionStreamer,
+' Stand-in for DevExpress (Core): DevExpress.Utils.ImageCollection, ImageCollectionStreamer,
 ' SharedImageCollection and DevExpress.Images.ImageResourceCache. Images are handed out by index or
 ' key name; where the designer names an image whose resource is missing, a blank image stands in.
 Imports System.Text.RegularExpressions

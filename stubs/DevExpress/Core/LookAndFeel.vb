@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.LookAndFeel (UserLookAndFeel, LookAndFeelStyle,
+' Stand-in for DevExpress (Core): DevExpress.LookAndFeel (UserLookAndFeel, LookAndFeelStyle,
 ' DefaultLookAndFeel). Skins are not drawn: the objects keep the skin name and style they are given.
 Namespace DevExpress.LookAndFeel
 

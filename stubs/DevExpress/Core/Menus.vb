@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.Menu (DXPopupMenu, DXMenuItem,
+' Stand-in for DevExpress (Core): DevExpress.Utils.Menu (DXPopupMenu, DXMenuItem,
 ' MenuManagerHelper). A DXPopupMenu is shown as a WinForms ContextMenuStrip.
 Namespace DevExpress.Utils.Menu
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Skins.SkinManager and DevExpress.UserSkins.BonusSkins.
+' Stand-in for DevExpress (Core): DevExpress.Skins.SkinManager and DevExpress.UserSkins.BonusSkins.
 ' No skins are painted here: the calls change nothing.
 Namespace DevExpress.Skins
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.XtraSplashScreen.SplashScreenManager,
+' Stand-in for DevExpress (Core): DevExpress.XtraSplashScreen.SplashScreenManager,
 ' DevExpress.XtraWaitForm.WaitForm and ProgressPanel. The manager shows one splash form at a time
 ' (an image, or a form of the type it is given) on top of the program and closes it on request.
 Namespace DevExpress.XtraSplashScreen

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.ToolTipController, its BeforeShow event
+' Stand-in for DevExpress (Core): DevExpress.Utils.ToolTipController, its BeforeShow event
 ' arguments, SuperToolTip, ContextItemClickEventArgs and KeyShortcut. The project attaches the
 ' controller to no control, so nothing asks it for a tip.
 Namespace DevExpress.Utils

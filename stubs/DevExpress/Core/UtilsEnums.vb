@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): the DevExpress.Utils enums that appearances, formats and
+' Stand-in for DevExpress (Core): the DevExpress.Utils enums that appearances, formats and
 ' the other parts share.
 Namespace DevExpress.Utils
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.Utils.VisualEffects (AdornerUIManager, Badge).
+' Stand-in for DevExpress (Core): DevExpress.Utils.VisualEffects (AdornerUIManager, Badge).
 ' The manager keeps its badges and their settings; at the end of an update its badges on bar items are drawn by
 ' the items' ribbon buttons.
 Namespace DevExpress.Utils.VisualEffects

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.XtraEditors.WindowsFormsSettings, the program-wide
+' Stand-in for DevExpress (Core): DevExpress.XtraEditors.WindowsFormsSettings, the program-wide
 ' editor settings (kept; the stand-in's controls scroll the WinForms way).
 Namespace DevExpress.XtraEditors
 

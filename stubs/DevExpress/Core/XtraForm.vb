@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.XtraEditors.XtraForm, a WinForms Form whose
+' Stand-in for DevExpress (Core): DevExpress.XtraEditors.XtraForm, a WinForms Form whose
 ' Appearance (font, fore and back colour) is put on the form, with LookAndFeel, FormBorderEffect and CloseBox.
 Namespace DevExpress.XtraEditors
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.XtraEditors.XtraInputBox, a small WinForms dialog
+' Stand-in for DevExpress (Core): DevExpress.XtraEditors.XtraInputBox, a small WinForms dialog
 ' with a prompt, a text box and OK/Cancel. Returns the text on OK, Nothing on Cancel.
 Namespace DevExpress.XtraEditors
 

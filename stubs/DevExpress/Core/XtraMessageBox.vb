@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.XtraEditors.XtraMessageBox, shown as a WinForms
+' Stand-in for DevExpress (Core): DevExpress.XtraEditors.XtraMessageBox, shown as a WinForms
 ' MessageBox; returns the button pressed. With AllowHtmlText the text's HTML tags are left out.
 Namespace DevExpress.XtraEditors
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 1, Core): DevExpress.XtraEditors.XtraUserControl, a WinForms
+' Stand-in for DevExpress (Core): DevExpress.XtraEditors.XtraUserControl, a WinForms
 ' UserControl whose Appearance (font, fore and back colour) is put on the control, with LookAndFeel.
 Namespace DevExpress.XtraEditors
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): BaseEdit, the root of the editor controls.
+' Stand-in for DevExpress WinForms (basic editors): BaseEdit, the root of the editor controls.
 ' It is a Control that hosts one native WinForms control and holds the edit value.
 Imports DevExpress.XtraEditors.Repository
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): ButtonEdit, a TextEdit with buttons at its side
+' Stand-in for DevExpress WinForms (basic editors): ButtonEdit, a TextEdit with buttons at its side
 ' (Properties.Buttons); a click raises ButtonClick with the button pressed.
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, simple controls): IBaseButton, the buttons of the button panels
+' Stand-in for DevExpress WinForms (simple controls): IBaseButton, the buttons of the button panels
 ' (WindowsUIButtonPanel, flyout panels), whose click handlers read e.Button.Properties; and NavigatorCustomButton.
 Namespace DevExpress.XtraEditors.ButtonPanel
 

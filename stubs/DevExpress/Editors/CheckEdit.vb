@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): CheckEdit, a check box whose EditValue is a Boolean
+' Stand-in for DevExpress WinForms (basic editors): CheckEdit, a check box whose EditValue is a Boolean
 ' (Checked) and whose caption is Properties.Caption.
 Imports DevExpress.XtraEditors.Repository
 

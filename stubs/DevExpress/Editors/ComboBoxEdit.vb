@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, drop-down editors): ComboBoxEdit (drops down Properties.Items; EditValue is
+' Stand-in for DevExpress WinForms (drop-down editors): ComboBoxEdit (drops down Properties.Items; EditValue is
 ' the picked item or the typed text) and ImageComboBoxEdit (items with a Description shown and a Value kept).
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, validation): DXValidationProvider and ConditionValidationRule.
+' Stand-in for DevExpress WinForms (validation): DXValidationProvider and ConditionValidationRule.
 ' Validate checks every control's rule, marks the failing ones with an error icon and says whether all pass.
 Namespace DevExpress.XtraEditors.DXErrorProvider
 

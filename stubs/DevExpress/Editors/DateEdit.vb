@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, drop-down editors): DateEdit, a date editor that drops down a calendar;
+' Stand-in for DevExpress WinForms (drop-down editors): DateEdit, a date editor that drops down a calendar;
 ' its EditValue is a Date (Nothing when empty) and DateTime reads and writes it.
 Imports DevExpress.XtraEditors.Repository
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): the buttons of a ButtonEdit (Properties.Buttons)
+' Stand-in for DevExpress WinForms (basic editors): the buttons of a ButtonEdit (Properties.Buttons)
 ' and the ButtonClick event's arguments.
 Namespace DevExpress.XtraEditors.Controls
 

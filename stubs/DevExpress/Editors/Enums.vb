@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): the editors' enums (DevExpress.XtraEditors and .Controls).
+' Stand-in for DevExpress WinForms (basic editors): the editors' enums (DevExpress.XtraEditors and .Controls).
 Namespace DevExpress.XtraEditors.Controls
 
     Public Enum BorderStyles

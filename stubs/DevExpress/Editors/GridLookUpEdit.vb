@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, drop-down editors): GridLookUpEditBase, GridLookUpEdit and SearchLookUpEdit.
+' Stand-in for DevExpress WinForms (drop-down editors): GridLookUpEditBase, GridLookUpEdit and SearchLookUpEdit.
 ' They drop down their Properties.View (a grid view) under a search box that filters the rows; a click, double click
 ' or Enter on a row picks it and its ValueMember becomes the EditValue.
 Imports DevExpress.XtraEditors.Repository

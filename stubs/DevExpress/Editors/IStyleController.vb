@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): IStyleController, the type of an editor's StyleController
+' Stand-in for DevExpress WinForms (basic editors): IStyleController, the type of an editor's StyleController
 ' (StyleController and the layout controls implement it).
 Namespace DevExpress.XtraEditors
 

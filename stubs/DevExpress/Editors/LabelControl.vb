@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, simple controls): LabelControl and HyperlinkLabelControl, labels that show
+' Stand-in for DevExpress WinForms (simple controls): LabelControl and HyperlinkLabelControl, labels that show
 ' their text with the Appearance settings (HTML tags shown plainly, without the tags).
 Namespace DevExpress.XtraEditors
 

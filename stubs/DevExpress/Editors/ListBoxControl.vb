@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, simple controls): ListBoxControl (a ListBox whose items carry a delete
+' Stand-in for DevExpress WinForms (simple controls): ListBoxControl (a ListBox whose items carry a delete
 ' context button) and CheckedListBoxControl with its CheckedListBoxItem items.
 Imports DevExpress.XtraEditors.Controls
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, drop-down editors): reads the rows and fields of a look-up's DataSource
+' Stand-in for DevExpress WinForms (drop-down editors): reads the rows and fields of a look-up's DataSource
 ' (a BindingSource, DataTable, DataView, list or LINQ result) through the WinForms binding helpers.
 Namespace DevExpress.XtraEditors.Repository
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, drop-down editors): LookUpEditBase and LookUpEdit. A look-up binds to
+' Stand-in for DevExpress WinForms (drop-down editors): LookUpEditBase and LookUpEdit. A look-up binds to
 ' Properties.DataSource, shows the DisplayMember of the row whose ValueMember is the EditValue, and drops down the rows
 ' (Properties.Columns, or every field) under a search box; the picked row's key becomes the EditValue.
 Imports DevExpress.XtraEditors.Controls

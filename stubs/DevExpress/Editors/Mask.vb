@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): the editors' input masks (Properties.Mask).
+' Stand-in for DevExpress WinForms (basic editors): the editors' input masks (Properties.Mask).
 Namespace DevExpress.XtraEditors.Mask
 
     Public Enum MaskType

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): MemoEdit, a multi-line TextEdit.
+' Stand-in for DevExpress WinForms (basic editors): MemoEdit, a multi-line TextEdit.
 Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, drop-down editors): MemoExEdit, a one-line editor that drops down a
+' Stand-in for DevExpress WinForms (drop-down editors): MemoExEdit, a one-line editor that drops down a
 ' multi-line box for the whole text (OK keeps it, Cancel or Escape drops it).
 Imports DevExpress.XtraEditors.Repository
 

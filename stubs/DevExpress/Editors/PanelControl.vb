@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, simple controls): PanelControl, GroupControl (a panel with a caption bar)
+' Stand-in for DevExpress WinForms (simple controls): PanelControl, GroupControl (a panel with a caption bar)
 ' and SeparatorControl (a line).
 Imports System.Drawing.Drawing2D
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): PictureEdit, an image editor hosting a PictureBox.
+' Stand-in for DevExpress WinForms (basic editors): PictureEdit, an image editor hosting a PictureBox.
 ' Its EditValue is an Image, or the image's bytes when Properties.PictureStoreMode is ByteArray (byte arrays are
 ' shown as images too); its context menu loads, saves and clears the picture.
 Imports DevExpress.XtraEditors.Controls

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, drop-down editors): PopupBaseEdit, the root of the editors that drop down
+' Stand-in for DevExpress WinForms (drop-down editors): PopupBaseEdit, the root of the editors that drop down
 ' a window under themselves (the Combo button, Alt+Down or F4 opens it), and the drop-down window itself.
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository

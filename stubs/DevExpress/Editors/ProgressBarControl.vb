@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): ProgressBarControl (EditValue is the position) and
+' Stand-in for DevExpress WinForms (basic editors): ProgressBarControl (EditValue is the position) and
 ' MarqueeProgressBarControl (a bar that keeps moving), hosting a ProgressBar.
 Imports DevExpress.XtraEditors.Repository
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): RadioGroup, one radio button per Properties.Items entry;
+' Stand-in for DevExpress WinForms (basic editors): RadioGroup, one radio button per Properties.Items entry;
 ' EditValue is the checked item's Value, SelectedIndex its position.
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository

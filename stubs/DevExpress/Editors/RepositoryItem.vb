@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, repository items): RepositoryItem, the settings behind an editor's Properties
+' Stand-in for DevExpress WinForms (repository items): RepositoryItem, the settings behind an editor's Properties
 ' and a grid column's in-cell editor. Handlers attached here fire for every editor that uses the item.
 Namespace DevExpress.XtraEditors.Repository
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, repository items): RepositoryItemButtonEdit, the settings of a ButtonEdit
+' Stand-in for DevExpress WinForms (repository items): RepositoryItemButtonEdit, the settings of a ButtonEdit
 ' (its Buttons) and the grid's in-cell button editor; ButtonClick fires here for every editor that uses the item.
 Imports DevExpress.XtraEditors.Controls
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 3, repository items): RepositoryItemTextEdit, the settings of a TextEdit.
+' Stand-in for DevExpress WinForms (repository items): RepositoryItemTextEdit, the settings of a TextEdit.
 Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemTextEdit

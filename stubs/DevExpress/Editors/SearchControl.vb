@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): SearchControl, a ButtonEdit for search text
+' Stand-in for DevExpress WinForms (basic editors): SearchControl, a ButtonEdit for search text
 ' (a clear button empties it).
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, simple controls): SimpleButton and DropDownButton, buttons that show
+' Stand-in for DevExpress WinForms (simple controls): SimpleButton and DropDownButton, buttons that show
 ' the Appearance settings; a DropDownButton opens its DropDownControl (a popup menu) from its arrow.
 Namespace DevExpress.XtraEditors
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): SpinEdit, a number editor whose spin button (the upper or
+' Stand-in for DevExpress WinForms (basic editors): SpinEdit, a number editor whose spin button (the upper or
 ' lower half), arrow keys and mouse wheel step the value; its EditValue is a Decimal kept within MinValue..MaxValue.
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository

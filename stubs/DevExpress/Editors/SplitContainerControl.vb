@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, simple controls): SplitContainerControl, two panels (Panel1, Panel2)
+' Stand-in for DevExpress WinForms (simple controls): SplitContainerControl, two panels (Panel1, Panel2)
 ' with a movable splitter between them.
 Namespace DevExpress.XtraEditors
 

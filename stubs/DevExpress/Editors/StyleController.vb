@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, simple controls): StyleController, shared appearance for the editors
+' Stand-in for DevExpress WinForms (simple controls): StyleController, shared appearance for the editors
 ' whose StyleController it is.
 Namespace DevExpress.XtraEditors
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): TextEdit, a one-line text editor hosting a TextBox.
+' Stand-in for DevExpress WinForms (basic editors): TextEdit, a one-line text editor hosting a TextBox.
 ' A numeric mask takes digits only and gives a Decimal edit value.
 Imports DevExpress.XtraEditors.Repository
 

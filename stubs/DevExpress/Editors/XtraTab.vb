@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, simple controls): XtraTabControl and XtraTabPage, tab pages that show
+' Stand-in for DevExpress WinForms (simple controls): XtraTabControl and XtraTabPage, tab pages that show
 ' their controls.
 Namespace DevExpress.XtraTab
 

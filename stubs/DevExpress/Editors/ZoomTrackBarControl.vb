@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (part 2, basic editors): ZoomTrackBarControl, hosting a TrackBar whose thumb
+' Stand-in for DevExpress WinForms (basic editors): ZoomTrackBarControl, hosting a TrackBar whose thumb
 ' (dragged, clicked, or moved by the arrow keys and the wheel) sets EditValue, a whole number from the item's
 ' Minimum to its Maximum (0 to 10 unless set).
 Imports DevExpress.XtraEditors.Repository

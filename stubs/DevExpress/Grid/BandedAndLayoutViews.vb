@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, parts 4 and 5: the banded grid views (shown as a plain grid of the columns of
+' Stand-in for DevExpress: the banded grid views (shown as a plain grid of the columns of
 ' their visible bands, band after band), CardView, and LayoutView (one card per row listing its fields).
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns

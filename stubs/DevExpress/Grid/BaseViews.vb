@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 4 (grid): BaseView and ColumnView, the views' data engine.
+' Stand-in for DevExpress (grid): BaseView and ColumnView, the views' data engine.
 ' A view works on the rows of its GridControl's DataSource/DataMember (a BindingSource, DataTable,
 ' DataView, a list of objects, or any IListSource such as a data source component): row handles are
 ' positions in the filtered and sorted order; values go through the list's property descriptors.

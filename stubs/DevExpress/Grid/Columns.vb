@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 4 (grid): grid columns, their options, summaries, sort and filter infos.
+' Stand-in for DevExpress (grid): grid columns, their options, summaries, sort and filter infos.
 Imports DevExpress.Utils
 
 Namespace DevExpress.XtraGrid.Columns

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 4 (grid): the criteria language of the grid's filter strings
+' Stand-in for DevExpress (grid): the criteria language of the grid's filter strings
 ' (ActiveFilterString, ColumnFilterInfo), unbound column expressions and format rule expressions,
 ' e.g. "[Tag] = 5", "StartsWith([id], 12)", "[Item Name] LIKE '%tea%'", "Iif([Credit] Is Null, 'a', 'b')".
 Namespace DevExpress.XtraGrid

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 4 (grid): conditional formatting of grid cells (GridFormatRule and the
+' Stand-in for DevExpress (grid): conditional formatting of grid cells (GridFormatRule and the
 ' FormatConditionRule* rules). Expression, value, date and duplicate rules colour the matching cells;
 ' data bars and icon sets are kept as settings.
 Imports DevExpress.Utils

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 4 (grid): GridControl, the control that shows its MainView over its
+' Stand-in for DevExpress (grid): GridControl, the control that shows its MainView over its
 ' DataSource/DataMember, with its level tree, view and repository collections and navigator options.
 Imports DevExpress.XtraGrid.Views.Base
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 4 (grid): the grid views' event arguments, delegates and enums.
+' Stand-in for DevExpress (grid): the grid views' event arguments, delegates and enums.
 Imports DevExpress.XtraGrid.Columns
 
 Namespace DevExpress.XtraGrid.Views.Base

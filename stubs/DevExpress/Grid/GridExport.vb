@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 4 (grid): printing a view (WinForms printing: a plain table of the
+' Stand-in for DevExpress (grid): printing a view (WinForms printing: a plain table of the
 ' visible columns and rows) and exporting it to a spreadsheet (ClosedXML writes the workbook).
 Namespace DevExpress.XtraGrid
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 4 (grid): GridView, shown in a virtual-mode DataGridView over the
+' Stand-in for DevExpress (grid): GridView, shown in a virtual-mode DataGridView over the
 ' view's rows, with a footer of column summaries, in-cell editing (the column's repository item edits
 ' the cell) and the popup edit form; plus its option and appearance objects.
 Imports DevExpress.Utils

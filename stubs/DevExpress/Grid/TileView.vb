@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 5 (tile view): TileView shows one tile per row of its data, painted with
+' Stand-in for DevExpress (tile view): TileView shows one tile per row of its data, painted with
 ' the template's elements (column values, texts and images); pressing and clicking a tile focuses its
 ' row and raises ItemPress and ItemClick.
 Imports DevExpress.Utils

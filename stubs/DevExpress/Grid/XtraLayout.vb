@@ -1,4 +1,4 @@
-' Stand-in for DevExpress, part 5 (layout control): LayoutControl and DataLayoutControl place the
+' Stand-in for DevExpress (layout control): LayoutControl and DataLayoutControl place the
 ' controls of their items (LayoutControlItem) at the items' places in their groups, with a caption
 ' label beside each; groups with borders are framed, tabbed groups are real tab pages.
 Imports DevExpress.Utils

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, Docking2010): DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel with
+' Stand-in for DevExpress (Docking2010): DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel with
 ' WindowsUIButton and ButtonEventArgs, and the flyouts: Customization.FlyoutDialog, Views.WindowsUI.Flyout,
 ' FlyoutAction, FlyoutCommand, FlyoutProperties. A flyout is a modal borderless window over its owner.
 Namespace DevExpress.XtraBars.Docking2010

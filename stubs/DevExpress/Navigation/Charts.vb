@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, charts): DevExpress.XtraCharts.ChartControl with its series, points, views
+' Stand-in for DevExpress (charts): DevExpress.XtraCharts.ChartControl with its series, points, views
 ' (pie, doughnut, side-by-side bars), labels, legend and XY diagram. The chart draws its series plainly, from
 ' their points or, with a DataSource, from the argument and value fields of the data.
 Imports System.Drawing.Drawing2D

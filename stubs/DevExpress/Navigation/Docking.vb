@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, docking): DevExpress.XtraBars.Docking.DockManager, DockPanel and ControlContainer.
+' Stand-in for DevExpress (docking): DevExpress.XtraBars.Docking.DockManager, DockPanel and ControlContainer.
 ' The manager docks its root panels on its form; a panel shows its caption over its content. An auto-hidden
 ' panel shrinks to a strip at its side and slides out while the mouse is over it.
 Namespace DevExpress.XtraBars.Docking.Helpers

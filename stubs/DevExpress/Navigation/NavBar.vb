@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, navigation bar): DevExpress.XtraNavBar.NavBarControl with NavBarGroup, NavBarItem,
+' Stand-in for DevExpress (navigation bar): DevExpress.XtraNavBar.NavBarControl with NavBarGroup, NavBarItem,
 ' NavBarItemLink and NavBarLinkEventArgs. Each group is a header; the active group lists its links, and a click
 ' on a link raises LinkClicked with it.
 Namespace DevExpress.XtraNavBar

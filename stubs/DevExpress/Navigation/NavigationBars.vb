@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, navigation): DevExpress.XtraBars.Navigation.OfficeNavigationBar with
+' Stand-in for DevExpress (navigation): DevExpress.XtraBars.Navigation.OfficeNavigationBar with
 ' NavigationBarItem, and AccordionControl with its elements and content containers.
 Namespace DevExpress.XtraBars.Navigation
 

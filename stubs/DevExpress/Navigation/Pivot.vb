@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, pivot grid): DevExpress.XtraPivotGrid.PivotGridControl, PivotGridField and
+' Stand-in for DevExpress (pivot grid): DevExpress.XtraPivotGrid.PivotGridControl, PivotGridField and
 ' PivotGridGroup. The grid sums (or counts, averages ...) its data fields for each combination of its row fields
 ' and column fields, with grand totals, and shows the table in a read-only DataGridView.
 Namespace DevExpress.XtraPivotGrid

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, rich edit): DevExpress.XtraRichEdit.RichEditControl with its Document
+' Stand-in for DevExpress (rich edit): DevExpress.XtraRichEdit.RichEditControl with its Document
 ' (Text, ReplaceAll, InsertText, Range.End) and DevExpress.XtraRichEdit.API.Native.SearchOptions. The control
 ' is a WinForms RichTextBox; the callers also reach it late-bound, so every member is public.
 Namespace DevExpress.XtraRichEdit.API.Native

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, spreadsheet): DevExpress.Spreadsheet.Workbook and Worksheet, held in a
+' Stand-in for DevExpress (spreadsheet): DevExpress.Spreadsheet.Workbook and Worksheet, held in a
 ' ClosedXML workbook. Worksheets(i) is zero-based; a sheet that is not there yet is added.
 Imports ClosedXML.Excel
 

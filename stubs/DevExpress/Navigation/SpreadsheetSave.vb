@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, spreadsheet, saving): Workbook.SaveDocument writes the workbook as .xlsx
+' Stand-in for DevExpress (spreadsheet, saving): Workbook.SaveDocument writes the workbook as .xlsx
 ' (ClosedXML), or its active worksheet as CSV; Worksheets.ActiveWorksheet picks that sheet.
 Imports System.Globalization
 Imports System.IO

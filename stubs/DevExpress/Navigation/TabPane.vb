@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 7, navigation): DevExpress.XtraBars.Navigation.TabPane, TabNavigationPage and
+' Stand-in for DevExpress (navigation): DevExpress.XtraBars.Navigation.TabPane, TabNavigationPage and
 ' NavigationPageBase. The pane shows a strip of page captions above the selected page.
 Namespace DevExpress.XtraBars.Navigation
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 8, data access): DevExpress.DataAccess.Excel.ExcelDataSource. Fill reads the rows of
+' Stand-in for DevExpress (data access): DevExpress.DataAccess.Excel.ExcelDataSource. Fill reads the rows of
 ' the named worksheet of a real .xlsx file (ClosedXML); the first row holds the field names. It binds like a table.
 Imports ClosedXML.Excel
 

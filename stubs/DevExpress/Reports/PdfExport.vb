@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 8, reports): the PDF export of XtraReport, written with PDFsharp.
+' Stand-in for DevExpress (reports): the PDF export of XtraReport, written with PDFsharp.
 ' Fonts come from the machine's TrueType files (PDFsharp's font resolver).
 Imports System.IO
 Imports PdfSharp.Drawing

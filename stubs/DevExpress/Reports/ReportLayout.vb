@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 8, reports): reads the report layouts (.repx) for XtraReport.FromFile.
+' Stand-in for DevExpress (reports): reads the report layouts (.repx) for XtraReport.FromFile.
 ' The layouts are plain XML, in hundredths of an inch:
 '   <Report Name="" DataMember="query name" PageWidth="850" PageHeight="1100" Margins="left,right,top,bottom" Landscape="false" Font="Arial,9.75">
 '     <Parameter Name="" Type="System.Int32" Value="" />

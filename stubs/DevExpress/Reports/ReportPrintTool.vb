@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 8, reports): DevExpress.XtraReports.UI.ReportPrintTool. Print sends the report's
+' Stand-in for DevExpress (reports): DevExpress.XtraReports.UI.ReportPrintTool. Print sends the report's
 ' pages to the printer named in PrinterSettings through WinForms printing; ShowPreviewDialog shows them.
 Imports System.Drawing.Printing
 

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 8, data access): DevExpress.DataAccess.Sql.SqlDataSource and its query model.
+' Stand-in for DevExpress (data access): DevExpress.DataAccess.Sql.SqlDataSource and its query model.
 ' Each query becomes T-SQL that runs through System.Data.SqlClient; the rows land in a DataTable named
 ' after the query, and the source binds like a DataSet whose tables bear the queries' names.
 Imports System.Data.SqlClient

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress (part 8, reports): DevExpress.XtraReports.UI.XtraReport, its bands and controls, and
+' Stand-in for DevExpress (reports): DevExpress.XtraReports.UI.XtraReport, its bands and controls, and
 ' DevExpress.XtraReports.IReport. A report binds its controls to the rows of its data and lays their text out
 ' plainly, band after band and page after page; the pages go to PDF (PDFsharp), PNG, CSV, HTML or the printer.
 ' Units are hundredths of an inch.
