@@ -52,10 +52,10 @@ Public Class Rpt_Devloper
 
     Private Sub AddField(Band As XElement, Field As XElement)
         Fields.Add(Field)
-        Table.Rows.Add(A(Band, "Kind"), Field.Name.LocalName, A(Field, "Name"), A(Field, "Text"), A(Field, "Expression"), A(Field, "Format"), A(Field, "Bounds"))
+        Table.Rows.Add(AttributeValue(Band, "Kind"), Field.Name.LocalName, AttributeValue(Field, "Name"), AttributeValue(Field, "Text"), AttributeValue(Field, "Expression"), AttributeValue(Field, "Format"), AttributeValue(Field, "Bounds"))
     End Sub
 
-    Private Function A(Element As XElement, Name As String) As String
+    Private Function AttributeValue(Element As XElement, Name As String) As String
         Dim Attribute = Element.Attribute(Name)
         Return If(Attribute Is Nothing, "", Attribute.Value)
     End Function
