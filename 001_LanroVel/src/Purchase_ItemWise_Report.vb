@@ -333,7 +333,7 @@ Public Class Purchase_ItemWise_Report
             GlobalModule.WaitStop()
             ' Errors are only appended to Setting\log.txt under the startup folder, and nothing is
             ' shown to the user.
-            Dim logFile As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt"
             IO.File.AppendAllText(logFile, System.Environment.NewLine & "Sale Invoice" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
@@ -367,7 +367,7 @@ Public Class Purchase_ItemWise_Report
             End If
         Catch ex As Exception
             MessageBox.Show("Export To Excel failed." & vbCrLf & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Dim logFile As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt"
             IO.File.AppendAllText(logFile, System.Environment.NewLine & "Export To " & System.Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -412,7 +412,7 @@ Public Class Purchase_ItemWise_Report
                                                         End Sub)
                                           End Sub)
         Catch ex As Exception
-            Dim logFile As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt"
             IO.File.AppendAllText(logFile, System.Environment.NewLine & "PURCHASE ITEM WISE REPORT LOAD" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -421,7 +421,7 @@ Public Class Purchase_ItemWise_Report
         Try
             refresh()
         Catch ex As Exception
-            Dim logFile As String = System.Windows.Forms.Application.StartupPath.ToString & "\\Setting\\log.txt"
+            Dim logFile As String = System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt"
             IO.File.AppendAllText(logFile, System.Environment.NewLine & "PURCHASE ITEM WISE REPORT SEARCH" & System.Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
