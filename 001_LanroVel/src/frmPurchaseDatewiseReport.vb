@@ -118,7 +118,6 @@ Public Class frmPurchaseDatewiseReport
         End Using
 
 
-        Dim ProductName As String = ""
         Dim Date2 As String = ""
         Dim Qty_Tot As Double = 0
         Dim TotTax_Tot As Double = 0

@@ -87,7 +87,6 @@ Public Class frmPurchaseItemwiseReport
             Cn.Dispose()
         End Try
 
-        Dim _CustomerOpenBalanceType As String = ""
         Dim Qty As Double = 0.0
         Dim Cost As Double = 0.0
         Dim TotCost As Double = 0.0

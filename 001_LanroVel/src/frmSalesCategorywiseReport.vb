@@ -100,7 +100,6 @@ Public Class frmSalesCategorywiseReport
         End Using
 
 
-        Dim SumQty As String = ""
         Dim TotalQty As Double = 0, Totalcost As Double = 0, Totaltotcost As Double = 0, Totalsales As Double = 0, Totalprofit As Double = 0
         If dt.Rows.Count > 0 Then
             TotalQty = Convert.ToDouble(dt.Compute("SUM(Qty)", ""))

@@ -84,7 +84,6 @@ Public Class frmSalesDatewiseReport
         End Using
         End Using
 
-        Dim LedgerName As String = ""
         Dim D2 As String = ""
         Dim Qty_Tot As Double = 0
         Dim TotDisount_Tot As Double = 0

@@ -90,7 +90,6 @@ Public Class frmSalesReturnCategorywiseReport
             SqlConnectionObj.Dispose()
         End Try
 
-        Dim _CompanyName As String = ""
         Dim _Qty As Double = 0
         Dim _Cost As Double = 0
         Dim _totcost As Double = 0

@@ -57,8 +57,6 @@ Public Class frmSalesReturnItemwiseReport
                 adapter.Fill(dt)
             End Using
         End Using
-        Dim G1 As String = ""
-        G1 = ""
         Dim CountQty As Double = 0, Cost As Double = 0, TotCost As Double = 0, Sales As Double = 0, Profit As Double = 0
         If dt.Rows.Count > 0 Then
             CountQty = Convert.ToDouble(dt.Compute("SUM(Qty)", ""))
