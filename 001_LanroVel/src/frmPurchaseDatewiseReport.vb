@@ -118,7 +118,7 @@ Public Class frmPurchaseDatewiseReport
         End Using
 
 
-        Dim Date2 As String = ""
+        Dim dateRange As String = ""
         Dim Qty_Tot As Double = 0
         Dim TotTax_Tot As Double = 0
         Dim TotDisount_Tot As Double = 0
@@ -151,7 +151,7 @@ Public Class frmPurchaseDatewiseReport
         End If
 
         ' The range text reads start To end, both in yyyy-MM-dd.
-        Date2 = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
+        dateRange = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
         Me.Invoke(New MethodInvoker(Sub()
 
         Replace("Qty", IIf(Qty_Tot <> "0", Qty_Tot, 0))
@@ -169,7 +169,7 @@ Public Class frmPurchaseDatewiseReport
         Replace("Sales", IIf(Sales_Tot <> "0", Math.Round(Sales_Tot, 2), 0))
         Replace("Profite", IIf(Profite_Tot <> "0", Math.Round(Profite_Tot, 2), 0))
 
-        Replace("Invoice Date", IIf(Date2 <> "0", Date2, ""))
+        Replace("Invoice Date", IIf(dateRange <> "0", dateRange, ""))
         ' The company name and alert email come from GridView1, which is bound to SQLExpenses and
         ' filled in the constructor, not from dt.
         Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))

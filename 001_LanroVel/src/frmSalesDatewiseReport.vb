@@ -84,7 +84,7 @@ Public Class frmSalesDatewiseReport
         End Using
         End Using
 
-        Dim D2 As String = ""
+        Dim dateRange As String = ""
         Dim Qty_Tot As Double = 0
         Dim TotDisount_Tot As Double = 0
         Dim TotTaxbleValue_Tot As Double = 0
@@ -114,7 +114,7 @@ Public Class frmSalesDatewiseReport
             Profite_Tot = Convert.ToDouble(dt.Compute("SUM(Profite)", ""))
         End If
 
-        D2 = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
+        dateRange = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
 
 
         Me.Invoke(New MethodInvoker(Sub()
@@ -135,7 +135,7 @@ Public Class frmSalesDatewiseReport
         Replace("Profite", IIf(Profite_Tot <> "0", Math.Round(Profite_Tot, 2), 0))
 
         ' The text has the form yyyy-MM-dd To yyyy-MM-dd.
-        Replace("Invoice Date", IIf(D2 <> "0", D2, ""))
+        Replace("Invoice Date", IIf(dateRange <> "0", dateRange, ""))
 
 
         Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))

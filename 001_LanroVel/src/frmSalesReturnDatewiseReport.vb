@@ -79,7 +79,7 @@ Public Class frmSalesReturnDatewiseReport
         End Using
         End Using
         Dim Qty As String = ""
-        Dim InvoiceDate1 As String = ""
+        Dim dateRange As String = ""
         Dim TotQty As Double = 0
         Dim TotTax As Double = 0
         Dim TotDisount As Double = 0
@@ -109,7 +109,7 @@ Public Class frmSalesReturnDatewiseReport
             Sales = dt.Compute("SUM(Sales)", "")
             Profite = dt.Compute("SUM(Profite)", "")
         End If
-        InvoiceDate1 = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
+        dateRange = G_date1.ToString("yyyy-MM-dd") & " To " & G_date2.ToString("yyyy-MM-dd")
         Me.Invoke(New MethodInvoker(Sub()
         ' VB converts "0" to a Double before comparing, and IIf evaluates both branches. Totals
         ' are rounded to 2 places, so 1234.567 becomes 1234.57.
@@ -129,7 +129,7 @@ Public Class frmSalesReturnDatewiseReport
 
 
 
-        Replace("Invoice Date", IIf(Not InvoiceDate1 = "0", InvoiceDate1, ""))
+        Replace("Invoice Date", IIf(Not dateRange = "0", dateRange, ""))
 
         ' Reads from GridView1, which shows the SQLExpenses data filled in the constructor, not
         ' from dt.
@@ -171,7 +171,7 @@ Public Class frmSalesReturnDatewiseReport
         ' template, the grid, the messages and Close are reached through Invoke. An exception thrown
         ' outside FinalEMAILSend's Try comes back to the UI thread, which reports it and closes the
         ' form.
-        Dim test = Task.Run(Sub()
+        Dim sendTask = Task.Run(Sub()
                                 Try
                                     Senditnow(publicmode)
                                 Catch ex As Exception
