@@ -543,9 +543,9 @@ Public Class Sale_InvoiceWindow
             ' Failures while reporting are shown to the user and also go to Setting\log.txt under
             ' the startup folder. AppendAllText creates the file; the Setting folder is created here.
             Msg(ex.Message)
-            Dim Path = Application.StartupPath & "\\Setting\\log.txt"
-            Directory.CreateDirectory(IO.Path.GetDirectoryName(Path))
-            File.AppendAllText(Path, Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile = Application.StartupPath & "\\Setting\\log.txt"
+            Directory.CreateDirectory(IO.Path.GetDirectoryName(logFile))
+            File.AppendAllText(logFile, Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
         Return Nothing
     End Function
