@@ -98,10 +98,10 @@ Public Class SalesManItemWiseReport
         AddHandler BarItems(5).ItemClick, AddressOf PreviewButtonFive_ItemClick
 
 
-        Dim ImportExcel As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Export To Excel")
-        ImportExcel.ShowCaptionButton = False
+        Dim ExportGroupPage As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Export To Excel")
+        ExportGroupPage.ShowCaptionButton = False
 
-        ImportExcel.AllowTextClipping = False
+        ExportGroupPage.AllowTextClipping = False
 
         PreviewButton = New BarButtonItem()
 
@@ -112,7 +112,7 @@ Public Class SalesManItemWiseReport
         End With
         BarItems(4) = PreviewButton
         AddHandler BarItems(4).ItemClick, AddressOf PreviewButtonfour_ItemClick
-        ImportExcel.ItemLinks.AddRange(New BarItem() {BarItems(4)})
+        ExportGroupPage.ItemLinks.AddRange(New BarItem() {BarItems(4)})
 
         '----------------------------Add "Sort Clear,Group Clear,Filter Clear" to Additional Ribbn Group---------------------
         Dim SortButton As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort") With {.Glyph = Me.ImageCollection1.Images("SortRemoveAllSorts.png"), .Id = Startup.RibbonControl1.Manager.GetNewItemId()}
@@ -199,7 +199,7 @@ Public Class SalesManItemWiseReport
         ViewGroupPage.ItemLinks.AddRange(New BarItem() {CheckEditFooter, CheckEditFixedGroupTop, CheckEditScroll})
 
         ' Groups appear on the page in this order.
-        RibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {ActionGroupPage, RefreshGroupPage, ImportExcel, ViewGroupPage, AddditionalGroupPage})
+        RibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {ActionGroupPage, RefreshGroupPage, ExportGroupPage, ViewGroupPage, AddditionalGroupPage})
         Startup.RibbonControl1.PageCategories.Add(CategoryPage)
         Startup.RibbonControl1.SelectedPage = RibbonPage
 
