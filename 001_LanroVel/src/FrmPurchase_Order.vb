@@ -120,7 +120,6 @@ Public Class FrmPurchase_Order
                     FirstCategoryFirstPage = (From i In pages Where i.Name = PageCaptionAndName(1) Select i).FirstOrDefault
                     If FirstCategoryFirstPage Is Nothing Then FirstCategoryFirstPage = (From i In pages Where i.Name = "Daily" Select i).FirstOrDefault
                 End If
-                Dim sdfds = main.RibbonControl1.SelectedPage
                 Dim cp As DevExpress.XtraBars.Ribbon.RibbonPageCategory = (From i In main.RibbonControl1.PageCategories Where i.Name = CategoryCaptionAndName(0)).FirstOrDefault
                 ' The page to select is looked up in the category of the currently selected page.
                 Dim rp As DevExpress.XtraBars.Ribbon.RibbonPage = (From i In main.RibbonControl1.SelectedPage.Category.Pages Where i.Name = PageCaptionAndName(0)).FirstOrDefault

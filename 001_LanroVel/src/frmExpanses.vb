@@ -616,7 +616,6 @@ Public Class frmExpanses
     ''' </summary>
     Private Sub OfficeNavigationBar1_ItemClick(sender As Object, e As DevExpress.XtraBars.Navigation.NavigationBarItemEventArgs) Handles OfficeNavigationBar1.ItemClick
         TransitionManager1.StartTransition(Me)
-        Dim abc = Me.SplitContainerControl1.Panel2.Width
         ' Card mode hides both the navigation bar and the detail panel, because the bar's commands
         ' act on GridView1 only.
         If e.Item.Text = "Card" Then

@@ -18,9 +18,8 @@ Public Class frmProductType
     Private Sub frmProductType_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call GridMajorProperty(GridView1, True, GridDesign.Simple, True)
 
-        Dim puc As Integer = _CompanyCode
         ' Only the current company's product types are loaded.
-        Me.Product_TypeTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Product_Type, puc)
+        Me.Product_TypeTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Product_Type, _CompanyCode)
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
