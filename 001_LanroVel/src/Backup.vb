@@ -55,11 +55,11 @@ Public Class Backup
                 cn.Open()
                 ' The database is addressed by its .mdf file path, so a startup folder of
                 ' C:\App\bin\x86\Release gives C:\App\DATA\DrateNex Office.mdf.
-                Dim sd As New SqlCommand("BACKUP DATABASE [" & filepath & "\DATA\DrateNex Office.mdf] TO DISK = @BackupFile ", cn)
+                Dim backupCommand As New SqlCommand("BACKUP DATABASE [" & filepath & "\DATA\DrateNex Office.mdf] TO DISK = @BackupFile ", cn)
                 ' The chosen file goes in as a parameter, so its text is never pasted into the
                 ' SQL.
-                sd.Parameters.AddWithValue("@BackupFile", .FileName)
-                sd.ExecuteNonQuery()
+                backupCommand.Parameters.AddWithValue("@BackupFile", .FileName)
+                backupCommand.ExecuteNonQuery()
                 cn.Close()
                 End Using
                 Catch ex As Exception
@@ -91,9 +91,9 @@ Public Class Backup
             bak.SqlBackup(server)
         Catch ex As Exception
             ' AppendAllText creates log.txt if it is missing, but not the Setting folder.
-            Dim a As String = Application.StartupPath & "\\Setting\\log.txt"
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
 
-            System.IO.File.AppendAllText(a, Environment.NewLine & "Local Restore " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "Local Restore " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             MessageBox.Show(ex.ToString, "Error Message")
         Finally
             If serverConnection IsNot Nothing AndAlso serverConnection.IsOpen Then serverConnection.Disconnect()
@@ -105,9 +105,9 @@ Public Class Backup
         Try
             Child(New Frm_FtpBackup(1), False)
         Catch ex As Exception
-            Dim a As String = Application.StartupPath & "\\Setting\\log.txt"
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
 
-            System.IO.File.AppendAllText(a, Environment.NewLine & "Local cloud " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "Local cloud " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
             MessageBox.Show(ex.ToString, "Error Message")
         End Try
@@ -120,12 +120,12 @@ Public Class Backup
 
 
             Dim conn As String = GblConectionString
-            Dim sfd As New OpenFileDialog
-            With sfd
+            Dim ofd As New OpenFileDialog
+            With ofd
                 .Title = "Select Backup Location"
                 .Filter = "BAK File Only|*.bak"
 
-                If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
                     If .FileName = "" Then Exit Sub
                     Using cn As New SqlConnection(conn)
 
@@ -136,13 +136,13 @@ Public Class Backup
                     ' Order matters: switch to master so this connection does not hold the target,
                     ' force single-user with immediate rollback to drop other sessions, restore
                     ' with REPLACE over the existing database, then reopen it to all users.
-                    Dim sd As New SqlCommand("USE Master ALTER DATABASE [" & x & "\DATA\DrateNex Office.mdf] " _
+                    Dim restoreCommand As New SqlCommand("USE Master ALTER DATABASE [" & x & "\DATA\DrateNex Office.mdf] " _
  & "SET Single_User WITH Rollback Immediate " _
  & " RESTORE DATABASE [" & x & "\DATA\DrateNex Office.mdf] FROM DISK = @BackupFile WITH REPLACE " _
  & "ALTER DATABASE [" & x & "\DATA\DrateNex Office.mdf] SET Multi_User", cn)
-                    sd.Parameters.AddWithValue("@BackupFile", .FileName)
+                    restoreCommand.Parameters.AddWithValue("@BackupFile", .FileName)
 
-                    sd.ExecuteNonQuery()
+                    restoreCommand.ExecuteNonQuery()
                     MessageBox.Show("Restore Database Successfully.....", "Error Message")
                     cn.Close()
                     End Using
@@ -150,9 +150,9 @@ Public Class Backup
 
             End With
         Catch ex As Exception
-            Dim a As String = Application.StartupPath & "\\Setting\\log.txt"
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
 
-            System.IO.File.AppendAllText(a, Environment.NewLine & "Local Restore " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "Local Restore " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Msg(ex.Message)
         End Try
 
@@ -164,9 +164,9 @@ Public Class Backup
             ' necessarily the startup folder.
             Process.Start("BackupSoftware.exe")
         Catch ex As Exception
-            Dim a As String = Application.StartupPath & "\\Setting\\log.txt"
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
 
-            System.IO.File.AppendAllText(a, Environment.NewLine & "Local Folder Backup " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "Local Folder Backup " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Msg(ex.Message)
         End Try
 

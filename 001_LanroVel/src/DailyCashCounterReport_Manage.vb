@@ -145,10 +145,10 @@ Public Class DailyCashCounterReport_Manage
                                                                   End If
                                                               End Sub, Action).Invoke()
                                                     End Sub
-        Dim roup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View")
-        roup2.ShowCaptionButton = False : roup2.AllowTextClipping = False
-        roup2.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnshowfooter, btnfixedgroup, btnslider})
-        tab1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {groupreport, groupeditdelete1, group8, roup2, group3})
+        Dim groupView As DevExpress.XtraBars.Ribbon.RibbonPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View")
+        groupView.ShowCaptionButton = False : groupView.AllowTextClipping = False
+        groupView.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnshowfooter, btnfixedgroup, btnslider})
+        tab1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {groupreport, groupeditdelete1, group8, groupView, group3})
         Startup.RibbonControl1.PageCategories.Add(NewgroupCategory)
         Startup.RibbonControl1.SelectedPage = tab1
     End Sub

@@ -266,8 +266,8 @@ Public Class DeliveryChallan
                     Case LanroVel.Reporting.SMS
                         Child(New frmsaleinvoicenotify(rowid, NotifyMode.SMS, Nothing), False)
                     Case LanroVel.Reporting.CSV
-                        Dim gg As String = LanroVel.Reporting.CSV.ToString
-                        Dim filePath = SaveFile(gg, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
+                        Dim extension As String = LanroVel.Reporting.CSV.ToString
+                        Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
                         xtr.ExportToCsv(filePath)
                         alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
@@ -277,8 +277,8 @@ Public Class DeliveryChallan
                         End If
 
                     Case LanroVel.Reporting.IMAGE
-                        Dim gg As String = LanroVel.Reporting.IMAGE.ToString
-                        Dim filePath = SaveFile(gg, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
+                        Dim extension As String = LanroVel.Reporting.IMAGE.ToString
+                        Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
                         xtr.ExportToImage(filePath)
                         alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
@@ -287,8 +287,8 @@ Public Class DeliveryChallan
 
 
                     Case LanroVel.Reporting.PDF
-                        Dim gg As String = LanroVel.Reporting.PDF.ToString
-                        Dim filePath = SaveFile(gg, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
+                        Dim extension As String = LanroVel.Reporting.PDF.ToString
+                        Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
                         xtr.ExportToPdf(filePath)
                         alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
@@ -296,8 +296,8 @@ Public Class DeliveryChallan
                         End If
 
                     Case LanroVel.Reporting.WEBPAGE
-                        Dim gg As String = LanroVel.Reporting.WEBPAGE.ToString
-                        Dim filePath = SaveFile(gg, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
+                        Dim extension As String = LanroVel.Reporting.WEBPAGE.ToString
+                        Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
                         xtr.ExportToHtml(filePath)
                         alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then

@@ -335,15 +335,15 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Function GETCODE_Receipt()
         Dim cod As String
-        Dim dsq As New Text.StringBuilder '/* Declare The String Builder For Temporary Use */
+        Dim strZero As New Text.StringBuilder '/* Declare The String Builder For Temporary Use */
         Dim z As Integer
         Dim num As Integer
         For z = 1 To _InvoiceLength
-            dsq.Append("0") '/* According To How Long The Required Length, It Add The Number Of Zeros */
+            strZero.Append("0") '/* According To How Long The Required Length, It Add The Number Of Zeros */
         Next
         num = Val(GetCurrentRowValueViaBinding(Me.CompanyBindingSource, "New Receipt Last"))
         SetCurrentRowValueViaBinding(Me.CompanyBindingSource, "New Receipt Last", num + 1) '/* By Increamenting The Value Set The Current Row In The Company Binding Source */
-        cod = _NewReceiptPrefix + String.Format("{0:" & dsq.ToString & "}", (num + 1)) '/* Grab The Value From The Table And Store It In The String */
+        cod = _NewReceiptPrefix + String.Format("{0:" & strZero.ToString & "}", (num + 1)) '/* Grab The Value From The Table And Store It In The String */
         Return cod '/* Return The Change Code */
     End Function
 End Class

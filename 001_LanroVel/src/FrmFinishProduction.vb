@@ -100,7 +100,7 @@ Public Class FrmFinishProduction
 
             ' An empty table sets both labels to 0.
             If GblProRowTable.Rows.Count > 0 Then
-                Dim Toatl As Double = 0
+                Dim unitCost As Double = 0
                 Dim c As Double = 0
                 For Each row As DataRow In GblProRowTable.Rows
                     If row("Cost").ToString() <> "" Then
@@ -112,9 +112,9 @@ Public Class FrmFinishProduction
                     ' Per-unit cost is the batch total divided by the batch quantity. For example,
                     ' ingredient costs 15 + 6 = 21 over a batch of 10 give 2.1. An empty quantity
                     ' leaves it at 0.
-                    Toatl = c / Convert.ToDouble(txtUnititem.Text)
+                    unitCost = c / Convert.ToDouble(txtUnititem.Text)
                 End If
-                LabelControl9.Text = Math.Round(Toatl, 2).ToString()
+                LabelControl9.Text = Math.Round(unitCost, 2).ToString()
                 LabelControl11.Text = Math.Round(c, 2).ToString()
             Else
                 LabelControl9.Text = "0"
@@ -206,21 +206,21 @@ Public Class FrmFinishProduction
                             For Each row As DataRow In dtData.Rows
                                 Dim ItemCost As Double = 0
                                 Dim P_Row_ItemCount As Double = 0
-                                Dim dtcast As New DataTable
+                                Dim dtCost As New DataTable
 
                                 Try
                                     Dim com As New SqlCommand("Select Cost from [Item] where [id] = " & Convert.ToInt32(row("P_Row_ID")) & "", cnn)
                                     Using das As New SqlDataAdapter(com)
-                                        das.Fill(dtcast)
+                                        das.Fill(dtCost)
                                     End Using
 
-                                    If dtcast.Rows.Count > 0 Then
+                                    If dtCost.Rows.Count > 0 Then
                                         Dim ItemUnit As Double = Convert.ToDouble(row("Unit").ToString())
                                         ' With a recipe amount of 2 and a scale of 250, the count
                                         ' is 2 * 250 / 100 = 5. At a cost of 3 the line costs 15.
                                         P_Row_ItemCount = ItemUnit * Units_Muliples / 100
-                                        If dtcast.Rows(0)("Cost").ToString() <> "" Then
-                                            ItemCost = P_Row_ItemCount * Convert.ToDouble(dtcast.Rows(0)("Cost").ToString())
+                                        If dtCost.Rows(0)("Cost").ToString() <> "" Then
+                                            ItemCost = P_Row_ItemCount * Convert.ToDouble(dtCost.Rows(0)("Cost").ToString())
                                         Else
                                             ItemCost = 0
                                         End If
@@ -294,19 +294,19 @@ Public Class FrmFinishProduction
                         For Each row As DataRow In dtData.Rows
                             Dim ItemCost As Double = 0
                             Dim P_Row_ItemCount As Double = 0
-                            Dim dtcast As New DataTable
+                            Dim dtCost As New DataTable
 
                             Try
                                 Dim com As New SqlCommand("Select Cost from [Item] where [id] = " & Convert.ToInt32(row("P_Row_ID")) & "", cnn)
                                 Using das As New SqlDataAdapter(com)
-                                    das.Fill(dtcast)
+                                    das.Fill(dtCost)
                                 End Using
 
-                                If dtcast.Rows.Count > 0 Then
+                                If dtCost.Rows.Count > 0 Then
                                     Dim ItemUnit As Double = Convert.ToDouble(row("Unit").ToString())
                                     P_Row_ItemCount = ItemUnit * Units_Muliples / 100
-                                    If dtcast.Rows(0)("Cost").ToString() <> "" Then
-                                        ItemCost = P_Row_ItemCount * Convert.ToDouble(dtcast.Rows(0)("Cost").ToString())
+                                    If dtCost.Rows(0)("Cost").ToString() <> "" Then
+                                        ItemCost = P_Row_ItemCount * Convert.ToDouble(dtCost.Rows(0)("Cost").ToString())
                                     Else
                                         ItemCost = 0
                                     End If
@@ -356,19 +356,19 @@ Public Class FrmFinishProduction
 
                         For Each row As DataRow In dtData.Rows
                             Dim ItemCost As Double = 0
-                            Dim dtcast As New DataTable
+                            Dim dtCost As New DataTable
 
                             Dim com As New SqlCommand("Select Cost from [Item] where [id] = " & Convert.ToInt32(row("P_ItemID")) & "", cnn)
                             Using das As New SqlDataAdapter(com)
-                                das.Fill(dtcast)
+                                das.Fill(dtCost)
                             End Using
 
-                            If dtcast.Rows.Count > 0 Then
-                                If dtcast.Rows(0)("Cost").ToString() <> "" Then
+                            If dtCost.Rows.Count > 0 Then
+                                If dtCost.Rows(0)("Cost").ToString() <> "" Then
                                     ' Cost is the saved unit count times the item's current Cost,
                                     ' so a reopened batch shows today's prices, not those at save
                                     ' time.
-                                    ItemCost = Convert.ToDouble(row("Unit")) * Convert.ToDouble(dtcast.Rows(0)("Cost").ToString())
+                                    ItemCost = Convert.ToDouble(row("Unit")) * Convert.ToDouble(dtCost.Rows(0)("Cost").ToString())
                                 Else
                                     ItemCost = 0
                                 End If
@@ -404,9 +404,9 @@ Public Class FrmFinishProduction
                         comm.Parameters.AddWithValue("@FP_Date", txtdate.DateTime.Date.ToString("MM/dd/yyyy"))
                         comm.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                         comm.Parameters.AddWithValue("@User_ID", _UserName)
-                        Dim iii As Integer = Convert.ToInt32(comm.ExecuteScalar())
+                        Dim masterId As Integer = Convert.ToInt32(comm.ExecuteScalar())
 
-                        If iii > 0 Then
+                        If masterId > 0 Then
                             Dim result As String = "0"
                             Dim A As Integer = 0
                             Dim a1 As Integer = 0
@@ -427,7 +427,7 @@ Public Class FrmFinishProduction
                                     Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & a2 & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dtBlocks.Rows(0)("id").ToString()) & " ", cnn, tran)
                                     A = comm2.ExecuteNonQuery()
 
-                                    Dim Co = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & a2 & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & iii & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
+                                    Dim Co = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & a2 & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & masterId & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
                                     Co.Parameters.AddWithValue("@Sold", txtUnititem.Text)
                                     Co.Parameters.AddWithValue("@Note", "<color=gray> " & txtUnititem.Text & " Item Sold")
                                     Co.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
@@ -449,7 +449,7 @@ Public Class FrmFinishProduction
                             ' The detail rows are tied to the master through the ID returned by the
                             ' insert.
                             Dim cmnd1 As New SqlCommand("Select ID from Finished_Production_Master WHERE ID = @ID", cnn, tran)
-                            cmnd1.Parameters.AddWithValue("@ID", iii)
+                            cmnd1.Parameters.AddWithValue("@ID", masterId)
                             Using ds As New SqlDataAdapter(cmnd1)
                                 ds.Fill(dtFP)
                             End Using
@@ -479,7 +479,7 @@ Public Class FrmFinishProduction
                                     b = Convert.ToDouble(dt.Rows(0)("CreditDebit").ToString()) - Convert.ToDouble(Row("Unit"))
                                     Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & b & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dt.Rows(0)("id").ToString()) & " ", cnn, tran)
                                     A = comm2.ExecuteNonQuery()
-                                    Dim ci = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(Row("P_ItemID")) & "," & Convert.ToInt32(Row("Unit")) * -1 & "," & b & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & iii & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
+                                    Dim ci = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(Row("P_ItemID")) & "," & Convert.ToInt32(Row("Unit")) * -1 & "," & b & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & masterId & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
                                     ci.Parameters.AddWithValue("@Note", "<color=gray> " & Row("Unit").ToString() & " Item Sold")
                                     ci.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                                     ci.Parameters.AddWithValue("@User_ID", _UserName)
@@ -529,19 +529,19 @@ Public Class FrmFinishProduction
             If e.RowHandle >= 0 Then
                 If e.Column.FieldName = "Unit" Then
                     Dim ItemCost As Double = 0
-                    Dim dtcast As New DataTable
+                    Dim dtCost As New DataTable
                     Using cnn As New SqlConnection(con)
                     cnn.Open()
                     ' The cost is looked up again from Item for the edited row, so the new line
                     ' cost is the new unit count times the current item cost.
                     Dim com As New SqlCommand("Select Cost from [Item] where [id] = " & GetRowValue(GridView1, ColP_ID) & "", cnn)
                     Using das As New SqlDataAdapter(com)
-                        das.Fill(dtcast)
+                        das.Fill(dtCost)
                     End Using
                     End Using
-                    If dtcast.Rows.Count > 0 Then
-                        If dtcast.Rows(0)("Cost").ToString() <> "" Then
-                            ItemCost = Convert.ToDouble(GetRowValue(GridView1, ColUnit)) * Convert.ToDouble(dtcast.Rows(0)("Cost").ToString())
+                    If dtCost.Rows.Count > 0 Then
+                        If dtCost.Rows(0)("Cost").ToString() <> "" Then
+                            ItemCost = Convert.ToDouble(GetRowValue(GridView1, ColUnit)) * Convert.ToDouble(dtCost.Rows(0)("Cost").ToString())
                         Else
                             ItemCost = 0
                         End If
@@ -555,8 +555,8 @@ Public Class FrmFinishProduction
                 End If
             End If
         Catch ex As Exception
-            Dim jk As String = Application.StartupPath & "\\Setting\\log.txt"
-            System.IO.File.AppendAllText(jk, Environment.NewLine & " Production Grid View Cell Value Change" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & " Production Grid View Cell Value Change" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -571,8 +571,8 @@ Public Class FrmFinishProduction
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim kl As String = Application.StartupPath & "\\Setting\\log.txt"
-            System.IO.File.AppendAllText(kl, Environment.NewLine & "Finish Production MyBase.KeyDown " & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            System.IO.File.AppendAllText(logFile, Environment.NewLine & "Finish Production MyBase.KeyDown " & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 End Class

@@ -191,8 +191,8 @@ Public Class FrmImport_Item
                     ' A new HSN code is stored with SGST and CGST each set to half of IGST,
                     ' whatever the sheet says. For example, IGST 18 gives 9 and 9. The item itself
                     ' keeps the sheet's SGST and CGST values.
-                    Dim ahr As tblHSN = dc.tblHSNs.Where(Function(i) i.HSN_Code = Convert.ToString(_nitem("HSN/SAC"))).FirstOrDefault()
-                    If ahr Is Nothing Then
+                    Dim existingHsn As tblHSN = dc.tblHSNs.Where(Function(i) i.HSN_Code = Convert.ToString(_nitem("HSN/SAC"))).FirstOrDefault()
+                    If existingHsn Is Nothing Then
                         Dim db As New tblHSN()
                         With db
                             .HSN_Code = Convert.ToString(_nitem("HSN/SAC"))
@@ -258,22 +258,22 @@ Public Class FrmImport_Item
 
                     ' A blank Group leaves the item without a group.
                     If Convert.ToString(_nitem("Group")) <> "" Then
-                        Dim ite As Tbl_ItemGroup = dc.Tbl_ItemGroups.Where(Function(i) i.GroupName = Convert.ToString(_nitem("Group")).ToString() And i.CompanyCode = _CompanyCode).FirstOrDefault()
+                        Dim existingGroup As Tbl_ItemGroup = dc.Tbl_ItemGroups.Where(Function(i) i.GroupName = Convert.ToString(_nitem("Group")).ToString() And i.CompanyCode = _CompanyCode).FirstOrDefault()
                         ' A missing group is created once for the company. Later rows with the
                         ' same name then find it and reuse it.
-                        If ite Is Nothing Then
-                            Dim Ig As New Tbl_ItemGroup()
-                            With Ig
+                        If existingGroup Is Nothing Then
+                            Dim newGroup As New Tbl_ItemGroup()
+                            With newGroup
                                 .GroupName = Convert.ToString(_nitem("Group")).ToString()
                                 .CompanyCode = _CompanyCode
                             End With
-                            Maindb.Tbl_ItemGroups.InsertOnSubmit(Ig)
+                            Maindb.Tbl_ItemGroups.InsertOnSubmit(newGroup)
                             Maindb.SubmitChanges()
                             ' The new group is read back through dc to obtain its id.
-                            Dim gt As Tbl_ItemGroup = dc.Tbl_ItemGroups.Where(Function(i) i.GroupName = Convert.ToString(_nitem("Group")).ToString() And i.CompanyCode = _CompanyCode).FirstOrDefault()
-                            .Group = gt.id.ToString
+                            Dim createdGroup As Tbl_ItemGroup = dc.Tbl_ItemGroups.Where(Function(i) i.GroupName = Convert.ToString(_nitem("Group")).ToString() And i.CompanyCode = _CompanyCode).FirstOrDefault()
+                            .Group = createdGroup.id.ToString
                         Else
-                            .Group = ite.id.ToString
+                            .Group = existingGroup.id.ToString
                         End If
                     End If
                     .Company_Code = _CompanyCode

@@ -143,9 +143,9 @@ Public Class FrmPosClosingSms
             exporter.Export()
             Using client = New SmtpClient(GlobalModule._EmailHost)
             client.Port = 587
-            Dim newv As String
-            newv = IIf(GlobalModule._EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", GlobalModule._EmailPassword)
-            client.Credentials = New NetworkCredential(GlobalModule._From, newv)
+            Dim smtpPassword As String
+            smtpPassword = IIf(GlobalModule._EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", GlobalModule._EmailPassword)
+            client.Credentials = New NetworkCredential(GlobalModule._From, smtpPassword)
             ' On port 587, EnableSsl makes SmtpClient upgrade the connection with STARTTLS.
             client.EnableSsl = True
 

@@ -131,8 +131,8 @@ Public Class FrmPurchase_Order
                                               Startup.RibbonControl1.SelectedPage = rp
                                           End Sub))
 
-                Dim bei As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtDeleteOrder" Select i).FirstOrDefault
-                AddHandler bei.ItemClick, Sub(ByVal sender1 As Object, ByVal e1 As DevExpress.XtraBars.ItemClickEventArgs)
+                Dim deleteOrderItem As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtDeleteOrder" Select i).FirstOrDefault
+                AddHandler deleteOrderItem.ItemClick, Sub(ByVal sender1 As Object, ByVal e1 As DevExpress.XtraBars.ItemClickEventArgs)
                                               If CheckRow(Me.GridView1) Then
                                                   Dim db As New DataClasses1DataContext
                                                   If Question("Are you sure to delete this Quotation?Series does not maintain.") Then

@@ -53,7 +53,7 @@ Public Class Frm_Production
             End Using
 
             For Each dtrow As DataRow In DTproitemROW.Rows
-                Dim adddata As Double = 0
+                Dim rowCost As Double = 0
                 Try
                     Dim dtt As New DataTable
                     Using con1 = New SqlConnection(con)
@@ -68,19 +68,19 @@ Public Class Frm_Production
                             ' Line cost = quantity × item cost, e.g. 3 units at 12.5 give 37.5. An
                             ' empty Cost, a missing item or any error in the lookup gives 0
                             ' instead of stopping the load.
-                            adddata = Convert.ToDouble(dtrow("Unit").ToString()) * Convert.ToDouble(dtt.Rows(0).Item("Cost").ToString())
+                            rowCost = Convert.ToDouble(dtrow("Unit").ToString()) * Convert.ToDouble(dtt.Rows(0).Item("Cost").ToString())
                         Else
-                            adddata = 0
+                            rowCost = 0
                         End If
                     Else
-                        adddata = 0
+                        rowCost = 0
                     End If
 
                 Catch ex As Exception
-                    adddata = 0
+                    rowCost = 0
                 End Try
 
-                GblProRowTable.Rows.Add(Convert.ToInt32(dtrow("P_Row_ID")), Convert.ToInt32(dtrow("Unit")), Convert.ToString(dtrow("Unit_Measurement")), Convert.ToString(dtrow("Item Name")), Convert.ToDouble(adddata))
+                GblProRowTable.Rows.Add(Convert.ToInt32(dtrow("P_Row_ID")), Convert.ToInt32(dtrow("Unit")), Convert.ToString(dtrow("Unit_Measurement")), Convert.ToString(dtrow("Item Name")), Convert.ToDouble(rowCost))
                 ' Runs after each added row, so the totals labels match the whole table once the
                 ' loop ends.
                 Call CountTotal()
@@ -143,7 +143,7 @@ Public Class Frm_Production
                     End If
                 Next
                 If ExistFlag = False Then
-                    Dim addata As Double = 0
+                    Dim rowCost As Double = 0
                     Try
                         Dim dt As New DataTable
                         Using con1 = New SqlConnection(con)
@@ -156,20 +156,20 @@ Public Class Frm_Production
                         End Using
                         If dt.Rows.Count > 0 Then
                             If dt.Rows(0).Item("Cost").ToString() <> "" Then
-                                addata = Convert.ToDouble(txtUnitRow.Text.ToString()) * Convert.ToDouble(dt.Rows(0).Item("Cost").ToString())
+                                rowCost = Convert.ToDouble(txtUnitRow.Text.ToString()) * Convert.ToDouble(dt.Rows(0).Item("Cost").ToString())
                             Else
-                                addata = 0
+                                rowCost = 0
                             End If
                         Else
-                            addata = 0
+                            rowCost = 0
                         End If
                     Catch ex As Exception
-                        addata = 0
+                        rowCost = 0
                     End Try
                     ' The measure comes from lblPRowItem, which cmdPRow_EditValueChanged fills.
                     ' The name comes from the lookup's display text. If the quantity is not an
                     ' integer this throws, the outer catch shows nothing, and no row is added.
-                    GblProRowTable.Rows.Add(Convert.ToInt32(cmdPRow.EditValue), Convert.ToInt32(txtUnitRow.Text), Convert.ToString(lblPRowItem.Text), Convert.ToString(cmdPRow.Text), Convert.ToDouble(addata))
+                    GblProRowTable.Rows.Add(Convert.ToInt32(cmdPRow.EditValue), Convert.ToInt32(txtUnitRow.Text), Convert.ToString(lblPRowItem.Text), Convert.ToString(cmdPRow.Text), Convert.ToDouble(rowCost))
                     ' Rebinding is needed because Clear sets DataSource to Nothing.
                     GridControl1.DataSource = GblProRowTable
                     Call CountTotal()
@@ -316,37 +316,37 @@ Public Class Frm_Production
                         Using da As New SqlDataAdapter(cmd)
                             da.Fill(dt)
                         End Using
-                        Dim Existvount As Integer
+                        Dim existCount As Integer
                         If dt.Rows.Count > 0 Then
-                            Existvount = dt.Rows(0).Item(0).ToString()
+                            existCount = dt.Rows(0).Item(0).ToString()
                         End If
                         ' The count is by selected product and company; the update itself is by
                         ' EditRecordID.
-                        If Existvount > 0 Then
+                        If existCount > 0 Then
                             'update code
                             Dim cmdinsert1 As New SqlCommand(" UPDATE [dbo].[Producttion_Master] SET [Unit] = " & Convert.ToInt32(txtUnititem.Text) & "" & _
                             ",[Unit_Measurement] = @Unit_Measurement WHERE ID =@ID", conn)
                             cmdinsert1.Parameters.AddWithValue("@Unit_Measurement", lblpItem.Text.ToString)
                             cmdinsert1.Parameters.AddWithValue("@ID", EditRecordID)
-                            Dim connt As Integer = cmdinsert1.ExecuteNonQuery()
-                            If connt > 0 Then
+                            Dim rowsAffected As Integer = cmdinsert1.ExecuteNonQuery()
+                            If rowsAffected > 0 Then
                                 ' The recipe is rewritten whole. All stored lines for this master
                                 ' are deleted and every grid row is reinserted, so lines removed
                                 ' from the grid also disappear from the database.
                                 Dim cmdDel As New SqlCommand("Delete From Production_Row_Detail where P_ItemID = @P_ItemID and Company_ID = @Company_ID", conn)
                                 cmdDel.Parameters.AddWithValue("@P_ItemID", EditRecordID)
                                 cmdDel.Parameters.AddWithValue("@Company_ID", _CompanyCode)
-                                connt = cmdDel.ExecuteNonQuery()
+                                rowsAffected = cmdDel.ExecuteNonQuery()
                                 ' If no stored lines existed, the delete reports 0 rows and
                                 ' nothing is reinserted; the user sees "Delete Fail".
-                                If connt > 0 Then
+                                If rowsAffected > 0 Then
                                     For Each dtrow As DataRow In GblProRowTable.Rows
                                         Dim cmdinsert As New SqlCommand("INSERT INTO [dbo].[Production_Row_Detail] ([P_ItemID],[P_Row_ID],[Company_ID],[Unit],[Unit_Measurement]) " & _
                                                           "VALUES (@P_ItemID," & dtrow.Item("P_ItemID").ToString() & ",@Company_ID," & dtrow.Item("Unit").ToString() & ",@Unit_Measurement)", conn)
                                         cmdinsert.Parameters.AddWithValue("@P_ItemID", EditRecordID)
                                         cmdinsert.Parameters.AddWithValue("@Company_ID", _CompanyCode)
                                         cmdinsert.Parameters.AddWithValue("@Unit_Measurement", dtrow.Item("Unit_Measurement").ToString())
-                                        connt = cmdinsert.ExecuteNonQuery()
+                                        rowsAffected = cmdinsert.ExecuteNonQuery()
                                     Next
                                     MessageBox.Show("Update SuccessFully.")
                                     Call Clear()
@@ -382,22 +382,22 @@ Public Class Frm_Production
                         Using da As New SqlDataAdapter(cmdCheck)
                             da.Fill(dtCheck)
                         End Using
-                        Dim Existvount As Integer
+                        Dim existCount As Integer
                         If dtCheck.Rows.Count > 0 Then
-                            Existvount = dtCheck.Rows(0).Item(0).ToString()
+                            existCount = dtCheck.Rows(0).Item(0).ToString()
                         End If
 
                         ' A product gets one master row per company; a second save of the same
                         ' product is refused with "Already Added."
-                        If Existvount = 0 Then
+                        If existCount = 0 Then
 
                             Dim cmdinsert1 As New SqlCommand("INSERT INTO [dbo].[Producttion_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Company_ID," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,@Counter_Name,@User_ID)", conn)
                             cmdinsert1.Parameters.AddWithValue("@Company_ID", Convert.ToInt32(_CompanyCode))
                             cmdinsert1.Parameters.AddWithValue("@User_ID", _UserName)
                             cmdinsert1.Parameters.AddWithValue("@Unit_Measurement", lblpItem.Text.ToString)
                             cmdinsert1.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
-                            Dim connt As Integer = cmdinsert1.ExecuteNonQuery()
-                            If connt > 0 Then
+                            Dim rowsAffected As Integer = cmdinsert1.ExecuteNonQuery()
+                            If rowsAffected > 0 Then
                                 Dim DtProID As New DataTable
                                 ' The new master ID is taken as the highest ID for this product and
                                 ' company and becomes P_ItemID of every detail row below.
@@ -419,7 +419,7 @@ Public Class Frm_Production
                                                                           "VALUES (" & AddedProID & "," & dtrow.Item("P_ItemID").ToString() & ",@Company_ID," & dtrow.Item("Unit").ToString() & ",@Unit_Measurement)", conn)
                                     cmdinsert.Parameters.AddWithValue("@Company_ID", _CompanyCode)
                                     cmdinsert.Parameters.AddWithValue("@Unit_Measurement", dtrow.Item("Unit_Measurement").ToString())
-                                    connt = cmdinsert.ExecuteNonQuery()
+                                    rowsAffected = cmdinsert.ExecuteNonQuery()
                                 Next
                                 MessageBox.Show("Save SuccessFully......")
                                 Call Clear()
@@ -447,7 +447,7 @@ Public Class Frm_Production
                 ' Only Unit is editable in the grid (the other columns have AllowEdit False), so
                 ' this is the only recomputation needed.
                 If e.Column.FieldName = "Unit" Then
-                    Dim addata As Double = 0
+                    Dim rowCost As Double = 0
 
 
                     Using con1 = New SqlConnection(con)
@@ -460,18 +460,18 @@ Public Class Frm_Production
                     End Using
                     If dt.Rows.Count > 0 Then
                         If dt.Rows(0).Item("Cost").ToString() <> "" Then
-                            addata = Convert.ToDouble(GetRowValue(Me.GridView1, Me.ColUnit)) * Convert.ToDouble(dt.Rows(0).Item("Cost").ToString())
+                            rowCost = Convert.ToDouble(GetRowValue(Me.GridView1, Me.ColUnit)) * Convert.ToDouble(dt.Rows(0).Item("Cost").ToString())
                         Else
-                            addata = 0
+                            rowCost = 0
                         End If
                     Else
-                        addata = 0
+                        rowCost = 0
                     End If
                     End Using
 
                     ' Writing Cost raises CellValueChanged again, but with FieldName "Cost" it
                     ' stops at the check above, so there is no loop.
-                    GridView1.SetRowCellValue(GridView1.FocusedRowHandle, "Cost", addata)
+                    GridView1.SetRowCellValue(GridView1.FocusedRowHandle, "Cost", rowCost)
                     Call CountTotal()
                 End If
             End If

@@ -5,17 +5,17 @@ Public Class FrmBackupDatabase
 
     Private Sub SimpleButton1_Click_1(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
-            Dim fdg As New FolderBrowserDialog
+            Dim folderDialog As New FolderBrowserDialog
             ' The empty check also keeps the Substring below from being asked for index -1.
-            If fdg.ShowDialog() <> DialogResult.OK OrElse fdg.SelectedPath = "" Then
+            If folderDialog.ShowDialog() <> DialogResult.OK OrElse folderDialog.SelectedPath = "" Then
                 Exit Sub
             End If
             ' Appends one trailing backslash: "D:\Backups" becomes "D:\Backups\", while "D:\" is
             ' kept as is.
-            If fdg.SelectedPath.Substring(fdg.SelectedPath.ToString.Length - 1, 1).ToString = "\" Then
-                txtPath.Text = fdg.SelectedPath
+            If folderDialog.SelectedPath.Substring(folderDialog.SelectedPath.ToString.Length - 1, 1).ToString = "\" Then
+                txtPath.Text = folderDialog.SelectedPath
             Else
-                txtPath.Text = fdg.SelectedPath + "\"
+                txtPath.Text = folderDialog.SelectedPath + "\"
             End If
 
         Catch ex As Exception

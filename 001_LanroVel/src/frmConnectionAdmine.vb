@@ -3,11 +3,11 @@ Public Class frmConnectionAdmine
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         WaitStart()
-        Dim bn As String = ButtonEdit1.Text
+        Dim serverName As String = ButtonEdit1.Text
 
         If ButtonEdit1.Text <> "." Then
             Try
-                If My.Computer.Network.Ping(bn) Then
+                If My.Computer.Network.Ping(serverName) Then
                     Me.SimpleButton1.Image = My.Resources.Resources.QuickStylesSetAsDefault
                 Else
                     Me.SimpleButton1.Image = My.Resources.Resources.Exclamation_Mark_11px
@@ -30,7 +30,7 @@ Public Class frmConnectionAdmine
             If ButtonEdit1.Text = "." Then
                 My.Settings.Item("DrateNex_OfficeConnectionString") = String.Format("Data Source={0};Initial Catalog=DrateNex Office;Trusted_Connection=True", ".")
             Else
-                Dim csb As New SqlConnectionStringBuilder With {.DataSource = bn, .InitialCatalog = "DrateNex Office", .PersistSecurityInfo = True, .UserID = TextEdit1.Text, .Password = TextEdit2.Text}
+                Dim csb As New SqlConnectionStringBuilder With {.DataSource = serverName, .InitialCatalog = "DrateNex Office", .PersistSecurityInfo = True, .UserID = TextEdit1.Text, .Password = TextEdit2.Text}
                 My.Settings.Item("DrateNex_OfficeConnectionString") = csb.ConnectionString
             End If
 
