@@ -408,8 +408,8 @@ Public Class FrmFinishProduction
 
                         If masterId > 0 Then
                             Dim result As String = "0"
-                            Dim A As Integer = 0
-                            Dim a1 As Integer = 0
+                            Dim stockRows As Integer = 0
+                            Dim ledgerRows As Integer = 0
                             Try
                                 Dim dtBlocks As New DataTable()
                                 Dim cmnd As New SqlCommand("Select CreditDebit,id from tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(cmdPItem.EditValue) & " ", cnn, tran)
@@ -423,17 +423,17 @@ Public Class FrmFinishProduction
                                     ' New stock is the current stock plus the batch. For example,
                                     ' 40 on hand plus a batch of 10 gives 50, which is also
                                     ' written as Available in the ledger.
-                                    Dim a2 As Double = Convert.ToDouble(dtBlocks.Rows(0)("CreditDebit").ToString()) + Convert.ToDouble(txtUnititem.Text.ToString().Trim())
-                                    Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & a2 & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dtBlocks.Rows(0)("id").ToString()) & " ", cnn, tran)
-                                    A = comm2.ExecuteNonQuery()
+                                    Dim newStock As Double = Convert.ToDouble(dtBlocks.Rows(0)("CreditDebit").ToString()) + Convert.ToDouble(txtUnititem.Text.ToString().Trim())
+                                    Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & newStock & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dtBlocks.Rows(0)("id").ToString()) & " ", cnn, tran)
+                                    stockRows = comm2.ExecuteNonQuery()
 
-                                    Dim Co = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & a2 & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & masterId & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
+                                    Dim Co = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & newStock & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & masterId & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
                                     Co.Parameters.AddWithValue("@Sold", txtUnititem.Text)
                                     Co.Parameters.AddWithValue("@Note", "<color=gray> " & txtUnititem.Text & " Item Sold")
                                     Co.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                                     Co.Parameters.AddWithValue("@User_ID", _UserName)
-                                    a1 = Co.ExecuteNonQuery()
-                                    If A > 0 AndAlso a1 > 0 Then
+                                    ledgerRows = Co.ExecuteNonQuery()
+                                    If stockRows > 0 AndAlso ledgerRows > 0 Then
                                         result = "1"
                                     Else
                                         result = "2"
@@ -444,7 +444,7 @@ Public Class FrmFinishProduction
                             Catch ex As Exception
                                 result = "2"
                             End Try
-                            Dim M1 As Integer = 0
+                            Dim finishPid As Integer = 0
                             Dim dtFP As New DataTable
                             ' The detail rows are tied to the master through the ID returned by the
                             ' insert.
@@ -455,16 +455,16 @@ Public Class FrmFinishProduction
                             End Using
 
                             If dtFP.Rows.Count > 0 Then
-                                M1 = Convert.ToInt32(dtFP.Rows(0)("ID").ToString())
+                                finishPid = Convert.ToInt32(dtFP.Rows(0)("ID").ToString())
                             End If
 
                             For Each Row As DataRow In GblProRowTable.Rows
                                 ' One raw-detail row is written per grid row, with the unit count
                                 ' as shown in the grid, including any user edits.
-                                Dim comm1 As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Raw_Detail] ([Finish_PID],[P_ItemID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (" & M1 & "," & Row("P_ItemID").ToString() & "," & _CompanyCode & "," & Row("Unit").ToString() & ",@Unit_Measurement)", cnn, tran)
+                                Dim comm1 As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Raw_Detail] ([Finish_PID],[P_ItemID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (" & finishPid & "," & Row("P_ItemID").ToString() & "," & _CompanyCode & "," & Row("Unit").ToString() & ",@Unit_Measurement)", cnn, tran)
                                 comm1.Parameters.AddWithValue("@Unit_Measurement", Row("Unit_Measurement").ToString())
                                 Dim i As Integer = comm1.ExecuteNonQuery()
-                                Dim b As Double
+                                Dim newStock As Double
                                 Dim dt As New DataTable
                                 Dim cmnd As New SqlCommand("SELECT CreditDebit,id FROM tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(Row("P_ItemID")) & "", cnn, tran)
                                 Using ds As New SqlDataAdapter(cmnd)
@@ -476,15 +476,15 @@ Public Class FrmFinishProduction
                                     ' Each ingredient's stock drops by its row Unit. For example,
                                     ' 30 on hand less 5 gives 25, logged with Sold -5 and
                                     ' Available 25.
-                                    b = Convert.ToDouble(dt.Rows(0)("CreditDebit").ToString()) - Convert.ToDouble(Row("Unit"))
-                                    Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & b & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dt.Rows(0)("id").ToString()) & " ", cnn, tran)
-                                    A = comm2.ExecuteNonQuery()
-                                    Dim ci = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(Row("P_ItemID")) & "," & Convert.ToInt32(Row("Unit")) * -1 & "," & b & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & masterId & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
+                                    newStock = Convert.ToDouble(dt.Rows(0)("CreditDebit").ToString()) - Convert.ToDouble(Row("Unit"))
+                                    Dim comm2 As New SqlCommand("UPDATE tblInventory set CreditDebit =" & newStock & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(dt.Rows(0)("id").ToString()) & " ", cnn, tran)
+                                    stockRows = comm2.ExecuteNonQuery()
+                                    Dim ci = New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(Row("P_ItemID")) & "," & Convert.ToInt32(Row("Unit")) * -1 & "," & newStock & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & masterId & ",@Note ,@Counter_Name,@User_ID)", cnn, tran)
                                     ci.Parameters.AddWithValue("@Note", "<color=gray> " & Row("Unit").ToString() & " Item Sold")
                                     ci.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                                     ci.Parameters.AddWithValue("@User_ID", _UserName)
-                                    a1 = ci.ExecuteNonQuery()
-                                    If result <> "2" AndAlso A > 0 AndAlso a1 > 0 Then
+                                    ledgerRows = ci.ExecuteNonQuery()
+                                    If result <> "2" AndAlso stockRows > 0 AndAlso ledgerRows > 0 Then
                                         result = "1"
                                     Else
                                         result = "2"

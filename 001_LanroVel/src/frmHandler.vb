@@ -25,13 +25,13 @@ Public Class frmHandler
                 ' BillingCounter.txt from the project folder.
                 Dim FILE_NAME As String = Application.StartupPath.Replace("\bin\x86\Release", "") & "\BillingCounter.txt"
 
-                Dim WRITE_NAME As String = ""
+                Dim counterName As String = ""
                 Dim aFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
                 ' Billing_Counter is stored from the file's first line and stays empty when the
                 ' file is missing.
                 If System.IO.File.Exists(aFolder & "\BillingCounter.txt") = True Then
                     Using objReader As New System.IO.StreamReader(FILE_NAME)
-                        WRITE_NAME = objReader.ReadLine()
+                        counterName = objReader.ReadLine()
                     End Using
                 End If
                 Dim sm As New Tbl_StaffMaster
@@ -50,7 +50,7 @@ Public Class frmHandler
                     sm.Sift_No = qrySMB.Sift_No + 1
                 End If
                 sm.P_Date = DateTime.Now
-                sm.Billing_Counter = WRITE_NAME
+                sm.Billing_Counter = counterName
                 sm.UserName = GlobalModule._UserName
                 sm.Type = "Opening"
                 sm.Amount = 0
@@ -80,11 +80,11 @@ Public Class frmHandler
                 If sm1.UserName <> GlobalModule._UserName Then
 
                     Dim FILE_NAME1 As String = Application.StartupPath.Replace("\bin\x86\Release", "") & "\BillingCounter.txt"
-                    Dim WRITE_NAME1 As String = ""
+                    Dim counterName As String = ""
                     Dim aFolder1 As String = Application.StartupPath.Replace("\bin\x86\Release", "")
                     If System.IO.File.Exists(aFolder1 & "\BillingCounter.txt") = True Then
                         Using objReader1 As New System.IO.StreamReader(FILE_NAME1)
-                            WRITE_NAME1 = objReader1.ReadLine()
+                            counterName = objReader1.ReadLine()
                         End Using
                     End If
                     '-----------------Closing-------------------
@@ -97,7 +97,7 @@ Public Class frmHandler
                         sm2B.Sr_No = qrySMb.Sr_No + 1
                     End If
                     sm2B.P_Date = DateTime.Now
-                    sm2B.Billing_Counter = WRITE_NAME1
+                    sm2B.Billing_Counter = counterName
                     ' The closing row keeps the previous user and shift number, with Amount set to
                     ' the last closing amount.
                     sm2B.UserName = qrySM.UserName
@@ -124,7 +124,7 @@ Public Class frmHandler
                         sm2.Sr_No = qrySM2.Sr_No + 1
                     End If
                     sm2.P_Date = DateTime.Now
-                    sm2.Billing_Counter = WRITE_NAME1
+                    sm2.Billing_Counter = counterName
                     sm2.UserName = GlobalModule._UserName
                     sm2.Opening_Amount = 0
                     sm2.Type = "Opening"

@@ -54,11 +54,11 @@ Public Class frmHandlerCaptain
             ' file gives Nothing.
             Dim PathString As String = Application.StartupPath.Replace("\bin\x86\Release", "")
             Dim filename As String = PathString & "\BillingCounter.txt"
-            Dim CString As String = ""
+            Dim counterName As String = ""
             If File.Exists(PathString + "\BillingCounter.txt") Then
 
                 Using sr As TextReader = New StreamReader(filename)
-                    CString = sr.ReadLine()
+                    counterName = sr.ReadLine()
                 End Using
 
             End If
@@ -83,7 +83,7 @@ Public Class frmHandlerCaptain
                 End If
 
                 .P_Date = Date.Now
-                .Billing_Counter = CString
+                .Billing_Counter = counterName
                 .UserName = _UserName
                 .Type = "Opening"
                 .Amount = 0
@@ -117,11 +117,11 @@ Public Class frmHandlerCaptain
 
                 Dim PathString As String = Application.StartupPath.Replace("\bin\x86\Release", "")
                 Dim filename As String = PathString & "\BillingCounter.txt"
-                Dim CString As String = ""
+                Dim counterName As String = ""
                 If File.Exists(PathString + "\BillingCounter.txt") Then
 
                     Using sr As TextReader = New StreamReader(filename)
-                        CString = sr.ReadLine()
+                        counterName = sr.ReadLine()
                     End Using
 
                 End If
@@ -140,7 +140,7 @@ Public Class frmHandlerCaptain
                     End If
 
                     .P_Date = Date.Now
-                    .Billing_Counter = CString
+                    .Billing_Counter = counterName
                     .UserName = obj.UserName
                     .Type = "Closing"
                     .Opening_Amount = 0
@@ -174,7 +174,7 @@ Public Class frmHandlerCaptain
                     End If
 
                     .P_Date = Date.Now
-                    .Billing_Counter = CString
+                    .Billing_Counter = counterName
                     .UserName = _UserName
                     .Opening_Amount = 0
                     .Type = "Opening"
