@@ -31,7 +31,6 @@ Public Class FrmImport_Contact
             If dialog.ShowDialog() = DialogResult.OK Then
                 If dialog.FileName <> "" Then
                     Dim file As New IO.FileInfo(dialog.FileName)
-                    Dim strExcel As String = dialog.FileName
                     TextBox1.Text = dialog.FileName
                     btnSave.Enabled = False
                     excel = file.FullName
@@ -56,7 +55,6 @@ Public Class FrmImport_Contact
 
     Private Sub btnDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
         Try
-            Dim File As String = "ImportToContact"
             SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|xls files (*.xls)|*.xls"
             SaveFileDialog1.Title = "Import To Item"
             If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso SaveFileDialog1.FileName.Length > 0 Then

@@ -57,7 +57,6 @@ Public Class FrmImport_Item
                 If open.FileName <> "" Then
                     Dim exc_file As New System.IO.FileInfo(open.FileName)
 
-                    Dim name51 As String = open.FileName
                     TextBox1.Text = open.FileName
                     btnSave.Enabled = False
                     excel = exc_file.FullName
