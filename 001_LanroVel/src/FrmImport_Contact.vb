@@ -6,7 +6,7 @@ Imports DevExpress.XtraGrid.Views.BandedGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraBars
 Public Class FrmImport_Contact
-    Dim connn As OleDbConnection
+    Dim excelConnection As OleDbConnection
     Dim excel As String
     Dim dta As OleDbDataAdapter
     Dim dts As DataSet
@@ -37,8 +37,8 @@ Public Class FrmImport_Contact
                     ' Verify and Save read this DataSet, not the grid. The grid is filled
                     ' separately from ExcelDataSource1, so both must point at the same file and at
                     ' Sheet1.
-                    connn = New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excel & ";Extended Properties=Excel 12.0;")
-                    dta = New OleDbDataAdapter("Select * from [Sheet1$]", connn)
+                    excelConnection = New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excel & ";Extended Properties=Excel 12.0;")
+                    dta = New OleDbDataAdapter("Select * from [Sheet1$]", excelConnection)
                     dts = New DataSet
                     ' Fill opens and closes the connection itself, so the connection is not left
                     ' open here.
@@ -72,16 +72,16 @@ Public Class FrmImport_Contact
         Try
             Dim Fail As Integer = 0
             Dim ok As Integer = 0
-            Dim dta As New DataTable
+            Dim sheet As New DataTable
             Dim strrow As DataRow
             Dim db1 As New DataClasses1DataContext
             Dim s = From p In db1.Stbltates
 
             ' If no file has been browsed, dts is Nothing. The exception goes to the log and Save
             ' stays as it was.
-            dta = dts.Tables(0)
+            sheet = dts.Tables(0)
 
-            For Each strrow In dta.Rows
+            For Each strrow In sheet.Rows
 
                 ' These four checks must stay in step with GridView1_RowStyle, which highlights
                 ' the same rows. Role is compared case-sensitively, so "business" counts as a
@@ -122,13 +122,13 @@ Public Class FrmImport_Contact
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
-            Dim dta As New DataTable
+            Dim sheet As New DataTable
             ' Rows come from the DataSet as it was loaded at Browse time. Any later change to the
             ' grid is not saved.
-            dta = dts.Tables(0)
+            sheet = dts.Tables(0)
             Dim db As New DataClasses1DataContext
 
-            For Each strrow As DataRow In dta.Rows
+            For Each strrow As DataRow In sheet.Rows
                 Dim obj As New linqBusiness
 
                 With obj
@@ -155,32 +155,32 @@ Public Class FrmImport_Contact
                     .LandLine_No = Convert.ToString(strrow("LandLine No")).ToString()
 
 
-                    Dim d2 As New DataClasses1DataContext
+                    Dim dc As New DataClasses1DataContext
                     ' The group is matched by exact name within the current company. A blank cell
                     ' becomes "" through Convert.ToString, so all blank rows share one group named
                     ' "".
-                    Dim d1 = (From i In d2.Tbl_BusinessGroups Where i.GroupName = Convert.ToString(strrow("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
+                    Dim existingGroup = (From i In dc.Tbl_BusinessGroups Where i.GroupName = Convert.ToString(strrow("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
 
-                    If d1 Is Nothing Then
+                    If existingGroup Is Nothing Then
 
-                        Dim execution As New Tbl_BusinessGroup
+                        Dim newGroup As New Tbl_BusinessGroup
 
-                        With execution
+                        With newGroup
                             .GroupName = Convert.ToString(strrow("Group")).ToString()
                             .CompanyCode = _CompanyCode
                         End With
 
                         ' The new group is submitted at once so that it gets its id. It is then
                         ' read back through db to copy that id into the contact.
-                        db.Tbl_BusinessGroups.InsertOnSubmit(execution)
+                        db.Tbl_BusinessGroups.InsertOnSubmit(newGroup)
                         db.SubmitChanges()
 
-                        Dim d3 = (From i In db.Tbl_BusinessGroups Where i.GroupName = Convert.ToString(strrow("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
+                        Dim createdGroup = (From i In db.Tbl_BusinessGroups Where i.GroupName = Convert.ToString(strrow("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
 
                         ' The contact stores the group id as text, not the group name.
-                        .Group = d3.id.ToString()
+                        .Group = createdGroup.id.ToString()
                     Else
-                        .Group = d1.id.ToString()
+                        .Group = existingGroup.id.ToString()
                     End If
 
                     db.linqBusinesses.InsertOnSubmit(obj)
@@ -212,24 +212,24 @@ Public Class FrmImport_Contact
         Dim View As GridView = DirectCast(sender, GridView)
         ' Negative handles are the new-item row and group rows, and these are not checked.
         If e.RowHandle >= 0 Then
-            Dim category As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Business Name"))
-            Dim cate1 As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Role"))
-            Dim cate2 As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Contact Persone Name"))
-            Dim cate4 As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("State"))
+            Dim businessName As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Business Name"))
+            Dim role As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Role"))
+            Dim contactPerson As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Contact Persone Name"))
+            Dim state As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("State"))
 
-            If category.ToString = "" Then
+            If businessName.ToString = "" Then
                 e.Appearance.BackColor = Color.Salmon
                 e.Appearance.BackColor2 = Color.SeaShell
                 e.HighPriority = True
-            ElseIf cate1.ToString = "" Or Not (cate1.ToString = "Business" OrElse cate1.ToString = "Individual") Then
+            ElseIf role.ToString = "" Or Not (role.ToString = "Business" OrElse role.ToString = "Individual") Then
                 e.Appearance.BackColor = Color.Salmon
                 e.Appearance.BackColor2 = Color.SeaShell
                 e.HighPriority = True
-            ElseIf cate2.ToString = "" Then
+            ElseIf contactPerson.ToString = "" Then
                 e.Appearance.BackColor = Color.Salmon
                 e.Appearance.BackColor2 = Color.SeaShell
                 e.HighPriority = True
-            ElseIf cate4.ToString = "" Then
+            ElseIf state.ToString = "" Then
                 e.Appearance.BackColor = Color.Salmon
                 e.Appearance.BackColor2 = Color.SeaShell
                 e.HighPriority = True

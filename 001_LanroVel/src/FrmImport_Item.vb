@@ -24,7 +24,7 @@ Imports System.Web
 ''' only.
 ''' </summary>
 Public Class FrmImport_Item
-    Private connn As OleDbConnection
+    Private excelConnection As OleDbConnection
     Private excel As String
     Private dta As OleDbDataAdapter
     Private dts As DataSet
@@ -62,9 +62,9 @@ Public Class FrmImport_Item
                     excel = exc_file.FullName
                     ' Needs the ACE OLE DB 12.0 provider. With no HDR setting, the first sheet row
                     ' is taken as headers, which lets rows be read by names such as "Item Name".
-                    connn = New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excel & ";Extended Properties=Excel 12.0;")
+                    excelConnection = New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excel & ";Extended Properties=Excel 12.0;")
                     ' The sheet must be named Sheet1, the same worksheet ExcelDataSource1 reads.
-                    dta = New OleDbDataAdapter("Select * from [Sheet1$]", connn)
+                    dta = New OleDbDataAdapter("Select * from [Sheet1$]", excelConnection)
                     dts = New DataSet()
                     ' Table 0 of dts is what Verify and Save work on.
                     dta.Fill(dts, "[Sheet1$]")
@@ -120,10 +120,10 @@ Public Class FrmImport_Item
         Try
             Dim CountR As Integer = 0
             Dim CountS As Integer = 0
-            Dim dtt As DataTable = New DataTable
+            Dim sheet As DataTable = New DataTable
             Dim db As New NewsDBMLDataContext
-            dtt = dts.Tables(0)
-            For Each _nitem As DataRow In dtt.Rows
+            sheet = dts.Tables(0)
+            For Each _nitem As DataRow In sheet.Rows
                 ' Duplicates are checked only against the company's existing items. Two rows with
                 ' the same name in one sheet both pass.
                 If db.Itemslinqtables.Where(Function(i) i.Company_Code = _CompanyCode And i.Item_Name = _nitem("Item Name").ToString()).FirstOrDefault() IsNot Nothing Then
@@ -176,10 +176,10 @@ Public Class FrmImport_Item
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
         Try
 
-            Dim dtt As DataTable = New DataTable
-            dtt = dts.Tables(0)
+            Dim sheet As DataTable = New DataTable
+            sheet = dts.Tables(0)
             Dim Maindb As New DataClasses1DataContext
-            For Each _nitem As DataRow In dtt.Rows
+            For Each _nitem As DataRow In sheet.Rows
 
                 Dim bl As New linqItem()
                 With bl
@@ -192,8 +192,8 @@ Public Class FrmImport_Item
                     ' keeps the sheet's SGST and CGST values.
                     Dim existingHsn As tblHSN = dc.tblHSNs.Where(Function(i) i.HSN_Code = Convert.ToString(_nitem("HSN/SAC"))).FirstOrDefault()
                     If existingHsn Is Nothing Then
-                        Dim db As New tblHSN()
-                        With db
+                        Dim newHsn As New tblHSN()
+                        With newHsn
                             .HSN_Code = Convert.ToString(_nitem("HSN/SAC"))
                             .Description = Convert.ToString(_nitem("HSN/SAC Detail"))
                             ' Verify has already rejected blank tax cells, so these conversions
@@ -203,7 +203,7 @@ Public Class FrmImport_Item
 
                             .CGST = (Convert.ToDouble(_nitem("IGST")) / 2).ToString
                             .CESS = Convert.ToDouble(_nitem("CESS")).ToString
-                            Maindb.tblHSNs.InsertOnSubmit(db)
+                            Maindb.tblHSNs.InsertOnSubmit(newHsn)
                             Maindb.SubmitChanges()
                         End With
                     End If
@@ -305,16 +305,16 @@ Public Class FrmImport_Item
         Dim View As GridView = CType(sender, GridView)
         ' Negative handles, such as the new-item row at the bottom, are not data rows.
         If e.RowHandle >= 0 Then
-            Dim nameval As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Item Name"))
-            Dim name As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("SKU/Barcode"))
+            Dim itemName As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Item Name"))
+            Dim sku As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("SKU/Barcode"))
             Dim db As New NewsDBMLDataContext
-            If db.Itemslinqtables.Where(Function(i) i.Company_Code = _CompanyCode And i.Item_Name = nameval).FirstOrDefault() IsNot Nothing Then
+            If db.Itemslinqtables.Where(Function(i) i.Company_Code = _CompanyCode And i.Item_Name = itemName).FirstOrDefault() IsNot Nothing Then
                 e.Appearance.BackColor = Color.Salmon
                 e.Appearance.BackColor2 = Color.SeaShell
                 e.HighPriority = True
             Else
-                If name <> "" Then
-                    If db.Itemslinqtables.Where(Function(i) i.Company_Code = _CompanyCode And i.SKU_Barcode = name).FirstOrDefault() IsNot Nothing Then
+                If sku <> "" Then
+                    If db.Itemslinqtables.Where(Function(i) i.Company_Code = _CompanyCode And i.SKU_Barcode = sku).FirstOrDefault() IsNot Nothing Then
                         e.Appearance.BackColor = Color.Salmon
                         e.Appearance.BackColor2 = Color.SeaShell
                         e.HighPriority = True
@@ -328,7 +328,7 @@ Public Class FrmImport_Item
             Dim namesgst As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("SGST"))
             Dim namecgst As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("CGST"))
             Dim namecess As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("CESS"))
-            If nameval.ToString() = "" Then
+            If itemName.ToString() = "" Then
                 e.Appearance.BackColor = Color.Salmon
                 e.Appearance.BackColor2 = Color.SeaShell
                 e.HighPriority = True
