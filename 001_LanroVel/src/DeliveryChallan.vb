@@ -19,7 +19,6 @@ Public Class DeliveryChallan
         End If
     End Function
     Function NewRecord()
-        Dim count As Integer = GridView1.FocusedRowHandle
         Child(New Frm_DeliveryChallan(Mode.NewRow), False)
         refresh()
         Return Nothing

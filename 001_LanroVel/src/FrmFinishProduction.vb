@@ -463,7 +463,7 @@ Public Class FrmFinishProduction
                                 ' as shown in the grid, including any user edits.
                                 Dim comm1 As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Raw_Detail] ([Finish_PID],[P_ItemID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (" & finishPid & "," & Row("P_ItemID").ToString() & "," & _CompanyCode & "," & Row("Unit").ToString() & ",@Unit_Measurement)", cnn, tran)
                                 comm1.Parameters.AddWithValue("@Unit_Measurement", Row("Unit_Measurement").ToString())
-                                Dim i As Integer = comm1.ExecuteNonQuery()
+                                comm1.ExecuteNonQuery()
                                 Dim newStock As Double
                                 Dim dt As New DataTable
                                 Dim cmnd As New SqlCommand("SELECT CreditDebit,id FROM tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(Row("P_ItemID")) & "", cnn, tran)

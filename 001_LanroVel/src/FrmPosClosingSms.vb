@@ -193,7 +193,6 @@ Public Class FrmPosClosingSms
         Dim str As String = ""
         Dim cn As New SqlClient.SqlConnection
         Dim cmd As New SqlClient.SqlCommand
-        Dim path As String = (System.Windows.Forms.Application.StartupPath).Replace("\bin\x86\Release", "")
         str = GblConectionString
         cn = New SqlClient.SqlConnection(str)
 
@@ -238,7 +237,6 @@ Public Class FrmPosClosingSms
         End Try
 
         str = ""
-        Dim TEXTFORSMSTOTAL As String = ""
         Dim dr As DataRow
 
         ' Defaults to today and is replaced by the Invoice Date of the last row read.

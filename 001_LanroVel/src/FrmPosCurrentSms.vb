@@ -57,7 +57,6 @@ Public Class FrmPosCurrentSms
         Dim ConnectionString As String = ""
         Dim Conn As SqlConnection = New SqlConnection()
         Dim Comm As SqlCommand = New SqlCommand()
-        Dim Rpt = Application.StartupPath.Replace("\bin\x86\Release", "")
 
         ConnectionString = GblConectionString
 

@@ -399,7 +399,7 @@ Public Class FrmProduction
                     Dim SQLReaderEDecord12 As New SqlCommand("Delete From Production_Row_Detail where P_ItemID = @ID and Company_ID = @CompanyID", sqlCon)
                     SQLReaderEDecord12.Parameters.AddWithValue("@ID", ID)
                     SQLReaderEDecord12.Parameters.AddWithValue("@CompanyID", _CompanyCode)
-                    Dim REaderID12 As Integer = SQLReaderEDecord12.ExecuteNonQuery()
+                    SQLReaderEDecord12.ExecuteNonQuery()
                     ' The success message and the reload follow the master delete, whether or not
                     ' the item had ingredient rows.
                     MessageBox.Show("Delete Record Successfull.....")

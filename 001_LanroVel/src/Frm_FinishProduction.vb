@@ -20,7 +20,6 @@ Public Class Frm_FinishProduction
     Dim con As String = GlobalModule.GblConectionString
 
     Public Sub NewRecord()
-        Dim RowIndex As Integer = GridView1.FocusedRowHandle()
         ' The list is refreshed right after Child returns.
         GlobalModule.Child(New FrmFinishProduction(Mode.NewRow), False)
         refresh()

@@ -29,7 +29,6 @@ Public Class frmBusiness
         Try
             ' With no rows there is nothing to export, so the save dialog is not opened.
             If GridView1.RowCount > 0 Then
-                Dim Vfilename As String = "ExportToContact"
                 SaveFileDialog1.Filter = "Excel File|*.xls"
                 SaveFileDialog1.Title = ("ExportToContact")
                 ' hh is the 12-hour hour and the file name has no AM/PM marker.

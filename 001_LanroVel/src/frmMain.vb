@@ -48,7 +48,6 @@ Public Class frmMain
         Dim status As String = ""
         Dim reqid As String = ""
         Dim type = ""
-        Dim RgOfflineServerEncryptData = ""
         If msg.Message = "PONG" Then
             PongTime = DateTime.Now()
             RgOffline_Log = RgOffline_Log.Insert(0, " PONG-->" & DateTime.Now & vbNewLine)

@@ -124,7 +124,6 @@ Public Class frmPurchaseCategorywiseReport
         Dim constr As String = ""
         Dim contemp As New SqlClient.SqlConnection
         Dim stmt As New SqlClient.SqlCommand
-        Dim dbname As String = Application.StartupPath.Replace("\bin\x86\Release", "")
         constr = GblConectionString
         contemp = New SqlClient.SqlConnection(constr)
         ' Three unioned branches per category: purchase quantity and taxable value as Sales, then
@@ -189,8 +188,6 @@ Public Class frmPurchaseCategorywiseReport
         Finally
             contemp.Dispose()
         End Try
-
-        Dim ProductionDate As String = ""
 
         Dim TotalQty As Double = 0
         Dim TotalCost As Double = 0
