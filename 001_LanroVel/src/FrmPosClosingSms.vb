@@ -241,30 +241,30 @@ Public Class FrmPosClosingSms
 
         ' Defaults to today and is replaced by the Invoice Date of the last row read.
         Dim INVDATE As Date = Now.Date.ToString("yyyy-MM-dd")
-        Dim tot As Double
-        Dim counter As Double = 0.0
+        Dim grandTotal As Double
+        Dim counterCash As Double = 0.0
 
-        Dim totalinvoice As Integer = 0
+        Dim countInvoice As Integer = 0
         Dim totamt As Double = 0.0
 
         ' With no rows, counter cash stays 0.
-        If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)("CounterCash")) Then counter = dt.Rows(0)("CounterCash").ToString
+        If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)("CounterCash")) Then counterCash = dt.Rows(0)("CounterCash").ToString
 
-        str = "Counter Cash = " + counter.ToString + vbCrLf
+        str = "Counter Cash = " + counterCash.ToString + vbCrLf
         For Each dr In dt.Rows
             str = str & dr("Paytype") & " = " & dr("Amount") & "/- " & vbCrLf
             INVDATE = dr("Invoice Date").ToString
-            totalinvoice = dr("CountInvoice").ToString
-            If Not IsDBNull(dr("CounterCash")) Then counter = dr("CounterCash").ToString
+            countInvoice = dr("CountInvoice").ToString
+            If Not IsDBNull(dr("CounterCash")) Then counterCash = dr("CounterCash").ToString
             totamt = dr("totinvoice").ToString
 
         Next
 
         ' Grand Tot sums only the listed pay types, while Tot Amt sums every invoice's Grand
         ' Total. Example: CASH 300 and CARD 200 give Grand Tot = 500.
-        tot = If(dt.Rows.Count > 0, Convert.ToDouble(dt.Compute("SUM(Amount)", "")), 0)
+        grandTotal = If(dt.Rows.Count > 0, Convert.ToDouble(dt.Compute("SUM(Amount)", "")), 0)
 
-        str = str & "Grand Tot = " & tot & vbCrLf & "Tot Invoice = " & totalinvoice & vbCrLf & "Tot Amt =" & totamt
+        str = str & "Grand Tot = " & grandTotal & vbCrLf & "Tot Invoice = " & countInvoice & vbCrLf & "Tot Amt =" & totamt
 
 
         Me.Invoke(New MethodInvoker(Sub()

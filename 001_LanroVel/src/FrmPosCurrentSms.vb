@@ -122,11 +122,11 @@ Public Class FrmPosCurrentSms
             Totinvoice = CDbl(row("totinvoice").ToString)
         Next
 
-        Dim ds1 As Double = If(dt.Rows.Count > 0, Convert.ToDouble(dt.Compute("SUM(Amount)", "")), 0)
+        Dim grandTotal As Double = If(dt.Rows.Count > 0, Convert.ToDouble(dt.Compute("SUM(Amount)", "")), 0)
 
         ' Grand Total is the sum of the listed pay-type lines, while Tot Amt is the sum of invoice
         ' grand totals. With CASH 100 and CARD 50, Grand Total is 150.
-        Pay = Pay + "Grand Total =  " + CStr(ds1) + vbCrLf + "Tot Invoice = " + CStr(Countinvoice) + vbCrLf + "Tot Amt =" + CStr(Totinvoice)
+        Pay = Pay + "Grand Total =  " + CStr(grandTotal) + vbCrLf + "Tot Invoice = " + CStr(Countinvoice) + vbCrLf + "Tot Amt =" + CStr(Totinvoice)
         Me.Invoke(New MethodInvoker(Sub()
         Replace("Paytype", IIf(Pay.ToString <> "0", Pay, "[" + "Paytype".ToString + " Empty]"))
         Replace("Invoice Date", IIf(Invoice_Date.ToString <> "0", Invoice_Date, "[" + "Invoice Date".ToString + " Empty]"))
