@@ -37,7 +37,7 @@ Public Class Backup
     End Sub
     Private Sub DropDownButton4_Click(sender As Object, e As EventArgs) Handles DropDownButton4.Click
 
-        Dim filepath As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+        Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
         Dim conn As String = GblConectionString
         Dim sfd As New SaveFileDialog
         With sfd
@@ -55,7 +55,7 @@ Public Class Backup
                 cn.Open()
                 ' The database is addressed by its .mdf file path, so a startup folder of
                 ' C:\App\bin\x86\Release gives C:\App\DATA\DrateNex Office.mdf.
-                Dim backupCommand As New SqlCommand("BACKUP DATABASE [" & filepath & "\DATA\DrateNex Office.mdf] TO DISK = @BackupFile ", cn)
+                Dim backupCommand As New SqlCommand("BACKUP DATABASE [" & appFolder & "\DATA\DrateNex Office.mdf] TO DISK = @BackupFile ", cn)
                 ' The chosen file goes in as a parameter, so its text is never pasted into the
                 ' SQL.
                 backupCommand.Parameters.AddWithValue("@BackupFile", .FileName)
@@ -132,14 +132,14 @@ Public Class Backup
                     cn.Open()
                     ' Same path rule as the local backup: strip the build folder so the database
                     ' name is the .mdf path under DATA.
-                    Dim x As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+                    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
                     ' Order matters: switch to master so this connection does not hold the target,
                     ' force single-user with immediate rollback to drop other sessions, restore
                     ' with REPLACE over the existing database, then reopen it to all users.
-                    Dim restoreCommand As New SqlCommand("USE Master ALTER DATABASE [" & x & "\DATA\DrateNex Office.mdf] " _
+                    Dim restoreCommand As New SqlCommand("USE Master ALTER DATABASE [" & appFolder & "\DATA\DrateNex Office.mdf] " _
  & "SET Single_User WITH Rollback Immediate " _
- & " RESTORE DATABASE [" & x & "\DATA\DrateNex Office.mdf] FROM DISK = @BackupFile WITH REPLACE " _
- & "ALTER DATABASE [" & x & "\DATA\DrateNex Office.mdf] SET Multi_User", cn)
+ & " RESTORE DATABASE [" & appFolder & "\DATA\DrateNex Office.mdf] FROM DISK = @BackupFile WITH REPLACE " _
+ & "ALTER DATABASE [" & appFolder & "\DATA\DrateNex Office.mdf] SET Multi_User", cn)
                     restoreCommand.Parameters.AddWithValue("@BackupFile", .FileName)
 
                     restoreCommand.ExecuteNonQuery()

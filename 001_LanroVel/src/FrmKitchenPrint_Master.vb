@@ -41,13 +41,13 @@ Public Class FrmKitchenPrint_Master
         Try
             Try
                 If Gblval = "Edit" Then
-                    Dim route As String
+                    Dim appFolder As String
                     ' Strips the "\bin\x86\Release" part so the settings file sits in the project
                     ' folder during that build layout; from any other folder the path is
                     ' unchanged.
-                    route = Application.StartupPath.Replace("\bin\x86\Release", "")
+                    appFolder = Application.StartupPath.Replace("\bin\x86\Release", "")
                     Dim FileName As String
-                    FileName = route & "\KitchenPrinter.txt"
+                    FileName = appFolder & "\KitchenPrinter.txt"
 
                     If File.Exists(FileName) Then
                         ' Set before the list is filled, so a saved printer name that is no longer
@@ -74,10 +74,10 @@ Public Class FrmKitchenPrint_Master
                 ' Only an empty name is rejected; a name typed by hand is saved even if no such
                 ' printer exists.
                 If CmdPrint.Text.ToString <> "" Then
-                    Dim route As String
-                    route = Application.StartupPath.Replace("\bin\x86\Release", "")
+                    Dim appFolder As String
+                    appFolder = Application.StartupPath.Replace("\bin\x86\Release", "")
                     Dim FileName As String
-                    FileName = route & "\KitchenPrinter.txt"
+                    FileName = appFolder & "\KitchenPrinter.txt"
                     ' In edit mode the name is written only when the file already exists;
                     ' otherwise nothing is saved and the form stays open.
                     If File.Exists(FileName) Then
@@ -90,10 +90,10 @@ Public Class FrmKitchenPrint_Master
                 End If
             Else
                 If CmdPrint.Text.ToString <> "" Then
-                    Dim route As String
-                    route = Application.StartupPath.Replace("\bin\x86\Release", "")
+                    Dim appFolder As String
+                    appFolder = Application.StartupPath.Replace("\bin\x86\Release", "")
                     Dim FileName As String
-                    FileName = route & "\KitchenPrinter.txt"
+                    FileName = appFolder & "\KitchenPrinter.txt"
 
 
                     File.WriteAllText(FileName, CmdPrint.Text.ToString)

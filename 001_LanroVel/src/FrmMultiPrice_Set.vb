@@ -157,28 +157,28 @@ Public Class FrmMultiPrice_Set
             Updatedt = Updatedt.DefaultView.ToTable()
             Dim db As New DataClasses1DataContext
 
-            Dim Ac1 As Integer
+            Dim includeTax As Integer
             For Each row1 As DataRow In Updatedt.Rows
                 ' Sent as 1 or 0. A null value gives an empty string, which makes CBool throw and
                 ' stops the save.
                 If CBool(row1("Sell Include Tax").ToString()) = True Then
-                    Ac1 = 1
+                    includeTax = 1
                 Else
-                    Ac1 = 0
+                    includeTax = 0
                 End If
                 ' Each update commits on its own, so a failure part way through keeps the earlier
                 ' rows saved.
                 Using conn As New SqlConnection(con)
                 conn.Open()
-                Dim Update2 As String = "UPDATE [dbo].[Multi_PriceMaster] SET [Selling Price] = @SellingPrice" & _
+                Dim updateSql As String = "UPDATE [dbo].[Multi_PriceMaster] SET [Selling Price] = @SellingPrice" & _
                     ",[Sell Include Tax] = @SellIncludeTax" & _
                         ",[Price] = @Price" & _
                         ", [Different] = @Different" & _
                     ",[Per] = @Per" & _
                                 " WHERE [ID] = @ID"
-                Dim cmd1 As New SqlCommand(Update2, conn)
+                Dim cmd1 As New SqlCommand(updateSql, conn)
                 cmd1.Parameters.AddWithValue("@SellingPrice", row1("Selling Price"))
-                cmd1.Parameters.AddWithValue("@SellIncludeTax", Ac1)
+                cmd1.Parameters.AddWithValue("@SellIncludeTax", includeTax)
                 cmd1.Parameters.AddWithValue("@Price", row1("Price"))
                 cmd1.Parameters.AddWithValue("@Different", row1("Different"))
                 cmd1.Parameters.AddWithValue("@Per", row1("Per"))

@@ -390,16 +390,16 @@ Public Class FrmProduction
                 ' Company_ID in the WHERE clause limits the delete to the current company. The
                 ' master row goes first, and its detail rows are removed only when that delete hit
                 ' a row.
-                Dim SQLReaderEDecord As New SqlCommand("Delete From Producttion_Master where ID = @ID and Company_ID = @CompanyID", sqlCon)
-                SQLReaderEDecord.Parameters.AddWithValue("@ID", ID)
-                SQLReaderEDecord.Parameters.AddWithValue("@CompanyID", _CompanyCode)
-                Dim REaderID As Integer = SQLReaderEDecord.ExecuteNonQuery()
+                Dim deleteMaster As New SqlCommand("Delete From Producttion_Master where ID = @ID and Company_ID = @CompanyID", sqlCon)
+                deleteMaster.Parameters.AddWithValue("@ID", ID)
+                deleteMaster.Parameters.AddWithValue("@CompanyID", _CompanyCode)
+                Dim rowsAffected As Integer = deleteMaster.ExecuteNonQuery()
 
-                If REaderID > 0 Then
-                    Dim SQLReaderEDecord12 As New SqlCommand("Delete From Production_Row_Detail where P_ItemID = @ID and Company_ID = @CompanyID", sqlCon)
-                    SQLReaderEDecord12.Parameters.AddWithValue("@ID", ID)
-                    SQLReaderEDecord12.Parameters.AddWithValue("@CompanyID", _CompanyCode)
-                    SQLReaderEDecord12.ExecuteNonQuery()
+                If rowsAffected > 0 Then
+                    Dim deleteDetail As New SqlCommand("Delete From Production_Row_Detail where P_ItemID = @ID and Company_ID = @CompanyID", sqlCon)
+                    deleteDetail.Parameters.AddWithValue("@ID", ID)
+                    deleteDetail.Parameters.AddWithValue("@CompanyID", _CompanyCode)
+                    deleteDetail.ExecuteNonQuery()
                     ' The success message and the reload follow the master delete, whether or not
                     ' the item had ingredient rows.
                     MessageBox.Show("Delete Record Successfull.....")

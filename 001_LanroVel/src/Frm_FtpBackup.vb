@@ -60,23 +60,23 @@ Public Class Frm_FtpBackup
     Private Function Validation() As Boolean
         Try
             Dim Ret_Val As Boolean = True
-            Dim S As String = ""
+            Dim message As String = ""
             If Convert.ToString(cmbFtp_URL.Text) = "" Then
-                S = S & "Please Enter Ftp URL...." & vbNewLine
+                message = message & "Please Enter Ftp URL...." & vbNewLine
                 cmbFtp_URL.Focus()
                 Ret_Val = False
             End If
             If Convert.ToString(txt_Username.Text) = "" Then
-                S = S & "Please Enter User Name...." & vbNewLine
+                message = message & "Please Enter User Name...." & vbNewLine
                 If Ret_Val Then txt_Username.Focus()
                 Ret_Val = False
             End If
             If Convert.ToString(txt_Password.Text) = "" Then
-                S = S & "Please Enter Password..." & vbNewLine
+                message = message & "Please Enter Password..." & vbNewLine
                 If Ret_Val Then txt_Password.Focus()
                 Ret_Val = False
             End If
-            If Ret_Val = False Then MessageBox.Show(S)
+            If Ret_Val = False Then MessageBox.Show(message)
             Return Ret_Val
         Catch ex As Exception
         End Try
@@ -102,12 +102,12 @@ Public Class Frm_FtpBackup
                 If save = 1 Then
 
                     Cnn.Open()
-                    Dim dttt As New DataTable()
+                    Dim dtFtp As New DataTable()
                     Using da As New SqlClient.SqlDataAdapter(New SqlClient.SqlCommand("SELECT [FId],[FTP_Url],[FTP_User_name],[FTP_Password],[IS_Allow],[IS_Cref] FROM [dbo].[FTP]", Cnn))
-                        da.Fill(dttt)
+                        da.Fill(dtFtp)
                     End Using
                     'For Duplicate Url
-                    For Each dr As DataRow In dttt.Rows
+                    For Each dr As DataRow In dtFtp.Rows
                         If Convert.ToString(dr(1)) = Convert.ToString(cmbFtp_URL.Text) Then
                             MsgBox("Dublicate Url Not Insert!!")
                             Exit Sub
@@ -189,9 +189,9 @@ Public Class Frm_FtpBackup
     Private conn As New SqlConnection()
     Private comm As New SqlCommand()
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Dim consss1 As String
+        Dim appFolder As String
         Try
-            consss1 = Application.StartupPath.Replace("\bin\x86\Release", "")
+            appFolder = Application.StartupPath.Replace("\bin\x86\Release", "")
             connectionString = GblConectionString
             conn = New SqlConnection(connectionString)
             'saving file in temprary folder
@@ -201,7 +201,7 @@ Public Class Frm_FtpBackup
             Directory.CreateDirectory(Application.StartupPath + "\\Temp")
             conn.Open()
             comm = New SqlCommand("BACKUP DATABASE @DbName TO DISK = @Disk", conn)
-            comm.Parameters.AddWithValue("@DbName", consss1 & "\DATA\Restaurant_POS.mdf")
+            comm.Parameters.AddWithValue("@DbName", appFolder & "\DATA\Restaurant_POS.mdf")
             comm.Parameters.AddWithValue("@Disk", filetoupload)
             comm.ExecuteNonQuery()
             conn.Close()

@@ -26,10 +26,10 @@ Public Class frmHandler
                 Dim FILE_NAME As String = Application.StartupPath.Replace("\bin\x86\Release", "") & "\BillingCounter.txt"
 
                 Dim counterName As String = ""
-                Dim aFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+                Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
                 ' Billing_Counter is stored from the file's first line and stays empty when the
                 ' file is missing.
-                If System.IO.File.Exists(aFolder & "\BillingCounter.txt") = True Then
+                If System.IO.File.Exists(appFolder & "\BillingCounter.txt") = True Then
                     Using objReader As New System.IO.StreamReader(FILE_NAME)
                         counterName = objReader.ReadLine()
                     End Using
@@ -81,8 +81,8 @@ Public Class frmHandler
 
                     Dim FILE_NAME1 As String = Application.StartupPath.Replace("\bin\x86\Release", "") & "\BillingCounter.txt"
                     Dim counterName As String = ""
-                    Dim aFolder1 As String = Application.StartupPath.Replace("\bin\x86\Release", "")
-                    If System.IO.File.Exists(aFolder1 & "\BillingCounter.txt") = True Then
+                    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+                    If System.IO.File.Exists(appFolder & "\BillingCounter.txt") = True Then
                         Using objReader1 As New System.IO.StreamReader(FILE_NAME1)
                             counterName = objReader1.ReadLine()
                         End Using

@@ -52,10 +52,10 @@ Public Class frmHandlerCaptain
             ' Strips the build output folder so a run from bin\x86\Release reads the file from the
             ' project folder. If the file is missing, the counter name stays empty, and an empty
             ' file gives Nothing.
-            Dim PathString As String = Application.StartupPath.Replace("\bin\x86\Release", "")
-            Dim filename As String = PathString & "\BillingCounter.txt"
+            Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+            Dim filename As String = appFolder & "\BillingCounter.txt"
             Dim counterName As String = ""
-            If File.Exists(PathString + "\BillingCounter.txt") Then
+            If File.Exists(appFolder + "\BillingCounter.txt") Then
 
                 Using sr As TextReader = New StreamReader(filename)
                     counterName = sr.ReadLine()
@@ -115,10 +115,10 @@ Public Class frmHandlerCaptain
             ' written.
             If _UserName <> obj1.UserName Then
 
-                Dim PathString As String = Application.StartupPath.Replace("\bin\x86\Release", "")
-                Dim filename As String = PathString & "\BillingCounter.txt"
+                Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+                Dim filename As String = appFolder & "\BillingCounter.txt"
                 Dim counterName As String = ""
-                If File.Exists(PathString + "\BillingCounter.txt") Then
+                If File.Exists(appFolder + "\BillingCounter.txt") Then
 
                     Using sr As TextReader = New StreamReader(filename)
                         counterName = sr.ReadLine()
