@@ -15,11 +15,11 @@ Public Class FrmCaptainMaster
                 Dim db As New NewsDBMLDataContext
                 ' A name counts as taken only within the current company, so the same name may
                 ' exist under another company.
-                Dim m = (From i In db.tblCaptain_Masters Where i.Captain_Name = txttablename.Text And i.Company_ID = _CompanyCode Order By i.Captain_Name Descending Select i).FirstOrDefault()
+                Dim found = (From i In db.tblCaptain_Masters Where i.Captain_Name = txttablename.Text And i.Company_ID = _CompanyCode Order By i.Captain_Name Descending Select i).FirstOrDefault()
 
                 ' A duplicate leaves save() without a message, and btnSave_Click still clears the
                 ' entry afterwards.
-                If m IsNot Nothing Then
+                If found IsNot Nothing Then
                     Exit Sub
                 End If
                 Captain_MasterBindingSource.AddNew()
@@ -32,11 +32,11 @@ Public Class FrmCaptainMaster
                 Me.Captain_MasterTableAdapter.Update(Me.DrateNex_OfficeDataSet.Captain_Master)
 
             Else
-                Dim dbc As New NewsDBMLDataContext
+                Dim db As New NewsDBMLDataContext
                 ' The row's own ID is excluded, so saving an unchanged name is not seen as a
                 ' duplicate.
-                Dim mm = (From i In dbc.tblCaptain_Masters Where i.Captain_Name = txttablename.Text And i.Captain_ID <> T_ID And i.Company_ID = _CompanyCode Order By i.Captain_Name Descending Select i).FirstOrDefault()
-                If mm IsNot Nothing Then
+                Dim found = (From i In db.tblCaptain_Masters Where i.Captain_Name = txttablename.Text And i.Captain_ID <> T_ID And i.Company_ID = _CompanyCode Order By i.Captain_Name Descending Select i).FirstOrDefault()
+                If found IsNot Nothing Then
                     Exit Sub
                 End If
                 ' These values go into the BindingSource's current row, which stays the
@@ -50,9 +50,9 @@ Public Class FrmCaptainMaster
             End If
         Catch ex As Exception
 
-            Dim str As String
-            str = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(str, Environment.NewLine + "Captain Master Save " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String
+            logFile = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine + "Captain Master Save " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ' The form closes before the error is shown, so unsaved entry text is lost.
             Me.Close()
             ErrorMessage(ex)
@@ -68,9 +68,9 @@ Public Class FrmCaptainMaster
             txttablename.SelectAll()
         Catch ex As Exception
 
-            Dim str As String
-            str = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(str, Environment.NewLine + "Captain Clear " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String
+            logFile = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine + "Captain Clear " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -83,9 +83,9 @@ Public Class FrmCaptainMaster
             Captain_MasterBindingSource.EndEdit()
             Me.Captain_MasterTableAdapter.Update(Me.DrateNex_OfficeDataSet.Captain_Master)
         Catch ex As Exception
-            Dim str As String
-            str = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(str, Environment.NewLine + "Captain  Row Delete " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String
+            logFile = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine + "Captain  Row Delete " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -102,9 +102,9 @@ Public Class FrmCaptainMaster
 
         Catch ex As Exception
 
-            Dim str As String
-            str = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(str, Environment.NewLine + "Captain Row Double Click " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String
+            logFile = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine + "Captain Row Double Click " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -126,9 +126,9 @@ Public Class FrmCaptainMaster
             txttablename.SelectAll()
         Catch ex As Exception
 
-            Dim str As String
-            str = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(str, Environment.NewLine + "Captain Master Load " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String
+            logFile = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine + "Captain Master Load " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
@@ -156,9 +156,9 @@ Public Class FrmCaptainMaster
             End If
         Catch ex As Exception
 
-            Dim str As String
-            str = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(str, Environment.NewLine + "Captain Master MyBase.KeyDown " & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String
+            logFile = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine + "Captain Master MyBase.KeyDown " & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
@@ -174,9 +174,9 @@ Public Class FrmCaptainMaster
             End If
         Catch ex As Exception
 
-            Dim str As String
-            str = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(str, Environment.NewLine + "Captain Master Delete " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String
+            logFile = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine + "Captain Master Delete " & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 

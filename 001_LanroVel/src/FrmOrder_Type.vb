@@ -42,8 +42,8 @@ Public Class FrmOrder_Type
                 Order_TypeTableAdapter.Update(Me.DrateNex_OfficeDataSet.Order_Type)
             End If
         Catch ex As Exception
-            Dim path2 As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(path2, Environment.NewLine & "Order Type Master Save " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Order Type Master Save " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Me.Close()
             ErrorMessage(ex)
         End Try
@@ -57,8 +57,8 @@ Public Class FrmOrder_Type
             txtordertype.Focus()
             txtordertype.SelectAll()
         Catch ex As Exception
-            Dim path2 As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(path2, Environment.NewLine & "Order Type Clear " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Order Type Clear " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -72,8 +72,8 @@ Public Class FrmOrder_Type
             Order_TypeBindingSource.EndEdit()
             Order_TypeTableAdapter.Update(Me.DrateNex_OfficeDataSet.Order_Type)
         Catch ex As Exception
-            Dim path2 As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(path2, Environment.NewLine & "Order Type Row Delete " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Order Type Row Delete " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -88,8 +88,8 @@ Public Class FrmOrder_Type
             GridControl1.Enabled = False
             btnSave.Text = "Update"
         Catch ex As Exception
-            Dim path2 As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(path2, Environment.NewLine & "Order Type Row Double Click " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Order Type Row Double Click " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -116,8 +116,8 @@ Public Class FrmOrder_Type
             txtordertype.Focus()
             txtordertype.SelectAll()
         Catch ex As Exception
-            Dim path2 As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(path2, Environment.NewLine & "Order Type Master Load " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Order Type Master Load " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 
@@ -146,8 +146,8 @@ Public Class FrmOrder_Type
                 SimpleButton3_Click(Nothing, Nothing)
             End If
         Catch ex As Exception
-            Dim path2 As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(path2, Environment.NewLine & " Order Type Master MyBase.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & " Order Type Master MyBase.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 
@@ -163,8 +163,8 @@ Public Class FrmOrder_Type
                 XtraMessageBox.Show("Frist Update then Delete!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
-            Dim path2 As String = Application.StartupPath & "\\Setting\\log.txt"
-            File.AppendAllText(path2, Environment.NewLine & " Order Type Master Delete " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath & "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & " Order Type Master Delete " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 

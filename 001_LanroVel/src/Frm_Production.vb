@@ -236,8 +236,8 @@ Public Class Frm_Production
 
 
         Catch ex As Exception
-            Dim dir As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(dir, Environment.NewLine & "P Item " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "P Item " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -259,8 +259,8 @@ Public Class Frm_Production
                 End If
             End If
         Catch ex As Exception
-            Dim dir As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(dir, Environment.NewLine & "P Item Row " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "P Item Row " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -293,8 +293,8 @@ Public Class Frm_Production
         Try
             Call Clear()
         Catch ex As Exception
-            Dim dir As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(dir, Environment.NewLine & "Clear" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Clear" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -433,8 +433,8 @@ Public Class Frm_Production
                 End If
             End If
         Catch ex As Exception
-            Dim dir As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(dir, Environment.NewLine & "Production Save " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Production Save " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
 
@@ -476,8 +476,8 @@ Public Class Frm_Production
                 End If
             End If
         Catch ex As Exception
-            Dim dir As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(dir, Environment.NewLine & " Production Grid View Cell Value Change" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & " Production Grid View Cell Value Change" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
         End Try
     End Sub
@@ -516,8 +516,8 @@ Public Class Frm_Production
                 Return
             End If
         Catch ex As Exception
-            Dim dir As String = Application.StartupPath + "\\Setting\\log.txt"
-            File.AppendAllText(dir, Environment.NewLine & "Production MyBase.KeyDown " & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Dim logFile As String = Application.StartupPath + "\\Setting\\log.txt"
+            File.AppendAllText(logFile, Environment.NewLine & "Production MyBase.KeyDown " & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 End Class
