@@ -220,7 +220,6 @@ Public Class CustomerProductMatrixMonthWIse
     Private Sub ExporttoItem()
         Try
             If GridView1.RowCount > 0 Then
-                Dim Title As String = "ExportToMonthlyTurnoverRpt"
                 SaveFileDialog1.Filter = "Excel File|*.xls"
                 SaveFileDialog1.Title = "ExportToMonthlyTurnoverRpt"
                 ' The "hh" format uses the 12-hour clock with no AM/PM marker. At 14:05 the time

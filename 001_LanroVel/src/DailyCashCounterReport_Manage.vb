@@ -158,7 +158,6 @@ Public Class DailyCashCounterReport_Manage
         Try
             ' With no rows nothing happens: no dialog and no message.
             If GridView1.RowCount > 0 Then
-                Dim name As String = "ExportToDailyCashCounterReport"
                 SaveFileDialog1.Filter = "Excel File|*.xls"
                 SaveFileDialog1.Title = "DailyCashCounterReport"
                 ' The "hh" format is a 12-hour clock with no AM/PM, so an export at 14:05 and one

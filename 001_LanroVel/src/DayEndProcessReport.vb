@@ -216,7 +216,6 @@ Public Class DayEndProcessReport
         Try
             ' With no visible rows nothing is exported and no message is shown.
             If GridView1.RowCount > 0 Then
-                Dim FileName As String = "EXPORTTODAYENDPROCESSRPT"
                 SaveFileDialog1.Filter = "Excel File|*.xls"
                 SaveFileDialog1.Title = "EXPORTTODAYENDPROCESSRPT"
                 ' hh is the 12-hour clock, so exports at 02:07 and 14:07 on the same day get the

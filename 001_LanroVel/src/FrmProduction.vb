@@ -34,7 +34,6 @@ Public Class FrmProduction
     ''' Opens an empty production form, then reloads the list.
     ''' </summary>
     Public Sub NewRecord()
-        Dim row As Integer = GridView1.FocusedRowHandle
         Child(New Frm_Production(Mode.NewRow), False)
         refresh()
     End Sub

@@ -166,9 +166,6 @@ Public Class frmMonthly_Report_xox
 			'-----------------------------------------------------------------------------------------------------------------------------------------
 			ChartControl1.Series.Clear()
 
-			'Create the Series object.
-			Dim Series1 As Series = TryCast(sender, Series)
-
 			Dim IGST As Double = 0
 			Dim CGST As Double = 0
 			Dim SGST As Double = 0
@@ -192,9 +189,6 @@ Public Class frmMonthly_Report_xox
 			'-----------------------------------------------------------------------------------------------------------------------------------------
 
 			ChartControl2.Series.Clear()
-
-			'Create the Series object.
-			Dim Series2 As Series = TryCast(sender, Series)
 
 			Dim IGST2 As Double = 0
 			Dim CGST2 As Double = 0
