@@ -5,8 +5,8 @@ Public Class FrmBusiness_CatAssignPriceList
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Dim db As DataClasses1DataContext
-        Dim RowBusiness_CateWisePriceListCount As Business_CategoryWisePriceList
-        Dim ObjBusiness_CateWisePriceListWaiter As Business_CategoryWisePriceList
+        Dim ExistingPriceList As Business_CategoryWisePriceList
+        Dim NewPriceList As Business_CategoryWisePriceList
         Try
             ' Convert.ToInt32 turns an empty EditValue into 0, and ClearAll sets -1, so either an
             ' empty or a cleared lookup is rejected here.
@@ -15,14 +15,14 @@ Public Class FrmBusiness_CatAssignPriceList
                 Exit Sub
             End If
             db = New DataClasses1DataContext
-            ObjBusiness_CateWisePriceListWaiter = New Business_CategoryWisePriceList
+            NewPriceList = New Business_CategoryWisePriceList
             ' Any existing row for this business category blocks the save; ordering by ID only
             ' decides which row comes back. The match is on Business_CategoryID alone, not
             ' Company_ID.
-            RowBusiness_CateWisePriceListCount = (From i In db.Business_CategoryWisePriceLists Where i.Business_CategoryID = Val(LookUpEdit1.EditValue)).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+            ExistingPriceList = (From i In db.Business_CategoryWisePriceLists Where i.Business_CategoryID = Val(LookUpEdit1.EditValue)).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
 
-            If RowBusiness_CateWisePriceListCount Is Nothing Then
-                With ObjBusiness_CateWisePriceListWaiter
+            If ExistingPriceList Is Nothing Then
+                With NewPriceList
                     .Company_ID = _CompanyCode
                     .User_ID = _UserName
                     .Counter_Name = GblCounterName
@@ -31,7 +31,7 @@ Public Class FrmBusiness_CatAssignPriceList
                     .PriceList_CategoryID = Convert.ToInt32(LookUpEdit2.EditValue)
                     .PriceList_CatName = LookUpEdit2.Text
                 End With
-                db.Business_CategoryWisePriceLists.InsertOnSubmit(ObjBusiness_CateWisePriceListWaiter)
+                db.Business_CategoryWisePriceLists.InsertOnSubmit(NewPriceList)
                 db.SubmitChanges()
                 ' The insert went through the LINQ DataContext, which the DataSet behind the grid
                 ' does not see, so the grid is refilled to show the new row.

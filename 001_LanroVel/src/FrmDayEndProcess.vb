@@ -10,18 +10,18 @@ Public Class FrmDayEndProcess
         Try
             Dim db As New DataClasses1DataContext
             Dim singleStaffInfo As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.UserName = GlobalModule._UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
-            Dim Str_CounterName As String
-            Dim path As String
+            Dim counterName As String
+            Dim appFolder As String
             ' Stripping the build folder lets a Release run read the settings file from the
             ' project folder.
-            path = Application.StartupPath.Replace("\bin\x86\Release", "")
+            appFolder = Application.StartupPath.Replace("\bin\x86\Release", "")
 
-            Dim FilePath As String = path & "\BillingCounter.txt"
-            Str_CounterName = ""
-            If System.IO.File.Exists(path + "\BillingCounter.txt") Then
+            Dim FilePath As String = appFolder & "\BillingCounter.txt"
+            counterName = ""
+            If System.IO.File.Exists(appFolder + "\BillingCounter.txt") Then
                 Using reader As System.IO.TextReader = New System.IO.StreamReader(FilePath)
 
-                    Str_CounterName = reader.ReadLine()
+                    counterName = reader.ReadLine()
                 End Using
             End If
 
@@ -42,7 +42,7 @@ Public Class FrmDayEndProcess
                 .P_Date = Date.Now()
                 ' The counter written here is the first line of BillingCounter.txt, or empty when
                 ' that file is absent. The lookups above use GblCounterName.
-                .Billing_Counter = Str_CounterName
+                .Billing_Counter = counterName
                 .UserName = _UserName
                 .Type = "Adjust"
                 .Amount = Convert.ToDouble(txtCloseAmount.Text)

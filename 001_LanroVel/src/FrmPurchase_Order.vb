@@ -139,11 +139,11 @@ Public Class FrmPurchase_Order
                                                       ' Val gives 0 for an empty or non-numeric cell.
                                                       Dim _id As Integer = Val(GetRowValue(Me.GridView1, Me.colid))
                                                       Dim db1 As New DataClasses1DataContext
-                                                      Dim i3 = From i In db1.Purchase_Invoice_Orders Where i.id = _id Select i
+                                                      Dim orders = From i In db1.Purchase_Invoice_Orders Where i.id = _id Select i
 
                                                       ' The order row is deleted and submitted first, then
                                                       ' its item rows are removed one submit at a time.
-                                                      db1.Purchase_Invoice_Orders.DeleteOnSubmit(i3.FirstOrDefault)
+                                                      db1.Purchase_Invoice_Orders.DeleteOnSubmit(orders.FirstOrDefault)
                                                       db1.SubmitChanges()
                                                       Dim itms = From i As Purchase_Invoice_Order_List In db1.Purchase_Invoice_Order_Lists Where i.Order_Id = _id Select i
                                                       If itms Is Nothing Then Exit Sub

@@ -277,12 +277,12 @@ Public Class frmBank
         Startup.RibbonControl1.SelectedPage = RibbonPage2
     End Sub
     Public Function Reporting(Mode As LanroVel.Reporting)
-        Dim X As Integer
-        X = 0
-        X = GetRowValue(AdvBandedGridView2, colid2)
-        ' X > 0 is the only guard. Any smaller value shows the message at the end and builds no
+        Dim bankId As Integer
+        bankId = 0
+        bankId = GetRowValue(AdvBandedGridView2, colid2)
+        ' bankId > 0 is the only guard. Any smaller value shows the message at the end and builds no
         ' report.
-        If X > 0 Then
+        If bankId > 0 Then
             WaitStart()
             Dim Report As DevExpress.XtraReports.UI.XtraReport
             ' SMS needs no report, so Report stays Nothing on that path. The SMS case below never
@@ -297,8 +297,8 @@ Public Class frmBank
                 FromDate = Now
                 Todate = Now
                 Try
-                    FromDate = (From i In Db.Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.identy = X Select i.Date).Min()
-                    Todate = (From i In Db.Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.identy = X Select i.Date).Max()
+                    FromDate = (From i In Db.Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.identy = bankId Select i.Date).Min()
+                    Todate = (From i In Db.Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.identy = bankId Select i.Date).Max()
                     ' "dd MMM yyyy" gives a two-digit day, the culture's abbreviated month name
                     ' and a four-digit year.
                     Report.Tag = "From " & FromDate.ToString("dd MMM yyyy") & " To " & Todate.ToString("dd MMM yyyy")
@@ -306,19 +306,19 @@ Public Class frmBank
                 End Try
                 ' For bank id 5 this gives "BankName =5". The report's BankName field is filtered
                 ' by the same id the ledger uses as identy.
-                Report.FilterString = "BankName =" & X.ToString
+                Report.FilterString = "BankName =" & bankId.ToString
             End If
             Select Case Mode
                 Case LanroVel.Reporting.PDF
-                    Dim FileNameScan = LanroVel.Reporting.PDF.ToString
-                    Dim LoctionScan = SaveFile(FileNameScan, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
-                    Report.ExportToPdf(LoctionScan)
+                    Dim extension = LanroVel.Reporting.PDF.ToString
+                    Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
+                    Report.ExportToPdf(filePath)
                     WaitStop()
                     alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                         ' Starts the folder path as the program, with the file name passed as its
                         ' argument.
-                        Process.Start(Path.GetDirectoryName(LoctionScan), Path.GetFileName(LoctionScan))
+                        Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
                     End If
                 Case LanroVel.Reporting.QUICKPRINT
                     Dim PrintForms As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
@@ -330,22 +330,22 @@ Public Class frmBank
                     WaitStop()
                     PrintForms.ShowPreviewDialog()
                 Case LanroVel.Reporting.CSV
-                    Dim FileNameScan = LanroVel.Reporting.CSV.ToString
-                    Dim LoctionScan = SaveFile(FileNameScan, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
-                    Report.ExportToCsv(LoctionScan)
+                    Dim extension = LanroVel.Reporting.CSV.ToString
+                    Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
+                    Report.ExportToCsv(filePath)
                     WaitStop()
                     alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        Process.Start(Path.GetDirectoryName(LoctionScan), Path.GetFileName(LoctionScan))
+                        Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
                     End If
                 Case LanroVel.Reporting.IMAGE
-                    Dim FileNameScan = LanroVel.Reporting.IMAGE.ToString
-                    Dim LoctionScan = SaveFile(FileNameScan, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
-                    Report.ExportToImage(LoctionScan)
+                    Dim extension = LanroVel.Reporting.IMAGE.ToString
+                    Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
+                    Report.ExportToImage(filePath)
                     WaitStop()
                     alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        Process.Start(Path.GetDirectoryName(LoctionScan), Path.GetFileName(LoctionScan))
+                        Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
                     End If
                 Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, LanroVel.Reporting.MAIL_RECEIPT
                     Dim stream As New System.IO.MemoryStream
@@ -355,18 +355,18 @@ Public Class frmBank
                     stream.Seek(0, System.IO.SeekOrigin.Begin)
                     ' The stream is handed to frmUserBalanceNotify and is not disposed here.
                     WaitStop()
-                    Child(New frmUserBalanceNotify(X, NotifyMode.Email, stream), False)
+                    Child(New frmUserBalanceNotify(bankId, NotifyMode.Email, stream), False)
                 Case LanroVel.Reporting.SMS
                     WaitStop()
-                    Child(New frmUserBalanceNotify(X, NotifyMode.SMS, Nothing), False)
+                    Child(New frmUserBalanceNotify(bankId, NotifyMode.SMS, Nothing), False)
                 Case LanroVel.Reporting.WEBPAGE
-                    Dim FileNameScan = LanroVel.Reporting.WEBPAGE.ToString
-                    Dim LoctionScan = SaveFile(FileNameScan, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
-                    Report.ExportToHtml(LoctionScan)
+                    Dim extension = LanroVel.Reporting.WEBPAGE.ToString
+                    Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
+                    Report.ExportToHtml(filePath)
                     WaitStop()
                     alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        Process.Start(Path.GetDirectoryName(LoctionScan), Path.GetFileName(LoctionScan))
+                        Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
                     End If
             End Select
         Else
@@ -416,10 +416,10 @@ Public Class frmBank
                     ' keeps the rows already deleted.
                     db.SubmitChanges()
                 Next
-                Dim Cust = (From i In db.Bank_Balances Where i.id = Val(GetRowValue(AdvBandedGridView2, colBusinessBalance_id)) Select i).FirstOrDefault
+                Dim bankBalance = (From i In db.Bank_Balances Where i.id = Val(GetRowValue(AdvBandedGridView2, colBusinessBalance_id)) Select i).FirstOrDefault
                 ' FirstOrDefault gives Nothing when no Bank_Balances row matches. DeleteOnSubmit
                 ' then throws, and the catch below reports it.
-                db.Bank_Balances.DeleteOnSubmit(Cust)
+                db.Bank_Balances.DeleteOnSubmit(bankBalance)
                 db.SubmitChanges()
             Catch ex As Exception
                 ' Errors are shown, not rethrown, so the caller's refresh still runs.

@@ -74,7 +74,7 @@ Public Class frmBusiness
 
                      ' Defined here but only invoked at the end, after the category has been
                      ' added.
-                     Dim bview = Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1
+                     Dim selectPage = Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1
 
                      Dim PageGroup1 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup With {.Text = PageCaptionAndName(0)}
                      RibbonPage1.Groups.Add(PageGroup1)
@@ -277,11 +277,11 @@ Public Class frmBusiness
                                                                       End Sub
                      PageGroup1.ItemLinks.Add(PixelScrollingCheck)
 
-                     ' aview is invoked before bview so that the page belongs to a category
-                     ' already in the ribbon when it is selected.
-                     Dim aview = Sub() Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory1)
-                     main.Invoke(aview)
-                     main.Invoke(bview)
+                     ' addCategory is invoked before selectPage so that the page belongs to a
+                     ' category already in the ribbon when it is selected.
+                     Dim addCategory = Sub() Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory1)
+                     main.Invoke(addCategory)
+                     main.Invoke(selectPage)
                  End Sub)
     End Sub
 

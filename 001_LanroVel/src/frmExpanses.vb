@@ -169,38 +169,38 @@ Public Class frmExpanses
                                     ' The default file name is today's short date followed by the
                                     ' mode name. It therefore depends on the current culture's
                                     ' date format.
-                                    Dim xSaveItem = SaveFile(LanroVel.Reporting.CSV.ToString, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
-                                    repItem.ExportToCsv(xSaveItem)
+                                    Dim filePath = SaveFile(LanroVel.Reporting.CSV.ToString, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
+                                    repItem.ExportToCsv(filePath)
                                     GlobalModule.WaitStop()
                                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
                                         ' Starts the folder that holds the saved file and passes
                                         ' the file name as the argument.
-                                        Process.Start(IO.Path.GetDirectoryName(xSaveItem), IO.Path.GetFileName(xSaveItem))
+                                        Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
                                     End If
                                 Case LanroVel.Reporting.IMAGE
-                                    Dim xSaveItem = SaveFile(LanroVel.Reporting.IMAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
-                                    repItem.ExportToImage(xSaveItem)
+                                    Dim filePath = SaveFile(LanroVel.Reporting.IMAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
+                                    repItem.ExportToImage(filePath)
                                     GlobalModule.WaitStop()
                                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                                        Process.Start(IO.Path.GetDirectoryName(xSaveItem), IO.Path.GetFileName(xSaveItem))
+                                        Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
                                     End If
                                 Case LanroVel.Reporting.PDF
-                                    Dim xSaveItem = SaveFile(LanroVel.Reporting.PDF.ToString, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
-                                    repItem.ExportToPdf(xSaveItem)
+                                    Dim filePath = SaveFile(LanroVel.Reporting.PDF.ToString, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
+                                    repItem.ExportToPdf(filePath)
                                     GlobalModule.WaitStop()
                                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                                        Process.Start(IO.Path.GetDirectoryName(xSaveItem), IO.Path.GetFileName(xSaveItem))
+                                        Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
                                     End If
                                 Case LanroVel.Reporting.WEBPAGE
-                                    Dim xSaveItem = SaveFile(LanroVel.Reporting.WEBPAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
-                                    repItem.ExportToHtml(xSaveItem)
+                                    Dim filePath = SaveFile(LanroVel.Reporting.WEBPAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
+                                    repItem.ExportToHtml(filePath)
                                     GlobalModule.WaitStop()
                                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                                        Process.Start(IO.Path.GetDirectoryName(xSaveItem), IO.Path.GetFileName(xSaveItem))
+                                        Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
                                     End If
 
                             End Select

@@ -51,9 +51,9 @@ Public Class frmGSTR_3_B
                                               End Sub
     End Sub
     Private Sub frmGSTR_3_B_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        Dim File As String = ".xlsx"
+        Dim extension As String = ".xlsx"
         Dim FileName = "GSTR_3_B"
-        Saving = SaveFile(File, FileName & " - " & Now.ToString("dd MMMM yyyy"))
+        Saving = SaveFile(extension, FileName & " - " & Now.ToString("dd MMMM yyyy"))
         ' An empty path from SaveFile closes the form before any image is loaded or work starts.
         If Saving = "" Then
             Me.Close()
