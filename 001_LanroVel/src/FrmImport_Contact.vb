@@ -137,11 +137,11 @@ Public Class FrmImport_Contact
                     .Role = Convert.ToString(strrow("Role"))
                     .User_Name = Convert.ToString(strrow("Contact Persone Name"))
                     .GST_Tin = Convert.ToString(strrow("GST Tin"))
-                    .Adhar_No = Convert.ToString(strrow("Adhar No")).ToString()
-                    .Pan_No = Convert.ToString(strrow("Pan No")).ToString()
-                    .Mobile = Convert.ToString(strrow("Mobile")).ToString()
-                    .State = Convert.ToString(strrow("State")).ToString()
-                    .Address = Convert.ToString(strrow("Address")).ToString()
+                    .Adhar_No = Convert.ToString(strrow("Adhar No"))
+                    .Pan_No = Convert.ToString(strrow("Pan No"))
+                    .Mobile = Convert.ToString(strrow("Mobile"))
+                    .State = Convert.ToString(strrow("State"))
+                    .Address = Convert.ToString(strrow("Address"))
                     .Company_Code = _CompanyCode
                     ' A blank pin code is stored as 0. A non-numeric one makes Convert.ToInt32
                     ' throw, which ends the loop with the earlier rows already saved.
@@ -150,9 +150,9 @@ Public Class FrmImport_Contact
                     Else
                         .PinCode = Convert.ToInt32(strrow("PinCode"))
                     End If
-                    .City = Convert.ToString(strrow("City")).ToString()
-                    .Email_ID = Convert.ToString(strrow("Email ID")).ToString()
-                    .LandLine_No = Convert.ToString(strrow("LandLine No")).ToString()
+                    .City = Convert.ToString(strrow("City"))
+                    .Email_ID = Convert.ToString(strrow("Email ID"))
+                    .LandLine_No = Convert.ToString(strrow("LandLine No"))
 
 
                     Dim dc As New DataClasses1DataContext
@@ -166,7 +166,7 @@ Public Class FrmImport_Contact
                         Dim newGroup As New Tbl_BusinessGroup
 
                         With newGroup
-                            .GroupName = Convert.ToString(strrow("Group")).ToString()
+                            .GroupName = Convert.ToString(strrow("Group"))
                             .CompanyCode = _CompanyCode
                         End With
 

@@ -214,7 +214,7 @@ Public Class FrmImport_Item
 
                     .CGST = Convert.ToDouble(_nitem("CGST")).ToString
                     .CESS = Convert.ToDouble(_nitem("CESS")).ToString
-                    .SKU_Barcode = Convert.ToString(_nitem("SKU/Barcode")).ToString()
+                    .SKU_Barcode = Convert.ToString(_nitem("SKU/Barcode"))
                     ' A blank Cost is stored as 0.
                     If _nitem("Cost").ToString() = "" Then
                         .Cost = 0.00
@@ -263,7 +263,7 @@ Public Class FrmImport_Item
                         If existingGroup Is Nothing Then
                             Dim newGroup As New Tbl_ItemGroup()
                             With newGroup
-                                .GroupName = Convert.ToString(_nitem("Group")).ToString()
+                                .GroupName = Convert.ToString(_nitem("Group"))
                                 .CompanyCode = _CompanyCode
                             End With
                             Maindb.Tbl_ItemGroups.InsertOnSubmit(newGroup)
