@@ -90,8 +90,7 @@ Partial Public Class frmPOSMain
     Private Sub SimpleButton13_Click_1(sender As System.Object, e As System.EventArgs) Handles SimpleButton13.Click
         Try
             ' The name is resolved through the system path. A failure to start is logged.
-            Dim _uri As String = "calc.exe"
-            Process.Start(_uri)
+            Process.Start("calc.exe")
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "POS Calculator" + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
@@ -100,17 +99,16 @@ Partial Public Class frmPOSMain
 
     Private Sub SimpleButton14_Click_1(sender As System.Object, e As System.EventArgs) Handles SimpleButton14.Click
         Try
-            Dim procc As Process
             ' The SysWOW64 copy is tried first, then system32. If neither exists, nothing starts
             ' and nothing is logged.
             If File.Exists("c:\windows\SysWOW64\osk.exe") = True Then
                 Dim startInfo As New ProcessStartInfo
                 startInfo.FileName = "c:\windows\SysWOW64\osk.exe"
-                procc = Process.Start(startInfo)
+                Process.Start(startInfo)
             ElseIf File.Exists("c:\windows\system32\osk.exe") = True Then
                 Dim startInfo As New ProcessStartInfo
                 startInfo.FileName = "c:\windows\system32\osk.exe"
-                procc = Process.Start(startInfo)
+                Process.Start(startInfo)
             End If
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "POS KeyBoard" + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -312,7 +310,7 @@ Partial Public Class frmPOSMain
             ' The lay-off row takes the exact remainder of LabelControl10, with no rounding. For
             ' example, a total of 1250.75 with 750 paid gives 500.75, which makes the sum equal
             ' the total and enables Save.
-            Dim Amt As Double = Convert.ToDouble(Convert.ToDouble(LabelControl10.Text) - Convert.ToDouble(paid))
+            Dim Amt As Double = Convert.ToDouble(LabelControl10.Text) - Convert.ToDouble(paid)
 
             ' A lay-off row has no bank, wallet or transaction id.
             dtDetail.Rows.Add(Convert.ToDouble(Amt), Convert.ToString("LAY OFF"), Convert.ToString(""), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
