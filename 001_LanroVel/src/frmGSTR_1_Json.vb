@@ -352,7 +352,7 @@ Public Class frmGSTR_1_Json
 
             ' This query is deferred until the loop below enumerates it. The item query inside
             ' runs once per invoice, so database round trips grow with the number of invoices.
-            Dim dat1 = From i In DataClass.Sale_Invoices
+            Dim invoices = From i In DataClass.Sale_Invoices
                        Join o In DataClass.linqBusinesses
                        On i.Business_Name Equals o.id
                        Join S In DataClass.Stbltates
@@ -361,14 +361,14 @@ Public Class frmGSTR_1_Json
                        Select linqBusinesses = o, Sale_Invoices = i
 
             Dim invlList As New List(Of Invl)
-            For Each dc In dat1
+            For Each dc In invoices
                 Dim itm = From i In DataClass.Sale_Invoice_Item_Lists
                           Where i.Invoice_Code = dc.Sale_Invoices.id
                           Select i
 
                 Dim itmlList As New List(Of itml)
                 Dim k = 0
-                Dim ss As Double = 0
+                Dim rate As Double = 0
                 For Each op In itm
                     k += 1
                     ' rt is the sum of the item's four rate fields, so an item with SGST 9 and
@@ -381,7 +381,7 @@ Public Class frmGSTR_1_Json
                                                       .iamt = op.IGST_Amt_
                                        }
                               })
-                    ss = op.IGST + op.SGST + op.CGST + op.CESS
+                    rate = op.IGST + op.SGST + op.CGST + op.CESS
                 Next
 
                 ' iRow starts at 4 and is raised before writing, so the first invoice lands on row
@@ -395,9 +395,9 @@ Public Class frmGSTR_1_Json
                 ' 1234.567 becomes 1234.57.
                 worksheet.Cells("C" & iRow.ToString).Value = Val(Format(dc.Sale_Invoices.Grand_Total, "0.00"))
                 worksheet.Cells("D" & iRow.ToString).Value = m.GroupState
-                ' ss holds the combined rate of the invoice's last item only, and stays 0 when the
+                ' rate holds the combined rate of the invoice's last item only, and stays 0 when the
                 ' invoice has no items.
-                worksheet.Cells("E" & iRow.ToString).Value = ss
+                worksheet.Cells("E" & iRow.ToString).Value = rate
 
                 worksheet.Cells("F" & iRow.ToString).Value = Val(Format(dc.Sale_Invoices.Total_Taxable, "0.00"))
                 worksheet.Cells("G" & iRow.ToString).Value = Val(Format(dc.Sale_Invoices.Total_CESS, "0.00"))
@@ -430,7 +430,7 @@ Public Class frmGSTR_1_Json
         Dim b2clList As New List(Of B2cl)
         For Each m In list
 
-            Dim dat1 = From i In DataClass.Sale_Invoices
+            Dim invoices = From i In DataClass.Sale_Invoices
                        Join o In DataClass.linqBusinesses
                        On i.Business_Name Equals o.id
                        Join S In DataClass.Stbltates
@@ -439,7 +439,7 @@ Public Class frmGSTR_1_Json
                        Select linqBusinesses = o, Sale_Invoices = i
 
             Dim invlList As New List(Of Invl)
-            For Each dc In dat1
+            For Each dc In invoices
                 Dim itm = From i In DataClass.Sale_Invoice_Item_Lists
                           Where i.Invoice_Code = dc.Sale_Invoices.id
                           Select i
