@@ -129,9 +129,9 @@ Public Class FrmImport_Contact
             Dim db As New DataClasses1DataContext
 
             For Each strrow As DataRow In sheet.Rows
-                Dim obj As New linqBusiness
+                Dim newContact As New linqBusiness
 
-                With obj
+                With newContact
 
                     .Business_Name = Convert.ToString(strrow("Business Name"))
                     .Role = Convert.ToString(strrow("Role"))
@@ -183,7 +183,7 @@ Public Class FrmImport_Contact
                         .Group = existingGroup.id.ToString()
                     End If
 
-                    db.linqBusinesses.InsertOnSubmit(obj)
+                    db.linqBusinesses.InsertOnSubmit(newContact)
                     ' Each contact is submitted on its own, so a failure partway leaves the rows
                     ' before it in the database.
                     db.SubmitChanges()

@@ -181,8 +181,8 @@ Public Class FrmImport_Item
             Dim Maindb As New DataClasses1DataContext
             For Each _nitem As DataRow In sheet.Rows
 
-                Dim bl As New linqItem()
-                With bl
+                Dim newItem As New linqItem()
+                With newItem
                     .Item_Name = Convert.ToString(_nitem("Item Name"))
                     .Type = Convert.ToString(_nitem("Type"))
                     ' dc is used for lookups and Maindb for inserts.
@@ -276,7 +276,7 @@ Public Class FrmImport_Item
                         End If
                     End If
                     .Company_Code = _CompanyCode
-                    Maindb.linqItems.InsertOnSubmit(bl)
+                    Maindb.linqItems.InsertOnSubmit(newItem)
                     Maindb.SubmitChanges()
                 End With
             Next
