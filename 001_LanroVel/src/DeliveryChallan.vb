@@ -53,7 +53,6 @@ Public Class DeliveryChallan
         Dim DeleteRecord As New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Caption = "Remove", .LargeGlyph = New Bitmap("Images\Delete_32x32.png")}
         AddHandler DeleteRecord.ItemClick, Sub()
                                                If CheckRow(GridView1) Then
-                                                   Dim db As New DataClasses1DataContext
                                                    If Question("Are you sure to delete this Delivery Challan ?") Then
                                                        Dim ChallanID As String = GetRowValue(GridView1, colChallanID)
                                                        Dim dc As New DataClasses1DataContext

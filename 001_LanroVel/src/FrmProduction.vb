@@ -379,10 +379,8 @@ Public Class FrmProduction
     ''' </summary>
     Private Sub barbtn_Delete_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         If GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) >= 0 Then
-            Dim dm As New DataClasses1DataContext
             If Question("Are you Sure To Delete This Production Item ?") Then
                 Dim MoneyReciveID As String = GetRowValue(GridView1, colID).ToString()
-                Dim DM1 As New DataClasses1DataContext
                 Dim ID As Integer = Convert.ToInt32(GetRowValue(GridView1, colID))
                 Using sqlCon As New SqlConnection(con)
                 sqlCon.Open()

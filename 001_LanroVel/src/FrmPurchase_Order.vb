@@ -134,7 +134,6 @@ Public Class FrmPurchase_Order
                 Dim deleteOrderItem As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtDeleteOrder" Select i).FirstOrDefault
                 AddHandler deleteOrderItem.ItemClick, Sub(ByVal sender1 As Object, ByVal e1 As DevExpress.XtraBars.ItemClickEventArgs)
                                               If CheckRow(Me.GridView1) Then
-                                                  Dim db As New DataClasses1DataContext
                                                   If Question("Are you sure to delete this Quotation?Series does not maintain.") Then
                                                       ' Val gives 0 for an empty or non-numeric cell.
                                                       Dim _id As Integer = Val(GetRowValue(Me.GridView1, Me.colid))
