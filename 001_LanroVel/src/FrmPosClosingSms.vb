@@ -63,12 +63,11 @@ Public Class FrmPosClosingSms
             Dim MobileNos As String() = GetRowValue(GridView1, colAlter_SMS).ToString.Split(",") ' multiple mobile number fired
 
             ' multiple mobile number fired
-            Dim smsresult As String = ""
             Dim onemobileno As String
             For Each onemobileno In MobileNos
                 ' Each comma-separated number is sent separately. Brackets and dashes are
                 ' stripped, so "(12) 345-6789" becomes "12 3456789".
-                smsresult = MakeWebRequest(onemobileno.ToString.Replace("(", "").Replace(")", "").Replace("-", ""), richcontrol.Document.Text, GlobalModule._SMSAPI)
+                MakeWebRequest(onemobileno.ToString.Replace("(", "").Replace(")", "").Replace("-", ""), richcontrol.Document.Text, GlobalModule._SMSAPI)
             Next
 
         Catch ex As Exception

@@ -184,10 +184,10 @@ Public Class FrmPosCurrentSms
                 Dim mobileno As String = GetRowValue(Me.GridView1, Me.colAlter_SMS)
                 ' Numbers are comma-separated, and each has parentheses and hyphens removed, so
                 ' "(98) 123-45" becomes "98 12345". One request is sent per number.
-                Dim a() As String = mobileno.Split(",")
-                Dim u As String
-                For Each u In a
-                    Dim _StrRes As String = MakeWebRequest(u.ToString.Replace("(", "").Replace(")", "").Replace("-", ""), richcontrol.Document.Text, _SMSAPI)
+                Dim MobileNos() As String = mobileno.Split(",")
+                Dim onemobileno As String
+                For Each onemobileno In MobileNos
+                    MakeWebRequest(onemobileno.ToString.Replace("(", "").Replace(")", "").Replace("-", ""), richcontrol.Document.Text, _SMSAPI)
                 Next
                 Exit Sub
             Catch ex As Exception
