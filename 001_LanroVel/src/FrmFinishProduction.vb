@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Views.Base
 Public Class FrmFinishProduction
 
     Dim GblProRowTable As New DataTable()
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
     Dim globamode As Mode
     ''' <summary>

@@ -37,7 +37,7 @@ Public Class FrmMultiPrice_Set
     ''' Save reads only this table, so the grid rows must live here with the PayDetailTable columns.
     ''' </summary>
     Dim dtDetail As New DataTable
-    Dim consss As String = Application.StartupPath().Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath().Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
     Dim conn As New SqlConnection
     Dim comm As New SqlCommand

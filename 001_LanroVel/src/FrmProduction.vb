@@ -6,7 +6,7 @@ Imports DevExpress.XtraNavBar
 Imports System.Data.SqlClient
 
 Public Class FrmProduction
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
 
     ''' <summary>
     ''' Direct SqlClient commands use this connection string. The grids build their own from

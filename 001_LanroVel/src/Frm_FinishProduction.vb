@@ -16,7 +16,7 @@ Imports System.Data.Common
 ''' record. It also builds its own ribbon category and the group and sort nav bar.
 ''' </summary>
 Public Class Frm_FinishProduction
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GlobalModule.GblConectionString
 
     Public Sub NewRecord()

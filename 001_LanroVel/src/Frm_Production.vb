@@ -4,7 +4,7 @@ Imports System.IO
 Public Class Frm_Production
 
     Dim GblProRowTable As DataTable = New DataTable
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
     Dim globamode As Mode
 

@@ -31,7 +31,7 @@ Partial Public Class frmPOSMain
     Private numbers As New StringBuilder
     Dim s As New StringBuilder
     Dim Invoice_ID As Integer = 0
-    Dim projectPath As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
     Dim GblCashAmount As Double = 0.0
     Dim SetParkNo As Integer = 0

@@ -14,7 +14,7 @@ Partial Public Class frmPOSMain1
     Dim s As New StringBuilder
 
     Dim Invoice_ID As Integer = 0
-    Dim projectPath = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
 
     Dim globalchangenames As Boolean = True
