@@ -6,7 +6,7 @@ Public Class FrmFinishProduction
     Dim GblProRowTable As New DataTable()
     Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
-    Dim globamode As Mode
+    Dim formMode As Mode
     ''' <summary>
     ''' Holds the Producttion_Master recipe ID of the selected item, or -1 when no recipe is loaded.
     ''' </summary>
@@ -16,7 +16,7 @@ Public Class FrmFinishProduction
     Sub New(Mode As Mode)
         ' The mode is stored before InitializeComponent so that any change handler raised while
         ' the designer sets initial values already sees it.
-        globamode = Mode
+        formMode = Mode
         InitializeComponent()
 
         GblProRowTable = ProductionRowTable()
@@ -161,7 +161,7 @@ Public Class FrmFinishProduction
             ' Only the exact text "0" skips the recalculation, so the existing rows stay as they
             ' are.
             If txtUnititem.Text <> "0" Then
-                If globamode = Mode.NewRow Then
+                If formMode = Mode.NewRow Then
                     GblProRowTable.Rows.Clear()
                     CountTotal()
                     ' Convert.ToInt32 of an empty selection gives 0, so clearing the item empties
@@ -257,7 +257,7 @@ Public Class FrmFinishProduction
 
     Private Sub cmdPItem_EditValueChanged(sender As Object, e As EventArgs) Handles cmdPItem.EditValueChanged
         Try
-            If globamode = Mode.NewRow Then
+            If formMode = Mode.NewRow Then
                 GblProRowTable.Rows.Clear()
                 CountTotal()
                 If Convert.ToInt32(cmdPItem.EditValue) <> 0 Then
@@ -565,7 +565,7 @@ Public Class FrmFinishProduction
         Try
             ' KeyPreview is set on the form, so Ctrl+S and Ctrl+X reach it even when a child
             ' control has focus. Ctrl+S goes through the same confirmation as the button.
-            If e.Control = True AndAlso e.KeyCode = Keys.S AndAlso globamode = Mode.NewRow Then
+            If e.Control = True AndAlso e.KeyCode = Keys.S AndAlso formMode = Mode.NewRow Then
                 BtnSave_Click(Nothing, Nothing)
             ElseIf e.Control = True AndAlso e.KeyCode = Keys.X Then
                 Me.Close()

@@ -27,7 +27,7 @@ Partial Public Class FrmNewPurchase_Order
     ''' adapters, dataset and binding source it uses are created there.
     ''' </summary>
     Public Sub New(ByVal Mode As Mode)
-        globamode = Mode
+        formMode = Mode
         InitializeComponent()
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
         Me.MaximizeBox = True

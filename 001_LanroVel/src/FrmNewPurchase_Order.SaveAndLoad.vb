@@ -283,7 +283,7 @@ Partial Public Class FrmNewPurchase_Order
             LeaveOrEditvalueEvent()
             GridView1.BestFitColumns()
             GridView1.UpdateCurrentRow()
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 ' In edit mode the first recalculation after opening replaces the computed grand
                 ' total with the stored one. Clearing flag means later edits keep the computed
                 ' value.
@@ -309,7 +309,7 @@ Partial Public Class FrmNewPurchase_Order
             LeaveOrEditvalueEvent()
             GridView1.BestFitColumns()
             GridView1.UpdateCurrentRow()
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 If flag = True Then
                     Dim db As New DataClasses1DataContext
                     Dim savedBill = (From i In db.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault

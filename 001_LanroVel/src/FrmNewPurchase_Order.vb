@@ -87,7 +87,7 @@ Partial Public Class FrmNewPurchase_Order
     ''' <summary>
     ''' Holds the default value of Mode until code assigns one.
     ''' </summary>
-    Private globamode As Mode
+    Private formMode As Mode
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -15,7 +15,7 @@ Partial Public Class FrmNewPurchase_Order1
 
         ' The mode is stored before InitializeComponent, so it is already set while the designer
         ' code runs.
-        globamode = Mode
+        formMode = Mode
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()

@@ -45,7 +45,7 @@ Partial Public Class FrmNewPurchase_Order1
             GridView1.BestFitColumns()
             GridView1.UpdateCurrentRow()
 
-            If globamode = Mode.ChangeAttenstion And flag = True Then
+            If formMode = Mode.ChangeAttenstion And flag = True Then
                 Dim db As New DataClasses1DataContext
                 Dim savedBill = (From i As Purchase_Invoice In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
                 If savedBill IsNot Nothing Then
@@ -70,7 +70,7 @@ Partial Public Class FrmNewPurchase_Order1
             LeaveOrEditvalueEvent()
             GridView1.BestFitColumns()
             GridView1.UpdateCurrentRow()
-            If globamode = Mode.ChangeAttenstion And flag = True Then
+            If formMode = Mode.ChangeAttenstion And flag = True Then
                 Dim db As New DataClasses1DataContext
                 Dim savedBill = (From i As Purchase_Invoice In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
                 If savedBill IsNot Nothing Then

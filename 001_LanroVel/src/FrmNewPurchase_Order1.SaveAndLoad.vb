@@ -261,7 +261,7 @@ Partial Public Class FrmNewPurchase_Order1
 
             ' In this mode an existing invoice is reloaded. Both dates are set to now rather than
             ' to the stored dates.
-            If globamode = Mode.ChangeAttenstion Then
+            If formMode = Mode.ChangeAttenstion Then
                 Dim Db As New DataClasses1DataContext
                 Dim savedBill = (From i In Db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
 

@@ -110,6 +110,6 @@ Partial Public Class FrmNewPurchase_Order1
     ''' stored exactly and comparisons on it need care.
     ''' </summary>
     Private OldValue As Double
-    Private globamode As Mode
+    Private formMode As Mode
 
 End Class

@@ -22,7 +22,7 @@ Partial Public Class FrmSaleInvoice_Return
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
         Me.MaximizeBox = True
         Me.MaximizeBox = True
-        globamode = Mode
+        formMode = Mode
         ' This call is required by the designer.
         InitializeComponent()
 

@@ -208,7 +208,7 @@ Partial Public Class FrmSaleInvoice_Return
             WaitStart()
             ' Edit mode posts stock through its own routine. Stock is posted before the return
             ' itself is saved.
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 Saveinventoryfor_edit_time()
             Else
                 saveinventory()

@@ -141,7 +141,7 @@ Partial Public Class FrmSaleInvoice_Return
             .Note = GetTotal(colTotalAmt_).ToString & " Ruppes Credit added"
             ' Edit mode replaces the type and note, and posts only the difference from OldValue as
             ' a credit or a debit.
-            If Me.globamode = Mode.EditRow Then
+            If Me.formMode = Mode.EditRow Then
                 .Type = "Sale Item Adjust"
                 If OldValue > GetTotal(colTotalAmt_) Then
                     Dim difference = OldValue - GetTotal(colTotalAmt_)
@@ -159,13 +159,13 @@ Partial Public Class FrmSaleInvoice_Return
 
             ' Only new mode credits the full total. In edit mode the credit or debit was set
             ' above.
-            If Me.globamode = Mode.NewRow Then
+            If Me.formMode = Mode.NewRow Then
                 .Credit = GetTotal(colTotalAmt_)
             End If
 
             .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + GetTotal(colTotalAmt_)
 
-            If Me.globamode = Mode.EditRow Then
+            If Me.formMode = Mode.EditRow Then
                 ' A lower total than before is credited: old 500, new 300, difference 200, so a
                 ' closing balance of 1000 becomes 1200.
                 If OldValue > GetTotal(colTotalAmt_) Then

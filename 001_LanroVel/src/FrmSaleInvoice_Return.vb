@@ -107,7 +107,7 @@ Partial Public Class FrmSaleInvoice_Return
     Friend WithEvents ItemForBarcode As DevExpress.XtraLayout.LayoutControlItem
 
 
-    Private globamode As Mode
+    Private formMode As Mode
 
 
     ''' <summary>

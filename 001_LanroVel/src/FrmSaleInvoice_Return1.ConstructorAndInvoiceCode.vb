@@ -19,7 +19,7 @@ Partial Public Class FrmSaleInvoice_Return1
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         Me.MaximizeBox = True
         Me.MaximizeBox = True
-        globamode = Mode
+        formMode = Mode
         InitializeComponent()
 
 

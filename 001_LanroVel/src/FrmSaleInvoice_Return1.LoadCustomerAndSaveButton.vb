@@ -253,7 +253,7 @@ Partial Public Class FrmSaleInvoice_Return1
             WaitStart()
             ' Only an edited invoice runs this step, and it runs before the new records are built
             ' and saved.
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 Saveinventoryfor_edit_time()
             End If
             Linq_Management_ForNew()

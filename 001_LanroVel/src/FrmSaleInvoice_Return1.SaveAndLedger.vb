@@ -98,7 +98,7 @@ Partial Public Class FrmSaleInvoice_Return1
             .Note = GetTotal(colTotalAmt_).ToString & " Ruppes Credit added"
             ' In edit mode only the change is booked: old 500 and new 350 give a debit of 150,
             ' while old 350 and new 500 give a credit of 150.
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 .Type = "Sale Item Return Adjust"
                 If OldValue > GetTotal(colTotalAmt_) Then
                     Dim difference = OldValue - GetTotal(colTotalAmt_)
@@ -113,7 +113,7 @@ Partial Public Class FrmSaleInvoice_Return1
             .Doc_No = TextEdit1.Text
             .Company_Code = _CompanyCode
             .Identy = Val(TextEdit2.EditValue)
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 If OldValue > GetTotal(colTotalAmt_) Then
                     Dim difference = OldValue - GetTotal(colTotalAmt_)
                     ' The closing balance moves from the latest entry's balance by that same

@@ -91,7 +91,7 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' This holds the default value of Mode until something assigns it, so code that reads it first
     ''' sees that default.
     ''' </summary>
-    Dim globamode As Mode
+    Dim formMode As Mode
 
     ''' <summary>
     ''' As a Double field this starts at 0, so a comparison made before the first assignment is

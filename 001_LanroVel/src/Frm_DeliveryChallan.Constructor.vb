@@ -63,7 +63,7 @@ Partial Public Class Frm_DeliveryChallan
         Me.MaximizeBox = 1
         Me.MaximizeBox = True
         ' The mode is kept in a field so it is still available after construction.
-        globamode = Mode
+        formMode = Mode
         ' This call is required by the designer.
         InitializeComponent()
 

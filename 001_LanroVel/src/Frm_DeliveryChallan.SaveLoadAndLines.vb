@@ -199,7 +199,7 @@ Partial Public Class Frm_DeliveryChallan
         WaitStart()
         Try
         ' Only new notes get a fresh number; an edited note keeps its Challan ID.
-        If globamode = Mode.NewRow Then
+        If formMode = Mode.NewRow Then
             With New DataClasses1DataContext
                 ' The highest id decides the last challan, and the search is limited to the
                 ' current company.

@@ -93,7 +93,7 @@ Partial Public Class Frm_DeliveryChallan
     ''' <summary>
     ''' This holds the form's current Mode. Until assigned it keeps the default value of Mode.
     ''' </summary>
-    Dim globamode As Mode
+    Dim formMode As Mode
     ''' <summary>
     ''' This starts at 0.0 until assigned, so any comparison against it before assignment compares
     ''' against zero.

@@ -61,7 +61,7 @@ Partial Public Class Frm_DeliveryChallan1
         ' This must run before InitializeComponent so the prefix and padding length are current
         ' before any code is made.
         ModuleGeneralSetting()
-        globamode = Mode
+        formMode = Mode
         ' This call is required by the designer.
         InitializeComponent()
 

@@ -150,7 +150,7 @@ Partial Public Class Frm_DeliveryChallan1
         RepositoryItemSearchLookUpEdit1.View.Columns("Type").GroupIndex = 0
         RepositoryItemSearchLookUpEdit1.View.OptionsBehavior.AutoExpandAllGroups = True
 
-        If globamode = Mode.ChangeAttenstion Then
+        If formMode = Mode.ChangeAttenstion Then
             Dim db As New DataClasses1DataContext()
             Dim invoice = (From i In db.Sale_Invoices Where i.id = EditRecordID).OrderByDescending(Function(i) i.id).FirstOrDefault()
 

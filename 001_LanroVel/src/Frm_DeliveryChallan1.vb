@@ -93,7 +93,7 @@ Partial Public Class Frm_DeliveryChallan1
     Friend WithEvents TxtBarcode As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ItemForBarcode As DevExpress.XtraLayout.LayoutControlItem
 
-    Private globamode As Mode
+    Private formMode As Mode
     ''' <summary>
     ''' OldValue starts at 0.0. Code that compares against it before the first assignment sees zero,
     ''' not a previous cell value.

@@ -6,10 +6,10 @@ Public Class Frm_Production
     Dim GblProRowTable As DataTable = New DataTable
     Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
-    Dim globamode As Mode
+    Dim formMode As Mode
 
     Sub New(Mode As Mode)
-        globamode = Mode
+        formMode = Mode
         GblProRowTable = ProductionRowTable()
         InitializeComponent()
 
@@ -301,9 +301,9 @@ Public Class Frm_Production
 
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
         Try
-            ' globamode is fixed in the constructor, so after Clear an edit form still saves as an
+            ' formMode is fixed in the constructor, so after Clear an edit form still saves as an
             ' update of EditRecordID.
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 If GblProRowTable.Rows.Count > 0 Then
                     If cmdPItem.EditValue <> 0 Then
                         Using conn As New SqlConnection(con)
@@ -366,7 +366,7 @@ Public Class Frm_Production
                 Else
                     MessageBox.Show("Raw Items does not empty.")
                 End If
-            ElseIf globamode = Mode.NewRow Then
+            ElseIf formMode = Mode.NewRow Then
                 ' In new mode, an empty recipe or an unselected product ends the save without a
                 ' message.
                 If GblProRowTable.Rows.Count > 0 Then

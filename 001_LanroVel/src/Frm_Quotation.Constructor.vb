@@ -43,7 +43,7 @@ Partial Public Class Frm_Quotation
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
         Me.MaximizeBox = True
         Me.MaximizeBox = True
-        globamode = Mode
+        formMode = Mode
         InitializeComponent()
         If Mode = Mode.NewRow Then
             ' The company row is filled before GETCODE runs below, because GETCODE reads and

@@ -188,7 +188,7 @@ Partial Public Class Frm_Quotation
         If DxValidationProvider1.Validate() Then
 
             WaitStart()
-            If globamode = Mode.NewRow Then
+            If formMode = Mode.NewRow Then
                 Dim db As New DataClasses1DataContext
                 ' Takes the latest quotation by row id, not by Quotation ID text. Numbering
                 ' follows insertion order.

@@ -91,7 +91,7 @@ Partial Public Class Frm_Quotation
     ''' <summary>
     ''' Dim at class level declares a Private field, so these are visible only inside this class.
     ''' </summary>
-    Dim globamode As Mode
+    Dim formMode As Mode
 
 #End Region
 

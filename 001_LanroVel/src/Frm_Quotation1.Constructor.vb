@@ -44,7 +44,7 @@ Partial Public Class Frm_Quotation1
         Me.MaximizeBox = True
         ' The mode is stored before InitializeComponent, so it is already set while the designer
         ' code runs.
-        globamode = Mode
+        formMode = Mode
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.

@@ -33,7 +33,7 @@ Partial Public Class Frm_Quotation1
 
             GlobalModule.WaitStart()
             ' Only new quotations get a fresh number. An edited one keeps its ID.
-            If globamode = Mode.NewRow Then
+            If formMode = Mode.NewRow Then
                 'code to generate new Invoice ID
 
                 Dim db As New DataClasses1DataContext

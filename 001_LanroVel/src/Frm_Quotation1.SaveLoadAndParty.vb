@@ -130,7 +130,7 @@ Partial Public Class Frm_Quotation1
         RepositoryItemSearchLookUpEdit1.View.Columns("Type").GroupIndex = 0
         RepositoryItemSearchLookUpEdit1.View.OptionsBehavior.AutoExpandAllGroups = True
         ' In this mode the quotation is pre-filled from the sale invoice whose id is EditRecordID.
-        If globamode = Mode.ChangeAttenstion Then
+        If formMode = Mode.ChangeAttenstion Then
             Dim invoice As Sale_Invoice = Nothing
             Dim db As New DataClasses1DataContext
             invoice = db.Sale_Invoices.Where(Function(i) i.id = EditRecordID).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault()

@@ -90,7 +90,7 @@ Partial Public Class Frm_Quotation1
     ''' The value starts as the default of Mode and holds that until it is assigned. Any branch on
     ''' the edit mode must not assume it has already been set.
     ''' </summary>
-    Dim globamode As Mode
+    Dim formMode As Mode
     ''' <summary>
     ''' A Double field starts at 0.0. A comparison against OldValue made before the first assignment
     ''' therefore compares against zero.

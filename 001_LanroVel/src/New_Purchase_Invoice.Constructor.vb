@@ -15,7 +15,7 @@ Partial Public Class New_Purchase_Invoice
 
         ' This call is required by the designer.
 
-        globamode = Mode
+        formMode = Mode
         InitializeComponent()
         ' These lines run after InitializeComponent, so they override the border and maximize
         ' settings made in the designer.

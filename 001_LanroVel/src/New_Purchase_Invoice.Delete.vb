@@ -102,7 +102,7 @@ Partial Public Class New_Purchase_Invoice
             OldValue = CDbl(GetTotal(colTotalAmt_))
             ' Deletion runs only when the form is opened in DeleteRow mode. Declining the prompt
             ' closes the form with nothing posted.
-            If globamode = Mode.DeleteRow Then
+            If formMode = Mode.DeleteRow Then
                 If Question("Are you sure want to delete invoice?") = True Then
                     Msg("W:Keep in mind that associated ledger in business balance and inventory will be post back directly.")
                     deletingoperatin(OldValue)

@@ -56,7 +56,7 @@ Partial Public Class New_Purchase_Invoice
 
             ' In edit mode this runs only once, while flag is set. The stored grand total replaces
             ' the one just computed; if the invoice is not found, the computed total stays.
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 If flag = True Then
                     Dim db As New DataClasses1DataContext
                     Dim bills = From i In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i
@@ -85,7 +85,7 @@ Partial Public Class New_Purchase_Invoice
             GridView1.BestFitColumns()
             GridView1.UpdateCurrentRow()
 
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 If flag = True Then
                     Dim db As New DataClasses1DataContext
                     Dim bills = From i In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i

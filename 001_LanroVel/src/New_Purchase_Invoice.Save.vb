@@ -157,7 +157,7 @@ Partial Public Class New_Purchase_Invoice
             .Date = DateEdit1.DateTime
             .Type = "Purchase Item"
             .Note = GetTotal(colTotalAmt_).ToString & " Ruppes credit added"
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 .Type = "Purchase Item Adjust"
                 If OldValue > GetTotal(colTotalAmt_) Then
                     ' remove old* credit (- of new with old total amount) and add debit new - old
@@ -177,12 +177,12 @@ Partial Public Class New_Purchase_Invoice
             .Company_Code = _CompanyCode
             ' Val turns the supplier key into a number. It gives 0 for text that is not numeric.
             .Identy = Val(TextEdit2.EditValue)
-            If globamode = Mode.NewRow Then .Credit = GetTotal(colTotalAmt_)
+            If formMode = Mode.NewRow Then .Credit = GetTotal(colTotalAmt_)
             ' Runs in both modes. In edit mode it is always replaced below, because the return on
             ' equal totals leaves one of the two difference branches to apply. For example, a last
             ' closing of 1000 and a new total of 250 gives 1250.
             .Closing_Balance = Convert.ToDouble(lastLedger.Closing_Balance) + GetTotal(colTotalAmt_)
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 If OldValue > GetTotal(colTotalAmt_) Then
                     ' remove old* credit (- of new with old total amount) and add debit new - old
 

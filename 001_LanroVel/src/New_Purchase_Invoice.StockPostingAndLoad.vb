@@ -212,7 +212,7 @@ Partial Public Class New_Purchase_Invoice
             WaitStart()
             Try
             ' In edit mode only differences are posted. A new invoice posts full quantities.
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 Saveinventoryfor_edit_time()
             Else
                 saveinventory()

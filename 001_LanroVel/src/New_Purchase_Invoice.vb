@@ -79,7 +79,7 @@ Partial Public Class New_Purchase_Invoice
     ''' <summary>
     ''' Holds the default value of Mode until it is set.
     ''' </summary>
-    Dim globamode As Mode
+    Dim formMode As Mode
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

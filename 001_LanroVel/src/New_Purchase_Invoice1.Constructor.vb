@@ -7,13 +7,13 @@ Partial Public Class New_Purchase_Invoice1
     Dim iDeletedDictionary As New List(Of DeletedList)
 
     ''' <summary>
-    ''' globamode is set before InitializeComponent, so anything that runs during component
+    ''' formMode is set before InitializeComponent, so anything that runs during component
     ''' initialization already sees the requested mode.
     ''' </summary>
     Public Sub New(ByVal Mode As Mode)
 
         ' This call is required by the designer.
-        globamode = Mode
+        formMode = Mode
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.

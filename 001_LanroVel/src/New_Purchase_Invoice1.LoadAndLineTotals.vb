@@ -45,7 +45,7 @@ Partial Public Class New_Purchase_Invoice1
             ' The item picker is grouped by Type and every group opens expanded.
             RepositoryItemSearchLookUpEdit1.View.Columns.Item("Type").GroupIndex = 0
             RepositoryItemSearchLookUpEdit1.View.OptionsBehavior.AutoExpandAllGroups = True
-            If globamode = Mode.ChangeAttenstion Then
+            If formMode = Mode.ChangeAttenstion Then
                 Dim db As New LanroVel.DataClasses1DataContext
                 Dim savedBill = (From i In db.Purchase_Invoice_Orders
                             Where i.id = EditRecordID
@@ -150,7 +150,7 @@ Partial Public Class New_Purchase_Invoice1
             ' by the stored Grand_Total, or 0 when it is null. This must run after
             ' LeaveOrEditvalueEvent, which has just written its own total. Clearing flag limits
             ' this to one time.
-            If globamode = Mode.ChangeAttenstion Then
+            If formMode = Mode.ChangeAttenstion Then
                 If Me.flag = True Then
 
                     Dim db As New LanroVel.DataClasses1DataContext
@@ -183,7 +183,7 @@ Partial Public Class New_Purchase_Invoice1
             LeaveOrEditvalueEvent()
             GridView1.BestFitColumns()
             GridView1.UpdateCurrentRow()
-            If globamode = Mode.ChangeAttenstion Then
+            If formMode = Mode.ChangeAttenstion Then
                 If Me.flag = True Then
 
                     Dim db As New LanroVel.DataClasses1DataContext

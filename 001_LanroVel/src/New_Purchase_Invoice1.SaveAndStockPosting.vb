@@ -189,7 +189,7 @@ Partial Public Class New_Purchase_Invoice1
                 .Date = DateEdit1.DateTime
                 .Type = "Purchase Item"
                 .Note = GetTotal(colTotalAmt_).ToString & " Ruppes credit added"
-                If globamode = Mode.EditRow Then
+                If formMode = Mode.EditRow Then
                     .Type = "Purchase Item Adjust"
                     ' Edit mode posts only the change. With OldValue 1000 and a new total of 800,
                     ' this gives a debit of 200. With a new total of 1200, it gives a credit of
@@ -209,14 +209,14 @@ Partial Public Class New_Purchase_Invoice1
                 .Identy = Val(TextEdit2.EditValue)
                 ' A new invoice credits the whole total. With a previous balance of 500 and a
                 ' total of 300, the closing balance is 800.
-                If globamode = Mode.NewRow Then
+                If formMode = Mode.NewRow Then
                     .Credit = GetTotal(colTotalAmt_)
                 End If
                 ' In edit mode the early exit above guarantees the total differs from OldValue, so
                 ' one of the branches below always replaces this closing balance with the previous
                 ' balance plus or minus the difference.
                 .Closing_Balance = Convert.ToDouble(lastLedger.Closing_Balance) + GetTotal(colTotalAmt_)
-                If globamode = Mode.EditRow Then
+                If formMode = Mode.EditRow Then
                     If OldValue > GetTotal(colTotalAmt_) Then
                         Dim difference = OldValue - GetTotal(colTotalAmt_)
                         .Closing_Balance = lastLedger.Closing_Balance + (-difference)

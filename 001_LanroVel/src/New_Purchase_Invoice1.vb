@@ -82,7 +82,7 @@ Partial Class New_Purchase_Invoice1
     ''' An enum field starts at the underlying value 0, whether or not Mode names a member with that
     ''' value.
     ''' </summary>
-    Dim globamode As Mode
+    Dim formMode As Mode
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -27,7 +27,7 @@ Partial Public Class New_Sale_Invoice
         Me.MaximizeBox = True
         ' The mode is kept so it is available after construction. The data loads below need the
         ' components created by InitializeComponent.
-        globamode = Mode
+        formMode = Mode
 
         ' This call is required by the designer.
         InitializeComponent()

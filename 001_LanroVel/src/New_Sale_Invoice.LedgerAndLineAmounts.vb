@@ -27,7 +27,7 @@ Partial Public Class New_Sale_Invoice
             .Type = "Sale Item "
             .Note = GetTotal(colTotalAmt_).ToString + " Ruppes debit added"
 
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 .Type = "Sale Item Adjust"
                 If OldValue > GetTotal(colTotalAmt_) Then
                     Dim difference = OldValue - GetTotal(colTotalAmt_)
@@ -56,13 +56,13 @@ Partial Public Class New_Sale_Invoice
             .Company_Code = _CompanyCode
             .Identy = Val(TextEdit2.EditValue)
 
-            If globamode = Mode.NewRow Then .Debit = GetTotal(colTotalAmt_)
+            If formMode = Mode.NewRow Then .Debit = GetTotal(colTotalAmt_)
             ' A new sale lowers the balance by the whole total. A previous balance of 500 and a
             ' total of 120 give 380. In edit mode this value is replaced just below.
             .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + (-GetTotal(colTotalAmt_))
 
 
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 If OldValue > GetTotal(colTotalAmt_) Then
                     Dim difference = OldValue - GetTotal(colTotalAmt_)
                     ' Only the difference is applied in edit mode. An old total of 300 and a new
@@ -94,7 +94,7 @@ Partial Public Class New_Sale_Invoice
 
             WaitStart()
 
-            If globamode = Mode.NewRow Then
+            If formMode = Mode.NewRow Then
 
                 Dim db As New DataClasses1DataContext
 
@@ -121,7 +121,7 @@ Partial Public Class New_Sale_Invoice
 
             End If
 
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 Saveinventoryfor_edit_time()
 
             Else

@@ -100,7 +100,7 @@ Partial Public Class New_Sale_Invoice
     ''' <summary>
     ''' Holds the default value of Mode until it is assigned.
     ''' </summary>
-    Dim globamode As Mode
+    Dim formMode As Mode
 
     ''' <summary>
     ''' Stored as Double, so a decimal amount such as 0.1 is held only approximately.

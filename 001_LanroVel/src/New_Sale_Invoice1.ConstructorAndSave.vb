@@ -23,7 +23,7 @@ Partial Public Class New_Sale_Invoice1
         Me.MaximizeBox = True
         Me.MaximizeBox = True
 
-        globamode = Mode
+        formMode = Mode
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
@@ -187,7 +187,7 @@ Partial Public Class New_Sale_Invoice1
         RepositoryItemSearchLookUpEdit1.View.Columns.Item("Type").GroupIndex = 0
         RepositoryItemSearchLookUpEdit1.View.OptionsBehavior.AutoExpandAllGroups = True
 
-        If globamode = Mode.ChangeAttenstion Then
+        If formMode = Mode.ChangeAttenstion Then
 
             Dim quote As Quotation
             Dim db As New DataClasses1DataContext()

@@ -176,7 +176,7 @@ Partial Public Class New_Sale_Invoice1
 
             ' In edit mode only the difference from OldValue is posted. For example, an old total
             ' of 300 and a new total of 250 posts a credit of 50.
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
 
                 .Type = "Sale Item Adjust"
 
@@ -217,7 +217,7 @@ Partial Public Class New_Sale_Invoice1
 
             ' Only a new invoice debits the full total. An edit sets Debit or Credit from the
             ' difference instead.
-            If globamode = Mode.NewRow Then
+            If formMode = Mode.NewRow Then
                 .Debit = GetTotal(colTotalAmt_)
 
             End If
@@ -227,7 +227,7 @@ Partial Public Class New_Sale_Invoice1
             ' OldValue differs from the total.
             .Closing_Balance = Convert.ToDouble(lastBalance.Closing_Balance) + (-GetTotal(colTotalAmt_))
 
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
 
                 If OldValue > GetTotal(colTotalAmt_) Then
 

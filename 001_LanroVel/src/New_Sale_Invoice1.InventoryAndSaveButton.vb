@@ -170,7 +170,7 @@ Partial Public Class New_Sale_Invoice1
 
         If DxValidationProvider1.Validate = True Then
             WaitStart()
-            If globamode = Mode.NewRow Then
+            If formMode = Mode.NewRow Then
 
                 Dim db As New DataClasses1DataContext
 
@@ -191,7 +191,7 @@ Partial Public Class New_Sale_Invoice1
             End If
 
             ' Ledger entries are written before the invoice itself is saved.
-            If globamode = Mode.EditRow Then
+            If formMode = Mode.EditRow Then
                 Saveinventoryfor_edit_time()
             Else
                 saveinventory()

@@ -118,7 +118,7 @@ Partial Public Class New_Sale_Invoice1
     ''' Dim at class scope makes this field Private. It holds its type's default value until it is
     ''' set.
     ''' </summary>
-    Dim globamode As Mode
+    Dim formMode As Mode
 
     ''' <summary>
     ''' Holds a Double, so it starts at 0.0 until assigned. Comparisons with decimal amounts from
