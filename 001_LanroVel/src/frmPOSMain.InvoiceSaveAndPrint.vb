@@ -151,8 +151,8 @@ Partial Public Class frmPOSMain
                     End If
 
                     ' AsEnumerable makes this Where run in memory over the Park_List1s rows.
-                    ' Unlike the Park header, these rows are matched on Invoice_Code alone.
-                    Dim ParkListRows = From i In db.Park_List1s.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
+                    ' As for the Park header, these rows are matched on Invoice_Code and company.
+                    Dim ParkListRows = From i In db.Park_List1s.AsEnumerable() Where i.Invoice_Code = Invoice_No1 And i.Company_Code = _CompanyCode Select i
 
                     If Not ParkListRows Is Nothing Then
                         ' Each deletion is submitted on its own. A failure partway leaves the
@@ -172,7 +172,7 @@ Partial Public Class frmPOSMain
                         db.SubmitChanges()
                     End If
 
-                    Dim KotListRows = From i In db.Kot_EntryLists.AsEnumerable() Where i.Invoice_Code = Invoice_No1 Select i
+                    Dim KotListRows = From i In db.Kot_EntryLists.AsEnumerable() Where i.Invoice_Code = Invoice_No1 And i.Company_Code = _CompanyCode Select i
 
                     If Not KotListRows Is Nothing Then
                         For Each KotListRow In KotListRows.ToList()

@@ -92,7 +92,7 @@ Partial Public Class frmPOSMain
             db.SubmitChanges()
 
             Dim ParkListRows = From i As Park_List1 In db.Park_List1s.AsEnumerable
-                      Where (CStr(i.Invoice_Code) = InvoiceID.ToString)
+                      Where (CStr(i.Invoice_Code) = InvoiceID.ToString) AndAlso i.Company_Code = _CompanyCode
                       Select i
             If ParkListRows Is Nothing Then Exit Sub
             For Each ListRow As Park_List1 In ParkListRows

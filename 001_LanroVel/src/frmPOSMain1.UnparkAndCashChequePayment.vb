@@ -90,7 +90,7 @@ Partial Public Class frmPOSMain1
 
             Dim query As IEnumerable(Of Park_List1)
 
-            query = From p In m.Park_List1s.AsEnumerable Where p.Invoice_Code = invid Select p
+            query = From p In m.Park_List1s.AsEnumerable Where p.Invoice_Code = invid And p.Company_Code = _CompanyCode Select p
 
             If query Is Nothing Then Exit Sub
 
@@ -175,7 +175,7 @@ Partial Public Class frmPOSMain1
             m.Parks.DeleteOnSubmit(park)
             m.SubmitChanges()
 
-            Dim query = From p In m.Park_List1s.AsEnumerable Where p.Invoice_Code = invid Select p
+            Dim query = From p In m.Park_List1s.AsEnumerable Where p.Invoice_Code = invid And p.Company_Code = _CompanyCode Select p
             If query Is Nothing Then Exit Sub
             For Each r In query
 

@@ -356,6 +356,24 @@ Public Class PosTests
         Dim pos = OpenCounter()
         OrderTwoItems(pos)
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        DeleteParked(pos, park)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park_List where [Invoice Code] = " & park)))
+    End Sub
+
+    ' Another company's parked order of the same number keeps its line when this one is deleted.
+    <Fact>
+    Public Sub DeleteAParkedOrderKeepsAnotherCompanysLines()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Db.Scalar("insert into Park_List (Item, Quantity, [Invoice Code], [Company Code]) values ('1', 1, " & park & ", " & (_CompanyCode + 1) & ")")
+        DeleteParked(pos, park)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Park_List where [Invoice Code] = " & park)))
+    End Sub
+
+    ' Opens "View Order" and double-clicks the Delete cell of the parked order.
+    Private Sub DeleteParked(pos As frmPOSMain, park As String)
         Ui.Do(Sub()
                   Click(pos.SimpleButton17)
                   pos.GridView4.FocusedRowHandle = Enumerable.Range(0, pos.GridView4.DataRowCount).First(Function(r) CStr(pos.GridView4.GetRowCellValue(r, pos.colInvoiceID)) = park)
@@ -364,8 +382,6 @@ Public Class PosTests
                   Dim cell = Editors(pos.GridControl3).Single()
                   cell.GetType().GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cell, {EventArgs.Empty})
               End Sub)
-        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park where [Invoice ID] = '" & park & "'")))
-        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Park_List where [Invoice Code] = " & park)))
     End Sub
 
     ' The editors open in a grid.
