@@ -23,7 +23,7 @@ Partial Public Class frmPOSMain
             Dim dc As New DataClasses1DataContext
             ' The query is not run until the loop enumerates it, so the park rows are read at that
             ' point.
-            Dim list = From P In dc.Park_List1s Where P.Invoice_Code = invid
+            Dim list = From P In dc.Park_List1s Where P.Invoice_Code = invid And P.Company_Code = _CompanyCode
 
             If list Is Nothing Then Return
             ' The item list is cleared first, so unparking replaces the current bill instead of

@@ -180,7 +180,7 @@ Partial Public Class frmPOSMain
         Try
             Invoice_No1 = GetRowValue(GridView4, colInvoiceID)
             Dim database As New DataClasses1DataContext
-            Dim ParkListRows = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = GetRowValue(GridView4, colInvoiceID) Select i
+            Dim ParkListRows = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = GetRowValue(GridView4, colInvoiceID) And i.Company_Code = _CompanyCode Select i
             If ParkListRows Is Nothing Then
                 Exit Sub
             End If
@@ -273,7 +273,7 @@ Partial Public Class frmPOSMain
             ' the handler below logs it.
             Dim InvoiceID As Integer = GetRowValue(GridView4, colInvoiceID)
             Dim database As New DataClasses1DataContext
-            Dim ParkListRows = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = InvoiceID Select i
+            Dim ParkListRows = From i In database.Park_List1s.AsEnumerable Where i.Invoice_Code = InvoiceID And i.Company_Code = _CompanyCode Select i
             If ParkListRows Is Nothing Then
                 Exit Sub
             End If

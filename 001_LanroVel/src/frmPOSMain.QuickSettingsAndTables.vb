@@ -65,7 +65,7 @@ Partial Public Class frmPOSMain
                     If myobj IsNot Nothing Then
                         Invoice_No1 = myobj.Invoice_ID
                         Dim dtNew = From i As Park_List1 In s.Park_List1s
-                                Where i.Invoice_Code = myobj.Invoice_ID
+                                Where i.Invoice_Code = myobj.Invoice_ID And i.Company_Code = _CompanyCode
                                 Select i
 
                         If dtNew Is Nothing Then Exit Sub

@@ -22,7 +22,7 @@ Partial Public Class frmPOSMain1
             invid = GetRowValue(GridView4, colInvoiceID)
             Dim m As New DataClasses1DataContext
             ' AsEnumerable loads every Park_List1 row and filters by invoice in memory.
-            Dim query = From p In m.Park_List1s.AsEnumerable Where p.Invoice_Code = invid Select p
+            Dim query = From p In m.Park_List1s.AsEnumerable Where p.Invoice_Code = invid And p.Company_Code = _CompanyCode Select p
 
             If query Is Nothing Then Exit Sub
             ' Resuming replaces the current sale lines instead of appending to them.

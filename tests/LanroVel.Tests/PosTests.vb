@@ -337,6 +337,18 @@ Public Class PosTests
               End Sub)
     End Sub
 
+    ' Another company's parked order of the same number does not join the unparked bill.
+    <Fact>
+    Public Sub UnparkOnlyThisCompanysLines()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
+        Db.Scalar("insert into Park_List (Item, [Type], [HSN/SAC], [1/Rate], [1/Discount], [Total Discount], [Taxable Values], CGST, [CGST Amt.], SGST, [SGST Amt.], IGST, [IGST Amt.], CESS, [CESS Amt.], [Total Amt.], [Invoice Code], [Company Code], Quantity, Saving, mesure, Kot_No, Remark) " &
+                  "select top 1 Item, [Type], [HSN/SAC], [1/Rate], [1/Discount], [Total Discount], [Taxable Values], CGST, [CGST Amt.], SGST, [SGST Amt.], IGST, [IGST Amt.], CESS, [CESS Amt.], [Total Amt.], [Invoice Code], [Company Code] + 1, Quantity, Saving, mesure, Kot_No, Remark from Park_List where [Invoice Code] = " & park)
+        Unpark(pos)
+        Assert.Equal(2, Ui.Get(Function() pos.GridView5.DataRowCount))
+    End Sub
+
     ' Opens "View Order" and double-clicks the last parked order.
     Private Sub Unpark(pos As frmPOSMain)
         Dim park = CStr(Db.Scalar("select top 1 [Invoice ID] from Park order by id desc"))
