@@ -18,8 +18,12 @@ Partial Public Class frmPOSMain
         Try
             ' The outer Try only catches failures raised inside this inner handler while it writes
             ' the log.
+            Dim db As New DataClasses1DataContext
             Try
-                Dim db As New DataClasses1DataContext
+                ' The header and its lines are written in one transaction, committed after the
+                ' last line, so a failure partway stores none of them.
+                db.Connection.Open()
+                db.Transaction = db.Connection.BeginTransaction()
                 If Invoice_No1 <> "" Then
                     Dim dt As DataTable = New DataTable
                     Dim bs As BindingSource = CType(GridControl2.DataSource, BindingSource)
@@ -68,8 +72,6 @@ Partial Public Class frmPOSMain
                             .KotNo = dt.Rows(0).Item("Kot_No")
                         End With
                         db.Kot_Entries.InsertOnSubmit(obj)
-                        ' The header is committed before any line is inserted. If a line fails
-                        ' later, this header stays saved.
                         db.SubmitChanges()
                     End If
                     Dim bol As Integer = 0
@@ -131,8 +133,6 @@ Partial Public Class frmPOSMain
                                 .End_date = "1991-01-01"
                             End With
                             db.Kot_EntryLists.InsertOnSubmit(obj)
-                            ' Every line is committed on its own. A failure partway through leaves
-                            ' the header and the earlier lines stored.
                             db.SubmitChanges()
                         End If
 
@@ -183,7 +183,6 @@ Partial Public Class frmPOSMain
                         End If
                     End With
                     db.Kot_Entries.InsertOnSubmit(obj)
-                    ' The header is committed before the lines, as in the other branch.
                     db.SubmitChanges()
                     Dim bol As Integer = 0
                     Dim Item As Integer = 0
@@ -241,6 +240,7 @@ Partial Public Class frmPOSMain
                     Item = 0
                     Quantity = 0
                 End If
+                db.Transaction.Commit()
             Catch ex As Exception
                 ' VB does not treat backslash as an escape, so this path has doubled separators.
                 ' Windows path handling accepts them.
@@ -249,6 +249,8 @@ Partial Public Class frmPOSMain
                 ' gives index -1, Substring throws, and only the outer handler logs it.
                 File.AppendAllText(ts1, Environment.NewLine & "Pos Save Park 2" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+            Finally
+                db.Connection.Close()
             End Try
         Catch ex2 As Exception
             ' This runs when the inner handler itself fails, for example when the Setting folder

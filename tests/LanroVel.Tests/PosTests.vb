@@ -325,6 +325,30 @@ Public Class PosTests
         Assert.Contains("Samosa", Printed("PDF/Kitchen", pdfs, "Tea"))
     End Sub
 
+    ' An order whose second line has no MRP fails to save, and leaves no KOT header and no KOT line.
+    <Fact>
+    Public Sub AFailedOrderLeavesNoKot()
+        Dim pos = OpenCounter()
+        Dim kots = CInt(Db.Scalar("select count(*) from Kot_Entry"))
+        Dim lines = CInt(Db.Scalar("select count(*) from Kot_EntryList"))
+        OrderWithALineWithoutMrp(pos)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
+        Assert.Equal(kots, CInt(Db.Scalar("select count(*) from Kot_Entry")))
+        Assert.Equal(lines, CInt(Db.Scalar("select count(*) from Kot_EntryList")))
+    End Sub
+
+    ' Taps the two items, empties the MRP of the second line and sends the order to the kitchen.
+    Private Sub OrderWithALineWithoutMrp(pos As frmPOSMain)
+        Ui.Do(Sub()
+                  Tap(pos.TileView1, 0)
+                  Tap(pos.TileView1, 1)
+                  pos.GridView5.SetRowCellValue(1, pos.colWithoutGSTRate_New, DBNull.Value)
+                  pos.CmbOrderType.SelectedIndex = 1
+                  pos.CmbCaptain.EditValue = CInt(_UserName)
+                  Click(pos.SimpleButton3)
+              End Sub)
+    End Sub
+
     ' The parked order is unparked from "View Order": its lines and total are back on the bill.
     <Fact>
     Public Sub UnparkAnOrder()
