@@ -245,6 +245,8 @@ Partial Public Class frmPOSMain
                 ' VB does not treat backslash as an escape, so this path has doubled separators.
                 ' Windows path handling accepts them.
                 Dim ts1 As String = Application.StartupPath & "\\Setting\\log.txt"
+                ' The Setting folder is created if it is missing, so the log write does not fail.
+                Directory.CreateDirectory(Application.StartupPath & "\\Setting")
                 ' The log keeps the stack trace from its last "c" onward. A trace with no "c"
                 ' gives index -1, Substring throws, and only the outer handler logs it.
                 File.AppendAllText(ts1, Environment.NewLine & "Pos Save Park 2" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -253,8 +255,8 @@ Partial Public Class frmPOSMain
                 db.Connection.Close()
             End Try
         Catch ex2 As Exception
-            ' This runs when the inner handler itself fails, for example when the Setting folder
-            ' is missing. No message is shown to the user on this path.
+            ' This runs when the inner handler itself fails, for example when the stack trace has
+            ' no "c". No message is shown to the user on this path.
             Dim ts2 As String = Application.StartupPath & "\\Setting\\log.txt"
             File.AppendAllText(ts2, Environment.NewLine & "Pos Save Park " & Environment.NewLine & ex2.ToString & ex2.StackTrace.Substring(ex2.StackTrace.LastIndexOf("c")))
         End Try

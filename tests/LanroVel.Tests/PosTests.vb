@@ -337,6 +337,17 @@ Public Class PosTests
         Assert.Equal(lines, CInt(Db.Scalar("select count(*) from Kot_EntryList")))
     End Sub
 
+    ' Without the Setting folder the failed order is still logged there and shown.
+    <Fact>
+    Public Sub AFailedOrderIsShownWithoutTheSettingFolder()
+        Dim pos = OpenCounter()
+        Dim setting = Path.Combine(Application.StartupPath, "Setting")
+        If Directory.Exists(setting) Then Directory.Delete(setting, True)
+        OrderWithALineWithoutMrp(pos)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
+        Assert.Contains("Pos Save Park 2", File.ReadAllText(Path.Combine(setting, "log.txt")))
+    End Sub
+
     ' Taps the two items, empties the MRP of the second line and sends the order to the kitchen.
     Private Sub OrderWithALineWithoutMrp(pos As frmPOSMain)
         Ui.Do(Sub()
