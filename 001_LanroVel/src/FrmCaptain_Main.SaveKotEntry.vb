@@ -29,9 +29,13 @@ Partial Public Class FrmCaptain_Main
 
         Try
 
+            Dim DB As New DataClasses1DataContext
             Try
 
-                Dim DB As New DataClasses1DataContext
+                ' The header and its items are written in one transaction, committed after the
+                ' last item, so a failure partway stores none of them.
+                DB.Connection.Open()
+                DB.Transaction = DB.Connection.BeginTransaction()
 
                 ' Newest ticket for this table, order type and company. Nothing found means this
                 ' is the first ticket, so the Else branch takes a fresh park number for any order
@@ -101,8 +105,6 @@ Partial Public Class FrmCaptain_Main
                         End With
 
                         DB.Kot_Entries.InsertOnSubmit(kotEntry)
-                        ' The header is committed before any item, so it exists even when the item
-                        ' loop fails.
                         DB.SubmitChanges()
 
                     ElseIf lbltype.Text = "Pick Up" Or lbltype.Text = "Home Delivery" Then
@@ -272,8 +274,6 @@ Partial Public Class FrmCaptain_Main
                         End With
 
                         DB.Kot_EntryLists.InsertOnSubmit(kotLine)
-                        ' Each item is submitted on its own. If a later row fails, the header and
-                        ' earlier items stay saved.
                         DB.SubmitChanges()
 
                     End If
@@ -282,6 +282,7 @@ Partial Public Class FrmCaptain_Main
                 Next
 
                 kotNo = 0
+                DB.Transaction.Commit()
 
             Catch ex As Exception
                 ' The inner handler logs under "Pos Save Park 2" and shows the error. The outer
@@ -290,6 +291,8 @@ Partial Public Class FrmCaptain_Main
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Park 2" _
                                                 & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(Math.Max(0, ex.StackTrace.LastIndexOf("c"))))
                 ErrorMessage(ex)
+            Finally
+                DB.Connection.Close()
             End Try
 
         Catch ex As Exception

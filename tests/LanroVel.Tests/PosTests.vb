@@ -976,6 +976,24 @@ Public Class PosTests
         Assert.Contains(kotNo, Ui.Get(Function() Enumerable.Range(0, cap.TileView3.DataRowCount).Select(Function(r) CInt(cap.TileView3.GetRowCellValue(r, "Kot_No"))).ToList()))
     End Sub
 
+    ' A captain's order whose second line has no MRP fails to save, and leaves no KOT header and no KOT line.
+    <Fact>
+    Public Sub AFailedCaptainOrderLeavesNoKot()
+        Dim cap = OpenCaptain()
+        Dim kots = CInt(Db.Scalar("select count(*) from Kot_Entry"))
+        Dim lines = CInt(Db.Scalar("select count(*) from Kot_EntryList"))
+        Ui.MessageAnswer = DialogResult.Cancel
+        Ui.Do(Sub() Tap(cap.TileView1, 0), 60)
+        Ui.Do(Sub() Tap(cap.TileView1, 1), 60)
+        Ui.Do(Sub()
+                  cap.GridView5.SetRowCellValue(1, cap.colWithoutGSTRate_New, DBNull.Value)
+                  Click(cap.SimpleButton3)
+              End Sub, 60)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
+        Assert.Equal(kots, CInt(Db.Scalar("select count(*) from Kot_Entry")))
+        Assert.Equal(lines, CInt(Db.Scalar("select count(*) from Kot_EntryList")))
+    End Sub
+
     ' A weighed item (no scale here: its weight is typed, 0.5) is ordered at its weight and charged at its rate
     ' per unit: the parked line keeps 0.5 and 20 x 0.5.
     <Fact>
