@@ -288,6 +288,8 @@ Partial Public Class FrmCaptain_Main
                 ' The inner handler logs under "Pos Save Park 2" and shows the error. The outer
                 ' handler below only logs, and catches failures raised while handling the inner
                 ' one.
+                ' The Setting folder is created if it is missing, so the log write does not fail.
+                Directory.CreateDirectory(Application.StartupPath & "\\Setting")
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Park 2" _
                                                 & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(Math.Max(0, ex.StackTrace.LastIndexOf("c"))))
                 ErrorMessage(ex)

@@ -982,6 +982,25 @@ Public Class PosTests
         Dim cap = OpenCaptain()
         Dim kots = CInt(Db.Scalar("select count(*) from Kot_Entry"))
         Dim lines = CInt(Db.Scalar("select count(*) from Kot_EntryList"))
+        CaptainOrderWithALineWithoutMrp(cap)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
+        Assert.Equal(kots, CInt(Db.Scalar("select count(*) from Kot_Entry")))
+        Assert.Equal(lines, CInt(Db.Scalar("select count(*) from Kot_EntryList")))
+    End Sub
+
+    ' Without the Setting folder the captain's failed order is still logged there and shown.
+    <Fact>
+    Public Sub AFailedCaptainOrderIsShownWithoutTheSettingFolder()
+        Dim cap = OpenCaptain()
+        Dim setting = Path.Combine(Application.StartupPath, "Setting")
+        If Directory.Exists(setting) Then Directory.Delete(setting, True)
+        CaptainOrderWithALineWithoutMrp(cap)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
+        Assert.Contains("Pos Save Park 2", File.ReadAllText(Path.Combine(setting, "log.txt")))
+    End Sub
+
+    ' Taps the two items on the captain screen, empties the MRP of the second line and sends the order.
+    Private Sub CaptainOrderWithALineWithoutMrp(cap As FrmCaptain_Main)
         Ui.MessageAnswer = DialogResult.Cancel
         Ui.Do(Sub() Tap(cap.TileView1, 0), 60)
         Ui.Do(Sub() Tap(cap.TileView1, 1), 60)
@@ -989,9 +1008,6 @@ Public Class PosTests
                   cap.GridView5.SetRowCellValue(1, cap.colWithoutGSTRate_New, DBNull.Value)
                   Click(cap.SimpleButton3)
               End Sub, 60)
-        Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
-        Assert.Equal(kots, CInt(Db.Scalar("select count(*) from Kot_Entry")))
-        Assert.Equal(lines, CInt(Db.Scalar("select count(*) from Kot_EntryList")))
     End Sub
 
     ' A weighed item (no scale here: its weight is typed, 0.5) is ordered at its weight and charged at its rate
