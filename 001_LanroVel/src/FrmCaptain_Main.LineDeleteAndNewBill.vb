@@ -10,9 +10,9 @@ Partial Public Class FrmCaptain_Main
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub RepositoryItemButtonEdit4_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit4.ButtonClick
-        ' With an empty invoice code nothing in the database changes, and only the grid row is
-        ' removed.
-        If GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString = "" Then
+        ' With an empty invoice code, or the 0 of a line not yet ordered, nothing in the database
+        ' changes, and only the grid row is removed.
+        If Val(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString) = 0 Then
 
         Else
             Dim dc As New DataClasses1DataContext

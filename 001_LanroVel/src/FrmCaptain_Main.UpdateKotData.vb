@@ -17,8 +17,9 @@ Partial Public Class FrmCaptain_Main
     Private Sub UpdateKotData()
         Try
 
-            ' A line with no invoice code has no held bill, so nothing is changed.
-            If GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString <> "" Then
+            ' A line with no invoice code, or the 0 of a line not yet ordered, has no held bill, so
+            ' nothing is changed.
+            If Val(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, GridView5.Columns("Invoice Code")).ToString) <> 0 Then
                 Dim Db As New DataClasses1DataContext
                 ' Item(0) throws when no bill matches. The outer handler then logs "POS Minus" and
                 ' neither record is changed.

@@ -1094,6 +1094,16 @@ Public Class PosTests
         End Try
     End Sub
 
+    ' A line not yet ordered is taken off the captain's bill by its delete button.
+    <Fact>
+    Public Sub DeleteACaptainsLineNotYetOrdered()
+        Dim cap = OpenCaptain()
+        Ui.Do(Sub() Tap(cap.TileView1, 0), 60)
+        Ui.Do(Sub() Tap(cap.TileView1, 1), 60)
+        Ui.Do(Sub() Press(cap.RepositoryItemButtonEdit4), 60)
+        Assert.Equal(1, Ui.Get(Function() cap.GridView5.DataRowCount))
+    End Sub
+
     ' The captain opens the KOT, "Print" and "Ok" as unpaid: a Sale Invoice of 35 marked UnPaid; the
     ' parked order and its KOT are gone.
     <Fact>
