@@ -356,7 +356,7 @@ Public Class frmExpanses
                 btnRefresh.Name = "btnRefresh"
                 btnRefresh.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
                 AddHandler btnRefresh.ItemClick, Sub()
-                                                     TileView1.ShowPrintPreview()
+                                                     Me.refresh()
                                                  End Sub
                 AddHandler btnRefresh.ItemClick, AddressOf GlobalModule.StartAnimation
                 ' 

@@ -518,6 +518,20 @@ Public Class MastersTests
         Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM [Bank Balance] WHERE BankName = " & bank)))
     End Sub
 
+    ' An item of the expense list's ribbon page, by its name (its buttons show images only); on the UI thread.
+    Private Shared Function ExpensesItem(name As String) As DevExpress.XtraBars.BarItem
+        Return Global.LanroVel.My.MyProject.Forms.Startup.RibbonControl1.PageCategories.Last(Function(p) p.Name = "rcExprenses").Pages.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPage).SelectMany(Function(p) p.Groups.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPageGroup)).SelectMany(Function(g) g.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)).Select(Function(l) l.Item).First(Function(i) i.Name = name)
+    End Function
+
+    ' The expense list's Refresh reloads the list from the database.
+    <Fact>
+    Public Sub ExpensesRefresh()
+        Dim list = CType(EditorsTests.OpenList(Function() New frmExpanses(), "rcExprenses"), frmExpanses)
+        Db.Scalar("INSERT INTO tblExpenses ([Expense ID], Date, Amount, [Payment Method], Type, [Company Code]) VALUES ('EX-9', '2021-03-03', 90, 'Cash', 'Local', " & _CompanyCode & ")")
+        Run(Sub() EditorsTests.ClickItem(ExpensesItem("btnRefresh")))
+        Assert.Contains("EX-9", Shown(list.GridView1, "Expense ID"))
+    End Sub
+
     ' A contact of the company; its id.
     Private Function Contact(name As String) As Integer
         Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [GST Tin], [Company Code]) VALUES ('" & name & "', 'x', 'Goa', 'Business', '30AAAAA" & name.Length & "', " & _CompanyCode & ")")
