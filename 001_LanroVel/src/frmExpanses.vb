@@ -395,7 +395,7 @@ Public Class frmExpanses
                 btnPDF.LargeImageIndex = 5
                 btnPDF.Name = "btnPDF"
                 AddHandler btnPDF.ItemClick, Sub()
-                                                 Me.Reporting(LanroVel.Reporting.QUICKPRINT)
+                                                 Me.Reporting(LanroVel.Reporting.PDF)
                                              End Sub
                 AddHandler btnPDF.ItemClick, AddressOf GlobalModule.StartAnimation
                 ' 
@@ -413,7 +413,7 @@ Public Class frmExpanses
                 btnSMS.LargeImageIndex = 1
                 btnSMS.Name = "btnSMS"
                 AddHandler btnSMS.ItemClick, Sub()
-                                                 Me.Reporting(LanroVel.Reporting.PDF)
+                                                 Me.Reporting(LanroVel.Reporting.SMS)
                                              End Sub
                 AddHandler btnSMS.ItemClick, AddressOf GlobalModule.StartAnimation
                 ' 

@@ -532,6 +532,22 @@ Public Class MastersTests
         Assert.Contains("EX-9", Shown(list.GridView1, "Expense ID"))
     End Sub
 
+    ' The expense list's SMS opens the SMS sending for the focused expense.
+    <Fact>
+    Public Sub ExpensesSms()
+        Db.Scalar("INSERT INTO tblExpenses ([Expense ID], Date, Amount, [Payment Method], Type, [Company Code]) VALUES ('EX-8', '2021-03-04', 80, 'Cash', 'Local', " & _CompanyCode & ")")
+        Dim list = CType(EditorsTests.OpenList(Function() New frmExpanses(), "rcExprenses"), frmExpanses)
+        Dim opened = False
+        OnDialog(Of frmExprensesNotify)(Sub(f) opened = True)
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Expense ID", "EX-8"))
+        Run(Sub() EditorsTests.ClickItem(ExpensesItem("btnSMS")))
+        Dim until = Now.AddSeconds(15)
+        Do Until opened OrElse Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.True(opened)
+    End Sub
+
     ' A contact of the company; its id.
     Private Function Contact(name As String) As Integer
         Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [GST Tin], [Company Code]) VALUES ('" & name & "', 'x', 'Goa', 'Business', '30AAAAA" & name.Length & "', " & _CompanyCode & ")")

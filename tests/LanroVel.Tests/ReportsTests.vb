@@ -139,7 +139,7 @@ Public Class ReportsTests
     End Function
 
     ' The expense list, opened from the main window's ribbon, exports the focused expense's voucher (a .repx
-    ' layout on the program's own connection) to PDF from its own ribbon page (the item named btnSMS does it).
+    ' layout on the program's own connection) to PDF from its own ribbon page (the item named btnPDF).
     <Fact>
     Public Sub ExpenseVoucher()
         Dim screen = FromRibbon("BarButtonItem109", "rcExprenses")
@@ -151,7 +151,8 @@ Public Class ReportsTests
                   For Each page In MainForm.RibbonControl1.PageCategories.Last(Function(p) p.Name = "rcExprenses").Pages
                       For Each g In page.Groups
                           For Each l As DevExpress.XtraBars.BarItemLink In g.ItemLinks
-                              If l.Item.Name = "btnSMS" Then EditorsTests.ClickItem(l.Item)
+                              ' A sub item's click opens its menu, which raises its ItemClick.
+                              If l.Item.Name = "btnPDF" Then l.Item.GetType().GetMethod("PerformPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.Item, {Nothing, Nothing})
                           Next
                       Next
                   Next
