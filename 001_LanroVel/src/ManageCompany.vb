@@ -69,26 +69,26 @@ Public Class ManageCompany
         SqlDataSource1.Fill()
     End Sub
     ''' <summary>
-    ''' Ribbon work runs inside Task.Run. Calls that touch Startup.RibbonControl1 go through the main
-    ''' window's Invoke (taken before the task: there, Startup would be the worker thread's own new
-    ''' window) so they run on the UI thread. HideAllHeader runs first, on the caller's thread.
+    ''' The ribbon work is posted to the UI thread through the main window's BeginInvoke, so the
+    ''' category, page, groups and items are all added there and a failure reaches the UI thread.
+    ''' HideAllHeader runs first, on the caller's thread.
     ''' </summary>
     Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color, ByVal PageCaptionAndName() As String)
         HideAllHeader()
         Dim main = Startup
-        Dim ts As Task = Task.Run(Sub()
+        main.BeginInvoke(New MethodInvoker(Sub()
 
                                       Dim RPC As RibbonPageCategory
                                       Dim RP As RibbonPage
                                       RPC = New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True)
-                                      main.Invoke(Sub() main.RibbonControl1.PageCategories.Add(RPC))
+                                      main.RibbonControl1.PageCategories.Add(RPC)
                                       ' The page name joins both Name entries, e.g.
                                       ' {"Manage","ctrmanagecompany"} with
                                       ' {"Company","pageforcompany"} gives
                                       ' "ctrmanagecompany-pageforcompany-Page".
                                       RP = New RibbonPage(PageCaptionAndName(0)) With {.Name = CategoryCaptionAndName(1) & "-" & PageCaptionAndName(1) & "-Page", .Text = PageCaptionAndName(0)}
                                       RPC.Pages.Add(RP)
-                                      main.Invoke(Sub() main.RibbonControl1.SelectedPage = RP)
+                                      main.RibbonControl1.SelectedPage = RP
 
                                       'Add Commnad
                                       Dim ri As RibbonPageGroup
@@ -333,7 +333,7 @@ Public Class ManageCompany
                                                                          End Sub
                                       ri.ItemLinks.Add(bePixel)
                                       '############################################################
-                                  End Sub)
+                                  End Sub))
     End Sub
 
     Private Sub OfficeNavigationBar1_ItemClick(sender As Object, e As DevExpress.XtraBars.Navigation.NavigationBarItemEventArgs) Handles OfficeNavigationBar1.ItemClick
