@@ -137,12 +137,15 @@ Public Class ManageCompany
                                       Dim bigimage6 = GlobalModule.RBBL(SharedImageCollection1.ImageSource.Images(0), 20, 200, 200)
 
                                       '############################################################
+                                      ' The buttons an earlier opening cached are dropped, so this
+                                      ' opening makes its own and a click runs once, on this screen.
+                                      For Each key In BltnItems.Keys.Where(Function(k) k.StartsWith(Me.Name & "_")).ToList()
+                                          BltnItems.Remove(key)
+                                      Next
                                       Dim btcn As BarButtonItem = New BarButtonItem
                                       ' Buttons are cached in BltnItems under Me.Name plus a
-                                      ' suffix, e.g. "ManageCompany_New". A later call reuses the
-                                      ' cached instance instead of creating a second item with the
-                                      ' same key. Without this check, Add would throw on the
-                                      ' duplicate key.
+                                      ' suffix, e.g. "ManageCompany_New". Without this check, Add
+                                      ' would throw on the duplicate key.
                                       If BltnItems.ContainsKey(Me.Name & "_New") = False Then
                                           btcn = New BarButtonItem With {.LargeGlyph = bigimage6, .Caption = "New", .Name = Me.Name & "_New", .PaintStyle = BarItemPaintStyle.CaptionGlyph, .Enabled = True}
                                           BltnItems.Add(btcn.Name, btcn)

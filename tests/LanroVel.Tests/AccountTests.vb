@@ -123,15 +123,21 @@ Public Class AccountTests
 
     ' The company list (ManageCompany, as the ribbon opens it) with its own ribbon page built by its Load.
     Private Shared Function CompanyList() As ManageCompany
+        Dim pages = Ui.Get(Function() CompanyPages())
         Dim list = Ui.Get(Function()
                               ClickRibbon(Main().BarButtonItem2)
                               Return Screen(Of ManageCompany)()
                           End Function)
         Dim until = Now.AddSeconds(30)
-        Do Until Ui.Get(Function() BltnItems.ContainsKey("ManageCompany_Edit")) OrElse Now > until
+        Do Until Ui.Get(Function() CompanyPages() > pages) OrElse Now > until
             Threading.Thread.Sleep(100)
         Loop
         Return list
+    End Function
+
+    ' The company lists' ribbon pages built to their last step (the three view checks under List).
+    Private Shared Function CompanyPages() As Integer
+        Return Main().RibbonControl1.PageCategories.SelectMany(Function(c) c.Pages.Cast(Of RibbonPage)).Count(Function(p) p.Name = "ctrmanagecompany-pageforcompany-Page" AndAlso p.Groups.Count > 0 AndAlso p.Groups(0).ItemLinks.Count = 3)
     End Function
 
     ' A click on one of the buttons the company list put on the ribbon ("New", "Edit"...).
@@ -178,6 +184,21 @@ Public Class AccountTests
         ClickCompanyItem("Delete")
         Assert.Contains("Are you sure to delete this record?", Ui.Messages)
         Assert.False(New DataClasses1DataContext().Companies.Any(Function(c) c.id = id))
+    End Sub
+
+    ' Opened a second time, the company list's New opens the editor once.
+    <Fact>
+    Public Sub CompanyListOpenedAgainOpensTheEditorOnce()
+        CompanyList()
+        CompanyList()
+        Dim opened As New HashSet(Of Form)
+        Ui.Handlers.Add(Function(f)
+                            If Not TypeOf f Is NewCompany Then Return False
+                            If opened.Add(f) Then f.BeginInvoke(New Action(AddressOf f.Close))
+                            Return True
+                        End Function)
+        ClickCompanyItem("New")
+        Assert.Equal(1, opened.Count)
     End Sub
 
     <Fact>
