@@ -103,11 +103,11 @@ Public Class FrmPurchase_Order
 #Region "Create Own Page"
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         HideAllHeader()
-        ' Ribbon lookup runs on a worker task, and only the page selection and the category add
-        ' are posted to the UI thread. The ribbon and the items are the main window's, taken here: on the
-        ' task, Startup would be a new window of its own.
+        ' The ribbon work is posted to the UI thread through the main window's BeginInvoke, so the
+        ' live category, pages and items are changed there; the page selection and the category add
+        ' are posted after it.
         Dim main = Startup
-        Dim s = Task.Run(
+        main.BeginInvoke(New MethodInvoker(
             Sub()
                 Dim pages(main.RibbonControl1.Pages.Count - 1) As DevExpress.XtraBars.Ribbon.RibbonPage
                 main.RibbonControl1.Pages.CopyTo(pages, 0)
@@ -191,7 +191,7 @@ Public Class FrmPurchase_Order
                                               Startup.RibbonControl1.SelectedPage = page100
                                           End Sub))
 
-            End Sub)
+            End Sub))
     End Sub
 #End Region
     'Quick Reporting
