@@ -18,6 +18,12 @@ Imports System.IO
 ''' </summary>
 Public Class FrmPurchase_Order
     ''' <summary>
+    ''' The main window's order items keep one handler each, that of the list opened last: the one a
+    ''' list opened earlier added is removed first.
+    ''' </summary>
+    Private Shared deleteOrderClick As DevExpress.XtraBars.ItemClickEventHandler
+    Private Shared fixedGroupsChanged, footerChanged, pixelScrollingChanged As EventHandler
+    ''' <summary>
     ''' Builds three nav-bar groups that share one item per grid column, so the same column can be
     ''' grouped on or sorted either way.
     ''' </summary>
@@ -132,7 +138,8 @@ Public Class FrmPurchase_Order
                                           End Sub))
 
                 Dim deleteOrderItem As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtDeleteOrder" Select i).FirstOrDefault
-                AddHandler deleteOrderItem.ItemClick, Sub(ByVal sender1 As Object, ByVal e1 As DevExpress.XtraBars.ItemClickEventArgs)
+                RemoveHandler deleteOrderItem.ItemClick, deleteOrderClick
+                deleteOrderClick = Sub(ByVal sender1 As Object, ByVal e1 As DevExpress.XtraBars.ItemClickEventArgs)
                                               If CheckRow(Me.GridView1) Then
                                                   If Question("Are you sure to delete this Quotation?Series does not maintain.") Then
                                                       ' Val gives 0 for an empty or non-numeric cell.
@@ -155,21 +162,28 @@ Public Class FrmPurchase_Order
                                                   End If
                                               End If
                                           End Sub
+                AddHandler deleteOrderItem.ItemClick, deleteOrderClick
                 Dim bei1 As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtKeepSortApplied" Select i).FirstOrDefault
-                AddHandler bei1.EditValueChanged, Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
+                RemoveHandler bei1.EditValueChanged, fixedGroupsChanged
+                fixedGroupsChanged = Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
                                                       ' Unchecked enables fixed groups and checked
                                                       ' disables them; the two toggles below are inverted
                                                       ' the same way.
                                                       If bei1.EditValue = False Then Me.GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True Else Me.GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                   End Sub
+                AddHandler bei1.EditValueChanged, fixedGroupsChanged
                 Dim bei2 As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtGroupSummary" Select i).FirstOrDefault
-                AddHandler bei2.EditValueChanged, Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
+                RemoveHandler bei2.EditValueChanged, footerChanged
+                footerChanged = Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
                                                       If bei2.EditValue = False Then Me.GridView1.OptionsView.ShowFooter = True Else Me.GridView1.OptionsView.ShowFooter = False
                                                   End Sub
+                AddHandler bei2.EditValueChanged, footerChanged
                 Dim bei3 As DevExpress.XtraBars.BarEditItem = (From i In main.BarManager1.Items Where i.Name = "edtScrollByPixelInGroups" Select i).FirstOrDefault
-                AddHandler bei3.EditValueChanged, Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
+                RemoveHandler bei3.EditValueChanged, pixelScrollingChanged
+                pixelScrollingChanged = Sub(ByVal sender1 As Object, ByVal e1 As EventArgs)
                                                       If bei3.EditValue = False Then Me.GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True Else Me.GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.False
                                                   End Sub
+                AddHandler bei3.EditValueChanged, pixelScrollingChanged
                 ' Adds an empty page to the category.
                 Dim page100 As New DevExpress.XtraBars.Ribbon.RibbonPage("Page100")
                 cp.Pages.Add(page100)

@@ -947,7 +947,33 @@ Public Class EditorsTests
         Click("PurchaseOrder", "Quick Print")
         Assert.Equal({"1 page(s)", "1 page(s)"}, pages)
         Ui.MessageAnswer = DialogResult.Yes
-        ' Delete Order is an edit item without an editor on the main window's ribbon: its caption is clicked.
+        ClickDeleteOrder()
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order WHERE id = " & id)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseOrderListOpenedAgainDeletesOnceForTheListShown()
+        ' Opened a second time, the order list's Delete Order on the main window asks once and deletes the order focused in it.
+        Seed()
+        OpenList(Function() New FrmPurchase_Order, "PurchaseOrder")
+        Dim list = CType(OpenList(Function() New FrmPurchase_Order, "PurchaseOrder"), FrmPurchase_Order)
+        Dim id = NewDocument(Of FrmNewPurchase_Order)("PurchaseOrder", "Purchase_Invoice_Order", Sub(f)
+                                                                                                   Pick(f.TextEdit1, "O-3")
+                                                                                                   Pick(f.TextEdit2, CustomerId)
+                                                                                                   AddLine(f.GridView1, ItemA, 2, 80)
+                                                                                                   ClickItem(f.BarButtonItem1)
+                                                                                               End Sub)
+        Focus(list.GridView1, id)
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Do(Sub() Ui.Messages.Clear())
+        ClickDeleteOrder()
+        Assert.Equal({"Are you sure to delete this Quotation?Series does not maintain.", "Delete Record Successfull....."}, Ui.Messages)
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order WHERE id = " & id)))
+    End Sub
+
+    ' Delete Order is an edit item without an editor on the main window's ribbon: its caption is clicked.
+    Private Shared Sub ClickDeleteOrder()
         Ui.Do(Sub()
                   Dim ribbon = MainForm.RibbonControl1
                   Dim handle = ribbon.Handle
@@ -961,8 +987,6 @@ Public Class EditorsTests
                   Next
                   caption.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(caption, {EventArgs.Empty})
               End Sub)
-        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order WHERE id = " & id)))
-        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Purchase_Invoice_Order_List WHERE Order_Id = " & id)))
     End Sub
 
     <Fact>
