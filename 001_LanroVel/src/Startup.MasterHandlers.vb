@@ -187,8 +187,8 @@ Partial Public Class Startup
         Try
             GblURL = getreg(_ProductName, "regURL")
 
+            If Rg_Offline_WebSoc IsNot Nothing AndAlso Rg_Offline_WebSoc.State = WebSocketState.Open Then Rg_Offline_WebSoc.Close()
             Rg_Offline_WebSoc = New WebSocket("ws://" & GblURL & "/wsclient")
-            If Rg_Offline_WebSoc.State = WebSocketState.Open Then Rg_Offline_WebSoc.Close()
             Rg_Offline_Connect = False
             Rg_Offline = False
             PingTime = DateTime.Now

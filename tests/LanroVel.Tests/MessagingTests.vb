@@ -369,6 +369,22 @@ Public Class MessagingTests
         End Using
     End Sub
 
+    ' "Start Link" while the API setting form's link is open closes that link before opening its own.
+    <Fact>
+    Public Sub RechargeGridLinkStartClosesTheOpenLink()
+        Dim log = Path.Combine(Work, "grid.log")
+        Dim port = Hosts.FreePort()
+        Using grid = Hosts.Start("dotnet", $"""{StandIn("RechargeGrid")}"" {port} shop1 KEY-1 ""{log}""")
+            Hosts.WaitForPort(port)
+            LogIn(port, "KEY-1")
+            WaitUntil(Function() File.Exists(log) AndAlso File.ReadAllText(log).Contains("RECHARGE_RESPONSE"))
+            Dim main = Ui.Get(Function() LanroVel.My.MyProject.Forms.Startup)
+            Ui.Do(Sub() EditorsTests.ClickItem(main.btnRGStart))
+            WaitUntil(Function() File.ReadAllText(log).Contains("Disconnected"), 20)
+            Ui.Do(Sub() EditorsTests.ClickItem(main.btnRGStop))
+        End Using
+    End Sub
+
     ' The connection log shows what the Recharge Grid link wrote, newest first.
     <Fact>
     Public Sub RechargeGridLogIsShown()
