@@ -220,8 +220,8 @@ Partial Public Class frmPOSMain
         End Try
 
         SetRowValue(GridView5, GridColumn1, GetRowValue(TileView1, GridColumn4))
-        ' Quantity must be set before the tax calculation below, because that calculation reads
-        ' colQuantity from the new row.
+        ' Quantity is set before the rate below. The line totals are worked out from both once
+        ' the focus moves along the new row.
         If strarr.Count() = 2 Then
             ColName = strarr(1)
             If ColName = "" Then
@@ -273,9 +273,9 @@ Partial Public Class frmPOSMain
                 ' The tax is removed from the price after discount. Example: price 128, discount
                 ' 10, IGST 18 gives (128 - 10) / 1.18 = 100.
                 Landing = Convert.ToDouble(saleprice - GetRowValue(TileView1, colDiscount)) / (1 + Convert.ToDouble(GetRowValue(TileView1, colIGST1)) / 100)
-                ' The discount times quantity is added back and the result is rounded to 2 places.
-                ' With quantity 2 in the example above, the rate is 10 * 2 + 100 = 120.
-                Rate = Math.Round(Convert.ToDouble((GetRowValue(TileView1, colDiscount) * Convert.ToDouble(GetRowValue(GridView5, colQuantity))) + Landing), 2)
+                ' The per-unit discount is added back and the result is rounded to 2 places, for
+                ' any quantity. In the example above, the rate is 10 + 100 = 110.
+                Rate = Math.Round(Convert.ToDouble(GetRowValue(TileView1, colDiscount) + Landing), 2)
                 SetRowValue(GridView5, GridColumn2, Rate.ToString())
                 SetRowValue(GridView5, stablerate, Rate.ToString())
             Else

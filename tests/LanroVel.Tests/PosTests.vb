@@ -132,6 +132,26 @@ Public Class PosTests
               End Sub)
     End Sub
 
+    ' A tax-inclusive item of 128 with a discount of 10 at 18% tax, scanned as two ("T1*2"): each
+    ' unit is charged 118, the two 236.
+    <Fact>
+    Public Sub ScanTwoOfATaxInclusiveItemWithADiscount()
+        Session.SignInAsAdmin()
+        SeedItems()
+        Db.Scalar("update [Item] set [SKU/Barcode] = 'T1', [Selling Price] = 128, Discount = 10, IGST = 18, CGST = 9, SGST = 9, [Sell Include Tax] = 1 where [Item Name] = 'Tea'")
+        Try
+            Dim pos = OpenCounter()
+            Ui.Do(Sub()
+                      pos.TextEdit2.Text = "T1*2"
+                      pos.TextEdit2.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pos.TextEdit2, {New KeyEventArgs(Keys.Enter)})
+                      Assert.Equal(1, pos.GridView5.DataRowCount)
+                      Assert.Equal("236.00", pos.LabelControl8.Text)
+                  End Sub)
+        Finally
+            Db.Scalar("update [Item] set [SKU/Barcode] = null, [Selling Price] = 20, Discount = 0, IGST = 0, CGST = 0, SGST = 0, [Sell Include Tax] = 0 where [Item Name] = 'Tea'")
+        End Try
+    End Sub
+
     ' With quick customer on, "New" opens the quick form; the customer it saves is the company's,
     ' in its state, and the bill's customer list has it.
     <Fact>
