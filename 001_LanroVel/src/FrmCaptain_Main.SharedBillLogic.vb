@@ -176,6 +176,7 @@ Partial Public Class FrmCaptain_Main
             Msg("Successfully Saved....")
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Captain Save Sales" & Environment.NewLine & ex.ToString)
+            ErrorMessage(ex)
         End Try
     End Sub
 

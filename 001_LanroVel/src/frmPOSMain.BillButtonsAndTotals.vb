@@ -25,7 +25,7 @@ Partial Public Class frmPOSMain
                 If ChkPayOption.Checked = False Then
                     If GridView5.DataRowCount <> 0 Then
                         ' globalchangenames stays False for the whole save and is set back to True
-                        ' only after save() returns.
+                        ' after save() returns, or when a step fails.
                         globalchangenames = False
                         Dim DB As New DataClasses1DataContext
                         ' The next invoice number comes from this company's row with the highest
@@ -95,8 +95,11 @@ Partial Public Class frmPOSMain
         Catch ex As Exception
             WaitStop()
 
-            ' Errors are appended to the log file and are not rethrown, so the screen stays open.
+            ' Errors are appended to the log file and shown, and are not rethrown, so the screen
+            ' stays open with the customer box working again.
+            globalchangenames = True
             IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "POS Take Order" + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
 

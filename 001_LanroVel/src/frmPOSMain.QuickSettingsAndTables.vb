@@ -205,6 +205,7 @@ Partial Public Class frmPOSMain
             End If
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS  SimpleButton26_Click" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
 
     End Sub

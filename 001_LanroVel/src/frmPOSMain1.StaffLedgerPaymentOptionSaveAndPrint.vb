@@ -210,7 +210,9 @@ Partial Public Class frmPOSMain1
                 PnlPaymentOption.Visible = True
             End If
         Catch ex As Exception
+            globalchangenames = True
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Take Order" & Environment.NewLine & ex.Message.ToString & Environment.NewLine & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
 
         End Try
     End Sub

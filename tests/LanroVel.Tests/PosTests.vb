@@ -525,6 +525,36 @@ Public Class PosTests
         Return park
     End Function
 
+    ' With the sale prefix changed from INV to INVOICE/ after the bill INV00001, "Print" (pay option
+    ' off) fails to number the bill: the failure is shown, and a customer picked next still gives
+    ' the bill his GST number.
+    <Fact>
+    Public Sub AFailedBillIsShown()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Db.Scalar("insert into Business ([Business Name], [User Name], [State], [Role], [GST Tin], [Company Code]) values ('Joshi Foods', 'x', '" & _CompanyState & "', 'Business', '27AAAPJ1234A1Z5', " & _CompanyCode & ")")
+        Dim customer = CInt(Db.Scalar("select max(id) from Business"))
+        Db.Scalar("insert into [Sale Invoice] ([Invoice ID], [Company Code]) values ('INV00001', " & _CompanyCode & ")")
+        Dim prefix = _NewSalePrefix
+        _NewSalePrefix = "INVOICE/"
+        Try
+            Ui.Do(Sub()
+                      pos.ChkPayOption.Checked = False
+                      pos.ChkISPaid.Checked = True
+                      pos.ChkNoPrint.Checked = True
+                      Click(pos.SimpleButton2)
+                      pos.BusinessTableAdapter.Fill(pos.DrateNex_OfficeDataSet.Business, _CompanyCode)
+                      pos.LookUpEdit1.EditValue = customer
+                      Assert.Equal("27AAAPJ1234A1Z5", CStr(GetCurrentRowValueViaBinding(pos.SaleInvoiceBindingSource, "GST Tin")))
+                  End Sub)
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
+        Finally
+            _NewSalePrefix = prefix
+            Db.Scalar("delete from [Sale Invoice] where [Invoice ID] = 'INV00001' and [Grand Total] is null")
+        End Try
+    End Sub
+
     ' With the bill layout chosen in the POS settings, "Last Billing Record" lists today's bills;
     ' "Print" prints the unpaid bill again, on the default printer, and its pay button settles it in cash.
     <Fact>
