@@ -16,8 +16,8 @@ Partial Public Class frmPOSMain
 
             Dim db As New DataClasses1DataContext
             ' This is the latest row for this user at this counter. Its Closing_Amount becomes the
-            ' new opening amount. If there is no such row, Lstaff is Nothing, the access below
-            ' throws, the catch logs it and nothing is saved.
+            ' new opening amount. If there is no such row, Lstaff is Nothing and the new row opens
+            ' at 0.
             Dim Lstaff As Tbl_StaffMaster = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName _
                             Order By i.ID Descending Select i).FirstOrDefault()
 
@@ -57,10 +57,10 @@ Partial Public Class frmPOSMain
                     .Type = "BUY"
                     .Amount = Convert.ToDouble(LabelControl10.Text)
                     .Cr_Dr = "CR"
-                    .Opening_Amount = Convert.ToDouble(Lstaff.Closing_Amount) 'table Field Add
+                    .Opening_Amount = If(Lstaff IsNot Nothing, Convert.ToDouble(Lstaff.Closing_Amount), 0) 'table Field Add
                     ' For example, a previous closing of 500 plus a sale of 120 gives 620.
-                    .Closing_Amount = Convert.ToDouble(Lstaff.Closing_Amount) + Convert.ToDouble(LabelControl10.Text) 'table Field Add
-                    .Sift_No = Lstaff.Sift_No 'table Field Add
+                    .Closing_Amount = If(Lstaff IsNot Nothing, Convert.ToDouble(Lstaff.Closing_Amount), 0) + Convert.ToDouble(LabelControl10.Text) 'table Field Add
+                    .Sift_No = If(Lstaff IsNot Nothing, Lstaff.Sift_No, Nothing) 'table Field Add
                     .Remark = ""
                     If Invoice_ID.ToString() = "" Then
                         .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")

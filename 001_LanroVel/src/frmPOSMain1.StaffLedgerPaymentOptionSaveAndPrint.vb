@@ -56,10 +56,11 @@ Partial Public Class frmPOSMain1
                     .Amount = Convert.ToDouble(LabelControl10.Text)
                     .Cr_Dr = "CR"
                     ' The new row opens at this user's last closing amount. With a closing amount
-                    ' of 500 and a sale of 120, it opens at 500 and closes at 620.
-                    .Opening_Amount = Convert.ToDouble(rr.Closing_Amount)
-                    .Closing_Amount = Convert.ToDouble(rr.Closing_Amount) + Convert.ToDouble(LabelControl10.Text)
-                    .Sift_No = rr.Sift_No
+                    ' of 500 and a sale of 120, it opens at 500 and closes at 620; with no row of
+                    ' this user on the counter, it opens at 0.
+                    .Opening_Amount = If(rr IsNot Nothing, Convert.ToDouble(rr.Closing_Amount), 0)
+                    .Closing_Amount = If(rr IsNot Nothing, Convert.ToDouble(rr.Closing_Amount), 0) + Convert.ToDouble(LabelControl10.Text)
+                    .Sift_No = If(rr IsNot Nothing, rr.Sift_No, Nothing)
                     .Remark = ""
                     If Invoice_ID.ToString = "" Then
                         .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")

@@ -832,6 +832,30 @@ Public Class PosTests
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Staff_Master where Type = 'BUY' and Doc_No = '" & invoice & "' and Opening_Amount = 0 and Closing_Amount = 35")))
     End Sub
 
+    ' The same with the pay option off: a cash bill taken with "Print" at a counter where the user
+    ' has no cash row yet writes its cash row, opening at 0.
+    <Fact>
+    Public Sub TakeACashBillAtACounterWithoutCashRows()
+        Dim pos = OpenCounter()
+        OrderTwoItems(pos)
+        Unpark(pos)
+        Dim rows = "select count(*) from Staff_Master where Type = 'BUY' and Opening_Amount = 0 and Closing_Amount = 35"
+        Dim before = CInt(Db.Scalar(rows))
+        Dim counter = GblCounterName
+        GblCounterName = "Counter 7"
+        Try
+            Ui.Do(Sub()
+                      pos.ChkPayOption.Checked = False
+                      pos.ChkISPaid.Checked = True
+                      pos.ChkNoPrint.Checked = True
+                      Click(pos.SimpleButton2)
+                  End Sub)
+        Finally
+            GblCounterName = counter
+        End Try
+        Assert.Equal(before + 1, CInt(Db.Scalar(rows)))
+    End Sub
+
     ' "Staff Manage" keeps the counter's cash: a deposit of 100 and a withdrawal of 30 move the
     ' closing cash by 70; an adjustment with a wrong adjust password is refused and adds no row.
     <Fact>
