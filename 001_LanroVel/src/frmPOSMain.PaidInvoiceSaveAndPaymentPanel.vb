@@ -96,7 +96,7 @@ Partial Public Class frmPOSMain
 
             Try
                 ' Park and KOT rows are removed only when an invoice number is set. This runs
-                ' after the invoice is saved, and a failure here is only logged.
+                ' after the invoice is saved, and a failure here is logged and shown.
                 If Not Invoice_No1 = "" Then
                     Dim db As New DataClasses1DataContext
                     Dim ParkRow As Park = (From i As Park In db.Parks
@@ -148,6 +148,7 @@ Partial Public Class frmPOSMain
 
             Catch ex As Exception
                 IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Save Delete Park and Kot entry" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                ErrorMessage(ex)
             End Try
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
