@@ -202,9 +202,8 @@ Public Class ManageCompany
                                                                                  Dim DeleteID As Integer = Convert.ToInt32(GetRowValue(GridView1, colid))
                                                                                  cmp = (From i In db.Companies Where i.id = DeleteID Select i).FirstOrDefault
                                                                                  ' The grid row is removed before the database delete
-                                                                                 ' is submitted. If SubmitChanges throws, the row
-                                                                                 ' stays hidden until the next refresh, because
-                                                                                 ' refresh runs only on success.
+                                                                                 ' is submitted. If the delete fails, the error is shown
+                                                                                 ' and refresh reloads the grid.
                                                                                  GridView1.DeleteSelectedRows()
                                                                                  db.Companies.DeleteOnSubmit(cmp)
                                                                                  db.SubmitChanges()
@@ -212,6 +211,8 @@ Public Class ManageCompany
                                                                                  refresh()
                                                                              Catch ex As Exception
                                                                                  IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Comapany Delete" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                                                 ErrorMessage(ex)
+                                                                                 refresh()
                                                                              End Try
                                                                          End Using
                                                                      End If

@@ -186,6 +186,25 @@ Public Class AccountTests
         Assert.False(New DataClasses1DataContext().Companies.Any(Function(c) c.id = id))
     End Sub
 
+    ' Delete of a company that was removed elsewhere after the list loaded tells the user it failed.
+    <Fact>
+    Public Sub DeletingACompanyAlreadyGoneIsReported()
+        Dim gone As New Company With {.CompanyName = "Harbour Stores", .CompanyState = "Goa"}
+        Using dc As New DataClasses1DataContext
+            dc.Companies.InsertOnSubmit(gone)
+            dc.SubmitChanges()
+        End Using
+        Dim list = CompanyList()
+        Using dc As New DataClasses1DataContext
+            dc.Companies.DeleteOnSubmit(dc.Companies.Single(Function(c) c.id = gone.id))
+            dc.SubmitChanges()
+        End Using
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowOf(list.GridView1, "id", gone.id))
+        ClickCompanyItem("Delete")
+        Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
+    End Sub
+
     ' Opened a second time, the company list's New opens the editor once.
     <Fact>
     Public Sub CompanyListOpenedAgainOpensTheEditorOnce()
