@@ -195,6 +195,7 @@ Public Class FrmImport_Contact
             Clear()
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Import Save" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
 

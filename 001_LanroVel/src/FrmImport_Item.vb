@@ -171,7 +171,7 @@ Public Class FrmImport_Item
 
     ''' <summary>
     ''' Each row is submitted on its own. An error part-way leaves the earlier rows saved, skips
-    ''' Clear and is only logged.
+    ''' Clear and is logged and shown.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
         Try
@@ -283,6 +283,7 @@ Public Class FrmImport_Item
             Clear()
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Import Save" & Environment.NewLine & ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
 
     End Sub

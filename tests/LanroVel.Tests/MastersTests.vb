@@ -785,6 +785,30 @@ Public Class MastersTests
         Assert.Equal("Business Name|Role|Contact Persone Name|GST Tin|Adhar No|Pan No|Mobile|State|Address|PinCode|City|Email ID|LandLine No|Group", header())
     End Sub
 
+    ' The contact import's Save stops at a row whose pin code is not a number, after the rows before it were
+    ' saved: the user is told.
+    <Fact>
+    Public Sub ContactImportStoppedByAPinCodeOfLettersIsReported()
+        ' The sheet as Browse reads it into the form (the Excel provider is a Windows component, absent here).
+        Dim sheet As New DataTable("[Sheet1$]")
+        For Each name In {"Business Name", "Role", "Contact Persone Name", "GST Tin", "Adhar No", "Pan No", "Mobile", "State", "Address", "PinCode", "City", "Email ID", "LandLine No", "Group"}
+            sheet.Columns.Add(name)
+        Next
+        sheet.Rows.Add("Mehta Traders", "Business", "Ravi Mehta", "", "", "", "9000000011", "Goa", "", "403001", "Panaji", "", "", "Retail")
+        sheet.Rows.Add("Nair Stores", "Business", "Anil Nair", "", "", "", "9000000012", "Goa", "", "Margao", "Margao", "", "", "Retail")
+        Dim sheets As New DataSet
+        sheets.Tables.Add(sheet)
+        Ui.MessageAnswer = DialogResult.Cancel
+        OnDialog(Of FrmImport_Contact)(Sub(f)
+                                           GetType(FrmImport_Contact).GetField("dts", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, sheets)
+                                           f.BtnVerify.PerformClick()
+                                           f.btnSave.PerformClick()
+                                       End Sub)
+        Run(Sub() Child(New FrmImport_Contact(), False))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM Business WHERE [Business Name] = 'Mehta Traders'")))
+        Assert.Contains("We encounter an error! Please send us report now!", Ui.Messages)
+    End Sub
+
     ' The contact list shows a contact; its "Edit" changes it and "Delete" (after the question) removes it.
     <Fact>
     Public Sub EditAndDeleteAContact()
