@@ -75,87 +75,92 @@ Public Class Receipt
                                                                          ' id, so nothing is printed or exported.
                                                                          If id > 0 Then
                                                                              WaitStart()
-                                                                             Dim xtr As XtraReport
+                                                                             Try
+                                                                                 Dim xtr As XtraReport
 
-                                                                             ' SMS does not need the report layout, so the .repx
-                                                                             ' file is loaded only for the other modes and xtr
-                                                                             ' stays Nothing for SMS.
-                                                                             If Mode <> Global.LanroVel.Reporting.SMS Then
-                                                                                 xtr = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Receipt_Report.repx", True)
-                                                                                 ' This limits the report to the focused receipt. For
-                                                                                 ' example, id 42 gives the filter "id=42".
-                                                                                 xtr.FilterString = "id=" & id.ToString()
+                                                                                 ' SMS does not need the report layout, so the .repx
+                                                                                 ' file is loaded only for the other modes and xtr
+                                                                                 ' stays Nothing for SMS.
+                                                                                 If Mode <> Global.LanroVel.Reporting.SMS Then
+                                                                                     xtr = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Receipt_Report.repx", True)
+                                                                                     ' This limits the report to the focused receipt. For
+                                                                                     ' example, id 42 gives the filter "id=42".
+                                                                                     xtr.FilterString = "id=" & id.ToString()
 
-                                                                             End If
+                                                                                 End If
 
-                                                                             Select Case Mode
-                                                                                 Case Global.LanroVel.Reporting.PRINTSHOW
+                                                                                 Select Case Mode
+                                                                                     Case Global.LanroVel.Reporting.PRINTSHOW
 
-                                                                                     Dim printTool As DevExpress.XtraReports.UI.ReportPrintTool = _
-                                                                                                                      New DevExpress.XtraReports.UI.ReportPrintTool(xtr)
-                                                                                     ' The wait indicator is stopped before the modal
-                                                                                     ' preview opens, because ShowPreviewDialog blocks
-                                                                                     ' until the user closes it.
-                                                                                     WaitStop()
-                                                                                     printTool.ShowPreviewDialog()
-                                                                                 Case Global.LanroVel.Reporting.QUICKPRINT
-                                                                                     Dim printTool = New ReportPrintTool(xtr)
+                                                                                         Dim printTool As DevExpress.XtraReports.UI.ReportPrintTool = _
+                                                                                                                          New DevExpress.XtraReports.UI.ReportPrintTool(xtr)
+                                                                                         ' The wait indicator is stopped before the modal
+                                                                                         ' preview opens, because ShowPreviewDialog blocks
+                                                                                         ' until the user closes it.
+                                                                                         WaitStop()
+                                                                                         printTool.ShowPreviewDialog()
+                                                                                     Case Global.LanroVel.Reporting.QUICKPRINT
+                                                                                         Dim printTool = New ReportPrintTool(xtr)
 
-                                                                                     WaitStop()
-                                                                                     printTool.Print()
-                                                                                 Case Global.LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, Global.LanroVel.Reporting.MAIL_RECEIPT
-                                                                                     Dim pdfStream = New System.IO.MemoryStream()
-                                                                                     xtr.ExportToPdf(pdfStream)
-                                                                                     ' The stream is rewound after the export so the
-                                                                                     ' notify form reads the PDF from its first byte
-                                                                                     ' instead of from the end.
-                                                                                     pdfStream.Seek(0, System.IO.SeekOrigin.Begin)
-                                                                                     WaitStop()
-                                                                                     Child(New frmReceiptNotify(id, NotifyMode.Email, pdfStream), False)
-                                                                                 Case Global.LanroVel.Reporting.SMS
-                                                                                     WaitStop()
-                                                                                     Child(New frmReceiptNotify(id, NotifyMode.SMS, Nothing), False)
-                                                                                 Case Global.LanroVel.Reporting.CSV
-                                                                                     Dim extension = Global.LanroVel.Reporting.CSV.ToString()
-                                                                                     ' The suggested file name is the current short date
-                                                                                     ' in the user's culture followed by the mode name,
-                                                                                     ' for example a date string followed by "CSV".
-                                                                                     Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.CSV.ToString())
-                                                                                     xtr.ExportToCsv(filePath)
-                                                                                     WaitStop()
-                                                                                     alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                                                                                     If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
-                                                                                         Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
-                                                                                     End If
-                                                                                 Case Global.LanroVel.Reporting.IMAGE
+                                                                                         WaitStop()
+                                                                                         printTool.Print()
+                                                                                     Case Global.LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, Global.LanroVel.Reporting.MAIL_RECEIPT
+                                                                                         Dim pdfStream = New System.IO.MemoryStream()
+                                                                                         xtr.ExportToPdf(pdfStream)
+                                                                                         ' The stream is rewound after the export so the
+                                                                                         ' notify form reads the PDF from its first byte
+                                                                                         ' instead of from the end.
+                                                                                         pdfStream.Seek(0, System.IO.SeekOrigin.Begin)
+                                                                                         WaitStop()
+                                                                                         Child(New frmReceiptNotify(id, NotifyMode.Email, pdfStream), False)
+                                                                                     Case Global.LanroVel.Reporting.SMS
+                                                                                         WaitStop()
+                                                                                         Child(New frmReceiptNotify(id, NotifyMode.SMS, Nothing), False)
+                                                                                     Case Global.LanroVel.Reporting.CSV
+                                                                                         Dim extension = Global.LanroVel.Reporting.CSV.ToString()
+                                                                                         ' The suggested file name is the current short date
+                                                                                         ' in the user's culture followed by the mode name,
+                                                                                         ' for example a date string followed by "CSV".
+                                                                                         Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.CSV.ToString())
+                                                                                         xtr.ExportToCsv(filePath)
+                                                                                         WaitStop()
+                                                                                         alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                                                                         If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
+                                                                                             Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
+                                                                                         End If
+                                                                                     Case Global.LanroVel.Reporting.IMAGE
 
-                                                                                     Dim extension = Global.LanroVel.Reporting.IMAGE.ToString()
-                                                                                     Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.IMAGE.ToString())
-                                                                                     xtr.ExportToImage(filePath)
-                                                                                     WaitStop()
-                                                                                     alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                                                                                     If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
-                                                                                         Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
-                                                                                     End If
-                                                                                 Case Global.LanroVel.Reporting.PDF
-                                                                                     Dim extension = Global.LanroVel.Reporting.PDF.ToString()
-                                                                                     Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.PDF.ToString())
-                                                                                     xtr.ExportToPdf(filePath)
-                                                                                     WaitStop()
-                                                                                     alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                                                                                     If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
-                                                                                         Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
-                                                                                     End If
-                                                                                 Case Global.LanroVel.Reporting.WEBPAGE
-                                                                                     Dim extension = Global.LanroVel.Reporting.WEBPAGE.ToString()
-                                                                                     Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.WEBPAGE.ToString())
-                                                                                     xtr.ExportToHtml(filePath)
-                                                                                     WaitStop()
-                                                                                     alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                                                                                     If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
-                                                                                         Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
-                                                                                     End If
-                                                                             End Select
+                                                                                         Dim extension = Global.LanroVel.Reporting.IMAGE.ToString()
+                                                                                         Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.IMAGE.ToString())
+                                                                                         xtr.ExportToImage(filePath)
+                                                                                         WaitStop()
+                                                                                         alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                                                                         If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
+                                                                                             Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
+                                                                                         End If
+                                                                                     Case Global.LanroVel.Reporting.PDF
+                                                                                         Dim extension = Global.LanroVel.Reporting.PDF.ToString()
+                                                                                         Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.PDF.ToString())
+                                                                                         xtr.ExportToPdf(filePath)
+                                                                                         WaitStop()
+                                                                                         alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                                                                         If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
+                                                                                             Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
+                                                                                         End If
+                                                                                     Case Global.LanroVel.Reporting.WEBPAGE
+                                                                                         Dim extension = Global.LanroVel.Reporting.WEBPAGE.ToString()
+                                                                                         Dim filePath = GlobalModule.SaveFile(extension, Now.ToShortDateString & Global.LanroVel.Reporting.WEBPAGE.ToString())
+                                                                                         xtr.ExportToHtml(filePath)
+                                                                                         WaitStop()
+                                                                                         alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                                                                         If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
+                                                                                             Process.Start(System.IO.Path.GetDirectoryName(filePath), System.IO.Path.GetFileName(filePath))
+                                                                                         End If
+                                                                                 End Select
+                                                                             Catch ex As Exception
+                                                                                 ' A cancelled save dialog gives an empty path, and the export throws.
+                                                                                 WaitStop()
+                                                                             End Try
                                                                          Else
                                                                              Msg("Please select one row after do action")
                                                                          End If

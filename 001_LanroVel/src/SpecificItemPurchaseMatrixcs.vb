@@ -342,6 +342,7 @@ Public Class SpecificItemPurchaseMatrixcs
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            WaitStop()
             Dim Str As String
             ' VB has no escape sequences, so this path holds doubled backslashes, which Windows
             ' path parsing accepts. AppendAllText creates log.txt but not the Setting folder. If

@@ -273,6 +273,7 @@ Public Class SpecificItemSalesMatrixcs
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            WaitStop()
             ' Every failure on this screen is appended to Setting\log.txt under the startup
             ' folder, with a heading that names the action.
             Dim log As String = Application.StartupPath & "\\Setting\\log.txt"

@@ -284,91 +284,96 @@ Public Class frmBank
         ' report.
         If bankId > 0 Then
             WaitStart()
-            Dim Report As DevExpress.XtraReports.UI.XtraReport
-            ' SMS needs no report, so Report stays Nothing on that path. The SMS case below never
-            ' touches it.
-            If Not Mode = LanroVel.Reporting.SMS Then
-                ' The layout is loaded from a path relative to the current working directory.
-                Report = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Bank_Ledger_Report.repx", True)
-                Dim Db As New DataClasses1DataContext
-                Dim FromDate, Todate As Date
-                ' Both dates default to now. Any exception in the range queries leaves Report.Tag
-                ' unset, and the report still runs.
-                FromDate = Now
-                Todate = Now
-                Try
-                    FromDate = (From i In Db.Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.identy = bankId Select i.Date).Min()
-                    Todate = (From i In Db.Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.identy = bankId Select i.Date).Max()
-                    ' "dd MMM yyyy" gives a two-digit day, the culture's abbreviated month name
-                    ' and a four-digit year.
-                    Report.Tag = "From " & FromDate.ToString("dd MMM yyyy") & " To " & Todate.ToString("dd MMM yyyy")
-                Catch ex As Exception
-                End Try
-                ' For bank id 5 this gives "BankName =5". The report's BankName field is filtered
-                ' by the same id the ledger uses as identy.
-                Report.FilterString = "BankName =" & bankId.ToString
-            End If
-            Select Case Mode
-                Case LanroVel.Reporting.PDF
-                    Dim extension = LanroVel.Reporting.PDF.ToString
-                    Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
-                    Report.ExportToPdf(filePath)
-                    WaitStop()
-                    alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                    If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        ' Starts the folder path as the program, with the file name passed as its
-                        ' argument.
-                        Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
-                    End If
-                Case LanroVel.Reporting.QUICKPRINT
-                    Dim PrintForms As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
-                    ' The two print branches call WaitStop before the print dialog or preview opens.
-                    WaitStop()
-                    PrintForms.Print()
-                Case LanroVel.Reporting.PRINTSHOW
-                    Dim PrintForms As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
-                    WaitStop()
-                    PrintForms.ShowPreviewDialog()
-                Case LanroVel.Reporting.CSV
-                    Dim extension = LanroVel.Reporting.CSV.ToString
-                    Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
-                    Report.ExportToCsv(filePath)
-                    WaitStop()
-                    alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                    If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
-                    End If
-                Case LanroVel.Reporting.IMAGE
-                    Dim extension = LanroVel.Reporting.IMAGE.ToString
-                    Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
-                    Report.ExportToImage(filePath)
-                    WaitStop()
-                    alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                    If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
-                    End If
-                Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, LanroVel.Reporting.MAIL_RECEIPT
-                    Dim stream As New System.IO.MemoryStream
-                    Report.ExportToPdf(stream)
-                    ' ExportToPdf leaves the stream position at the end. Rewinding lets the notify
-                    ' form read the PDF from its first byte.
-                    stream.Seek(0, System.IO.SeekOrigin.Begin)
-                    ' The stream is handed to frmUserBalanceNotify and is not disposed here.
-                    WaitStop()
-                    Child(New frmUserBalanceNotify(bankId, NotifyMode.Email, stream), False)
-                Case LanroVel.Reporting.SMS
-                    WaitStop()
-                    Child(New frmUserBalanceNotify(bankId, NotifyMode.SMS, Nothing), False)
-                Case LanroVel.Reporting.WEBPAGE
-                    Dim extension = LanroVel.Reporting.WEBPAGE.ToString
-                    Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
-                    Report.ExportToHtml(filePath)
-                    WaitStop()
-                    alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                    If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                        Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
-                    End If
-            End Select
+            Try
+                Dim Report As DevExpress.XtraReports.UI.XtraReport
+                ' SMS needs no report, so Report stays Nothing on that path. The SMS case below never
+                ' touches it.
+                If Not Mode = LanroVel.Reporting.SMS Then
+                    ' The layout is loaded from a path relative to the current working directory.
+                    Report = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Bank_Ledger_Report.repx", True)
+                    Dim Db As New DataClasses1DataContext
+                    Dim FromDate, Todate As Date
+                    ' Both dates default to now. Any exception in the range queries leaves Report.Tag
+                    ' unset, and the report still runs.
+                    FromDate = Now
+                    Todate = Now
+                    Try
+                        FromDate = (From i In Db.Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.identy = bankId Select i.Date).Min()
+                        Todate = (From i In Db.Bank_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.identy = bankId Select i.Date).Max()
+                        ' "dd MMM yyyy" gives a two-digit day, the culture's abbreviated month name
+                        ' and a four-digit year.
+                        Report.Tag = "From " & FromDate.ToString("dd MMM yyyy") & " To " & Todate.ToString("dd MMM yyyy")
+                    Catch ex As Exception
+                    End Try
+                    ' For bank id 5 this gives "BankName =5". The report's BankName field is filtered
+                    ' by the same id the ledger uses as identy.
+                    Report.FilterString = "BankName =" & bankId.ToString
+                End If
+                Select Case Mode
+                    Case LanroVel.Reporting.PDF
+                        Dim extension = LanroVel.Reporting.PDF.ToString
+                        Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
+                        Report.ExportToPdf(filePath)
+                        WaitStop()
+                        alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
+                            ' Starts the folder path as the program, with the file name passed as its
+                            ' argument.
+                            Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
+                        End If
+                    Case LanroVel.Reporting.QUICKPRINT
+                        Dim PrintForms As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
+                        ' The two print branches call WaitStop before the print dialog or preview opens.
+                        WaitStop()
+                        PrintForms.Print()
+                    Case LanroVel.Reporting.PRINTSHOW
+                        Dim PrintForms As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
+                        WaitStop()
+                        PrintForms.ShowPreviewDialog()
+                    Case LanroVel.Reporting.CSV
+                        Dim extension = LanroVel.Reporting.CSV.ToString
+                        Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
+                        Report.ExportToCsv(filePath)
+                        WaitStop()
+                        alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
+                            Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
+                        End If
+                    Case LanroVel.Reporting.IMAGE
+                        Dim extension = LanroVel.Reporting.IMAGE.ToString
+                        Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
+                        Report.ExportToImage(filePath)
+                        WaitStop()
+                        alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
+                            Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
+                        End If
+                    Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, LanroVel.Reporting.MAIL_RECEIPT
+                        Dim stream As New System.IO.MemoryStream
+                        Report.ExportToPdf(stream)
+                        ' ExportToPdf leaves the stream position at the end. Rewinding lets the notify
+                        ' form read the PDF from its first byte.
+                        stream.Seek(0, System.IO.SeekOrigin.Begin)
+                        ' The stream is handed to frmUserBalanceNotify and is not disposed here.
+                        WaitStop()
+                        Child(New frmUserBalanceNotify(bankId, NotifyMode.Email, stream), False)
+                    Case LanroVel.Reporting.SMS
+                        WaitStop()
+                        Child(New frmUserBalanceNotify(bankId, NotifyMode.SMS, Nothing), False)
+                    Case LanroVel.Reporting.WEBPAGE
+                        Dim extension = LanroVel.Reporting.WEBPAGE.ToString
+                        Dim filePath = SaveFile(extension, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
+                        Report.ExportToHtml(filePath)
+                        WaitStop()
+                        alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
+                            Process.Start(Path.GetDirectoryName(filePath), Path.GetFileName(filePath))
+                        End If
+                End Select
+            Catch ex As Exception
+                ' A cancelled save dialog gives an empty path, and the export throws.
+                WaitStop()
+            End Try
         Else
             Msg("Please select one row after do action")
         End If

@@ -128,82 +128,87 @@ Public Class frmExpanses
                         ' That lands in the Else branch and shows the message.
                         If rowid > 0 Then
                             GlobalModule.WaitStart()
-                            Dim repItem As DevExpress.XtraReports.UI.XtraReport
-                            Dim print As DevExpress.XtraReports.UI.ReportPrintTool
-                            Dim Printprew As DevExpress.XtraReports.UI.ReportPrintTool
-                            Dim ms As System.IO.MemoryStream
-                            ' The SMS path needs only rowid, so the report file is not loaded for
-                            ' it. The report path is relative, so it is resolved against the
-                            ' process's current directory.
-                            If Mode <> LanroVel.Reporting.SMS Then
-                                repItem = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\rptExpenses.repx", True)
-                                ' The filter narrows the report to the single expense whose id was
-                                ' read above.
-                                repItem.FilterString = "id=" & rowid.ToString
-                            End If
-                            Select Case Mode
-                                Case LanroVel.Reporting.QUICKPRINT
-                                    print = New DevExpress.XtraReports.UI.ReportPrintTool(repItem)
-                                    ' The wait indicator is stopped before Print and
-                                    ' ShowPreviewDialog so it does not stay up over the print or
-                                    ' preview dialog.
-                                    GlobalModule.WaitStop()
-                                    print.Print()
-                                Case LanroVel.Reporting.PRINTSHOW
-                                    Printprew = New DevExpress.XtraReports.UI.ReportPrintTool(repItem)
-                                    GlobalModule.WaitStop()
-                                    Printprew.ShowPreviewDialog()
-                                Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
-                                    ms = New System.IO.MemoryStream()
-                                    repItem.ExportToPdf(ms)
-                                    ' The stream is rewound after ExportToPdf so that
-                                    ' frmExprensesNotify reads the PDF from its first byte rather
-                                    ' than from the end.
-                                    ms.Seek(0, System.IO.SeekOrigin.Begin)
-                                    GlobalModule.WaitStop()
-                                    GlobalModule.Child(New frmExprensesNotify(rowid, NotifyMode.Email, ms), False)
-                                Case LanroVel.Reporting.SMS
-                                    GlobalModule.WaitStop()
-                                    GlobalModule.Child(New frmExprensesNotify(rowid, NotifyMode.SMS, Nothing), False)
-                                Case LanroVel.Reporting.CSV
-                                    ' The default file name is today's short date followed by the
-                                    ' mode name. It therefore depends on the current culture's
-                                    ' date format.
-                                    Dim filePath = SaveFile(LanroVel.Reporting.CSV.ToString, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
-                                    repItem.ExportToCsv(filePath)
-                                    GlobalModule.WaitStop()
-                                    alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                                    If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                                        ' Starts the folder that holds the saved file and passes
-                                        ' the file name as the argument.
-                                        Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
-                                    End If
-                                Case LanroVel.Reporting.IMAGE
-                                    Dim filePath = SaveFile(LanroVel.Reporting.IMAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
-                                    repItem.ExportToImage(filePath)
-                                    GlobalModule.WaitStop()
-                                    alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                                    If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                                        Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
-                                    End If
-                                Case LanroVel.Reporting.PDF
-                                    Dim filePath = SaveFile(LanroVel.Reporting.PDF.ToString, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
-                                    repItem.ExportToPdf(filePath)
-                                    GlobalModule.WaitStop()
-                                    alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                                    If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                                        Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
-                                    End If
-                                Case LanroVel.Reporting.WEBPAGE
-                                    Dim filePath = SaveFile(LanroVel.Reporting.WEBPAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
-                                    repItem.ExportToHtml(filePath)
-                                    GlobalModule.WaitStop()
-                                    alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
-                                    If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
-                                        Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
-                                    End If
+                            Try
+                                Dim repItem As DevExpress.XtraReports.UI.XtraReport
+                                Dim print As DevExpress.XtraReports.UI.ReportPrintTool
+                                Dim Printprew As DevExpress.XtraReports.UI.ReportPrintTool
+                                Dim ms As System.IO.MemoryStream
+                                ' The SMS path needs only rowid, so the report file is not loaded for
+                                ' it. The report path is relative, so it is resolved against the
+                                ' process's current directory.
+                                If Mode <> LanroVel.Reporting.SMS Then
+                                    repItem = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\rptExpenses.repx", True)
+                                    ' The filter narrows the report to the single expense whose id was
+                                    ' read above.
+                                    repItem.FilterString = "id=" & rowid.ToString
+                                End If
+                                Select Case Mode
+                                    Case LanroVel.Reporting.QUICKPRINT
+                                        print = New DevExpress.XtraReports.UI.ReportPrintTool(repItem)
+                                        ' The wait indicator is stopped before Print and
+                                        ' ShowPreviewDialog so it does not stay up over the print or
+                                        ' preview dialog.
+                                        GlobalModule.WaitStop()
+                                        print.Print()
+                                    Case LanroVel.Reporting.PRINTSHOW
+                                        Printprew = New DevExpress.XtraReports.UI.ReportPrintTool(repItem)
+                                        GlobalModule.WaitStop()
+                                        Printprew.ShowPreviewDialog()
+                                    Case LanroVel.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                                        ms = New System.IO.MemoryStream()
+                                        repItem.ExportToPdf(ms)
+                                        ' The stream is rewound after ExportToPdf so that
+                                        ' frmExprensesNotify reads the PDF from its first byte rather
+                                        ' than from the end.
+                                        ms.Seek(0, System.IO.SeekOrigin.Begin)
+                                        GlobalModule.WaitStop()
+                                        GlobalModule.Child(New frmExprensesNotify(rowid, NotifyMode.Email, ms), False)
+                                    Case LanroVel.Reporting.SMS
+                                        GlobalModule.WaitStop()
+                                        GlobalModule.Child(New frmExprensesNotify(rowid, NotifyMode.SMS, Nothing), False)
+                                    Case LanroVel.Reporting.CSV
+                                        ' The default file name is today's short date followed by the
+                                        ' mode name. It therefore depends on the current culture's
+                                        ' date format.
+                                        Dim filePath = SaveFile(LanroVel.Reporting.CSV.ToString, Now.ToShortDateString & LanroVel.Reporting.CSV.ToString)
+                                        repItem.ExportToCsv(filePath)
+                                        GlobalModule.WaitStop()
+                                        alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
+                                            ' Starts the folder that holds the saved file and passes
+                                            ' the file name as the argument.
+                                            Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
+                                        End If
+                                    Case LanroVel.Reporting.IMAGE
+                                        Dim filePath = SaveFile(LanroVel.Reporting.IMAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.IMAGE.ToString)
+                                        repItem.ExportToImage(filePath)
+                                        GlobalModule.WaitStop()
+                                        alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
+                                            Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
+                                        End If
+                                    Case LanroVel.Reporting.PDF
+                                        Dim filePath = SaveFile(LanroVel.Reporting.PDF.ToString, Now.ToShortDateString & LanroVel.Reporting.PDF.ToString)
+                                        repItem.ExportToPdf(filePath)
+                                        GlobalModule.WaitStop()
+                                        alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
+                                            Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
+                                        End If
+                                    Case LanroVel.Reporting.WEBPAGE
+                                        Dim filePath = SaveFile(LanroVel.Reporting.WEBPAGE.ToString, Now.ToShortDateString & LanroVel.Reporting.WEBPAGE.ToString)
+                                        repItem.ExportToHtml(filePath)
+                                        GlobalModule.WaitStop()
+                                        alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
+                                            Process.Start(IO.Path.GetDirectoryName(filePath), IO.Path.GetFileName(filePath))
+                                        End If
 
-                            End Select
+                                End Select
+                            Catch ex As Exception
+                                ' A cancelled save dialog gives an empty path, and the export throws.
+                                GlobalModule.WaitStop()
+                            End Try
                         Else
                             Msg("Please select one row after do action")
                         End If

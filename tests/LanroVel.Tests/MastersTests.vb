@@ -548,6 +548,30 @@ Public Class MastersTests
         Assert.True(opened)
     End Sub
 
+    ' The expense list's PDF, its file dialog cancelled, leaves no wait window over the program.
+    <Fact>
+    Public Sub ExpensesPdfCancelledLeavesNoWaitWindow()
+        Db.Scalar("INSERT INTO tblExpenses ([Expense ID], Date, Amount, [Payment Method], Type, [Company Code]) VALUES ('EX-7', '2021-03-05', 70, 'Cash', 'Local', " & _CompanyCode & ")")
+        Dim list = CType(EditorsTests.OpenList(Function() New frmExpanses(), "rcExprenses"), frmExpanses)
+        Dim cancelled = False
+        OnDialogWhere(Function(f) f.GetType().Name = "DialogForm", Sub(f)
+                                                                      f.DialogResult = DialogResult.Cancel
+                                                                      cancelled = True
+                                                                  End Sub)
+        Ui.Do(Sub() list.GridView1.FocusedRowHandle = RowWith(list.GridView1, "Expense ID", "EX-7"))
+        ' A sub item's press raises its ItemClick.
+        Run(Sub()
+                Dim pdf = ExpensesItem("btnPDF")
+                pdf.GetType().GetMethod("PerformPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pdf, {Nothing, Nothing})
+            End Sub)
+        Dim until = Now.AddSeconds(15)
+        Do Until (cancelled AndAlso Not Ui.Get(Function() DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible)) OrElse Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.True(cancelled)
+        Assert.False(Ui.Get(Function() DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible))
+    End Sub
+
     ' A contact of the company; its id.
     Private Function Contact(name As String) As Integer
         Db.Scalar("INSERT INTO Business ([Business Name], [User Name], [State], [Role], [GST Tin], [Company Code]) VALUES ('" & name & "', 'x', 'Goa', 'Business', '30AAAAA" & name.Length & "', " & _CompanyCode & ")")
