@@ -371,17 +371,17 @@ Public Class frmGSTR_1_Json
                 Dim rate As Double = 0
                 For Each op In itm
                     k += 1
-                    ' rt is the sum of the item's four rate fields, so an item with SGST 9 and
-                    ' CGST 9 gets 18, and an item with IGST 18 also gets 18.
+                    ' rt is the GST rate: a line carries IGST or SGST and CGST, so SGST 9 and
+                    ' CGST 9 give 18, as IGST 18 does. The cess is reported in csamt only.
                     itmlList.Add(New itml With {.num = k,
                                                   .itm_det = New Itm_Det1 With {
                                                       .txval = op.Taxable_Values,
-                                                      .rt = op.IGST + op.SGST + op.CGST + op.CESS,
+                                                      .rt = op.IGST + op.SGST + op.CGST,
                                                       .csamt = op.CESS_Amt_,
                                                       .iamt = op.IGST_Amt_
                                        }
                               })
-                    rate = op.IGST + op.SGST + op.CGST + op.CESS
+                    rate = op.IGST + op.SGST + op.CGST
                 Next
 
                 ' iRow starts at 4 and is raised before writing, so the first invoice lands on row
@@ -395,7 +395,7 @@ Public Class frmGSTR_1_Json
                 ' 1234.567 becomes 1234.57.
                 worksheet.Cells("C" & iRow.ToString).Value = Val(Format(dc.Sale_Invoices.Grand_Total, "0.00"))
                 worksheet.Cells("D" & iRow.ToString).Value = m.GroupState
-                ' rate holds the combined rate of the invoice's last item only, and stays 0 when the
+                ' rate holds the GST rate of the invoice's last item only, and stays 0 when the
                 ' invoice has no items.
                 worksheet.Cells("E" & iRow.ToString).Value = rate
 
@@ -451,7 +451,7 @@ Public Class frmGSTR_1_Json
                     itmlList.Add(New itml With {.num = k,
                                                   .itm_det = New Itm_Det1 With {
                                                       .txval = op.Taxable_Values,
-                                                      .rt = op.IGST + op.SGST + op.CGST + op.CESS,
+                                                      .rt = op.IGST + op.SGST + op.CGST,
                                                       .csamt = op.CESS_Amt_,
                                                       .iamt = op.IGST_Amt_
                                        }

@@ -169,6 +169,50 @@ Public Class ChartsTests
         Assert.Equal({1, 2}, b2cl("Inv").Single()("itms").Select(Function(i) CInt(i("num"))).ToArray())
     End Sub
 
+    ' A large sale of December 2019 to Goa, its line with IGST 28 and a cess of 15 (no tax in the invoice's totals,
+    ' so the year's pies stay as they are), once for the class; the GST view opened on December.
+    Private Shared CessSeeded As Boolean
+    Private Sub GstViewOnDecemberWithCess()
+        Dim c = _CompanyCode
+        If Not CessSeeded Then
+            Db.Scalar($"INSERT INTO Business ([Business Name], [User Name], State, [Company Code]) VALUES ('Panaji Motors', 'Panaji Motors', 'Goa', {c})")
+            Db.Scalar($"INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code], [Business Name], [Total Taxable], [Total Tax], [Total IGST], [Total CGST], [Total SGST], [Total CESS], [Grand Total], [Month], [Year]) VALUES ('D1', '2019-12-09', {c}, (SELECT id FROM Business WHERE [Business Name] = 'Panaji Motors'), 500000, 0, 0, 0, 0, 0, 715000, 'December', 2019)")
+            Db.Scalar($"INSERT INTO [Sale Invoice Item List] ([HSN/SAC], [Quantity], [Taxable Values], [IGST], [IGST Amt.], [CGST], [SGST], [CESS], [CESS Amt.], [Total Amt.], [Invoice Code], [Company Code]) VALUES ('8703', 1, 500000, 28, 140000, 0, 0, 15, 75000, 715000, (SELECT id FROM [Sale Invoice] WHERE [Invoice ID] = 'D1'), {c})")
+            CessSeeded = True
+        End If
+        Dim screen = CType(EditorsTests.OpenList(Function() New frmMonthly_Report_xox, "rctaxreturn"), frmMonthly_Report_xox)
+        Ui.Do(Sub()
+                  Dim month = Descendants(screen.NavBarControl1).OfType(Of LinkLabel).First(Function(l) l.Text = "December")
+                  GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(month, {New LinkLabelLinkClickedEventArgs(month.Links(0))})
+              End Sub)
+    End Sub
+
+    ' "GSTR-1 Json" gives that line the GST rate 28 as its rt, its cess as csamt.
+    <Fact>
+    Public Sub Gstr1JsonRateLeavesOutTheCess()
+        GstViewOnDecemberWithCess()
+        Ui.Handlers.Add(Function(f)
+                            Dim turnover = TryCast(f, frmTurnOver)
+                            If turnover Is Nothing Then Return False
+                            turnover.SpinEdit1.Value = 2500000
+                            turnover.SimpleButton1.PerformClick()
+                            Return True
+                        End Function)
+        Dim done = Export(Of frmGSTR_1_Json)("GSTR-1 Json", ".json", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Dim line = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(done.File))("b2cl").Single()("Inv").Single()("itms").Single()("itm_det")
+        Assert.Equal({"28", "75000"}, {CStr(line("rt")), CStr(line("csamt"))})
+    End Sub
+
+    ' "GSTR-1 Excel" writes the rate 28 for that sale on its B2CL sheet, its cess apart.
+    <Fact>
+    Public Sub Gstr1ExcelRateLeavesOutTheCess()
+        GstViewOnDecemberWithCess()
+        Dim done = Export(Of frmGSTR_1_Json)("GSTR-1 Excel", ".xlsx", Function(f) f.GridView1, Function(f) f.SimpleButton1)
+        Using book As New ClosedXML.Excel.XLWorkbook(done.File)
+            Assert.Equal({"D1", "28"}, {"A5", "E5"}.Select(Function(a) book.Worksheet(3).Cell(a).GetString()))
+        End Using
+    End Sub
+
     ' The view's "GSTR-3B" writes the month's sales by state (the inter-state one's taxable and IGST) to
     ' the file asked for and sums the month's purchases.
     <Fact>
