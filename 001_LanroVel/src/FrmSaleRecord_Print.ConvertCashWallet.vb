@@ -117,15 +117,15 @@ Partial Public Class FrmSaleRecord_Print
                         Try
                             Dim dbd As New DataClasses1DataContext
                             ' ToList()(0) throws if the row is gone by now. The catch below then
-                            ' skips the success message.
+                            ' skips the success message, logs the error and shows it.
                             Dim payOption As tblPaymentOption = (From cust In dbd.tblPaymentOptions Where cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString()).ToList()(0)
                             payOption.PayType = "WALLET"
-                            ' Save errors are swallowed here, so the success message can appear
-                            ' even if PayType was not saved.
+                            ' Save errors go on to the catch below, so no success message appears
+                            ' when PayType was not saved.
                             Try
                                 dbd.SubmitChanges()
                             Catch ex As Exception
-
+                                Throw
                             End Try
 
                             ' Counting and listing are two separate queries against the receipts
@@ -152,14 +152,14 @@ Partial Public Class FrmSaleRecord_Print
                                 Try
                                     dbd.SubmitChanges()
                                 Catch ex As Exception
-
+                                    Throw
                                 End Try
                             End If
 
                             XtraMessageBox.Show("Convert to Cash to Wallet", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Catch ex1 As Exception
-
-
+                            ErrorMessage(ex1)
+                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "---FrmSaleRecord_Print Cash to Wallet---" & Environment.NewLine & ex1.ToString & ex1.StackTrace.Substring(ex1.StackTrace.LastIndexOf("c")))
                         End Try
                     Else
                         XtraMessageBox.Show("Please Check The Type.Not Cash Type.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)

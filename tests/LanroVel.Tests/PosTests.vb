@@ -665,6 +665,53 @@ Public Class PosTests
         Assert.Equal(35.0, CDbl(Db.Scalar(counter & "'Wallet To Cash' and Cr_Dr = 'CR'")))
     End Sub
 
+    ' "Cash -> Wallet" while another counter's save holds the bill's payment can't save it: the failure
+    ' is shown, not given as a success.
+    <Fact>
+    Public Sub AConversionToWalletThatCannotSaveIsShown()
+        ConvertWhileHeld("Cash -> Wallet")
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("Convert to Cash to Wallet"))
+    End Sub
+
+    ' Pays a bill in cash and converts it on "Last Billing Record" the given ways, the last one while
+    ' another counter's open save holds the bill's payment row.
+    Private Sub ConvertWhileHeld(ParamArray ways As String())
+        Ui.Do(Sub() setreg(_ProductName, "regposwiprint", "1"))
+        Dim pos = OpenCounter()
+        Ui.Do(Sub() Assert.NotNull(Global.LanroVel.My.MyProject.Forms.Startup))
+        PayABill(pos)
+        Dim invoice = CStr(Db.Scalar("select top 1 [Invoice ID] from [Sale Invoice] order by id desc"))
+        Dim converting = False
+        Ui.Handlers.Add(Function(f)
+                            Dim record = TryCast(f, FrmSaleRecord_Print)
+                            If record Is Nothing OrElse record.GridView1.DataRowCount = 0 Then Return False
+                            If converting Then Return True
+                            converting = True
+                            record.TextEdit1.Text = invoice
+                            Click(record.SimpleButton1)
+                            record.GridView1.FocusedRowHandle = 0
+                            record.BeginInvoke(New Action(Sub()
+                                                              For Each way In ways
+                                                                  record.CmbLayout.Text = way
+                                                                  If way IsNot ways.Last Then Click(record.SimpleButton5) : Continue For
+                                                                  Using other As New SqlClient.SqlConnection(Db.ConnectionString)
+                                                                      other.Open()
+                                                                      Using save = other.BeginTransaction()
+                                                                          Dim hold As New SqlClient.SqlCommand("update Payment_Option set Detail = Detail where Invoice_ID = @invoice", other, save)
+                                                                          hold.Parameters.AddWithValue("@invoice", invoice)
+                                                                          hold.ExecuteNonQuery()
+                                                                          Click(record.SimpleButton5)
+                                                                      End Using
+                                                                  End Using
+                                                              Next
+                                                              record.Close()
+                                                          End Sub))
+                            Return True
+                        End Function)
+        Ui.Do(Sub() Click(pos.SimpleButton8), 150)
+    End Sub
+
     ' "Report" lists the user's cash rows of the counter: the shift's opening and the bill's cash.
     <Fact>
     Public Sub ShowMyShiftReport()
