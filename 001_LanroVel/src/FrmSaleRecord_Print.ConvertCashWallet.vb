@@ -234,7 +234,7 @@ Partial Public Class FrmSaleRecord_Print
                             Try
                                 ddd.SubmitChanges()
                             Catch ex As Exception
-
+                                Throw
                             End Try
 
                             Dim receipts = From i In ddd.tblReceipts
@@ -254,14 +254,14 @@ Partial Public Class FrmSaleRecord_Print
                                 Try
                                     ddd.SubmitChanges()
                                 Catch ex As Exception
-
+                                    Throw
                                 End Try
                             End If
 
                             XtraMessageBox.Show("Convert to Wallet To Cash", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Catch ex1 As Exception
-
-
+                            ErrorMessage(ex1)
+                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "---FrmSaleRecord_Print Wallet to Cash---" & Environment.NewLine & ex1.ToString & ex1.StackTrace.Substring(ex1.StackTrace.LastIndexOf("c")))
                         End Try
                     Else
                         XtraMessageBox.Show("Please Check The Type.Not Wallet Type.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -674,6 +674,15 @@ Public Class PosTests
         Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("Convert to Cash to Wallet"))
     End Sub
 
+    ' "Wallet -> Cash" of a bill turned to wallet, while another counter's save holds its payment: the
+    ' failure is shown, not given as a success.
+    <Fact>
+    Public Sub AConversionToCashThatCannotSaveIsShown()
+        ConvertWhileHeld("Cash -> Wallet", "Wallet -> Cash")
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("We encounter an error!"))
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("Convert to Wallet To Cash"))
+    End Sub
+
     ' Pays a bill in cash and converts it on "Last Billing Record" the given ways, the last one while
     ' another counter's open save holds the bill's payment row.
     Private Sub ConvertWhileHeld(ParamArray ways As String())
