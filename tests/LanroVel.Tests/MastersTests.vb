@@ -325,8 +325,10 @@ Public Class MastersTests
                                       Dim menu = CType(f.PictureEdit1.GetType().GetProperty("Menu", flags).GetValue(f.PictureEdit1), DevExpress.Utils.Menu.DXPopupMenu)
                                       BackupTests.AnswerDialogWith(png)
                                       Dim load = menu.Items.First(Function(i) i.Caption = "Load...")
-                                      ' Mono's dialog opens on the working folder, whose images it draws on a thread that
-                                      ' its closing waits for while that thread waits for this one: it opens on an empty one.
+                                      ' Mono's dialog opens on the folder that an earlier dialog left, else on the working
+                                      ' folder, whose images it draws on a thread that its closing waits for while that thread
+                                      ' waits for this one: it opens on an empty one.
+                                      GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("RemoveClassValue").Invoke(Nothing, {"FileDialog", "LastFolder"})
                                       Dim cwd = Environment.CurrentDirectory
                                       Environment.CurrentDirectory = Directory.CreateDirectory(png & ".dir").FullName
                                       load.GetType().GetMethod("PerformClick", flags).Invoke(load, Nothing)
